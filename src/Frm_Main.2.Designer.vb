@@ -1,0 +1,56 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangePasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogOutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiscToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotePadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DG_Temp As System.Windows.Forms.DataGridView
+    Friend WithEvents T_Rate_usd As System.Windows.Forms.TextBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents T_Operation_Day As System.Windows.Forms.TextBox
+    Friend WithEvents T_Operation_Day_Order_ID As System.Windows.Forms.TextBox
+    Friend WithEvents T_Shift_ID As System.Windows.Forms.TextBox
+    Friend WithEvents MI_Setup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Setup_Exchange_Rate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Setup_Credit_Cards As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BanksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpenseTypesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Daily_Management As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Start_Day As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_New_User As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_User_Maintenance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DG_Temp1 As System.Windows.Forms.DataGridView
+    Friend WithEvents MI_Operations As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesOrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Order_Management As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Expenses As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Reports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Manager_Report As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CliensToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListOfClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RePrintInvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents T_Employee As System.Windows.Forms.TextBox
+    Friend WithEvents SalesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientStatementToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewReceiptVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RePrintReceiptVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpensesReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvoiceReturnsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents T_Clock_Temp As System.Windows.Forms.TextBox
+    Friend WithEvents T_CLOCK As System.Windows.Forms.TextBox
+    Friend WithEvents MI_Adjustment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdjustmentNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdjustmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

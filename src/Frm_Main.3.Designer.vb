@@ -1,0 +1,56 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MI_Stats_Report_Half As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Maintenance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents PrintersConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Setup_Services As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Setup_Appointments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Reports_Stock_Report As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents T_Date_Time As TextBox
+    Friend WithEvents T_Name As TextBox
+    Friend WithEvents T_NUM As TextBox
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents T_Buffer As TextBox
+    Friend WithEvents TIMER_Orders_Counter As Timer
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As ToolStripSeparator
+    Friend WithEvents MI_Order_Return As ToolStripMenuItem
+    Friend WithEvents RePrintOrderReturnToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientDetailsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Delete_Expense As ToolStripMenuItem
+    Friend WithEvents PB_DRASATEC As PictureBox
+    Friend WithEvents L_Unpaid_Orders As Label
+    Friend WithEvents L_Open_Orders As Label
+    Friend WithEvents TherpistsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RoomsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AppointmentColumnsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents HeaderOfServicesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TherapistsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents P_Orders As Panel
+    Friend WithEvents L_Appt_All As Label
+    Friend WithEvents P_Appt As Panel
+    Friend WithEvents L_Appt_Checked_In As Label
+    Friend WithEvents L_Appt_Confirmed As Label
+    Friend WithEvents L_Appt_Checked_Out As Label
+    Friend WithEvents ToolStripSeparator20 As ToolStripSeparator
+    Friend WithEvents L_Backup As Label
+    Friend WithEvents MI_Reports_Cancelled_Appointments As ToolStripMenuItem
+    Friend WithEvents ClientDetailsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents L_Pending_SMS As Label
+    Friend WithEvents ReProcessPendingSMSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReceivablesReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EmailManagementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Daily_Management_Therapist_Schedule As ToolStripMenuItem
+    Friend WithEvents MI_Daily_Management_Report As ToolStripMenuItem
+End Class

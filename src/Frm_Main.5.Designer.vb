@@ -1,0 +1,53 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MI_Stock_General4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvoiceDisplayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Operations_Adjustment_CancelRVPV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Reports_Transfered_Items_Branch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Account_Credit_Note As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseOrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Sold_Items As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Import_Data_From_Backup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MI_Operations_Gift_Vouchers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageVouchersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Import_Stock_CSV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceivablesReportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Accounts_Other_Accounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BarcodePrefixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportOtherContactsFromCSVFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Packages As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PackageManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MI_Attendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AttendanceReportPerUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockTraceReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents P_Main As System.Windows.Forms.Panel
+    Friend WithEvents P1 As System.Windows.Forms.Panel
+    Friend WithEvents B_Consignment_Actions As System.Windows.Forms.Button
+    Friend WithEvents B_Sales_Return As System.Windows.Forms.Button
+    Friend WithEvents B_Consignment_Open As System.Windows.Forms.Button
+    Friend WithEvents B_Consignment_New As System.Windows.Forms.Button
+    Friend WithEvents B_Sales_Open_Orders As System.Windows.Forms.Button
+    Friend WithEvents B_Sales_New As System.Windows.Forms.Button
+    Friend WithEvents B_Sales_Orders As System.Windows.Forms.Button
+    Friend WithEvents P2 As System.Windows.Forms.Panel
+    Friend WithEvents B_New_Appointment As System.Windows.Forms.Button
+    Friend WithEvents P3 As System.Windows.Forms.Panel
+    Friend WithEvents B_Order_Payment As System.Windows.Forms.Button
+    Friend WithEvents B_Account_Payment_Voucher As System.Windows.Forms.Button
+    Friend WithEvents B_Client_Receipt_Voucher As System.Windows.Forms.Button
+    Friend WithEvents B_Cash_Management As System.Windows.Forms.Button
+    Friend WithEvents P5 As System.Windows.Forms.Panel
+    Friend WithEvents B_New_Client As System.Windows.Forms.Button
+    Friend WithEvents P4 As System.Windows.Forms.Panel
+    Friend WithEvents B_New_Expense As System.Windows.Forms.Button
+    Friend WithEvents P6 As System.Windows.Forms.Panel
+    Friend WithEvents B_Check_Price As System.Windows.Forms.Button
+End Class

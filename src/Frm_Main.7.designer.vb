@@ -1,0 +1,55 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UpdatePurchaseOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MovePOToStockToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As ToolStripSeparator
+    Friend WithEvents MI_Service_Bundling As ToolStripMenuItem
+    Friend WithEvents BP_Dashboard As Button
+    Friend WithEvents MI_Services_Accounts As ToolStripMenuItem
+    Friend WithEvents MI_Operations_Helpers_Services As ToolStripMenuItem
+    Friend WithEvents MI_Setup_Helpers As ToolStripMenuItem
+    Friend WithEvents SMSRemindersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Reports_Helpers_Report As ToolStripMenuItem
+    Friend WithEvents SMSRemindersToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents L_General_2 As Label
+    Friend WithEvents MI_Setup_Money_Transfer As ToolStripMenuItem
+    Friend WithEvents MI_Setup_Money_Transfer_Type As ToolStripMenuItem
+    Friend WithEvents MoneyTransferConfigurationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientStatementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Setup_Funds As ToolStripMenuItem
+    Friend WithEvents MI_Accounts_Bank_Accounts As ToolStripMenuItem
+    Friend WithEvents MI_Reports_MR_Funds As ToolStripMenuItem
+    Friend WithEvents MI_Reports_MR_BankStatement As ToolStripMenuItem
+    Friend WithEvents ClientsConsumptionStatsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientsConsumptionStatsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents MI_Daily_Stock_Sumary_Report As ToolStripMenuItem
+    Friend WithEvents MI_Reports_Accounting_Sales_Report As ToolStripMenuItem
+    Friend WithEvents SalesSummaryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewServiceManagementToolStripMenuItem As ToolStripMenuItem
+    Private WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Private WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Private WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Private WithEvents BB_TakeAway As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_New_Delivery As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_Open_Delivery As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_Tables As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_Open_Tables As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_Order_Payment As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_Exit As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Private WithEvents BB_Client_RV As DevExpress.XtraBars.BarLargeButtonItem
+    Private WithEvents BB_Account_PV As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents barButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Private WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarLargeButtonItem
+    Private WithEvents BB_RV As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents BB_PV As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents RadialMenu1 As DevExpress.XtraBars.Ribbon.RadialMenu
+    Friend WithEvents ServiceColumnsManagementToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ListOfServicesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MI_Scheduled_Tasks As ToolStripMenuItem
+    Friend WithEvents NewTaskToolStripMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,55 @@
+Partial Class Frm_Operations_New
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents T_Item_Qty As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents B_CLR As System.Windows.Forms.Button
+    Friend WithEvents B_0 As System.Windows.Forms.Button
+    Friend WithEvents B_9 As System.Windows.Forms.Button
+    Friend WithEvents B_8 As System.Windows.Forms.Button
+    Friend WithEvents B_7 As System.Windows.Forms.Button
+    Friend WithEvents B_6 As System.Windows.Forms.Button
+    Friend WithEvents B_5 As System.Windows.Forms.Button
+    Friend WithEvents B_4 As System.Windows.Forms.Button
+    Friend WithEvents B_3 As System.Windows.Forms.Button
+    Friend WithEvents B_2 As System.Windows.Forms.Button
+    Friend WithEvents B_1 As System.Windows.Forms.Button
+    Friend WithEvents DG_Menu As System.Windows.Forms.DataGridView
+    Friend WithEvents T_Client_Name As System.Windows.Forms.TextBox
+    Friend WithEvents L_Order_Number As System.Windows.Forms.Label
+    Friend WithEvents B_Submit_Order As System.Windows.Forms.Button
+    Friend WithEvents DG_Details As System.Windows.Forms.DataGridView
+    Friend WithEvents B_CLOSE As System.Windows.Forms.Button
+    Friend WithEvents T_Total As System.Windows.Forms.TextBox
+    Friend WithEvents L_Main_Curr As System.Windows.Forms.Label
+    Friend WithEvents DG_Submit_Order As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewButtonColumn2 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents DG_Temp As System.Windows.Forms.DataGridView
+    Friend WithEvents P_Customized As System.Windows.Forms.Panel
+    Friend WithEvents B_Add As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents T_Customized_Price As System.Windows.Forms.TextBox
+    Friend WithEvents CB_Set_Price As System.Windows.Forms.CheckBox
+    Friend WithEvents CB_Customized_Description As System.Windows.Forms.ComboBox
+    Friend WithEvents L_Room As Label
+    Friend WithEvents CB_Room As ComboBox
+    Friend WithEvents L_Therapist As Label
+    Friend WithEvents CB_Therapist As ComboBox
+    Friend WithEvents P_Stock_Filter As System.Windows.Forms.Panel
+    Friend WithEvents T_Barcode As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents T_Description As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents CB_Stock_Item As CheckBox
+    Friend WithEvents P_Stock_Grid As Panel
+    Friend WithEvents DG_Main As DataGridView
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents P_Discount As Panel
+    Friend WithEvents L_New_Price_Main As Label
+    Friend WithEvents T_New_Price As TextBox
+    Friend WithEvents Label26 As Label
+    Friend WithEvents T_Item_Discount As TextBox
+    Friend WithEvents B_Set_Price As Button
+    Friend WithEvents B_Delete_Item As Button
+End Class

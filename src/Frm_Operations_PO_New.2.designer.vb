@@ -1,0 +1,57 @@
+Partial Class Frm_Operations_PO_New
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DG_Temp As System.Windows.Forms.DataGridView
+    Friend WithEvents T_Supplier_Name As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents B_Add As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents T_Total_Cost_Price As System.Windows.Forms.TextBox
+    Friend WithEvents L_Cost As System.Windows.Forms.Label
+    Friend WithEvents DTP_Entry_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BP_Load_Supplier As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DG As System.Windows.Forms.DataGridView
+    Friend WithEvents T_Supplier_Invoice_Number As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CB_Brand As System.Windows.Forms.ComboBox
+    Friend WithEvents T_Description As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents T_QTY As System.Windows.Forms.TextBox
+    Friend WithEvents CB_Category As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents L_General4 As System.Windows.Forms.Label
+    Friend WithEvents CB_General4 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_General3 As System.Windows.Forms.Label
+    Friend WithEvents CB_General3 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_Choice1 As System.Windows.Forms.Label
+    Friend WithEvents CB_Choice As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_General2 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_General1 As System.Windows.Forms.Label
+    Friend WithEvents CB_General1 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_General2 As System.Windows.Forms.Label
+    Friend WithEvents B_Calculate_Cost As System.Windows.Forms.Button
+    Friend WithEvents T_Cost_Price_EUR As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_LBP As System.Windows.Forms.TextBox
+    Friend WithEvents L_Cost_Secondary As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_Usd As System.Windows.Forms.TextBox
+    Friend WithEvents L_Cost_Main As System.Windows.Forms.Label
+    Friend WithEvents B_Calculate_Selling As System.Windows.Forms.Button
+    Friend WithEvents T_Selling_Price_EUR As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents T_Selling_Price_LBP As System.Windows.Forms.TextBox
+    Friend WithEvents L_Secondary_Selling As System.Windows.Forms.Label
+    Friend WithEvents T_Selling_Price_USD As System.Windows.Forms.TextBox
+    Friend WithEvents L_Selling_Main As System.Windows.Forms.Label
+    Friend WithEvents T_Percentage_Inc As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents T_Barcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents B_Check_Barcode As System.Windows.Forms.Button
+    Friend WithEvents B_New_Barcode As System.Windows.Forms.Button
+    Friend WithEvents CB_Consignment As System.Windows.Forms.CheckBox
+    Friend WithEvents T_Weight As System.Windows.Forms.TextBox
+End Class

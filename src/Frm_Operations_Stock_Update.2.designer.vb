@@ -1,0 +1,55 @@
+Partial Class Frm_Operations_Stock_Update
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Search As System.Windows.Forms.Button
+    Friend WithEvents B_CLOSE As System.Windows.Forms.Button
+    Friend WithEvents T_Description_S As System.Windows.Forms.TextBox
+    Friend WithEvents CB_Supplier_S As System.Windows.Forms.ComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents T_Barcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents CB_Category_S As System.Windows.Forms.ComboBox
+    Friend WithEvents DG As System.Windows.Forms.DataGridView
+    Friend WithEvents DG_Temp As System.Windows.Forms.DataGridView
+    Friend WithEvents T_S_ID_S As System.Windows.Forms.TextBox
+    Friend WithEvents P_Details As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents B_Update As System.Windows.Forms.Button
+    Friend WithEvents T_Selling_Price_LBP As System.Windows.Forms.TextBox
+    Friend WithEvents T_Cost_Price_LBP As System.Windows.Forms.TextBox
+    Friend WithEvents T_Selling_Price_USD As System.Windows.Forms.TextBox
+    Friend WithEvents T_Cost_Price_Usd As System.Windows.Forms.TextBox
+    Friend WithEvents CB_General2 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_General1 As System.Windows.Forms.Label
+    Friend WithEvents CB_General1 As System.Windows.Forms.ComboBox
+    Friend WithEvents L_General2 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents DTP_Entry_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CB_Category As System.Windows.Forms.ComboBox
+    Friend WithEvents T_Description As System.Windows.Forms.TextBox
+    Friend WithEvents T_S_ID As System.Windows.Forms.TextBox
+    Friend WithEvents CB_Supplier As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents T_QTY As System.Windows.Forms.TextBox
+    Friend WithEvents L_Choice1 As System.Windows.Forms.Label
+    Friend WithEvents CB_Choice As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents T_Cost_Price_EUR As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents T_Selling_Price_EUR As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents T_Count As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents L_General4 As Label
+    Friend WithEvents CB_General4 As ComboBox
+    Friend WithEvents L_General3 As Label
+    Friend WithEvents CB_General3 As ComboBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents CB_Brand As ComboBox
+    Friend WithEvents CB_Supplier_Account_Adjustment As CheckBox
+    Friend WithEvents Label22 As Label
+End Class

@@ -1,0 +1,209 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Setup_General3
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_Setup_General3))
+        Me.DG = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.B_Close = New System.Windows.Forms.Button()
+        Me.B_Delete = New System.Windows.Forms.Button()
+        Me.B_Update = New System.Windows.Forms.Button()
+        Me.B_Add = New System.Windows.Forms.Button()
+        Me.DG1 = New System.Windows.Forms.DataGridView()
+        Me.T_General = New System.Windows.Forms.TextBox()
+        Me.L_General = New System.Windows.Forms.Label()
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DG
+        '
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.BackgroundColor = System.Drawing.Color.White
+        Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.DG.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DG.Location = New System.Drawing.Point(3, 114)
+        Me.DG.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DG.Name = "DG"
+        Me.DG.RowHeadersVisible = False
+        Me.DG.RowHeadersWidth = 51
+        Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DG.Size = New System.Drawing.Size(778, 449)
+        Me.DG.TabIndex = 1978
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = ""
+        Me.Column1.MinimumWidth = 6
+        Me.Column1.Name = "Column1"
+        Me.Column1.Text = "Select Item"
+        Me.Column1.UseColumnTextForButtonValue = True
+        Me.Column1.Width = 25
+        '
+        'B_Close
+        '
+        Me.B_Close.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Close.FlatAppearance.BorderColor = System.Drawing.Color.DimGray
+        Me.B_Close.FlatAppearance.BorderSize = 0
+        Me.B_Close.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Close.Font = New System.Drawing.Font("Gotham Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Close.ForeColor = System.Drawing.Color.White
+        Me.B_Close.Location = New System.Drawing.Point(823, 368)
+        Me.B_Close.BackColor = System.Drawing.Color.Gray
+        Me.B_Close.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Close.Name = "B_Close"
+        Me.B_Close.Size = New System.Drawing.Size(167, 63)
+        Me.B_Close.TabIndex = 1983
+        Me.B_Close.Text = "Close"
+        Me.B_Close.UseVisualStyleBackColor = True
+        '
+        'B_Delete
+        '
+        Me.B_Delete.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Delete.FlatAppearance.BorderColor = System.Drawing.Color.DimGray
+        Me.B_Delete.FlatAppearance.BorderSize = 0
+        Me.B_Delete.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Delete.Font = New System.Drawing.Font("Gotham Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Delete.ForeColor = System.Drawing.Color.White
+        Me.B_Delete.Location = New System.Drawing.Point(823, 217)
+        Me.B_Delete.BackColor = System.Drawing.Color.Gray
+        Me.B_Delete.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Delete.Name = "B_Delete"
+        Me.B_Delete.Size = New System.Drawing.Size(167, 63)
+        Me.B_Delete.TabIndex = 1982
+        Me.B_Delete.Text = "Delete"
+        Me.B_Delete.UseVisualStyleBackColor = True
+        '
+        'B_Update
+        '
+        Me.B_Update.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Update.FlatAppearance.BorderColor = System.Drawing.Color.DimGray
+        Me.B_Update.FlatAppearance.BorderSize = 0
+        Me.B_Update.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Update.Font = New System.Drawing.Font("Gotham Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Update.ForeColor = System.Drawing.Color.White
+        Me.B_Update.Location = New System.Drawing.Point(823, 136)
+        Me.B_Update.BackColor = System.Drawing.Color.Gray
+        Me.B_Update.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Update.Name = "B_Update"
+        Me.B_Update.Size = New System.Drawing.Size(167, 63)
+        Me.B_Update.TabIndex = 1981
+        Me.B_Update.Text = "Update"
+        Me.B_Update.UseVisualStyleBackColor = True
+        '
+        'B_Add
+        '
+        Me.B_Add.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.B_Add.FlatAppearance.BorderColor = System.Drawing.Color.DimGray
+        Me.B_Add.FlatAppearance.BorderSize = 0
+        Me.B_Add.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.B_Add.Font = New System.Drawing.Font("Gotham Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.B_Add.ForeColor = System.Drawing.Color.White
+        Me.B_Add.Location = New System.Drawing.Point(823, 7)
+        Me.B_Add.BackColor = System.Drawing.Color.Gray
+        Me.B_Add.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.B_Add.Name = "B_Add"
+        Me.B_Add.Size = New System.Drawing.Size(167, 63)
+        Me.B_Add.TabIndex = 1980
+        Me.B_Add.Text = "Add"
+        Me.B_Add.UseVisualStyleBackColor = True
+        '
+        'DG1
+        '
+        Me.DG1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DG1.Location = New System.Drawing.Point(1057, 287)
+        Me.DG1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DG1.Name = "DG1"
+        Me.DG1.RowHeadersWidth = 51
+        Me.DG1.Size = New System.Drawing.Size(51, 65)
+        Me.DG1.TabIndex = 1977
+        Me.DG1.Visible = False
+        '
+        'T_General
+        '
+        Me.T_General.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.T_General.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.T_General.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.T_General.ForeColor = System.Drawing.Color.Black
+        Me.T_General.Location = New System.Drawing.Point(179, 25)
+        Me.T_General.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.T_General.Name = "T_General"
+        Me.T_General.Size = New System.Drawing.Size(325, 26)
+        Me.T_General.TabIndex = 1976
+        '
+        'L_General
+        '
+        Me.L_General.AutoSize = True
+        Me.L_General.Font = New System.Drawing.Font("Gotham Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.L_General.ForeColor = System.Drawing.Color.Black
+        Me.L_General.Location = New System.Drawing.Point(18, 28)
+        Me.L_General.Name = "L_General"
+        Me.L_General.Size = New System.Drawing.Size(96, 24)
+        Me.L_General.TabIndex = 1979
+        Me.L_General.Text = "General1"
+        '
+        'Frm_Setup_General3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1115, 590)
+        Me.Controls.Add(Me.DG)
+        Me.Controls.Add(Me.B_Close)
+        Me.Controls.Add(Me.B_Delete)
+        Me.Controls.Add(Me.B_Update)
+        Me.Controls.Add(Me.B_Add)
+        Me.Controls.Add(Me.DG1)
+        Me.Controls.Add(Me.T_General)
+        Me.Controls.Add(Me.L_General)
+        Me.Name = "Frm_Setup_General3"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "General3"
+        CType(Me.DG, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DG1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents DG As DataGridView
+    Friend WithEvents Column1 As DataGridViewButtonColumn
+    Friend WithEvents B_Close As Button
+    Friend WithEvents B_Delete As Button
+    Friend WithEvents B_Update As Button
+    Friend WithEvents B_Add As Button
+    Friend WithEvents DG1 As DataGridView
+    Friend WithEvents T_General As TextBox
+    Friend WithEvents L_General As Label
+End Class
