@@ -12,7 +12,7 @@ Partial Public Class Frm_Main
             ' ID throws, and the Catch swallows it.
             If CB_Template.SelectedItem("ID").ToString <> "" And Load_Form_Finished = "1" Then
                 Layout_Template_ID = CB_Template.SelectedItem("ID").ToString
-                Load_VELTENIX_Layout_Config()
+                Load_TJS_Layout_Config()
             End If
         Catch
         End Try

@@ -180,7 +180,7 @@ Partial Class Frm_Main
     ''' This is a DataTable despite the ds prefix. It is Nothing until assigned, so touching its
     ''' Rows or Columns before then throws NullReferenceException.
     ''' </summary>
-    Public ds_CrystalReports As DataTable
+    Public ds_CrystalReports As New DataTable
     ''' <summary>
     ''' Each styling group (Bts_CB_, L_RB_, T_ and M_) keeps the same six settings as text: font,
     ''' bold, italic, font size, fore colour and back colour. Size and colours must be converted

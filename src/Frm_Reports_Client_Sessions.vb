@@ -12,7 +12,7 @@ Public Class Frm_Reports_Client_Sessions
 
         con = New SqlConnection
         ' Takes the first appSettings entry by position, so it must stay first in the config.
-        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Get(0)
+        con.ConnectionString = ConfigurationManager.AppSettings.Get(0)
     End Sub
 
     Private Sub B_Search_Click(sender As System.Object, e As System.EventArgs) Handles B_Search.Click

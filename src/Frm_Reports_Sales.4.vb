@@ -4,7 +4,7 @@ Partial Public Class Frm_Reports_Sales
     Inherits System.Windows.Forms.Form
 
     Dim sql$
-    Public frm$, Receiver$, Receiver_Email$, S_ID$
+    Public frm$
     Dim Prefix$
 
     Private Sub Add_Parameters(ByVal Command As SqlCommand, ByVal Parameter_Values() As String)

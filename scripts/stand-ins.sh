@@ -1,0 +1,37 @@
+#!/usr/bin/env bash
+# Starts (or stops) what POS talks to on this machine: the SQL Server stand-in on a fresh database,
+# the SMS gateway stand-in, a local SMTP server and, where there is no display, Xvfb on :99.
+# Usage: bash scripts/stand-ins.sh start|stop
+set -uo pipefail
+cd "$(dirname "$0")/.."
+run=/tmp/pos/run
+case "${1:-start}" in
+stop)
+  for p in "$run"/*.pid; do [ -f "$p" ] && kill "$(cat "$p")" 2>/dev/null; rm -f "$p"; done
+  exit 0 ;;
+esac
+bash "$0" stop
+rm -rf /tmp/pos/db
+mkdir -p "$run" /tmp/pos/{db,reports,invoices,csv,consultations,users,po,stock,therapists,excel1,excel2,images,sms} \
+         /tmp/pos/backup/{pc,usb,gdrive}
+touch /tmp/pos/reports/placeholder.rpt
+dotnet build stubs/SqlServer -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SqlServer stand-in: build failed"; exit 1; }
+[ -d stubs/SmsGateway ] && { dotnet build stubs/SmsGateway -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SmsGateway: build failed"; exit 1; }; }
+nohup dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll 14333 /tmp/pos/db \
+  --script POS src/Database/POS.sql --script CLOUD src/Database/Cloud.sql >"$run/sqlserver.log" 2>&1 &
+echo $! >"$run/sqlserver.pid"
+if [ -d stubs/SmsGateway ]; then
+  nohup dotnet stubs/SmsGateway/bin/Release/net10.0/SmsGateway.dll 18080 /tmp/pos/sms/messages.log >"$run/sms.log" 2>&1 &
+  echo $! >"$run/sms.pid"
+fi
+nohup python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox /tmp/pos/mail >"$run/smtp.log" 2>&1 &
+echo $! >"$run/smtp.pid"
+if [ -z "${DISPLAY:-}" ] || [ "${POS_XVFB:-}" = 1 ]; then
+  nohup Xvfb :99 -screen 0 1600x1000x24 -nolisten tcp >"$run/xvfb.log" 2>&1 &
+  echo $! >"$run/xvfb.pid"
+fi
+for i in $(seq 1 120); do
+  grep -q "listening on" "$run/sqlserver.log" 2>/dev/null && exit 0
+  sleep 1
+done
+echo "SqlServer stand-in did not start:"; cat "$run/sqlserver.log"; exit 1

@@ -1,0 +1,67 @@
+' Part A: the start stops at the licence gate; behind it a user made in the program logs in.
+Public Class StartAndLoginTests
+
+    <Fact>
+    Public Sub Start_WithoutLicenceKey_EndsAtRenewalScreen()
+        Dim shown = Ui.Run(Sub() Forms.Frm_LOGO.Show())
+        Assert.Contains(shown, Function(m) m.Contains("License is not valid"))
+        Assert.True(Forms.Frm_License_Renewal.Visible)
+        Assert.False(Forms.Frm_License_Renewal.B_Proceed.Visible)
+        Assert.False(Forms.Frm_Login.Visible)
+        Forms.Frm_License_Renewal.Hide()
+        Forms.Frm_LOGO.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub NewUser_LogsIn_AndMainShowsTheMenusOfItsRole()
+        Dim name = Unique("MGR")
+        CreateUser(name, "secret1", "Manager")
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from users where User_Name=@p0 and Access_Right='1'", name)))
+
+        Dim login = Forms.Frm_Login
+        Ui.Run(Sub()
+                   login.Show()
+                   login.T_USER.Text = name
+                   login.t_password.Text = "secret1"
+                   login.B_OK.PerformClick()
+               End Sub)
+        Dim main = Forms.Frm_Main
+        Assert.True(main.Visible)
+        Assert.Equal("1", login.T_Access_Right.Text)
+        Assert.False(main.MI_New_User.Available)
+        Assert.False(main.MI_User_Maintenance.Available)
+        Assert.True(main.MI_Reports.Available)
+        main.Switch_User_Flag = 1
+        main.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub WrongPassword_IsRefused()
+        Dim name = Unique("CSH")
+        CreateUser(name, "right", "Cashier")
+        Dim login = Forms.Frm_Login
+        Dim mainWasVisible = Forms.Frm_Main.Visible
+        Ui.Run(Sub()
+                   login.Show()
+                   login.T_Code.Text = ""
+                   login.T_USER.Text = name
+                   login.t_password.Text = "wrong"
+                   login.B_OK.PerformClick()
+               End Sub)
+        Assert.Equal("", login.t_password.Text)
+        Assert.Equal(mainWasVisible, Forms.Frm_Main.Visible)
+    End Sub
+
+    Friend Shared Sub CreateUser(name As String, password As String, role As String)
+        Using f As New POS.Frm_New_User()
+            Ui.Run(Sub()
+                       f.Show()
+                       f.T_User.Text = name
+                       f.T_Password.Text = password
+                       f.CB_Access_Right.Text = role
+                       f.T_Code.Text = ""
+                       f.B_Save.PerformClick()
+                   End Sub)
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,89 @@
+' Test helpers: the program's default form instances, a message-box answerer and database reads.
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Ui
+    ''' <summary>The texts of the message boxes shown (and answered) during the last Run.</summary>
+    Public Messages As New List(Of String)
+    ''' <summary>Answers given to Yes/No and OK/Cancel boxes, in order; when empty, Yes/OK.</summary>
+    Public Answers As New Queue(Of DialogResult)
+
+    ''' <summary>The program's own default instances (My.Forms), as its code reaches them.</summary>
+    Public ReadOnly Property Forms As POS.My.MyProject.MyForms
+        Get
+            Return POS.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs an action on this thread while any message box it shows is read and answered.</summary>
+    Public Function Run(action As Action) As List(Of String)
+        Messages = New List(Of String)
+        Dim answerer As New Timer With {.Interval = 100}
+        AddHandler answerer.Tick, Sub() AnswerOpenBoxes()
+        answerer.Start()
+        Try
+            action()
+            Pump(300)
+        Finally
+            answerer.Stop()
+            answerer.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+    Public Sub Pump(milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+
+    Private Sub AnswerOpenBoxes()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
+            Dim textField = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(If(textField Is Nothing, f.Text, CStr(textField.GetValue(f))))
+            Dim answer = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+            Dim buttonsField = f.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim buttons = If(buttonsField Is Nothing, MessageBoxButtons.OK, CType(buttonsField.GetValue(f), MessageBoxButtons))
+            If buttons = MessageBoxButtons.OK Then answer = DialogResult.OK
+            If buttons = MessageBoxButtons.OKCancel AndAlso answer = DialogResult.Yes Then answer = DialogResult.OK
+            f.DialogResult = answer
+        Next
+    End Sub
+End Module
+
+Public Module Db
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Return ConfigurationManager.AppSettings.Get(0)
+        End Get
+    End Property
+
+    ''' <summary>Reads the program's database; values are passed as @p0, @p1 ...</summary>
+    Public Function Query(sql As String, ParamArray values() As Object) As DataTable
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim dt As New DataTable
+            con.Open()
+            dt.Load(cmd.ExecuteReader())
+            Return dt
+        End Using
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray values() As Object) As Object
+        Dim dt = Query(sql, values)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    ''' <summary>A name no earlier test run has used, so tests share the database without meeting.</summary>
+    Public Function Unique(prefix As String) As String
+        Return prefix & DateTime.Now.ToString("HHmmssfff")
+    End Function
+End Module
