@@ -14,7 +14,7 @@ bash "$0" stop
 rm -rf /tmp/pos/db
 mkdir -p "$run" /tmp/pos/{db,reports,invoices,csv,consultations,users,po,stock,therapists,excel1,excel2,images,sms} \
          /tmp/pos/backup/{pc,usb,gdrive}
-touch /tmp/pos/reports/placeholder.rpt
+for r in CR_Client_Consultation CR_P1_C2 CR_TEST; do : > /tmp/pos/reports/$r.rpt; done
 dotnet build stubs/SqlServer -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SqlServer stand-in: build failed"; exit 1; }
 [ -d stubs/SmsGateway ] && { dotnet build stubs/SmsGateway -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SmsGateway: build failed"; exit 1; }; }
 nohup dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll 14333 /tmp/pos/db \
@@ -24,7 +24,7 @@ if [ -d stubs/SmsGateway ]; then
   nohup dotnet stubs/SmsGateway/bin/Release/net10.0/SmsGateway.dll 18080 /tmp/pos/sms/messages.log >"$run/sms.log" 2>&1 &
   echo $! >"$run/sms.pid"
 fi
-nohup python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox /tmp/pos/mail >"$run/smtp.log" 2>&1 &
+nohup /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox /tmp/pos/mail >"$run/smtp.log" 2>&1 &
 echo $! >"$run/smtp.pid"
 if [ -z "${DISPLAY:-}" ] || [ "${POS_XVFB:-}" = 1 ]; then
   nohup Xvfb :99 -screen 0 1600x1000x24 -nolisten tcp >"$run/xvfb.log" 2>&1 &

@@ -310,12 +310,6 @@ Partial Public Class DataSet1
             
         End Sub
         
-        Public Class Invoice_DTDataTable
-            
-            Public Sub New()
-                
-            End Sub
-        End Class
     End Class
     
     '''<summary>

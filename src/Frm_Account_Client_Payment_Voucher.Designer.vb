@@ -519,7 +519,7 @@ Partial Class Frm_Account_Client_Payment_Voucher
         'DTP_Cash_Date
         '
         Me.DTP_Cash_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Cash_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Cash_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Cash_Date.Location = New System.Drawing.Point(600, 38)
         Me.DTP_Cash_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Cash_Date.Name = "DTP_Cash_Date"
@@ -640,7 +640,7 @@ Partial Class Frm_Account_Client_Payment_Voucher
         'DTP_Entry_Date
         '
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(234, 46)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"

@@ -135,7 +135,7 @@ Partial Class Frm_Accounts_Supplier_Payment
         'DTP_Cash_Date
         '
         Me.DTP_Cash_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Cash_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Cash_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Cash_Date.Location = New System.Drawing.Point(600, 38)
         Me.DTP_Cash_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Cash_Date.Name = "DTP_Cash_Date"
@@ -244,7 +244,7 @@ Partial Class Frm_Accounts_Supplier_Payment
         'DTP_Entry_Date
         '
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(232, 42)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"

@@ -10,13 +10,13 @@ Public Class Frm_Admin_Portal
     Private Sub B_Update_Dynamic_Print_Layout_Click(sender As Object, e As EventArgs) Handles B_Update_Dynamic_Print_Layout.Click
         Dim msg As String
         If CB_Dynamic_Print_out.Checked = True Then
-            ' This update has no WHERE clause, so it changes every row of VELTENIX_Config. The
+            ' This update has no WHERE clause, so it changes every row of TJS_Config. The
             ' settings are kept as the strings '1' and '0', matching the values held on Frm_Main.
-            sql = "Update VELTENIX_Config Set Dynamic_Print_Layouts='1'  "
+            sql = "Update TJS_Config Set Dynamic_Print_Layouts='1'  "
             msg = "Enabled"
             Frm_Main.Dynamic_Print_Layouts = "1"
         Else
-            sql = "Update VELTENIX_Config Set Dynamic_Print_Layouts='0'  "
+            sql = "Update TJS_Config Set Dynamic_Print_Layouts='0'  "
             msg = "Disabled"
             Frm_Main.Dynamic_Print_Layouts = "0"
         End If
@@ -67,7 +67,7 @@ Public Class Frm_Admin_Portal
         CB_DEFAULT_Sales_Source.Text = Frm_Main.Default_Sales_Source
     End Sub
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        sql = "Update VELTENIX_Config Set Default_Sales_Source=@Source  "
+        sql = "Update TJS_Config Set Default_Sales_Source=@Source  "
         ' Frm_Main is updated before the write, so if ExecuteNonQuery throws, Frm_Main keeps the
         ' new source while the table does not.
         Frm_Main.Default_Sales_Source = CB_DEFAULT_Sales_Source.Text
@@ -86,11 +86,11 @@ Public Class Frm_Admin_Portal
     Private Sub TG_Extra_Therapist_Toggled(sender As Object, e As EventArgs) Handles TG_Extra_Therapist.Toggled
         Dim msg As String
         If TG_Extra_Therapist.IsOn = True Then
-            sql = "Update VELTENIX_Config Set Extra_Therapist='1'  "
+            sql = "Update TJS_Config Set Extra_Therapist='1'  "
             msg = "ON"
             Frm_Main.Extra_Therapist = "1"
         Else
-            sql = "Update VELTENIX_Config Set Extra_Therapist='0'  "
+            sql = "Update TJS_Config Set Extra_Therapist='0'  "
             msg = "OFF"
             Frm_Main.Extra_Therapist = "0"
         End If
@@ -104,11 +104,11 @@ Public Class Frm_Admin_Portal
     Private Sub TG_Disable_Appointment_Service_List_Toggled(sender As Object, e As EventArgs) Handles TG_Disable_Appointment_Service_List.Toggled
         Dim msg As String
         If TG_Disable_Appointment_Service_List.IsOn = True Then
-            sql = "Update VELTENIX_Config Set Disable_Appointment_Service_List='1'  "
+            sql = "Update TJS_Config Set Disable_Appointment_Service_List='1'  "
             msg = "ON"
             Frm_Main.Disable_Appointment_Service_List = "1"
         Else
-            sql = "Update VELTENIX_Config Set Disable_Appointment_Service_List='0'  "
+            sql = "Update TJS_Config Set Disable_Appointment_Service_List='0'  "
             msg = "OFF"
             Frm_Main.Disable_Appointment_Service_List = "0"
         End If
@@ -126,7 +126,7 @@ Public Class Frm_Admin_Portal
         If Not T_Service_Print_Count.Text = "" Then
 
 
-            sql = "Update VELTENIX_Config Set Service_Print_Count= @Count  "
+            sql = "Update TJS_Config Set Service_Print_Count= @Count  "
             Frm_Main.Service_Print_Count = T_Service_Print_Count.Text
 
             cmd = New SqlCommand(sql, con)
@@ -144,7 +144,7 @@ Public Class Frm_Admin_Portal
         ' Only empty text is rejected, the same as for the service count.
         If Not T_Invoice_Print_Count.Text = "" Then
 
-            sql = "Update VELTENIX_Config Set Invoice_Print_Count= @Count  "
+            sql = "Update TJS_Config Set Invoice_Print_Count= @Count  "
             Frm_Main.Invoice_Print_Count = T_Invoice_Print_Count.Text
 
             cmd = New SqlCommand(sql, con)

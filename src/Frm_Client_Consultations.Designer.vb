@@ -324,7 +324,7 @@ Partial Class Frm_Client_Consultations
         'DTP_DOB
         '
         Me.DTP_DOB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_DOB.Location = New System.Drawing.Point(479, 32)
         Me.DTP_DOB.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DTP_DOB.Name = "DTP_DOB"
@@ -400,7 +400,7 @@ Partial Class Frm_Client_Consultations
         'DTP_Consultation_Date
         '
         Me.DTP_Consultation_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Consultation_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Consultation_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Consultation_Date.Location = New System.Drawing.Point(124, 31)
         Me.DTP_Consultation_Date.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DTP_Consultation_Date.Name = "DTP_Consultation_Date"

@@ -151,7 +151,7 @@ Partial Class Frm_Clients_List
         'DTP_DOB
         '
         Me.DTP_DOB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_DOB.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_DOB.Location = New System.Drawing.Point(551, 116)
         Me.DTP_DOB.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
         Me.DTP_DOB.Name = "DTP_DOB"

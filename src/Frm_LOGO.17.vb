@@ -14,7 +14,7 @@ Partial Public Class Frm_LOGO
             con.Open()
             Dim c As New SqlCommand("             
           
-             Alter Table VELTENIX_CONFIG
+             Alter Table TJS_CONFIG
                Add Application_Update_Location nvarchar(500)
 
             ", con)
@@ -39,7 +39,7 @@ Partial Public Class Frm_LOGO
             ' path.
             Dim c As New SqlCommand("             
           
-            Update VELTENIX_CONFIG Set Application_Update_Location ='C:\Backoffice\Automated_Update\Automated_Update.exe'
+            Update TJS_CONFIG Set Application_Update_Location ='C:\Backoffice\Automated_Update\Automated_Update.exe'
 
             ", con)
             c.ExecuteNonQuery()

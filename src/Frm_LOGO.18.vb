@@ -101,11 +101,11 @@ Partial Public Class Frm_LOGO
 
         Try
             con.Open()
-            ' Adds the print-layout setting to VELTENIX_CONFIG. Existing rows hold null in it
+            ' Adds the print-layout setting to TJS_CONFIG. Existing rows hold null in it
             ' until sub-step 5 fills them with '0'.
             Dim Cmd2 As New SqlClient.SqlCommand("             
           
-          Alter Table VELTENIX_CONFIG
+          Alter Table TJS_CONFIG
           Add Dynamic_Print_Layouts char(10)
    
             ", con)
@@ -128,7 +128,7 @@ Partial Public Class Frm_LOGO
             ' trailing spaces, but a .NET string read back from this column keeps them.
             Dim Cmd2 As New SqlClient.SqlCommand("             
           
-          Update VELTENIX_CONFIG
+          Update TJS_CONFIG
           set Dynamic_Print_Layouts ='0' where Dynamic_Print_Layouts is Null
    
             ", con)

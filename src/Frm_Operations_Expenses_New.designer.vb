@@ -64,7 +64,7 @@ Partial Class Frm_Operations_Expenses_New
         'DTP_Expense_Date
         '
         Me.DTP_Expense_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expense_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expense_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expense_Date.Location = New System.Drawing.Point(564, 29)
         Me.DTP_Expense_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expense_Date.Name = "DTP_Expense_Date"

@@ -147,7 +147,7 @@ Partial Class Frm_Operations_Gift_Voucher_New
         'DTP_Purchase_Date
         '
         Me.DTP_Purchase_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Purchase_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Purchase_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Purchase_Date.Location = New System.Drawing.Point(672, 222)
         Me.DTP_Purchase_Date.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
         Me.DTP_Purchase_Date.Name = "DTP_Purchase_Date"
@@ -210,7 +210,7 @@ Partial Class Frm_Operations_Gift_Voucher_New
         'DTP_Expiry_Date
         '
         Me.DTP_Expiry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expiry_Date.Location = New System.Drawing.Point(963, 222)
         Me.DTP_Expiry_Date.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
         Me.DTP_Expiry_Date.Name = "DTP_Expiry_Date"

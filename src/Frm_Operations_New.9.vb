@@ -18,7 +18,7 @@ Partial Public Class Frm_Operations_New
         T_Item_Qty.SelectAll()
         ' The sale is blocked when the quantity exceeds column 13 (stock qty), unless the setting
         ' is exactly "True".
-        If CDbl(T_Item_Qty.Text) > CDbl(DG_Main.Item(13, CInt(SelectedRow_Number)).Value.ToString) And System.Configuration.ConfigurationManager.AppSettings.Get("Allow Zero Stock Sales QTY") <> "True" Then
+        If CDbl(T_Item_Qty.Text) > CDbl(DG_Main.Item(13, SelectedRow_Number).Value.ToString) And System.Configuration.ConfigurationManager.AppSettings.Get("Allow Zero Stock Sales QTY") <> "True" Then
             'this is to prevent the order in case the item didn't have enough qty , except if admin gave the red light 
             Cls_Other_Functions.LocalizedMsgBox("There Is Not enough Qty in the stock")
             Exit Sub

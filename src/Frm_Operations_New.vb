@@ -52,7 +52,7 @@ Partial Public Class Frm_Operations_New
     ''' A Date field starts at Date.MinValue until assigned.
     ''' </summary>
     Public License_Date As Date
-    Dim SelectedRow_Number As String
+    Dim SelectedRow_Number As Integer
     Dim Warehouse As String
     Dim Scaled_Item As String
     ''' <summary>

@@ -231,13 +231,13 @@ Selling_Price_EUR,QTY,choice, Brand,General3,General4,ID,Weight,Choice2,UOM,ware
     Private Sub CB_UOM_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CB_UOM.KeyPress
         If Asc(e.KeyChar) = 39 Then e.Handled = True Else e.Handled = False
     End Sub
-    Private Sub CB_General2_1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub CB_General2_1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CB_General2_1.KeyPress
         If Asc(e.KeyChar) = 39 Then e.Handled = True Else e.Handled = False
     End Sub
-    Private Sub CB_General1_1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub CB_General1_1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CB_General1_1.KeyPress
         If Asc(e.KeyChar) = 39 Then e.Handled = True Else e.Handled = False
     End Sub
-    Private Sub T_Qty1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub T_Qty1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Qty1.KeyPress
         If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = Keys.Back Or Asc(e.KeyChar) = Keys.Delete Then
             If e.KeyChar = Char.Parse(".") Then
                 If T_Qty1.Text.IndexOf(".") > -1 Then e.Handled = True

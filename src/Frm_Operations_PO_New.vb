@@ -69,7 +69,7 @@ Partial Public Class Frm_Operations_PO_New
     Dim Original_Barcode As String
     Dim Entry_Date_Multiple_Qty As String
     'vars
-    Dim OpenFileDialog1 As OpenFileDialog
+    Dim OpenFileDialog1 As New OpenFileDialog
 
     ''' <summary>
     ''' Inside this class, Directory refers to this field, so System.IO.Directory has to be written
@@ -93,7 +93,7 @@ Partial Public Class Frm_Operations_PO_New
     ''' </summary>
     Dim Discount_Percentage, Price_After_Discount As String
     Dim VAT_Amount As String
-    Dim dsMultiple_Barcodes As DataTable
+    Dim dsMultiple_Barcodes As New DataTable
     ''' <summary>
     ''' While this transaction is open on con, every SqlCommand run on that connection must have its
     ''' Transaction property set to it, or ADO.NET throws InvalidOperationException.

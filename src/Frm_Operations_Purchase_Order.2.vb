@@ -11,7 +11,7 @@ Partial Public Class Frm_Operations_Purchase_Order
     ''' Opens the screen by applying language, layout and config-driven visibility, then loading the
     ''' barcode prefix and warehouse list. A new order also gets its number reserved here.
     ''' </summary>
-    Private Sub Frm_Operations_Purchase_Order_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_Purchase_Order_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         con = New SqlConnection

@@ -872,7 +872,7 @@ Partial Class Frm_Operations_Purchase_Order
         'DTP_Entry_Date
         '
         Me.DTP_Entry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Entry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Entry_Date.Location = New System.Drawing.Point(814, 30)
         Me.DTP_Entry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Entry_Date.Name = "DTP_Entry_Date"
@@ -1027,7 +1027,7 @@ Partial Class Frm_Operations_Purchase_Order
         'DTP_Expiry_Date
         '
         Me.DTP_Expiry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expiry_Date.Location = New System.Drawing.Point(5, 62)
         Me.DTP_Expiry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expiry_Date.Name = "DTP_Expiry_Date"

@@ -97,7 +97,7 @@ Partial Public Class Frm_Operations_Purchase_Order
     ''' It is neither WithEvents nor created here, so it is Nothing until some code assigns an
     ''' instance to it.
     ''' </summary>
-    Dim OpenFileDialog1 As OpenFileDialog
+    Dim OpenFileDialog1 As New OpenFileDialog
 
     Public Description As String
     Public Directory As String

@@ -343,9 +343,9 @@ Partial Public Class Frm_Operations_Quotation_Order
                     cmd.ExecuteNonQuery()
                     con.Close()
 
-                    Frm_Main.PrintJobStatusMonitor.Receiver = "Scale Tag1"
+                    PrintJobStatusMonitor.Receiver = "Scale Tag1"
 
-                    Frm_Main.PrintJobStatusMonitor.Show()
+                    PrintJobStatusMonitor.Show()
 
 
                 End If

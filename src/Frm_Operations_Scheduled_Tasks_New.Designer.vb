@@ -122,7 +122,7 @@ Partial Class Frm_Operations_Scheduled_Tasks_New
         'DTP_Start_Date
         '
         Me.DTP_Start_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Start_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Start_Date.Location = New System.Drawing.Point(227, 37)
         Me.DTP_Start_Date.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.DTP_Start_Date.Name = "DTP_Start_Date"
@@ -180,7 +180,7 @@ Partial Class Frm_Operations_Scheduled_Tasks_New
         'DTP_Next_Date
         '
         Me.DTP_Next_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Next_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Next_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Next_Date.Location = New System.Drawing.Point(687, 138)
         Me.DTP_Next_Date.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.DTP_Next_Date.Name = "DTP_Next_Date"

@@ -672,7 +672,7 @@ Partial Class Frm_Operations_Stock_Update
         'DTP_Expiry_Date
         '
         Me.DTP_Expiry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expiry_Date.Location = New System.Drawing.Point(153, 31)
         Me.DTP_Expiry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expiry_Date.Name = "DTP_Expiry_Date"

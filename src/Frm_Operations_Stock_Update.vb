@@ -126,7 +126,7 @@ Partial Public Class Frm_Operations_Stock_Update
     ''' This field has no initializer, so it is Nothing until an instance is assigned. It is
     ''' declared without WithEvents, so no Handles clause can attach to its events.
     ''' </summary>
-    Dim OpenFileDialog1 As OpenFileDialog
+    Dim OpenFileDialog1 As New OpenFileDialog
     Dim Total_Cost As String
     Dim Qty_Deducted As String
     Dim Total_Amount As String

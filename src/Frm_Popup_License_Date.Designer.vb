@@ -159,7 +159,7 @@ Partial Class Frm_Popup_License_Date
         'DTP_Renenwal_Date
         '
         Me.DTP_Renenwal_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Renenwal_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Renenwal_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Renenwal_Date.Location = New System.Drawing.Point(332, 162)
         Me.DTP_Renenwal_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Renenwal_Date.Name = "DTP_Renenwal_Date"

@@ -27,6 +27,7 @@ Public Class Frm_Print_Invoice_A4
         dad.SelectCommand.CommandText = "select * from Z_Receipt,Z_receipt_Details,Display "
         Dim rec As New DataSet1
         dad.Fill(rec, "Invoice_DT")
+        objXrpFilter.SetDataSource(New DataView(rec.Tables("Invoice_DT")))
         ' A missing or unmatched Name setting falls through to the default A4 layout.
         If ConfigurationManager.AppSettings.Get("Name") = "TorroVia" Then
             Dim obj As New CR_Invoice_TorroVia

@@ -79,6 +79,7 @@ Public Class Frm_Print_Invoice_Dynamic
         End If
 
         export_dir = export_dir + "Inv" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
+        file_name_dir = export_dir
 
 
         Dim details_DestinationOptions As New DiskFileDestinationOptions()
@@ -121,7 +122,7 @@ Best Regards,
 
 
         ' file_name_dir and Email are public fields that the opener of the form must set.
-        ' Export_To_PDF sets neither.
+        ' Export_To_PDF sets file_name_dir.
         C_Send_Email.Fn_Send_Email(mailSubject, mailBody, file_name_dir, Email)
         Me.Close()
     End Sub

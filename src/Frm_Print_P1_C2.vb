@@ -32,6 +32,7 @@ Public Class Frm_Print_P1_C2
         Dim printerSettings As New System.Drawing.Printing.PrinterSettings()
         Dim pageSettings As New System.Drawing.Printing.PageSettings()
         printerSettings.PrinterName = Frm_Main.Printer_Orders_1
+        Report.PrintToPrinter(printerSettings, pageSettings, False)
         Report.Close()
         Report.Dispose()
         ' Closing from Load raises FormClosing, which counts this job.

@@ -12,7 +12,7 @@ Public Class Frm_Print_Receipt_Dynamic
     Dim con As SqlConnection
     Public receiver As String
     ''' <summary>
-    ''' Set by the caller before the email button is used; both go unchanged to Fn_Send_Email.
+    ''' Email is set by the caller, file_name_dir by Export_To_PDF; both go to Fn_Send_Email.
     ''' </summary>
     Public file_name_dir, Email As String
 
@@ -63,6 +63,7 @@ Public Class Frm_Print_Receipt_Dynamic
         ' The name is "RV" plus a 14-digit timestamp to the second, so two exports in one second
         ' get the same name.
         strExportFile &= "RV" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
+        file_name_dir = strExportFile
 
         Try
             Dim objExportOptions As CrystalDecisions.Shared.ExportOptions

@@ -97,7 +97,7 @@ Partial Class Frm_Reports_Licenses_Alert
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -332,7 +332,7 @@ Partial Class Frm_Reports_Licenses_Alert
         'DTP_Expiry_Date
         '
         Me.DTP_Expiry_Date.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DTP_Expiry_Date.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DTP_Expiry_Date.Location = New System.Drawing.Point(55, 57)
         Me.DTP_Expiry_Date.Margin = New System.Windows.Forms.Padding(5)
         Me.DTP_Expiry_Date.Name = "DTP_Expiry_Date"

@@ -3,6 +3,7 @@ Public Class StartAndLoginTests
 
     <Fact>
     Public Sub Start_WithoutLicenceKey_EndsAtRenewalScreen()
+        Forms.Frm_Login.Hide()
         Dim shown = Ui.Run(Sub() Forms.Frm_LOGO.Show())
         Assert.Contains(shown, Function(m) m.Contains("License is not valid"))
         Assert.True(Forms.Frm_License_Renewal.Visible)
@@ -43,7 +44,6 @@ Public Class StartAndLoginTests
         Dim mainWasVisible = Forms.Frm_Main.Visible
         Ui.Run(Sub()
                    login.Show()
-                   login.T_Code.Text = ""
                    login.T_USER.Text = name
                    login.t_password.Text = "wrong"
                    login.B_OK.PerformClick()
@@ -52,16 +52,18 @@ Public Class StartAndLoginTests
         Assert.Equal(mainWasVisible, Forms.Frm_Main.Visible)
     End Sub
 
+    ''' <summary>Creates a user through Frm_New_User opened as File > New User opens it.</summary>
     Friend Shared Sub CreateUser(name As String, password As String, role As String)
-        Using f As New POS.Frm_New_User()
-            Ui.Run(Sub()
-                       f.Show()
-                       f.T_User.Text = name
-                       f.T_Password.Text = password
-                       f.CB_Access_Right.Text = role
-                       f.T_Code.Text = ""
-                       f.B_Save.PerformClick()
-                   End Sub)
-        End Using
+        Dim f = Forms.Frm_New_User
+        Dim shown = Ui.Run(Sub()
+                               f.Receiver = "New"
+                               f.Show()
+                               f.T_User.Text = name
+                               f.T_Password.Text = password
+                               f.CB_Access_Right.Text = role
+                               f.B_Save.PerformClick()
+                           End Sub)
+        f.Close()
+        Assert.True(CInt(Db.Scalar("select count(*) from users where User_Name=@p0", name)) = 1, "user not saved: " & String.Join(" | ", shown))
     End Sub
 End Class

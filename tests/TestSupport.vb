@@ -5,7 +5,7 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Module Ui
+Friend Module Ui
     ''' <summary>The texts of the message boxes shown (and answered) during the last Run.</summary>
     Public Messages As New List(Of String)
     ''' <summary>Answers given to Yes/No and OK/Cancel boxes, in order; when empty, Yes/OK.</summary>
@@ -54,6 +54,36 @@ Public Module Ui
             If buttons = MessageBoxButtons.OKCancel AndAlso answer = DialogResult.Yes Then answer = DialogResult.OK
             f.DialogResult = answer
         Next
+    End Sub
+
+    ''' <summary>Opens Frm_Main behind the licence gate as Frm_Login does after a login (startup.md), with the given role.</summary>
+    Public Function OpenMain(Optional accessRight As String = "2", Optional user As String = "ADMIN") As POS.Frm_Main
+        Forms.Frm_Login.T_USER.Text = user
+        Forms.Frm_Login.T_Access_Right.Text = accessRight
+        Forms.Frm_Main.Default_Language = "en"
+        Forms.Frm_Main.Layout_Template_ID = "2"
+        Run(Sub() Forms.Frm_Main.Show())
+        Return Forms.Frm_Main
+    End Function
+
+    ''' <summary>Clicks a menu item or button of a shown form and answers the boxes it shows.</summary>
+    Public Function Click(item As Object) As List(Of String)
+        Return Run(Sub()
+                       If TypeOf item Is ToolStripItem Then
+                           CType(item, ToolStripItem).PerformClick()
+                       Else
+                           CType(item, Button).PerformClick()
+                       End If
+                   End Sub)
+    End Function
+
+    ''' <summary>Saves a picture of the screen (Xvfb) for a person to look at.</summary>
+    Public Sub Screenshot(path As String)
+        Dim b = Screen.PrimaryScreen.Bounds
+        Using bmp As New Drawing.Bitmap(b.Width, b.Height), g = Drawing.Graphics.FromImage(bmp)
+            g.CopyFromScreen(0, 0, 0, 0, b.Size)
+            bmp.Save(path, Drawing.Imaging.ImageFormat.Png)
+        End Using
     End Sub
 End Module
 

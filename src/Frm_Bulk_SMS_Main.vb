@@ -1,0 +1,3 @@
+Public Class Frm_Bulk_SMS_Main
+
+End Class

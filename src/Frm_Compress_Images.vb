@@ -1,0 +1,3 @@
+Public Class Frm_Compress_Images
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Import_Contacts_csv
+
+End Class

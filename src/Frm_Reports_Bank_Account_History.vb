@@ -1,0 +1,3 @@
+Public Class Frm_Reports_Bank_Account_History
+
+End Class

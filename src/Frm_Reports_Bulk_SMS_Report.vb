@@ -1,0 +1,3 @@
+Public Class Frm_Reports_Bulk_SMS_Report
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Reports_Helpers_Reminders
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Reports_Sales_Archive
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Reports_Warehouses_Funds
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Setup_Email_Library
+
+End Class

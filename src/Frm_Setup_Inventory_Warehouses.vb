@@ -1,0 +1,3 @@
+Public Class Frm_Setup_Inventory_Warehouses
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Setup_Service_Details
+    Public Service_ID As String
+End Class

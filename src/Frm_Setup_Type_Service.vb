@@ -1,0 +1,3 @@
+Public Class Frm_Setup_Type_Service
+
+End Class
