@@ -89,3 +89,60 @@ CREATE TABLE [dbo].[Order_Details](
     [delete_flag] [nchar](10) NULL
 )
 GO
+
+CREATE TABLE [dbo].[Helpers](
+    [ID] [numeric](18, 0) IDENTITY(1,1) NOT NULL,
+    [Name] [nvarchar](50) NULL,
+    [Entry_Date] [datetime] NULL,
+    [Active_Date] [datetime] NULL,
+    [Contract_Period] [numeric](18, 0) NULL,
+    [Passport] [nvarchar](50) NULL,
+    [Nationality] [nvarchar](50) NULL,
+    [Office_Name] [nvarchar](50) NULL,
+    [Sponsor_Name] [nvarchar](50) NULL,
+    [Contact_Number] [nvarchar](50) NULL,
+    [Religion] [nvarchar](50) NULL,
+    [Languages] [nvarchar](100) NULL,
+    [Notes1] [nvarchar](250) NULL,
+    [Notes2] [nvarchar](250) NULL,
+    [Notes3] [nvarchar](250) NULL,
+    [Notes4] [nvarchar](250) NULL,
+    [Contract_Start_Date_Flag] [nchar](10) NULL,
+    [Contract_Start_Date] [datetime] NULL,
+    [Contract_Expiry_Date_Flag] [nchar](10) NULL,
+    [Contract_Expiry_Date] [datetime] NULL,
+    [Arrival_Date_Flag] [nchar](10) NULL,
+    [Arrival_Date] [datetime] NULL,
+    [Departal_Date_Flag] [nchar](10) NULL,
+    [Departal_Date] [datetime] NULL,
+    [Modified_By] [nvarchar](50) NULL,
+    [Delete_Flag] [nchar](10) NULL,
+    [Delete_Date] [datetime] NULL,
+    [Delete_User] [nvarchar](50) NULL,
+    [Main_Status] [nvarchar](50) NULL,
+    [Notes5] [nvarchar](250) NULL,
+    [Notes6] [nvarchar](250) NULL,
+    [Notes7] [nvarchar](250) NULL,
+    [Notes8] [nvarchar](250) NULL,
+    [Years_Experience] [nvarchar](50) NULL,
+    [Experience_Country] [nvarchar](50) NULL,
+    [C_ID] [numeric](18, 0) NULL
+)
+GO
+
+CREATE TABLE [dbo].[Helpers_Operations](
+    [ID] [numeric](18, 0) IDENTITY(1,1) NOT NULL,
+    [Entry_Date] [datetime] NULL,
+    [H_ID] [numeric](18, 0) NULL,
+    [C_ID] [numeric](18, 0) NULL,
+    [Start_Date] [datetime] NULL,
+    [End_Date] [datetime] NULL,
+    [Days] [numeric](18, 0) NULL,
+    [Status] [nvarchar](50) NULL,
+    [Remarks] [nvarchar](500) NULL,
+    [Delete_Flag] [nchar](10) NULL,
+    [Modified_By] [nvarchar](50) NULL,
+    [Delete_User] [nvarchar](50) NULL,
+    [Delete_Date] [datetime] NULL
+)
+GO

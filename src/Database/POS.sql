@@ -2263,6 +2263,11 @@ CREATE TABLE [dbo].[TJS_Layout_Config](
 GO
 
 CREATE TABLE [dbo].[Transfer_Details](
+    [ID] [numeric](18, 0) IDENTITY(1,1) NOT NULL,
+    [O_ID] [numeric](18, 0) NULL,
+    [Item_ID] [numeric](18, 0) NULL,
+    [Barcode] [nvarchar](50) NULL,
+    [Warehouse] [nvarchar](50) NULL,
     [cost_price] [numeric](18, 0) NULL,
     [delete_flag] [nchar](10) NULL,
     [O_Date] [datetime] NULL,
@@ -2281,7 +2286,8 @@ CREATE TABLE [dbo].[Transfer_Main](
     [Operation_Day] [datetime] NULL,
     [Operation_Day_Order_Id] [numeric](18, 0) NULL,
     [Shift_ID] [numeric](18, 0) NULL,
-    [total] [numeric](18, 2) NULL
+    [total] [numeric](18, 2) NULL,
+    [S_ID] [numeric](18, 0) NULL
 )
 GO
 

@@ -25,6 +25,10 @@ Namespace SqlServerStandIn
             For Each c In Path.GetInvalidFileNameChars()
                 n = n.Replace(c, "_"c)
             Next
+            ' database names are case-insensitive, as on SQL Server
+            For Each f In Directory.GetFiles(_folder, "*.db")
+                If String.Equals(Path.GetFileNameWithoutExtension(f), n, StringComparison.OrdinalIgnoreCase) Then Return f
+            Next
             Return Path.Combine(_folder, n & ".db")
         End Function
 
@@ -202,6 +206,7 @@ Namespace SqlServerStandIn
                 c.Parameters.AddWithValue("@t", ti.Name)
                 c.ExecuteNonQuery()
             End Using
+            Catalog(ti.Name) = ti
             Dim i = 0
             For Each col In ti.Columns
                 Using c = Cmd("INSERT INTO __columns (tbl, ord, col, sqltype, length, prec, scale, isidentity, nonull, dflt, pk, kind) VALUES (@t,@o,@c,@ty,@l,@p,@s,@i,@n,@d,@pk,@k)")
@@ -226,6 +231,7 @@ Namespace SqlServerStandIn
 
         Friend Sub DropCatalog(name As String)
             If TempCatalog.Remove(name) Then Return
+            Catalog.Remove(name)
             Using c = Cmd("DELETE FROM __columns WHERE tbl = @t")
                 c.Parameters.AddWithValue("@t", name)
                 c.ExecuteNonQuery()
@@ -245,8 +251,6 @@ Namespace SqlServerStandIn
             Dim ti As TableInfo = Nothing
             If TempCatalog.TryGetValue(name, ti) Then Return ti
             If Catalog.TryGetValue(name, ti) Then Return ti
-            If String.Equals(name, "VELTENIX_Config", StringComparison.OrdinalIgnoreCase) AndAlso Catalog.TryGetValue("TJS_Config", ti) Then Return ti
-            If String.Equals(name, "TJS_Config", StringComparison.OrdinalIgnoreCase) AndAlso Catalog.TryGetValue("VELTENIX_Config", ti) Then Return ti
             Return Nothing
         End Function
 
@@ -308,7 +312,8 @@ Namespace SqlServerStandIn
                 Throw New SqlErrorException(102, msg) With {.Line = e.Line}
             End If
             Dim script = DirectCast(f, TSqlScript)
-            If ParseCache.Count < 20000 Then ParseCache(sql) = script
+            If ParseCache.Count > 2000 Then ParseCache.Clear()
+            ParseCache(sql) = script
             Return script
         End Function
 

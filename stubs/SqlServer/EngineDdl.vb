@@ -74,7 +74,6 @@ Namespace SqlServerStandIn
 
         Private Function ColumnDecl(ci As ColumnInfo, ti As TableInfo) As String
             Dim sb As New StringBuilder(Q(ci.Name))
-            Dim pkCols = ti.Columns.Where(Function(c) c.Pk).ToList()
             If ci.Identity Then
                 sb.Append(" INTEGER PRIMARY KEY AUTOINCREMENT")
             Else
@@ -178,8 +177,7 @@ Namespace SqlServerStandIn
                 If ci.NotNull AndAlso ci.DefaultSql Is Nothing Then
                     Dim cnt = Convert.ToInt64(s.ScalarRaw("SELECT count(*) FROM " & Q(ti.SqlName)))
                     If cnt > 0 Then Throw New SqlErrorException(4901, "ALTER TABLE only allows columns to be added that can contain nulls, or have a DEFAULT definition specified, or the column being added is an identity or timestamp column, or alternatively if none of the previous conditions are satisfied the table must be empty to allow addition of this column. Column '" & ci.Name & "' cannot be added to non-empty table '" & ti.Name & "' because it does not satisfy these conditions.")
-                    decl = decl.Replace(" NOT NULL", " NOT NULL DEFAULT NULL")
-                    decl = Q(ci.Name) & " " & ci.Type.SqliteDecl()
+                    decl = Q(ci.Name) & " " & ci.Type.SqliteDecl() ' SQLite cannot add NOT NULL without a default; the table is empty
                 End If
                 s.ExecRaw("ALTER TABLE " & Q(ti.SqlName) & " ADD COLUMN " & decl)
                 ti.Columns.Add(ci)
@@ -244,12 +242,14 @@ Namespace SqlServerStandIn
                 End Using
             End If
             ci.Type = nt
-            If st.AlterTableAlterColumnOption = AlterTableAlterColumnOption.NoOptionDefined Then
+            ' ALTER COLUMN without NOT NULL makes the column nullable, as on SQL Server
+            Dim oldNotNull = ci.NotNull
+            If st.AlterTableAlterColumnOption = AlterTableAlterColumnOption.NotNull Then
+                ci.NotNull = True
+            ElseIf Not ci.Pk AndAlso Not ci.Identity Then
                 ci.NotNull = False
-                For Each o In st.Options
-                Next
             End If
-            If nt.SqliteDecl() <> oldDecl Then
+            If nt.SqliteDecl() <> oldDecl OrElse oldNotNull <> ci.NotNull Then
                 RebuildTable(ti, ctx)
             Else
                 ctx.S.SaveCatalog(ti)

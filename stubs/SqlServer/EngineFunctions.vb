@@ -112,6 +112,20 @@ Namespace SqlServerStandIn
             conn.CreateFunction("tsql_num", Function(v As Object, t As Object) As Object
                                                 Return Guard(Function() If(ToNumber(v, CStr(t)), CObj(DBNull.Value)))
                                             End Function, True)
+            conn.CreateFunction("tsql_text", Function(v As Object, n As Object) As Object
+                                                 If IsNull(v) Then Return DBNull.Value
+                                                 Dim t = Str(v)
+                                                 Dim k = CInt(Int(n))
+                                                 If k > 0 AndAlso t.Length > k Then
+                                                     If t.Substring(k).Trim(" "c) <> "" Then
+                                                         Return Guard(Function() As Object
+                                                                          Throw Fail(8152, "String or binary data would be truncated.")
+                                                                      End Function)
+                                                     End If
+                                                     t = t.Substring(0, k)
+                                                 End If
+                                                 Return t
+                                             End Function, True)
             conn.CreateFunction("tsql_add", Function(a As Object, b As Object) As Object
                                                 Return Guard(Function() TsqlAdd(a, b))
                                             End Function, True)

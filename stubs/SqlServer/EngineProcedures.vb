@@ -33,6 +33,8 @@ Namespace SqlServerStandIn
         Public ReadOnly TempTables As New List(Of String)
         Public Depth As Integer
         Public ScalarReturn As TType
+        Public ErrNumber As Integer
+        Public ErrMessage As String = ""
 
         Public Sub New(s As SqlSession, outcome As BatchOutcome)
             Me.S = s
@@ -67,8 +69,6 @@ Namespace SqlServerStandIn
     End Class
 
     Friend Module Interpreter
-
-        Public ReadOnly DebugSql As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_DEBUG") = "1"
 
         ' ---------------- running statements ----------------
 
@@ -202,13 +202,18 @@ Namespace SqlServerStandIn
                     Throw New SqlErrorException(CInt(Convert.ToInt64(ToNumber(Eval(th.ErrorNumber, ctx), "int"))), Convert.ToString(Eval(th.Message, ctx)))
                 Case TypeOf st Is TryCatchStatement
                     Dim tc = DirectCast(st, TryCatchStatement)
+                    Dim caught As SqlServerError = Nothing
                     Try
                         RunList(tc.TryStatements.Statements, ctx)
                     Catch ex As SqlErrorException
-                        RunList(tc.CatchStatements.Statements, ctx)
+                        caught = s.ToError(ex, ctx)
                     Catch ex As SqliteException
-                        RunList(tc.CatchStatements.Statements, ctx)
+                        caught = s.ToError(ex, ctx)
                     End Try
+                    If caught IsNot Nothing Then
+                        ctx.ErrNumber = caught.Number : ctx.ErrMessage = caught.Message
+                        RunList(tc.CatchStatements.Statements, ctx)
+                    End If
                 Case Else
                     ' SET options, CREATE DATABASE, GRANT and the like: nothing to do on SQLite.
             End Select
@@ -232,7 +237,6 @@ Namespace SqlServerStandIn
 
         Public Function MakeCommand(sql As String, r As Renderer, ctx As ExecContext) As SqliteCommand
             Dim c = ctx.S.Cmd(sql)
-            If DebugSql Then Console.Error.WriteLine("SQL> " & sql)
             For Each n In r.UsedVars
                 Dim v = ctx.GetVar(n)
                 c.Parameters.AddWithValue("@" & n.ToLowerInvariant(), If(v Is Nothing, DBNull.Value, If(v.Value, DBNull.Value)))
@@ -324,7 +328,6 @@ Namespace SqlServerStandIn
 
         Friend Function ReadResult(rd As SqliteDataReader, cols As List(Of OutCol)) As SqlResultSet
             Dim n = rd.FieldCount
-            If DebugSql AndAlso (cols Is Nothing OrElse cols.Count <> n) Then Console.Error.WriteLine("COLUMN COUNT MISMATCH " & If(cols Is Nothing, -1, cols.Count) & " vs " & n)
             If cols Is Nothing OrElse cols.Count <> n Then
                 cols = New List(Of OutCol)
                 For i = 0 To n - 1
@@ -340,14 +343,14 @@ Namespace SqlServerStandIn
             Dim rs As New SqlResultSet
             For i = 0 To n - 1
                 Dim t = cols(i).Type
-                If t Is Nothing AndAlso DebugSql Then Console.Error.WriteLine("UNTYPED column " & i & " '" & cols(i).Name & "'")
                 If t Is Nothing Then
                     Dim sample As Object = Nothing
                     For Each row In raw
                         If row(i) IsNot DBNull.Value Then sample = row(i) : Exit For
                     Next
                     If TypeOf sample Is Long Then
-                        t = If(raw.All(Function(x) x(i) Is DBNull.Value OrElse (TypeOf x(i) Is Long AndAlso Math.Abs(DirectCast(x(i), Long)) <= Integer.MaxValue)), New TType("int"), New TType("bigint"))
+                        Dim k = i
+                        t = If(raw.All(Function(x) x(k) Is DBNull.Value OrElse (TypeOf x(k) Is Long AndAlso Math.Abs(DirectCast(x(k), Long)) <= Integer.MaxValue)), New TType("int"), New TType("bigint"))
                     ElseIf TypeOf sample Is Double Then
                         t = New TType("float")
                     ElseIf TypeOf sample Is Byte() Then
@@ -612,6 +615,7 @@ Namespace SqlServerStandIn
             If RoutineCache.TryGetValue(body, st) Then Return st
             Dim script = SqlSession.Parse(body)
             st = script.Batches(0).Statements(0)
+            If RoutineCache.Count > 500 Then RoutineCache.Clear()
             RoutineCache(body) = st
             Return st
         End Function

@@ -251,6 +251,9 @@ Namespace SqlServerStandIn
                 Case TypeOf f Is BooleanBinaryExpression
                     Dim bb = DirectCast(f, BooleanBinaryExpression)
                     Return R(bb.FirstExpression) & If(bb.BinaryExpressionType = BooleanBinaryExpressionType.And, " AND ", " OR ") & R(bb.SecondExpression)
+                Case TypeOf f Is OffsetClause
+                    Dim oc = DirectCast(f, OffsetClause)
+                    Return " LIMIT " & If(oc.FetchExpression Is Nothing, "-1", R(oc.FetchExpression)) & " OFFSET " & R(oc.OffsetExpression)
                 Case TypeOf f Is TopRowFilter : Return ""
                 Case TypeOf f Is TableHint : Return ""
                 Case TypeOf f Is OptimizerHint : Return ""
@@ -346,7 +349,7 @@ Namespace SqlServerStandIn
 
         Public Function CastSql(expr As String, target As TType, src As TType, style As Integer) As String
             Return "tsql_cast(" & expr & ", " & Lit(target.Name) & ", " & target.Length & ", " & target.Precision & ", " & target.Scale & ", " & style & ", " &
-                Lit(If(src Is Nothing, "", src.Name)) & ")"
+                Lit(If(src Is Nothing, "", src.Name & If(src.Cat = "num", ":" & src.Scale, ""))) & ")"
         End Function
 
         ''' <summary>Wraps a stored value conversion to a column's type.</summary>
@@ -354,7 +357,8 @@ Namespace SqlServerStandIn
             If target Is Nothing Then Return expr
             Select Case target.Cat
                 Case "text"
-                    If src IsNot Nothing AndAlso (src.IsDate OrElse src.IsNum) Then Return CastSql(expr, target, src, -1)
+                    If src IsNot Nothing AndAlso (src.IsDate OrElse src.IsNum) Then expr = CastSql(expr, New TType(target.Name, -1), src, -1)
+                    If target.Length > 0 AndAlso (src Is Nothing OrElse src.Length < 0 OrElse src.Length > target.Length OrElse Not src.IsText) Then Return "tsql_text(" & expr & ", " & target.Length & ")"
                     Return expr
                 Case "bin"
                     Return expr
@@ -466,7 +470,11 @@ Namespace SqlServerStandIn
                 Case "YEAR", "MONTH", "DAY" : Return "tsql_datepart('" & n.ToLowerInvariant() & "', " & R(p(0)) & ")"
                 Case "EOMONTH" : Return "tsql_eomonth(" & R(p(0)) & ")"
                 Case "LEN" : Return "tsql_len(" & R(p(0)) & ")"
-                Case "DATALENGTH" : Return "length(" & R(p(0)) & ")"
+                Case "DATALENGTH"
+                    Dim t0 = TypeOfExpr(p(0))
+                    If t0 IsNot Nothing AndAlso t0.IsText AndAlso t0.Name.StartsWith("n") Then Return "(length(" & R(p(0)) & ") * 2)"
+                    If t0 IsNot Nothing AndAlso (t0.Name = "char" OrElse t0.Name = "varchar" OrElse t0.Name = "text") Then Return "length(CAST(" & R(p(0)) & " AS BLOB))"
+                    Return "length(" & R(p(0)) & ")"
                 Case "CHARINDEX" : Return "tsql_charindex(" & Args(fc) & ")"
                 Case "PATINDEX" : Return "tsql_patindex(" & Args(fc) & ")"
                 Case "SUBSTRING" : Return "tsql_substring(" & Args(fc) & ")"
@@ -499,6 +507,12 @@ Namespace SqlServerStandIn
                 Case "NEWID" : Return "tsql_newid()"
                 Case "USER_NAME", "SUSER_NAME", "SUSER_SNAME", "CURRENT_USER", "SYSTEM_USER" : Return "'dbo'"
                 Case "DB_NAME" : Return Lit(S.Database)
+                Case "ERROR_NUMBER" : Return Ctx.ErrNumber.ToString()
+                Case "ERROR_MESSAGE" : Return Lit(Ctx.ErrMessage)
+                Case "ERROR_SEVERITY" : Return If(Ctx.ErrNumber = 0, "NULL", "16")
+                Case "ERROR_STATE" : Return If(Ctx.ErrNumber = 0, "NULL", "1")
+                Case "ERROR_LINE" : Return "1"
+                Case "ERROR_PROCEDURE" : Return Lit(Ctx.ProcName)
                 Case "OBJECT_ID" : Return "tsql_object_id(" & R(p(0)) & ")"
                 Case "COUNT", "COUNT_BIG"
                     If fc.UniqueRowFilter = UniqueRowFilter.Distinct Then Return "count(DISTINCT " & Args(fc) & ")"
@@ -758,6 +772,8 @@ Namespace SqlServerStandIn
                     If t0 IsNot Nothing AndAlso t0.Cat = "num" Then Return New TType("numeric", -1, t0.Precision, 0)
                     Return t0
                 Case "ISNULL" : Return If(t0, If(p.Count > 1, TypeOfExpr(p(1)), Nothing))
+                Case "ERROR_NUMBER", "ERROR_SEVERITY", "ERROR_STATE", "ERROR_LINE" : Return New TType("int")
+                Case "ERROR_MESSAGE", "ERROR_PROCEDURE" : Return New TType("nvarchar", 4000)
                 Case "LEN", "CHARINDEX", "PATINDEX", "DATEDIFF", "DATEPART", "YEAR", "MONTH", "DAY", "DATALENGTH", "ASCII", "UNICODE", "ISNUMERIC", "ISDATE", "OBJECT_ID"
                     Return New TType("int")
                 Case "GETDATE", "GETUTCDATE", "SYSDATETIME", "SYSUTCDATETIME", "CURRENT_TIMESTAMP", "SYSDATETIMEOFFSET" : Return New TType("datetime")
@@ -808,10 +824,14 @@ Namespace SqlServerStandIn
                             ElseIf TypeOf el Is SelectScalarExpression Then
                                 Dim se = DirectCast(el, SelectScalarExpression)
                                 Dim name = ""
+                                Dim inner = se.Expression
+                                While TypeOf inner Is ParenthesisExpression
+                                    inner = DirectCast(inner, ParenthesisExpression).Expression
+                                End While
                                 If se.ColumnName IsNot Nothing Then
                                     name = se.ColumnName.Value
-                                ElseIf TypeOf se.Expression Is ColumnReferenceExpression AndAlso DirectCast(se.Expression, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing Then
-                                    name = DirectCast(se.Expression, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value
+                                ElseIf TypeOf inner Is ColumnReferenceExpression AndAlso DirectCast(inner, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing Then
+                                    name = DirectCast(inner, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value
                                 End If
                                 res.Add(New OutCol With {.Name = name, .Type = TypeOfExpr(se.Expression)})
                             ElseIf TypeOf el Is SelectSetVariable Then

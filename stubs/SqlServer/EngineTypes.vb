@@ -62,6 +62,8 @@ Namespace SqlServerStandIn
                 Case "smalldatetime", "datetime2", "datetimeoffset" : c.SqlType = "datetime"
                 Case "smallmoney" : c.SqlType = "money"
                 Case "sysname" : c.SqlType = "nvarchar" : c.Length = 128
+                Case "uniqueidentifier" : c.SqlType = "nvarchar" : c.Length = 36
+                Case "sql_variant", "hierarchyid", "geography", "geometry" : c.SqlType = "nvarchar" : c.Length = 4000
                 Case "xml" : c.SqlType = "ntext"
                 Case "timestamp", "rowversion", "binary" : c.SqlType = "varbinary"
             End Select
@@ -356,6 +358,11 @@ Namespace SqlServerStandIn
         ''' <summary>Converts a value to a T-SQL type, giving the stored form (Long, Double, canonical date text, String, Byte()).</summary>
         Public Function ConvertTo(v As Object, t As TType, Optional srcName As String = Nothing, Optional style As Integer = -1) As Object
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
+            Dim srcScale = -1
+            If srcName IsNot Nothing AndAlso srcName.Contains(":") Then
+                srcScale = CInt(srcName.Substring(srcName.IndexOf(":"c) + 1))
+                srcName = srcName.Substring(0, srcName.IndexOf(":"c))
+            End If
             Dim srcCat = If(srcName Is Nothing, "", TType.TypeCat(srcName))
             Select Case t.Cat
                 Case "int"
@@ -369,7 +376,7 @@ Namespace SqlServerStandIn
                     Dim n = ToNumber(v, t.Name)
                     If TypeOf n Is Long Then Return CDbl(DirectCast(n, Long))
                     Dim d = DirectCast(n, Double)
-                    If Math.Abs(d) < 7.9E+27 Then d = CDbl(Math.Round(CDec(d), t.Scale, MidpointRounding.AwayFromZero))
+                    If Math.Abs(d) < 7.9E+27 Then d = CDbl(Math.Round(CDec(d), Math.Min(CInt(t.Scale), 28), MidpointRounding.AwayFromZero))
                     Return d
                 Case "float"
                     Return Convert.ToDouble(ToNumber(v, t.Name))
@@ -395,7 +402,11 @@ Namespace SqlServerStandIn
                             s = CStr(v)
                         End If
                     ElseIf IsNumber(v) Then
-                        s = NumToText(v)
+                        If srcCat = "num" AndAlso srcScale >= 0 AndAlso Math.Abs(Convert.ToDouble(v)) < 7.9E+27 Then
+                            s = Math.Round(CDec(Convert.ToDouble(v)), Math.Min(If(srcName = "money" OrElse srcName = "smallmoney", 2, srcScale), 28), MidpointRounding.AwayFromZero).ToString("F" & If(srcName = "money" OrElse srcName = "smallmoney", 2, srcScale), Inv)
+                        Else
+                            s = NumToText(v)
+                        End If
                     ElseIf TypeOf v Is Byte() Then
                         s = System.Text.Encoding.Unicode.GetString(DirectCast(v, Byte()))
                     ElseIf TypeOf v Is DateTime Then
@@ -428,7 +439,7 @@ Namespace SqlServerStandIn
                         Dim n = ToNumber(v, t.Name)
                         Dim d As Decimal
                         If TypeOf n Is Long Then d = DirectCast(n, Long) Else d = CDec(DirectCast(n, Double))
-                        Return Math.Round(d, t.Scale, MidpointRounding.AwayFromZero)
+                        Return Math.Round(d, Math.Min(CInt(t.Scale), 28), MidpointRounding.AwayFromZero)
                     Case "float"
                         Dim d = Convert.ToDouble(ToNumber(v, t.Name))
                         If t.Name = "real" Then Return CSng(d)
@@ -456,10 +467,8 @@ Namespace SqlServerStandIn
                         If (t.Name = "nchar" OrElse t.Name = "char") AndAlso t.Length > 0 AndAlso s.Length < t.Length Then s = s.PadRight(t.Length)
                         Return s
                 End Select
-            Catch ex As SqlErrorException
-                Throw
             Catch ex As Exception
-                Return DBNull.Value
+                Return DBNull.Value ' a stored value the column's type cannot hold (only data written around the engine)
             End Try
         End Function
 
