@@ -58,8 +58,12 @@ Public Class Frm_Accounts_Client_New
         Next
         CB_Nationality.Text = Nationality
 
-        ' The discount box is shown only for a fidelity client and to users who may give discounts.
+        ' The discount box shows only for a fidelity client; callers may hide it even then.
         If T_Discount.Text = "" Then T_Discount.Text = "0"
+        If Not CB_Fidelity.Checked Then
+            L_Discount.Visible = False
+            T_Discount.Visible = False
+        End If
     End Sub
 
     ''' <summary>

@@ -120,7 +120,7 @@ Partial Class Frm_Admin_Layout_Customization
         '
         Me.L_Head_Bold.Location = New System.Drawing.Point(470, 80)
         Me.L_Head_Bold.Name = "L_Head_Bold"
-        Me.L_Head_Bold.Size = New System.Drawing.Size(70, 20)
+        Me.L_Head_Bold.Size = New System.Drawing.Size(55, 20)
         Me.L_Head_Bold.TabIndex = 7
         Me.L_Head_Bold.Text = "Bold"
         '
@@ -162,7 +162,7 @@ Partial Class Frm_Admin_Layout_Customization
         Me.CB_Bts_CB_Font.Name = "CB_Bts_CB_Font"
         Me.CB_Bts_CB_Font.Size = New System.Drawing.Size(190, 24)
         Me.CB_Bts_CB_Font.TabIndex = 12
-        Me.CB_Bts_CB_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CB_Bts_CB_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         '
         'N_Bts_CB_Font_Size
         '
@@ -221,7 +221,7 @@ Partial Class Frm_Admin_Layout_Customization
         Me.CB_L_RB_Font.Name = "CB_L_RB_Font"
         Me.CB_L_RB_Font.Size = New System.Drawing.Size(190, 24)
         Me.CB_L_RB_Font.TabIndex = 19
-        Me.CB_L_RB_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CB_L_RB_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         '
         'N_L_RB_Font_Size
         '
@@ -280,7 +280,7 @@ Partial Class Frm_Admin_Layout_Customization
         Me.CB_T_Font.Name = "CB_T_Font"
         Me.CB_T_Font.Size = New System.Drawing.Size(190, 24)
         Me.CB_T_Font.TabIndex = 26
-        Me.CB_T_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CB_T_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         '
         'N_T_Font_Size
         '
@@ -339,7 +339,7 @@ Partial Class Frm_Admin_Layout_Customization
         Me.CB_M_Font.Name = "CB_M_Font"
         Me.CB_M_Font.Size = New System.Drawing.Size(190, 24)
         Me.CB_M_Font.TabIndex = 33
-        Me.CB_M_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CB_M_Font.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
         '
         'N_M_Font_Size
         '

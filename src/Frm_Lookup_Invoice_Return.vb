@@ -110,7 +110,7 @@ Public Class Frm_Lookup_Invoice_Return
             Frm_Operations_Return.T_C_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
             Frm_Operations_Return.T_Mobile.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
             Frm_Operations_Return.T_Address.Text = DG.Item(6, DG.SelectedRows(0).Index).Value.ToString
-            Frm_Operations_Return.T_Balance_Before.Text = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
+            Frm_Operations_Return.T_Balance_Before.Text = DG.Item(7, DG.SelectedRows(0).Index).Value.ToString
 
             Frm_Operations_Return.Currency = DG.Item(9, DG.SelectedRows(0).Index).Value.ToString
 

@@ -44,7 +44,11 @@ Public Class Frm_Lookup_Payment
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
+        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
+        ' sizing is switched off while the data is bound.
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         ' Column 0 is the SELECT button column, so bound columns start at 1 and 5 to 7 are Mobile,
         ' Address and MOF.
         DG.Columns(5).Visible = False
@@ -75,7 +79,7 @@ Public Class Frm_Lookup_Payment
                 Frm_Accounts_Supplier_Payment.RECEIVER = "PRINT"
 
                 Frm_Accounts_Supplier_Payment.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = Format(DG.Item(2, DG.SelectedRows(0).Index).Value, "d")
                 Frm_Accounts_Supplier_Payment.T_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Supplier_Payment.E_ID = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 ' PRINT puts E_ID in its own field and sets the supplier id to "0"; UPDATE puts
@@ -92,7 +96,7 @@ Public Class Frm_Lookup_Payment
                 Frm_Accounts_Supplier_Payment.RECEIVER = "UPDATE"
 
                 Frm_Accounts_Supplier_Payment.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                Frm_Accounts_Supplier_Payment.DTP_Entry_Date.Text = Format(DG.Item(2, DG.SelectedRows(0).Index).Value, "d")
                 Frm_Accounts_Supplier_Payment.T_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Supplier_Payment.T_S_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Supplier_Payment.T_Mobile.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString

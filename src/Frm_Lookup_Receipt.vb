@@ -32,7 +32,11 @@ Public Class Frm_Lookup_Receipt
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
+        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
+        ' sizing is switched off while the data is bound.
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         ' Indexes 4 to 7 hide ID, mobile, address and balance. These columns are still read when a
         ' row is picked.
         DG.Columns(4).Visible = False
@@ -74,7 +78,7 @@ Public Class Frm_Lookup_Receipt
                 ' Index 0 is the designer's SELECT button column, so the query's columns start at
                 ' index 1.
                 Frm_Accounts_Client_Payment.T_Receipt_Number.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-                Frm_Accounts_Client_Payment.DTP_Entry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+                Frm_Accounts_Client_Payment.DTP_Entry_Date.Text = Format(DG.Item(2, DG.SelectedRows(0).Index).Value, "d")
                 Frm_Accounts_Client_Payment.T_Client_NAME.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Payment.T_C_ID.Text = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
                 Frm_Accounts_Client_Payment.T_Mobile.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString

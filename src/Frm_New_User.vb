@@ -206,7 +206,7 @@ Public Class Frm_New_User
             T_Password.Text = Security1.decryptString(T_Password.Text)
 
             T_Code.Text = dt.Rows(0).ItemArray(2).ToString
-            DTP_Active_Date.Text = dt.Rows(0).ItemArray(3).ToString
+            DTP_Active_Date.Text = Format(dt.Rows(0).ItemArray(3), "d")
 
             T_Phone_Number.Text = dt.Rows(0).ItemArray(5).ToString
             T_Rate_Hour.Text = dt.Rows(0).ItemArray(6).ToString

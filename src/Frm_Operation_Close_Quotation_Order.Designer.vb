@@ -462,7 +462,7 @@ Partial Class Frm_Operation_Close_Quotation_Order
         '
         'DG2
         '
-        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DG2.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DG2.BackgroundColor = System.Drawing.Color.White
         DataGridViewCellStyle23.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -497,6 +497,7 @@ Partial Class Frm_Operation_Close_Quotation_Order
         Me.DG2.RowHeadersWidth = 51
         DataGridViewCellStyle26.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DG2.RowsDefaultCellStyle = DataGridViewCellStyle26
+        Me.DG2.RowTemplate.Height = 40
         Me.DG2.Size = New System.Drawing.Size(1318, 544)
         Me.DG2.TabIndex = 1977
         '

@@ -369,19 +369,19 @@ Public Class Frm_Operation_Close_Quotation_Order
             Loop Until X = DG2.Rows.Count - 1
         Catch
         End Try
-        ' The A4 setting picks the email-capable print form; with Send Email checked that form
-        ' also gets the address and order number.
+        ' With Send Email checked the email-capable print form gets the address and order number
+        ' before it is first shown (it loads once); the A4 setting also prints through it.
+        If CB_Send_Email.Checked = True Then
+            Frm_Print_Quotation_Email.Email = Email
+            Frm_Print_Quotation_Email.InvoiceID = T_O_ID.Text
+            Frm_Print_Quotation_Email.Show()
+        End If
         If System.Configuration.ConfigurationManager.AppSettings.Get("Print Invoice") = "A4" Then
             Frm_Print_Quotation_Email.Show()
         Else
             Frm_Print_Quotation.Show()
         End If
 
-        If CB_Send_Email.Checked = True Then
-            Frm_Print_Quotation_Email.Email = Email
-            Frm_Print_Quotation_Email.InvoiceID = T_O_ID.Text
-            Frm_Print_Quotation_Email.Show()
-        End If
         If CB_Send_SMS.Checked = True Then
             Send_SMS_To_Client()
         End If

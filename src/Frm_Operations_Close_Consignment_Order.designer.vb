@@ -492,7 +492,7 @@ Partial Class Frm_Operations_Close_Consignment_Order
         '
         'DG2
         '
-        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG2.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DG2.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.DG2.BackgroundColor = System.Drawing.Color.White
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -528,6 +528,7 @@ Partial Class Frm_Operations_Close_Consignment_Order
         Me.DG2.RowHeadersWidth = 51
         DataGridViewCellStyle4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DG2.RowsDefaultCellStyle = DataGridViewCellStyle4
+        Me.DG2.RowTemplate.Height = 40
         Me.DG2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG2.Size = New System.Drawing.Size(1100, 544)
         Me.DG2.TabIndex = 1981

@@ -27,7 +27,7 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
         con = New SqlConnection()
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
         Con2 = New SqlConnection()
-        Con2.ConnectionString = "Server=tcp:cloud-db.example,1433;Initial Catalog=<database>;Persist Security Info=False;User ID=<user>;Password=<password>;MultipleActiveResultSets=False;Encrypt=True;TrustServerCertificate=False;Connection Timeout=30"
+        Con2.ConnectionString = Frm_Main.Connection_String_Cloud
         Tenant = System.Configuration.ConfigurationManager.AppSettings.Get("Tenant")
         Shop_Name = System.Configuration.ConfigurationManager.AppSettings.Get("Name")
         DTP_From.Text = Today.AddDays(-15)

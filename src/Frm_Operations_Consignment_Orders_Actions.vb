@@ -314,7 +314,6 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                         DG_TEMP.DataSource = dTable
                         Frm_Operations_New.receiver = "New Order"
                         Frm_Operations_New.Order_Return_Flag = "1"
-                        Frm_Operations_New.DG_Main.Rows(0).Selected = True
                         Frm_Operations_New.C_ID = DG_TEMP.Item(0, 0).Value.ToString
                         Frm_Operations_New.T_Client_Name.Text = DG_TEMP.Item(1, 0).Value.ToString
                         Frm_Operations_New.Balance_Before = DG_TEMP.Item(2, 0).Value.ToString

@@ -469,7 +469,7 @@ Where  delete_Flag='0'  "
             End If
         End If
     End Sub
-    Private Sub Frm_Operations_New_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Frm_Operations_New_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' Leaving while lines wait for submission cancels the close.
         If DG_Submit_Order.Rows.Count > 0 Then

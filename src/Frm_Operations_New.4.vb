@@ -3,7 +3,7 @@ Imports System.Configuration
 Partial Class Frm_Operations_New
     Inherits System.Windows.Forms.Form
 
-    Private Sub Frm_Operations_New_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Operations_New_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '----- Change UI to other language
         Call Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
 

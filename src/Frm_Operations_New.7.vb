@@ -426,9 +426,9 @@ Partial Public Class Frm_Operations_New
                         P1 += 1
                     ElseIf Category = "P2" Then
                         If ConfigurationManager.AppSettings.Get("Appointment") = "True" Then
-                            sql = " Insert into Order_Buffer_P2_C1 (Client,Due_Date,O_ID,O_Date,description,qty,Type,Room,Therapist,Price)  values (@Client,@Due_Date,@O_ID,@O_Date,@Description,@Qty,@Therapist,@Room,N'New Service',@Price)"
+                            sql = " Insert into Order_Buffer_P2_C1 (Client,Due_Date,O_ID,O_Date,description,qty,Therapist,Room,Type,Price)  values (@Client,@Due_Date,@O_ID,@O_Date,@Description,@Qty,@Therapist,@Room,N'New Service',@Price)"
                         Else
-                            sql = " Insert into Order_Buffer_P2_C2 (Client,Due_Date,O_ID,O_Date,description,qty,Type,Room,Therapist,Price)  values (@Client,@Due_Date,@O_ID,@O_Date,@Description,@Qty,@Therapist,@Room,N'New Service',@Price)"
+                            sql = " Insert into Order_Buffer_P2_C2 (Client,Due_Date,O_ID,O_Date,description,qty,Therapist,Room,Type,Price)  values (@Client,@Due_Date,@O_ID,@O_Date,@Description,@Qty,@Therapist,@Room,N'New Service',@Price)"
                         End If
                         cmd = New SqlCommand(Sql, con)
                         Add_Text_Parameter(cmd, "@Client", T_Client_Name.Text)

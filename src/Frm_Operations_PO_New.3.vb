@@ -212,7 +212,7 @@ Partial Public Class Frm_Operations_PO_New
         Me.PB_Gallery1.BackgroundImage = Nothing
         Me.T_Barcode.Focus()
         Me.CB_Multiple_Qty.Checked = False
-        Me.DTP_Expiry_Date.Text = Today
+        Me.DTP_Expiry_Date.Value = Today
         Me.CB_Expiry.Checked = False
         Me.T_Minimum_Qty.Clear()
 

@@ -444,7 +444,7 @@ Partial Public Class Frm_Operations_PO_New
             ' current date.
             If dt.Rows(0)("Expiry_Flag").ToString().Trim = "1" Then
                 Expiry_Flag = "1"
-                DTP_Expiry_Date.Text = dt.Rows(0)("Expiry_Date").ToString().Trim
+                DTP_Expiry_Date.Value = dt.Rows(0)("Expiry_Date")
             Else
                 Expiry_Flag = "0"
             End If
@@ -712,7 +712,7 @@ Partial Public Class Frm_Operations_PO_New
     Private Sub CB_Expiry_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CB_Expiry.CheckedChanged
         If Not CB_Expiry.Checked Then
             ' Unticking stores a far-future date in place of a real expiry.
-            DTP_Expiry_Date.Text = "31-Dec-2999"
+            DTP_Expiry_Date.Value = #12/31/2999#
         End If
 
     End Sub

@@ -76,7 +76,7 @@ Partial Public Class Frm_Operations_PO_New
                 Expiry_Flag = "1"
                 ' The expiry date is only set when the flag is "1"; otherwise the picker keeps
                 ' whatever it showed before.
-                DTP_Expiry_Date.Text = DT_Item.Rows(0).Item("Expiry_Date").ToString.Trim
+                DTP_Expiry_Date.Value = DT_Item.Rows(0).Item("Expiry_Date")
             Else
                 Expiry_Flag = "0"
             End If
@@ -152,7 +152,7 @@ Selling_Price_EUR,QTY,choice, Brand,General3,General4,ID,Weight,Choice2,UOM,ware
             T_Qty_Pack.Text = DG_Temp.Rows(0).Cells(20).Value.ToString
             If DT_Item.Rows(0).Item("Expiry_Flag").ToString.Trim = "1" Then
                 Expiry_Flag = "1"
-                DTP_Expiry_Date.Text = DT_Item.Rows(0).Item("Expiry_Date").ToString.Trim
+                DTP_Expiry_Date.Value = DT_Item.Rows(0).Item("Expiry_Date")
             Else
                 Expiry_Flag = "0"
             End If

@@ -61,7 +61,7 @@ Partial Public Class Frm_Operations_Purchase_Order
             ' Without a flag of "1" the date picker keeps whatever date it already showed.
             If tab1.Rows(0)("Expiry_Flag").ToString.Trim = "1" Then
                 Expiry_Flag = "1"
-                DTP_Expiry_Date.Text = tab1.Rows(0)("Expiry_Date").ToString.Trim
+                DTP_Expiry_Date.Value = tab1.Rows(0)("Expiry_Date")
             Else
                 Expiry_Flag = "0"
             End If
@@ -108,7 +108,7 @@ Partial Public Class Frm_Operations_Purchase_Order
                 T_Qty_Pack.Text = DG_Temp.Item(20, 0).Value.ToString
                 If tab1.Rows(0)("Expiry_Flag").ToString.Trim = "1" Then
                     Expiry_Flag = "1"
-                    DTP_Expiry_Date.Text = tab1.Rows(0)("Expiry_Date").ToString.Trim
+                    DTP_Expiry_Date.Value = tab1.Rows(0)("Expiry_Date")
                 Else
                     Expiry_Flag = "0"
                 End If

@@ -79,20 +79,27 @@ Partial Public Class Frm_Operations_Stock_Update
             PB_Gallery1.BackgroundImage = Nothing
         End Try
         Load_Multiple_Barcodes_Grid()
+        ' The detail panel starts disabled and opens for editing once an item is chosen.
+        P_Details.Enabled = True
     End Sub
 
     Sub Load_Multiple_Barcodes_Grid()
-        sql = " Select ID,Barcode,Multiple_Barcode from Stock_Multiple_Barcodes Where Barcode=@Barcode and Delete_Flag='0' "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Barcode", If(Barcode, ""))
-        adp = New SqlDataAdapter(cmd)
-        Dim dt As New DataTable
-        con.Open()
-        adp.Fill(dt)
-        con.Close()
-        DG_Multiple_Barcodes.DataSource = dt
-        DG_Multiple_Barcodes.Columns("ID").Visible = False
-        DG_Multiple_Barcodes.Columns("Barcode").Visible = False
+        Try
+            sql = " Select ID,Barcode,Multiple_Barcode from Stock_Multiple_Barcodes Where Barcode=@Barcode and Delete_Flag='0' "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Barcode", If(Barcode, ""))
+            adp = New SqlDataAdapter(cmd)
+            Dim dt As New DataTable
+            con.Open()
+            adp.Fill(dt)
+            con.Close()
+            DG_Multiple_Barcodes.DataSource = dt
+            DG_Multiple_Barcodes.Columns("ID").Visible = False
+            DG_Multiple_Barcodes.Columns("Barcode").Visible = False
+        Catch
+            ' As in the stock order screen, a list that cannot be shown leaves the item usable.
+            con.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -273,6 +280,7 @@ Partial Public Class Frm_Operations_Stock_Update
                 Cls_Stock_Expiry_Update.FnStockExpiryRefresh(Barcode, QTY, DTP_Expiry_Date.Value.ToString("yyyy-MM-dd"), CB_Warehouse.Text, "Deduct", "Stock Delete")
             End If
             Stock_ID = ""
+            P_Details.Enabled = False
             Cls_Other_Functions.LocalizedMsgBox("Deleted Successfully")
             B_Search_Click(Nothing, Nothing)
         End If

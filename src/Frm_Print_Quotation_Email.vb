@@ -47,7 +47,7 @@ Public Class Frm_Print_Quotation_Email
         ' InvoiceID "105" gives QT105_ plus a 14-digit local timestamp and ".pdf". Timestamps go
         ' down to the second, so two exports of one invoice within the same second share a name.
         file_name_dir = file_name_dir & "QT" & InvoiceID & "_" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
-        ' Export errors are only shown in a message box, and the form still opens.
+        ' Export and e-mail errors are only shown in a message box, and the form still opens.
         Try
             Dim objCrExportOptions As CrystalDecisions.Shared.ExportOptions
             Dim objCrDiskFileDestinationOptions As New _
@@ -64,6 +64,10 @@ Public Class Frm_Print_Quotation_Email
                 .FormatOptions = objCrFormatTypeOptions
             End With
             objXrpFilter1.Export()
+            ' The caller sets Email only when Send Email is checked; the PDF goes to that address.
+            If Email <> "" Then
+                C_Send_Email.Fn_Send_Email(ConfigurationManager.AppSettings.Get("Name") & " - Quotation " & InvoiceID, "Please find attached your quotation.", file_name_dir, Email)
+            End If
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try

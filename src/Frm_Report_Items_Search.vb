@@ -27,7 +27,7 @@ Public Class Frm_Report_Items_Search
         ' database connection string.
         con.ConnectionString = System.Configuration.ConfigurationManager.AppSettings.Get(0)
         con2 = New SqlClient.SqlConnection
-        con2.ConnectionString = "Server=tcp:cloud-db.example,1433;Initial Catalog=CLOUD_STOCK;Persist Security Info=False;User ID=<USER_ID>;Password=<PASSWORD>;MultipleActiveResultSets=False;Encrypt=True;TrustServerCertificate=False;Connection Timeout=90"
+        con2.ConnectionString = Frm_Main.Connection_String_Cloud
         ' Either value is Nothing when its key is missing; the cloud queries substitute an empty
         ' string.
         Tenant = System.Configuration.ConfigurationManager.AppSettings.Get("Tenant")

@@ -74,8 +74,9 @@ Public Class Frm_Reports_Attendance_Log
         End If
 
 
-        sql = "Select Operation_Day, Status,Check_In_Date, Check_Out_Date,datediff(mi, Check_In_Date, Check_Out_Date) as [Working Minutes] from Attendance_Log where Operation_Day between @From_Date and @To_Date and status='Check Out'"
+        sql = "Select Operation_Day, Status,Check_In_Date, Check_Out_Date,datediff(mi, Check_In_Date, Check_Out_Date) as [Working Minutes] from Attendance_Log where Operation_Day between @From_Date and @To_Date and status='Check Out' and U_ID=@U_ID"
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@U_ID", U_ID)
         ' The added times stretch the range over the whole of both picked days.
         cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
@@ -85,7 +86,11 @@ Public Class Frm_Reports_Attendance_Log
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt_s)
         con.Close()
+        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
+        ' sizing is switched off while the data is bound.
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt_s
+        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
         T_Total.Text = "0"
 

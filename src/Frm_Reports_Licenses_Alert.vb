@@ -151,7 +151,7 @@ and Expiry_date between @From and @To"
             ' is clicked, those panels stay hidden.
             ID = DG.Item(7, DG.SelectedRows(0).Index).Value.ToString
             ' Column 2 is the current maturity date. It seeds the renewal picker.
-            DTP_Expiry_Date.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
+            DTP_Expiry_Date.Value = DG.Item(2, DG.SelectedRows(0).Index).Value
             T_License_Amount.Text = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString
             Panel1.Visible = True
             Panel2.Visible = True

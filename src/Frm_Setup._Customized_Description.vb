@@ -191,7 +191,7 @@ Public Class Frm_Setup_Customized_Customized_Description
             B_Delete.Visible = True
             B_Update.Visible = True
             T_Customized_Description.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-            If DG.Item(1, DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
+            If DG.Item(2, DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
                 CB_License.Checked = True
             Else
                 CB_License.Checked = False

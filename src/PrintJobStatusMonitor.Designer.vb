@@ -19,12 +19,10 @@ Partial Class PrintJobStatusMonitor
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
         Me.L_Receiver = New System.Windows.Forms.Label()
         Me.DG_Jobs = New System.Windows.Forms.DataGridView()
         Me.L_Status = New System.Windows.Forms.Label()
         Me.B_Close = New System.Windows.Forms.Button()
-        Me.Timer_Queue = New System.Windows.Forms.Timer(Me.components)
         CType(Me.DG_Jobs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -68,10 +66,6 @@ Partial Class PrintJobStatusMonitor
         Me.B_Close.Text = "Close"
         Me.B_Close.UseVisualStyleBackColor = True
         '
-        'Timer_Queue
-        '
-        Me.Timer_Queue.Interval = 1000
-        '
         'PrintJobStatusMonitor
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -92,5 +86,4 @@ Partial Class PrintJobStatusMonitor
     Friend WithEvents DG_Jobs As System.Windows.Forms.DataGridView
     Friend WithEvents L_Status As System.Windows.Forms.Label
     Friend WithEvents B_Close As System.Windows.Forms.Button
-    Friend WithEvents Timer_Queue As System.Windows.Forms.Timer
 End Class

@@ -5,8 +5,7 @@ Imports System.IO
 ''' <summary>
 ''' Label print monitor. The calling forms queue their labels in Z_Barcode, set Receiver to the
 ''' label layout ("Tag1", "Tag2", "Scale Tag1") and Show this form. It lists the queued labels,
-''' hands each label not yet printed to the label printer, and shows how the job went. While it is
-''' open it keeps watching Z_Barcode, so labels queued by a later Show are printed too.
+''' hands each label not yet printed to the label printer, and shows how the job went.
 ''' The label printer program is outside this product; Label_Printer stands in for it.
 ''' </summary>
 Public Class PrintJobStatusMonitor
@@ -18,16 +17,13 @@ Public Class PrintJobStatusMonitor
     ''' </summary>
     Dim Last_Printed_ID As Decimal = -1
 
-    Private Sub PrintJobStatusMonitor_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
-        If Me.Visible Then
-            Print_Queue()
-            Timer_Queue.Start()
-        Else
-            Timer_Queue.Stop()
-        End If
-    End Sub
-
-    Private Sub Timer_Queue_Tick(sender As Object, e As EventArgs) Handles Timer_Queue.Tick
+    ''' <summary>
+    ''' The callers Show the monitor after each job they queue, also while it is still open from an
+    ''' earlier job, so every Show prints what is new in the queue.
+    ''' </summary>
+    Public Shadows Sub Show()
+        MyBase.Show()
+        BringToFront()
         Print_Queue()
     End Sub
 

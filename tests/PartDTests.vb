@@ -402,4 +402,454 @@ Public Class PartDTests
         Forms.Frm_Appointment_Load.Close()
     End Sub
 
+    <Fact>
+    Public Sub TherapistSchedule_KeepsWorkingHoursAndDaysOff_FromTheToolsMenu()
+        EnsureMain()
+        Dim th = Unique("TS")
+        Dim id = NewTherapist(th)
+        Dim day = NewDay()
+        Ui.Click(Forms.Frm_Main.TherapistScheduleToolStripMenuItem)
+        Dim f = Forms.Frm_Appointments_Therapists_Schedule
+        Assert.True(f.Visible)
+        Ui.Run(Sub() f.DTP_Date.Value = day)
+
+        ' The mistakes: no therapist, then no times.
+        Assert.Contains("Therapist Selection is mandatory", Ui.Click(f.B_Add))
+        Ui.Run(Sub() f.CB_Therapist.SelectedValue = id)
+        Assert.Contains("From and To times are mandatory", Ui.Click(f.B_Add))
+
+        ' 09:00 to 17:00 on the day, and the next day off.
+        Ui.Run(Sub()
+                   f.CB_Start.SelectedIndex = 18
+                   f.CB_End.SelectedIndex = 34
+                   f.B_Add.PerformClick()
+               End Sub)
+        Ui.Run(Sub()
+                   f.DTP_Date.Value = day.AddDays(1)
+                   f.CB_Therapist.SelectedValue = id
+                   f.CB_Day_Off.Checked = True
+                   f.B_Add.PerformClick()
+               End Sub)
+        Dim rows = Db.Query("select Start_Time,End_Time,Day_Off,Start_Date_Time,End_Date_Time,App_Date from Appointment_Therapist_Schedule where Therapist_ID=@p0 and Delete_Flag='0' order by App_Date", id)
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal("09:00 AM", rows.Rows(0)("Start_Time"))
+        Assert.Equal("05:00 PM", rows.Rows(0)("End_Time"))
+        Assert.Equal(0D, CDec(rows.Rows(0)("Day_Off")))
+        Assert.Equal(day.AddHours(9), CDate(rows.Rows(0)("Start_Date_Time")))
+        Assert.Equal(day.AddHours(17), CDate(rows.Rows(0)("End_Date_Time")))
+        Assert.Equal(1D, CDec(rows.Rows(1)("Day_Off")))
+        Assert.Equal(day.AddDays(1), CDate(rows.Rows(1)("App_Date")))
+
+        ' The day shows the schedule row and the therapist's booked appointment.
+        Exec("insert into Appointment (A_ID,App_Date,Entry_Date,Name,Room,Therapist_Id,delete_flag) values (0,@p0,@p1,'Booked client','R1',@p2,'0')", day.AddHours(10), day.AddHours(11), id)
+        Ui.Run(Sub()
+                   f.DTP_Date.Value = day
+                   f.CB_Therapist.SelectedIndex = -1
+                   f.CB_Therapist.SelectedValue = id
+               End Sub)
+        Assert.Equal(1, f.DG.RowCount)
+        Assert.Equal(th, f.DG(1, 0).Value)
+        Assert.Equal(1, f.DG_Appointments.RowCount)
+        Assert.Equal("Booked client", f.DG_Appointments(2, 0).Value)
+        Ui.Screenshot("/tmp/partd_therapist_schedule.png")
+
+        ' Deleted, answered Yes.
+        Ui.Run(Sub() f.DG.Rows(0).Selected = True)
+        Ui.Click(f.B_Delete)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Appointment_Therapist_Schedule where Therapist_ID=@p0 and Delete_Flag='1'", id)))
+        Assert.Equal(0, f.DG.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OldTherapistSchedule_NeedsEveryColumn_AndUpdatesAndDeletes()
+        EnsureMain()
+        Dim a = NewTherapist(Unique("TA"))
+        Dim b = NewTherapist(Unique("TB"))
+        Dim day = NewDay()
+        Dim f = Forms.Frm_Appointments_Therapists_Schedule_Old
+        Ui.Run(Sub() f.Show())
+        Dim set19 = Sub()
+                        f.DTP_From.Value = day
+                        f.DTP_To.Value = day.AddDays(6)
+                        For k = 1 To 19
+                            CType(f.Controls("CB_Col" & k), ComboBox).SelectedValue = a
+                        Next
+                    End Sub
+        Ui.Run(set19)
+        Dim before = CInt(Db.Scalar("select count(*) from RT_Appointment_Columns"))
+        Assert.Contains("Select a therapist for every column", Ui.Click(f.B_Save))
+        Assert.Equal(before, CInt(Db.Scalar("select count(*) from RT_Appointment_Columns")))
+        Ui.Run(Sub()
+                   f.CB_Col20.SelectedValue = b
+                   f.B_Save.PerformClick()
+               End Sub)
+        Dim id = CDec(Db.Scalar("select max(ID) from RT_Appointment_Columns"))
+        Dim row = Db.Query("select col1,Col20,start_date,end_date from RT_Appointment_Columns where ID=@p0", id).Rows(0)
+        Assert.Equal(a.ToString, row("col1").ToString)
+        Assert.Equal(b.ToString, row("Col20").ToString)
+        Assert.Equal(day.AddDays(6), CDate(row("end_date")))
+
+        ' Picked from the list, column 1 changed to the second therapist.
+        Dim r = f.DG.Rows.Cast(Of DataGridViewRow).First(Function(x) CDec(x.Cells(0).Value) = id).Index
+        Dim click = GetType(POS.Frm_Appointments_Therapists_Schedule_Old).GetMethod("DG_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Ui.Run(Sub()
+                   click.Invoke(f, New Object() {f.DG, New DataGridViewCellEventArgs(1, r)})
+                   f.CB_Col1.SelectedValue = b
+                   f.B_Update.PerformClick()
+               End Sub)
+        Assert.Equal(b.ToString, Db.Scalar("select col1 from RT_Appointment_Columns where ID=@p0", id).ToString)
+
+        r = f.DG.Rows.Cast(Of DataGridViewRow).First(Function(x) CDec(x.Cells(0).Value) = id).Index
+        Ui.Run(Sub() click.Invoke(f, New Object() {f.DG, New DataGridViewCellEventArgs(1, r)}))
+        Ui.Click(f.B_Delete)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from RT_Appointment_Columns where ID=@p0", id)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ScheduledTasks_NewRecurringTask_IsCompletedIntoItsNextOccurrence()
+        EnsureMain()
+        Dim day = NewDay()
+        Dim details = Unique("Call the supplier ")
+        Ui.Click(Forms.Frm_Main.NewTaskToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Scheduled_Tasks_New
+        Assert.True(f.Visible)
+        Assert.Contains("Schedule Type is mandatory", Ui.Click(f.B_Save))
+        Ui.Run(Sub()
+                   f.CB_Schedule_Type.Text = "Shop"
+                   f.DTP_Start_Date.Value = day
+                   f.CB_Recurrent_Type.SelectedItem = "Weeks"
+               End Sub)
+        Assert.Contains("Period Is mandatory", Ui.Click(f.B_Save))
+        Ui.Run(Sub()
+                   f.T_Period.Text = "2"
+                   f.T_Details.Text = details
+               End Sub)
+        Assert.Equal(day.AddDays(14), f.DTP_Next_Date.Value.Date)
+        Assert.Contains("Task Successfully Saved", Ui.Click(f.B_Save))
+        Dim task = Db.Query("select ID,Next_Date,Recurrent_Period,Recurrent_Flag,Status from Scheduled_Tasks where Details=@p0", details).Rows(0)
+        Assert.Equal(day.AddDays(14), CDate(task("Next_Date")).Date)
+        Assert.Equal("1", task("Recurrent_Flag").ToString.Trim)
+        Assert.Equal("Active", task("Status"))
+
+        Ui.Click(Forms.Frm_Main.ManageTasksToolStripMenuItem)
+        Dim m = Forms.Frm_Operations_Scheduled_Tasks_Management
+        Ui.Run(Sub()
+                   m.DTP_From.Value = day.AddDays(14)
+                   m.DTP_TO.Value = day.AddDays(14)
+                   m.B_Load.PerformClick()
+               End Sub)
+        Dim r = m.DG.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(4).Value IsNot Nothing AndAlso x.Cells(4).Value.ToString = details).Index
+        Dim pick = Sub(row As Integer)
+                       m.DG.ClearSelection()
+                       m.DG.Rows(row).Selected = True
+                       GetType(POS.Frm_Operations_Scheduled_Tasks_Management).GetMethod("DG_CellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, New Object() {m.DG, New DataGridViewCellEventArgs(0, row)})
+                   End Sub
+        Ui.Run(Sub() pick(r))
+        Assert.True(m.Panel1.Visible)
+        Assert.Contains("Schedule Completed Successfully", Ui.Click(m.B_Complete_Tasks))
+        Dim all = Db.Query("select Next_Date,Status,Delete_Flag from Scheduled_Tasks where Details=@p0 order by ID", details)
+        Assert.Equal(2, all.Rows.Count)
+        Assert.Equal("Complete", all.Rows(0)("Status"))
+        Assert.Equal(day.AddDays(28), CDate(all.Rows(1)("Next_Date")).Date)
+        Assert.Equal("Active", all.Rows(1)("Status"))
+
+        ' The next occurrence is deleted from its own day.
+        Ui.Run(Sub()
+                   m.DTP_From.Value = day.AddDays(28)
+                   m.DTP_TO.Value = day.AddDays(28)
+                   m.B_Load.PerformClick()
+               End Sub)
+        r = m.DG.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(4).Value IsNot Nothing AndAlso x.Cells(4).Value.ToString = details).Index
+        Ui.Run(Sub() pick(r))
+        Assert.Contains("Schedule Delete Successfully", Ui.Click(m.B_Delete_Task))
+        Assert.Equal("1", Db.Scalar("select Delete_Flag from Scheduled_Tasks where Details=@p0 and Status='Active'", details).ToString.Trim)
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LicenceRenewals_AreListedProcessedRenewedAndDeleted()
+        EnsureMain()
+        Dim client = Unique("LC")
+        Dim cid = NewClient(client, "70999000", "")
+        Exec("insert into License_Details (C_ID,Description,Amount,Entry_Date,Expiry_Date,Process_Flag,Delete_Flag) values (@p0,'Antivirus',100,@p1,@p2,'0','0')", cid, Today.AddYears(-1), Today.AddDays(10))
+        Exec("insert into License_Details (C_ID,Description,Amount,Entry_Date,Expiry_Date,Process_Flag,Delete_Flag) values (@p0,'Accounting',50,@p1,@p2,'0','0')", cid, Today.AddYears(-1), Today.AddDays(20))
+        Exec("insert into License_Details (C_ID,Description,Amount,Entry_Date,Expiry_Date,Process_Flag,Delete_Flag) values (@p0,'Later',70,@p1,@p2,'0','0')", cid, Today.AddYears(-1), Today.AddDays(90))
+
+        Ui.Click(Forms.Frm_Main.LicenseRenewalsToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Licenses_Alert
+        Assert.Equal(Today.AddDays(30), f.DTP_TO.Value.Date)
+        Ui.Run(Sub()
+                   f.T_NAME.Text = client
+                   f.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(3, f.DG.RowCount)
+        Assert.Equal("150.00", f.T_Total.Text)
+
+        Dim pick = Sub(row As Integer)
+                       f.DG.ClearSelection()
+                       f.DG.Rows(row).Selected = True
+                       GetType(POS.Frm_Reports_Licenses_Alert).GetMethod("DG_CellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f.DG, New DataGridViewCellEventArgs(0, row)})
+                   End Sub
+        Dim rowOf = Function(d As String) f.DG.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(4).Value IsNot Nothing AndAlso x.Cells(4).Value.ToString = d).Index
+        Ui.Run(Sub() pick(rowOf("Antivirus")))
+        Assert.Contains("Processed Successfully", Ui.Click(f.B_Complete_Tasks))
+        Assert.Equal("1", Db.Scalar("select Process_Flag from License_Details where C_ID=@p0 and Description='Antivirus'", cid).ToString.Trim)
+
+        ' Renewed for a year at a new price: it leaves the 30-day list.
+        Ui.Run(Sub()
+                   pick(rowOf("Accounting"))
+                   f.DTP_Expiry_Date.Value = Today.AddDays(20).AddYears(1)
+                   f.T_License_Amount.Text = "75"
+               End Sub)
+        Ui.Click(f.B_Add_Voucher)
+        Dim renewed = Db.Query("select Expiry_Date,Amount from License_Details where C_ID=@p0 and Description='Accounting'", cid).Rows(0)
+        Assert.Equal(Today.AddDays(20).AddYears(1), CDate(renewed("Expiry_Date")).Date)
+        Assert.Equal(75D, CDec(renewed("Amount")))
+        Assert.Equal(2, f.DG.RowCount)
+        Assert.Equal("100.00", f.T_Total.Text)
+
+        Ui.Run(Sub() pick(rowOf("Antivirus")))
+        Assert.Contains("Deleted Successfully", Ui.Click(f.B_Delete_Task))
+        Assert.Equal("1", Db.Scalar("select Delete_Flag from License_Details where C_ID=@p0 and Description='Antivirus'", cid).ToString.Trim)
+        Assert.Equal(1, f.DG.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LoyaltyOverride_WritesTheNewCounterOnTheCloud()
+        EnsureMain()
+        Dim code = Unique("OV")
+        Ui.Click(Forms.Frm_Main.OverrideLoyaltyProgramSessionForClientToolStripMenuItem)
+        Dim f = Forms.Frm_Operation_Override_Loyalty_Program_Counter
+        Assert.Contains("Client Code is mandatory", Ui.Click(f.Button3))
+        Ui.Run(Sub() f.T_Client_Code.Text = code)
+        Assert.Contains("Counter Value is mandatory", Ui.Click(f.Button3))
+        Ui.Run(Sub() f.T_Counter.Text = "7")
+        Assert.Contains("Updated Successfully", Ui.Click(f.Button3))
+        Dim row = CloudQuery("select Client,Count_Sessions,Employee,Tenant from Appointment_Loyalty_Details where Client_Code=@p0", code).Rows(0)
+        Assert.Equal("ADMIN UPDATE", row("Client"))
+        Assert.Equal(7D, CDec(row("Count_Sessions")))
+        Assert.Equal("ADMIN", row("Employee"))
+        Assert.False(f.Visible)
+    End Sub
+
+    ' The sales buttons work once the business day is started (Daily Management > Start Day).
+    Private Shared Sub EnsureOperationDay()
+        EnsureMain()
+        If Not Forms.Frm_Main.P7.Enabled Then Ui.Click(Forms.Frm_Main.MI_Start_Day)
+    End Sub
+
+    Private Shared Function FingerBytes(seed As Integer) As Byte()
+        Return Enumerable.Range(0, 64).Select(Function(i) CByte((i * 7 + seed) Mod 256)).ToArray()
+    End Function
+
+    Private Shared Function Stored(bytes As Byte()) As Byte()
+        Return BitConverter.GetBytes(bytes.Length).Concat(bytes).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub SessionCounter_FingerprintCountsTodaysVisit_AndTheTenthGivesAFreeSession()
+        EnsureOperationDay()
+        Dim regular = Unique("FR")
+        Dim due = Unique("FD")
+        Dim idRegular = NewClient(regular, "70400400", "")
+        Dim idDue = NewClient(due, "70400500", "")
+        Dim fpRegular = FingerBytes(CInt(idRegular))
+        Dim fpDue = FingerBytes(CInt(idDue) + 100)
+        Exec("update Clients set Thumbimp=@p0, Sessions=3 where ID=@p1", Stored(fpRegular), idRegular)
+        Exec("update Clients set Thumbimp=@p0, Sessions=10 where ID=@p1", Stored(fpDue), idDue)
+        Dim day = Forms.Frm_Main.T_Operation_Day.Text
+        For Each c In {idRegular, idDue}
+            Exec("insert into Order_Main (C_ID,O_ID,Total,Operation_Day,delete_flag) values (@p0,1,50,@p1,'0')", c, day)
+        Next
+
+        Ui.Click(Forms.Frm_Main.MI_Packages_Client_Sessions)
+        Dim f = Forms.Frm_Operations_Client_Session_Counter
+        Assert.True(f.Visible)
+        Ui.Click(f.BP_Finger_Print)
+        Dim shown = Ui.Run(Sub() f.OnComplete(Nothing, "", New DPFP.Sample(New IO.MemoryStream(Stored(fpRegular)))))
+        Assert.Contains("Total Accumulated Sessions:4", shown)
+        Assert.Equal(4D, CDec(Db.Scalar("select Sessions from Clients where ID=@p0", idRegular)))
+        Assert.Equal(4D, CDec(Db.Scalar("select Accumulated_Sessions from Client_Sessions where C_ID=@p0", idRegular)))
+
+        ' The same finger again today: the client is no longer eligible and nothing more is counted.
+        Ui.Click(Forms.Frm_Main.MI_Packages_Client_Sessions)
+        f = Forms.Frm_Operations_Client_Session_Counter
+        Ui.Click(f.BP_Finger_Print)
+        Ui.Run(Sub() f.OnComplete(Nothing, "", New DPFP.Sample(New IO.MemoryStream(Stored(fpRegular)))))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Client_Sessions where C_ID=@p0", idRegular)))
+        Assert.Equal(4D, CDec(Db.Scalar("select Sessions from Clients where ID=@p0", idRegular)))
+
+        ' At the counter (10) the visit grants the free session and restarts the count.
+        shown = Ui.Run(Sub() f.OnComplete(Nothing, "", New DPFP.Sample(New IO.MemoryStream(Stored(fpDue)))))
+        Assert.Contains("Total Accumulated Sessions:11. You have been granted a free session!", shown)
+        Assert.Equal(0D, CDec(Db.Scalar("select Sessions from Clients where ID=@p0", idDue)))
+        Assert.Equal("Reset", Db.Scalar("select Remarks from Client_Sessions where C_ID=@p0", idDue))
+        Dim pkg = Db.Query("select Description,Session_Number,Consumed_Flag from Package_Management where C_ID=@p0", idDue).Rows(0)
+        Assert.Equal("Free Session", pkg("Description"))
+        Assert.Equal("0", pkg("Consumed_Flag").ToString.Trim)
+    End Sub
+
+    <Fact>
+    Public Sub Reservations_ItemIsReservedSoldCashedAndReturned()
+        EnsureOperationDay()
+        Dim category = Unique("CAT")
+        Dim item = Unique("Cabin ")
+        Dim client = Unique("RC")
+        Dim cid = NewClient(client, "70600600", "")
+        Exec("insert into Setup_Reservation_Category (Category) values (@p0)", category)
+        Dim ct = CDec(Db.Scalar("select max(ID) from Setup_Reservation_Category where Category=@p0", category))
+        Exec("insert into Reservation_Items (CT_ID,Item,Price,Status,Delete_Flag,C_ID,Payment_Flag,Sales_Flag,Notes) values (@p0,@p1,25,'Free','0',0,'','','')", ct, item)
+        Dim rid = CDec(Db.Scalar("select max(ID) from Reservation_Items where Item=@p0", item))
+
+        Ui.Click(Forms.Frm_Main.B_Reservations)
+        Dim f = Forms.Frm_Operations_Reservation_Management
+        Assert.True(f.Visible)
+        Dim load = Sub()
+                       f.CB_Category.SelectedItem = category
+                       f.B_Load.PerformClick()
+                   End Sub
+        Dim pick = Sub()
+                       f.DG.ClearSelection()
+                       f.DG.Rows(0).Selected = True
+                       GetType(POS.Frm_Operations_Reservation_Management).GetMethod("DG_CellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f.DG, New DataGridViewCellEventArgs(0, 0)})
+                   End Sub
+        Ui.Run(load)
+        Assert.Equal(2, f.DG.RowCount)
+        Ui.Run(pick)
+        Assert.True(f.Panel1.Visible)
+        Assert.Equal("25.00", f.T_Amount.Text)
+
+        ' The mistake: selling a free item without a client.
+        Assert.Contains("Client is mandatory", Ui.Click(f.B_Sell))
+
+        ' Reserved for the client picked in the lookup.
+        Ui.Click(f.BP_Load_Client)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = client
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(client, f.T_Name.Text)
+        Ui.Run(Sub()
+                   f.CB_Status_Update.SelectedItem = "Reserved"
+                   f.T_Notes.Text = "Window side"
+               End Sub)
+        Ui.Click(f.Button1)
+        Dim r = Db.Query("select Status,C_ID,Notes from Reservation_Items where ID=@p0", rid).Rows(0)
+        Assert.Equal("Reserved", r("Status"))
+        Assert.Equal(cid, CDec(r("C_ID")))
+        Assert.Equal("Reserved", Db.Scalar("select top 1 New_Status from Reservations_Log where Item=@p0 order by ID desc", item))
+
+        ' Sold on account, then cashed.
+        Ui.Run(load)
+        Ui.Run(pick)
+        Ui.Click(f.B_Sell)
+        r = Db.Query("select Status,Sales_Flag from Reservation_Items where ID=@p0", rid).Rows(0)
+        Assert.Equal("Checked-IN", r("Status"))
+        Assert.Equal("1", r("Sales_Flag").ToString.Trim)
+        Assert.Equal(25D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(25D, CDec(Db.Scalar("select top 1 Total from Order_Main where C_ID=@p0 order by ID desc", cid)))
+        Ui.Run(load)
+        Ui.Run(pick)
+        Assert.True(f.B_Cash.Enabled)
+        Assert.False(f.B_Sell.Enabled)
+        Assert.Contains("Payment done successfully", Ui.Click(f.B_Cash))
+        Assert.Equal(0D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal("1", Db.Scalar("select Payment_Flag from Reservation_Items where ID=@p0", rid).ToString.Trim)
+
+        ' Returned: free again, the log says so.
+        Ui.Run(load)
+        Ui.Run(pick)
+        Ui.Click(f.B_Return)
+        r = Db.Query("select Status,C_ID from Reservation_Items where ID=@p0", rid).Rows(0)
+        Assert.Equal("Free", r("Status"))
+        Assert.Equal(0D, CDec(r("C_ID")))
+        Assert.Equal("Returned", Db.Scalar("select top 1 New_Status from Reservations_Log where Item=@p0 order by ID desc", item))
+        Ui.Screenshot("/tmp/partd_reservations.png")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PackageManagement_ConsumesSessionsOfTheClientsPackage()
+        EnsureMain()
+        Dim client = Unique("PK")
+        Dim cid = NewClient(client, "70800800", "")
+        ' Three sessions of one package, as the sales order writes them.
+        For n = 1 To 3
+            Exec("insert into Package_Management (OD_ID,C_ID,O_ID,Entry_Date,Item_ID,Description,Session_Number,Consumed_Flag,Delete_Flag) values (900,@p0,77,@p1,5,'Massage x3',@p2,'0','0')", cid, Today, n)
+        Next
+        Ui.Click(Forms.Frm_Main.PackageManagementToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Package_Management
+        Assert.True(f.Visible)
+        Assert.Contains("Client is mandatory", Ui.Click(f.B_Search))
+        Ui.Click(f.B_Client)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = client
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(client, f.T_Client_Name.Text)
+        Assert.Equal(3, CInt(f.DG.Rows(0).Cells("Remaining").Value))
+        Ui.Run(Sub()
+                   f.DG.Rows(0).Selected = True
+                   f.T_Sessions.Text = "2"
+               End Sub)
+        Assert.Contains("Session(s) successfully consumed", Ui.Click(f.B_Consume))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Package_Management where C_ID=@p0 and Consumed_Flag='1'", cid)))
+        Assert.Equal("1", Db.Scalar("select Consumed_Flag from Package_Management where C_ID=@p0 and Session_Number=1", cid).ToString.Trim)
+        Assert.Equal("0", Db.Scalar("select Consumed_Flag from Package_Management where C_ID=@p0 and Session_Number=3", cid).ToString.Trim)
+        Assert.Equal(1, CInt(f.DG.Rows(0).Cells("Remaining").Value))
+        Ui.Run(Sub()
+                   f.DG.Rows(0).Selected = True
+                   f.T_Sessions.Text = "2"
+               End Sub)
+        Assert.Contains("Only 1 session(s) remaining", Ui.Click(f.B_Consume))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Package_Management where C_ID=@p0 and Consumed_Flag='1'", cid)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HelperServices_PlacesAHelperWithAClient_ChargesAndReminds()
+        EnsureOperationDay()
+        Dim helper = Unique("HP")
+        Exec("insert into Helpers (Name,Delete_Flag) values (@p0,'0')", helper)
+        Dim hid = CDec(Db.Scalar("select max(ID) from Helpers where Name=@p0", helper))
+        Dim client = Unique("HC")
+        Dim cid = NewClient(client, "70900900", "")
+
+        Ui.Click(Forms.Frm_Main.MI_Operations_Helpers_Services)
+        Dim f = Forms.Frm_Operations_Helper_Services
+        Assert.True(f.Visible)
+        Assert.Contains("Client is mandatory", Ui.Click(f.B_Save_Operation))
+        Ui.Click(f.B_Client)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = client
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(client, f.T_Client_Name.Text)
+        Ui.Run(Sub()
+                   f.CB_Helper.SelectedValue = hid
+                   f.DTP_Start_Date.Value = Today
+                   f.DTP_End_Date.Value = Today.AddDays(30)
+                   f.T_Remarks.Text = "Trial month"
+               End Sub)
+        Assert.Contains("Operation successfully saved", Ui.Click(f.B_Save_Operation))
+        Dim op = Db.Query("select Days,Status,Remarks from Helpers_Operations where H_ID=@p0 and C_ID=@p1", hid, cid).Rows(0)
+        Assert.Equal(30D, CDec(op("Days")))
+        Assert.Equal("Active", op("Status"))
+        Assert.Equal(cid, CDec(Db.Scalar("select C_ID from Helpers where ID=@p0", hid)))
+        Assert.Equal(1, f.DG_Operations.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+        Ui.Run(Sub() f.T_Charge_Amount.Text = "40")
+        Assert.Contains("Charge successfully saved", Ui.Click(f.B_Save_Charge))
+        Assert.Equal(40D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(40D, CDec(Db.Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='HELPER CHARGE'", cid)))
+
+        Ui.Run(Sub() f.T_Reminder_Text.Text = "Contract renewal")
+        Assert.Contains("Reminder successfully saved", Ui.Click(f.B_Save_Reminder))
+        Assert.Equal("Contract renewal", Db.Scalar("select SMS_Body from Helpers_Reminders where C_ID=@p0", cid))
+        f.Close()
+    End Sub
+
 End Class

@@ -19,6 +19,7 @@ Public Class StartAndLoginTests
         CreateUser(name, "secret1", "Manager")
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from users where User_Name=@p0 and Access_Right='1'", name)))
 
+        Ui.CloseMain()
         Dim login = Forms.Frm_Login
         Ui.Run(Sub()
                    login.Show()
@@ -32,8 +33,7 @@ Public Class StartAndLoginTests
         Assert.False(main.MI_New_User.Available)
         Assert.False(main.MI_User_Maintenance.Available)
         Assert.True(main.MI_Reports.Available)
-        main.Switch_User_Flag = 1
-        main.Hide()
+        Ui.CloseMain()
     End Sub
 
     <Fact>

@@ -58,6 +58,7 @@ Friend Module Ui
 
     ''' <summary>Opens Frm_Main behind the licence gate as Frm_Login does after a login (startup.md), with the given role.</summary>
     Public Function OpenMain(Optional accessRight As String = "2", Optional user As String = "ADMIN") As POS.Frm_Main
+        CloseMain()
         Forms.Frm_Login.T_USER.Text = user
         Forms.Frm_Login.T_Access_Right.Text = accessRight
         Forms.Frm_Main.Default_Language = "en"
@@ -65,6 +66,15 @@ Friend Module Ui
         Run(Sub() Forms.Frm_Main.Show())
         Return Forms.Frm_Main
     End Function
+
+    ''' <summary>Closes a loaded Frm_Main as Switch User does (no exit prompt), so the next Show loads it anew.</summary>
+    Public Sub CloseMain()
+        For Each f In Application.OpenForms.OfType(Of POS.Frm_Main)().ToList()
+            f.Switch_User_Flag = 1
+            Run(Sub() f.Close())
+        Next
+        Forms.Frm_Login.Hide()
+    End Sub
 
     ''' <summary>Clicks a menu item or button of a shown form and answers the boxes it shows.</summary>
     Public Function Click(item As Object) As List(Of String)

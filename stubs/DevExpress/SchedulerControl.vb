@@ -207,8 +207,13 @@ Namespace DevExpress.XtraScheduler
             Return cols
         End Function
 
+        ''' <summary>Height of the date header row above the resource headers.</summary>
+        Private Function DateRowHeight() As Integer
+            Return Math.Max(40, If(Appearance.HeaderCaption.Font, Font).Height + 12)
+        End Function
+
         Private Function HeaderHeight(cols As List(Of Resource), g As Graphics) As Integer
-            Dim h = Math.Max(28, HeaderFont().Height + 12)
+            Dim h = DateRowHeight() + Math.Max(28, HeaderFont().Height + 12)
             If cols.Any(Function(r) r.Image IsNot Nothing) Then
                 Dim ih = OptionsView.ResourceHeaders.ImageSize.Height
                 h += If(ih > 0, ih, 40) + 4
@@ -435,12 +440,14 @@ Namespace DevExpress.XtraScheduler
                 Using hb As New SolidBrush(headBack)
                     g.FillRectangle(hb, L.Bounds.X, L.Bounds.Y, L.Bounds.Width, L.HeaderHeight)
                 End Using
-                TextRenderer.DrawText(g, m_start.ToString("ddd dd MMM yyyy", Globalization.CultureInfo.InvariantCulture),
-                                      If(Appearance.HeaderCaption.Font, Font), New Rectangle(L.Bounds.X, L.Bounds.Y, RulerWidth, L.HeaderHeight), Color.Black,
-                                      TextFormatFlags.WordBreak Or TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                Dim dateRow = DateRowHeight()
+                TextRenderer.DrawText(g, m_start.ToString("dddd, MMMM d, yyyy", Globalization.CultureInfo.InvariantCulture),
+                                      If(Appearance.HeaderCaption.Font, Font), New Rectangle(L.Bounds.X + RulerWidth, L.Bounds.Y, L.Bounds.Width - RulerWidth, dateRow), Color.Black,
+                                      TextFormatFlags.HorizontalCenter Or TextFormatFlags.Bottom Or TextFormatFlags.SingleLine)
+                g.DrawLine(hourPen, L.Bounds.X + RulerWidth, L.Bounds.Y + dateRow, L.Bounds.Right, L.Bounds.Y + dateRow)
                 For c = 0 To L.Columns.Count - 1
                     Dim res = L.Columns(c)
-                    Dim hr As New Rectangle(L.ColumnX(c), L.Bounds.Y, L.ColumnWidth, L.HeaderHeight)
+                    Dim hr As New Rectangle(L.ColumnX(c), L.Bounds.Y + dateRow, L.ColumnWidth, L.HeaderHeight - dateRow)
                     Dim textRect = hr
                     If res.Image IsNot Nothing Then
                         Dim isz = OptionsView.ResourceHeaders.ImageSize
@@ -453,6 +460,7 @@ Namespace DevExpress.XtraScheduler
                     TextRenderer.DrawText(g, res.Caption, hf, textRect, headFore,
                                           TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
                     g.DrawLine(hourPen, hr.Left, hr.Top, hr.Left, L.Bounds.Bottom)
+                    If c = 0 Then g.DrawLine(hourPen, hr.Left, L.Bounds.Y, hr.Left, hr.Top)
                 Next
                 g.DrawLine(hourPen, L.Bounds.X, L.GridTop, L.Bounds.Right, L.GridTop)
                 g.DrawLine(hourPen, L.Bounds.X + RulerWidth, L.Bounds.Y, L.Bounds.X + RulerWidth, L.Bounds.Bottom)
@@ -529,6 +537,7 @@ Namespace DevExpress.XtraScheduler
             Dim L = CurrentLayout()
             Dim col, row As Integer
             Dim apt = HitAppointment(L, e.Location)
+            m_selecting = False : m_dragging = False : m_dragApt = Nothing
             If apt IsNot Nothing Then
                 m_selectedApt = apt
                 m_dragApt = apt
@@ -607,7 +616,7 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
             MyBase.OnMouseDoubleClick(e)
             If e.Button <> MouseButtons.Left Then Return
-            m_dragApt = Nothing : m_dragging = False
+            m_dragApt = Nothing : m_dragging = False : m_selecting = False
             Dim L = CurrentLayout()
             Dim apt = HitAppointment(L, e.Location)
             If apt IsNot Nothing Then

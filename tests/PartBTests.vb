@@ -1,0 +1,430 @@
+' Part B: sales, order closing and payment, returns, vouchers and repairs, through the program's forms.
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+Public Class PartBTests
+
+#Region "Master data (setup screens of other parts) and helpers"
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function NewClient(name As String, Optional discount As String = "0") As Decimal
+        Exec("insert into Clients (Name,Mobile,Email,address,Code,Remarks,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag,Room,MOF) values (@p0,'70123456','','','','',@p1,0,0,'0','','')", name, discount)
+        Return CDec(Db.Scalar("select max(ID) from Clients where Name=@p0", name))
+    End Function
+
+    Private Shared Function NewCategory(name As String, vat As Decimal) As Decimal
+        Exec("insert into Setup_Category (Item_Category,VAT,delete_Flag) values (@p0,@p1,'0')", name, vat)
+        Return CDec(Db.Scalar("select max(id) from Setup_Category where Item_Category=@p0", name))
+    End Function
+
+    Private Shared Function NewStock(barcode As String, description As String, qty As Decimal, price As Decimal, cost As Decimal, Optional ctId As Decimal = 0, Optional uom As String = "pc", Optional qtyPack As Decimal = 1) As Decimal
+        Exec("insert into Stock (Barcode,Description,Category,QTY,delete_Flag,Entry_Date,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,Cost_Price_Additional,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Warehouse,CT_ID,UOM,QTY_PACK,Expiry_Flag,Sale_Discount,General1,General2,General3,General4,Choice,Choice2,Brand) " &
+             "values (@p0,@p1,'General',@p2,'0',getdate(),@p3,0,0,0,@p4,0,0,'Main',@p5,@p6,@p7,'0',0,'','','','','','','')",
+             barcode, description, qty, cost, price, ctId, uom, qtyPack)
+        Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
+    End Function
+
+    ' Windows an earlier test left open are thrown away, so each test starts from the home screen.
+    Private Shared Sub CloseWindows()
+        Ui.Run(Sub()
+                   For Each w In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Operation") OrElse x.Name.StartsWith("Frm_Print") OrElse x.Name.ToLower.StartsWith("frm_lookup") OrElse x.Name.StartsWith("Frm_Report") OrElse x.Name.StartsWith("Frm_Account") OrElse x.Name.StartsWith("Frm_Popup")).ToList()
+                       w.Dispose()
+                   Next
+               End Sub)
+    End Sub
+
+    Private Shared Sub EnsureMain()
+        CloseWindows()
+        If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
+        ' Sales need an open day: Day > Start Day, as the cashier does first.
+        If Not Forms.Frm_Main.P1.Enabled Then Ui.Click(Forms.Frm_Main.MI_Start_Day)
+    End Sub
+
+    Private Shared Sub Handler(form As Object, name As String, ParamArray args() As Object)
+        form.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(form, args)
+    End Sub
+
+    ' The quick-sale tiles: six services on tile row 1 of the first header page (da_fast_sales row 1, type 1),
+    ' as the service mapping screen leaves them. Service 1 prints on the P1 printer, service 2 on P2.
+    Private Shared Tiles As Decimal()
+
+    Private Shared Function EnsureTiles() As Decimal()
+        If Tiles IsNot Nothing Then Return Tiles
+        Dim ids As New List(Of Decimal)
+        Dim cats = {"P1", "P2", "Hair", "Hair", "Nails", "Nails"}
+        For i = 0 To 5
+            Dim name = Unique("Svc" & i)
+            Exec("insert into Setup_Description (Description,Duration,Price,Category,delete_flag,discount_flag,fore_Color,Back_color,Predefined_Package,Number_Of_Sessions,Bundle,Cost_Price,Link_Account,A_ID,Account_Action,Link_Stock,Barcode,Invoice_Display_Flag,Action_Amount,Image_Flag,Image_Location,Scaled_Item,VAT_Percentage) " &
+                 "values (@p0,'30',@p1,@p2,'0','1','Black','White','0',0,'0',5,'0',0,'','0','','1',0,'0','','0',0)", name, 20 + i * 10, cats(i))
+            ids.Add(CDec(Db.Scalar("select max(id) from Setup_Description where Description=@p0", name)))
+        Next
+        Exec("delete from da_fast_sales where row=1")
+        Exec("insert into da_fast_sales (c1,c2,c3,c4,c5,c6,row,type) values (@p0,@p1,@p2,@p3,@p4,@p5,1,'1')", ids(0), ids(1), ids(2), ids(3), ids(4), ids(5))
+        If CInt(Db.Scalar("select count(*) from RT_HEADER")) = 0 Then
+            Exec("insert into RT_HEADER (COL1,COL2,COL3,COL4,COL5,COL6,COL7,row) values ('SERVICES','','','','','','',1)")
+        End If
+        Tiles = ids.ToArray()
+        Return Tiles
+    End Function
+
+    Private Shared Function NewTherapist(name As String) As Decimal
+        Exec("insert into Setup_Therapists (Therapist,delete_flag,Show_Flag,Order_Flag) values (@p0,'0',1,1)", name)
+        Return CDec(Db.Scalar("select max(ID) from Setup_Therapists where Therapist=@p0", name))
+    End Function
+
+    Private Shared Function NewRoom(name As String) As Decimal
+        Exec("insert into Setup_Rooms (Room,Reservations,delete_flag) values (@p0,0,'0')", name)
+        Return CDec(Db.Scalar("select max(ID) from Setup_Rooms where Room=@p0", name))
+    End Function
+
+    ' Opens the sale screen from the home screen's SALES NEW button and picks the client in the lookup.
+    Private Shared Function OpenSale(client As String) As POS.Frm_Operations_New
+        EnsureMain()
+        EnsureTiles()
+        Ui.Click(Forms.Frm_Main.B_Sales_New)
+        Assert.True(Forms.Frm_Operations_New.Visible, "SALES NEW opened no sale screen")
+        Ui.Click(Forms.Frm_Operations_New.BP_Load_Supplier)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = client
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Return Forms.Frm_Operations_New
+    End Function
+
+    ' Scans a barcode into the sale: typed into the barcode box and Enter pressed.
+    Private Shared Function Scan(f As POS.Frm_Operations_New, barcode As String, Optional qty As String = "") As List(Of String)
+        Return Ui.Run(Sub()
+                          f.T_Item_Qty.Text = qty
+                          f.T_Barcode.Text = barcode
+                          f.B_Search.PerformClick()
+                      End Sub)
+    End Function
+
+    Private Shared Sub Shot(f As Form, path As String)
+        Ui.Run(Sub()
+                   If TypeOf f Is ScrollableControl Then CType(f, ScrollableControl).AutoScrollPosition = New Drawing.Point(0, 0)
+               End Sub)
+        Ui.Screenshot(path)
+    End Sub
+
+    ' A sale of two scanned items for a new client, left open on the sale screen.
+    Private Shared Function TwoItemSale(ByRef client As String) As POS.Frm_Operations_New
+        client = Unique("Client")
+        NewClient(client)
+        Dim bc1 = Unique("IA"), bc2 = Unique("IB")
+        NewStock(bc1, "Cream " & bc1, 10, 40, 10)
+        NewStock(bc2, "Mask " & bc2, 10, 10, 2)
+        Dim f = OpenSale(client)
+        Scan(f, bc1)
+        Scan(f, bc2, "2")
+        Return f
+    End Function
+
+    Private Shared Function OrderRow(oid As String, entry As String) As DataRow
+        Return Db.Query("select * from Order_Main where O_ID=@p0 and O_Date=@p1", oid, CDate(entry)).Rows(0)
+    End Function
+
+#End Region
+
+    <Fact>
+    Public Sub B1_Sale_ByBarcode_WritesOrderDetailsAndTakesStock()
+        Dim client = Unique("SaleClient")
+        NewClient(client)
+        Dim ct = NewCategory(Unique("Cat"), 0)
+        Dim bc1 = Unique("B1A"), bc2 = Unique("B1B")
+        Dim s1 = NewStock(bc1, "Shampoo " & bc1, 10, 12.5D, 5, ct)
+        Dim s2 = NewStock(bc2, "Comb " & bc2, 4, 3, 1, ct)
+
+        Dim f = OpenSale(client)
+        Assert.Equal(client, f.T_Client_Name.Text)
+        Scan(f, bc1, "2")
+        Scan(f, bc2)
+        Shot(f, "/tmp/partb_b1.png")
+
+        Dim oid = f.O_ID
+        Dim rows = Db.Query("select Description,Qty,final_price,Type from Order_Details where O_ID=@p0 and O_Date=@p1 and delete_flag='0' order by ID", oid, CDate(f.Entry_date))
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal(25D, CDec(rows.Rows(0)("final_price")))
+        Assert.Equal(8D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s1)))
+        Assert.Equal(3D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s2)))
+        Assert.Equal(-2D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0", bc1)))
+        Assert.Equal(2, f.DG_Details.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub B2_CashClose_NumbersInvoice_RecordsPayment_AndPrintsA4()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim oid = f.O_ID, entry = f.Entry_date
+        Dim fundsBefore = CDec(If(Db.Scalar("select top 1 Cashier_Cash from Funds order by ID desc"), 0D))
+        Dim msgs = Ui.Click(f.B_Cash_1)
+        Assert.Contains(msgs, Function(m) m.StartsWith("Are you sure you want to Close Order #" & oid))
+        Shot(Forms.Frm_Print_Invoice_A4, "/tmp/partb_b2.png")
+
+        Dim om = OrderRow(oid, entry)
+        Assert.Equal("1", om("O_Status").ToString.Trim)
+        Assert.Equal("1", om("Payment_Flag").ToString.Trim)
+        Assert.Equal(60D, CDec(om("Total")))
+        Assert.True(CDec(om("I_ID")) > 0)
+        Dim pay = Db.Query("select Type,Total_Amount from Payment_Details where O_ID=@p0 and Operation_Day=@p1", oid, CDate(om("Operation_Day")))
+        Assert.Equal("CASH", pay.Rows(0)("Type").ToString)
+        Assert.Equal(60D, CDec(pay.Rows(0)("Total_Amount")))
+        Assert.Equal(fundsBefore + 60D, CDec(Db.Scalar("select top 1 Cashier_Cash from Funds order by ID desc")))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receipt_Details")))
+        Assert.True(Forms.Frm_Print_Invoice_A4.Visible, "A4 invoice not shown after close")
+        Forms.Frm_Print_Invoice_A4.Close()
+
+        ' B4: re-print the invoice from Operations > Orders > Re-Print Order.
+        Ui.Click(Forms.Frm_Main.RePrintInvoiceToolStripMenuItem)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Ui.Run(Sub()
+                   look.T_Invoice_Number.Text = om("I_ID").ToString
+                   look.Button2.PerformClick()
+               End Sub)
+        Assert.True(look.DG.Rows.Count >= 1, "invoice not found")
+        Ui.Run(Sub()
+                   look.DG.ClearSelection()
+                   look.DG.Rows(0).Selected = True
+                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim rep = Forms.Frm_Operation_Close_Order
+        Assert.Equal("RePrint Invoice", rep.B_Save_And_Close.Text)
+        Assert.Equal("60.00", rep.T_Total.Text)
+        Ui.Click(rep.B_Save_And_Close)
+        Assert.True(Forms.Frm_Print_Invoice_A4.Visible, "A4 invoice not shown on reprint")
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receipt_Details")))
+        Assert.Equal(om("I_ID").ToString, Db.Scalar("select I_ID from Z_Receipt").ToString)
+        Forms.Frm_Print_Invoice_A4.Close()
+    End Sub
+
+    <Fact>
+    Public Sub B2_CreditInvoice_GoesOnAccount_ThenB5_OrderPaymentPaysIt()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim oid = f.O_ID, entry = f.Entry_date, cid = f.C_ID
+        Ui.Click(f.B_Close_Order)
+        Dim close = Forms.Frm_Operation_Close_Order
+        Assert.True(close.Visible)
+        Assert.Equal("60", close.T_Total.Text)
+
+        ' The mistake: a discount without the remark that explains it.
+        Ui.Run(Sub() close.T_Discount.Text = "10")
+        Assert.Equal("54", close.T_Total.Text)
+        Assert.Contains("Remark Is Mandatory", Ui.Click(close.B_Save_And_Close))
+        Ui.Run(Sub() close.T_Remarks.Text = "Loyal client")
+        Ui.Click(close.B_Credit_Invoice)
+        Dim om = OrderRow(oid, entry)
+        Assert.Equal("0", om("Payment_Flag").ToString.Trim)
+        Assert.Equal(54D, CDec(om("Total")))
+        Assert.Equal(54D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(54D, CDec(Db.Scalar("select Debit from Client_Statement where Reference='INVOICE' and C_ID=@p0", cid)))
+        For Each p In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name.StartsWith("Frm_Print")).ToList()
+            p.Close()
+        Next
+
+        ' B5: the unpaid order is paid from ORDER PAYMENT.
+        Ui.Click(Forms.Frm_Main.B_Order_Payment)
+        Dim look = Forms.Frm_Lookup_Order_Payment
+        Dim row = look.DG_Open_Orders.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value IsNot Nothing AndAlso r.Cells(1).Value.ToString = oid AndAlso r.Cells(4).Value.ToString = cid)
+        Ui.Run(Sub()
+                   look.DG_Open_Orders.ClearSelection()
+                   row.Selected = True
+                   Handler(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
+               End Sub)
+        Dim pay = Forms.Frm_Operations_Order_Payment
+        Assert.Equal("54", pay.T_Total.Text)
+        Ui.Run(Sub() pay.T_Paid_USD.Text = "")
+        Assert.Contains("Payment Amount is mandatory", Ui.Click(pay.B_Pay))
+        Ui.Run(Sub() pay.T_Paid_USD.Text = "54")
+        Assert.Contains("Payment done successfully", Ui.Click(pay.B_Pay))
+        Assert.Equal("1", OrderRow(oid, entry)("Payment_Flag").ToString.Trim)
+        Assert.Equal(0D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+    End Sub
+
+    ' Clicks a quick-sale tile (column col of tile row 0) as the cashier does.
+    Private Shared Function ClickTile(f As POS.Frm_Operations_New, col As Integer) As List(Of String)
+        Return Ui.Run(Sub()
+                          f.DG_Menu.CurrentCell = f.DG_Menu(col, 0)
+                          Handler(f, "DG_Menu_CellClick", f.DG_Menu, New DataGridViewCellEventArgs(col, 0))
+                      End Sub)
+    End Function
+
+    <Fact>
+    Public Sub B1_Sale_ByTile_WithTherapistAndRoom_QueuesOrderTickets()
+        Dim tiles = EnsureTiles()
+        Dim client = Unique("TileClient")
+        NewClient(client, "10")
+        Dim therapist = Unique("Th"), room = Unique("Rm")
+        NewTherapist(therapist)
+        NewTherapist(therapist & "b")
+        NewRoom(room)
+        Dim f = OpenSale(client)
+        Assert.True(f.DG_Menu.Rows.Count >= 1, "no tiles")
+
+        ' The mistake: a tile before the therapist is chosen (with two therapists none is preselected).
+        Ui.Run(Sub() f.CB_Room.SelectedItem = room)
+        Assert.Contains("Therapist Selection is Mandatory", ClickTile(f, 0))
+        Assert.Equal(0, f.DG_Submit_Order.Rows.Count)
+
+        Ui.Run(Sub() f.CB_Therapist.SelectedItem = therapist)
+        ClickTile(f, 0)
+        Ui.Run(Sub() f.T_Item_Qty.Text = "2")
+        ClickTile(f, 1)
+        Assert.Equal(2, f.DG_Submit_Order.Rows.Count)
+        Assert.True(f.B_Submit_Order.Visible)
+        Ui.Click(f.B_Submit_Order)
+        Shot(f, "/tmp/partb_b1_tiles.png")
+
+        Dim lines = Db.Query("select Item_id,Price,Qty,final_price,Type,Therapist_Id,Room_Id from Order_Details where O_ID=@p0 and O_Date=@p1 order by ID", f.O_ID, CDate(f.Entry_date))
+        Assert.Equal(2, lines.Rows.Count)
+        ' Client discount of 10% folded into the unit price (per-unit discount): 20 -> 18, 30 x 2 -> 54.
+        Assert.Equal(tiles(0), CDec(lines.Rows(0)("Item_id")))
+        Assert.Equal(18D, CDec(lines.Rows(0)("final_price")))
+        Assert.Equal(54D, CDec(lines.Rows(1)("final_price")))
+        Assert.Equal("SERVICE", lines.Rows(1)("Type").ToString)
+        Assert.Equal(CDec(Db.Scalar("select ID from Setup_Therapists where Therapist=@p0", therapist)), CDec(lines.Rows(0)("Therapist_Id")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Order_Buffer where O_ID=@p0 and Counter=@p1", f.O_ID, Forms.Frm_Main.Counter)))
+
+        ' The order tickets: P1 and P2 queues for the appointment printers.
+        Dim p1 = Db.Query("select Client,Therapist,Room,Type,Price from Order_Buffer_P1_C1 where O_ID=@p0", f.O_ID)
+        Assert.Equal(1, p1.Rows.Count)
+        Assert.Equal(client, p1.Rows(0)("Client").ToString)
+        Assert.Equal(therapist, p1.Rows(0)("Therapist").ToString)
+        Assert.Equal(room, p1.Rows(0)("Room").ToString)
+        Dim p2 = Db.Query("select Therapist,Room,Type,Qty from Order_Buffer_P2_C1 where O_ID=@p0", f.O_ID)
+        Assert.Equal(1, p2.Rows.Count)
+        Assert.Equal(therapist, p2.Rows(0)("Therapist").ToString)
+        Assert.Equal(room, p2.Rows(0)("Room").ToString)
+        Assert.Equal("New Service", p2.Rows(0)("Type").ToString)
+    End Sub
+
+    Private Shared Sub SelectRow(g As DataGridView, index As Integer)
+        g.ClearSelection()
+        g.Rows(index).Selected = True
+        g.CurrentCell = g.Rows(index).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+    End Sub
+
+    ' Closes the sale in cash (CASH USD) and returns its invoice number.
+    Private Shared Function PayCash(f As POS.Frm_Operations_New) As String
+        Dim oid = f.O_ID, entry = f.Entry_date
+        Ui.Click(f.B_Cash_1)
+        CloseWindows()
+        Return OrderRow(oid, entry)("I_ID").ToString
+    End Function
+
+    <Fact>
+    Public Sub B3_OpenOrder_IsResumedFromOrdersManagement()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim oid = f.O_ID, entry = f.Entry_date
+        ' Leaving the sale screen keeps the order open for later.
+        Ui.Run(Sub() f.Close())
+        Assert.Equal("0", OrderRow(oid, entry)("O_Status").ToString.Trim)
+
+        Ui.Click(Forms.Frm_Main.B_Sales_Open_Orders)
+        Dim look = Forms.Frm_LookUp_Orders
+        Dim row = look.DG_Open_Orders.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value IsNot Nothing AndAlso r.Cells(3).Value.ToString = client)
+        Ui.Run(Sub()
+                   SelectRow(look.DG_Open_Orders, row.Index)
+                   Handler(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
+               End Sub)
+        Dim again = Forms.Frm_Operations_New
+        Assert.True(again.Visible)
+        Assert.Equal(oid, again.O_ID)
+        Assert.Equal(client, again.T_Client_Name.Text)
+        Assert.Equal(2, again.DG_Details.Rows.Count)
+        Assert.Equal("60", again.T_Total.Text)
+
+        ' One more item on the resumed order, then it is paid.
+        Dim bc = Unique("IC")
+        NewStock(bc, "Oil " & bc, 5, 7, 3)
+        Scan(again, bc)
+        Assert.Equal(3, again.DG_Details.Rows.Count)
+        Ui.Click(again.B_Cash_1)
+        Dim om = OrderRow(oid, entry)
+        Assert.Equal(67D, CDec(om("Total")))
+        Assert.Equal("1", om("Payment_Flag").ToString.Trim)
+    End Sub
+
+    <Fact>
+    Public Sub B6_Return_OfOneItem_CreditsClientAndStock_B8_RePrintsIt()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim cid = f.C_ID
+        Dim invoice = PayCash(f)
+        Dim cream = CDec(Db.Scalar("select top 1 Item_id from Order_Details where O_ID=@p0 and Price=40 order by ID desc", f.O_ID))
+        Dim stockBefore = CDec(Db.Scalar("select QTY from Stock where id=@p0", cream))
+
+        Ui.Click(Forms.Frm_Main.B_Sales_Return)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Ui.Run(Sub()
+                   look.T_Invoice_Number.Text = invoice
+                   look.Button2.PerformClick()
+               End Sub)
+        Ui.Run(Sub()
+                   SelectRow(look.DG, 0)
+                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim r = Forms.Frm_Operations_Return
+        Assert.True(r.Visible)
+        Assert.Equal(2, r.DG_Buffer.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+        Dim returnNumber = r.T_Return_Number.Text
+
+        ' The mistake: more Masks back than were sold.
+        Dim maskRow = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Mask"))
+        Dim msgs = Ui.Run(Sub()
+                              r.T_Item_Qty.Text = "5"
+                              SelectRow(r.DG_Buffer, maskRow.Index)
+                              Handler(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, maskRow.Index))
+                          End Sub)
+        Assert.Contains(msgs, Function(m) m.StartsWith("Requested Qty can't be refunded"))
+
+        Dim creamRow = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
+        Ui.Run(Sub()
+                   r.T_Item_Qty.Text = "1"
+                   SelectRow(r.DG_Buffer, creamRow.Index)
+                   Handler(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, creamRow.Index))
+               End Sub)
+        Assert.Equal("40", r.T_Total.Text)
+        Ui.Click(r.B_Save_Close)
+        Shot(Forms.Frm_Print_Return, "/tmp/partb_b6.png")
+
+        Assert.Equal(stockBefore + 1, CDec(Db.Scalar("select QTY from Stock where id=@p0", cream)))
+        Dim ret = Db.Query("select Invoice_number,Total,C_ID from Order_Return where Return_number=@p0", returnNumber).Rows(0)
+        Assert.Equal(invoice, ret("Invoice_number").ToString)
+        Assert.Equal(40D, CDec(ret("Total")))
+        Assert.Equal(-40D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(40D, CDec(Db.Scalar("select Credit from Client_Statement where Reference='INV RETURN' and R_ID=@p0", returnNumber)))
+        Assert.Equal(0D, CDec(Db.Scalar("select Qty_R from Order_Details where O_ID=@p0 and Item_id=@p1 and O_Date=(select max(O_Date) from Order_Details where Item_id=@p1)", f.O_ID, cream)))
+        Assert.True(Forms.Frm_Print_Return.Visible, "return slip not shown")
+        CloseWindows()
+
+        ' B8: Operations > Orders > Re-Print Order Return.
+        Ui.Click(Forms.Frm_Main.RePrintOrderReturnToolStripMenuItem)
+        Dim rl = Forms.Frm_Lookup_Invoice_Return
+        Ui.Run(Sub()
+                   rl.T_Invoice_Number.Text = returnNumber
+                   rl.B_Search.PerformClick()
+               End Sub)
+        Ui.Run(Sub()
+                   SelectRow(rl.DG, 0)
+                   Handler(rl, "DG_CellContentClick", rl.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim rp = Forms.Frm_Operations_Return
+        Assert.Equal("Print Invoice Return", rp.B_Save_Close.Text)
+        Assert.Equal(1, rp.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+        Ui.Click(rp.B_Save_Close)
+        Assert.True(Forms.Frm_Print_Return.Visible, "return slip not shown on re-print")
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Return where Return_number=@p0", returnNumber)))
+    End Sub
+
+End Class

@@ -1,0 +1,604 @@
+' Part E: purchase orders, stock orders, stock maintenance, transfers, inventory counts, imports
+' and the label print monitor.
+Imports System.Data.SqlClient
+
+Public Class PartETests
+
+#Region "Master data (setup screens of other parts) and helpers"
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Mono's DataGridView makes no column for a byte[] field, so with "Images Location" = "DB" the
+    ''' Image_DB column the stock grids select never shows and every fixed column position after it
+    ''' shifts by one. The stock screens are run with pictures kept as files ("Local").
+    ''' </summary>
+    Private Shared Sub LocalImages()
+        If Configuration.ConfigurationManager.AppSettings.Get("Images Location") = "Local" Then Return
+        Dim map As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
+        Dim cfg = Configuration.ConfigurationManager.OpenMappedExeConfiguration(map, Configuration.ConfigurationUserLevel.None)
+        cfg.AppSettings.Settings("Images Location").Value = "Local"
+        cfg.Save(Configuration.ConfigurationSaveMode.Modified)
+        Configuration.ConfigurationManager.RefreshSection("appSettings")
+    End Sub
+
+    ''' <summary>
+    ''' The gallery's placeholder picture that an installed program has: order lines and items without
+    ''' a picture point at C:\Backoffice\Gallery\Empty.jpg, and the line dialog copies it into the
+    ''' order's folder. Mono opens files with the backslashes turned into slashes (relative to the
+    ''' working folder) but creates folders with the name as written, so the folders a picture is
+    ''' read from or written to are made here the way Mono looks for them.
+    ''' </summary>
+    Private Shared Sub EnsureGallery()
+        IO.Directory.CreateDirectory("C:/Backoffice/Gallery")
+        If IO.File.Exists("C:/Backoffice/Gallery/Empty.jpg") Then Return
+        Using bmp As New Drawing.Bitmap(8, 8)
+            bmp.Save("C:/Backoffice/Gallery/Empty.jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+    End Sub
+
+    Private Shared Sub OrderPictureFolder(po As String)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Configuration.ConfigurationManager.AppSettings.Get("PO_Directory"), po))
+    End Sub
+
+    Private Shared Sub EnsureMain()
+        LocalImages()
+        EnsureGallery()
+        If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
+        If CInt(Db.Scalar("select count(*) from Setup_warehouses where Warehouse='Main'")) = 0 Then
+            Exec("insert into Setup_warehouses (Warehouse,Delete_Flag) values ('Main','0')")
+        End If
+        If CInt(Db.Scalar("select count(*) from Setup_warehouses where Warehouse='Depot'")) = 0 Then
+            Exec("insert into Setup_warehouses (Warehouse,Delete_Flag) values ('Depot','0')")
+        End If
+    End Sub
+
+    Private Shared Function NewCategory(name As String, vat As Decimal) As Decimal
+        Exec("insert into Setup_Category (Item_Category,VAT,delete_Flag) values (@p0,@p1,'0')", name, vat)
+        Return CDec(Db.Scalar("select max(id) from Setup_Category where Item_Category=@p0", name))
+    End Function
+
+    Private Shared Function NewCategoryName() As String
+        Dim name = Unique("CAT")
+        NewCategory(name, 11)
+        Return name
+    End Function
+
+    Private Shared Function NewSupplier(name As String) As Decimal
+        Exec("insert into Suppliers (Name,Type,account_balance,delete_Flag) values (@p0,'Stock',0,'0')", name)
+        Return CDec(Db.Scalar("select max(ID) from Suppliers where Name=@p0", name))
+    End Function
+
+    ''' <summary>Fills the item fields of the stock order screen and presses Add.</summary>
+    Private Shared Function AddStockOrderItem(f As POS.Frm_Operations_PO_New, barcode As String, category As String,
+                                              description As String, qty As String, cost As String, selling As String) As List(Of String)
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = barcode
+                   ' Under Mono, Clear_Fields' Text = "" leaves the old SelectedIndex, and picking that
+                   ' item again then changes nothing; a cleared combo has no selection.
+                   f.CB_Category.SelectedIndex = -1
+                   f.CB_Category.Text = category
+                   f.T_Description.Text = description
+                   f.T_QTY.Text = qty
+                   f.T_Cost_Price_Usd.Text = cost
+                   f.T_Selling_Price_USD.Text = selling
+               End Sub)
+        Ui.Answers.Enqueue(DialogResult.No)
+        Return Ui.Click(f.B_Add)
+    End Function
+
+    ''' <summary>Receives items into stock through a new stock order, the way E4 does, and saves it.</summary>
+    Private Shared Function ReceiveStock(supplier As Decimal, category As String, ParamArray items() As String) As String
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_PO_New
+        f.S_ID = supplier.ToString
+        Dim i = 0
+        While i < items.Length
+            AddStockOrderItem(f, items(i), category, items(i + 1), items(i + 2), "10", "25")
+            i += 3
+        End While
+        Dim po = f.T_PO_ID.Text
+        Ui.Click(f.B_Save1)
+        Return po
+    End Function
+
+    '''<summary>Clicks the content of a grid cell, as a user does, and answers the boxes it shows.</summary>
+    Private Shared Function ClickCell(g As DataGridView, col As Integer, row As Integer) As List(Of String)
+        Return Ui.Run(Sub()
+                          g.CurrentCell = g(col, row)
+                          g.Rows(row).Selected = True
+                          Dim m = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                          m.Invoke(g, New Object() {New DataGridViewCellEventArgs(col, row)})
+                      End Sub)
+    End Function
+
+    Private Shared Function GridRowOf(g As DataGridView, col As Integer, value As String) As Integer
+        For i = 0 To g.RowCount - 1
+            If g(col, i).Value IsNot Nothing AndAlso g(col, i).Value.ToString = value Then Return i
+        Next
+        Return -1
+    End Function
+
+    '''<summary>Presses a key in a box, as a user (or a barcode scanner's Enter) does.</summary>
+    Private Shared Function PressKey(box As Control, key As Char) As List(Of String)
+        Return Ui.Run(Sub()
+                          Dim m = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                          m.Invoke(box, New Object() {New KeyPressEventArgs(key)})
+                      End Sub)
+    End Function
+
+    Private Shared Function StockQty(barcode As String, warehouse As String, Optional column As String = "QTY") As Decimal
+        Return CDec(Db.Scalar("select " & column & " from Stock where Barcode=@p0 and Warehouse=@p1 and delete_Flag='0'", barcode, warehouse))
+    End Function
+
+    '''<summary>Fills the item fields of the purchase order screen and presses Add.</summary>
+    Private Shared Function AddPurchaseOrderItem(f As POS.Frm_Operations_Purchase_Order, barcode As String, category As String,
+                                                 description As String, qty As String, cost As String, selling As String) As List(Of String)
+        Return Ui.Run(Sub()
+                          f.T_Barcode.Text = barcode
+                          f.CB_Category.SelectedIndex = -1
+                          f.CB_Category.Text = category
+                          f.T_Description.Text = description
+                          f.T_QTY.Text = qty
+                          f.T_Cost_Price_Usd.Text = cost
+                          f.T_Selling_Price_USD.Text = selling
+                          f.B_Add.PerformClick()
+                      End Sub)
+    End Function
+
+#End Region
+
+#Region "E1/E2 purchase order to a supplier"
+
+    <Fact>
+    Public Sub PurchaseOrder_IsCreatedThenUpdatedFromTheLookup()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supName = Unique("SUP")
+        Dim supplier = NewSupplier(supName)
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem1)
+        Dim f = Forms.Frm_Operations_Purchase_Order
+        Assert.True(f.Visible)
+        Dim po = f.T_PO_ID.Text
+        Assert.Equal("0", Db.Scalar("select Move_Flag from Purchase_Order where PO_ID=@p0", CDec(po)).ToString.Trim)
+        f.S_ID = supplier.ToString
+
+        ' The mistake: no description.
+        Assert.Contains("Description Is Mandatory", AddPurchaseOrderItem(f, Unique("P"), cat, "", "1", "5", "9"))
+        Dim bc1 = Unique("P")
+        Dim bc2 = bc1 & "B"
+        AddPurchaseOrderItem(f, bc1, cat, "Scarf " & bc1, "4", "5", "9")
+        AddPurchaseOrderItem(f, bc2, cat, "Hat " & bc2, "6", "2.5", "7")
+        Assert.Equal(2, f.DG.RowCount - 1)
+        Assert.Equal(35D, CDec(f.T_Total_Cost_Price.Text))
+        Assert.Equal(10D, CDec(f.T_Total_Qty.Text))
+        ' A purchase order only orders: nothing reaches stock yet.
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Stock where Barcode=@p0", bc1)))
+        Assert.Contains("Purchase Order successfully saved", Ui.Click(f.B_Save1))
+        Dim header = Db.Query("select S_ID,Total_Cost_Price from Purchase_Order where PO_ID=@p0", CDec(po)).Rows(0)
+        Assert.Equal(supplier, CDec(header("S_ID")))
+        Assert.Equal(35D, CDec(header("Total_Cost_Price")))
+
+        ' E2: Update Purchase Order lists it; a click opens it again with its lines.
+        Ui.Click(Forms.Frm_Main.UpdatePurchaseOrderToolStripMenuItem)
+        Dim look = Forms.Frm_Lookup_PO
+        Ui.Click(look.B_Load_Report)
+        Dim r = GridRowOf(look.DG, 1, po)
+        Assert.True(r >= 0)
+        Assert.Equal(supName, look.DG(4, r).Value.ToString)
+        ClickCell(look.DG, 1, r)
+        f = Forms.Frm_Operations_Purchase_Order
+        Assert.True(f.Visible)
+        Assert.Equal(po, f.T_PO_ID.Text)
+        Assert.Equal(2, f.DG.RowCount - 1)
+        AddPurchaseOrderItem(f, bc1 & "C", cat, "Gloves", "1", "3", "8")
+        ' Deleting the hat line (the grid's first content column asks first).
+        Dim hat = GridRowOf(f.DG, 3, bc2)
+        Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, hat))
+        Ui.Screenshot("/tmp/parte_purchase_order.png")
+        Assert.Equal(23D, CDec(f.T_Total_Cost_Price.Text))
+        Assert.Contains("Purchase Order successfully saved", Ui.Click(f.B_Save1))
+        Assert.Equal(23D, CDec(Db.Scalar("select Total_Cost_Price from Purchase_Order where PO_ID=@p0", CDec(po))))
+        Assert.Equal("1", Db.Scalar("select delete_flag from Purchase_Order_Details where PO_ID=@p0 and Barcode=@p1", CDec(po), bc2).ToString.Trim)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Purchase_Order_Details where PO_ID=@p0 and delete_flag='0'", CDec(po))))
+        look.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOrder_IsReceivedIntoStock()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem1)
+        Dim f = Forms.Frm_Operations_Purchase_Order
+        Dim po = f.T_PO_ID.Text
+        f.S_ID = supplier.ToString
+        Dim bc1 = Unique("M")
+        Dim bc2 = bc1 & "B"
+        AddPurchaseOrderItem(f, bc1, cat, "Vase " & bc1, "5", "4", "12")
+        AddPurchaseOrderItem(f, bc2, cat, "Lamp " & bc2, "2", "30", "70")
+        Ui.Click(f.B_Save1)
+
+        ' Move PO to Stock lists the order; a click opens it for receiving.
+        Ui.Click(Forms.Frm_Main.MovePOToStockToolStripMenuItem)
+        Dim look = Forms.Frm_Lookup_PO
+        Ui.Click(look.B_Load_Report)
+        ClickCell(look.DG, 1, GridRowOf(look.DG, 1, po))
+        Dim move = Forms.Frm_Operations_Move_PO_To_Stock
+        Assert.True(move.Visible)
+        Assert.Equal(2, move.DG.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+
+        ' A line is corrected in its own dialog before receiving: 5 vases arrived as 6.
+        Dim line = GridRowOf(move.DG, 1, bc1)
+        Ui.Run(Sub()
+                   Dim m = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                   m.Invoke(move.DG, New Object() {New DataGridViewCellEventArgs(1, line)})
+               End Sub)
+        Dim dialog = Application.OpenForms.OfType(Of POS.Frm_Operations_Move_PO_To_Stock_Item_Update)().Single()
+        Assert.Equal(bc1, dialog.T_Barcode.Text)
+        Ui.Run(Sub() dialog.T_QTY.Text = "6")
+        OrderPictureFolder(po)
+        Ui.Screenshot("/tmp/parte_move_item_update.png")
+        Ui.Click(dialog.Button1)
+        Assert.False(dialog.Visible)
+        Assert.Equal(6D, CDec(Db.Scalar("select QTY from Purchase_Order_Details where PO_ID=@p0 and Barcode=@p1", CDec(po), bc1)))
+
+        Ui.Screenshot("/tmp/parte_move_po.png")
+        Ui.Click(move.B_Move_To_Stock)
+        Assert.Equal("1", Db.Scalar("select Move_Flag from Purchase_Order where PO_ID=@p0", CDec(po)).ToString.Trim)
+        Assert.Equal(6D, CDec(Db.Scalar("select QTY from Stock where Barcode=@p0 and delete_Flag='0'", bc1)))
+        Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock where Barcode=@p0 and delete_Flag='0'", bc2)))
+        If move.Visible Then move.Close()
+        ' A received order no longer shows for moving.
+        Ui.Click(look.B_Load_Report)
+        Assert.Equal(-1, GridRowOf(look.DG, 1, po))
+        look.Close()
+    End Sub
+
+#End Region
+
+#Region "E4 stock order"
+
+    <Fact>
+    Public Sub StockOrder_ReceivesItemsIntoStock_AndSaves()
+        EnsureMain()
+        Dim cat = Unique("CAT")
+        NewCategory(cat, 11)
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_PO_New
+        Assert.True(f.Visible)
+        Dim po = f.T_PO_ID.Text
+        Assert.Equal("Gold Monture", Db.Scalar("select PO_Type from Purchase_Order where PO_ID=@p0", CDec(po)))
+        f.S_ID = supplier.ToString
+
+        ' The mistake: no barcode.
+        Assert.Contains("Barcode Is Mandatory", AddStockOrderItem(f, "", cat, "Ring", "2", "10", "25"))
+
+        ' A new generated barcode, then a typed one.
+        Ui.Click(f.B_New_Barcode)
+        Dim bc1 = f.T_Barcode.Text
+        Assert.StartsWith("200", bc1)
+        Dim bc2 = Unique("B")
+        AddStockOrderItem(f, bc1, cat, "Ring " & bc1, "3", "10", "25")
+        AddStockOrderItem(f, bc2, cat, "Chain " & bc2, "2", "20", "45")
+
+        Dim lines = Db.Query("select Barcode,QTY,Price_After_Discount,VAT_Amount,warehouse from Purchase_Order_Details where PO_ID=@p0 and delete_flag='0' order by ID", CDec(po))
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(bc1, lines.Rows(0)("Barcode"))
+        Assert.Equal(30D, CDec(lines.Rows(0)("Price_After_Discount")))
+        Assert.Equal(3.3D, CDec(lines.Rows(0)("VAT_Amount")))
+        Assert.Equal(40D, CDec(lines.Rows(1)("Price_After_Discount")))
+        Dim stock = Db.Query("select QTY,PO_ID,Warehouse,Selling_Price_USd from Stock where Barcode=@p0 and delete_Flag='0'", bc2)
+        Assert.Equal(1, stock.Rows.Count)
+        Assert.Equal(2D, CDec(stock.Rows(0)("QTY")))
+        Assert.Equal(CDec(po), CDec(stock.Rows(0)("PO_ID")))
+        Assert.Equal("Main", stock.Rows(0)("Warehouse"))
+        Assert.Equal(3D, CDec(Db.Scalar("select sum(QTY) from Stock_Trace where Barcode=@p0 and Source='PO'", bc1)))
+        Assert.Equal(2, f.DG.RowCount - 1)
+        Assert.Equal("70", f.T_Total_Cost_Price.Text)
+        Assert.Equal(5D, CDec(f.T_Total_Qty.Text))
+        Ui.Screenshot("/tmp/parte_stock_order.png")
+
+        ' Saving asks whether to print the order's labels (Yes): the monitor prints all five.
+        Assert.Contains("Purchase Order successfully saved", Ui.Click(f.B_Save1))
+        Assert.False(f.Visible)
+        Assert.Equal(3, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc1)))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc2)))
+        Dim monitor = Forms.PrintJobStatusMonitor
+        Assert.True(monitor.Visible)
+        Assert.Equal("Label layout: Tag1", monitor.L_Receiver.Text)
+        Assert.StartsWith("5 label(s) sent to the printer", monitor.L_Status.Text)
+        Ui.Screenshot("/tmp/parte_print_monitor.png")
+        Ui.Click(monitor.B_Close)
+        Dim header = Db.Query("select S_ID,Warehouse,Total_Cost_Price from Purchase_Order where PO_ID=@p0", CDec(po)).Rows(0)
+        Assert.Equal(supplier, CDec(header("S_ID")))
+        Assert.Equal(70D, CDec(header("Total_Cost_Price")))
+        ' ADD COST TO SUPPLIER ACCT is ticked by default: the supplier is credited the order (prices are taken with VAT included here, Prices_TTC_Flag 1).
+        Assert.Equal(70D, CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier)))
+        Assert.Equal(70D, CDec(Db.Scalar("select Credit from Supplier_Statement where S_ID=@p0 and R_ID=@p1", supplier, po)))
+    End Sub
+
+#End Region
+
+#Region "E5 stock item maintenance"
+
+    <Fact>
+    Public Sub StockUpdate_EditsDeletesAndPrintsItems()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim bc1 = Unique("U")
+        Dim bc2 = bc1 & "X"
+        ReceiveStock(supplier, cat, bc1, "Bag " & bc1, "4", bc2, "Belt " & bc2, "1")
+        Dim balance = CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier))
+
+        Ui.Click(Forms.Frm_Main.StockUpdateToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Stock_Update
+        Assert.True(f.Visible)
+        ' The mistake: Update before any item is chosen.
+        Assert.Contains("Item Selection is Mandatory", Ui.Click(f.B_Update))
+
+        ' A search with a single hit opens that item at once.
+        Ui.Run(Sub()
+                   f.CB_ALL_DATES.Checked = True
+                   f.T_Barcode.Text = bc1
+               End Sub)
+        Ui.Click(f.B_Search)
+        Assert.Equal(2, f.DG.RowCount)
+        Assert.Equal(bc1, f.L_Barcode.Text)
+        Assert.True(f.P_Details.Enabled)
+        Assert.Equal("Bag " & bc1, f.T_Description.Text)
+        Assert.Equal(4D, CDec(f.T_QTY.Text))
+
+        Ui.Run(Sub()
+                   f.T_QTY.Text = "6"
+                   f.T_Selling_Price_USD.Text = "30"
+                   f.CB_Supplier_Account_Adjustment.Checked = True
+               End Sub)
+        Assert.Contains("Updated Successfully", Ui.Click(f.B_Update))
+        Dim row = Db.Query("select QTY,Selling_Price_USd from Stock where Barcode=@p0 and delete_Flag='0'", bc1).Rows(0)
+        Assert.Equal(6D, CDec(row("QTY")))
+        Assert.Equal(30D, CDec(row("Selling_Price_USd")))
+        Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0 and Source='Stock Update'", bc1)))
+        ' Two more units at cost 10 are owed to the supplier.
+        Assert.Equal(balance + 20D, CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier)))
+
+        ' Labels: QTY TO PRINT of the item shown.
+        Ui.Run(Sub() f.T_Qty_Print.Text = "2")
+        Ui.Click(f.B_Print_Barcode)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc1)))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode<>@p0", bc1)))
+        Assert.StartsWith("2 label(s) sent to the printer", Forms.PrintJobStatusMonitor.L_Status.Text)
+        Ui.Click(Forms.PrintJobStatusMonitor.B_Close)
+
+        ' The second item, found by its description, is deleted.
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = ""
+                   f.T_Description_S.Text = "Belt " & bc2
+               End Sub)
+        Ui.Click(f.B_Search)
+        Assert.Equal(bc2, f.L_Barcode.Text)
+        Ui.Screenshot("/tmp/parte_stock_update.png")
+        Ui.Run(Sub() f.CB_Supplier_Account_Adjustment.Checked = False)
+        Assert.Contains("Deleted Successfully", Ui.Click(f.Button1))
+        Assert.Equal("1", Db.Scalar("select delete_Flag from Stock where Barcode=@p0", bc2).ToString.Trim)
+        Assert.Equal(-1D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0 and Source='Stock Delete'", bc2)))
+        Assert.Equal(1, f.DG.RowCount)
+        Ui.Click(f.B_CLOSE)
+        Assert.False(f.Visible)
+    End Sub
+
+#End Region
+
+#Region "E6 warehouse transfer"
+
+    <Fact>
+    Public Sub WarehouseTransfer_MovesQuantityBetweenWarehouses()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim bc = Unique("W")
+        ReceiveStock(supplier, cat, bc, "Jar " & bc, "5")
+
+        Ui.Click(Forms.Frm_Main.WarehouseTransferToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Stock_Transfer
+        Assert.True(f.Visible)
+        Ui.Run(Sub()
+                   f.CB_Warehouse_Source.Text = "Main"
+                   f.CB_Warehouse_Target.Text = "Depot"
+                   f.T_Barcode.Text = bc
+               End Sub)
+        PressKey(f.T_Barcode, ChrW(13))
+        Assert.Equal("Jar " & bc, f.T_Description.Text)
+        Assert.Equal(5D, CDec(f.T_Qty_Source.Text))
+
+        ' The mistake: more than the source warehouse holds.
+        Ui.Run(Sub() f.T_Qty_Target.Text = "9")
+        Assert.Contains("Error! Target Qty > Source Qty ", Ui.Click(f.B_Submit))
+        Assert.Equal(5D, StockQty(bc, "Main"))
+
+        ' First transfer makes the item in the target warehouse, the second adds to it.
+        Ui.Run(Sub() f.T_Qty_Target.Text = "2")
+        Ui.Click(f.B_Submit)
+        Assert.Equal(3D, StockQty(bc, "Main"))
+        Assert.Equal(2D, StockQty(bc, "Depot"))
+        Ui.Run(Sub() f.T_Qty_Target.Text = "1")
+        Ui.Click(f.B_Submit)
+        Assert.Equal(2D, StockQty(bc, "Main"))
+        Assert.Equal(3D, StockQty(bc, "Depot"))
+        Assert.Equal(-3D, CDec(Db.Scalar("select sum(QTY) from Stock_Trace where Barcode=@p0 and Source='Stock Deduct (Transfer)'", bc)))
+        Assert.Equal(3D, CDec(Db.Scalar("select sum(QTY) from Stock_Trace where Barcode=@p0 and Source='Stock Add (Transfer)' and Warehouse='Depot'", bc)))
+        Ui.Screenshot("/tmp/parte_warehouse_transfer.png")
+        Ui.Click(f.B_CLose)
+        Assert.False(f.Visible)
+    End Sub
+
+#End Region
+
+#Region "E7 stock transfer to another branch"
+
+    <Fact>
+    Public Sub BranchTransfer_TakesItemsOutOfStock_AndIsSaved()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim bc1 = Unique("T")
+        Dim bc2 = bc1 & "B"
+        ReceiveStock(supplier, cat, bc1, "Pen " & bc1, "6", bc2, "Ink " & bc2, "4")
+
+        Ui.Click(Forms.Frm_Main.StockTransferToolStripMenuItem1)
+        Dim look = Forms.Frm_LookUp_Transfers
+        Assert.True(look.Visible)
+        Ui.Click(look.B_Save)
+        Dim f = Forms.Frm_Operations_Transfer_New
+        Assert.True(f.Visible)
+        Dim oid = f.T_O_ID.Text
+        Assert.Equal("0", Db.Scalar("select O_Status from Transfer_Main where O_ID=@p0", CDec(oid)).ToString.Trim)
+
+        ' The mistake: no quantity.
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = bc1
+                   f.T_Qty.Text = ""
+               End Sub)
+        Assert.Contains("Qty is mandatory", Ui.Click(f.B_Add))
+        Ui.Run(Sub() f.T_Qty.Text = "2")
+        Ui.Click(f.B_Add)
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = bc2
+                   f.T_Qty.Text = "3"
+               End Sub)
+        PressKey(f.T_Barcode, ChrW(13))
+        Assert.Equal(4D, StockQty(bc1, "Main"))
+        Assert.Equal(1D, StockQty(bc2, "Main"))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Transfer_Details where O_ID=@p0 and delete_flag='0'", CDec(oid))))
+        Ui.Screenshot("/tmp/parte_branch_transfer.png")
+
+        f.S_ID = supplier.ToString
+        Assert.Contains("Transfer successfully saved", Ui.Click(f.B_Save))
+        Assert.Equal("1", Db.Scalar("select O_Status from Transfer_Main where O_ID=@p0", CDec(oid)).ToString.Trim)
+        Assert.Equal(50D, CDec(Db.Scalar("select total from Transfer_Main where O_ID=@p0", CDec(oid))))
+    End Sub
+
+#End Region
+
+#Region "E8-E10 inventory count"
+
+    <Fact>
+    Public Sub InventoryCount_ResetScanImportAndRemainingReport()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim bc1 = Unique("V")
+        Dim bc2 = bc1 & "B"
+        Dim bc3 = bc1 & "C"
+        ReceiveStock(supplier, cat, bc1, "Cup " & bc1, "5", bc2, "Plate " & bc2, "3", bc3, "Bowl " & bc3, "2")
+
+        Ui.Answers.Enqueue(DialogResult.Yes)
+        ' E8: Reset && Start New Validation sets every count back to the stock quantity.
+        Assert.Contains("Inventory Validation Reset Successfully done.", Ui.Click(Forms.Frm_Main.StartNewValidationToolStripMenuItem))
+        Assert.Equal(5D, StockQty(bc1, "Main", "Qty_Inv"))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Inventory_Validation where delete_flag=0")))
+
+        ' E9: scanning takes the counted units off what remains to be found.
+        Ui.Click(Forms.Frm_Main.InventoryValidationToolStripMenuItem1)
+        Dim f = Forms.Frm_Inventory_Validation_New
+        Assert.True(f.Visible)
+        Ui.Run(Sub()
+                   f.T_S_Barcode.Text = bc1
+                   f.T_QTY.Text = "2"
+               End Sub)
+        Ui.Click(f.B_Check)
+        Assert.Equal(3D, StockQty(bc1, "Main", "Qty_Inv"))
+        ' The mistake: a barcode that is not in stock is logged as an error.
+        Dim unknown = Unique("NOPE")
+        Ui.Run(Sub() f.T_S_Barcode.Text = unknown)
+        Assert.Contains(unknown & " Doesn't exist", Ui.Click(f.B_Check))
+        Assert.Equal("ERROR NOT IN STOCK", Db.Scalar("select Category from Inventory_Validation where Barcode=@p0", unknown))
+
+        ' The data collector's file: one "barcode,qty" per line.
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("collector") & ".txt")
+        IO.File.WriteAllLines(file, {bc2 & ",3", bc1 & ",1"})
+        Ui.Run(Sub() f.T_Directory.Text = file)
+        Ui.Click(f.Button3)
+        Assert.Equal(0D, StockQty(bc2, "Main", "Qty_Inv"))
+        Assert.Equal(2D, StockQty(bc1, "Main", "Qty_Inv"))
+        Assert.Equal(4, CInt(Db.Scalar("select count(*) from Inventory_Validation where delete_flag=0")))
+        Ui.Screenshot("/tmp/parte_inventory_validation.png")
+        Ui.Click(f.Button1)
+
+        ' E10: the remaining-items report lists what was not found yet.
+        Ui.Click(Forms.Frm_Main.CheckRemainingItemsReportToolStripMenuItem)
+        Dim r = Forms.Frm_Inventory_Validation_Report
+        Ui.Run(Sub() r.CB_S_Category.Text = cat)
+        Ui.Click(r.Button1)
+        Dim listed = r.DG.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) x.Cells("Barcode").Value.ToString).ToList()
+        Assert.Equal({bc1, bc3}, listed.OrderBy(Function(x) x).ToArray())
+        Assert.Equal("4", r.T_Total_Qty.Text)
+        Ui.Screenshot("/tmp/parte_remaining_items.png")
+        Ui.Click(r.Button5)
+    End Sub
+
+#End Region
+
+#Region "E11 import stock and clients from CSV"
+
+    <Fact>
+    Public Sub ImportCsv_AddsAndUpdatesStock_AndAddsClients()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim known = Unique("I")
+        Dim fresh = known & "N"
+        ReceiveStock(supplier, cat, known, "Mug " & known, "4")
+
+        Dim stockFile = IO.Path.Combine(IO.Path.GetTempPath(), Unique("stock") & ".csv")
+        IO.File.WriteAllLines(stockFile, {
+            "Barcode,Category,Description,Brand,General1,General2,General3,General4,Choice,Choice2,UOM,Qty,Cost USD,Cost LBP,Selling USD,Selling LBP",
+            fresh & "," & cat & ",Spoon " & fresh & ",Acme,,,,,,,pc,4,2,0,6,0",
+            known & "," & cat & ",Mug " & known & ",Acme,,,,,,,pc,6,5,0,20,0"})
+        Ui.Click(Forms.Frm_Main.MI_Import_Stock_CSV)
+        Dim f = Forms.Frm_Import_Excel
+        Assert.True(f.Visible)
+        ' The mistake: Template2 saving without a supplier.
+        Assert.Contains("Supplier is mandatory", Ui.Click(f.Button7))
+        Ui.Run(Sub() f.T_Directory.Text = stockFile)
+        Ui.Click(f.Button1)
+        Assert.Equal(2, f.DG.RowCount - 1)
+        Ui.Screenshot("/tmp/parte_import_csv.png")
+        Assert.Contains("Stock Successfully saved", Ui.Click(f.Button3))
+        Assert.False(f.Visible)
+        Dim added = Db.Query("select QTY,Cost_Price_USD,Selling_Price_USd,Description from Stock where Barcode=@p0 and delete_Flag='0'", fresh).Rows(0)
+        Assert.Equal(4D, CDec(added("QTY")))
+        Assert.Equal("Spoon " & fresh, added("Description"))
+        ' The known item keeps one row: quantities add up and the cost is averaged (4 at 10, 6 at 5).
+        Dim updated = Db.Query("select QTY,Cost_Price_USD,Selling_Price_USd from Stock where Barcode=@p0 and delete_Flag='0'", known)
+        Assert.Equal(1, updated.Rows.Count)
+        Assert.Equal(10D, CDec(updated.Rows(0)("QTY")))
+        Assert.Equal(7D, CDec(updated.Rows(0)("Cost_Price_USD")))
+        Assert.Equal(20D, CDec(updated.Rows(0)("Selling_Price_USd")))
+
+        Dim name1 = Unique("CLI")
+        Dim name2 = name1 & "B"
+        Dim clientFile = IO.Path.Combine(IO.Path.GetTempPath(), Unique("clients") & ".csv")
+        IO.File.WriteAllLines(clientFile, {"Name,Mobile,Mobile2", name1 & ",70111111,", name2 & ",70222222,03333333"})
+        Ui.Click(Forms.Frm_Main.MI_Import_Stock_CSV)
+        f = Forms.Frm_Import_Excel
+        Ui.Run(Sub() f.T_Directory.Text = clientFile)
+        Ui.Click(f.Button5)
+        Ui.Click(f.Button4)
+        Assert.Equal("70111111", Db.Scalar("select Mobile from Clients where Name=@p0", name1))
+        Assert.Equal("03333333", Db.Scalar("select Mobile2 from Clients where Name=@p0", name2))
+    End Sub
+
+#End Region
+
+End Class
