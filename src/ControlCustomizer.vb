@@ -80,6 +80,7 @@ Public Class ControlCustomizer
         End If
     End Sub
     Public Shared Sub LayoutConfigFromMain(ByVal form As Form)
+        SizeGridColumnsAfterBinding(form)
         Dim fontStyleBts_CB As FontStyle = FontStyle.Regular
         Dim fontStyleL_RB As FontStyle = FontStyle.Regular
         Dim fontStyleT As FontStyle = FontStyle.Regular
@@ -121,4 +122,18 @@ Public Class ControlCustomizer
 
         End If
     End Sub
+    ' Mono's DataGridView fails to bind a data source (ArgumentOutOfRangeException) when its columns size
+    ' by their cells while it offers a new row, so such grids size their columns once binding is complete.
+    Private Shared Sub SizeGridColumnsAfterBinding(ByVal ctrl As Control)
+        For Each child As Control In ctrl.Controls
+            Dim grid = TryCast(child, DataGridView)
+            If grid IsNot Nothing AndAlso grid.AutoSizeColumnsMode <> DataGridViewAutoSizeColumnsMode.None AndAlso grid.AutoSizeColumnsMode <> DataGridViewAutoSizeColumnsMode.Fill AndAlso grid.AutoSizeColumnsMode <> DataGridViewAutoSizeColumnsMode.ColumnHeader Then
+                Dim mode = grid.AutoSizeColumnsMode
+                grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                AddHandler grid.DataBindingComplete, Sub() grid.AutoResizeColumns(mode)
+            End If
+            SizeGridColumnsAfterBinding(child)
+        Next
+    End Sub
+
 End Class

@@ -44,9 +44,9 @@ Partial Class Frm_Accounts_Client_New
         Me.Label10 = New System.Windows.Forms.Label()
         Me.CB_Nationality = New System.Windows.Forms.ComboBox()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.DTP_DOB = New System.Windows.Forms.DateTimePicker()
+        Me.DTP_DOB = New Date_Text_Picker()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.DTP_Reset_Date = New System.Windows.Forms.DateTimePicker()
+        Me.DTP_Reset_Date = New Date_Text_Picker()
         Me.CB_Birthday = New System.Windows.Forms.CheckBox()
         Me.CB_Club = New System.Windows.Forms.CheckBox()
         Me.CB_Fidelity = New System.Windows.Forms.CheckBox()
@@ -446,9 +446,9 @@ Partial Class Frm_Accounts_Client_New
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents CB_Nationality As System.Windows.Forms.ComboBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents DTP_DOB As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DTP_DOB As Date_Text_Picker
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents DTP_Reset_Date As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DTP_Reset_Date As Date_Text_Picker
     Friend WithEvents CB_Birthday As System.Windows.Forms.CheckBox
     Friend WithEvents CB_Club As System.Windows.Forms.CheckBox
     Friend WithEvents CB_Fidelity As System.Windows.Forms.CheckBox

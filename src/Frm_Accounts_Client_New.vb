@@ -301,6 +301,7 @@ Public Class Frm_Accounts_Client_New
     Private Sub B_Clients_List_Click(sender As Object, e As EventArgs) Handles B_Clients_List.Click
         If T_ID.Text = "" Then Exit Sub
         Frm_Clients_List.T_ID.Text = T_ID.Text
+        Frm_Clients_List.T_Parent_Name.Text = T_Name.Text
         Frm_Clients_List.Show()
     End Sub
 
@@ -313,4 +314,24 @@ Public Class Frm_Accounts_Client_New
         Frm_Client_Medical_Summary.T_Name.Text = T_Name.Text
         Frm_Client_Medical_Summary.Show()
     End Sub
+End Class
+
+''' <summary>
+''' The profile's date pickers. The callers put a database date's text in Text (e.g. "5/17/1990 12:00:00 AM");
+''' Mono's picker takes only text in its own display format, so a date text sets the Value.
+''' </summary>
+Public Class Date_Text_Picker
+    Inherits DateTimePicker
+    Public Overrides Property Text As String
+        Get
+            Return MyBase.Text
+        End Get
+        Set(value As String)
+            If IsDate(value) Then
+                Me.Value = CDate(value)
+            Else
+                MyBase.Text = value
+            End If
+        End Set
+    End Property
 End Class

@@ -28,7 +28,7 @@ Partial Class Frm_Accounts_Supplier_New
         Me.Label10 = New System.Windows.Forms.Label()
         Me.T_Remarks = New System.Windows.Forms.TextBox()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.DTP_Active_Date = New System.Windows.Forms.DateTimePicker()
+        Me.DTP_Active_Date = New Date_Text_Picker()
         Me.L_Supplier_ID = New System.Windows.Forms.Label()
         Me.T_S_ID = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -463,7 +463,7 @@ Partial Class Frm_Accounts_Supplier_New
     Friend WithEvents Label10 As Label
     Friend WithEvents T_Remarks As TextBox
     Friend WithEvents Label17 As Label
-    Friend WithEvents DTP_Active_Date As DateTimePicker
+    Friend WithEvents DTP_Active_Date As Date_Text_Picker
     Friend WithEvents L_Supplier_ID As Label
     Friend WithEvents T_S_ID As TextBox
     Friend WithEvents Label1 As Label

@@ -483,9 +483,9 @@ Partial Public Class Frm_Appointment_Set
             cmd.Parameters.AddWithValue("@App_Date", If(Appointment_Date, ""))
             cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
             cmd.Parameters.AddWithValue("@Col_ID", If(Col_ID, ""))
-            cmd.Parameters.AddWithValue("@Name", T_Client_Name.Text)
+            cmd.Parameters.AddWithValue("@Name", Without_Check_In_Time(T_Client_Name.Text))
             cmd.Parameters.AddWithValue("@Room_ID", If(Room_ID, ""))
-            cmd.Parameters.AddWithValue("@Room", CB_Room.Text)
+            cmd.Parameters.AddWithValue("@Room", Without_Check_In_Time(CB_Room.Text))
             cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text)
             cmd.Parameters.AddWithValue("@General1", Packages)
             cmd.Parameters.AddWithValue("@General2", General2)
@@ -532,6 +532,15 @@ Partial Public Class Frm_Appointment_Set
             If con.State = ConnectionState.Open Then con.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' CHECK IN appends " - hh:mm tt" to the client and room boxes for the sales order; the
+    ''' appointment keeps the names without it.
+    ''' </summary>
+    Private Function Without_Check_In_Time(Text As String) As String
+        If source = "Move Services" And Text.LastIndexOf(" - ") > 0 Then Return Text.Substring(0, Text.LastIndexOf(" - "))
+        Return Text
+    End Function
 
     ''' <summary>
     ''' The loader label shows the first service when there is one.

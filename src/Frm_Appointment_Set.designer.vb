@@ -765,6 +765,7 @@ Partial Class Frm_Appointment_Set
         Me.CB_Cancellation_Reason.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CB_Cancellation_Reason.ForeColor = System.Drawing.Color.White
         Me.CB_Cancellation_Reason.FormattingEnabled = True
+        Me.CB_Cancellation_Reason.Items.AddRange(New Object() {"Client cancelled", "Client did not show up", "Therapist not available", "Rescheduled", "Illness", "Emergency", "Other"})
         Me.CB_Cancellation_Reason.Location = New System.Drawing.Point(18, 37)
         Me.CB_Cancellation_Reason.Margin = New System.Windows.Forms.Padding(4)
         Me.CB_Cancellation_Reason.Name = "CB_Cancellation_Reason"

@@ -109,7 +109,11 @@ Public Class Frm_End_Of_Day
         Try
             SMS_BODY = ""
             Frm_Reports_Statistics.Receiver = "SMS REPORT"
-            Frm_Reports_Statistics.Show()
+            Try
+                Frm_Reports_Statistics.Show()
+            Catch
+                ' The report closes itself in Load once SMS_BODY is set; Mono's Show then throws.
+            End Try
             If SMS_BODY = "" Then
                 SMS_BODY = "Total Sales:" & T_Total_Sales.Text
             End If

@@ -87,9 +87,8 @@ Public Class Frm_LookUp
                             Frm_Accounts_Client_New.T_Code.Text = DG.Item(9, DG.SelectedRows(0).Index).Value.ToString
                             Frm_Accounts_Client_New.CB_Group.Text = DG.Item(10, DG.SelectedRows(0).Index).Value.ToString
                             Frm_Accounts_Client_New.T_Mobile_2.Text = DG.Item(11, DG.SelectedRows(0).Index).Value.ToString
-                            ' Only the exact text "Yes" counts as a club member; "yes" or "Y" does
-                            ' not.
-                            If DG.Item(13, DG.SelectedRows(0).Index).Value.ToString = "Yes" Then
+                            ' Club_Member is "1" for a club member, as the profile form saves it.
+                            If DG.Item(13, DG.SelectedRows(0).Index).Value.ToString.Trim = "1" Then
                                 Frm_Accounts_Client_New.CB_Club.Checked = True
                             Else
                                 Frm_Accounts_Client_New.CB_Club.Checked = False

@@ -165,12 +165,12 @@ Partial Public Class Frm_Operations_New
                 ' qty and qty_R both take @Qty, so they start equal. SCOPE_IDENTITY returns the id
                 ' of this insert only. That id becomes OD_ID and links the package rows and
                 ' account statements below.
-                sql = " Insert into Order_Details (Counter,UOM,Warehouse,Tenant,Employee,O_ID,Operation_day,Operation_Day_Order_id,
+                sql = " Insert into Order_Details (C_ID,Counter,UOM,Warehouse,Tenant,Employee,O_ID,Operation_day,Operation_Day_Order_id,
             Shift_ID,O_Date,Item_ID,description,Price,Cost_Price,qty,qty_R,Total_Price,Item_Discount,
             Final_Price,Category,Therapist_Id, Room_ID,delete_flag,Type,Predefined_Package,Number_Of_Sessions,
         Invoice_Display_Flag,Link_Account,AC_ID,Account_Action,Link_Stock,Service_Barcode,
             Action_Amount,Original_Unit_Price,VAT_Percentage,VAT_Amount) 
-              values (@Counter,@UOM,@Warehouse,@Tenant,@Employee,@O_ID,@Operation_Day,@Operation_Day_Order_ID,
+              values (@C_ID,@Counter,@UOM,@Warehouse,@Tenant,@Employee,@O_ID,@Operation_Day,@Operation_Day_Order_ID,
              @Shift_ID,@O_Date,@Item_ID,@Description,@Price,@Cost_Price,@Qty,@Qty,
              @Total_Price,@Item_Discount,@Final_Price,@Category,@Therapist_Id,@Room_ID,'0',@Type,
              @Predefined_Package,@Number_Of_Sessions,
@@ -178,6 +178,7 @@ Partial Public Class Frm_Operations_New
              @Service_Barcode,@Action_Amount,
              @Original_Unit_Price,@VAT_Percentage,@VAT_Amount); SELECT SCOPE_IDENTITY()"
                 cmd = New SqlCommand(sql, con)
+                Add_Text_Parameter(cmd, "@C_ID", C_ID)
                 Add_Text_Parameter(cmd, "@Counter", Frm_Main.Counter)
                 Add_Text_Parameter(cmd, "@UOM", UOM)
                 Add_Text_Parameter(cmd, "@Warehouse", Warehouse)

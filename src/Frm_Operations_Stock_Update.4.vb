@@ -14,7 +14,7 @@ Partial Class Frm_Operations_Stock_Update
         End If
     End Sub
 
-    Private Sub CB_Choice_TextChanged(sender As Object, e As EventArgs) Handles CB_Choice.TextChanged
+    Private Sub CB_Choice_TextChanged(sender As Object, e As EventArgs) Handles CB_Choice.TextChanged, CB_Choice.SelectedIndexChanged
         If CBool(ConfigurationManager.AppSettings.Get("Choice Coding Cost")) Then
             Try
                 ' Prices come from the choice value: 50 gives cost 50 / 2 * 100 = 2500 and selling
@@ -28,7 +28,7 @@ Partial Class Frm_Operations_Stock_Update
         End If
     End Sub
 
-    Private Sub CB_Category_TextChanged(sender As Object, e As EventArgs) Handles CB_Category.TextChanged
+    Private Sub CB_Category_TextChanged(sender As Object, e As EventArgs) Handles CB_Category.TextChanged, CB_Category.SelectedIndexChanged
         Try
             sql = "Select id from Setup_Category
             Where Item_Category =@Item_Category and delete_Flag='0'
@@ -48,7 +48,7 @@ Partial Class Frm_Operations_Stock_Update
         End Try
     End Sub
 
-    Private Sub CB_Category_S_TextChanged(sender As Object, e As EventArgs) Handles CB_Category_S.TextChanged
+    Private Sub CB_Category_S_TextChanged(sender As Object, e As EventArgs) Handles CB_Category_S.TextChanged, CB_Category_S.SelectedIndexChanged
         Try
             sql = "Select id from Setup_Category
             Where Item_Category =@Item_Category and delete_Flag='0'

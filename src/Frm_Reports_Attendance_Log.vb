@@ -86,11 +86,7 @@ Public Class Frm_Reports_Attendance_Log
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt_s)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt_s
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
         T_Total.Text = "0"
 

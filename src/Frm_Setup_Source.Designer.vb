@@ -88,7 +88,7 @@ Partial Class Frm_Setup_Source
         'DG
         '
         Me.DG.AllowUserToAddRows = False
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.None
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -112,6 +112,7 @@ Partial Class Frm_Setup_Source
         Me.Column1.Name = "Column1"
         Me.Column1.Text = "Select Item"
         Me.Column1.UseColumnTextForButtonValue = True
+        Me.Column1.Width = 80
         '
         'Label1
         '

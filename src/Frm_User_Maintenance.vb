@@ -43,11 +43,7 @@ Public Class Frm_User_Maintenance
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
-        ' Mono's DataGridView fails to bind a grid that already has a designer column while its
-        ' columns are auto-sized by cells, so the sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
             .Name = "DG"

@@ -281,7 +281,7 @@ Public Class PartATests
     End Sub
 
     <Fact>
-    Public Sub HomeScreen_LoadsToItsEnd_AndRefreshRecountsBirthdaysAndMinimumQuantity()
+    Public Sub HomeScreen_LoadsToItsEnd_AndRefreshRecountsBirthdaysMinimumQuantityAndTherapistSessions()
         Dim shown As List(Of String) = Nothing
         CloseMain()
         Forms.Frm_Login.T_USER.Text = "ADMIN"
@@ -315,10 +315,21 @@ Public Class PartATests
         Exec("insert into Stock (Barcode,Description,QTY,Min_Qty,delete_Flag) values (@p0,'below minimum',1,5,'0')", Unique("B"))
         Exec("insert into Stock (Barcode,Description,QTY,Min_Qty,delete_Flag) values (@p0,'no minimum',-3,0,'0')", Unique("B"))
 
+        ' Two services a therapist gave today, on one order.
+        Dim therapist = Unique("THER")
+        Exec("insert into Setup_Therapists (Therapist,delete_flag) values (@p0,'0')", therapist)
+        Dim therapistId = Db.Scalar("select max(ID) from Setup_Therapists where Therapist=@p0", therapist)
+        Dim orderTime = Now
+        Exec("insert into Order_Main (O_Date,delete_flag) values (@p0,'0')", orderTime)
+        Exec("insert into Order_Details (O_Date,Therapist_Id,delete_flag) values (@p0,@p1,'0')", orderTime, therapistId)
+        Exec("insert into Order_Details (O_Date,Therapist_Id,delete_flag) values (@p0,@p1,'0')", orderTime, therapistId)
+
         Ui.Click(main.BP_Refresh)
 
         Assert.Equal("Birthday: " & (birthdays + 1), main.L_General_1.Text)
         Assert.Equal("Minimum Qty: " & (belowMin + 1), main.L_General_2.Text)
+        Dim sessions = CType(main.DG_Therapist_Summary.DataSource, DataTable).Select("Therapist='" & therapist & "'")
+        Assert.Equal(2, CInt(sessions(0)("Total Sessions")))
         Ui.Pump(300) : Ui.Screenshot("/tmp/parta_home.png")
         CloseMain()
     End Sub

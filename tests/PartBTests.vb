@@ -109,6 +109,35 @@ Public Class PartBTests
                       End Sub)
     End Function
 
+    ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
+    Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
+        Dim settings = Configuration.ConfigurationManager.AppSettings
+        Dim ro = GetType(Specialized.NameObjectCollectionBase).GetProperty("IsReadOnly", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ro.SetValue(settings, False)
+        Dim old As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 2 Step 2
+            old(pairs(i)) = settings.Get(pairs(i))
+            settings.Set(pairs(i), pairs(i + 1))
+        Next
+        Try
+            action()
+        Finally
+            For Each k In old.Keys
+                settings.Set(k, old(k))
+            Next
+        End Try
+    End Sub
+
+    Private Shared Sub CloudExec(sql As String, ParamArray values() As Object)
+        Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
     Private Shared Sub Shot(f As Form, path As String)
         Ui.Run(Sub()
                    If TypeOf f Is ScrollableControl Then CType(f, ScrollableControl).AutoScrollPosition = New Drawing.Point(0, 0)
@@ -425,6 +454,205 @@ Public Class PartBTests
         Ui.Click(rp.B_Save_Close)
         Assert.True(Forms.Frm_Print_Return.Visible, "return slip not shown on re-print")
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Return where Return_number=@p0", returnNumber)))
+    End Sub
+
+    Private Shared Sub PickInLookup(text As String)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = text
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub B12_GiftVoucher_IssuedInSale_ThenConsumedInManagement()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim friendName = Unique("Friend")
+        Dim friendId = NewClient(friendName)
+        Ui.Click(f.B_Add_Voucher)
+        Dim v = Forms.Frm_Operations_Gift_Voucher_New
+        Assert.True(v.Visible)
+        Assert.Equal(client, v.T_Name_From.Text)
+        Ui.Click(v.BP_Load_Client_To)
+        PickInLookup(friendName)
+        Dim reference = Unique("GV")
+        Ui.Run(Sub()
+                   v.T_AMOUNT.Text = "25"
+                   v.DTP_Expiry_Date.Value = Today.AddMonths(6)
+               End Sub)
+        ' The mistake: no voucher reference.
+        Assert.Contains("Voucher Ref# is Mandatory", Ui.Click(v.B_CASH))
+        Ui.Run(Sub() v.T_REF.Text = reference)
+        Assert.Contains("Gift Voucher Save successfully", Ui.Click(v.B_CASH))
+
+        Dim voucher = Db.Query("select ID,Amount,C_ID_From,C_ID_To,Consumed from Vouchers where Reference=@p0", reference).Rows(0)
+        Assert.Equal(25D, CDec(voucher("Amount")))
+        Assert.Equal(CDec(f.C_ID), CDec(voucher("C_ID_From")))
+        Assert.Equal(friendId, CDec(voucher("C_ID_To")))
+        Assert.Equal(25D, CDec(Db.Scalar("select Debit from Client_Statement where Reference='GIFT VOUCHER' and R_ID=@p0", voucher("ID"))))
+        ' The voucher is a pending line of the sale; submitted, it joins the order.
+        Assert.Equal(1, f.DG_Submit_Order.Rows.Count)
+        Ui.Click(f.B_Submit_Order)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1 and Type='GIFT VOUCHER' and final_price=25", f.O_ID, CDate(f.Entry_date))))
+        Assert.Equal("85", f.T_Total.Text)
+
+        ' Operations > Gift Vouchers > Manage Vouchers: found by reference and consumed.
+        Ui.Click(Forms.Frm_Main.ManageVouchersToolStripMenuItem)
+        Dim m = Forms.Frm_Operations_Gift_Voucher_Management
+        Ui.Run(Sub()
+                   m.T_Search.Text = reference
+                   m.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(1, m.DG.Rows.Count)
+        Ui.Run(Sub() SelectRow(m.DG, 0))
+        Assert.Contains("Voucher successfully updated", Ui.Click(m.B_Consume))
+        Assert.Equal("1", Db.Scalar("select Consumed from Vouchers where Reference=@p0", reference).ToString.Trim)
+        Assert.Equal(0, m.DG.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub B13_RepairOrder_IsSaved_ThenCheckedAndDeliveredFromHome()
+        EnsureMain()
+        Dim client = Unique("RepairClient")
+        Dim cid = NewClient(client)
+        Ui.Click(Forms.Frm_Main.B_Repair_Order)
+        Dim r = Forms.Frm_Operations_Repair_Order
+        Assert.True(r.Visible)
+        ' The mistake: no client.
+        Ui.Run(Sub()
+                   r.T_Product.Text = "Watch"
+                   r.T_Description.Text = "Broken strap"
+               End Sub)
+        Assert.Contains("Client is mandatory", Ui.Click(r.B_Save))
+        Ui.Click(r.B_Client)
+        PickInLookup(client)
+        Assert.Equal(client, r.T_Client_Name.Text)
+        Ui.Run(Sub()
+                   r.T_Product.Text = "Watch"
+                   r.T_Description.Text = "Broken strap"
+                   r.T_Estimated_Price.Text = "35"
+                   r.T_DownPayment.Text = "10"
+               End Sub)
+        Dim msgs = Ui.Click(r.B_Save)
+        Dim id = CDec(Db.Scalar("select max(ID) from Product where Client_ID=@p0 and Type='Repair'", cid))
+        Assert.Contains("Repair Order #R" & id & " successfully saved", msgs)
+        Assert.Equal(1, r.DG.Rows.Count)
+        Dim p = Db.Query("select product,Description,Estimated_Selling_Price,DownPayment,Delivery_Status from Product where ID=@p0", id).Rows(0)
+        Assert.Equal("Watch", p("product").ToString)
+        Assert.Equal(35D, CDec(p("Estimated_Selling_Price")))
+        Assert.Equal("Pending", p("Delivery_Status").ToString)
+        CloseWindows()
+
+        ' CHECK ORDER STATUS on the home screen, then the delivery.
+        Dim main = Forms.Frm_Main
+        Ui.Click(main.B_Check_Order_Status)
+        Ui.Run(Sub()
+                   main.T_O_Number.Text = "R" & id
+                   Handler(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
+               End Sub)
+        Assert.Contains(client, main.L_O_Client.Text)
+        Assert.True(main.P_O_Delivery.Visible)
+        Assert.Contains("Delivered To is mandatory", Ui.Click(main.Button4))
+        Ui.Run(Sub() main.T_O_D_Delivered_To.Text = client)
+        Ui.Click(main.Button4)
+        Dim d = Db.Query("select Delivery_Status,Delivered_To from Product where ID=@p0", id).Rows(0)
+        Assert.Equal("Finished", d("Delivery_Status").ToString)
+        Assert.Equal(client, d("Delivered_To").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub B9_CheckPrice_ByBarcode_ShowsPriceAndGoldPrice()
+        EnsureMain()
+        Dim bc = Unique("CP"), gold = Unique("AU")
+        NewStock(bc, "Perfume " & bc, 3, 12.5D, 4)
+        NewStock(gold, "Ring " & gold, 1, 0, 0)
+        Exec("update Stock set Gold_Flag='1',Weight='5',Selling_Labor=10 where Barcode=@p0", gold)
+        Dim main = Forms.Frm_Main
+        Ui.Click(main.B_Check_Price)
+        Dim check = Function(code As String) Ui.Run(Sub()
+                                                         main.T_Barcode.Text = code
+                                                         Handler(main, "T_Barcode_KeyPress", main.T_Barcode, New KeyPressEventArgs(ChrW(13)))
+                                                     End Sub)
+        check(bc)
+        Assert.Equal("12.5", main.T_Price.Text)
+        ' Gold: weight x (labour + gold price per gram); the gold ounce rate is 0 here, so 5 x 10.
+        check(gold)
+        Assert.Equal("5", main.T_Weight.Text)
+        Assert.Equal("50", main.T_Price.Text)
+        Assert.Contains("Item doens't exist", check(Unique("NONE")))
+    End Sub
+
+    <Fact>
+    Public Sub B11_BulkSaleDiscount_IsAppliedToMatchingItems_AndUsedInTheSale()
+        EnsureMain()
+        Dim token = Unique("Bulk")
+        Exec("insert into Suppliers (Name,delete_Flag) values (@p0,'0')", token)
+        Dim sid = CDec(Db.Scalar("select max(ID) from Suppliers where Name=@p0", token))
+        Dim bc1 = token & "A", bc2 = token & "B"
+        NewStock(bc1, token & " Serum", 5, 20, 5)
+        NewStock(bc2, token & " Lotion", 5, 40, 5)
+        Exec("update Stock set S_ID=@p0 where Barcode in (@p1,@p2)", sid, bc1, bc2)
+
+        Ui.Click(Forms.Frm_Main.ApplySaleDiscountByBulkToolStripMenuItem)
+        Dim b = Forms.Frm_Operations_Sale_Discount_Bulk
+        Assert.True(b.Visible)
+        ' The mistake: "QTY less than" chosen with no quantity.
+        Ui.Run(Sub()
+                   b.RB_QTY_Less_1.Checked = True
+                   b.T_NUM.Text = ""
+               End Sub)
+        Assert.Contains("QTY is Mandatory", Ui.Click(b.Button2))
+        Ui.Run(Sub()
+                   b.RB_Qty_All.Checked = True
+                   b.CB_ALL_DATES.Checked = True
+                   b.T_Description_S.Text = token
+                   b.T_DISCOUNT.Text = "15"
+               End Sub)
+        Assert.Contains("Number of Imapacted stock Items is 2 Total Pieces: 10", Ui.Click(b.Button2))
+        Assert.Contains("Sale Discount Successfully Applied!", Ui.Click(b.B_Apply))
+        Assert.Equal(15D, CDec(Db.Scalar("select Sale_Discount from Stock where Barcode=@p0", bc1)))
+        Assert.Equal(15D, CDec(Db.Scalar("select Sale_Discount from Stock where Barcode=@p0", bc2)))
+
+        ' The item discount now applies at the till: 20 less 15% = 17.
+        Dim client = Unique("BulkClient")
+        NewClient(client)
+        Dim f = OpenSale(client)
+        Scan(f, bc1)
+        Assert.Equal(17D, CDec(Db.Scalar("select final_price from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+    End Sub
+
+    <Fact>
+    Public Sub B10_ItemSearch_HereAndInOtherBranches()
+        EnsureMain()
+        Dim token = Unique("Srch")
+        NewStock(token & "1", token & " Gel", 4, 9, 3)
+        CloudExec("insert into Users (User_Name,Tenant,Shop_Name,ShopName) values ('B2','Branch2','POS','POS')")
+        CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',6,'','','','','','',9,0,0,'0')", token & "1", token & " Gel")
+        ' A shop without reservations or helpers shows ITEM SEARCH on that home button.
+        WithSettings(Sub() Ui.Click(Forms.Frm_Main.B_Reservations), "Reservations", "False", "Helper Module", "False")
+        Dim f = Forms.Frm_Report_Items_Search
+        Dim seen As String = ""
+        WithSettings(Sub() seen = Configuration.ConfigurationManager.AppSettings.Get("Reservations") & "/" & Forms.Frm_Main.B_Reservations.Visible & "/" & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name)), "Reservations", "False", "Helper Module", "False")
+        Assert.True(f.Visible, seen)
+        Assert.True(f.B_Search_Other_Branches.Visible)
+        ' The mistake: searching with nothing typed.
+        Assert.Contains("Description or Barcode is mandatory", Ui.Click(f.B_Search))
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = token & "1"
+                   f.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(token & " Gel", f.DG.Rows(0).Cells("Description").Value.ToString)
+        Assert.Equal(4D, CDec(f.DG.Rows(0).Cells("QTY").Value))
+
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = ""
+                   f.T_Description.Text = token
+                   f.B_Search_Other_Branches.PerformClick()
+               End Sub)
+        Assert.Equal(1, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(6D, CDec(f.DG.Rows(0).Cells("QTY").Value))
+        Assert.Equal("Branch2", f.DG_ALL.Rows(0).Cells("Tenant").Value.ToString)
+        Shot(f, "/tmp/partb_b10.png")
     End Sub
 
 End Class

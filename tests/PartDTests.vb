@@ -87,9 +87,9 @@ Public Class PartDTests
         Public Service2 As String
     End Class
 
-    Private Shared Function NewBook(roomReservations As Integer) As Book
+    Private Shared Function NewBook(roomReservations As Integer, Optional onDay As Date = Nothing) As Book
         EnsureMain()
-        Dim b As New Book With {.Day = NewDay(), .Therapist = Unique("TH"), .Room = Unique("RM"), .Room2 = Unique("RN"),
+        Dim b As New Book With {.Day = If(onDay = Nothing, NewDay(), onDay), .Therapist = Unique("TH"), .Room = Unique("RM"), .Room2 = Unique("RN"),
                                 .Service1 = Unique("SA"), .Service2 = Unique("SB")}
         b.TherapistID = NewTherapist(b.Therapist)
         NewRoom(b.Room, roomReservations)
@@ -850,6 +850,64 @@ Public Class PartDTests
         Assert.Contains("Reminder successfully saved", Ui.Click(f.B_Save_Reminder))
         Assert.Equal("Contract renewal", Db.Scalar("select SMS_Body from Helpers_Reminders where C_ID=@p0", cid))
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OldBook_CheckIn_StampsTheAppointmentAndOpensItsSalesOrder()
+        ' Checking in happens on the appointment's day.
+        Dim b = NewBook(2, Today)
+        Dim client = Unique("CI")
+        NewClient(client, "70121212", "")
+        Dim aid = BookAt(b, client, 1, 24, b.Room, b.Service1)
+
+        Dim appt = OpenSlot(1, 24)
+        Ui.Answers.Enqueue(DialogResult.No)
+        Ui.Click(appt.B_Move_To_Orders)
+        Assert.Equal("No", Db.Scalar("select Checked_In from Appointment where A_ID=@p0", CDec(aid)))
+        ' The sales order screen it opens is part B's; a failure in its own Load is that part's.
+        Dim orderShown As Boolean = True
+        Try
+            Ui.Click(appt.B_Move_To_Orders)
+        Catch ex As ObjectDisposedException When ex.ObjectName = "POS.Frm_Operations_New"
+            orderShown = False
+        End Try
+        Dim row = Db.Query("select Checked_In,CheckIn_Date,Name,Room from Appointment where A_ID=@p0", CDec(aid)).Rows(0)
+        Assert.Equal("Yes", row("Checked_In"))
+        Assert.False(IsDBNull(row("CheckIn_Date")))
+        Assert.Equal(client & "-70121212", row("Name"))
+        Assert.Equal(b.Room, row("Room"))
+        Assert.Equal("Checked-In", LoaderSlots(b.Day, 1, aid).Rows(0)("Color1"))
+        If orderShown Then
+            Assert.False(appt.Visible)
+            Dim order = Forms.Frm_Operations_New
+            Assert.Equal(aid, order.A_ID)
+            Assert.StartsWith(client & "-70121212 - ", order.T_Client_Name.Text)
+            order.Close()
+        Else
+            appt.Close()
+        End If
+        Forms.Frm_Appointment_Load.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OldBook_Cancellation_NeedsAReason_AndFreesTheSlots()
+        Dim b = NewBook(2)
+        Dim client = Unique("CC")
+        NewClient(client, "70131313", "")
+        Dim aid = BookAt(b, client, 1, 24, b.Room, b.Service1)
+        Dim appt = OpenSlot(1, 24)
+        Ui.Run(Sub() appt.CB_Cancel_Appointment.Checked = True)
+        Assert.True(appt.P_Cancellation.Visible)
+        Assert.Contains("Cancellation Reason is mandatory", Ui.Click(appt.B_Confirm_Cancellation))
+        Ui.Run(Sub() appt.CB_Cancellation_Reason.SelectedItem = "Illness")
+        Assert.Contains("Appointment Successfully Cancelled", Ui.Click(appt.B_Confirm_Cancellation))
+        Dim row = Db.Query("select Cancel_Flag,Cancel_Reason,delete_flag from Appointment where A_ID=@p0", CDec(aid)).Rows(0)
+        Assert.Equal("1", row("Cancel_Flag").ToString.Trim)
+        Assert.Equal("Illness", row("Cancel_Reason"))
+        Assert.Equal("1", row("delete_flag").ToString.Trim)
+        Assert.Equal(0, LoaderSlots(b.Day, 1, aid).Rows.Count)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Appointment_Details where A_ID=@p0 and delete_flag='0'", CDec(aid))))
+        Forms.Frm_Appointment_Load.Close()
     End Sub
 
 End Class

@@ -135,6 +135,14 @@ Public Class PartETests
                       End Sub)
     End Function
 
+    '''<summary>Whether a box refuses a key.</summary>
+    Private Shared Function Refuses(box As Control, key As Char) As Boolean
+        Dim args As New KeyPressEventArgs(key)
+        Dim m = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        m.Invoke(box, New Object() {args})
+        Return args.Handled
+    End Function
+
     Private Shared Function StockQty(barcode As String, warehouse As String, Optional column As String = "QTY") As Decimal
         Return CDec(Db.Scalar("select " & column & " from Stock where Barcode=@p0 and Warehouse=@p1 and delete_Flag='0'", barcode, warehouse))
     End Function
@@ -327,6 +335,44 @@ Public Class PartETests
         Assert.Equal(70D, CDec(Db.Scalar("select Credit from Supplier_Statement where S_ID=@p0 and R_ID=@p1", supplier, po)))
     End Sub
 
+    <Fact>
+    Public Sub StockOrder_LineOfAKnownItemAddsToItsStock_AndDeletingLinesGivesStockBack()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim known = Unique("K")
+        Dim fresh = known & "N"
+        ReceiveStock(supplier, cat, known, "Tray " & known, "5")
+
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_PO_New
+        Dim po = f.T_PO_ID.Text
+        f.S_ID = supplier.ToString
+        AddStockOrderItem(f, known, cat, "Tray " & known, "3", "10", "25")
+        AddStockOrderItem(f, fresh, cat, "Box " & fresh, "2", "10", "25")
+        ' The known item keeps its one stock row (of the first order) and gains the units.
+        Dim rows = Db.Query("select QTY,PO_ID from Stock where Barcode=@p0 and delete_Flag='0'", known)
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal(8D, CDec(rows.Rows(0)("QTY")))
+        Assert.NotEqual(CDec(po), CDec(rows.Rows(0)("PO_ID")))
+        Assert.Equal(CDec(po), CDec(Db.Scalar("select PO_ID from Stock where Barcode=@p0 and delete_Flag='0'", fresh)))
+
+        ' An order with lines is not closed unsaved.
+        Assert.Contains("You need to save before closing", Ui.Run(Sub() f.Close()))
+        Assert.True(f.Visible)
+
+        ' Deleting the known item's line takes its units back off; the new item's row goes.
+        Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, GridRowOf(f.DG, 4, known)))
+        Assert.Equal(5D, StockQty(known, "Main"))
+        Assert.Equal(-3D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0 and Source='DELETE FROM PO'", known)))
+        Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, GridRowOf(f.DG, 4, fresh)))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Stock where Barcode=@p0 and delete_Flag='0'", fresh)))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Purchase_Order_Details where PO_ID=@p0 and delete_flag='0'", CDec(po))))
+        ' With no lines left it closes.
+        Ui.Run(Sub() f.Close())
+        Assert.False(f.Visible)
+    End Sub
+
 #End Region
 
 #Region "E5 stock item maintenance"
@@ -397,6 +443,79 @@ Public Class PartETests
         Assert.False(f.Visible)
     End Sub
 
+    <Fact>
+    Public Sub StockUpdate_SearchAndEntryChecks()
+        EnsureMain()
+        Ui.Click(Forms.Frm_Main.StockUpdateToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Stock_Update
+        Ui.Run(Sub()
+                   f.RB_QTY_Less_1.Checked = True
+                   f.T_NUM.Text = ""
+               End Sub)
+        Assert.Contains("QTY is Mandatory", Ui.Click(f.B_Search))
+        Ui.Run(Sub()
+                   f.RB_Qty_All.Checked = True
+                   f.CB_Category_S.Text = Unique("NOCAT")
+               End Sub)
+        Assert.Contains("Error in selected Category", Ui.Click(f.B_Search))
+        Assert.Contains("Item Selection is Mandatory", Ui.Click(f.Button1))
+        Assert.Contains("Item Selection is Mandatory", Ui.Click(f.B_Print_Barcode))
+
+        ' Prices and quantities take digits and one decimal point; names take no apostrophe.
+        Ui.Run(Sub() f.T_Cost_Price_Usd.Text = "")
+        Assert.False(Refuses(f.T_Cost_Price_Usd, "5"c))
+        Assert.True(Refuses(f.T_Cost_Price_Usd, "a"c))
+        Ui.Run(Sub() f.T_Cost_Price_Usd.Text = "5.5")
+        Assert.True(Refuses(f.T_Cost_Price_Usd, "."c))
+        Assert.False(Refuses(f.T_QTY, "."c))
+        Assert.True(Refuses(f.T_Description, "'"c))
+        Assert.True(Refuses(f.CB_Brand, "'"c))
+        Assert.False(Refuses(f.CB_Brand, "x"c))
+        Ui.Click(f.B_CLOSE)
+    End Sub
+
+    <Fact>
+    Public Sub PrintMonitor_PrintsEachNewJobOnItsLayout()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim supplier = NewSupplier(Unique("SUP"))
+        Dim bc = Unique("L")
+        ReceiveStock(supplier, cat, bc, "Tag " & bc, "2")
+        Ui.Click(Forms.Frm_Main.StockUpdateToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Stock_Update
+        Ui.Run(Sub()
+                   f.CB_ALL_DATES.Checked = True
+                   f.T_Barcode.Text = bc
+               End Sub)
+        Ui.Click(f.B_Search)
+        Ui.Run(Sub()
+                   f.CB_Secondary_Tag.Checked = True
+                   f.T_Qty_Print.Text = "3"
+               End Sub)
+        Ui.Click(f.B_Print_Barcode)
+        Dim monitor = Forms.PrintJobStatusMonitor
+        Assert.Equal("Label layout: Tag2", monitor.L_Receiver.Text)
+        Assert.StartsWith("3 label(s) sent to the printer", monitor.L_Status.Text)
+        Dim spool = monitor.L_Status.Text.Substring(monitor.L_Status.Text.IndexOf("(") + 1).TrimEnd(")"c)
+        Dim lines = IO.File.ReadAllLines(spool)
+        Assert.Equal(3, lines.Length)
+        Assert.StartsWith(bc & vbTab & "Tag " & bc & vbTab & "25", lines(0))
+
+        ' A second job while the monitor is still open prints only the new labels.
+        Ui.Run(Sub()
+                   f.CB_Secondary_Tag.Checked = False
+                   f.T_Qty_Print.Text = "1"
+               End Sub)
+        Ui.Click(f.B_Print_Barcode)
+        Assert.True(monitor.Visible)
+        Assert.Equal("Label layout: Tag1", monitor.L_Receiver.Text)
+        Assert.StartsWith("1 label(s) sent to the printer", monitor.L_Status.Text)
+        Assert.Equal(1, monitor.DG_Jobs.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+        Assert.Equal("Printed", monitor.DG_Jobs("Status", 0).Value)
+        Ui.Click(monitor.B_Close)
+        Ui.Click(f.B_CLOSE)
+    End Sub
+
 #End Region
 
 #Region "E6 warehouse transfer"
@@ -437,6 +556,12 @@ Public Class PartETests
         Assert.Equal(3D, StockQty(bc, "Depot"))
         Assert.Equal(-3D, CDec(Db.Scalar("select sum(QTY) from Stock_Trace where Barcode=@p0 and Source='Stock Deduct (Transfer)'", bc)))
         Assert.Equal(3D, CDec(Db.Scalar("select sum(QTY) from Stock_Trace where Barcode=@p0 and Source='Stock Add (Transfer)' and Warehouse='Depot'", bc)))
+        ' A negative quantity and a missing warehouse are refused.
+        Ui.Run(Sub() f.T_Qty_Target.Text = "-1")
+        Assert.Contains("Error! Target Qty should be Positive ", Ui.Click(f.B_Submit))
+        Ui.Run(Sub() f.CB_Warehouse_Target.Text = "")
+        Assert.Contains("Warehouses are mandatory", Ui.Click(f.B_Submit))
+        Assert.Equal(2D, StockQty(bc, "Main"))
         Ui.Screenshot("/tmp/parte_warehouse_transfer.png")
         Ui.Click(f.B_CLose)
         Assert.False(f.Visible)
@@ -532,6 +657,17 @@ Public Class PartETests
         Assert.Equal(0D, StockQty(bc2, "Main", "Qty_Inv"))
         Assert.Equal(2D, StockQty(bc1, "Main", "Qty_Inv"))
         Assert.Equal(4, CInt(Db.Scalar("select count(*) from Inventory_Validation where delete_flag=0")))
+        Assert.Equal(6D, CDec(f.T_Total_Qty.Text))
+        ' Counting more than remains is flagged but still taken; a count is given back from the list.
+        Ui.Run(Sub()
+                   f.T_S_Barcode.Text = bc3
+                   f.T_QTY.Text = "3"
+               End Sub)
+        Assert.Contains("Stock Qty check is > Stock Qty", Ui.Click(f.B_Check))
+        Assert.Equal(-1D, StockQty(bc3, "Main", "Qty_Inv"))
+        Dim counted = GridRowOf(f.DG, 2, bc3)
+        Assert.Contains("Item Returned successfully", ClickCell(f.DG, 0, counted))
+        Assert.Equal(2D, StockQty(bc3, "Main", "Qty_Inv"))
         Ui.Screenshot("/tmp/parte_inventory_validation.png")
         Ui.Click(f.Button1)
 

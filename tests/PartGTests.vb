@@ -124,11 +124,19 @@ Public Class PartGTests
         Assert.Contains("All orders must be closed, and settled to end the day", shown)
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from operation_day where status='0' and order_id=@p0", orderId)))
 
-        ' Closed and settled: the day and its shift end, and the next Start Day numbers a new day.
+        ' Closed and settled: the day and its shift end, the day's figures go by SMS to the numbers
+        ' kept in email_library, and the next Start Day numbers a new day.
         Exec("update Order_Main set O_Status='1',Payment_Flag='1' where operation_day=@p0 and Operation_Day_Order_ID=@p1", Today, orderId)
-        eod.CB_Send_SMS.Checked = False
+        Dim mobile = "961" & DateTime.Now.ToString("HHmmssff")
+        Exec("insert into email_library (Email,Mobile) values ('',@p0)", mobile)
+        Assert.True(eod.CB_Send_SMS.Visible)
+        eod.CB_Send_SMS.Checked = True
         shown = Ui.Click(eod.B_End_Day)
         Assert.Contains("END OF DAY Successfully Done!", shown)
+        Dim sms = Db.Scalar("select SMS_Body from Bulk_SMS_Details where Mobile_Number=@p0", mobile)
+        Assert.NotNull(sms)
+        Assert.StartsWith("Total Sales:", sms.ToString())
+        Assert.Contains("Total Expenses:", sms.ToString())
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from operation_day where status='0'")))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from operation_Shift where status='0'")))
         Assert.Equal("Start Day", main.MI_Start_Day.Text)
@@ -233,6 +241,45 @@ Public Class PartGTests
         Ui.Run(Sub() v.B_CLOSE.PerformClick())
         Assert.Equal(80D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
+    End Sub
+
+    <Fact>
+    Public Sub G2_ReceiptVoucher_DynamicLayout_ShowsTheReport_AndMailsItAsPdf()
+        ' The local SMTP server the program sends to ("SMTP Server" / "SMTP Port"), printing what it gets.
+        Dim port = System.Configuration.ConfigurationManager.AppSettings.Get("SMTP Port")
+        Dim smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim client = Unique("RVM")
+        Dim email = client.ToLower() & "@example.com"
+        Dim cid = NewClient(client, 0D)
+        Exec("update Clients set Email=@p0 where ID=@p1", email, cid)
+        EnsureMainWithDay()
+        Dim layouts = Forms.Frm_Main.Dynamic_Print_Layouts
+        Dim pdf As String
+        Try
+            Threading.Thread.Sleep(1500)
+            Forms.Frm_Main.Dynamic_Print_Layouts = "1"
+            Dim v = OpenReceiptVoucher(client)
+            AddPayment(v, "12")
+            Ui.Click(v.B_Save_Close)
+            Dim d = Forms.Frm_Print_Receipt_Dynamic
+            Assert.True(d.Visible)
+            Assert.Equal(email, d.Email)
+            Shot("g2_dynamic")
+            Dim shown = Ui.Click(d.Button1)
+            Assert.Empty(shown)
+            pdf = d.file_name_dir
+            Assert.True(IO.File.Exists(pdf))
+            Assert.False(d.Visible)
+        Finally
+            Forms.Frm_Main.Dynamic_Print_Layouts = layouts
+            Threading.Thread.Sleep(500)
+            smtp.Kill()
+        End Try
+        Dim got = smtp.StandardOutput.ReadToEnd()
+        Assert.Contains("Subject: POS - Receipt Voucher", got)
+        Assert.Contains(email, got)
+        Assert.Contains(IO.Path.GetFileName(pdf), got)
     End Sub
 
 #End Region
@@ -351,6 +398,387 @@ Public Class PartGTests
         Ui.Run(Sub() Forms.Frm_Print_Payment_Voucher.Close())
         Assert.Equal(350D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where Receipt_Number=@p0", pv)))
+    End Sub
+
+#End Region
+
+#Region "G7 supplier credit note"
+
+    <Fact>
+    Public Sub G7_SupplierCreditNote_LowersTheBalance_WithStatementAndAdjustment()
+        Dim supplier = Unique("CNS")
+        Dim sid = NewSupplier(supplier, 150.5D)
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.MI_Account_Credit_Note)
+        Dim f = Forms.Frm_Operations_Supplier_Credit_Note
+        Assert.True(f.Visible)
+
+        ' The amount is mandatory.
+        Dim shown = Ui.Click(f.B_Save_Close)
+        Assert.Contains("Amount is mandatory", shown)
+
+        Ui.Click(f.BP_Load)
+        PickInLookUp(supplier)
+        Assert.Equal(supplier, f.T_Name.Text)
+        Assert.Equal(sid, f.Ref_ID)
+        Ui.Run(Sub()
+                   f.T_Amount.Text = "20.25"
+                   f.T_Reason.Text = "Damaged goods"
+               End Sub)
+        Shot("g7_credit_note")
+        shown = Ui.Click(f.B_Save_Close)
+        Assert.Contains("Credit Note Saved Successfully", shown)
+        Assert.Equal(130.25D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(20.25D, Num(Db.Scalar("select Debit from Supplier_Statement where S_ID=@p0 and Reference='CREDIT NOTE'", sid)))
+        Dim adj = Db.Query("select Credit,Debit,Reason,Adjustment_Type from Adjustments where Ref_Id=@p0 and Ref='Supplier'", sid)
+        Assert.Equal(1, adj.Rows.Count)
+        Assert.Equal(20.25D, Num(adj.Rows(0)(0)))
+        Assert.Equal("Damaged goods", adj.Rows(0)(2).ToString())
+    End Sub
+
+#End Region
+
+#Region "G8 new expense (optionally paying the supplier), G9 delete an expense"
+
+    Private Shared Function NewExpense(supplier As String) As POS.Frm_Operations_Expenses_New
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.B_New_Expense)
+        Dim f = Forms.Frm_Operations_Expenses_New
+        Ui.Click(f.BP_Load_Client)
+        PickInLookUp(supplier)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub G8_Expense_IsBookedToTheSupplier_AndCanBePaidAtOnce()
+        Dim supplier = Unique("EXS")
+        Dim sid = NewSupplier(supplier, 200D)
+        Dim f = NewExpense(supplier)
+        Assert.True(f.Visible)
+        Assert.Equal(sid, f.T_S_ID.Text)
+        Dim eid = f.T_E_ID.Text
+
+        ' The amount is mandatory.
+        Dim shown = Ui.Run(Sub()
+                               f.CB_Expense_Type.Text = "Rent"
+                               f.T_AMOUNT_USD.Text = ""
+                               f.T_AMOUNT_LBP.Text = ""
+                               f.Button3.PerformClick()
+                           End Sub)
+        Assert.Contains("Amount Is Mandatory", shown)
+
+        shown = Ui.Run(Sub()
+                           f.CB_Expense_Type.Text = "Rent"
+                           f.T_AMOUNT_USD.Text = "35"
+                           f.T_Remarks.Text = "December rent"
+                           f.CB_Settle_Payment.Checked = False
+                           f.Button3.PerformClick()
+                       End Sub)
+        Assert.Contains("Expense Item Successfully Saved", shown)
+        Dim ex = Db.Query("select Total,S_ID,Expense_Type,Remarks,delete_flag from Expenses where E_ID=@p0", eid)
+        Assert.Equal(1, ex.Rows.Count)
+        Assert.Equal(35D, CDec(ex.Rows(0)(0)))
+        Assert.Equal(sid, ex.Rows(0)(1).ToString())
+        Assert.Equal("Rent", ex.Rows(0)(2).ToString())
+        Assert.Equal(235D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(235D, Num(Db.Scalar("select balance_after from Supplier_Statement where S_ID=@p0 and Reference='EXPENSE' and R_ID=@p1", sid, eid)))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Setup_Expense where Expense='Rent'")))
+        Assert.False(f.Visible)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Expenses where E_ID=@p0", eid)))
+
+        ' A second expense, settled at once: the payment voucher opens with the expense and its amount.
+        f = NewExpense(supplier)
+        Dim eid2 = f.T_E_ID.Text
+        Assert.NotEqual(eid, eid2)
+        Ui.Run(Sub()
+                   f.CB_Expense_Type.Text = "Electricity"
+                   f.T_AMOUNT_USD.Text = "40"
+                   f.CB_Settle_Payment.Checked = True
+                   f.Button3.PerformClick()
+               End Sub)
+        Assert.Equal(275D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Dim pay = Forms.Frm_Accounts_Supplier_Payment
+        Assert.True(pay.Visible)
+        Assert.Equal(eid2, pay.E_ID)
+        Assert.Equal("40", pay.T_AMOUNT_Main.Text)
+        Ui.Run(Sub() pay.B_Add.PerformClick())
+        shown = Ui.Click(pay.B_Save_Close)
+        Assert.DoesNotContain(shown, Function(m) m.Contains("Failed"))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where E_ID=@p0 and S_ID=@p1", eid2, sid)))
+        Assert.Equal(235D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        ' The expense voucher prints on A4 ("Print Voucher" = A4) with the expense number and type.
+        Assert.Equal("Electricity", Db.Scalar("select Address from Z_Receipt where Invoice_Id=@p0", eid2).ToString())
+        Assert.True(Forms.Frm_Print_Payment_Voucher_A4.Visible)
+        Shot("g8_expense_voucher")
+        Ui.Run(Sub() Forms.Frm_Print_Payment_Voucher_A4.Close())
+    End Sub
+
+    <Fact>
+    Public Sub G9_DeleteExpense_AsksFirst_ThenFlagsItAndGivesTheSupplierBalanceBack()
+        Dim supplier = Unique("DXS")
+        Dim sid = NewSupplier(supplier, 100D)
+        Dim f = NewExpense(supplier)
+        Dim eid = f.T_E_ID.Text
+        Ui.Run(Sub()
+                   f.CB_Expense_Type.Text = "Cleaning"
+                   f.T_AMOUNT_USD.Text = "30"
+                   f.CB_Settle_Payment.Checked = False
+                   f.Button3.PerformClick()
+               End Sub)
+        Assert.Equal(130D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+
+        Ui.Click(Forms.Frm_Main.MI_Delete_Expense)
+        Dim d = Forms.Frm_Operation_Delete_Expense
+        Ui.Run(Sub()
+                   d.T_E_ID.Text = eid
+                   d.B_Search_Expense.PerformClick()
+               End Sub)
+        Assert.Equal(2, d.DG.RowCount)
+        Assert.Equal(eid, d.DG(1, 0).Value.ToString())
+        Shot("g9_delete_expense")
+
+        ' Answered No: nothing changes.
+        Ui.Answers.Enqueue(DialogResult.No)
+        ClickRow(d, d.DG, "DG_CellContentClick", 0)
+        Assert.Equal("0", Db.Scalar("select delete_flag from Expenses where E_ID=@p0", eid).ToString().Trim())
+
+        ClickRow(d, d.DG, "DG_CellContentClick", 0)
+        Assert.Equal("1", Db.Scalar("select delete_flag from Expenses where E_ID=@p0", eid).ToString().Trim())
+        Assert.Equal(100D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(30D, Num(Db.Scalar("select Credit from Supplier_Statement where S_ID=@p0 and Reference='DELETE EXPENSE' and R_ID=@p1", sid, eid)))
+        ' The list no longer shows it.
+        Assert.Equal(1, d.DG.RowCount)
+    End Sub
+
+#End Region
+
+#Region "G10 balance adjustments"
+
+    Private Shared Function OpenAdjustment(type As String) As POS.Frm_Operations_Adjustments_New
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.AdjustmentNewToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Adjustments_New
+        Ui.Run(Sub() f.CB_Type.Text = type)
+        Return f
+    End Function
+
+    Private Shared Function SaveAdjustment(f As POS.Frm_Operations_Adjustments_New, debit As Boolean, amount As String, reason As String) As List(Of String)
+        Return Ui.Run(Sub()
+                          If debit Then f.RB_DR.Checked = True Else f.RB_CR.Checked = True
+                          f.T_Amount.Text = amount
+                          f.T_Reason.Text = reason
+                          f.B_Save_Close.PerformClick()
+                      End Sub)
+    End Function
+
+    <Fact>
+    Public Sub G10_Adjustments_ForAClient_AnAccount_AndABankAccount()
+        Dim client = Unique("ADC")
+        Dim cid = NewClient(client, 10D)
+        Dim supplier = Unique("ADS")
+        Dim sid = NewSupplier(supplier, 300D)
+        Dim bank = Unique("ADB")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+
+        ' Client, debit: the balance grows.
+        Dim f = OpenAdjustment("Client")
+        Dim shown = Ui.Click(f.B_Save_Close)
+        Assert.Contains("Debit Or Credit Type should be selected", shown)
+        shown = SaveAdjustment(f, True, "12.5", "Opening balance")
+        Assert.Contains("Client is mandatory", shown)
+        Ui.Click(f.BP_Load)
+        PickInLookUp(client)
+        Assert.Equal(client, f.T_Name.Text)
+        Shot("g10_adjustment")
+        shown = SaveAdjustment(f, True, "12.5", "Opening balance")
+        Assert.Contains("Adjustment Saved Successfully", shown)
+        Assert.Equal(22.5D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(12.5D, Num(Db.Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Adjustment'", cid)))
+        Assert.Equal(12.5D, Num(Db.Scalar("select Debit from Adjustments where Ref='Client' and Ref_Id=@p0", cid)))
+
+        ' Account, credit: the supplier balance grows.
+        f = OpenAdjustment("Account")
+        Ui.Click(f.BP_Load)
+        PickInLookUp(supplier)
+        shown = SaveAdjustment(f, False, "45", "Missing invoice")
+        Assert.Contains("Adjustment Saved Successfully", shown)
+        Assert.Equal(345D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(45D, Num(Db.Scalar("select Credit from Supplier_Statement where S_ID=@p0 and Reference='Adjustment'", sid)))
+        Assert.Equal(45D, Num(Db.Scalar("select Credit from Adjustments where Ref='Account' and Ref_Id=@p0", sid)))
+
+        ' Bank account, credit: picked in Frm_Lookup_Bank_Account; the balance falls, with a bank history line.
+        f = OpenAdjustment("Bank Account")
+        Ui.Click(f.BP_Load)
+        Dim lk = Forms.Frm_Lookup_Bank_Account
+        Assert.True(lk.Visible)
+        Ui.Click(lk.BP_Button2)
+        ClickRow(lk, lk.DG, "DG_CellContentClick", RowOf(lk.DG, 2, bank))
+        Assert.False(lk.Visible)
+        Assert.Equal(bid, f.Ref_ID)
+        shown = SaveAdjustment(f, False, "250", "Bank charges")
+        Assert.Contains("Adjustment Saved Successfully", shown)
+        Assert.Equal(750D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Dim h = Db.Query("select Credit,Balance_Before,Balance_After,Reference from Bank_History where A_ID=@p0", bid)
+        Assert.Equal(1, h.Rows.Count)
+        Assert.Equal(250D, Num(h.Rows(0)(0)))
+        Assert.Equal(750D, Num(h.Rows(0)(2)))
+    End Sub
+
+#End Region
+
+#Region "G11 cancel a receipt or payment voucher"
+
+    <Fact>
+    Public Sub G11_CancelReceiptVoucherLine_AndPaymentVoucherLine_ReverseTheirBookings()
+        ' A receipt voucher of 70 cash from a client, and a payment voucher of 90 cash to a supplier.
+        Dim client = Unique("CRV")
+        Dim cid = NewClient(client, 100D)
+        Dim v = OpenReceiptVoucher(client)
+        Dim receipt = v.T_Receipt_Number.Text
+        AddPayment(v, "70")
+        v.CB_Print_Voucher.Checked = False
+        Ui.Click(v.B_Save_Close)
+        Assert.Equal(30D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Dim supplier = Unique("CPV")
+        Dim sid = NewSupplier(supplier, 400D)
+        Dim p = OpenPaymentVoucher(supplier)
+        Dim pv = p.T_Receipt_Number.Text
+        AddSupplierPayment(p, "90", p.RB_Cashier)
+        p.CB_Print_Voucher.Checked = False
+        Ui.Click(p.B_Save_Close)
+        Assert.Equal(310D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Dim cash = Num(Db.Scalar("select top 1 Cashier_Cash from funds order by ID desc"))
+
+        Ui.Click(Forms.Frm_Main.MI_Operations_Adjustment_CancelRVPV)
+        Dim f = Forms.Frm_Operations_Adjustment_RV_PV
+        Ui.Run(Sub()
+                   f.RB_C_RV.Checked = True
+                   f.T_Name.Text = client
+                   f.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(2, f.DG.RowCount)
+        Shot("g11_cancel_rv")
+        ' Answered No: nothing changes.
+        Ui.Answers.Enqueue(DialogResult.No)
+        ClickRow(f, f.DG, "DG_CellContentClick", 0)
+        Assert.Equal(30D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+
+        Dim shown = Ui.Run(Sub() ClickRow(f, f.DG, "DG_CellContentClick", 0))
+        Assert.Contains("Adjusted Successfully", shown)
+        Assert.Equal("1", Db.Scalar("select Cancel_flag from Payment_Details where Receipt_Number=@p0", receipt).ToString().Trim())
+        Assert.Equal(100D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Assert.Equal(70D, Num(Db.Scalar("select Debit from Client_Statement where C_ID=@p0 and Reference='Return RV'", cid)))
+        Assert.Equal(cash - 70D, Num(Db.Scalar("select top 1 Cashier_Cash from funds order by ID desc")))
+        Assert.Equal(1, f.DG.RowCount)
+
+        Ui.Run(Sub()
+                   f.RB_Ex_PV.Checked = True
+                   f.T_Name.Text = supplier
+                   f.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(2, f.DG.RowCount)
+        shown = Ui.Run(Sub() ClickRow(f, f.DG, "DG_CellContentClick", 0))
+        Assert.Contains("Adjusted Successfully", shown)
+        Assert.Equal("1", Db.Scalar("select Cancel_flag from Supplier_Payment_Details where Receipt_Number=@p0", pv).ToString().Trim())
+        Assert.Equal(400D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(90D, Num(Db.Scalar("select Credit from Supplier_Statement where S_ID=@p0 and Reference='Return PV'", sid)))
+        Assert.Equal(cash + 20D, Num(Db.Scalar("select top 1 Cashier_Cash from funds order by ID desc")))
+    End Sub
+
+#End Region
+
+#Region "G12 funds management"
+
+    Private Shared Function Funds() As DataRow
+        Return Db.Query("select top 1 Safe_Cash,Cashier_Cash,Safe_Cheques,Cashier_Cheques from funds order by ID desc").Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub G12_Funds_TransferCashierToSafe_AdjustTheSafe_AndMoveCashToABankAccount()
+        Dim bank = Unique("FNB")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,500,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+        EnsureMainWithDay()
+        Dim before = Funds()
+        Ui.Click(Forms.Frm_Main.MI_Setup_Funds)
+        Dim f = Forms.Frm_Setup_Funds
+        Assert.True(f.Visible)
+        Assert.Equal(Num(before(0)), CDec(f.T_Safe_Cash_Balance.Text))
+        Assert.Equal(Num(before(1)), CDec(f.T_Cashier_Balance_USD.Text))
+        Shot("g12_funds")
+
+        ' Transfer: an option is mandatory; then 25 cash from the cashier to the safe.
+        Ui.Click(f.BP_Button2)
+        Assert.True(f.B_Transfer.Visible)
+        Dim shown = Ui.Run(Sub()
+                               f.T_Transfer_Amount.Text = "25"
+                               f.B_Transfer.PerformClick()
+                           End Sub)
+        Assert.Contains("Transfer Option is mandatory", shown)
+        shown = Ui.Run(Sub()
+                           f.RB_Cashier_Safe_Cash.Checked = True
+                           f.T_Transfer_Amount.Text = "25"
+                           f.T_Notes_Transfer.Text = "Evening drop"
+                           f.B_Transfer.PerformClick()
+                       End Sub)
+        Assert.Contains("Amount Successfully transferred", shown)
+        Dim now1 = Funds()
+        Assert.Equal(Num(before(1)) - 25D, Num(now1(1)))
+        Assert.Equal(Num(before(0)) + 25D, Num(now1(0)))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Fund_Statement where Action='Transfer Cashier to Safe' and Notes='Evening drop'")))
+        Ui.Click(f.BP_Back)
+
+        ' Adjustment: a note is mandatory; then 100 cash added to the safe.
+        Ui.Click(f.BP_B3)
+        shown = Ui.Run(Sub()
+                           f.RB_DR_CASH.Checked = True
+                           f.T_Adjustment_Amount.Text = "100"
+                           f.T_Notes_Adjustment.Text = ""
+                           f.Button9.PerformClick()
+                       End Sub)
+        Assert.Contains("Adjustment Note is mandatory", shown)
+        shown = Ui.Run(Sub()
+                           f.T_Notes_Adjustment.Text = "Owner deposit"
+                           f.Button9.PerformClick()
+                       End Sub)
+        Assert.Contains("Amount Successfully Adjusted", shown)
+        Dim now2 = Funds()
+        Assert.Equal(Num(now1(0)) + 100D, Num(now2(0)))
+        Assert.Equal(Num(now1(1)), Num(now2(1)))
+        Ui.Click(f.BP_)
+
+        ' Cash to a bank account, from the safe.
+        Ui.Click(f.BP_B2)
+        Assert.Contains(bank, f.CB_Account.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+        shown = Ui.Run(Sub()
+                           f.CB_Account.SelectedItem = bank
+                           f.RB_CA_Safe.Checked = True
+                           f.T_CA_Transfer_Amount.Text = "50"
+                           f.T_CA_Transfer_Notes.Text = "Bank deposit"
+                           f.Button10.PerformClick()
+                       End Sub)
+        Assert.Contains("Amount Successfully transferred", shown)
+        Assert.Equal(550D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(50D, Num(Db.Scalar("select Debit from Bank_History where A_ID=@p0 and Reference='Transfer Cash'", bid)))
+        Assert.Equal(Num(now2(0)) - 50D, Num(Funds()(0)))
+        Ui.Run(Sub() f.Button5.PerformClick())
+    End Sub
+
+#End Region
+
+#Region "Amount in words (ToWord / CurrencyInfo) on vouchers"
+
+    <Fact>
+    Public Sub AmountInWords_Units_Teens_Scales_Cents_AndTheCurrency()
+        Dim usd = New POS.CurrencyInfo(POS.CurrencyInfo.Currencies.USD)
+        Dim lbp = New POS.CurrencyInfo(POS.CurrencyInfo.Currencies.LBP)
+        Assert.Equal("One US Dollar", New POS.ToWord(1D, usd).ConvertToEnglish())
+        Assert.Equal("Zero US Dollars and One Cent", New POS.ToWord(0.01D, usd).ConvertToEnglish())
+        Assert.Equal("Nineteen US Dollars and Ninety-Nine Cents", New POS.ToWord(19.99D, usd).ConvertToEnglish())
+        Assert.Equal("One Thousand Two Hundred Thirty-Four US Dollars and Fifty-Six Cents", New POS.ToWord(1234.56D, usd).ConvertToEnglish())
+        Assert.Equal("One Million Five Hundred Thousand Lebanese Pounds", New POS.ToWord(1500000D, lbp).ConvertToEnglish())
+        Assert.Equal("Two Hundred Five US Dollars", New POS.ToWord(205.004D, usd).ConvertToEnglish())
     End Sub
 
 #End Region

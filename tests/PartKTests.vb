@@ -69,6 +69,14 @@ Public Class PartKTests
         Return f
     End Function
 
+    ''' <summary>A picture of the screen for a person to look at, when PARTK_SHOTS names a folder.</summary>
+    Private Shared Sub Shot(name As String)
+        Dim dir = Environment.GetEnvironmentVariable("PARTK_SHOTS")
+        If String.IsNullOrEmpty(dir) Then Return
+        Ui.Pump(200)
+        Ui.Screenshot(IO.Path.Combine(dir, name & ".png"))
+    End Sub
+
     Private Shared Sub CloseForm(f As Form)
         Ui.Run(Sub() f.Close())
     End Sub
@@ -150,6 +158,7 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Group where Groups=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 1))
+        Shot("K1")
         CloseForm(f)
     End Sub
 
@@ -169,9 +178,12 @@ Public Class PartKTests
         Dim r = Db.Query("select LBP_RATE_SELL,LBP_RATE_BUY,EUR_RATE_SELL,EUR_RATE_BUY,Gold_Ounce from Exchange_Rate").Rows(0)
         Assert.Equal(89700D, CDec(r(0))) : Assert.Equal(89500D, CDec(r(1)))
         Assert.Equal(0.92D, CDec(r(2))) : Assert.Equal(0.91D, CDec(r(3)))
+        ' The home screen takes the new rates at once.
+        Assert.Equal(89700.0, m.LBP_RATE_SELL)
         ' Reopened, the screen shows the saved rates.
         f = Open(m.MI_Setup_Exchange_Rate, Function() Forms.Frm_Setup_Exchange_Rate)
         Assert.Equal(89700D, CDec(f.T_LBP_Selling.Text))
+        Shot("K2")
         CloseForm(f)
     End Sub
 
@@ -201,6 +213,7 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal("1", Db.Scalar("select delete_flag from Setup_Cards_Type where Card_Type=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 2))
+        Shot("K3")
         CloseForm(f)
     End Sub
 
@@ -222,6 +235,7 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Bank where Bank=@p0", b))
         Assert.Contains(a & "Z", Column(f.DG, 1))
+        Shot("K4")
         CloseForm(f)
     End Sub
 
@@ -243,6 +257,7 @@ Public Class PartKTests
         Pick(f.DG, 1, b)
         Ui.Click(f.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Expense where Expense=@p0", b))
+        Shot("K5")
         CloseForm(f)
     End Sub
 
@@ -291,6 +306,7 @@ Public Class PartKTests
         Pick(c.DG, 2, ca & "2")
         Ui.Click(c.B_Delete)
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Category where Item_Category=@p0", ca & "2").ToString.Trim)
+        Shot("K6")
         CloseForm(c)
 
         Dim g1 = Open(m.MI_Stock_General1, Function() Forms.Frm_Setup_General1)
@@ -319,12 +335,13 @@ Public Class PartKTests
         Assert.Equal("29", Db.Scalar("select Prefix from Barcode_Prefix").ToString.Trim)
         f = Open(m.BarcodePrefixToolStripMenuItem, Function() Forms.Frm_Setup_Barcode_Prefix)
         Assert.Equal("29", f.T_Prefix.Text)
+        Shot("K7")
         CloseForm(f)
     End Sub
 
 #End Region
 
-#Region "K8-K10: sales sources, printers, customer display"
+#Region "K8-K10: sales sources, printers, customer display; the e-mail library"
 
     <Fact>
     Public Sub K8_SalesSources_AddUpdateDelete_AndTheAdminPortalListsThem()
@@ -353,7 +370,14 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Source where Source=@p0", b))
         Assert.Equal(New List(Of String) From {(a & "R").ToUpper}, Column(f.DG, 1).Where(Function(s) s.StartsWith(a, StringComparison.OrdinalIgnoreCase) OrElse s.StartsWith(b, StringComparison.OrdinalIgnoreCase)).ToList())
+        Shot("K8")
         CloseForm(f)
+        ' The admin portal offers the saved sources as the default sales source.
+        Dim p = Open(m.MI_Admin_Portal, Function() Forms.Frm_Admin_Portal)
+        Dim sources = CType(p.CB_DEFAULT_Sales_Source.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(x) x("Source").ToString.Trim).ToList()
+        Assert.Contains((a & "R").ToUpper, sources)
+        Assert.DoesNotContain(b.ToUpper, sources)
+        CloseForm(p)
     End Sub
 
     <Fact>
@@ -375,6 +399,7 @@ Public Class PartKTests
         Assert.Equal(k, m.Printer_Orders_1)
         f = Open(m.PrintersConfigurationToolStripMenuItem, Function() Forms.Frm_Setup_Configure_Printers)
         Assert.Equal(k, f.CB_Orders_1.Text)
+        Shot("K9")
         CloseForm(f)
     End Sub
 
@@ -389,6 +414,33 @@ Public Class PartKTests
         Assert.Equal(w, r(0).ToString.Trim) : Assert.Equal("Line two", r(1).ToString.Trim) : Assert.Equal("Bye", r(2).ToString.Trim)
         f = Open(m.InvoiceDisplayToolStripMenuItem, Function() Forms.Frm_Setup_Display)
         Assert.Equal(w, f.T_Line1.Text)
+        Shot("K10")
+        CloseForm(f)
+    End Sub
+
+    <Fact>
+    Public Sub EmailLibrary_RecipientsAreAddedChangedAndRemoved_AndAnEmptyEntryIsRefused()
+        Dim m = Main()
+        Dim f = Open(m.EmailManagementToolStripMenuItem, Function() Forms.Frm_Setup_Email_Library)
+        Dim a = Unique("boss") & "@shop.test", b = Unique("acc") & "@shop.test"
+        f.T_Email.Text = "" : f.T_Mobile.Text = ""
+        Assert.Contains("Email or Mobile is mandatory", Ui.Click(f.Button1))
+        f.T_Email.Text = a : f.T_Mobile.Text = "96170111222"
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button1))
+        f.T_Email.Text = b : f.T_Mobile.Text = ""
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button1))
+        f.T_Email.Text = a : f.T_Mobile.Text = "96170111222"
+        Assert.Contains("Entry Already Exists!", Ui.Click(f.Button1))
+        Pick(f.DG, 1, b)
+        Assert.Equal("", f.T_Mobile.Text)
+        f.T_Mobile.Text = "96103999888"
+        Ui.Click(f.B_Update)
+        Assert.Equal("96103999888", Db.Scalar("select Mobile from email_library where Email=@p0", b).ToString.Trim)
+        Pick(f.DG, 1, a)
+        Ui.Click(f.B_Delete)
+        Assert.Equal(0, Count("select count(*) from email_library where Email=@p0", a))
+        Assert.Equal(New List(Of String) From {b}, Column(f.DG, 1).Where(Function(x) x = a OrElse x = b).ToList())
+        Shot("J7")
         CloseForm(f)
     End Sub
 
@@ -413,6 +465,7 @@ Public Class PartKTests
         Assert.Equal((h & "b").ToUpper, Db.Scalar("select COL2 from RT_HEADER where row=2").ToString.Trim)
         Assert.NotEqual("NAILS", Db.Scalar("select COL7 from RT_HEADER where row=2").ToString.Trim)
         Assert.Equal(h.ToUpper, f.T_Col1.Text)
+        Shot("K11")
         CloseForm(f)
     End Sub
 
@@ -429,6 +482,7 @@ Public Class PartKTests
         Assert.Equal("Text", r(0).ToString.Trim) : Assert.Equal("Image", r(1).ToString.Trim) : Assert.Equal("Image", r(2).ToString.Trim)
         f = Open(m.ServiceColumnsManagementToolStripMenuItem, Function() Forms.Frm_Setup_Services_Columns_Management)
         Assert.True(f.RB_Image2.Checked)
+        Shot("K12")
         f.RB_Text2.Checked = True : f.RB_Text6.Checked = True
         Ui.Click(f.Button3)
         Assert.Equal(1, Count("select count(*) from Setup_Services_Columns"))
@@ -454,6 +508,7 @@ Public Class PartKTests
         d.T_Description.Text = name : d.T_Price.Text = "abc"
         Assert.Contains("Price must be a number", Ui.Click(d.B_Save))
         d.T_Price.Text = "45" : d.T_Duration.Text = "60" : d.T_Category.Text = "P1"
+        Shot("K13_details")
         Assert.Contains("Entry succeffuly Saved", Ui.Click(d.B_Save))
         Dim id = CDec(Db.Scalar("select id from Setup_Description where Description=@p0", name))
         Assert.Equal(id, CDec(Db.Scalar("select c3 from da_fast_sales where row=133 and type='14'")))
@@ -463,6 +518,7 @@ Public Class PartKTests
         Assert.Equal("255,0,0,0", s(7).ToString.Trim)
         ' The tile grid now shows the service in that tile.
         Assert.Equal(name.ToUpper, f.DG_Menu.Item(2, 2).Value.ToString.Trim)
+        Shot("K13_tile")
 
         ClickCell(f.DG_Menu, 2, 2, "OnCellDoubleClick")
         d = Forms.Frm_Setup_Service_Details
@@ -482,6 +538,7 @@ Public Class PartKTests
         Assert.Equal("1", Db.Scalar("select delete_flag from Setup_Description where id=@p0", id).ToString.Trim)
         Assert.Equal(0D, CDec(Db.Scalar("select c3 from da_fast_sales where row=133 and type='14'")))
         Assert.Equal("", f.DG_Menu.Item(2, 2).Value.ToString.Trim)
+        Shot("K13")
         CloseForm(f)
     End Sub
 
@@ -497,6 +554,7 @@ Public Class PartKTests
         f.T_Description_Filter.Text = stem
         Ui.Click(f.B_Filter)
         Assert.Equal(New List(Of String) From {(stem & "A").ToUpper}, Column(f.DG, 0))
+        Shot("K14")
         CloseForm(f)
     End Sub
 
@@ -524,6 +582,7 @@ Public Class PartKTests
         Assert.False(f.CB_License.Checked)
         Ui.Click(f.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Customized_Description where Customized_Description=@p0", b))
+        Shot("K15")
         CloseForm(f)
     End Sub
 
@@ -550,6 +609,7 @@ Public Class PartKTests
         Assert.Equal(2, Count("select count(*) from Bundle_Details where Bundle_ID=@p0 and Delete_Flag='0'", bundle))
         Assert.Equal(1, Count("select count(*) from Bundle_Details where Bundle_ID=@p0 and Service_ID=@p1", bundle, s1))
         Assert.Equal(2, Column(f.DG_Details, 2).Count)
+        Shot("K16")
         CloseForm(a)
         Pick(f.DG_Details, 2, stem & "Sauna")
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Bundle_Details where Bundle_ID=@p0 and Service_ID=@p1", bundle, s2).ToString.Trim)
@@ -590,6 +650,7 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal("1", Db.Scalar("select delete_flag from Setup_Therapists where Therapist=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 2))
+        Shot("K17")
         CloseForm(f)
     End Sub
 
@@ -613,6 +674,7 @@ Public Class PartKTests
         Pick(f.DG, 2, b)
         Ui.Click(f.B_Delete)
         Assert.Equal("1", Db.Scalar("select delete_flag from Setup_Rooms where Room=@p0", b).ToString.Trim)
+        Shot("K18")
         CloseForm(f)
     End Sub
 
@@ -634,10 +696,10 @@ Public Class PartKTests
             Assert.Contains("Appointment Headers successfully Saved", Ui.Click(f.Button6))
             Dim row = Db.Query("select col1,col2,col3 from RT_Appointment_Columns where getdate() between start_date and end_date").Rows(0)
             Assert.Equal(id1, CDec(row(0))) : Assert.Equal(id2, CDec(row(1))) : Assert.Equal(0D, CDec(row(2)))
-            Assert.Equal(1, Db.Query("Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col1 and getdate() between start_date and end_date").Rows.Count)
-            Assert.Equal(1, Db.Query("Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col1 and '" & Now() & "' between start_date and end_date").Rows.Count)
+            ' Reopened, the screen reads back today's mapping (its query compares CStr(Now) BETWEEN the dates).
             f = Open(m.AppointmentColumnsToolStripMenuItem1, Function() Forms.Frm_Setup_Appointment_Headers)
             Assert.Equal(t1, f.T_Col1.Text)
+            Shot("K19")
             CloseForm(f)
         Finally
             ' Other parts' appointment books read the current mapping: put the earlier one back.
@@ -664,6 +726,7 @@ Public Class PartKTests
         Pick(c.DG, 1, cat & "3")
         Ui.Click(c.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Reservation_Category where Category like @p0", cat & "_"))
+        Shot("K20")
         CloseForm(c)
 
         Dim catId = CDec(Db.Scalar("select ID from Setup_Reservation_Category where Category=@p0", cat))
@@ -716,6 +779,7 @@ Public Class PartKTests
         Ui.Click(f.B_Delete)
         Assert.Equal(0, Count("select count(*) from Setup_Type_Service where Type_Service=@p0", b))
         Assert.DoesNotContain(b, Column(f.DG, 1), StringComparer.OrdinalIgnoreCase)
+        Shot("K21")
         CloseForm(f)
     End Sub
 

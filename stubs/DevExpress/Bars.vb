@@ -46,7 +46,6 @@ Namespace DevExpress.XtraBars
         Public Property Caption As String
         Public Property Id As Integer
         Public Property Name As String
-        Public Property Enabled As Boolean = True
         Public Property ItemClickFireMode As BarItemEventFireMode
         Public Property PaintStyle As BarItemPaintStyle
         Public ReadOnly Property ImageOptions As New ImageOptions()
@@ -55,12 +54,12 @@ Namespace DevExpress.XtraBars
         Public Event ItemClick As ItemClickEventHandler
 
         Public Sub PerformClick()
-            If Enabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         ''' <summary>The menu entry that shows this item.</summary>
         Friend Overridable Function CreateMenuItem() As ToolStripMenuItem
-            Dim mi As New ToolStripMenuItem(Caption, ImageOptions.Image) With {.Enabled = Enabled}
+            Dim mi As New ToolStripMenuItem(Caption, ImageOptions.Image)
             AddHandler mi.Click, Sub(s, e) PerformClick()
             Return mi
         End Function
@@ -92,7 +91,7 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property LinksPersistInfo As New LinksInfo()
 
         Friend Overrides Function CreateMenuItem() As ToolStripMenuItem
-            Dim mi As New ToolStripMenuItem(Caption, ImageOptions.Image) With {.Enabled = Enabled}
+            Dim mi As New ToolStripMenuItem(Caption, ImageOptions.Image)
             For Each l As LinkPersistInfo In LinksPersistInfo
                 If l.Item IsNot Nothing Then mi.DropDownItems.Add(l.Item.CreateMenuItem())
             Next

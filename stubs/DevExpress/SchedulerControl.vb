@@ -116,12 +116,6 @@ Namespace DevExpress.XtraScheduler
             End Set
         End Property
 
-        Public ReadOnly Property SelectedAppointment As Appointment
-            Get
-                Return m_selectedApt
-            End Get
-        End Property
-
         Friend ReadOnly Property SelectedIntervalCore As TimeInterval
             Get
                 If m_selection Is Nothing Then

@@ -76,9 +76,6 @@ Namespace DevExpress.XtraScheduler
             If other Is Nothing Then Return False
             Return Start < other.End AndAlso other.Start < [End]
         End Function
-        Public Function Contains([date] As Date) As Boolean
-            Return [date] >= Start AndAlso [date] < [End]
-        End Function
         Public Overrides Function ToString() As String
             Return Start.ToString() & " - " & [End].ToString()
         End Function
@@ -439,7 +436,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         ''' <summary>Adds a new row for the appointment to the data source.</summary>
-        Public Sub Add(apt As Appointment)
+        Friend Sub Add(apt As Appointment)
             Dim bl = TryCast(SourceList(), IBindingList)
             If bl Is Nothing OrElse Not bl.AllowNew Then Return
             Write(Sub()
@@ -452,7 +449,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         ''' <summary>Removes the appointment's row from the data source.</summary>
-        Public Sub Remove(apt As Appointment)
+        Friend Sub Remove(apt As Appointment)
             Dim item = apt.SourceItem
             If item Is Nothing Then Return
             Write(Sub()
@@ -587,7 +584,7 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         ''' <summary>Re-reads both data sources on next use.</summary>
-        Public Sub RefreshData()
+        Friend Sub RefreshData()
             m_resources.MarkDirty()
             m_appointments.MarkDirty()
         End Sub

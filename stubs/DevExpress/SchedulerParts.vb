@@ -105,12 +105,6 @@ Namespace DevExpress.XtraScheduler.UI
             RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(name))
         End Sub
 
-        Public ReadOnly Property SourceAppointment As Appointment
-            Get
-                Return m_source
-            End Get
-        End Property
-
         Public ReadOnly Property EditedAppointmentCopy As Appointment
             Get
                 Return m_copy

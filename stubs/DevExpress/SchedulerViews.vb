@@ -58,7 +58,7 @@ Namespace DevExpress.XtraScheduler
         Public Property VisibleTimeSnapMode As Boolean
         Public Property ShowAllAppointmentsAtTimeCells As Boolean
         ''' <summary>Length of one time cell.</summary>
-        Public Property TimeScale As TimeSpan = TimeSpan.FromMinutes(30)
+        Friend Property TimeScale As TimeSpan = TimeSpan.FromMinutes(30)
         ''' <summary>Time of the first row on screen; setting it scrolls the view.</summary>
         Public Property TopRowTime As TimeSpan
             Get
@@ -246,21 +246,6 @@ Namespace DevExpress.XtraScheduler
             Appointment = apt
         End Sub
         Public ReadOnly Property Appointment As Appointment
-        Public ReadOnly Property Subject As String
-            Get
-                Return Appointment.Subject
-            End Get
-        End Property
-        Public ReadOnly Property Start As Date
-            Get
-                Return Appointment.Start
-            End Get
-        End Property
-        Public ReadOnly Property [End] As Date
-            Get
-                Return Appointment.End
-            End Get
-        End Property
     End Class
 
     ''' <summary>The popup shown while the mouse rests on an appointment; a handler may put its own Control in.</summary>

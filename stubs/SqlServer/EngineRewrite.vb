@@ -734,6 +734,8 @@ Namespace SqlServerStandIn
                     best = t
                 ElseIf t.IsNum AndAlso best.IsText Then
                     best = t
+                ElseIf t.IsText AndAlso best.IsText AndAlso best.Length <> -1 AndAlso (t.Length = -1 OrElse t.Length > best.Length) Then
+                    best = t
                 End If
             Next
             Return best
