@@ -65,6 +65,7 @@ Partial Class Frm_Accounts_Client_New
         '
         Me.L_Client_ID.Location = New System.Drawing.Point(12, 15)
         Me.L_Client_ID.Name = "L_Client_ID"
+        Me.L_Client_ID.Visible = False
         Me.L_Client_ID.Size = New System.Drawing.Size(125, 22)
         Me.L_Client_ID.Text = "Client ID"
         Me.L_Client_ID.AutoSize = False
@@ -332,6 +333,7 @@ Partial Class Frm_Accounts_Client_New
         '
         Me.B_Update.Location = New System.Drawing.Point(130, 358)
         Me.B_Update.Name = "B_Update"
+        Me.B_Update.Enabled = False
         Me.B_Update.Size = New System.Drawing.Size(110, 32)
         Me.B_Update.Text = "Update"
         Me.B_Update.UseVisualStyleBackColor = True
@@ -340,6 +342,7 @@ Partial Class Frm_Accounts_Client_New
         '
         Me.B_Delete.Location = New System.Drawing.Point(248, 358)
         Me.B_Delete.Name = "B_Delete"
+        Me.B_Delete.Enabled = False
         Me.B_Delete.Size = New System.Drawing.Size(110, 32)
         Me.B_Delete.Text = "Delete"
         Me.B_Delete.UseVisualStyleBackColor = True

@@ -414,10 +414,11 @@ Public Class Frm_LookUp
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Both Tb_LookUp_KeyPress and T_LookUp_KeyPress below handle T_LookUp.KeyPress with the same
-    ''' body. Each one runs on every key, Enter included.
+    ''' Same body as T_LookUp_KeyPress below, which handles T_LookUp.KeyPress; with both joined, Enter
+    ''' searched twice and the second search (on the closed lookup) turned the profile it had just
+    ''' opened into a new-client form.
     ''' </summary>
-    Private Sub Tb_LookUp_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_LookUp.KeyPress   ''''' Look Up
+    Private Sub Tb_LookUp_KeyPress(sender As Object, e As KeyPressEventArgs)   ''''' Look Up
         ' Character 39, the apostrophe, is swallowed at the keyboard. Pasted text does not pass
         ' through KeyPress and can still contain it.
         If Asc(e.KeyChar) = 39 Then

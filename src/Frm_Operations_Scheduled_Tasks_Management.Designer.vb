@@ -150,7 +150,7 @@ Partial Class Frm_Operations_Scheduled_Tasks_Management
         '
         'DG
         '
-        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG.BackgroundColor = System.Drawing.Color.White
         Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -78,7 +78,10 @@ Partial Public Class Frm_Operations_Stock_Update
         Catch
             PB_Gallery1.BackgroundImage = Nothing
         End Try
+        ' As the stock order screen does for a known item, the item's other barcodes are listed and
+        ' can be added to.
         Load_Multiple_Barcodes_Grid()
+        Panel3.Visible = True
         ' The detail panel starts disabled and opens for editing once an item is chosen.
         P_Details.Enabled = True
     End Sub

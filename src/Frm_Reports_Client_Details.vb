@@ -217,7 +217,7 @@ Public Class Frm_Reports_Client_Details
 
     End Sub
 
-    Private Sub T_Description_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub T_Description_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Description.KeyPress
 
         If Asc(e.KeyChar) = 39 Then
             e.Handled = True

@@ -13,7 +13,21 @@ Public Class Frm_Setup_Service_Details
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
 
-    Public Service_ID As String
+    Dim _Service_ID As String
+
+    ''' <summary>
+    ''' The id in the double-clicked tile. Set again while the window is open (another tile was
+    ''' double-clicked), it shows that tile's service at once.
+    ''' </summary>
+    Public Property Service_ID As String
+        Get
+            Return _Service_ID
+        End Get
+        Set(value As String)
+            _Service_ID = value
+            If con IsNot Nothing Then Load_Service()
+        End Set
+    End Property
 
     Dim Fore As String = "255,0,0,0"
     Dim Back As String = "255,255,255,255"
@@ -32,6 +46,10 @@ Public Class Frm_Setup_Service_Details
     End Function
 
     Sub Load_Service()
+        T_Description.Clear() : T_Price.Clear() : T_Cost_Price.Clear() : T_Duration.Clear()
+        T_Category.Clear() : T_Image_Location.Clear()
+        CB_Bundle.Checked = False : CB_Image.Checked = False
+        Fore = "255,0,0,0" : Back = "255,255,255,255"
         If Not Is_Existing() Then
             B_Delete.Visible = False
             CB_Discount.Checked = True
@@ -47,7 +65,7 @@ Public Class Frm_Setup_Service_Details
         adp.Fill(dt)
         con.Close()
         If dt.Rows.Count = 0 Then
-            Service_ID = ""
+            _Service_ID = ""
             Show_Colors()
             Return
         End If
@@ -157,7 +175,7 @@ Public Class Frm_Setup_Service_Details
                 con.Close()
             Else
                 con.Open()
-                Service_ID = CDec(cmd.ExecuteScalar()).ToString
+                _Service_ID = CDec(cmd.ExecuteScalar()).ToString
                 con.Close()
                 Place_In_Tile(Service_ID)
             End If

@@ -110,20 +110,23 @@ Public Class PartBTests
     End Function
 
     ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
+    ' Mono rebuilds AppSettings from its loaded configuration on every read, so the loaded
+    ' configuration's appSettings section is changed in memory and put back afterwards.
     Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
-        Dim settings = Configuration.ConfigurationManager.AppSettings
-        Dim ro = GetType(Specialized.NameObjectCollectionBase).GetProperty("IsReadOnly", BindingFlags.NonPublic Or BindingFlags.Instance)
-        ro.SetValue(settings, False)
+        Dim sysField = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim sys = sysField.GetValue(Nothing)
+        Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Configuration.Configuration))
+        Dim cfg = CType(cfgField.GetValue(sys), Configuration.Configuration)
         Dim old As New Dictionary(Of String, String)
         For i = 0 To pairs.Length - 2 Step 2
-            old(pairs(i)) = settings.Get(pairs(i))
-            settings.Set(pairs(i), pairs(i + 1))
+            old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
+            cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
         Next
         Try
             action()
         Finally
             For Each k In old.Keys
-                settings.Set(k, old(k))
+                cfg.AppSettings.Settings(k).Value = old(k)
             Next
         End Try
     End Sub
@@ -631,9 +634,7 @@ Public Class PartBTests
         ' A shop without reservations or helpers shows ITEM SEARCH on that home button.
         WithSettings(Sub() Ui.Click(Forms.Frm_Main.B_Reservations), "Reservations", "False", "Helper Module", "False")
         Dim f = Forms.Frm_Report_Items_Search
-        Dim seen As String = ""
-        WithSettings(Sub() seen = Configuration.ConfigurationManager.AppSettings.Get("Reservations") & "/" & Forms.Frm_Main.B_Reservations.Visible & "/" & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name)), "Reservations", "False", "Helper Module", "False")
-        Assert.True(f.Visible, seen)
+        Assert.True(f.Visible)
         Assert.True(f.B_Search_Other_Branches.Visible)
         ' The mistake: searching with nothing typed.
         Assert.Contains("Description or Barcode is mandatory", Ui.Click(f.B_Search))
@@ -653,6 +654,103 @@ Public Class PartBTests
         Assert.Equal(6D, CDec(f.DG.Rows(0).Cells("QTY").Value))
         Assert.Equal("Branch2", f.DG_ALL.Rows(0).Cells("Tenant").Value.ToString)
         Shot(f, "/tmp/partb_b10.png")
+    End Sub
+
+    ' The scale on the serial port: where the port cannot be opened the sale screen says so and the
+    ' weight is typed instead. (Mono's SerialPort sets the DTR line by ioctl when it opens a port, which
+    ' a pseudo-terminal refuses, so no scale can be attached on this machine.)
+    <Fact>
+    Public Sub B1_Scale_NotReachable_IsShown_AndTheWeightIsTyped()
+        Dim client = Unique("ScaleClient")
+        NewClient(client)
+        Dim bc = Unique("KG")
+        NewStock(bc, "Dates per kg " & bc, 10, 8, 4)
+        Dim f As POS.Frm_Operations_New = Nothing
+        WithSettings(Sub() f = OpenSale(client), "Scale Connection", "True", "COM_PORT", "/dev/null")
+        Assert.Equal("SCALE NOT-CONNECTED", f.L_Connection.Text)
+        Assert.True(f.L_Connection.Visible)
+        Scan(f, bc, "1.25")
+        Assert.Equal(1.25D, CDec(Db.Scalar("select Qty from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+        Assert.Equal(10D, CDec(Db.Scalar("select final_price from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+        Assert.Equal(8.75D, CDec(Db.Scalar("select QTY from Stock where Barcode=@p0", bc)))
+    End Sub
+
+    <Fact>
+    Public Sub B1_LineDiscount_InTheDiscountScreen_ChangesTheSoldLine()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim cream = f.DG_Details.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString.StartsWith("Cream"))
+        Dim lineId = cream.Cells(8).Value
+        Ui.Run(Sub()
+                   SelectRow(f.DG_Details, cream.Index)
+                   Handler(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
+               End Sub)
+        Dim d = Forms.Frm_Operation_Discount
+        Assert.True(d.Visible)
+        Assert.Equal("40.00", d.T_Price_Main.Text)
+        ' The mistake: the discount box emptied.
+        Ui.Run(Sub() d.T_Item_Discount.Text = "")
+        Assert.Contains("New Price and Item Discounts are Mandatory", Ui.Click(d.B_Set_Price))
+        Ui.Run(Sub()
+                   Handler(d, "T_Item_Discount_KeyPress", d.T_Item_Discount, New KeyPressEventArgs("2"c))
+                   d.T_Item_Discount.Text = "25"
+               End Sub)
+        Ui.Click(d.B_Set_Price)
+        Dim line = Db.Query("select Item_Discount,final_price from Order_Details where ID=@p0", lineId).Rows(0)
+        Assert.Equal(25D, CDec(line("Item_Discount")))
+        Assert.Equal(30D, CDec(line("final_price")))
+        Assert.Equal("50", f.T_Total.Text)
+    End Sub
+
+    <Fact>
+    Public Sub B1_LicensedService_NeedsARenewalDate_AndRecordsTheLicence()
+        Dim client = Unique("LicClient")
+        Dim cid = NewClient(client)
+        Dim service = Unique("Antivirus")
+        Exec("insert into Setup_Customized_Description (Customized_Description,License) values (@p0,'1')", service)
+        Dim f = OpenSale(client)
+        Ui.Run(Sub() f.CB_Set_Price.Checked = True)
+        Assert.True(f.P_Customized.Visible)
+        Ui.Run(Sub()
+                   f.CB_Customized_Description.SelectedItem = service
+                   f.T_Customized_Price.Text = "120"
+                   f.T_Customized_Cost_Price.Text = "70"
+               End Sub)
+        Dim pop = Forms.Frm_Popup_License_Date
+        Assert.True(pop.Visible)
+        Ui.Run(Sub() pop.Close())
+        ' The mistake: adding the licensed service before its renewal date is set.
+        Assert.Contains("Need to define License Renewal Date", Ui.Click(f.B_Add))
+        pop = Forms.Frm_Popup_License_Date
+        Ui.Run(Sub() pop.DTP_Renenwal_Date.Value = Today)
+        Assert.Contains("License Renewal Date should be in the future", Ui.Click(pop.B_Set_Price))
+        Dim renewal = Today.AddYears(1)
+        Ui.Run(Sub() pop.DTP_Renenwal_Date.Value = renewal)
+        Ui.Click(pop.B_Set_Price)
+        Ui.Click(f.B_Add)
+        Assert.Equal(1, f.DG_Submit_Order.Rows.Count)
+        Dim lic = Db.Query("select Description,Amount,Expiry_Date,Process_Flag from License_Details where C_ID=@p0", cid).Rows(0)
+        Assert.Equal(service, lic("Description").ToString)
+        Assert.Equal(120D, CDec(lic("Amount")))
+        Assert.Equal(renewal, CDate(lic("Expiry_Date")).Date)
+        Ui.Click(f.B_Submit_Order)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1 and Type='CUTOMIZED SERVICE' and final_price=120", f.O_ID, CDate(f.Entry_date))))
+    End Sub
+
+    ' B7 opens from the invoice lookup's RETURN FROM BRANCH and reaches the branches' database through
+    ' the cloud connection the settings build; its search needs a filter.
+    <Fact>
+    Public Sub B7_ReturnFromBranch_OpensOnTheCloudDatabase_AndAsksForAFilter()
+        EnsureMain()
+        Ui.Click(Forms.Frm_Main.B_Sales_Return)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Assert.True(look.B_Return_From_Branch.Visible)
+        Ui.Click(look.B_Return_From_Branch)
+        Dim b = Forms.Frm_Operations_Cloud_Return_From_Other_Branch
+        Assert.True(b.Visible)
+        Dim con2 = CType(GetType(POS.Frm_Operations_Cloud_Return_From_Other_Branch).GetField("Con2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b), SqlConnection)
+        Assert.Equal(Forms.Frm_Main.Connection_String_Cloud, con2.ConnectionString)
+        Assert.Contains("Invoice#, Client, or Barcode are mandatory", Ui.Click(b.B_Search))
     End Sub
 
 End Class

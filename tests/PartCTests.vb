@@ -23,7 +23,7 @@ Public Class PartCTests
     End Function
 
     Private Shared Function NewStock(barcode As String, description As String, price As Decimal, qty As Decimal, Optional category As String = "GEN") As Decimal
-        Exec("insert into Stock (Barcode,Description,Category,QTY,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,delete_Flag,Entry_Date) values (@p0,@p1,@p5,@p3,@p2,0,0,@p4,0,0,'0',GETDATE())", barcode, description, price, qty, price / 2, category)
+        Exec("insert into Stock (Barcode,Description,Category,QTY,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,delete_Flag,Entry_Date,Warehouse) values (@p0,@p1,@p5,@p3,@p2,0,0,@p4,0,0,'0',GETDATE(),@p6)", barcode, description, price, qty, price / 2, category, Configuration.ConfigurationManager.AppSettings.Get("Default Warehouse"))
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 
@@ -373,11 +373,16 @@ Public Class PartCTests
         Assert.Equal(client, v.T_Name_From.Text)
         Ui.Click(v.BP_Load_Client_To)
         PickInLookUp(friendName)
-        Dim shown = Ui.Run(Sub()
+        Dim shown As List(Of String)
+        Try
+            shown = Ui.Run(Sub()
                                v.T_AMOUNT.Text = "50"
                                v.T_REF.Text = reference
                                v.B_CASH.PerformClick()
                            End Sub)
+        Finally
+            If v.Visible Then Ui.Run(Sub() Forms.Frm_Operations_Gift_Voucher_New = Nothing)
+        End Try
         Dim vr = Db.Query("select C_ID_From,C_ID_To,Amount from Vouchers where Reference=@p0", reference)
         Assert.Equal(1, vr.Rows.Count)
         Assert.Equal(cid, CDec(vr.Rows(0)(0)))
@@ -485,6 +490,7 @@ Public Class PartCTests
     ' Operations > Consignment > Consignment Actions with the consignee picked and its lines loaded.
     Private Shared Function OpenActions(client As String) As POS.Frm_Operations_Consignment_Orders_Actions
         EnsureMain()
+        Ui.Run(Sub() Forms.Frm_Operations_Consignment_Orders_Actions = Nothing)
         Ui.Click(Forms.Frm_Main.ConsignmentActionsToolStripMenuItem1)
         Dim a = Forms.Frm_Operations_Consignment_Orders_Actions
         Ui.Click(a.BP_Load_Client)
@@ -538,6 +544,8 @@ Public Class PartCTests
             Assert.True(sale.Visible)
             Assert.Equal(tid.ToString, sale.C_ID)
             Assert.Equal(target, sale.T_Client_Name.Text)
+            ' The barcode was searched on the sales order, which took the single match.
+            Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1 and Description='Cufflinks'", CDec(sale.O_ID), CDate(sale.Entry_date))) + CInt(Db.Scalar("select count(*) from Order_Buffer where O_ID=@p0 and O_Date=@p1 and Description='Cufflinks'", CDec(sale.O_ID), CDate(sale.Entry_date))))
         Finally
             DropSalesScreen()
         End Try
@@ -659,6 +667,7 @@ Public Class PartCTests
     <Fact>
     Public Sub ConsignmentActions_RefuseNoClientNoTargetAndTooManyToSell()
         EnsureMain()
+        Ui.Run(Sub() Forms.Frm_Operations_Consignment_Orders_Actions = Nothing)
         Ui.Click(Forms.Frm_Main.ConsignmentActionsToolStripMenuItem1)
         Dim shown = Ui.Click(Forms.Frm_Operations_Consignment_Orders_Actions.B_Load)
         Assert.Contains("Client selection is mandatory", shown)

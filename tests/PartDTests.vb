@@ -169,6 +169,9 @@ Public Class PartDTests
         Dim b = NewBook(2)
         Dim client = Unique("CL")
         NewClient(client, "71123456", "")
+        ' APPOINTMENTS opens this book when "Appointment Module New" is not True; the test
+        ' configuration has the new book on (whose "Old Appointment" button is hidden), so the
+        ' book is opened directly, as that button does.
         Dim loader = Forms.Frm_Appointment_Load
         Assert.Equal(168, loader.DG_APPT.RowCount)
         Assert.Equal(b.Therapist, loader.DG_APPT.Columns(1).HeaderText)
@@ -217,6 +220,7 @@ Public Class PartDTests
         Assert.Equal("Confirmed", slots.Rows(0)("Color1"))
         Assert.StartsWith(">>> " & client, loader.DG_APPT(1, 24).Value.ToString)
         Assert.Equal(Drawing.Color.Yellow, loader.DG_APPT(1, 24).Style.BackColor)
+        Ui.Run(Sub() loader.DG_APPT.FirstDisplayedScrollingRowIndex = 20)
         Ui.Screenshot("/tmp/partd_appointment_book.png")
         loader.Close()
     End Sub

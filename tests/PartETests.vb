@@ -49,7 +49,19 @@ Public Class PartETests
         IO.Directory.CreateDirectory(IO.Path.Combine(Configuration.ConfigurationManager.AppSettings.Get("PO_Directory"), po))
     End Sub
 
+    '''<summary>Part E's screens left open by an earlier test are put away, so each test starts on fresh ones.</summary>
+    Private Shared Sub CloseLeftovers()
+        Dim mine = {"Frm_Operations_Stock_Update", "Frm_Operations_Stock_Transfer", "Frm_Inventory_Validation_New",
+                    "Frm_Inventory_Validation_Report", "Frm_Import_Excel", "Frm_Lookup_PO", "Frm_Operations_Purchase_Order",
+                    "Frm_Operations_PO_New", "PrintJobStatusMonitor", "Frm_LookUp_Transfers", "Frm_Operations_Transfer_New",
+                    "Frm_Operations_Move_PO_To_Stock", "Frm_Operations_Move_PO_To_Stock_Item_Update", "Frm_Popup_Stock_Description_Filter"}
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If mine.Contains(f.GetType().Name) Then f.Dispose()
+        Next
+    End Sub
+
     Private Shared Sub EnsureMain()
+        CloseLeftovers()
         LocalImages()
         EnsureGallery()
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
@@ -297,7 +309,17 @@ Public Class PartETests
         Assert.StartsWith("200", bc1)
         Dim bc2 = Unique("B")
         AddStockOrderItem(f, bc1, cat, "Ring " & bc1, "3", "10", "25")
+        ' The second item has an expiry date: its units open an expiry batch.
+        Ui.Run(Sub()
+                   f.CB_Expiry.Checked = True
+                   f.DTP_Expiry_Date.Value = New Date(2027, 6, 30)
+               End Sub)
         AddStockOrderItem(f, bc2, cat, "Chain " & bc2, "2", "20", "45")
+        Assert.False(f.CB_Expiry.Checked)
+        Assert.Equal("1", Db.Scalar("select Expiry_Flag from Stock where Barcode=@p0", bc2).ToString.Trim)
+        Assert.Equal(New Date(2027, 6, 30), CDate(Db.Scalar("select Expiry_Date from Stock where Barcode=@p0", bc2)))
+        Assert.Equal(2D, CDec(Db.Scalar("select Balance from Stock_Expiry_Balances where Barcode=@p0 and Warehouse='Main'", bc2)))
+        Assert.Equal("0", Db.Scalar("select Expiry_Flag from Stock where Barcode=@p0", bc1).ToString.Trim)
 
         Dim lines = Db.Query("select Barcode,QTY,Price_After_Discount,VAT_Amount,warehouse from Purchase_Order_Details where PO_ID=@p0 and delete_flag='0' order by ID", CDec(po))
         Assert.Equal(2, lines.Rows.Count)
@@ -348,7 +370,20 @@ Public Class PartETests
         Dim f = Forms.Frm_Operations_PO_New
         Dim po = f.T_PO_ID.Text
         f.S_ID = supplier.ToString
-        AddStockOrderItem(f, known, cat, "Tray " & known, "3", "10", "25")
+        ' The known item is found by its description (Enter opens the stock picker).
+        Ui.Run(Sub() f.T_Description.Text = "Tray " & known)
+        PressKey(f.T_Description, ChrW(13))
+        Dim pick = Forms.Frm_Popup_Stock_Description_Filter
+        Assert.True(pick.Visible)
+        Assert.Equal(known, pick.DG(0, 0).Value.ToString)
+        Ui.Run(Sub() pick.DG.Rows(0).Selected = True)
+        Ui.Click(pick.B_Select)
+        Assert.Equal(known, f.T_Barcode.Text)
+        Assert.Equal(cat, f.CB_Category.Text)
+        Assert.Equal(25D, CDec(f.T_Selling_Price_USD.Text))
+        Ui.Run(Sub() f.T_QTY.Text = "3")
+        Ui.Answers.Enqueue(DialogResult.No)
+        Ui.Click(f.B_Add)
         AddStockOrderItem(f, fresh, cat, "Box " & fresh, "2", "10", "25")
         ' The known item keeps its one stock row (of the first order) and gains the units.
         Dim rows = Db.Query("select QTY,PO_ID from Stock where Barcode=@p0 and delete_Flag='0'", known)
@@ -417,6 +452,16 @@ Public Class PartETests
         Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0 and Source='Stock Update'", bc1)))
         ' Two more units at cost 10 are owed to the supplier.
         Assert.Equal(balance + 20D, CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier)))
+
+        ' A second barcode for the item; a search by it finds the item.
+        Dim alt = bc1 & "ALT"
+        Ui.Run(Sub() f.T_Multiple_Barcode.Text = alt)
+        Ui.Click(f.BP_Add_Multiple_Barcode)
+        Assert.Equal(bc1, Db.Scalar("select barcode from Stock_Multiple_Barcodes where Multiple_Barcode=@p0 and Delete_Flag='0'", alt))
+        Assert.Equal(alt, f.DG_Multiple_Barcodes("Multiple_Barcode", 0).Value.ToString)
+        Ui.Run(Sub() f.T_Barcode.Text = alt)
+        Ui.Click(f.B_Search)
+        Assert.Equal(bc1, f.L_Barcode.Text)
 
         ' Labels: QTY TO PRINT of the item shown.
         Ui.Run(Sub() f.T_Qty_Print.Text = "2")
@@ -496,7 +541,7 @@ Public Class PartETests
         Dim monitor = Forms.PrintJobStatusMonitor
         Assert.Equal("Label layout: Tag2", monitor.L_Receiver.Text)
         Assert.StartsWith("3 label(s) sent to the printer", monitor.L_Status.Text)
-        Dim spool = monitor.L_Status.Text.Substring(monitor.L_Status.Text.IndexOf("(") + 1).TrimEnd(")"c)
+        Dim spool = monitor.L_Status.Text.Substring(monitor.L_Status.Text.LastIndexOf("(") + 1).TrimEnd(")"c)
         Dim lines = IO.File.ReadAllLines(spool)
         Assert.Equal(3, lines.Length)
         Assert.StartsWith(bc & vbTab & "Tag " & bc & vbTab & "25", lines(0))
@@ -657,7 +702,7 @@ Public Class PartETests
         Assert.Equal(0D, StockQty(bc2, "Main", "Qty_Inv"))
         Assert.Equal(2D, StockQty(bc1, "Main", "Qty_Inv"))
         Assert.Equal(4, CInt(Db.Scalar("select count(*) from Inventory_Validation where delete_flag=0")))
-        Assert.Equal(6D, CDec(f.T_Total_Qty.Text))
+        Assert.Equal(7D, CDec(f.T_Total_Qty.Text))
         ' Counting more than remains is flagged but still taken; a count is given back from the list.
         Ui.Run(Sub()
                    f.T_S_Barcode.Text = bc3

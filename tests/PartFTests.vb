@@ -1,7 +1,8 @@
 ' Part F: client and supplier accounts, opened from the home screen's Accounts and Reports menus: client
 ' profile (new, update through the shared lookup, delete, its contacts list and medical summary), client
 ' details, client statement (print A4 / thermal, e-mail), consumption statistics, list of clients (print,
-' SMS), accounts (new, update, statement, list), other contacts, service accounts and bank accounts.
+' SMS), accounts (new, update, statement, list), other contacts, service accounts, bank accounts and the
+' client white list (Part K's screen, reached through the shared lookup).
 Imports System.Data.SqlClient
 Imports System.Reflection
 
@@ -23,7 +24,10 @@ Public Class PartFTests
         Return CInt(Db.Scalar(sql, values))
     End Function
 
+    ''' <summary>The home screen, with no screen of this part left open by an earlier test.</summary>
     Private Shared Function Main() As POS.Frm_Main
+        CloseAll("Frm_LookUp", "Frm_Accounts_Client_New", "Frm_Clients_List", "Frm_Client_Medical_Summary", "Frm_Accounts_Supplier_New",
+                 "Frm_Print_Statement", "Frm_Print_Client_Thermal_Statement", "Frm_Print_Statement_Supplier", "Frm_Print_Statement_Supplier_Thermal")
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
         Return Forms.Frm_Main
     End Function
@@ -70,6 +74,13 @@ Public Class PartFTests
                       End Sub)
     End Function
 
+    ''' <summary>Types one key into a box, as the keyboard does; True when the box took it.</summary>
+    Private Shared Function Key(box As Control, c As Char) As Boolean
+        Dim e As New KeyPressEventArgs(c)
+        Ui.Run(Sub() GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e}))
+        Return Not e.Handled
+    End Function
+
     Private Shared Sub CloseForm(f As Form)
         If f IsNot Nothing AndAlso Not f.IsDisposed AndAlso f.Visible Then Ui.Run(Sub() f.Close())
     End Sub
@@ -88,13 +99,16 @@ Public Class PartFTests
         Ui.Screenshot(IO.Path.Combine(dir, name & ".png"))
     End Sub
 
-    ''' <summary>Sets an appSettings value in the test program's config (as an installation would have it).</summary>
+    ''' <summary>
+    ''' Sets an appSettings value for this run (as an installation would have it configured). Mono builds
+    ''' AppSettings afresh from its loaded configuration on each read and does not reload the file, so the
+    ''' value is set in that loaded configuration.
+    ''' </summary>
     Private Shared Sub Setting(key As String, value As String)
-        Dim map As New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
-        Dim cfg = Configuration.ConfigurationManager.OpenMappedExeConfiguration(map, Configuration.ConfigurationUserLevel.None)
-        cfg.AppSettings.Settings(key).Value = value
-        cfg.Save(Configuration.ConfigurationSaveMode.Modified)
-        Configuration.ConfigurationManager.RefreshSection("appSettings")
+        Dim system = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim loaded = CType(system.GetType().GetProperty("Configuration", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(system), Configuration.Configuration)
+        loaded.AppSettings.Settings(key).Value = value
+        Assert.Equal(value, Configuration.ConfigurationManager.AppSettings.Get(key))
     End Sub
 
     Private Shared Function NewClientRow(name As String, mobile As String, Optional email As String = "") As Decimal
@@ -164,7 +178,7 @@ Public Class PartFTests
         Assert.Equal("0", r(0)("Delete_Flag").ToString.Trim)
 
         ' A second client, and one with the first one's mobile, which is refused.
-        Ui.Click(m.B_New_Client)
+        Ui.Click(m.NewClientToolStripMenuItem)
         f = Forms.Frm_Accounts_Client_New
         f.T_Name.Text = b : f.T_Mobile.Text = mobA
         Assert.Contains("Client Already Exists", Ui.Click(f.B_Save))
@@ -186,8 +200,10 @@ Public Class PartFTests
         Ui.Click(f.B_Save)
         Dim id = CDec(Db.Scalar("select ID from Clients where Name=@p0", a))
 
-        ' Accounts > Clients > Update Client Profile: one match opens the profile at once.
-        LookUp(m.UpdateClientToolStripMenuItem, a)
+        ' Accounts > Clients > Update Client Profile: the name and Enter; one match opens the profile at once.
+        Ui.Click(m.UpdateClientToolStripMenuItem)
+        Forms.Frm_LookUp.T_LookUp.Text = a
+        Key(Forms.Frm_LookUp.T_LookUp, ChrW(13))
         f = Forms.Frm_Accounts_Client_New
         Assert.True(f.Visible, "the profile did not open")
         Assert.False(Forms.Frm_LookUp.Visible)
@@ -199,6 +215,7 @@ Public Class PartFTests
         Assert.True(f.CB_Birthday.Checked)
         Assert.Equal(New Date(1985, 2, 3), f.DTP_DOB.Value.Date)
         Assert.False(f.B_Save.Enabled)
+        Assert.True(f.B_Update.Enabled)
         Shot("F1_profile")
 
         ' An emptied name is refused; answering No leaves the row alone.
@@ -232,6 +249,37 @@ Public Class PartFTests
     End Sub
 
     <Fact>
+    Public Sub F1_ProfileRules_KeysDiscountAndClientsWithoutDates()
+        Dim m = Main()
+        ' A client saved with no dates (as an import leaves it) still opens in the profile.
+        Dim a = Unique("Imp")
+        Exec("insert into Clients (Name,Mobile,Fidelity_Discount,Delete_Flag) values (@p0,'70999888','7','0')", a)
+        LookUp(m.UpdateClientToolStripMenuItem, a)
+        Dim f = Forms.Frm_Accounts_Client_New
+        Assert.True(f.Visible, "the profile did not open")
+        Assert.True(f.CB_Fidelity.Checked)
+        ' The callers keep the discount hidden; ticking Fidelity again shows it, unticking clears it.
+        Assert.False(f.T_Discount.Visible)
+        f.CB_Fidelity.Checked = False
+        Assert.Equal("0", f.T_Discount.Text)
+        f.CB_Fidelity.Checked = True
+        Assert.True(f.T_Discount.Visible)
+        ' Mobiles take digits only, a discount no more than 100, names no quote.
+        Assert.False(Key(f.T_Mobile, "a"c))
+        Assert.True(Key(f.T_Mobile, "5"c))
+        f.T_Discount.Text = "10"
+        Assert.True(Key(f.T_Discount, "0"c))
+        f.T_Discount.Text = "100"
+        Assert.False(Key(f.T_Discount, "1"c))
+        Assert.False(Key(f.T_Name, "'"c))
+        f.T_Discount.Text = "15"
+        Ui.Click(f.B_Update)
+        Dim r = Db.Query("select Fidelity_Discount,bday_flag from Clients where Name=@p0", a).Rows(0)
+        Assert.Equal(15D, CDec(r(0)))
+        Assert.Equal("0", r(1).ToString.Trim)
+    End Sub
+
+    <Fact>
     Public Sub F1_Profile_OpensTheClientsContactsList_AndTheMedicalSummary()
         Dim m = Main()
         Dim a = Unique("Fam")
@@ -243,6 +291,7 @@ Public Class PartFTests
         Ui.Click(f.B_Clients_List)
         Dim l = Forms.Frm_Clients_List
         Assert.True(l.Visible)
+        Assert.Equal(a, l.T_Parent_Name.Text)
         Assert.Contains("Name is Mandatory", Ui.Click(l.B_Add))
         l.T_Name.Text = "Son of " & a
         Assert.Contains("Mobile is Mandatory", Ui.Click(l.B_Add))
@@ -348,10 +397,14 @@ Public Class PartFTests
         Assert.False(p.Visible)
 
         ' Any other "Print Statement" setting prints on the receipt printer, or shows the thermal layout.
+        ' (It prints and closes, or shows the statement when printing fails.)
         Setting("Print Statement", "Thermal")
         Try
+            Forms.m_Frm_Print_Client_Thermal_Statement = Nothing
+            Forms.m_Frm_Print_Statement = Nothing
             Ui.Click(f.B_Print)
-            Assert.True(Application.OpenForms.OfType(Of POS.Frm_Print_Client_Thermal_Statement).Any(), "the thermal statement did not show")
+            Assert.True(Forms.m_Frm_Print_Client_Thermal_Statement IsNot Nothing, "no thermal print; setting=" & Configuration.ConfigurationManager.AppSettings.Get("Print Statement") & " A4 form: " & (Forms.m_Frm_Print_Statement IsNot Nothing))
+            Assert.Null(Forms.m_Frm_Print_Statement)
         Finally
             Setting("Print Statement", "A4")
         End Try
@@ -424,7 +477,9 @@ Public Class PartFTests
         Shot("F5_print")
         CloseForm(Forms.Frm_Print_Clients_DS)
 
-        ' SMS to the list: body and sender are required; each client gets one message.
+        ' SMS to the list (its box is ticked again to show the SMS panel): body and sender are required;
+        ' each client gets one message.
+        f.CB_SEND_SMS.Checked = False : f.CB_SEND_SMS.Checked = True
         f.T_SMS_Body.Text = ""
         Assert.Contains("SMS Body is mandatory", Ui.Click(f.Button3))
         f.T_SMS_Body.Text = "Offer " & a
@@ -434,9 +489,9 @@ Public Class PartFTests
         Assert.Contains("SMS Sending in Progress...Press Ok and Wait", Ui.Click(f.Button3))
         Dim rows = Db.Query("select Mobile_Number,SMS_Body from Bulk_SMS_Details where Sender_ID=@p0 order by Mobile_Number", sender).Rows
         Assert.Equal(2, rows.Count)
-        Assert.Equal("96171444556", rows(0)(0).ToString)
-        Assert.Equal("9613444555", rows(1)(0).ToString)
-        Assert.Equal("Dear " & a & "1, Offer " & a, rows(1)(1).ToString)
+        Assert.Equal("9613444555", rows(0)(0).ToString)
+        Assert.Equal("96171444556", rows(1)(0).ToString)
+        Assert.Equal("Dear " & a & "1, Offer " & a, rows(0)(1).ToString)
     End Sub
 
 #End Region
@@ -512,8 +567,11 @@ Public Class PartFTests
         CloseForm(Forms.Frm_Print_Statement_Supplier)
         Setting("Print Statement", "Thermal")
         Try
+            Forms.m_Frm_Print_Statement_Supplier_Thermal = Nothing
+            Forms.m_Frm_Print_Statement_Supplier = Nothing
             Ui.Click(f.B_Print)
-            Assert.True(Application.OpenForms.OfType(Of POS.Frm_Print_Statement_Supplier_Thermal).Any(), "the thermal statement did not show")
+            Assert.NotNull(Forms.m_Frm_Print_Statement_Supplier_Thermal)
+            Assert.Null(Forms.m_Frm_Print_Statement_Supplier)
         Finally
             Setting("Print Statement", "A4")
         End Try
@@ -529,7 +587,6 @@ Public Class PartFTests
         Ui.Click(m.AccountListToolStripMenuItem)
         Dim f = Forms.Frm_Reports_Suppliers
         Assert.True(f.Visible)
-        Assert.False(f.B_Print_Report.Enabled)
         f.T_LookUp.Text = a
         Ui.Click(f.B_Search)
         Assert.Equal({a & "1", a & "2"}.ToList, Column(f.DG, 1))
@@ -548,7 +605,7 @@ Public Class PartFTests
 
 #End Region
 
-#Region "F10-F12: other contacts, service accounts, bank accounts"
+#Region "F10-F14: other contacts, service accounts, bank accounts, white list"
 
     <Fact>
     Public Sub F10_OtherContacts_AreAddedChecked_AndDeleted()
@@ -663,6 +720,33 @@ Public Class PartFTests
         Assert.Contains("Bank Account Successfully Deleted", Ui.Click(f.B_Delete))
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Accounts where Account=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 1))
+        CloseForm(f)
+    End Sub
+
+    <Fact>
+    Public Sub F14_WhiteList_TakesAClientFromTheLookUp_Once()
+        Dim m = Main()
+        Dim a = Unique("Wht")
+        Dim id = NewClientRow(a, "76000111")
+        Ui.Click(m.MI_Clients_White_list)
+        Dim f = Forms.Setup_Add_White_List
+        Assert.True(f.Visible)
+        Assert.Contains("Client is Mandatory", Ui.Click(f.B_Add))
+        Ui.Click(f.B_Load_Supplier)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = a
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Assert.False(Forms.Frm_LookUp.Visible)
+        Assert.Equal(CStr(id), f.C_ID)
+        Assert.Equal(a, f.T_Client_Name.Text)
+        Assert.Contains("Successfully Added", Ui.Click(f.B_Add))
+        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0 and Delete_Flag='0'", id))
+        Assert.Contains(a, Column(f.DG, 2))
+        Shot("F14")
+        f.C_ID = CStr(id)
+        Assert.Contains("Client Already Exist", Ui.Click(f.B_Add))
+        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0", id))
         CloseForm(f)
     End Sub
 

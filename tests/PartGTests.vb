@@ -253,7 +253,17 @@ Public Class PartGTests
         Dim email = client.ToLower() & "@example.com"
         Dim cid = NewClient(client, 0D)
         Exec("update Clients set Email=@p0 where ID=@p1", email, cid)
+        ' The dynamic layouts are read per counter (Setup_Crystal_Reports) when Frm_Main loads.
+        Dim counter = System.Configuration.ConfigurationManager.AppSettings.Get("Counter")
+        If CInt(Db.Scalar("select count(*) from Setup_Crystal_Reports where Counter=@p0", counter)) = 0 Then
+            Exec("insert into Setup_Crystal_Reports (Counter,Location,Client_RV) select top 1 @p0,Location,Client_RV from Setup_Crystal_Reports where Client_RV is not null", counter)
+        End If
+        Ui.OpenMain()
         EnsureMainWithDay()
+        ' The layout file the counter's row names, as installed on the program's machine.
+        Dim layout = (Forms.Frm_Main.ds_CrystalReports.Rows(0)("Location").ToString() & Forms.Frm_Main.ds_CrystalReports.Rows(0)("Client_RV").ToString()).Replace("\"c, "/"c)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(layout))
+        If Not IO.File.Exists(layout) Then IO.File.WriteAllText(layout, "")
         Dim layouts = Forms.Frm_Main.Dynamic_Print_Layouts
         Dim pdf As String
         Try
@@ -274,7 +284,7 @@ Public Class PartGTests
         Finally
             Forms.Frm_Main.Dynamic_Print_Layouts = layouts
             Threading.Thread.Sleep(500)
-            smtp.Kill()
+            If Not smtp.HasExited Then smtp.Kill()
         End Try
         Dim got = smtp.StandardOutput.ReadToEnd()
         Assert.Contains("Subject: POS - Receipt Voucher", got)
@@ -783,4 +793,24 @@ Public Class PartGTests
 
 #End Region
 
+End Class
+Public Class PartGDebug
+    <Fact>
+    Public Sub Dbg()
+        Dim port = System.Configuration.ConfigurationManager.AppSettings.Get("SMTP Port")
+        Dim smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Threading.Thread.Sleep(2000)
+        Dim s = "port=" & port & " exited=" & smtp.HasExited
+        If smtp.HasExited Then s &= " err=" & smtp.StandardError.ReadToEnd()
+        Try
+            POS.C_Send_Email.Fn_Send_Email("subj", "body", "", "a@example.com")
+            s &= " sent"
+        Catch ex As Exception
+            s &= " EX " & ex.Message
+        End Try
+        If Not smtp.HasExited Then smtp.Kill()
+        s &= " out=" & smtp.StandardOutput.ReadToEnd()
+        Throw New Exception(s)
+    End Sub
 End Class

@@ -496,7 +496,7 @@ Public Class PartKTests
         Dim f = Open(m.NewServiceManagementToolStripMenuItem, Function() Forms.Frm_Setup_Services)
         ' Header column 7 of header row 2 is category 14; its third row, third column is tile row 133, c3.
         ClickCell(f.DG_FAST_HEADER, 6, 1)
-        Exec("update da_fast_sales set c3=0 where row=133 and type='14'")
+        Exec("update da_fast_sales set c3=0,c4=0 where row=133 and type='14'")
         f.Load_Grid()
         ClickCell(f.DG_Menu, 2, 2, "OnCellDoubleClick")
         Dim d = Forms.Frm_Setup_Service_Details
@@ -529,8 +529,17 @@ Public Class PartKTests
         Assert.Equal(50D, CDec(Db.Scalar("select Price from Setup_Description where id=@p0", id)))
         Assert.Equal(1, Count("select count(*) from Setup_Description where Description=@p0", name))
 
+        ' With the editor open, double-clicking a free tile shows that tile (empty), not the last service.
         ClickCell(f.DG_Menu, 2, 2, "OnCellDoubleClick")
         d = Forms.Frm_Setup_Service_Details
+        Assert.Equal(name.ToUpper, d.T_Description.Text)
+        ClickCell(f.DG_Menu, 3, 2, "OnCellDoubleClick")
+        Assert.Same(d, Forms.Frm_Setup_Service_Details)
+        Assert.Equal("", d.T_Description.Text)
+        Assert.False(d.B_Delete.Visible)
+        ClickCell(f.DG_Menu, 2, 2, "OnCellDoubleClick")
+        Assert.Equal(name.ToUpper, d.T_Description.Text)
+        Assert.Equal("50.00", d.T_Price.Text)
         Ui.Answers.Enqueue(DialogResult.No)
         Ui.Click(d.B_Delete)
         Assert.Equal("0", Db.Scalar("select delete_flag from Setup_Description where id=@p0", id).ToString.Trim)
@@ -702,6 +711,9 @@ Public Class PartKTests
             Shot("K19")
             CloseForm(f)
         Finally
+            For Each open In Application.OpenForms.OfType(Of POS.Frm_Setup_Appointment_Headers).ToList()
+                CloseForm(open)
+            Next
             ' Other parts' appointment books read the current mapping: put the earlier one back.
             Exec("delete from RT_Appointment_Columns where ID>@p0", before)
             For Each r As DataRow In current.Rows

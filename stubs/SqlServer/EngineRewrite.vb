@@ -215,6 +215,10 @@ Namespace SqlServerStandIn
                     Dim a0 = R(b.FirstExpression)
                     Dim a1 = Coerce(R(b.SecondExpression), TypeOfExpr(b.SecondExpression), t0)
                     Dim a2 = Coerce(R(b.ThirdExpression), TypeOfExpr(b.ThirdExpression), t0)
+                    Dim tx = TypeOfExpr(b.SecondExpression)
+                    If (t0 Is Nothing OrElse Not t0.IsDate) AndAlso tx IsNot Nothing AndAlso tx.IsDate Then
+                        a0 = Coerce(a0, t0, tx) : a1 = R(b.SecondExpression) : a2 = Coerce(R(b.ThirdExpression), TypeOfExpr(b.ThirdExpression), tx)
+                    End If
                     If t0 IsNot Nothing AndAlso t0.IsDate Then
                         Dim t1 = TypeOfExpr(b.SecondExpression)
                         If t1 IsNot Nothing AndAlso t1.IsDate AndAlso t1.Cat <> t0.Cat Then
