@@ -791,10 +791,11 @@ Partial Public Class Frm_Appointments_Manager_Details
             Me.DataSet1.AcceptChanges()
             m_AID = NextAId
         End If
-        ' delService_Ids is a comma list of stored detail IDs, such as "12,15", removed in one
-        ' call.
+        ' After a removal, DeleteAppointmentDetailByID flags every stored detail whose ID is not
+        ' in the list, so the list given is the stored IDs still in the grid after a 0 (no detail
+        ' has ID 0), such as "0,12,15".
         If Not String.IsNullOrEmpty(delService_Ids) Then
-            Appointment_DetailsTableAdapter.DeleteAppointmentDetailByID(m_AID, delService_Ids)
+            Appointment_DetailsTableAdapter.DeleteAppointmentDetailByID(m_AID, "0" & String.Concat(From r As DataGridViewRow In DG.Rows Where CStr(r.Cells("ID").Value) <> "" Select "," & CStr(r.Cells("ID").Value)))
             Me.DataSet1.AcceptChanges()
         End If
         For Each item As DataGridViewRow In DG.Rows

@@ -306,7 +306,7 @@ Partial Public Class Frm_Dashboard
 
     End Sub
 
-    Private Sub Frm_Dashboard_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_Dashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
 

@@ -55,23 +55,23 @@ Partial Class Frm_LookUp_Appointment
         '
         'T_Mobile
         '
-        Me.T_Mobile.Location = New System.Drawing.Point(425, 69)
+        Me.T_Mobile.Location = New System.Drawing.Point(425, 59)
         Me.T_Mobile.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.T_Mobile.Name = "T_Mobile"
         Me.T_Mobile.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!)
         Me.T_Mobile.Properties.Appearance.Options.UseFont = True
-        Me.T_Mobile.Size = New System.Drawing.Size(456, 26)
+        Me.T_Mobile.Size = New System.Drawing.Size(400, 26)
         Me.T_Mobile.TabIndex = 1
         '
         'T_Code
         '
-        Me.T_Code.Location = New System.Drawing.Point(425, 175)
+        Me.T_Code.Location = New System.Drawing.Point(425, 139)
         Me.T_Code.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.T_Code.Name = "T_Code"
         Me.T_Code.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!)
         Me.T_Code.Properties.Appearance.Options.UseFont = True
         Me.T_Code.Properties.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.T_Code.Size = New System.Drawing.Size(456, 26)
+        Me.T_Code.Size = New System.Drawing.Size(400, 26)
         Me.T_Code.TabIndex = 4
         '
         'Label3
@@ -87,12 +87,12 @@ Partial Class Frm_LookUp_Appointment
         '
         'T_Remarks
         '
-        Me.T_Remarks.Location = New System.Drawing.Point(425, 121)
+        Me.T_Remarks.Location = New System.Drawing.Point(425, 96)
         Me.T_Remarks.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
         Me.T_Remarks.Name = "T_Remarks"
         Me.T_Remarks.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!)
         Me.T_Remarks.Properties.Appearance.Options.UseFont = True
-        Me.T_Remarks.Size = New System.Drawing.Size(456, 26)
+        Me.T_Remarks.Size = New System.Drawing.Size(400, 26)
         Me.T_Remarks.TabIndex = 2
         '
         'Label2
@@ -125,7 +125,7 @@ Partial Class Frm_LookUp_Appointment
         Me.T_Name.Name = "T_Name"
         Me.T_Name.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!)
         Me.T_Name.Properties.Appearance.Options.UseFont = True
-        Me.T_Name.Size = New System.Drawing.Size(456, 26)
+        Me.T_Name.Size = New System.Drawing.Size(400, 26)
         Me.T_Name.TabIndex = 2
         '
         'Label5

@@ -49,7 +49,7 @@ Me.DG_Temp.Visible = False
 '
 'DG
 '
-Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
 Me.DG.BackgroundColor = System.Drawing.Color.White
 Me.DG.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -623,7 +623,7 @@ Partial Class Frm_Operations_PO_New
         '
         'DG_Multiple_Barcodes
         '
-        Me.DG_Multiple_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Multiple_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Multiple_Barcodes.BackgroundColor = System.Drawing.Color.White
         Me.DG_Multiple_Barcodes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Multiple_Barcodes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2})
@@ -740,7 +740,7 @@ Partial Class Frm_Operations_PO_New
         '
         'DG_Multiple_QTY
         '
-        Me.DG_Multiple_QTY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Multiple_QTY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Multiple_QTY.BackgroundColor = System.Drawing.Color.White
         Me.DG_Multiple_QTY.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Multiple_QTY.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn1})

@@ -385,7 +385,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         'DG_Multiple_QTY
         '
-        Me.DG_Multiple_QTY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Multiple_QTY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Multiple_QTY.BackgroundColor = System.Drawing.Color.White
         Me.DG_Multiple_QTY.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Multiple_QTY.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn1})

@@ -757,7 +757,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         'DG_Multiple_Barcodes
         '
-        Me.DG_Multiple_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Multiple_Barcodes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Multiple_Barcodes.BackgroundColor = System.Drawing.Color.White
         Me.DG_Multiple_Barcodes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Multiple_Barcodes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn2})

@@ -67,11 +67,10 @@ and account = @Account "
             adp.Fill(dt)
             con.Close()
             DG.DataSource = dt
-            ' Column indices follow the select list order, so reordering it changes which value
-            ' fills the brought-forward box. With the grid's new-row placeholder, an empty result
-            ' still counts one row.
+            ' Column 7 is Balance_Before, the balance brought forward into the first line. With
+            ' the grid's new-row placeholder, an empty result still counts one row.
             If DG.RowCount <> 1 Then
-                T_Brought_Forward.Text = DG.Item(6, 0).Value.ToString
+                T_Brought_Forward.Text = DG.Item(7, 0).Value.ToString
             End If
 
         End If

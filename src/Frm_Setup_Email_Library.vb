@@ -31,6 +31,8 @@ Public Class Frm_Setup_Email_Library
         adp.Fill(dt)
         con.Close()
         DG.DataSource = dt
+        DG.Columns(1).Width = 250
+        DG.Columns(2).Width = 150
         T_Email.Clear()
         T_Mobile.Clear()
         T_Email.Focus()

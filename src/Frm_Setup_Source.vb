@@ -29,6 +29,7 @@ Public Class Frm_Setup_Source
         con.Close()
         DG.DataSource = dt
         ' Column 0 is the designer's button column; SOURCE is 1 and the ID (hidden) is 2.
+        DG.Columns(1).Width = 300
         DG.Columns(2).Visible = False
         T_Source.Clear()
         T_Source.Focus()

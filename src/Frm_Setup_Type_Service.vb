@@ -29,6 +29,8 @@ Public Class Frm_Setup_Type_Service
         con.Close()
         DG.DataSource = dt
         ' Column 0 is the designer's button column; SERVICE is 1, PRICE 2 and the hidden ID 3.
+        DG.Columns(1).Width = 300
+        DG.Columns(2).Width = 100
         DG.Columns(3).Visible = False
         T_Type_Service.Clear()
         T_Price.Clear()

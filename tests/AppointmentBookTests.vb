@@ -31,8 +31,8 @@ Public Class AppointmentBookTests
         Public Day As Date
         Public TherapistA, TherapistB As Decimal
         Public TherapistAName, TherapistBName As String
-        Public Room As Decimal
-        Public RoomName As String
+        Public Room, RoomB As Decimal
+        Public RoomName, RoomBName As String
         Public Client As Decimal
         Public ClientName, Mobile As String
         Public Massage, Facial As Decimal
@@ -53,6 +53,9 @@ Public Class AppointmentBookTests
         b.RoomName = b.Tag & "R"
         Exec("insert into Setup_Rooms (Room,Reservations,delete_flag) values (@p0,2,'0')", b.RoomName)
         b.Room = NewId("Setup_Rooms", "Room", b.RoomName)
+        b.RoomBName = b.Tag & "RB"
+        Exec("insert into Setup_Rooms (Room,Reservations,delete_flag) values (@p0,1,'0')", b.RoomBName)
+        b.RoomB = NewId("Setup_Rooms", "Room", b.RoomBName)
         b.ClientName = b.Tag & "C"
         b.Mobile = "7" & b.Tag.Substring(b.Tag.Length - 7)
         Exec("insert into Clients (Name,Mobile,Remarks,Code,Fidelity_Discount,Delete_Flag) values (@p0,@p1,'regular','',0,'0')", b.ClientName, b.Mobile)
@@ -101,9 +104,10 @@ Public Class AppointmentBookTests
             steps.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) f.Text.StartsWith(prefix), act))
         End Sub
 
+        Public Running As Integer
         Public ReadOnly Property Pending As Integer
             Get
-                Return steps.Count
+                Return steps.Count + Running
             End Get
         End Property
 
@@ -115,18 +119,27 @@ Public Class AppointmentBookTests
                 Dim act = steps(i).Value
                 steps.RemoveAt(i)
                 seen.Add(f)
-                Try
-                    act(f)
-                    Done.Add(f.GetType().Name)
-                Catch ex As Exception
-                    Errors.Add(f.GetType().Name & ": " & ex.ToString())
-                End Try
-                ' A dialog the step left open would hold the test: close it.
-                If f.Visible AndAlso f.Modal Then
-                    Errors.Add(f.GetType().Name & " was left open")
-                    f.DialogResult = DialogResult.Cancel
-                End If
+                ' Run outside the Tick: Mono does not fire a timer again while its Tick runs, and the step may
+                ' open a dialog of its own.
+                f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, act)))
             Next
+        End Sub
+
+        Private Sub RunStep(f As Form, act As Action(Of Form))
+            Running += 1
+            Try
+                act(f)
+                Done.Add(f.GetType().Name)
+            Catch ex As Exception
+                Errors.Add(f.GetType().Name & ": " & ex.ToString())
+            Finally
+                Running -= 1
+            End Try
+            ' A dialog the step left open would hold the test: close it.
+            If f.Visible AndAlso f.Modal Then
+                Errors.Add(f.GetType().Name & " was left open")
+                f.DialogResult = DialogResult.Cancel
+            End If
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -257,18 +270,21 @@ Public Class AppointmentBookTests
     ''' Double-clicks the free cell of therapist A at 13:00, picks the client in the look-up by mobile, the
     ''' room, the massage from the service loader and the facial from the services list, and saves.
     ''' </summary>
-    Private Shared Function CreateByDoubleClick(mgr As POS.Frm_Appointments_Manager, b As Book) As List(Of String)
+    Private Shared Function CreateByDoubleClick(mgr As POS.Frm_Appointments_Manager, b As Book, Optional room As Decimal = 0) As List(Of String)
+        If room = 0 Then room = b.Room
         Exec("insert into RT_HEADER (COL1,COL2,COL3,COL4,COL5,COL6,COL7,row) values (@p0,'','','','','','',99)", b.Tag)
         Using d As New Dialogs()
             d.On(Of POS.Frm_LookUp_Appointment)(Sub(f)
                                                     f.T_Mobile.Text = b.Mobile
+                                                    Ui.Screenshot("/tmp/appt_lookup.png")
                                                     f.B_Search.PerformClick()
                                                 End Sub)
             d.On(Of POS.Frm_Appointments_Manager_Details)(
                 Sub(f)
+                    Console.WriteLine("DBG swipe=" & f.Magnetic_Card_Swipe & " code=" & f.Client_Code & " L=" & f.L_Free_Session.Text & " msgs=" & String.Join("|", Ui.Messages))
                     Assert.Equal(b.ClientName, f.T_Name.Text)
                     Assert.Equal(b.TherapistAName, f.TherapistBox.Text)
-                    f.CB_Room.SelectedValue = b.Room
+                    f.CB_Room.SelectedValue = room
                     ' services: the loader (double-click on the Services label), then the list and Add Service
                     d.On(Of POS.Frm_Service_Loader)(Sub(l) PickFromLoader(l, b, b.MassageName))
                     Invoke(f.L_Services, "OnDoubleClick", EventArgs.Empty)
@@ -310,6 +326,267 @@ Public Class AppointmentBookTests
             Dim top = Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0)), bottom = Cell(mgr, b.TherapistA, New TimeSpan(14, 0, 0))
             Assert.True(r.Value.Contains(top) AndAlso r.Value.Contains(bottom), "drawn at " & r.Value.ToString())
             Ui.Screenshot("/tmp/appt_created.png")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    ''' <summary>Books one appointment through the book (13:00, therapist A, massage + facial) and returns its A_ID.</summary>
+    Private Shared Function Booked(mgr As POS.Frm_Appointments_Manager, b As Book, Optional room As Decimal = 0) As Object
+        CreateByDoubleClick(mgr, b, room)
+        Ui.Pump(300)
+        Dim rows = Appointments(b)
+        Assert.Equal(1, rows.Rows.Count)
+        Return rows.Rows(0)("A_ID")
+    End Function
+
+    Private Shared Sub Drag(sc As Control, from As Point, [to] As Point)
+        Invoke(sc, "OnMouseDown", Mouse(from))
+        For i = 1 To 5
+            Dim p As New Point(from.X + ([to].X - from.X) * i \ 5, from.Y + ([to].Y - from.Y) * i \ 5)
+            Invoke(sc, "OnMouseMove", Mouse(p))
+        Next
+        Invoke(sc, "OnMouseUp", Mouse([to]))
+    End Sub
+
+    <Fact>
+    Public Sub MoveAppointmentByDragToAnotherTherapistAndTime()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Dim shown = Ui.Run(Sub() Drag(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0)), Cell(mgr, b.TherapistB, New TimeSpan(15, 0, 0))))
+            Assert.Empty(shown)
+
+            Dim a = Appointments(b).Rows(0)
+            Assert.Equal(b.Day.AddHours(15), CDate(a("App_Date")))
+            Assert.Equal(b.Day.AddHours(16.5), CDate(a("Entry_Date")))
+            Assert.Equal(b.TherapistB, CDec(a("Therapist_Id")))
+            Assert.Equal(b.Room, CDec(a("Room_ID")))
+            Dim details = Db.Query("select Therapist_ID,App_Date from Appointment_Details where A_ID=@p0", aid)
+            Assert.Equal(2, details.Rows.Count)
+            For Each r As DataRow In details.Rows
+                Assert.Equal(b.TherapistB, CDec(r("Therapist_ID")))
+                Assert.Equal(b.Day.AddHours(15), CDate(r("App_Date")))
+            Next
+
+            Ui.Pump(300)
+            Dim drawnAt = Drawn(mgr, aid)
+            Assert.True(drawnAt.HasValue)
+            Assert.True(drawnAt.Value.Contains(Cell(mgr, b.TherapistB, New TimeSpan(15, 0, 0))), "drawn at " & drawnAt.Value.ToString())
+            Assert.False(drawnAt.Value.Contains(Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0))))
+            Ui.Screenshot("/tmp/appt_moved.png")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EditAppointment_RoomRemarksAndServices()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Using d As New Dialogs()
+                d.On(Of POS.Frm_Appointments_Manager_Details)(
+                    Sub(f)
+                        Assert.Equal("UPDATE", f.B_Save.Text)
+                        Assert.Equal(b.ClientName, f.T_Name.Text)
+                        Assert.Equal(b.RoomName, f.CB_Room.Text)
+                        Assert.Equal("first visit", f.T_App_Remarks.Text)
+                        ' the client's last services are listed
+                        Assert.Equal(2, f.DG_Last_Services.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                        ' drop the massage (Delete button of its row), add a second facial, change room and remarks
+                        Dim massage = f.DG.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Description").Value) = b.MassageName)
+                        Invoke(f.DG, "OnCellContentClick", New DataGridViewCellEventArgs(5, massage.Index))
+                        f.CB_Services.SelectedValue = b.FacialName
+                        f.B_AddService.PerformClick()
+                        f.CB_Room.SelectedValue = b.RoomB
+                        f.T_App_Remarks.Text = "moved to the quiet room"
+                        Ui.Pump(200)
+                        Ui.Screenshot("/tmp/appt_details.png")
+                        f.B_Save.PerformClick()
+                    End Sub)
+                Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0))))
+            End Using
+
+            Dim a = Appointments(b).Rows(0)
+            Assert.Equal(aid, a("A_ID"))
+            Assert.Equal(b.RoomB, CDec(a("Room_ID")))
+            Assert.Equal(b.RoomBName, a("Room").ToString.Trim)
+            Assert.Equal("moved to the quiet room", a("Remarks").ToString.Trim)
+            Assert.Equal(b.Day.AddHours(13), CDate(a("App_Date")))
+            Assert.Equal(b.Day.AddHours(14), CDate(a("Entry_Date")))       ' two facials of 30 minutes
+            Assert.Equal({b.Facial, b.Facial}, Services(aid).ToArray())
+
+            Ui.Pump(300)
+            Dim drawnAt = Drawn(mgr, aid)
+            Assert.True(drawnAt.HasValue)
+            Assert.False(drawnAt.Value.Contains(Cell(mgr, b.TherapistA, New TimeSpan(14, 0, 0))), "still drawn to 14:30")
+            Ui.Screenshot("/tmp/appt_edited.png")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAppointmentWithTheDeleteKey()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Dim sc = mgr.SchedulerControl1
+            Dim shown = Ui.Run(Sub()
+                                   Invoke(sc, "OnMouseDown", Mouse(Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0))))
+                                   Invoke(sc, "OnMouseUp", Mouse(Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0))))
+                                   Invoke(sc, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                               End Sub)
+            Assert.Empty(shown)
+            Assert.Equal("1", Db.Scalar("select delete_flag from Appointment where A_ID=@p0", aid).ToString.Trim)
+            Ui.Pump(300)
+            Assert.False(Drawn(mgr, aid).HasValue, "the deleted appointment is still drawn")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintScheduleShowsThePreviewOfTheDay()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Booked(mgr, b)
+            Dim reservedPixels As Integer = -1
+            Using d As New Dialogs()
+                d.OnTitle("Print Preview", Sub(f)
+                                               Assert.Contains(b.Day.ToString("dd MMM yyyy", Globalization.CultureInfo.InvariantCulture), f.Text)
+                                               Dim page = CType(f.Controls.OfType(Of PictureBox)().Single().Image, Bitmap)
+                                               ' the appointment is drawn in its status colour (Reserved: #FFFFE0)
+                                               Dim reserved = ColorTranslator.FromHtml("#FFFFE0").ToArgb()
+                                               reservedPixels = 0
+                                               For x = 0 To page.Width - 1 Step 2
+                                                   For y = 0 To page.Height - 1 Step 2
+                                                       If page.GetPixel(x, y).ToArgb() = reserved Then reservedPixels += 1
+                                                   Next
+                                               Next
+                                               Ui.Screenshot("/tmp/appt_preview.png")
+                                               f.Close()
+                                           End Sub)
+                Gesture(d, Sub() mgr.Button1.PerformClick())
+            End Using
+            Assert.True(reservedPixels > 100, "the appointment is not on the page (" & reservedPixels & " pixels)")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FlyoutShowsClientServicesAndRemarks()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Booked(mgr, b)
+            Dim sc = mgr.SchedulerControl1
+            Invoke(sc, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0)).X, Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0)).Y, 0))
+            Ui.Pump(1500)
+            Dim fly = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of POS.Frm_Appointment_Flyout)()).FirstOrDefault()
+            Assert.NotNull(fly)
+            Assert.StartsWith(b.ClientName & "   Mobile: " & b.Mobile, fly.L_Client.Text)
+            Assert.Equal(b.MassageName & vbCrLf & b.FacialName, fly.L_Services.Text.Replace(vbLf, vbCrLf).Replace(vbCr & vbCr, vbCr))
+            Assert.Equal(b.RoomName, fly.L_Room.Text)
+            Assert.Equal("regular", fly.L_Client_Remarks.Text)
+            Assert.Equal("first visit", fly.L_App_Remarks.Text)
+            Ui.Screenshot("/tmp/appt_flyout.png")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    ' A room takes as many overlapping appointments as its Reservations (room B: 1). A second booking of
+    ' room B at the same time (with therapist B) is refused; nothing is saved.
+    <Fact>
+    Public Sub SaveIsRefusedWhenTheRoomIsFullOrNoServiceIsChosen()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Booked(mgr, b, b.RoomB)
+            Dim refusals As New List(Of String)
+            Using d As New Dialogs()
+                d.On(Of POS.Frm_LookUp_Appointment)(Sub(f)
+                                                        f.T_Mobile.Text = b.Mobile
+                                                        f.B_Search.PerformClick()
+                                                    End Sub)
+                d.On(Of POS.Frm_Appointments_Manager_Details)(
+                    Sub(f)
+                        f.CB_Room.SelectedValue = b.Room
+                        f.B_Save.PerformClick()                        ' no service yet
+                        refusals.AddRange(Ui.Messages) : Ui.Messages.Clear()
+                        f.CB_Room.SelectedValue = b.RoomB
+                        f.CB_Services.SelectedValue = b.FacialName
+                        f.B_AddService.PerformClick()
+                        f.B_Save.PerformClick()                        ' room B is taken at 13:00
+                        refusals.AddRange(Ui.Messages) : Ui.Messages.Clear()
+                        Assert.True(f.Visible)
+                        f.Button1.PerformClick()                       ' Close
+                    End Sub, Function(f) f.T_Name.Text <> "")
+                Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistB, New TimeSpan(13, 0, 0))))
+            End Using
+            Assert.Equal({"Please select service", "No further reservation allowed. Please choose a different Room"}, refusals.ToArray())
+            Assert.Equal(1, Appointments(b).Rows.Count)
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    ' A therapist's day off (Appointment_Therapist_Schedule, kept by the therapist schedule screen) hatches
+    ' the column, a double-click there opens no booking and an appointment dragged onto it stays put.
+    <Fact>
+    Public Sub TherapistsDayOffRefusesCreateAndDrop()
+        Dim b = NewBook()
+        Exec("insert into Appointment_Therapist_Schedule (Therapist_ID,Start_Time,End_Time,App_Date,Day_Off,Delete_Flag) values (@p0,'08:00 AM','10:00 PM',@p1,1,'0')", b.TherapistB, b.Day)
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Dim before = Application.OpenForms.Count
+            Dim shown = Ui.Run(Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistB, New TimeSpan(16, 0, 0))))
+            Assert.Empty(shown)
+            Assert.Empty(Application.OpenForms.OfType(Of POS.Frm_Appointments_Manager_Details)())
+
+            shown = Ui.Run(Sub() Drag(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0)), Cell(mgr, b.TherapistB, New TimeSpan(15, 0, 0))))
+            Assert.Equal({"Therapist not available. Please choose a different time slot"}, shown.ToArray())
+            Dim a = Appointments(b).Rows(0)
+            Assert.Equal(b.TherapistA, CDec(a("Therapist_Id")))
+            Assert.Equal(b.Day.AddHours(13), CDate(a("App_Date")))
+            Ui.Pump(300)
+            Assert.True(Drawn(mgr, aid).Value.Contains(Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0))))
+            Ui.Screenshot("/tmp/appt_dayoff.png")
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
+    ' A client with a loyalty card code (picked in the look-up) counts one session on the cloud per visit,
+    ' however many services the appointment gets.
+    <Fact>
+    Public Sub LoyaltyCardClientCountsOneSessionPerVisit()
+        Dim b = NewBook()
+        Dim code = "L" & b.Tag
+        Exec("update Clients set Code=@p0 where ID=@p1", code, b.Client)
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Booked(mgr, b)
+            Dim rows As DataTable
+            Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud),
+                  cmd As New SqlCommand("select Client,Count_Sessions,Tenant,Employee from Appointment_Loyalty_Details where Client_Code=@p0", con)
+                cmd.Parameters.AddWithValue("@p0", code)
+                rows = New DataTable
+                con.Open()
+                rows.Load(cmd.ExecuteReader())
+            End Using
+            Assert.Equal(1, rows.Rows.Count)
+            Assert.Equal(b.ClientName, rows.Rows(0)("Client").ToString)
+            Assert.Equal(1D, CDec(rows.Rows(0)("Count_Sessions")))
+            Assert.Equal("ADMIN", rows.Rows(0)("Employee").ToString)
         Finally
             CloseBook()
         End Try

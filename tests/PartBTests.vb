@@ -3,6 +3,16 @@ Imports System.Data.SqlClient
 Imports System.Reflection
 
 Public Class PartBTests
+    Implements IDisposable
+
+    ' Mono's DataGridView makes no column for a byte[] field, so with "Images Location" = DB the
+    ' stock grid of the sale screen loses Image_DB and every column index after it. These tests run
+    ' the shop with images kept as files ("Local"), which keeps the grid's layout whole.
+    Private ReadOnly RestoreSettings As Action = ChangeSettings("Images Location", "Local")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RestoreSettings()
+    End Sub
 
 #Region "Master data (setup screens of other parts) and helpers"
 
@@ -109,10 +119,11 @@ Public Class PartBTests
                       End Sub)
     End Function
 
-    ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
-    ' Mono rebuilds AppSettings from its loaded configuration on every read, so the loaded
-    ' configuration's appSettings section is changed in memory and put back afterwards.
-    Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
+    ' Changes app.config keys in the loaded configuration and returns what puts them back. Mono
+    ' rebuilds AppSettings from its loaded configuration on every read, so the loaded configuration's
+    ' appSettings section is changed in memory.
+    Private Shared Function ChangeSettings(ParamArray pairs() As String) As Action
+        Configuration.ConfigurationManager.AppSettings.Get(0) ' loads the configuration
         Dim sysField = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
         Dim sys = sysField.GetValue(Nothing)
         Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Configuration.Configuration))
@@ -122,12 +133,20 @@ Public Class PartBTests
             old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
             cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
         Next
+        Return Sub()
+                   For Each k In old.Keys
+                       cfg.AppSettings.Settings(k).Value = old(k)
+                   Next
+               End Sub
+    End Function
+
+    ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
+    Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
+        Dim restore = ChangeSettings(pairs)
         Try
             action()
         Finally
-            For Each k In old.Keys
-                cfg.AppSettings.Settings(k).Value = old(k)
-            Next
+            restore()
         End Try
     End Sub
 

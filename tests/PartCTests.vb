@@ -263,6 +263,7 @@ Public Class PartCTests
         Dim iid = CloseAndSaveQuotation(q)
         Forms.Frm_Print_Quotation_Email.Close()
 
+        DropSalesScreen()
         Ui.Click(Forms.Frm_Main.MI_Quotation_Move_To_Order)
         Dim lk = Forms.Frm_Lookup_Reprint_Quotations
         Ui.Run(Sub()
@@ -274,11 +275,12 @@ Public Class PartCTests
             Dim sale = Forms.Frm_Operations_New
             Assert.True(sale.Visible)
             Ui.Screenshot("/tmp/partc/c4_sale.png")
-            Assert.Equal(cid.ToString, sale.C_ID)
             Dim lines = Db.Query("select Description,Final_Price from Order_Details where O_ID=@p0 and O_Date=@p1 order by ID", CDec(sale.O_ID), CDate(sale.Entry_date))
             Assert.Equal(New String() {"Sofa", "Cushion"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
             Assert.Equal(3D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s1)))
             Assert.Equal(9D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s2)))
+            ' The order is the quote's client's (the lookup hands it over before Show).
+            Assert.Equal(cid.ToString, sale.C_ID)
         Finally
             DropSalesScreen()
         End Try
@@ -526,6 +528,7 @@ Public Class PartCTests
         Assert.Equal(1, a.DG.RowCount - 1)
 
         ' Sell one of the four cufflinks to the target client: a sales order opens for that client.
+        DropSalesScreen()
         Ui.Click(a.BP_Button5)
         PickInLookUp(target)
         Assert.Equal(tid.ToString, a.TC_ID)

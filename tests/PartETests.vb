@@ -220,6 +220,13 @@ Public Class PartETests
         Assert.Equal(po, f.T_PO_ID.Text)
         Assert.Equal(2, f.DG.RowCount - 1)
         AddPurchaseOrderItem(f, bc1 & "C", cat, "Gloves", "1", "3", "8")
+        ' Filter narrows the lines to a description.
+        Ui.Run(Sub() f.T_Filter.Text = "Glov")
+        Ui.Click(f.Button3)
+        Assert.Equal(1, f.DG.RowCount - 1)
+        Ui.Run(Sub() f.T_Filter.Text = "")
+        Ui.Click(f.Button3)
+        Assert.Equal(3, f.DG.RowCount - 1)
         ' Deleting the hat line (the grid's first content column asks first).
         Dim hat = GridRowOf(f.DG, 3, bc2)
         Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, hat))

@@ -231,6 +231,56 @@ Public Class PartGTests
     End Sub
 
     <Fact>
+    Public Sub G2_ReceiptVoucher_CardEntry_GoesToTheCardsBankAccount_AndAChequeToTheCashierCheques()
+        Dim client = Unique("RVK")
+        Dim cid = NewClient(client, 300D)
+        Dim bank = Unique("RVB")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+        Dim card = Unique("VISA")
+        Exec("insert into Setup_Cards_Type (Card_Type,Rate,A_ID,Delete_Flag) values (@p0,2.5,@p1,'0')", card, bid)
+        Dim chequeBank = Unique("BNK")
+        Exec("insert into Setup_Bank (Bank) values (@p0)", chequeBank)
+        Dim before = Db.Query("select top 1 Cashier_Cash,Cashier_Cheques from funds order by ID desc").Rows(0)
+
+        Dim v = OpenReceiptVoucher(client)
+        Dim receipt = v.T_Receipt_Number.Text
+        ' A card entry needs its card type.
+        Dim shown = Ui.Run(Sub()
+                               v.RB_Credit_Card.Checked = True
+                               v.T_MAIN_CURRENCY.Text = "100"
+                               v.B_Add.PerformClick()
+                           End Sub)
+        Assert.Contains("Card Type is mandatory", shown)
+        Ui.Run(Sub()
+                   v.CB_Card_Type.SelectedItem = card
+                   v.T_MAIN_CURRENCY.Text = "100"
+                   v.B_Add.PerformClick()
+               End Sub)
+        ' Net of the card rate (2.5%), into the card's bank account.
+        Assert.Equal(97.5D, Num(Db.Scalar("select Amount_After_Card_Rate from Payment_Details where Receipt_Number=@p0 and Type='CREDIT CARD'", receipt)))
+        Assert.Equal(1097.5D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Ui.Run(Sub()
+                   v.RB_Cheque.Checked = True
+                   v.T_ChequeNum.Text = "778899"
+                   v.CB_Bank.SelectedItem = chequeBank
+                   v.T_MAIN_CURRENCY.Text = "50"
+                   v.B_Add.PerformClick()
+               End Sub)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0 and Type='CHEQUES' and Cheque_Number='778899'", receipt)))
+        Assert.Equal(150D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        v.CB_Print_Voucher.Checked = False
+        shown = Ui.Click(v.B_Save_Close)
+        Assert.DoesNotContain(shown, Function(m) m.Contains("Failed"))
+        ' The bank line is tied to the receipt on save; cheques go to the cashier's cheques, cash is untouched.
+        Assert.Equal(receipt, Db.Scalar("select R_ID from Bank_History where A_ID=@p0 and Reference='RV'", bid).ToString())
+        Dim now = Db.Query("select top 1 Cashier_Cash,Cashier_Cheques from funds order by ID desc").Rows(0)
+        Assert.Equal(Num(before(0)), Num(now(0)))
+        Assert.Equal(Num(before(1)) + 50D, Num(now(1)))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Warehouse_Fund_Statement where Notes=@p0 and Account='CHEQUES'", receipt)))
+    End Sub
+
+    <Fact>
     Public Sub G2_ReceiptVoucher_ClosedUnsaved_GivesTheEntriesBack()
         Dim client = Unique("RVX")
         Dim cid = NewClient(client, 80D)
@@ -793,24 +843,4 @@ Public Class PartGTests
 
 #End Region
 
-End Class
-Public Class PartGDebug
-    <Fact>
-    Public Sub Dbg()
-        Dim port = System.Configuration.ConfigurationManager.AppSettings.Get("SMTP Port")
-        Dim smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-        Threading.Thread.Sleep(2000)
-        Dim s = "port=" & port & " exited=" & smtp.HasExited
-        If smtp.HasExited Then s &= " err=" & smtp.StandardError.ReadToEnd()
-        Try
-            POS.C_Send_Email.Fn_Send_Email("subj", "body", "", "a@example.com")
-            s &= " sent"
-        Catch ex As Exception
-            s &= " EX " & ex.Message
-        End Try
-        If Not smtp.HasExited Then smtp.Kill()
-        s &= " out=" & smtp.StandardOutput.ReadToEnd()
-        Throw New Exception(s)
-    End Sub
 End Class

@@ -165,7 +165,6 @@ Public Class PartKTests
     <Fact>
     Public Sub K2_ExchangeRates_AreSavedAfterConfirmation_AndAnEmptyRateIsRefused()
         Dim m = Main()
-        m.MI_Setup_Exchange_Rate.Visible = True
         Dim f = Open(m.MI_Setup_Exchange_Rate, Function() Forms.Frm_Setup_Exchange_Rate)
         f.T_EUR_Buying.Text = ""
         Assert.Contains("Euro Rate is Mandatory", Ui.Click(f.Button1))
@@ -508,6 +507,13 @@ Public Class PartKTests
         d.T_Description.Text = name : d.T_Price.Text = "abc"
         Assert.Contains("Price must be a number", Ui.Click(d.B_Save))
         d.T_Price.Text = "45" : d.T_Duration.Text = "60" : d.T_Category.Text = "P1"
+        d.CB_Image.Checked = True
+        Assert.Contains("Select the image of the service", Ui.Click(d.B_Save))
+        Dim picture = IO.Path.Combine(IO.Path.GetTempPath(), name & ".png")
+        Using bmp As New Drawing.Bitmap(40, 40)
+            bmp.Save(picture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        d.T_Image_Location.Text = picture
         Shot("K13_details")
         Assert.Contains("Entry succeffuly Saved", Ui.Click(d.B_Save))
         Dim id = CDec(Db.Scalar("select id from Setup_Description where Description=@p0", name))
@@ -516,6 +522,7 @@ Public Class PartKTests
         Assert.Equal(45D, CDec(s(0))) : Assert.Equal("60", s(1).ToString.Trim) : Assert.Equal("P1", s(2).ToString.Trim)
         Assert.Equal("0", s(3).ToString.Trim) : Assert.Equal("1", s(4).ToString.Trim) : Assert.Equal("0", s(5).ToString.Trim)
         Assert.Equal("255,0,0,0", s(7).ToString.Trim)
+        Assert.Equal(picture, Db.Scalar("select Image_Location from Setup_Description where id=@p0 and Image_Flag='1'", id).ToString.Trim)
         ' The tile grid now shows the service in that tile.
         Assert.Equal(name.ToUpper, f.DG_Menu.Item(2, 2).Value.ToString.Trim)
         Shot("K13_tile")

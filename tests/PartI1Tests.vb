@@ -1,0 +1,323 @@
+' Part I (1 of 2): the dashboard, the sales report and its prints, the sales archive, summary and accounting export,
+' the cash report, the funds / warehouse funds / bank statements, the expenses report and the statistics reports.
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+Public Class PartI1Tests
+
+#Region "Helpers"
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function NewClient(name As String) As String
+        Exec("insert into Clients (Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (@p0,'03111222','','Beirut','','','',@p0,'0',0,0,'0')", name)
+        Return Db.Scalar("select max(ID) from Clients where Name=@p0", name).ToString()
+    End Function
+
+    Private Shared Function NewItem(description As String, cost As Decimal, price As Decimal) As String
+        Exec("insert into Stock (Barcode,Description,Category,QTY,delete_Flag,Cost_Price_USD,Selling_Price_USd,Warehouse) values (@p0,@p0,'General',100,'0',@p1,@p2,'Main')", description, cost, price)
+        Return Db.Scalar("select max(id) from Stock where Description=@p0", description).ToString()
+    End Function
+
+    ''' <summary>A closed sale: one Order_Main row and its lines (final price, cost, qty), as the POS writes them.</summary>
+    Private Shared Function NewSale(clientId As String, at As DateTime, discount As Decimal, ParamArray lines()() As Object) As Integer
+        Dim oid = CInt(Db.Scalar("select isnull(max(O_ID),0)+1 from Order_Main"))
+        Dim total As Decimal = 0
+        For Each l In lines
+            total += CDec(l(1))
+        Next
+        Exec("insert into Order_Main (C_ID,O_ID,O_Date,O_Status,Subtotal,discount,Total,Total_After_Tax,delete_flag,Warehouse,Modified_By) values (@p0,@p1,@p2,'Closed',@p3,@p4,@p3,@p3,'0','Main','ADMIN')", clientId, oid, at, total, discount)
+        For Each l In lines
+            ' l = {item id, final price, cost price, qty, description}
+            Exec("insert into Order_Details (Warehouse,Employee,O_ID,O_Date,Item_id,Description,Price,Cost_Price,Qty,Total_Price,Item_Discount,final_price,Category,delete_flag,Type,VAT_Percentage,VAT_Amount,Barcode,C_ID,Therapist_Id) values ('Main','ADMIN',@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p4,0,@p4,'General','0','STOCK',0,0,@p3,@p7,@p8)",
+                 oid, at, l(0), l(4), l(1), l(2), l(3), clientId, Therapist())
+        Next
+        Return oid
+    End Function
+
+    ''' <summary>The therapist the sales lines name (the sales report joins Setup_Therapists).</summary>
+    Private Shared Function Therapist() As String
+        If CInt(Db.Scalar("select count(*) from Setup_Therapists where Therapist='PartI1 Staff'")) = 0 Then
+            Exec("insert into Setup_Therapists (Therapist,delete_flag,Show_Flag,Order_Flag) values ('PartI1 Staff','0','1',1)")
+        End If
+        Return Db.Scalar("select max(ID) from Setup_Therapists where Therapist='PartI1 Staff'").ToString()
+    End Function
+
+    Private Shared Sub Raise(form As Object, handler As String, ParamArray args() As Object)
+        Dim m = form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        m.Invoke(form, args)
+    End Sub
+
+    Private Shared Sub CloseAll(ParamArray forms() As Form)
+        For Each f In forms
+            Ui.Run(Sub() f.Close())
+        Next
+    End Sub
+
+    Private Shared Function GridColumn(dg As DataGridView, column As String) As List(Of String)
+        Dim l As New List(Of String)
+        For Each r As DataGridViewRow In dg.Rows
+            If Not r.IsNewRow Then l.Add(r.Cells(column).Value.ToString())
+        Next
+        Return l
+    End Function
+
+#End Region
+
+#Region "I1 dashboard"
+
+    <Fact>
+    Public Sub Dashboard_sums_the_days_sales_costs_expenses_and_receipts()
+        Dim d As New DateTime(2031, 3, 11)
+        Dim c = NewClient(Unique("DashC"))
+        Dim a = NewItem(Unique("DashA"), 50, 200), b = NewItem(Unique("DashB"), 30, 100)
+        ' 10% order discount: 200 -> 180 and 100 -> 90; cost 50*2 + 30*1 = 130
+        NewSale(c, d.AddHours(10), 10, New Object() {a, 200D, 50D, 2D, "DashA"}, New Object() {b, 100D, 30D, 1D, "DashB"})
+        Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Expense_Type,modified_by,Remarks,Total,Warehouse) values (1,@p0,@p0,'0',0,40,'Rent','ADMIN','',40,'Main')", d)
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',1,@p0,@p1,'CASH',270,0,270)", c, d.AddHours(11))
+
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.BP_Dashboard)
+        Dim dash = Forms.Frm_Dashboard
+        Assert.True(dash.Visible)
+        Ui.Run(Sub()
+                   dash.DTP_From.Value = d
+                   dash.DTP_TO.Value = d
+               End Sub)
+        Dim msgs = Ui.Click(dash.B_Sales)
+        Assert.Empty(msgs)
+        Assert.Equal("270.00", dash.T_Sales_Gross_Sales.Text)
+        Assert.Equal("30.00", dash.T_Sales_Discounts.Text)
+        Assert.Equal("130.00", dash.T_Total_Cost.Text)
+        Assert.Equal("140.00", dash.T_Revenues.Text)
+        Assert.Equal("40.00", dash.T_Expense_USD.Text)
+        Assert.Equal("270.00", dash.T_Total_MAIN_Cash.Text)
+        Assert.Equal("100", dash.T_Net_Revenue.Text)
+        Assert.Equal("270", dash.T_Net_Cash.Text)
+        Ui.Pump(300) : Ui.Screenshot("/tmp/parti1_dashboard.png")
+
+        ' Tab buttons: the button of the shown tab is highlighted
+        Ui.Click(dash.B4)
+        Assert.Same(dash.TD4, dash.TC_Main.SelectedTab)
+        Assert.Equal(Drawing.Color.WhiteSmoke.ToArgb(), dash.B4.BackColor.ToArgb())
+        Assert.NotEqual(Drawing.Color.WhiteSmoke.ToArgb(), dash.B1.BackColor.ToArgb())
+        CloseAll(dash)
+    End Sub
+
+#End Region
+
+#Region "I3 sales archive, I8 warehouse funds, I9 bank statement"
+
+    <Fact>
+    Public Sub Sales_archive_runs_the_configured_query_between_the_dates()
+        Dim d As New DateTime(2031, 4, 2)
+        Dim c = NewClient(Unique("ArcC"))
+        Dim i = NewItem(Unique("ArcI"), 5, 25)
+        Dim oid = NewSale(c, d.AddHours(9), 0, New Object() {i, 25D, 5D, 1D, "ArcI"})
+        NewSale(c, d.AddDays(3), 0, New Object() {i, 25D, 5D, 1D, "ArcI"})
+        Dim main = Ui.OpenMain("2")
+        Dim old = main.Sales_Archive_Query
+        Try
+            main.Sales_Archive_Query = ""
+            Dim mi = main.SalesArchiveToolStripMenuItem
+            Ui.Click(mi)
+            Dim f = Forms.Frm_Reports_Sales_Archive
+            Dim msgs = Ui.Click(f.B_Load)
+            Assert.Contains("Sales archive query is not set", msgs)
+
+            main.Sales_Archive_Query = "select O_ID, O_Date, Total from Order_Main where O_Date between @From and @To order by O_ID"
+            Ui.Run(Sub()
+                       f.DTP_From.Value = d
+                       f.DTP_TO.Value = d
+                   End Sub)
+            Assert.Empty(Ui.Click(f.B_Load))
+            Assert.Equal({oid.ToString()}, GridColumn(f.DG, "O_ID"))
+            CloseAll(f)
+        Finally
+            main.Sales_Archive_Query = old
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Warehouse_funds_statement_shows_one_warehouse_account_and_its_brought_forward()
+        Dim d As New DateTime(2031, 5, 6)
+        Dim wh = Unique("WH")
+        Exec("insert into Setup_warehouses (Warehouse,Account,Account_Cheques,Account_Secondary,Account_USD,Delete_Flag) values (@p0,0,0,0,0,'0')", wh)
+        Dim whId = Db.Scalar("select ID from Setup_warehouses where Warehouse=@p0", wh)
+        Dim ins = "insert into Warehouse_Fund_Statement (Employee,Remarks,WH_ID,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values ('ADMIN','',@p0,@p1,@p2,@p3,@p4,@p5,@p6,'Cashier','Client RV',@p7,@p8,'3')"
+        Exec(ins, whId, "First", d.AddHours(9), 100, 0, 500, 600, "MONEY", "R1")
+        Exec(ins, whId, "Second", d.AddHours(10), 0, 50, 600, 550, "MONEY", "R2")
+        Exec(ins, whId, "Cheque", d.AddHours(11), 70, 0, 0, 70, "CHEQUES", "R3")
+        Exec(ins, whId, "Later", d.AddDays(2), 10, 0, 550, 560, "MONEY", "R4")
+
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.WarehouseFundsStatementToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Warehouses_Funds
+        Assert.Contains(wh, f.CB_Warehouse.Items.Cast(Of String)())
+        ' no warehouse chosen: refused
+        Assert.Contains("Warehouse is mandatory", Ui.Click(f.B_Load))
+        Ui.Run(Sub()
+                   f.CB_Warehouse.SelectedItem = wh
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Contains("Account is mandatory", Ui.Click(f.B_Load))
+        Ui.Run(Sub() f.CB_Account.SelectedItem = "MONEY")
+        Assert.Empty(Ui.Click(f.B_Load))
+        Assert.Equal({"First", "Second"}, GridColumn(f.DG, "Name"))
+        Assert.Equal(500D, CDec(f.T_Brought_Forward.Text))
+        Ui.Run(Sub() f.T_Remarks.Text = "R2")
+        Ui.Click(f.B_Load)
+        Assert.Equal({"Second"}, GridColumn(f.DG, "Name"))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_whfunds.png")
+        CloseAll(f)
+    End Sub
+
+    <Fact>
+    Public Sub Bank_statement_shows_the_chosen_accounts_history_between_the_dates()
+        Dim d As New DateTime(2031, 6, 9)
+        Dim bank = Unique("Bank")
+        Exec("insert into Setup_Accounts (Account,Balance,delete_flag) values (@p0,0,'0')", bank)
+        Dim aId = Db.Scalar("select ID from Setup_Accounts where Account=@p0", bank)
+        Dim ins = "insert into Bank_History (Warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID) values ('Main',@p0,@p1,@p2,@p3,@p4,@p5,'RV',0,@p6,@p7)"
+        Exec(ins, "card 1", d.AddHours(9), 300, 0, 1000, 1300, "11", aId)
+        Exec(ins, "card 2", d.AddHours(15), 0, 200, 1300, 1100, "12", aId)
+        Exec(ins, "before", d.AddDays(-1), 100, 0, 900, 1000, "10", aId)
+
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Reports_MR_BankStatement)
+        Dim f = Forms.Frm_Reports_Bank_Account_History
+        Assert.Contains("Bank account is mandatory", Ui.Click(f.B_Load))
+        Ui.Run(Sub()
+                   f.CB_Account.SelectedItem = bank
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Load))
+        Assert.Equal({"11", "12"}, GridColumn(f.DG, "R_ID"))
+        Assert.Equal(1000D, CDec(f.T_Brought_Forward.Text))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_bank.png")
+        CloseAll(f)
+    End Sub
+
+#End Region
+
+#Region "I2 sales report, I4 sales summary"
+
+    <Fact>
+    Public Sub Sales_report_lists_the_lines_totals_them_and_prints_them()
+        Dim d As New DateTime(2031, 7, 14)
+        Dim c = NewClient(Unique("SalC"))
+        Dim a = NewItem(Unique("SalA"), 40, 120), b = NewItem(Unique("SalB"), 10, 60)
+        NewSale(c, d.AddHours(10), 0, New Object() {a, 120D, 40D, 1D, "SalA"})
+        NewSale(c, d.AddHours(12), 50, New Object() {b, 60D, 10D, 2D, "SalB"})
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.SalesReportToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Sales
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+                   f.RB_Stock.Checked = True
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Load_Details))
+        Assert.Equal(2, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' 120 + 60 less 50% = 150 after discount; qty 1 + 2
+        Assert.Equal("150.00", f.T_CASH.Text)
+        Assert.Equal("3", f.T_Total_Qty.Text)
+        Assert.Equal("30.00", f.T_Discounted_Amounts.Text)
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_sales.png")
+
+        Ui.Click(f.B_Print)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Sales_Report_Details")))
+        Assert.Equal("150.00", Db.Scalar("select Total_Sales from Z_Sales_Report").ToString().Trim())
+        Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Details_Dynamic, Form), Forms.Frm_Print_Sales_Details)
+        Assert.True(printForm.Visible)
+        CloseAll(printForm, f)
+    End Sub
+
+    <Fact>
+    Public Sub Sales_summary_counts_the_invoices_and_prints_the_summary()
+        Dim d As New DateTime(2031, 8, 3)
+        Dim c = NewClient(Unique("SumC"))
+        Dim a = NewItem(Unique("SumA"), 5, 30)
+        NewSale(c, d.AddHours(9), 0, New Object() {a, 30D, 5D, 1D, "SumA"})
+        NewSale(c, d.AddHours(16), 0, New Object() {a, 45D, 5D, 1D, "SumA"})
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.SalesSummaryToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Sales_Summary
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Load_Details))
+        Assert.Equal(75D, CDec(f.T_Sales.Text))
+        Assert.Equal("2", f.T_Invoices.Text)
+        Ui.Click(f.Button1)
+        Assert.Equal(75D, CDec(Db.Scalar("select Sales from Z_Stats")))
+        Assert.True(Forms.Frm_Print_Sales_Summary_View.Visible)
+        CloseAll(Forms.Frm_Print_Sales_Summary_View, f)
+    End Sub
+
+#End Region
+
+#Region "I7 funds statement, I20 statistics"
+
+    <Fact>
+    Public Sub Funds_statement_needs_an_account_and_brings_forward_the_first_balance()
+        Dim d As New DateTime(2031, 9, 8)
+        Dim note = Unique("FS")
+        Dim ins = "insert into Fund_Statement (Warehouse,Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values ('Main',@p0,@p1,@p2,@p3,@p4,@p5,'Cashier','Client RV',@p6,@p7,'3')"
+        Exec(ins, "Fund 1", d.AddHours(9), 100, 0, 1000, 1100, "CASH", note)
+        Exec(ins, "Fund 2", d.AddHours(10), 0, 40, 1100, 1060, "CASH", note)
+        Exec(ins, "Fund 3", d.AddHours(11), 25, 0, 0, 25, "CHEQUES", note)
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Reports_MR_Funds)
+        Dim f = Forms.Frm_Reports_Fund_Statement
+        Assert.Contains("Account is mandatory", Ui.Click(f.B_Load))
+        Ui.Run(Sub()
+                   f.CB_Account.SelectedItem = "CASH"
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Load))
+        Assert.Equal({"Fund 1", "Fund 2"}, GridColumn(f.DG, "Name"))
+        ' the balance before the first line, not its credit
+        Assert.Equal(1000D, CDec(f.T_Brought_Forward.Text))
+        CloseAll(f)
+    End Sub
+
+    <Fact>
+    Public Sub Statistics_report_sums_sales_receipts_and_expenses_and_prints_them()
+        Dim d As New DateTime(2031, 10, 5)
+        Dim c = NewClient(Unique("StC"))
+        Dim a = NewItem(Unique("StA"), 20, 80)
+        NewSale(c, d.AddHours(10), 0, New Object() {a, 80D, 20D, 1D, "StA"}, New Object() {a, 80D, 20D, 1D, "StA"})
+        Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Expense_Type,modified_by,Remarks,Total,Warehouse) values (2,@p0,@p0,'0',0,25,'Rent','ADMIN','',25,'Main')", d)
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',2,@p0,@p1,'CASH',160,0,160)", c, d.AddHours(11))
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Stats_Report_Half)
+        Dim f = Forms.Frm_Reports_Statistics
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Search))
+        Assert.Equal(160D, CDec(f.T_Sales_Gross_Sales.Text))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_stats.png")
+        Ui.Click(f.B_Print)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_stats")))
+        Assert.True(Forms.Frm_Print_Stats.Visible)
+        CloseAll(Forms.Frm_Print_Stats, f)
+    End Sub
+
+#End Region
+
+End Class
