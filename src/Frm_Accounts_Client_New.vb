@@ -119,8 +119,11 @@ Public Class Frm_Accounts_Client_New
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' The fidelity discount saved: the discount box, which unticking Fidelity clears. (Some callers tick
+    ''' the box from another column than the discount, so the box alone does not decide.)
+    ''' </summary>
     Function Discount_Value() As String
-        If CB_Fidelity.Checked = False Then Return "0"
         If T_Discount.Text = "" Or Not IsNumeric(T_Discount.Text) Then Return "0"
         Return T_Discount.Text
     End Function

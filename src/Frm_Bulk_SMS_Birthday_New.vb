@@ -44,8 +44,8 @@ Public Class Frm_Bulk_SMS_Birthday_New
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' A count of 1 is only the blank new-row line, so no clients are loaded.
-        If DG_Clients.RowCount = 1 Then
+        ' A count of 0 (never loaded) or 1 (only the blank new-row line) means no clients are loaded.
+        If DG_Clients.RowCount <= 1 Then
             Cls_Other_Functions.LocalizedMsgBox("No Client were loaded")
             Exit Sub
         ElseIf T_SMS_Body_1.Text = "" Or T_SMS_Body_2.Text = "" Then

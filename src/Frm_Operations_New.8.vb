@@ -496,6 +496,7 @@ Partial Public Class Frm_Operations_New
                     Frm_Operations_PC_BOX_Decision.T_QTY_PACK.Text = DG_Main(27, CInt(SelectedRow_Number)).Value.ToString.Trim
                     Frm_Operations_PC_BOX_Decision.T_QTY_Ordered.Text = T_Item_Qty.Text
                     Frm_Operations_PC_BOX_Decision.Show()
+                    Exit Sub
                 Else
                     O_ID = O_ID_1
                 End If

@@ -26,10 +26,10 @@ Partial Public Class Frm_Operations_New
         D_ID = DG_Main.Item(2, SelectedRow_Number).Value.ToString
         Description = DG_Main.Item(6, SelectedRow_Number).Value.ToString
         Category = DG_Main.Item(7, SelectedRow_Number).Value.ToString
-        CT_ID = DG_Main.Item(25, 0).Value.ToString
-        UOM = DG_Main.Item(26, 0).Value.ToString 'This is for the UOM 
+        CT_ID = DG_Main.Item(25, SelectedRow_Number).Value.ToString
+        UOM = DG_Main.Item(26, SelectedRow_Number).Value.ToString 'This is for the UOM 
         Dim Currency As String
-        If DG_Main.Item(28, 0).Value.ToString = "Primary DB" Then
+        If DG_Main.Item(28, SelectedRow_Number).Value.ToString = "Primary DB" Then
             O_ID = O_ID_1
             Currency = System.Configuration.ConfigurationManager.AppSettings.Get("Currency")
         Else

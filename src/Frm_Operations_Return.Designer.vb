@@ -438,7 +438,7 @@ Partial Class Frm_Operations_Return
         '
         'DG_Buffer
         '
-        Me.DG_Buffer.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Buffer.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Buffer.BackgroundColor = System.Drawing.Color.White
         Me.DG_Buffer.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Buffer.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewButtonColumn1})
@@ -666,7 +666,7 @@ Partial Class Frm_Operations_Return
         '
         'DG_Return_Details
         '
-        Me.DG_Return_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
+        Me.DG_Return_Details.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DG_Return_Details.BackgroundColor = System.Drawing.Color.White
         Me.DG_Return_Details.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DG_Return_Details.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})

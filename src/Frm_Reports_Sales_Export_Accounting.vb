@@ -132,17 +132,17 @@ And sd.entry_date between @From and @To
                 Dim i As Integer = 0
                 Do
 
-                    strWrite.Write(DG.Item(0, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(1, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(2, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(3, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(4, i).Value.ToString & ",")
-
                     strWrite.Write(DG.Item(5, i).Value.ToString & ",")
+
                     strWrite.Write(DG.Item(6, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(7, i).Value.ToString & ",")
                     strWrite.Write(DG.Item(8, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(9, i).Value.ToString)
+                    strWrite.Write(DG.Item(9, i).Value.ToString & ",")
+                    strWrite.Write(DG.Item(10, i).Value.ToString)
                     strWrite.Write(Environment.NewLine)
                     i += 1
                 Loop Until i = DG.RowCount - 1

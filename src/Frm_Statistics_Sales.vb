@@ -193,7 +193,7 @@ Public Class Frm_Statistics_Sales
     End Sub
     Sub Top_10_Clients()
         sql = "Select sum(temp.total), temp.Name from (select top 10 round(sum(total),2) as [Total] ,  C.Name from Order_Main SC, Clients C where sc.C_ID=C.ID and  sc.O_Date between @From and @To group by C.Name Union All " & _
-            " select round(sum(Total),2)*(-1),  C.Name from Order_Return orr , Clients C where  orr.C_ID=C.ID and  orr.Entry_Date between @From and @To group by C.Name ) as temp order by temp.Total Desc  "
+            " select round(sum(Total),2)*(-1),  C.Name from Order_Return orr , Clients C where  orr.C_ID=C.ID and  orr.Entry_Date between @From and @To group by C.Name ) as temp group by temp.Name order by 1 Desc  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")

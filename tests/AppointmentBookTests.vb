@@ -121,12 +121,18 @@ Public Class AppointmentBookTests
                 seen.Add(f)
                 ' Run outside the Tick: Mono does not fire a timer again while its Tick runs, and the step may
                 ' open a dialog of its own.
+                Running += 1
                 f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, act)))
             Next
         End Sub
 
         Private Sub RunStep(f As Form, act As Action(Of Form))
-            Running += 1
+            ' A form that opens a dialog while it loads (the details form's client look-up) is acted on
+            ' only once its loading is over.
+            If New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod() IsNot Nothing AndAlso fr.GetMethod().Name = "OnLoad") Then
+                f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, act)))
+                Return
+            End If
             Try
                 act(f)
                 Done.Add(f.GetType().Name)
@@ -236,6 +242,11 @@ Public Class AppointmentBookTests
         Invoke(sc, "OnMouseDoubleClick", Mouse(p, 2))
     End Sub
 
+    ''' <summary>The details form of a new appointment has its client from the look-up.</summary>
+    Private Shared Function Loaded(f As POS.Frm_Appointments_Manager_Details) As Boolean
+        Return f.T_Name.Text <> ""
+    End Function
+
     ''' <summary>Picks the service from Frm_Service_Loader: its header tile (RT_HEADER), then the service tile.</summary>
     Private Shared Sub PickFromLoader(loader As POS.Frm_Service_Loader, b As Book, serviceName As String)
         ' The header tile of this test and the service row it opens (da_fast_sales of the tile's category).
@@ -281,7 +292,6 @@ Public Class AppointmentBookTests
                                                 End Sub)
             d.On(Of POS.Frm_Appointments_Manager_Details)(
                 Sub(f)
-                    Console.WriteLine("DBG swipe=" & f.Magnetic_Card_Swipe & " code=" & f.Client_Code & " L=" & f.L_Free_Session.Text & " msgs=" & String.Join("|", Ui.Messages))
                     Assert.Equal(b.ClientName, f.T_Name.Text)
                     Assert.Equal(b.TherapistAName, f.TherapistBox.Text)
                     f.CB_Room.SelectedValue = room
@@ -292,7 +302,7 @@ Public Class AppointmentBookTests
                     f.B_AddService.PerformClick()
                     f.T_App_Remarks.Text = "first visit"
                     f.B_Save.PerformClick()
-                End Sub, Function(f) f.T_Name.Text <> "")
+                End Sub, AddressOf Loaded)
             Return Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0))))
         End Using
     End Function
@@ -528,7 +538,7 @@ Public Class AppointmentBookTests
                         refusals.AddRange(Ui.Messages) : Ui.Messages.Clear()
                         Assert.True(f.Visible)
                         f.Button1.PerformClick()                       ' Close
-                    End Sub, Function(f) f.T_Name.Text <> "")
+                    End Sub, AddressOf Loaded)
                 Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistB, New TimeSpan(13, 0, 0))))
             End Using
             Assert.Equal({"Please select service", "No further reservation allowed. Please choose a different Room"}, refusals.ToArray())

@@ -772,4 +772,45 @@ Public Class PartBTests
         Assert.Contains("Invoice#, Client, or Barcode are mandatory", Ui.Click(b.B_Search))
     End Sub
 
+    ' A box of 12 sold by the piece: the pieces/boxes screen turns 6 pieces into half a box.
+    <Fact>
+    Public Sub B1_BoxItem_SoldInPieces_ThroughThePiecesOrBoxesScreen()
+        Dim client = Unique("BoxClient")
+        NewClient(client)
+        Dim token = Unique("Tea")
+        NewStock(token & "P", token & " bag", 50, 2, 1)
+        Dim box = NewStock(token & "X", token & " box", 10, 24, 12, 0, "box", 12)
+        Dim f = OpenSale(client)
+        ' A description search lists both; the box is picked in the list.
+        Ui.Run(Sub()
+                   f.T_Item_Qty.Text = ""
+                   f.T_Barcode.Text = ""
+                   f.T_Description.Text = token
+                   f.B_Search.PerformClick()
+               End Sub)
+        Assert.Equal(2, f.DG_Main.Rows.Count)
+        Dim boxRow = f.DG_Main.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(6).Value.ToString.EndsWith("box"))
+        Ui.Run(Sub()
+                   f.T_Item_Qty.Text = "6"
+                   SelectRow(f.DG_Main, boxRow.Index)
+                   Handler(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, boxRow.Index))
+               End Sub)
+        Dim pc = Forms.Frm_Operations_PC_BOX_Decision
+        Assert.True(pc.Visible)
+        Assert.Equal("box", pc.T_UOM.Text)
+        Assert.Equal("6", pc.T_QTY_Ordered.Text)
+        ' Nothing is sold until the choice is made.
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+        Ui.Run(Sub()
+                   pc.RB_PIECES.Checked = True
+                   pc.B_Select.PerformClick()
+               End Sub)
+        Dim lines = Db.Query("select Qty,final_price,UOM from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))
+        Assert.Equal(1, lines.Rows.Count)
+        Assert.Equal(0.5D, CDec(lines.Rows(0)("Qty")))
+        Assert.Equal(12D, CDec(lines.Rows(0)("final_price")))
+        Assert.Equal("box", lines.Rows(0)("UOM").ToString)
+        Assert.Equal(9.5D, CDec(Db.Scalar("select QTY from Stock where id=@p0", box)))
+    End Sub
+
 End Class

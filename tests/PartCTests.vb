@@ -147,6 +147,7 @@ Public Class PartCTests
         Return CDec(Db.Scalar("select I_ID from Quotation_Main where O_ID=@p0 and O_Date=@p1", oid, odate))
     End Function
 
+    ' Needs the SMTP server that scripts/stand-ins.sh starts (App.config "SMTP Port", Maildir /tmp/pos/mail).
     <Fact>
     Public Sub C1_Quotation_IsSentByEmailAsPdf()
         Dim client = Unique("QE")
@@ -634,6 +635,48 @@ Public Class PartCTests
         Assert.NotEqual(0D, CDec(m.Rows(0)("I_ID")))
         Assert.Equal(150D + CDec(m.Rows(0)("State_Tax")), CDec(m.Rows(0)("Total_After_Tax")))
         Forms.Frm_Print_Quotation_Email.Close()
+    End Sub
+
+    ' With "Allow Update" a saved line opens the discount panel: a percentage gives the new price,
+    ' a typed price gives the percentage; Delete takes the line off the quotation.
+    <Fact>
+    Public Sub QuotationLine_DiscountNewPriceAndDelete()
+        Dim client = Unique("QL")
+        NewClient(client, "70777888", "")
+        Dim b1 = Unique("QLA")
+        NewStock(b1, "Armchair", 200D, 2D)
+        Dim q = NewQuotation(client, b1)
+        Dim oid = CDec(q.O_ID), odate = CDate(q.Entry_date)
+        ClickRow(q, q.DG_Details, "DG_Details_CellContentClick", 0)
+        Assert.True(q.P_Discount.Visible)
+
+        Ui.Run(Sub()
+                   q.Check_Stop_Discount = "0"
+                   q.T_Item_Discount.Text = "15"
+               End Sub)
+        Assert.Equal("170", q.T_New_Price.Text)
+        Ui.Click(q.B_Set_Price)
+        Assert.Equal("170", q.T_Total.Text)
+        Dim line = Db.Query("select Item_Discount,Final_Price from Quotation_Details where O_ID=@p0 and O_Date=@p1", oid, odate)
+        Assert.Equal(15D, CDec(line.Rows(0)(0)))
+        Assert.Equal(170D, CDec(line.Rows(0)(1)))
+
+        ClickRow(q, q.DG_Details, "DG_Details_CellContentClick", 0)
+        Ui.Run(Sub()
+                   q.Check_Stop_Discount = "1"
+                   q.Check_Trigger = "1"
+                   q.T_New_Price.Text = "150"
+               End Sub)
+        Assert.Equal("25", q.T_Item_Discount.Text)
+        Ui.Click(q.B_Set_Price)
+        Assert.Equal("150", q.T_Total.Text)
+
+        ClickRow(q, q.DG_Details, "DG_Details_CellContentClick", 0)
+        Ui.Click(q.B_Delete_Item)
+        Assert.Equal("1", Db.Scalar("select delete_flag from Quotation_Details where O_ID=@p0 and O_Date=@p1", oid, odate).ToString.Trim)
+        Assert.Equal("0", q.T_Total.Text)
+        Ui.Click(q.B_CLOSE)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Quotation_Main where O_ID=@p0 and O_Date=@p1", oid, odate)))
     End Sub
 
     <Fact>

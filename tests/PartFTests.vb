@@ -1,8 +1,7 @@
 ' Part F: client and supplier accounts, opened from the home screen's Accounts and Reports menus: client
 ' profile (new, update through the shared lookup, delete, its contacts list and medical summary), client
 ' details, client statement (print A4 / thermal, e-mail), consumption statistics, list of clients (print,
-' SMS), accounts (new, update, statement, list), other contacts, service accounts, bank accounts and the
-' client white list (Part K's screen, reached through the shared lookup).
+' SMS), accounts (new, update, statement, list), other contacts, service accounts and bank accounts.
 Imports System.Data.SqlClient
 Imports System.Reflection
 
@@ -274,9 +273,22 @@ Public Class PartFTests
         Assert.False(Key(f.T_Name, "'"c))
         f.T_Discount.Text = "15"
         Ui.Click(f.B_Update)
-        Dim r = Db.Query("select Fidelity_Discount,bday_flag from Clients where Name=@p0", a).Rows(0)
+        Dim r = Db.Query("select Fidelity_Discount,bday_flag,ID from Clients where Name=@p0", a).Rows(0)
         Assert.Equal(15D, CDec(r(0)))
         Assert.Equal("0", r(1).ToString.Trim)
+
+        ' A caller that fills the profile itself (the sales, quotation and reservation screens tick
+        ' Fidelity from the code column) may leave the box unticked: the client's discount stays.
+        f = Forms.Frm_Accounts_Client_New
+        f.B_Save.Enabled = False : f.B_Update.Enabled = True : f.B_Delete.Enabled = True
+        f.L_Discount.Visible = False : f.T_Discount.Visible = False : f.CB_Fidelity.Checked = False
+        f.L_Client_ID.Visible = True : f.T_ID.Text = r(2).ToString
+        f.T_Name.Text = a : f.T_Mobile.Text = "70999888" : f.T_Discount.Text = "15" : f.T_Remarks.Text = "seen"
+        Ui.Run(Sub() f.Show())
+        Assert.Contains("Client Successfully Updated", Ui.Click(f.B_Update))
+        r = Db.Query("select Fidelity_Discount,Remarks from Clients where Name=@p0", a).Rows(0)
+        Assert.Equal(15D, CDec(r(0)))
+        Assert.Equal("seen", r(1).ToString)
     End Sub
 
     <Fact>
@@ -605,7 +617,7 @@ Public Class PartFTests
 
 #End Region
 
-#Region "F10-F14: other contacts, service accounts, bank accounts, white list"
+#Region "F10-F12: other contacts, service accounts, bank accounts"
 
     <Fact>
     Public Sub F10_OtherContacts_AreAddedChecked_AndDeleted()
@@ -720,33 +732,6 @@ Public Class PartFTests
         Assert.Contains("Bank Account Successfully Deleted", Ui.Click(f.B_Delete))
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Accounts where Account=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 1))
-        CloseForm(f)
-    End Sub
-
-    <Fact>
-    Public Sub F14_WhiteList_TakesAClientFromTheLookUp_Once()
-        Dim m = Main()
-        Dim a = Unique("Wht")
-        Dim id = NewClientRow(a, "76000111")
-        Ui.Click(m.MI_Clients_White_list)
-        Dim f = Forms.Setup_Add_White_List
-        Assert.True(f.Visible)
-        Assert.Contains("Client is Mandatory", Ui.Click(f.B_Add))
-        Ui.Click(f.B_Load_Supplier)
-        Ui.Run(Sub()
-                   Forms.Frm_LookUp.T_LookUp.Text = a
-                   Forms.Frm_LookUp.B_Search.PerformClick()
-               End Sub)
-        Assert.False(Forms.Frm_LookUp.Visible)
-        Assert.Equal(CStr(id), f.C_ID)
-        Assert.Equal(a, f.T_Client_Name.Text)
-        Assert.Contains("Successfully Added", Ui.Click(f.B_Add))
-        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0 and Delete_Flag='0'", id))
-        Assert.Contains(a, Column(f.DG, 2))
-        Shot("F14")
-        f.C_ID = CStr(id)
-        Assert.Contains("Client Already Exist", Ui.Click(f.B_Add))
-        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0", id))
         CloseForm(f)
     End Sub
 

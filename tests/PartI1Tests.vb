@@ -62,6 +62,25 @@ Public Class PartI1Tests
         Next
     End Sub
 
+    ''' <summary>The rows a report viewer shows (the Crystal stand-in lists the report's data in grids), as "a|b|c".</summary>
+    Private Shared Function ViewerRows(viewer As Control) As List(Of String)
+        Dim l As New List(Of String)
+        Dim walk As Action(Of Control) = Nothing
+        walk = Sub(c)
+                   Dim g = TryCast(c, DataGridView)
+                   If g IsNot Nothing Then
+                       For Each r As DataGridViewRow In g.Rows
+                           If Not r.IsNewRow Then l.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(x) If(x.Value Is Nothing, "", x.Value.ToString()))))
+                       Next
+                   End If
+                   For Each ch As Control In c.Controls
+                       walk(ch)
+                   Next
+               End Sub
+        walk(viewer)
+        Return l
+    End Function
+
     Private Shared Function GridColumn(dg As DataGridView, column As String) As List(Of String)
         Dim l As New List(Of String)
         For Each r As DataGridViewRow In dg.Rows
@@ -103,6 +122,22 @@ Public Class PartI1Tests
         Assert.Equal("100", dash.T_Net_Revenue.Text)
         Assert.Equal("270", dash.T_Net_Cash.Text)
         Ui.Pump(300) : Ui.Screenshot("/tmp/parti1_dashboard.png")
+
+        ' Print: the dashboard's figures go to the report, and Export writes them to a PDF
+        Ui.Click(dash.Button7)
+        Dim pr = Forms.Frm_Print_Dashboard
+        Assert.True(pr.Visible)
+        Dim dir = Configuration.ConfigurationManager.AppSettings.Get("Invoice_Directory")
+        Try
+            Ui.Run(Sub() pr.B_Email.PerformClick())
+        Catch ex As ComponentModel.Win32Exception
+            ' opening the folder afterwards needs a desktop file browser
+        End Try
+        Dim pdf = New IO.DirectoryInfo(dir).GetFiles("REPORT_*.pdf").OrderByDescending(Function(x) x.LastWriteTime).First()
+        Assert.True(pdf.LastWriteTime > DateTime.Now.AddMinutes(-1))
+        Dim pdfText = IO.File.ReadAllText(pdf.FullName)
+        Assert.Contains("270.00", pdfText)
+        CloseAll(pr)
 
         ' Tab buttons: the button of the shown tab is highlighted
         Ui.Click(dash.B4)
@@ -312,10 +347,155 @@ Public Class PartI1Tests
         Assert.Empty(Ui.Click(f.B_Search))
         Assert.Equal(160D, CDec(f.T_Sales_Gross_Sales.Text))
         Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_stats.png")
-        Ui.Click(f.B_Print)
-        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_stats")))
+        ' The designer keeps B_Print hidden (nothing shows it); its handler is what the e-mail path runs.
+        Assert.False(f.B_Print.Visible)
+        Ui.Run(Sub() Raise(f, "B_Print_Click", f.B_Print, EventArgs.Empty))
+        Assert.Equal(160D, CDec(Db.Scalar("select Sales from Z_stats")))
+        Assert.Equal(135D, CDec(Db.Scalar("select Revenue_Perc from Z_stats")))
         Assert.True(Forms.Frm_Print_Stats.Visible)
         CloseAll(Forms.Frm_Print_Stats, f)
+    End Sub
+
+#End Region
+
+#Region "I5 accounting export, I6 cash report, I11 expenses"
+
+    <Fact>
+    Public Sub Accounting_export_writes_the_days_lines_to_a_csv_file()
+        Dim d As New DateTime(2031, 11, 4)
+        Dim c = NewClient(Unique("ExpC"))
+        Dim a = NewItem(Unique("ExpA"), 3, 15)
+        NewSale(c, d.AddHours(10), 0, New Object() {a, 15D, 3D, 1D, "ExpA-line"}, New Object() {a, 30D, 3D, 2D, "ExpA-two"})
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Reports_Accounting_Sales_Report)
+        Dim f = Forms.Frm_Reports_Sales_Export_Accounting
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+                   f.RB_Stock.Checked = True
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Load_Export))
+        Assert.Equal({"ExpA-line", "ExpA-two"}, GridColumn(f.DG, "Description").OrderBy(Function(x) x).ToArray())
+        Dim dir = Configuration.ConfigurationManager.AppSettings.Get("Export_CSV_Directory")
+        Dim before = If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.csv").Length, 0)
+        Dim msgs = Ui.Click(f.B_Export)
+        Assert.Contains("Export Successfully Done.", msgs)
+        Dim newest = New IO.DirectoryInfo(dir).GetFiles("*.csv").OrderByDescending(Function(x) x.LastWriteTime).First()
+        Dim text = IO.File.ReadAllText(newest.FullName)
+        Assert.Contains("ExpA-line", text)
+        Assert.Contains("ExpA-two", text)
+        CloseAll(f)
+    End Sub
+
+    <Fact>
+    Public Sub Cash_report_lists_receipts_and_payments_and_prints_them()
+        Dim d As New DateTime(2031, 12, 1)
+        Dim cName = Unique("CashC")
+        Dim c = NewClient(cName)
+        Exec("insert into Suppliers (Name,Type,account_balance,Phone,mobile,email,address,Active_Date,remarks,MOF,delete_Flag) values (@p0,'Supplier',0,'01','03','','Beirut',GETDATE(),'','','0')", cName & "S")
+        Dim s = Db.Scalar("select max(ID) from Suppliers where Name=@p0", cName & "S")
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Exchange_Rate,Total_Amount,Total) values ('Main',31,@p0,@p1,'CASH',300,0,1,300,300)", c, d.AddHours(9))
+        Exec("insert into Supplier_Payment_Details (Warehouse,Receipt_Number,Entry_Date,value_date,Amount_USD,Amount_Lbp,Currency_Rate,Payment_Type,S_ID,Name) values ('Main',32,@p0,@p0,120,0,1,'CASH',@p1,@p2)", d.AddHours(10), s, cName & "S")
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.ReceivablesReportToolStripMenuItem1)
+        Dim f = Forms.Frm_Reports_Receivables_Date_Range
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+                   f.RB_All.Checked = True
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Search))
+        Assert.Equal(2, f.DG_Details.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(180D, CDec(f.T_TOTAL_MONEY.Text))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_cash.png")
+        Ui.Click(f.B_Print_Report)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receivables")))
+        Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Cash_Report_Dynamic, Form), Forms.Frm_Print_Receivables_Date_Range)
+        Assert.True(printForm.Visible)
+        CloseAll(printForm, f)
+    End Sub
+
+    <Fact>
+    Public Sub Expenses_report_lists_and_totals_the_expenses_and_prints_them()
+        Dim d As New DateTime(2032, 1, 12)
+        Dim sName = Unique("ExpS")
+        Exec("insert into Suppliers (Name,Type,account_balance,Phone,mobile,email,address,Active_Date,remarks,MOF,delete_Flag) values (@p0,'Supplier',0,'01','03','','Beirut',GETDATE(),'','','0')", sName)
+        Dim s = Db.Scalar("select max(ID) from Suppliers where Name=@p0", sName)
+        Dim ins = "insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Rate,Expense_Type,modified_by,Remarks,S_ID,Total,Warehouse) values (@p0,@p1,@p1,'0',0,@p2,1,@p3,'ADMIN',@p4,@p5,@p2,'Main')"
+        Exec(ins, 71, d, 55, "Rent", "rent jan", s)
+        Exec(ins, 72, d, 20, "Power", "power jan", s)
+        Exec(ins, 73, d.AddDays(1), 99, "Rent", "next day", s)
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.ExpensesReportToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Expenses
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.Button1))
+        Assert.Equal(75D, CDec(f.T_Total_USD.Text))
+        Ui.Click(f.B_Print)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Expenses")))
+        Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Expenses_Dynamic, Form), Forms.Frm_Print_Expenses_Simple)
+        Assert.True(printForm.Visible)
+        CloseAll(printForm, f)
+    End Sub
+
+#End Region
+
+#Region "I21 full statistics, I22 charts"
+
+    <Fact>
+    Public Sub Full_statistics_report_nets_sales_cost_and_expenses()
+        Dim d As New DateTime(2032, 2, 16)
+        Dim c = NewClient(Unique("FullC"))
+        Dim a = NewItem(Unique("FullA"), 10, 100)
+        NewSale(c, d.AddHours(10), 0, New Object() {a, 100D, 10D, 3D, "FullA"})
+        Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Expense_Type,modified_by,Remarks,Total,Warehouse) values (81,@p0,@p0,'0',0,12,'Rent','ADMIN','',12,'Main')", d)
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.StatisticsReportFullToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Statistics_Full
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Search))
+        Assert.Equal(100D, CDec(f.T_Sales_Gross_Sales.Text))
+        Assert.Equal(30D, CDec(f.T_Total_Cost.Text))
+        Assert.Equal(70D, CDec(f.T_Revenues.Text))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_full.png")
+        CloseAll(f)
+    End Sub
+
+    <Fact>
+    Public Sub Statistics_charts_rank_the_clients_by_sales()
+        Dim d As New DateTime(2032, 3, 22)
+        Dim big = Unique("TopBig"), small = Unique("TopSmall")
+        Dim cb = NewClient(big), cs = NewClient(small)
+        Dim a = NewItem(Unique("TopA"), 1, 10)
+        For Each pair In {Tuple.Create(cb, 500D, 9), Tuple.Create(cs, 70D, 11), Tuple.Create(cb, 200D, 13)}
+            Dim oid = NewSale(pair.Item1, d.AddHours(pair.Item3), 0, New Object() {a, pair.Item2, 1D, 1D, "TopA"})
+            Exec("update Order_Main set Total=@p0 where O_ID=@p1", pair.Item2, oid)
+        Next
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Charts)
+        Dim f = Forms.Frm_Statistics_Sales
+        Ui.Run(Sub()
+                   f.DTP_From.Value = d
+                   f.DTP_TO.Value = d
+               End Sub)
+        Assert.Empty(Ui.Click(f.B_Search))
+        ' monthly sales: one month, 770
+        Assert.Equal(770D, CDec(Db.Scalar("select sum(Total) from Z_stats_Sales")))
+        ' top clients (their tab): one line per client, the biggest first
+        Ui.Run(Sub() f.TabControl1.SelectedTab = CType(f.CrystalReportViewer2.Parent, TabPage))
+        Dim top = ViewerRows(f.CrystalReportViewer2)
+        Assert.Equal(2, top.Count)
+        Assert.StartsWith("700", top(0))
+        Assert.Contains(big, top(0))
+        Assert.Contains(small, top(1))
+        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_charts.png")
+        CloseAll(f)
     End Sub
 
 #End Region
