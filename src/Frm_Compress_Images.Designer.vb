@@ -19,12 +19,59 @@ Partial Class Frm_Compress_Images
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.L_Directory = New System.Windows.Forms.Label()
+        Me.T_Directory = New System.Windows.Forms.TextBox()
+        Me.B_Browse = New System.Windows.Forms.Button()
+        Me.B_Compress = New System.Windows.Forms.Button()
+        Me.L_Result = New System.Windows.Forms.Label()
+        Me.DG = New System.Windows.Forms.DataGridView()
         Me.SuspendLayout()
+        Me.L_Directory.Location = New System.Drawing.Point(20, 22)
+        Me.L_Directory.Name = "L_Directory"
+        Me.L_Directory.Size = New System.Drawing.Size(80, 20)
+        Me.L_Directory.Text = "Folder:"
+        Me.Controls.Add(Me.L_Directory)
+        Me.T_Directory.Location = New System.Drawing.Point(100, 20)
+        Me.T_Directory.Name = "T_Directory"
+        Me.T_Directory.Size = New System.Drawing.Size(400, 22)
+        Me.Controls.Add(Me.T_Directory)
+        Me.B_Browse.Location = New System.Drawing.Point(510, 17)
+        Me.B_Browse.Name = "B_Browse"
+        Me.B_Browse.Size = New System.Drawing.Size(110, 28)
+        Me.B_Browse.Text = "Browse"
+        Me.Controls.Add(Me.B_Browse)
+        Me.B_Compress.Location = New System.Drawing.Point(510, 55)
+        Me.B_Compress.Name = "B_Compress"
+        Me.B_Compress.Size = New System.Drawing.Size(110, 32)
+        Me.B_Compress.Text = "COMPRESS"
+        Me.Controls.Add(Me.B_Compress)
+        Me.L_Result.Location = New System.Drawing.Point(20, 62)
+        Me.L_Result.Name = "L_Result"
+        Me.L_Result.Size = New System.Drawing.Size(480, 20)
+        Me.L_Result.Text = ""
+        Me.Controls.Add(Me.L_Result)
+        Me.DG.Location = New System.Drawing.Point(20, 95)
+        Me.DG.Name = "DG"
+        Me.DG.Size = New System.Drawing.Size(600, 345)
+        Me.DG.AllowUserToAddRows = False
+        Me.DG.ReadOnly = True
+        Me.DG.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.Controls.Add(Me.DG)
+
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.ClientSize = New System.Drawing.Size(640, 460)
         Me.Name = "Frm_Compress_Images"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Compress Images"
         Me.ResumeLayout(False)
+        Me.PerformLayout()
     End Sub
+    Friend WithEvents L_Directory As System.Windows.Forms.Label
+    Friend WithEvents T_Directory As System.Windows.Forms.TextBox
+    Friend WithEvents B_Browse As System.Windows.Forms.Button
+    Friend WithEvents B_Compress As System.Windows.Forms.Button
+    Friend WithEvents L_Result As System.Windows.Forms.Label
+    Friend WithEvents DG As System.Windows.Forms.DataGridView
+
 End Class

@@ -22,11 +22,13 @@ Partial Public Class Frm_Operations_PO_New
 
         ' The line's cost in the main currency: the main price plus the secondary one converted at
         ' the buying rate, the same way the labels combine the two prices.
-        Dim Unit_Cost As Double
-        If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
-            Unit_Cost = CDbl(T_Cost_Price_Usd.Text) + CDbl(T_Cost_Price_LBP.Text) * CDbl(T_Buying_Exchange_Rate.Text)
-        Else
-            Unit_Cost = CDbl(T_Cost_Price_Usd.Text) + CDbl(T_Cost_Price_LBP.Text) / CDbl(T_Buying_Exchange_Rate.Text)
+        Dim Unit_Cost As Double = CDbl(T_Cost_Price_Usd.Text)
+        If CDbl(T_Cost_Price_LBP.Text) <> 0 Then
+            If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+                Unit_Cost += CDbl(T_Cost_Price_LBP.Text) * CDbl(T_Buying_Exchange_Rate.Text)
+            Else
+                Unit_Cost += CDbl(T_Cost_Price_LBP.Text) / CDbl(T_Buying_Exchange_Rate.Text)
+            End If
         End If
         Discount_Percentage = Invoice_Discount
         Price_After_Discount = Math.Round(Unit_Cost * CDbl(T_QTY.Text) * (1 - 0.01 * CDbl(Discount_Percentage)), 2)
@@ -124,13 +126,7 @@ Partial Public Class Frm_Operations_PO_New
             cmd.ExecuteNonQuery()
 
             ' One label per unit, priced like Print_Barcode_All prices the grid rows.
-            If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
-                Price = CDbl(T_Selling_Price_USD.Text) + CDbl(T_Selling_Price_LBP.Text) * Frm_Main.LBP_RATE_SELL
-                Equivalent_Price = CDbl(T_Selling_Price_LBP.Text) + CDbl(T_Selling_Price_USD.Text) / Frm_Main.LBP_RATE_SELL
-            Else
-                Price = CDbl(T_Selling_Price_USD.Text) + CDbl(T_Selling_Price_LBP.Text) / Frm_Main.LBP_RATE_SELL
-                Equivalent_Price = CDbl(T_Selling_Price_LBP.Text) + CDbl(T_Selling_Price_USD.Text) * Frm_Main.LBP_RATE_SELL
-            End If
+            Label_Prices(CDbl(T_Selling_Price_USD.Text), CDbl(T_Selling_Price_LBP.Text))
             Price = Replace(Format(CDbl(Price), "Standard"), ".00", "")
             Equivalent_Price = Replace(Format(CDbl(Equivalent_Price), "Standard"), ".00", "")
             If CB_No_Price.Checked Then
@@ -208,6 +204,22 @@ Partial Public Class Frm_Operations_PO_New
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The label's price in the main currency and its equivalent in the secondary one, each the two
+    ''' selling prices combined at the selling rate (a price of 0 needs no conversion).
+    ''' </summary>
+    Private Sub Label_Prices(Sell_Main As Double, Sell_Secondary As Double)
+        Dim Divide As Boolean = ConfigurationManager.AppSettings.Get("Currency Control") <> "Multiply"
+        Price = Sell_Main
+        Equivalent_Price = Sell_Secondary
+        If Sell_Secondary <> 0 Then
+            Price = Sell_Main + If(Divide, Sell_Secondary / Frm_Main.LBP_RATE_SELL, Sell_Secondary * Frm_Main.LBP_RATE_SELL)
+        End If
+        If Sell_Main <> 0 Then
+            Equivalent_Price = Sell_Secondary + If(Divide, Sell_Main * Frm_Main.LBP_RATE_SELL, Sell_Main / Frm_Main.LBP_RATE_SELL)
         End If
     End Sub
 

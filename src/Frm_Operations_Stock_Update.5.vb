@@ -369,12 +369,16 @@ Partial Public Class Frm_Operations_Stock_Update
                             Label_Weight As String, Label_Choice As String, Label_Choice2 As String, G1 As String, G2 As String,
                             G3 As String, G4 As String, Label_UOM As String, Label_Qty_Pack As String, Label_Expiry_Flag As String,
                             Label_Expiry_Date As Object)
-        If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
-            Price = Val(Sell_USD) + Val(Sell_LBP) * Frm_Main.LBP_RATE_SELL
-            equivalent_Price = Val(Sell_LBP) + Val(Sell_USD) / Frm_Main.LBP_RATE_SELL
-        Else
-            Price = Val(Sell_USD) + Val(Sell_LBP) / Frm_Main.LBP_RATE_SELL
-            equivalent_Price = Val(Sell_LBP) + Val(Sell_USD) * Frm_Main.LBP_RATE_SELL
+        ' Each price is the two selling prices combined at the selling rate; a price of 0 needs no
+        ' conversion.
+        Dim Divide As Boolean = ConfigurationManager.AppSettings.Get("Currency Control") <> "Multiply"
+        Price = Val(Sell_USD)
+        equivalent_Price = Val(Sell_LBP)
+        If Val(Sell_LBP) <> 0 Then
+            Price = Val(Sell_USD) + If(Divide, Val(Sell_LBP) / Frm_Main.LBP_RATE_SELL, Val(Sell_LBP) * Frm_Main.LBP_RATE_SELL)
+        End If
+        If Val(Sell_USD) <> 0 Then
+            equivalent_Price = Val(Sell_LBP) + If(Divide, Val(Sell_USD) * Frm_Main.LBP_RATE_SELL, Val(Sell_USD) / Frm_Main.LBP_RATE_SELL)
         End If
         Price = Replace(Format(CDbl(Price), "Standard"), ".00", "")
         equivalent_Price = Replace(Format(CDbl(equivalent_Price), "Standard"), ".00", "")
