@@ -34,7 +34,7 @@ Public Class PartI1Tests
         For Each l In lines
             total += CDec(l(1))
         Next
-        Exec("insert into Order_Main (C_ID,O_ID,O_Date,O_Status,Subtotal,discount,Total,Total_After_Tax,delete_flag,Warehouse,Modified_By) values (@p0,@p1,@p2,'Closed',@p3,@p4,@p3,@p3,'0','Main','ADMIN')", clientId, oid, at, total, discount)
+        Exec("insert into Order_Main (C_ID,O_ID,I_ID,O_Date,O_Status,Subtotal,discount,Total,Total_After_Tax,delete_flag,Warehouse,Modified_By,Payment_Method) values (@p0,@p1,@p1,@p2,'Closed',@p3,@p4,@p3,@p3,'0','Main','ADMIN','CASH')", clientId, oid, at, total, discount)
         For Each l In lines
             ' l = {item id, final price, cost price, qty, description}
             Exec("insert into Order_Details (Warehouse,Employee,O_ID,O_Date,Item_id,Description,Price,Cost_Price,Qty,Total_Price,Item_Discount,final_price,Category,delete_flag,Type,VAT_Percentage,VAT_Amount,Barcode,C_ID,Therapist_Id) values ('Main','ADMIN',@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p4,0,@p4,'General','0','STOCK',0,0,@p3,@p7,@p8)",
@@ -275,7 +275,26 @@ Public Class PartI1Tests
         Assert.Equal("150.00", Db.Scalar("select Total_Sales from Z_Sales_Report").ToString().Trim())
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Details_Dynamic, Form), Forms.Frm_Print_Sales_Details)
         Assert.True(printForm.Visible)
-        CloseAll(printForm, f)
+        CloseAll(printForm)
+
+        ' item groups, printed
+        Assert.Empty(Ui.Click(f.B_Grouped_Items))
+        Assert.Equal({"SalA", "SalB"}, GridColumn(f.DG, "DESCRIPTION").OrderBy(Function(x) x).ToArray())
+        Ui.Click(f.B_Print)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Sales_Report_Details")))
+        Dim groupsForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Group_Dynamic, Form), Forms.Frm_Print_Sales_Groups)
+        Assert.True(groupsForm.Visible)
+        CloseAll(groupsForm)
+
+        ' CSV export of the lines
+        Assert.Empty(Ui.Click(f.B_Load_Export))
+        Assert.Contains("Export Successfully Done.", Ui.Click(f.B_Export))
+        Dim dir = Configuration.ConfigurationManager.AppSettings.Get("Export_CSV_Directory")
+        Dim csv = New IO.DirectoryInfo(dir).GetFiles("SALES_REPORT_*.csv").OrderByDescending(Function(x) x.LastWriteTime).First()
+        Dim text = IO.File.ReadAllText(csv.FullName)
+        Assert.Contains("SalA", text)
+        Assert.Contains("SalB", text)
+        CloseAll(f)
     End Sub
 
     <Fact>
