@@ -174,7 +174,7 @@ Public Class DRASATEC_Maintenance
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 
         Dim sourceFolder As String = T_Image_Directory.Text
-        Dim destinationFolder As String = T_Image_Directory.Text + "\Resized"
+        Dim destinationFolder As String = Path.Combine(T_Image_Directory.Text, "Resized")
 
         ' Create the destination folder if it doesn't exist
         Directory.CreateDirectory(destinationFolder)
@@ -207,7 +207,7 @@ Public Class DRASATEC_Maintenance
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
 
         Dim sourceFolder As String = T_Image_Directory.Text
-        Dim destinationFolder As String = T_Image_Directory.Text + "\Resized"
+        Dim destinationFolder As String = Path.Combine(T_Image_Directory.Text, "Resized")
 
         ' Create the destination folder if it doesn't exist
         Directory.CreateDirectory(destinationFolder)
@@ -385,7 +385,7 @@ ORDER BY HF_ID DESC "
     End Sub
 
     Private Sub B_Sales_Archive_Query_Click(sender As Object, e As EventArgs) Handles B_Sales_Archive_Query.Click
-        sql = "Update VELTENIX_Config 
+        sql = "Update TJS_Config 
             Set Sales_Archive_Query=@query  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@query", SqlDbType.NVarChar).Value = T_Sales_Archive_Query.Text

@@ -62,6 +62,7 @@ Public Class Frm_Import_Data_From_Backup
     Sub Import_DB_Backup()
         ' Named SQL Server instances run as a Windows service called "MSSQL$" plus the instance
         ' name, on the given server machine.
+        Try
         service =
              New ServiceController("MSSQL$" & Frm_LOGO.Instance_Name, Frm_LOGO.Server_NAME)
         If service.Status = ServiceControllerStatus.Running Then
@@ -81,11 +82,14 @@ Public Class Frm_Import_Data_From_Backup
                 service.Stop()
             End If
         End While
+        Catch
+        End Try
         Try
             Thread.Sleep(5000)
             IO.File.Copy(Directory & LDF, Target & LDF, True)
             IO.File.Copy(Directory & MDF, Target & MDF, True)
             Debug.Print(Target & MDF)
+            Try
             service.Refresh()
             If service.Status = ServiceControllerStatus.Stopped Then
                 service.Start()
@@ -99,6 +103,8 @@ Public Class Frm_Import_Data_From_Backup
                 End If
                 service.Refresh()
             End While
+            Catch
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Backup Import succeeded")
             Me.Close()
         Catch ex As Exception

@@ -23,6 +23,7 @@ Partial Public Class Frm_Main
         ' "MSSQL$" plus the instance name is the service name of a named SQL Server instance. The
         ' service must be stopped so the data and log files are closed and the copies are
         ' consistent.
+        Try
         service = New System.ServiceProcess.ServiceController("MSSQL$" + Frm_LOGO.Instance_Name, Frm_LOGO.Server_NAME)
 
         If (service.Status = System.ServiceProcess.ServiceControllerStatus.Running) Then
@@ -41,6 +42,8 @@ Partial Public Class Frm_Main
                 End If
             End If
         Loop
+        Catch
+        End Try
 
         Try
             ' Assigning the DayOfWeek enum to a String gives its number, Sunday = 0 through
@@ -70,6 +73,7 @@ Partial Public Class Frm_Main
             File.Copy(Source + MDF, Google_Drive_Directory + MDF, True)
             File.Copy(Source + LDF, USB_Drive_Directory + LDF, True)
             File.Copy(Source + MDF, USB_Drive_Directory + MDF, True)
+            Try
             service.Refresh()
             If (service.Status = System.ServiceProcess.ServiceControllerStatus.Stopped) Then
                 service.Start()
@@ -82,13 +86,18 @@ Partial Public Class Frm_Main
                     service.Refresh()
                 End If
             Loop
+            Catch
+            End Try
             MsgBox("Database Backup succeeded")
         Catch ex As Exception
             ' Restarts the service after a failed copy so the store database is not left offline.
+            Try
             service.Refresh()
             If (service.Status = System.ServiceProcess.ServiceControllerStatus.Stopped) Then
                 service.Start()
             End If
+            Catch
+            End Try
             MsgBox("Database Backup Failed")
         End Try
 

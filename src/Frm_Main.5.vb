@@ -678,7 +678,7 @@ Partial Public Class Frm_Main
             sql = " Insert into tap_log (Entry_date,Mobile,Name) values(@Entry_Date,@Mobile,@Name)"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Entry_Date", T_Date_Time.Text)
-            cmd.Parameters.AddWithValue("@Mobile", T_NUM.Text)
+            cmd.Parameters.AddWithValue("@Mobile", T_NUM.Text.Trim)
             cmd.Parameters.AddWithValue("@Name", T_Name.Text.ToUpper)
             con.Open()
             cmd.ExecuteNonQuery()

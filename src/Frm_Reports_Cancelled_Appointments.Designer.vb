@@ -68,6 +68,7 @@ Partial Class Frm_Reports_Cancelled_Appointments
         Me.DG.Name = "DG"
         Me.DG.RowHeadersVisible = False
         Me.DG.RowHeadersWidth = 51
+        Me.DG.RowTemplate.Height = 29
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DG.Size = New System.Drawing.Size(1224, 645)
         Me.DG.TabIndex = 296

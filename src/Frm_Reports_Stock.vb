@@ -416,7 +416,7 @@ Public Class Frm_Reports_Stock
         con.Close()
         Dim i As Int16
         ' Each row is inserted with its own open and close of the shared connection.
-        For i = 0 To DG.Rows.Count - 1 Step +1
+        For i = 0 To DG.Rows.Count - 2 Step +1
             sql = "insert into Z_Stock (Barcode, Description, Category, Color, Size,  Choice,Qty) values (@Barcode,@Description,@Category,@Color,@Size,@Choice,@Qty)"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Barcode", DG.Item(2, i).Value.ToString)

@@ -116,21 +116,24 @@ Public Class AppointmentBookTests
                 If Not f.Visible OrElse seen.Contains(f) Then Continue For
                 Dim i = steps.FindIndex(Function(s) s.Key(f))
                 If i < 0 Then Continue For
-                Dim act = steps(i).Value
+                Dim st = steps(i)
                 steps.RemoveAt(i)
                 seen.Add(f)
+                Running += 1
                 ' Run outside the Tick: Mono does not fire a timer again while its Tick runs, and the step may
                 ' open a dialog of its own.
-                Running += 1
-                f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, act)))
+                f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, st)))
             Next
         End Sub
 
-        Private Sub RunStep(f As Form, act As Action(Of Form))
+        Private Sub RunStep(f As Form, st As KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+            Dim act = st.Value
             ' A form that opens a dialog while it loads (the details form's client look-up) is acted on
-            ' only once its loading is over.
-            If New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod() IsNot Nothing AndAlso fr.GetMethod().Name = "OnLoad") Then
-                f.BeginInvoke(New MethodInvoker(Sub() RunStep(f, act)))
+            ' only once its loading is over: until then the step goes back for a later tick.
+            If New Diagnostics.StackTrace().GetFrames().Any(Function(fr) fr.GetMethod() IsNot Nothing AndAlso fr.GetMethod().Name = "OnLoad" AndAlso fr.GetMethod().DeclaringType Is f.GetType()) Then
+                seen.Remove(f)
+                steps.Insert(0, st)
+                Running -= 1
                 Return
             End If
             Try
@@ -205,6 +208,7 @@ Public Class AppointmentBookTests
     End Function
 
     Private Shared Function OpenBookOn(day As Date) As POS.Frm_Appointments_Manager
+        CloseBook()                                   ' so APPOINTMENTS loads the book (and this test's therapists) anew
         Ui.OpenMain("2")
         ' The home screen's buttons work once the business day is started.
         If Not Forms.Frm_Main.P2.Enabled Then Ui.Click(Forms.Frm_Main.MI_Start_Day)
@@ -259,7 +263,6 @@ Public Class AppointmentBookTests
         Next
         Assert.NotNull(hit)
         Dim category = (hit.ColumnIndex + 1) + 7 * hit.RowIndex
-        Exec("delete from da_fast_sales where type=@p0", CStr(category))
         Exec("insert into da_fast_sales (c1,c2,c3,c4,c5,c6,row,type) values (@p0,@p1,@p0,@p1,@p0,@p1,1,@p2)", b.Massage, b.Facial, CStr(category))
         hdr.CurrentCell = hit
         Invoke(hdr, "OnCellClick", New DataGridViewCellEventArgs(hit.ColumnIndex, hit.RowIndex))
@@ -557,7 +560,6 @@ Public Class AppointmentBookTests
         Try
             Dim mgr = OpenBookOn(b.Day)
             Dim aid = Booked(mgr, b)
-            Dim before = Application.OpenForms.Count
             Dim shown = Ui.Run(Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistB, New TimeSpan(16, 0, 0))))
             Assert.Empty(shown)
             Assert.Empty(Application.OpenForms.OfType(Of POS.Frm_Appointments_Manager_Details)())

@@ -147,6 +147,45 @@ Public Class PartI1Tests
         CloseAll(dash)
     End Sub
 
+    <Fact>
+    Public Sub Dashboard_takes_off_returns_adds_vouchers_and_keeps_to_its_warehouse_and_live_receipts()
+        Dim d As New DateTime(2031, 3, 25)
+        Dim c = NewClient(Unique("DashR"))
+        Dim a = NewItem(Unique("DashRA"), 20, 100)
+        Dim oid = NewSale(c, d.AddHours(9), 0, New Object() {a, 100D, 20D, 1D, "DashRA"}, New Object() {a, 100D, 20D, 1D, "DashRA"})
+        ' the same sale in another warehouse stays out
+        Dim other = NewSale(c, d.AddHours(10), 0, New Object() {a, 999D, 1D, 1D, "DashRA"})
+        Exec("update Order_Main set Warehouse='Elsewhere' where O_ID=@p0", other)
+        Exec("update Order_Details set Warehouse='Elsewhere' where O_ID=@p0", other)
+        ' one line returned (60 back), a gift voucher sold for 25
+        Dim odId = Db.Scalar("select min(ID) from Order_Details where O_ID=@p0", oid)
+        Exec("insert into Order_Return (Warehouse,return_number,Invoice_Number,Entry_Date,C_ID,discount,Total,Employee) values ('Main',@p0,@p1,@p2,@p3,0,60,'ADMIN')", 90000 + oid, oid, d.AddHours(12), c)
+        Exec("insert into Order_return_details (VAT_Amount,Warehouse,delete_flag,return_number,Invoice_Number,Entry_Date,Description,Price,Qty,Total_Price,Item_Discount,final_price,TYPE,Item_ID,OD_ID,Employee) values (0,'Main','0',@p0,@p1,@p2,'DashRA',60,1,60,0,60,'STOCK',@p3,@p4,'ADMIN')", 90000 + oid, oid, d.AddHours(12), a, odId)
+        Exec("insert into Vouchers (Entry_Date,Amount,Delete_Flag,Warehouse,Reference) values (@p0,25,'0','Main','V1')", d.AddHours(13))
+        ' a live and a cancelled cash receipt
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',5,@p0,@p1,'CASH',140,0,140)", c, d.AddHours(11))
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total,Cancel_flag) values ('Main',6,@p0,@p1,'CASH',500,0,500,'1')", c, d.AddHours(11))
+
+        ' opened from Daily Management > Reports > Statistics Report: the dates are locked
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.StatisticsReportToolStripMenuItem1)
+        Dim dash = Forms.Frm_Dashboard
+        Assert.False(dash.DTP_From.Enabled)
+        Assert.False(dash.DTP_TO.Enabled)
+        Ui.Run(Sub()
+                   dash.DTP_From.Value = d
+                   dash.DTP_TO.Value = d
+               End Sub)
+        Assert.Equal("Main", dash.CB_Warehouse.Text)
+        Ui.Click(dash.B_Sales)
+        Assert.Equal("225.00", dash.T_Sales_Gross_Sales.Text)     ' 200 + voucher 25
+        Assert.Equal("60.00", dash.T_Total_Returns.Text)
+        Assert.Equal("165.00", dash.T_Sales_After_Returns.Text)
+        Assert.Equal("20.00", dash.T_Total_Cost.Text)              ' 40 less the returned line's 20
+        Assert.Equal("140.00", dash.T_Total_MAIN_Cash.Text)
+        CloseAll(dash)
+    End Sub
+
 #End Region
 
 #Region "I3 sales archive, I8 warehouse funds, I9 bank statement"
@@ -275,6 +314,7 @@ Public Class PartI1Tests
         Assert.Equal("150.00", Db.Scalar("select Total_Sales from Z_Sales_Report").ToString().Trim())
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Details_Dynamic, Form), Forms.Frm_Print_Sales_Details)
         Assert.True(printForm.Visible)
+        Assert.Contains(ViewerRows(printForm), Function(r) r.Contains("SalB"))
         CloseAll(printForm)
 
         ' item groups, printed
@@ -285,6 +325,14 @@ Public Class PartI1Tests
         Dim groupsForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Group_Dynamic, Form), Forms.Frm_Print_Sales_Groups)
         Assert.True(groupsForm.Visible)
         CloseAll(groupsForm)
+
+        ' per therapist and per employee
+        Assert.Empty(Ui.Click(f.B_Therapist))
+        Assert.Equal({"PartI1 Staff"}, GridColumn(f.DG, "Therapist"))
+        Assert.Equal("180.00", f.T_CASH.Text)
+        Assert.False(f.B_Print.Visible)
+        Assert.Empty(Ui.Click(f.B_Employee))
+        Assert.Equal({"ADMIN"}, GridColumn(f.DG, "Employee").Distinct().ToArray())
 
         ' CSV export of the lines
         Assert.Empty(Ui.Click(f.B_Load_Export))
@@ -431,6 +479,7 @@ Public Class PartI1Tests
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receivables")))
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Cash_Report_Dynamic, Form), Forms.Frm_Print_Receivables_Date_Range)
         Assert.True(printForm.Visible)
+        Assert.Contains(ViewerRows(printForm), Function(r) r.Contains(cName))
         CloseAll(printForm, f)
     End Sub
 
@@ -457,6 +506,7 @@ Public Class PartI1Tests
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Expenses")))
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Expenses_Dynamic, Form), Forms.Frm_Print_Expenses_Simple)
         Assert.True(printForm.Visible)
+        Assert.Contains(ViewerRows(printForm), Function(r) r.Contains("power jan"))
         CloseAll(printForm, f)
     End Sub
 

@@ -201,6 +201,10 @@ Public Class PartJTests
     <Fact>
     Public Sub J3_BirthdaySmsFromTheBirthdayCounter()
         Dim name = Unique("Bday"), m = Mobile("7")
+        ' Clients 0, 1 and -1 are the program's own: the birthday list leaves them out.
+        Do While CInt(Db.Scalar("select isnull(max(ID),0) from Clients")) < 1
+            AddClient(Unique("Walk-in"), "")
+        Loop
         AddClient(name, m)
         Exec("update Clients set Bday_Date=@p0, bday_Flag='1' where Mobile=@p1", New Date(1990, Today.Month, Today.Day), m)
         Dim home = Main()

@@ -718,8 +718,8 @@ Public Class PartKTests
             Shot("K19")
             CloseForm(f)
         Finally
-            For Each open In Application.OpenForms.OfType(Of POS.Frm_Setup_Appointment_Headers).ToList()
-                CloseForm(open)
+            For Each openForm In Application.OpenForms.OfType(Of POS.Frm_Setup_Appointment_Headers).ToList()
+                CloseForm(openForm)
             Next
             ' Other parts' appointment books read the current mapping: put the earlier one back.
             Exec("delete from RT_Appointment_Columns where ID>@p0", before)
