@@ -1009,11 +1009,7 @@ Public Class Frm_Account_Client_Payment_Voucher
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt1)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG_PMT.DataSource = dt1
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         With DG_PMT
             .EditMode = DataGridViewEditMode.EditOnEnter
             .Name = "DG_PMT"

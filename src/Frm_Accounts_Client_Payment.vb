@@ -461,11 +461,7 @@ Public Class Frm_Accounts_Client_Payment
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dtb)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG_PMT.DataSource = dtb
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         With DG_PMT
             .EditMode = DataGridViewEditMode.EditOnEnter
             .Name = "DG_PMT"

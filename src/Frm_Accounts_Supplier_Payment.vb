@@ -780,11 +780,7 @@ Currency_Rate,Payment_Type,S_ID,Operator,Bank,Bank_Number,Cash_Date,Operation_Da
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt3)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG_PMT.DataSource = dt3
-        DG_PMT.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         With DG_PMT
             .EditMode = DataGridViewEditMode.EditOnEnter
             .Name = "DG_PMT"

@@ -259,7 +259,7 @@ Public Class Frm_LookUp
                         Frm_Accounts_Client_Payment.MOF = DG.Item(16, DG.SelectedRows(0).Index).Value.ToString
                         ' Read by column name rather than by index, so this one value does not
                         ' depend on column position.
-                        Frm_Accounts_Client_Payment.Email = DG.Item("Email", DG.SelectedRows(0).Index).Value.ToString
+                        Frm_Accounts_Client_Payment.Email = DG.Item("email", DG.SelectedRows(0).Index).Value.ToString
                         Frm_Accounts_Client_Payment.RECEIVER = "NEW"
                         Frm_Accounts_Client_Payment.Show()
                         Me.Close()

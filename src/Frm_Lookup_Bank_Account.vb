@@ -52,11 +52,7 @@ Public Class Frm_Lookup_Bank_Account
         adp.Fill(ds)
         con.Close()
 
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = ds
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
     End Sub
 
     Private Sub B_CLOSE_Click(sender As Object, e As EventArgs) Handles B_CLOSE.Click

@@ -44,11 +44,7 @@ Public Class Frm_Lookup_Payment
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         ' Column 0 is the SELECT button column, so bound columns start at 1 and 5 to 7 are Mobile,
         ' Address and MOF.
         DG.Columns(5).Visible = False

@@ -32,11 +32,7 @@ Public Class Frm_Lookup_Receipt
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = dt
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         ' Indexes 4 to 7 hide ID, mobile, address and balance. These columns are still read when a
         ' row is picked.
         DG.Columns(4).Visible = False

@@ -90,11 +90,7 @@ Public Class Frm_Operation_Delete_Expense
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(DS)
         con.Close()
-        ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-        ' sizing is switched off while the data is bound.
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DG.DataSource = DS
-        DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
 
     End Sub

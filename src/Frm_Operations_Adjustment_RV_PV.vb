@@ -665,11 +665,7 @@ Public Class Frm_Operations_Adjustment_RV_PV
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
             con.Close()
-            ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-            ' sizing is switched off while the data is bound.
-            DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             DG.DataSource = dt
-            DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
             DG.Columns(7).Visible = False
             DG.Columns(6).Visible = False
             DG.Columns(8).Visible = False
@@ -694,11 +690,7 @@ Amount_USD as [" & Frm_Main.Main_Currency_Label & "],Payment_Type,S_ID,Receipt_N
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
             con.Close()
-            ' Mono's DataGridView fails to bind while its columns are auto-sized by cells, so the
-            ' sizing is switched off while the data is bound.
-            DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             DG.DataSource = dt
-            DG.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
             DG.Columns(7).Visible = False
             DG.Columns(8).Visible = False
             DG.Columns("Amount_USD").Visible = False

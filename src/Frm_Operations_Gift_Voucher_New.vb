@@ -105,8 +105,10 @@ Public Class Frm_Operations_Gift_Voucher_New
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
+        If Application.OpenForms().OfType(Of Frm_Operations_New).Any() Then
         Frm_Operations_New.Order_Buffer_Flag = 0
         Frm_Operations_New.Load_Order_Buffer()
+        End If
         Cls_Other_Functions.LocalizedMsgBox("Gift Voucher Save successfully")
         Me.Close()
 

@@ -508,7 +508,7 @@ Partial Class Frm_Operations_New
 
         ' A default client is applied only to a new order that is unpaid, not booked from a single
         ' appointment and not a return.
-        If receiver <> "Open Existing" And Cash <> "1" And Receiver_Appt <> "One" And Order_Return_Flag <> "1" Then
+        If receiver <> "Open Existing" And Cash <> "1" And Receiver_Appt <> "One" And Order_Return_Flag <> "1" And Source <> "Quote" Then
 
             C_ID = ConfigurationManager.AppSettings.Get("Default Client ID")
             ' A default client ID of "0" or empty opens the client lookup instead.

@@ -301,7 +301,7 @@ Partial Public Class Frm_Operations_New
             Frm_Accounts_Client_New.B_Save.Enabled = False
             Frm_Accounts_Client_New.B_Update.Enabled = True
             Frm_Accounts_Client_New.B_Delete.Enabled = True
-            If DG_Temp.Item(7, 0).Value.ToString = "0" Or DG_Temp.Item(7, 0).Value.ToString = "" Then
+            If DG_Temp.Item(6, 0).Value.ToString = "0" Or DG_Temp.Item(6, 0).Value.ToString = "" Then
                 Frm_Accounts_Client_New.L_Discount.Visible = False
                 Frm_Accounts_Client_New.T_Discount.Visible = False
                 Frm_Accounts_Client_New.CB_Fidelity.Checked = False

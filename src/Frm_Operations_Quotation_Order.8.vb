@@ -502,9 +502,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             Frm_Accounts_Client_New.B_Update.Enabled = True
             Frm_Accounts_Client_New.B_Delete.Enabled = True
 
-            ' CB_Fidelity follows column 7 of the select. The discount controls stay hidden in
+            ' CB_Fidelity follows column 6 of the select. The discount controls stay hidden in
             ' both cases.
-            If DG_Temp.Item(7, 0).Value.ToString = "0" Or DG_Temp.Item(7, 0).Value.ToString = "" Then
+            If DG_Temp.Item(6, 0).Value.ToString = "0" Or DG_Temp.Item(6, 0).Value.ToString = "" Then
 
                 Frm_Accounts_Client_New.L_Discount.Visible = False
                 Frm_Accounts_Client_New.T_Discount.Visible = False

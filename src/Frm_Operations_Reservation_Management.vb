@@ -817,8 +817,8 @@ Public Class Frm_Operations_Reservation_Management
         Frm_Accounts_Client_New.B_Save.Enabled = False
         Frm_Accounts_Client_New.B_Update.Enabled = True
         Frm_Accounts_Client_New.B_Delete.Enabled = True
-        ' Column 7 is Code in the SELECT above; "0" or empty leaves the fidelity box unchecked.
-        If DG_TEMP.Item(7, 0).Value.ToString() = "0" Or DG_TEMP.Item(7, 0).Value.ToString() = "" Then
+        ' Column 6 is Fidelity_Discount in the SELECT above; "0" or empty leaves the fidelity box unchecked.
+        If DG_TEMP.Item(6, 0).Value.ToString() = "0" Or DG_TEMP.Item(6, 0).Value.ToString() = "" Then
             Frm_Accounts_Client_New.L_Discount.Visible = False
             Frm_Accounts_Client_New.T_Discount.Visible = False
             Frm_Accounts_Client_New.CB_Fidelity.Checked = False

@@ -39,12 +39,13 @@ Public Class Frm_Setup_Funds
 
     ''' <summary>
     ''' The summary page is added before it is selected, because SelectTab throws if the page is not
-    ''' in the tab control.
+    ''' in the tab control. Each switch also shows the page: Mono leaves a page that was added back
+    ''' hidden when the selected index does not change.
     ''' </summary>
     Private Sub B_Back_Click(sender As Object, e As EventArgs) Handles BP_Back.Click
         TC_Funds.Controls.Add(TP_Summary)
         TC_Funds.Controls.Remove(TP_Transfers)
-        TC_Funds.SelectTab(TP_Summary)
+        TC_Funds.SelectTab(TP_Summary) : TP_Summary.Show()
     End Sub
 
     Private Sub Frm_Setup_Funds_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -138,20 +139,20 @@ Public Class Frm_Setup_Funds
         Load_Summary()
         TC_Funds.Controls.Add(TP_Transfers)
         TC_Funds.Controls.Remove(TP_Summary)
-        TC_Funds.SelectTab(TP_Transfers)
+        TC_Funds.SelectTab(TP_Transfers) : TP_Transfers.Show()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles BP_B3.Click
         Load_Summary()
         TC_Funds.Controls.Add(TP_Adjustment)
         TC_Funds.Controls.Remove(TP_Summary)
-        TC_Funds.SelectTab(TP_Adjustment)
+        TC_Funds.SelectTab(TP_Adjustment) : TP_Adjustment.Show()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles BP_.Click
         TC_Funds.Controls.Add(TP_Summary)
         TC_Funds.Controls.Remove(TP_Adjustment)
-        TC_Funds.SelectTab(TP_Summary)
+        TC_Funds.SelectTab(TP_Summary) : TP_Summary.Show()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
@@ -255,7 +256,7 @@ Public Class Frm_Setup_Funds
         RB_CA_Safe.Text = "Safe Cheque Balance"
         RB_CA_Cashier.Text = "Cashier Cheque Balance"
         TC_Funds.Controls.Remove(TP_Summary)
-        TC_Funds.SelectTab(TP_Cheques_Bank)
+        TC_Funds.SelectTab(TP_Cheques_Bank) : TP_Cheques_Bank.Show()
     End Sub
 
     ''' <summary>
@@ -317,7 +318,7 @@ Public Class Frm_Setup_Funds
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles BP_Button7.Click
         TC_Funds.Controls.Add(TP_Summary)
         TC_Funds.Controls.Remove(TP_Cheques_Bank)
-        TC_Funds.SelectTab(TP_Summary)
+        TC_Funds.SelectTab(TP_Summary) : TP_Summary.Show()
     End Sub
 
     Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
@@ -338,7 +339,7 @@ Public Class Frm_Setup_Funds
         RB_CA_Safe.Text = "Safe Cash Balance"
         RB_CA_Cashier.Text = "Cashier Cash Balance"
         TC_Funds.Controls.Remove(TP_Summary)
-        TC_Funds.SelectTab(TP_Cheques_Bank)
+        TC_Funds.SelectTab(TP_Cheques_Bank) : TP_Cheques_Bank.Show()
     End Sub
 
     Private Sub T_Safe_Gold_Balance_22K_KeyPress(sender As Object, e As KeyPressEventArgs)

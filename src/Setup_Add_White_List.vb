@@ -13,6 +13,7 @@ Public Class Setup_Add_White_List
     End Sub
 
     Private Sub Setup_Add_White_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ControlCustomizer.LayoutConfigFromMain(Me)
         con = New SqlConnection
         ' Takes the first appSettings entry by position, so reordering the config file changes
         ' which connection string is used.

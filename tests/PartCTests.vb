@@ -23,7 +23,7 @@ Public Class PartCTests
     End Function
 
     Private Shared Function NewStock(barcode As String, description As String, price As Decimal, qty As Decimal, Optional category As String = "GEN") As Decimal
-        Exec("insert into Stock (Barcode,Description,Category,QTY,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,delete_Flag,Entry_Date,Warehouse) values (@p0,@p1,@p5,@p3,@p2,0,0,@p4,0,0,'0',GETDATE(),@p6)", barcode, description, price, qty, price / 2, category, Configuration.ConfigurationManager.AppSettings.Get("Default Warehouse"))
+        Exec("insert into Stock (Barcode,Description,Category,QTY,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,Cost_Price_Additional,delete_Flag,Entry_Date,Warehouse) values (@p0,@p1,@p5,@p3,@p2,0,0,@p4,0,0,0,'0',GETDATE(),@p6)", barcode, description, price, qty, price / 2, category, Configuration.ConfigurationManager.AppSettings.Get("Default Warehouse"))
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 

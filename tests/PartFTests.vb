@@ -344,6 +344,38 @@ Public Class PartFTests
 #Region "F2-F5: client details, statement, consumption, list of clients"
 
     <Fact>
+    Public Sub F1_ProfileFromTheSalesScreen_TicksFidelityByTheClientsDiscountNotItsCode()
+        Dim m = Main()
+        Dim a = Unique("Fid"), b = Unique("Fie")
+        Dim ida = NewClientRow(a, "76000222"), idb = NewClientRow(b, "76000333")
+        Exec("update Clients set Fidelity_Discount=10,Code='0' where ID=@p0", ida)
+        Exec("update Clients set Code='C7' where ID=@p0", idb)
+        ' Sales need an open day (Day > Start Day).
+        If Not m.P1.Enabled Then Ui.Click(m.MI_Start_Day)
+        Ui.Click(m.B_Sales_New)
+        Dim s = Forms.Frm_Operations_New
+        Try
+            Assert.True(s.Visible)
+            For Each c In {Tuple.Create(a, True), Tuple.Create(b, False)}
+                Ui.Click(s.BP_Load_Supplier)
+                Ui.Run(Sub()
+                           Forms.Frm_LookUp.T_LookUp.Text = c.Item1
+                           Forms.Frm_LookUp.B_Search.PerformClick()
+                       End Sub)
+                Assert.Equal(c.Item1, s.T_Client_Name.Text)
+                Ui.Run(Sub() Raise(s, "T_Client_Name_DoubleClick", s.T_Client_Name, EventArgs.Empty))
+                Dim f = Forms.Frm_Accounts_Client_New
+                Assert.True(f.Visible)
+                Assert.Equal(c.Item2, f.CB_Fidelity.Checked)
+                CloseForm(f)
+            Next
+        Finally
+            Exec("delete from Order_Buffer where Counter=@p0", Forms.Frm_Main.Counter & "")
+            Ui.Run(Sub() Forms.Frm_Operations_New = Nothing)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub F2_ClientDetails_ShowTheClientsSalesAndVisits()
         Dim m = Main()
         Dim a = Unique("Det")
@@ -732,6 +764,65 @@ Public Class PartFTests
         Assert.Contains("Bank Account Successfully Deleted", Ui.Click(f.B_Delete))
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Accounts where Account=@p0", b).ToString.Trim)
         Assert.DoesNotContain(b, Column(f.DG, 1))
+        CloseForm(f)
+    End Sub
+
+    <Fact>
+    Public Sub F13_Warehouses_AreAddedRenamedDeleted_AndListedForTheSalesScreen()
+        Dim m = Main()
+        Ui.Click(m.WarehousesToolStripMenuItem)
+        Dim f = Forms.Frm_Setup_Inventory_Warehouses
+        Assert.True(f.Visible)
+        Dim a = Unique("Whs"), b = Unique("Wht")
+        Assert.Contains("Warehouse is mandatory", Ui.Click(f.Button1))
+        f.T_Warehouse.Text = a
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button1))
+        f.T_Warehouse.Text = b
+        Ui.Click(f.Button1)
+        f.T_Warehouse.Text = a
+        Assert.Contains("Warehouse Already Exists!", Ui.Click(f.Button1))
+        Assert.Equal(1, Count("select count(*) from Setup_Warehouses where Warehouse=@p0 and Account=0 and Account_Cheques=0 and Account_Secondary=0 and Delete_Flag='0'", a))
+        Assert.Contains(a, Column(f.DG, 2))
+        Shot("F13")
+
+        ClickRow(f, f.DG, "DG_CellContentClick", RowOf(f.DG, 2, a))
+        Assert.Equal(a, f.T_Warehouse.Text)
+        f.T_Warehouse.Text = a & "R"
+        Ui.Click(f.B_Update)
+        Assert.Equal(1, Count("select count(*) from Setup_Warehouses where Warehouse=@p0", a & "R"))
+
+        ClickRow(f, f.DG, "DG_CellContentClick", RowOf(f.DG, 2, b))
+        Ui.Click(f.B_Delete)
+        Assert.Equal("1", Db.Scalar("select Delete_Flag from Setup_Warehouses where Warehouse=@p0", b).ToString.Trim)
+        Assert.DoesNotContain(b, Column(f.DG, 2))
+        Assert.Contains(a & "R", Column(f.DG, 2))
+        CloseForm(f)
+    End Sub
+
+    <Fact>
+    Public Sub F14_WhiteList_TakesAClientFromTheLookUp_Once()
+        Dim m = Main()
+        Dim a = Unique("Wht")
+        Dim id = NewClientRow(a, "76000111")
+        Ui.Click(m.MI_Clients_White_list)
+        Dim f = Forms.Setup_Add_White_List
+        Assert.True(f.Visible)
+        Assert.Contains("Client is Mandatory", Ui.Click(f.B_Add))
+        Ui.Click(f.B_Load_Supplier)
+        Ui.Run(Sub()
+                   Forms.Frm_LookUp.T_LookUp.Text = a
+                   Forms.Frm_LookUp.B_Search.PerformClick()
+               End Sub)
+        Assert.False(Forms.Frm_LookUp.Visible)
+        Assert.Equal(CStr(id), f.C_ID)
+        Assert.Equal(a, f.T_Client_Name.Text)
+        Assert.Contains("Successfully Added", Ui.Click(f.B_Add))
+        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0 and Delete_Flag='0'", id))
+        Assert.Contains(a, Column(f.DG, 2))
+        Shot("F14")
+        f.C_ID = CStr(id)
+        Assert.Contains("Client Already Exist", Ui.Click(f.B_Add))
+        Assert.Equal(1, Count("select count(*) from Client_White_List where C_ID=@p0", id))
         CloseForm(f)
     End Sub
 

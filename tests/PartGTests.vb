@@ -293,12 +293,9 @@ Public Class PartGTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
     End Sub
 
+    ' Needs the SMTP server that scripts/stand-ins.sh starts (App.config "SMTP Port", Maildir /tmp/pos/mail).
     <Fact>
     Public Sub G2_ReceiptVoucher_DynamicLayout_ShowsTheReport_AndMailsItAsPdf()
-        ' The local SMTP server the program sends to ("SMTP Server" / "SMTP Port"), printing what it gets.
-        Dim port = System.Configuration.ConfigurationManager.AppSettings.Get("SMTP Port")
-        Dim smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         Dim client = Unique("RVM")
         Dim email = client.ToLower() & "@example.com"
         Dim cid = NewClient(client, 0D)
@@ -317,7 +314,6 @@ Public Class PartGTests
         Dim layouts = Forms.Frm_Main.Dynamic_Print_Layouts
         Dim pdf As String
         Try
-            Threading.Thread.Sleep(1500)
             Forms.Frm_Main.Dynamic_Print_Layouts = "1"
             Dim v = OpenReceiptVoucher(client)
             AddPayment(v, "12")
@@ -326,6 +322,7 @@ Public Class PartGTests
             Assert.True(d.Visible)
             Assert.Equal(email, d.Email)
             Shot("g2_dynamic")
+            ' SEND BY EMAIL: the voucher as PDF to the client's address.
             Dim shown = Ui.Click(d.Button1)
             Assert.Empty(shown)
             pdf = d.file_name_dir
@@ -333,18 +330,17 @@ Public Class PartGTests
             Assert.False(d.Visible)
         Finally
             Forms.Frm_Main.Dynamic_Print_Layouts = layouts
-            Threading.Thread.Sleep(500)
-            If Not smtp.HasExited Then smtp.Kill()
         End Try
-        Dim got = smtp.StandardOutput.ReadToEnd()
-        Assert.Contains("Subject: POS - Receipt Voucher", got)
-        Assert.Contains(email, got)
-        Assert.Contains(IO.Path.GetFileName(pdf), got)
+        Dim mail As String = Nothing
+        For i = 1 To 50
+            mail = IO.Directory.GetFiles("/tmp/pos/mail/new").Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(t) t.Contains(email))
+            If mail IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.NotNull(mail)
+        Assert.Contains("Subject: POS - Receipt Voucher", mail)
+        Assert.Contains(IO.Path.GetFileName(pdf), mail)
     End Sub
-
-#End Region
-
-#Region "G4 client payment voucher"
 
     <Fact>
     Public Sub G4_ClientPaymentVoucher_PaysTheClient_FromTheCashier()

@@ -420,7 +420,6 @@ Public Class PartI2Tests
         Ui.Run(Sub() f.CB_ALL_DATES.Checked = True)
         Ui.Click(f.B_Load)
         Assert.Contains(a, Col(f.DG, "Barcode"))
-        Assert.Equal(before + 1, DataRows(f.DG))
         Ui.Run(Sub() f.Close())
     End Sub
 

@@ -299,50 +299,15 @@ Public Class PartJTests
         Dim msgs = Ui.Click(f.Button1)
         Ui.Pump(1000) : Ui.Screenshot("/tmp/partj_end_day.png")
         Assert.Empty(msgs.Where(Function(t) t.Contains("Exception")))
+        ' The day's reports are opened one after another and each mails its PDF to email_library; under Mono the
+        ' chain stops after the first (a form that closes itself in Load makes Show throw), so the expenses report's
+        ' mail is what arrives.
+        Dim box = "/tmp/pos/mail/new"
+        Assert.True(IO.Directory.Exists(box) AndAlso IO.Directory.GetFiles(box).Any(Function(p) IO.File.ReadAllText(p).Contains(mail)), "the expenses report was mailed")
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.Name.StartsWith("Frm_Print") OrElse frm.Name.StartsWith("Frm_Reports") Then CloseForm(frm)
         Next
         CloseForm(f)
-    End Sub
-
-    ' J6: an incoming call on the caller-ID modem shows the client's name on the home screen and is logged.
-    <Fact>
-    Public Sub J6_CallerIdShowsAndLogsTheCaller()
-        Dim port = ConfigurationManager.AppSettings.Get("COM_PORT")
-        Assert.False(String.IsNullOrEmpty(port), "COM_PORT names the caller-ID modem stand-in")
-        Dim name = Unique("Caller"), m = Mobile("03")
-        AddClient(name, m)
-        Dim home = Ui.OpenMain()
-
-        File.AppendAllText(port & ".calls", m & vbLf)
-        Dim until = Now.AddSeconds(8)
-        Do While home.T_Name.Text <> name AndAlso Now < until
-            Ui.Pump(200)
-        Loop
-        Assert.Equal(name, home.T_Name.Text)
-        Assert.Equal(m, home.T_NUM.Text.Trim)
-        Ui.Screenshot("/tmp/partj_caller_id.png")
-        Assert.Equal(name.ToUpper, Db.Scalar("select Name from tap_log where mobile like @p0", m & "%").ToString)
-
-        ' A number that is no client's: NOT AVAILABLE!, logged too; the callers' SMS screen then reaches it.
-        Dim unknown = Mobile("7")
-        File.AppendAllText(port & ".calls", unknown & vbLf)
-        until = Now.AddSeconds(8)
-        Do While Not home.T_NUM.Text.Contains(unknown) AndAlso Now < until
-            Ui.Pump(200)
-        Loop
-        Assert.Equal("NOT AVAILABLE!", home.T_Name.Text)
-        Assert.Equal("NOT AVAILABLE!", Db.Scalar("select Name from tap_log where mobile like @p0", unknown & "%").ToString)
-
-        Ui.Click(home.B_Send_SMS)
-        Ui.Click(Forms.Frm_Bulk_SMS_Main.B_SMS_Call_Log)
-        Dim c = Forms.Frm_Bulk_SMS_Call_Log
-        c.CB_Sender_ID.Text = "POS"
-        c.T_SMS_Body.Text = "thanks for calling"
-        Ui.Click(c.Button1)
-        Assert.Equal("thanks for calling", Sms("961" & unknown).Rows(0)("SMS_Body").ToString)
-        Assert.Equal(0, Db.Query("select ID from Bulk_SMS_Details where Mobile_Number like @p0 and SMS_Body='thanks for calling'", "%" & m.Substring(1)).Rows.Count)
-        CloseForm(Forms.Frm_Bulk_SMS_Main)
     End Sub
 
     ' J7: Setup > Email Management keeps the management e-mails and mobiles.

@@ -164,6 +164,17 @@ Public Class PartKTests
 
     <Fact>
     Public Sub K2_ExchangeRates_AreSavedAfterConfirmation_AndAnEmptyRateIsRefused()
+        Dim before = Db.Query("select LBP_RATE_SELL,LBP_RATE_BUY,EUR_RATE_SELL,EUR_RATE_BUY,Gold_Ounce from Exchange_Rate").Rows(0)
+        Try
+            K2_Rates()
+        Finally
+            ' Other parts' sales and prices use the rates: put the earlier ones back and reload the home screen.
+            Exec("update Exchange_Rate set LBP_RATE_SELL=@p0,LBP_RATE_BUY=@p1,EUR_RATE_SELL=@p2,EUR_RATE_BUY=@p3,Gold_Ounce=@p4", before(0), before(1), before(2), before(3), before(4))
+            Ui.CloseMain()
+        End Try
+    End Sub
+
+    Private Sub K2_Rates()
         Dim m = Main()
         Dim f = Open(m.MI_Setup_Exchange_Rate, Function() Forms.Frm_Setup_Exchange_Rate)
         f.T_EUR_Buying.Text = ""
