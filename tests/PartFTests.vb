@@ -462,7 +462,8 @@ Public Class PartFTests
         Exec("insert into Setup_Group (Groups,Discount,Delete_Flag) values (@p0,0,'0')", g)
         Dim id = NewClientRow(a, "03333444")
         Dim id2 = NewClientRow(a & "b", "03333445")
-        Exec("update Clients set Groups=@p0 where ID in (@p1,@p2)", g, id, id2)
+        ' Lines dated before a client's Reset_Date are left out: the counters start an hour back.
+        Exec("update Clients set Groups=@p0,Reset_Date=@p3 where ID in (@p1,@p2)", g, id, id2, Now.AddHours(-1))
         Dim inv = CInt(Unique("").Substring(3)) + 500000
         NewSale(id, inv, "Massage", "SERVICE", 40D, 0D)
         NewSale(id, inv + 1, "Soap", "STOCK", 10D, 50D)

@@ -52,8 +52,11 @@ Public Class PartHTests
     End Function
 
     ''' <summary>The client the transfer screens book to by default ("Money Transfer Client ID" = 1) and the warehouse.</summary>
-    Private Shared Sub EnsureMasterData()
-        If CInt(Db.Scalar("select count(*) from Clients where ID=1")) = 0 Then
+    ''' Returns what takes the client away again when this test made it: a fresh database has no client 1, and the
+    ''' sales screens of other parts' tests take client 1 ("Default Client ID") when it exists.
+    Private Shared Function EnsureMasterData() As Action
+        Dim made = CInt(Db.Scalar("select count(*) from Clients where ID=1")) = 0
+        If made Then
             Exec("SET IDENTITY_INSERT Clients ON; insert into Clients (ID,Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (1,'Walk-in OMT','03000000','','','','','','OMT','0',0,0,'0'); SET IDENTITY_INSERT Clients OFF")
         End If
         If CInt(Db.Scalar("select count(*) from Setup_warehouses where Warehouse='Main'")) = 0 Then
@@ -62,7 +65,10 @@ Public Class PartHTests
         If CInt(Db.Scalar("select count(*) from Funds")) = 0 Then
             Exec("insert into Funds (Warehouse,Safe_Cash,Cashier_Cash,Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values ('Main',0,0,0,0,GETDATE(),'TEST')")
         End If
-    End Sub
+        Return Sub()
+                   If made Then Exec("delete from Clients where ID=1")
+               End Sub
+    End Function
 
     ''' <summary>A money-transfer service account, as Setup > Accounts Services keeps it (part K owns that screen).</summary>
     Private Shared Function NewAccount(name As String, balance As Decimal) As String
@@ -119,7 +125,6 @@ Public Class PartHTests
 
     <Fact>
     Public Sub H4_Types_And_Fee_Rules_Are_Kept_And_Checked()
-        EnsureMasterData()
         Dim main = Ui.OpenMain()
         Assert.True(main.MI_Setup_Money_Transfer_Type.Available)
         Dim t1 = Unique("WU"), t2 = Unique("MG"), acc = Unique("OMTACC")
@@ -165,7 +170,7 @@ Public Class PartHTests
 
     <Fact>
     Public Sub H1_Complex_Send_In_Cash_And_On_Account_Receive_By_Threshold_And_Report()
-        EnsureMasterData()
+        Dim dropClient = EnsureMasterData()
         Dim restore = ChangeSettings("Money Transfer Type", "Complex", "Sessions Counter Feature", "False")
         Try
             Dim main = Ui.OpenMain()
@@ -281,12 +286,13 @@ Public Class PartHTests
             CloseForm(f)
         Finally
             restore()
+            dropClient()
         End Try
     End Sub
 
     <Fact>
     Public Sub H1_Send_Is_Refused_Without_Account_Type_Or_Amount_And_Fees_Can_Be_Included()
-        EnsureMasterData()
+        Dim dropClient = EnsureMasterData()
         Dim restore = ChangeSettings("Money Transfer Type", "Complex", "Sessions Counter Feature", "False")
         Try
             Dim main = Ui.OpenMain()
@@ -338,6 +344,7 @@ Public Class PartHTests
             CloseForm(f)
         Finally
             restore()
+            dropClient()
         End Try
     End Sub
 
@@ -347,7 +354,7 @@ Public Class PartHTests
 
     <Fact>
     Public Sub H2_Simple_Transfer_In_And_Out_And_Report()
-        EnsureMasterData()
+        Dim dropClient = EnsureMasterData()
         Dim restore = ChangeSettings("Money Transfer Type", "Simple", "Sessions Counter Feature", "False")
         Try
             Dim main = Ui.OpenMain()
@@ -396,6 +403,7 @@ Public Class PartHTests
             Forms.Frm_Login.T_USER.Text = "ADMIN"
         Finally
             restore()
+            dropClient()
         End Try
     End Sub
 

@@ -296,14 +296,16 @@ Public Class PartJTests
         Assert.Contains("Total Sales:", body)
         Assert.Contains("Total Revenue:", body)
 
+        Dim box = "/tmp/pos/mail/new"
+        Dim expensesMails = Function() If(IO.Directory.Exists(box), IO.Directory.GetFiles(box).Count(Function(p) IO.File.ReadAllText(p).Contains("Expenses Report")), 0)
+        Dim mailedBefore = expensesMails()
         Dim msgs = Ui.Click(f.Button1)
         Ui.Pump(1000) : Ui.Screenshot("/tmp/partj_end_day.png")
         Assert.Empty(msgs.Where(Function(t) t.Contains("Exception")))
         ' The day's reports are opened one after another and each mails its PDF to email_library; under Mono the
         ' chain stops after the first (a form that closes itself in Load makes Show throw), so the expenses report's
         ' mail is what arrives.
-        Dim box = "/tmp/pos/mail/new"
-        Assert.True(IO.Directory.Exists(box) AndAlso IO.Directory.GetFiles(box).Any(Function(p) IO.File.ReadAllText(p).Contains(mail)), "the expenses report was mailed")
+        Assert.True(expensesMails() > mailedBefore, "the expenses report was mailed")
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.Name.StartsWith("Frm_Print") OrElse frm.Name.StartsWith("Frm_Reports") Then CloseForm(frm)
         Next

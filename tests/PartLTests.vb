@@ -370,12 +370,15 @@ Public Class PartLTests
         Assert.Equal(before, CInt(Db.Scalar("select count(*) from DB_Version")))
 
         ' The sales archive query goes to TJS_Config and to the main window.
+        Dim archive = main.Sales_Archive_Query
         Dim query = "select * from Order_Main where 1=0 --" & tag
         f.T_Sales_Archive_Query.Text = query
         Assert.Contains("Updated Successfully!", Ui.Click(f.B_Sales_Archive_Query))
         Assert.Equal(query, Db.Scalar("select top 1 Sales_Archive_Query from TJS_Config").ToString())
         Assert.Equal(query, main.Sales_Archive_Query)
         Shot("l7_maintenance")
+        f.T_Sales_Archive_Query.Text = archive
+        Ui.Click(f.B_Sales_Archive_Query)
         CloseForm(f)
         Ui.OpenMain()
     End Sub
