@@ -140,7 +140,7 @@ Partial Public Class Frm_Appointments_Manager_Details
         Mobile = If(client IsNot Nothing, client.Mobile, Mobile)
         T_Client_Remarks.Text = If(m_AID > 0, If(client.IsRemarksNull, String.Empty, client.Remarks), T_Client_Remarks.Text)
         T_App_Remarks.Text = If(m_AID > 0, If(App.IsRemarksNull, String.Empty, App.Remarks), T_App_Remarks.Text)
-        CB_Room.SelectedValue = m_RoomId
+        CB_Room.SelectedValue = CDec(m_RoomId)
         CB_Services.SelectedValue = -1
         ' Appointment_Status_Map groups: 1 holds statuses, 2 types, 3 payment types.
         CB_Status.DataSource = (Me.DataSet1.Appointment_Status_Map.Where(Function(vv) vv.Group_By = 1).ToList)
