@@ -121,7 +121,7 @@ Public Class PartFTests
         Dim barcode = Unique("B")
         Exec("insert into Stock (Barcode,Description,Category,QTY,Cost_Price_USD,delete_Flag,Entry_Date) values (@p0,@p1,'GEN',10,1,'0',GETDATE())", barcode, description)
         Dim itemId = CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
-        Dim at = Now.AddSeconds(-invoice Mod 50)
+        Dim at = Now.AddSeconds(-5 - invoice Mod 50)
         Exec("insert into Order_Main (C_ID,O_ID,I_ID,O_Date,discount,Total,O_Status,delete_flag,Operation_Day) values (@p0,@p1,@p1,@p2,@p3,@p4,'1','0',@p2)", clientId, invoice, at, discount, price)
         Exec("insert into Order_Details (O_ID,O_Date,Item_id,Description,Price,Cost_Price,Qty,Total_Price,Item_Discount,final_price,Category,Type,delete_flag,C_ID) values (@p0,@p1,@p2,@p3,@p4,1,1,@p4,0,@p4,'GEN',@p5,'0',@p6)", invoice, at, itemId, description, price, type, clientId)
     End Sub
