@@ -99,36 +99,45 @@ Public Class Frm_End_Day_Management
                 Frm_Reports_Expenses.Frm = Email
                 Frm_Reports_Expenses.Operation_Day = "1"
                 Frm_Reports_Expenses.Receiver = "Export Management"
-                Frm_Reports_Expenses.Show()
+                Show_Report(Frm_Reports_Expenses)
             End If
             If ConfigurationManager.AppSettings.Get("End Day Sales Details Email") = "True" Then
                 Frm_Reports_Email_Sales_Details.frm = Email
                 Frm_Reports_Email_Sales_Details.Receiver_Email = "EMAIL REPORT DETAILS"
-                Frm_Reports_Email_Sales_Details.Show()
+                Show_Report(Frm_Reports_Email_Sales_Details)
             End If
             If ConfigurationManager.AppSettings.Get("End Day Sales Group Email") = "True" Then
                 Frm_Reports_Sales.frm = Email
                 Frm_Reports_Sales.Receiver_Email = "EMAIL REPORT GROUP Management"
-                Frm_Reports_Sales.Show()
+                Show_Report(Frm_Reports_Sales)
             End If
             If ConfigurationManager.AppSettings.Get("End Day Cash Report") = "True" Then
                 Frm_Reports_Receivables_Date_Range.Frm = Email
                 Frm_Reports_Receivables_Date_Range.Operation_Day = "1"
                 Frm_Reports_Receivables_Date_Range.Receiver = "Export"
-                Frm_Reports_Receivables_Date_Range.Show()
+                Show_Report(Frm_Reports_Receivables_Date_Range)
             End If
             ' This setting also gates an earlier block. Here the same default instance gets a new
             ' Receiver_Email and Show is called again.
             If ConfigurationManager.AppSettings.Get("End Day Sales Details Email") = "True" Then
                 Frm_Reports_Email_Sales_Details.frm = Email
                 Frm_Reports_Email_Sales_Details.Receiver_Email = "EMAIL REPORT DETAILS Management"
-                Frm_Reports_Email_Sales_Details.Show()
+                Show_Report(Frm_Reports_Email_Sales_Details)
             End If
             DTP_Operation_Day.Text = current_date
             Frm_Main.T_Operation_Day_Order_ID.Text = Current_ID
         Catch
             DTP_Operation_Day.Text = current_date
             Frm_Main.T_Operation_Day_Order_ID.Text = Current_ID
+        End Try
+    End Sub
+
+    ' Each report mails itself and closes inside its Load; under Mono that makes Show throw
+    ' ObjectDisposedException, which would end the chain after the first report.
+    Private Sub Show_Report(report As Form)
+        Try
+            report.Show()
+        Catch ex As ObjectDisposedException
         End Try
     End Sub
 

@@ -160,7 +160,8 @@ Public Class Frm_Print_Receivables_Date_Range
         Catch ex As Exception
         End Try
 
-        ' The form closes whatever the sending outcome.
-        Close()
+        ' The form closes whatever the sending outcome, once Show returns: Mono's Show throws for a form
+        ' that closes inside its own Load.
+        BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 End Class

@@ -193,6 +193,7 @@ Public Class Frm_Print_Sales_Details
         Catch
 
         End Try
-        Me.Close()
+        ' Closed once Show returns: Mono's Show throws for a form that closes inside its own Load.
+        BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 End Class

@@ -154,7 +154,8 @@ Public Class Frm_Print_Sales_Groups
 
         End Try
 
-        Me.Close()
+        ' Closed once Show returns: Mono's Show throws for a form that closes inside its own Load.
+        BeginInvoke(New MethodInvoker(AddressOf Close))
 
     End Sub
 

@@ -132,6 +132,8 @@ Public Class PartGTests
         Assert.True(eod.CB_Send_SMS.Visible)
         eod.CB_Send_SMS.Checked = True
         shown = Ui.Click(eod.B_End_Day)
+        ' The row without an e-mail would stop the report mails of later tests at its address.
+        Exec("delete from email_library where Mobile=@p0", mobile)
         Assert.Contains("END OF DAY Successfully Done!", shown)
         Dim sms = Db.Scalar("select SMS_Body from Bulk_SMS_Details where Mobile_Number=@p0", mobile)
         Assert.NotNull(sms)

@@ -296,16 +296,20 @@ Public Class PartJTests
         Assert.Contains("Total Sales:", body)
         Assert.Contains("Total Revenue:", body)
 
+        ' The day's reports are opened one after another and each mails its PDF to email_library. The day is one
+        ' without the other tests' sales: the group report stores its total as shown ("1,234.00"), which a numeric
+        ' column refuses.
+        f.DTP_Operation_Day.Value = Today.AddYears(-20)
         Dim box = "/tmp/pos/mail/new"
-        Dim expensesMails = Function() If(IO.Directory.Exists(box), IO.Directory.GetFiles(box).Count(Function(p) IO.File.ReadAllText(p).Contains("Expenses Report")), 0)
-        Dim mailedBefore = expensesMails()
+        Dim mailed = Function(report As String) If(IO.Directory.Exists(box), IO.Directory.GetFiles(box).Count(Function(p) IO.File.ReadAllText(p).Contains(report)), 0)
+        Dim reports = {"Expenses Report", "Detailed Sales Report", "Groups Sales Report", "Cash Report"}
+        Dim before = reports.Select(mailed).ToList()
         Dim msgs = Ui.Click(f.Button1)
         Ui.Pump(1000) : Ui.Screenshot("/tmp/partj_end_day.png")
         Assert.Empty(msgs.Where(Function(t) t.Contains("Exception")))
-        ' The day's reports are opened one after another and each mails its PDF to email_library; under Mono the
-        ' chain stops after the first (a form that closes itself in Load makes Show throw), so the expenses report's
-        ' mail is what arrives.
-        Assert.True(expensesMails() > mailedBefore, "the expenses report was mailed")
+        For i = 0 To reports.Length - 1
+            Assert.True(mailed(reports(i)) > before(i), reports(i) & " was mailed")
+        Next
         For Each frm In Application.OpenForms.Cast(Of Form).ToList()
             If frm.Name.StartsWith("Frm_Print") OrElse frm.Name.StartsWith("Frm_Reports") Then CloseForm(frm)
         Next

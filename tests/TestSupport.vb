@@ -2,8 +2,25 @@
 Imports System.Configuration
 Imports System.Data.SqlClient
 Imports System.Reflection
+Imports Xunit.Abstractions
+Imports Xunit.Sdk
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("POS.Tests.ByName", "POS.Tests")>
+<Assembly: TestCaseOrderer("POS.Tests.ByName", "POS.Tests")>
+
+''' <summary>Runs the classes and their tests by name, so every clone runs them in the same order.</summary>
+Public Class ByName
+    Implements ITestCollectionOrderer, ITestCaseOrderer
+
+    Public Function OrderTestCollections(collections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return collections.OrderBy(Function(c) c.DisplayName, StringComparer.Ordinal)
+    End Function
+
+    Public Function OrderTestCases(Of T As ITestCase)(cases As IEnumerable(Of T)) As IEnumerable(Of T) Implements ITestCaseOrderer.OrderTestCases
+        Return cases.OrderBy(Function(c) c.TestMethod.Method.Name, StringComparer.Ordinal)
+    End Function
+End Class
 
 Friend Module Ui
     ''' <summary>The texts of the message boxes shown (and answered) during the last Run.</summary>

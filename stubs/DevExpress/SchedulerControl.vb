@@ -664,7 +664,12 @@ Namespace DevExpress.XtraScheduler
             HideFlyout()
             m_busy += 1
             Try
-                If m_storage.DeleteAppointment(apt) Then m_selectedApt = Nothing
+                If m_storage.DeleteAppointment(apt) Then
+                    m_selectedApt = Nothing
+                    ' No flyout until the mouse moves again over what is left.
+                    m_hoverApt = Nothing
+                    m_hoverTimer.Stop()
+                End If
             Finally
                 m_busy -= 1
             End Try
