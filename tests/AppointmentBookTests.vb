@@ -11,16 +11,6 @@ Public Class AppointmentBookTests
 
 #Region "Master data and database"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewId(table As String, column As String, value As String) As Decimal
         Return CDec(Db.Scalar("select max(ID) from " & table & " where " & column & "=@p0", value))
     End Function

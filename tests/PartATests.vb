@@ -18,16 +18,6 @@ Public Class PartATests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>The picture a user without a photo points at (Frm_New_User), as the program's machine has it.</summary>
     ''' <summary>
     ''' The picture a user without a photo points at (Frm_New_User: C:\Backoffice\Gallery\Empty.jpg), as the

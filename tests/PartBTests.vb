@@ -16,16 +16,6 @@ Public Class PartBTests
 
 #Region "Master data (setup screens of other parts) and helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewClient(name As String, Optional discount As String = "0") As Decimal
         Exec("insert into Clients (Name,Mobile,Email,address,Code,Remarks,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag,Room,MOF) values (@p0,'70123456','','','','',@p1,0,0,'0','','')", name, discount)
         Return CDec(Db.Scalar("select max(ID) from Clients where Name=@p0", name))
@@ -122,24 +112,6 @@ Public Class PartBTests
     ' Changes app.config keys in the loaded configuration and returns what puts them back. Mono
     ' rebuilds AppSettings from its loaded configuration on every read, so the loaded configuration's
     ' appSettings section is changed in memory.
-    Private Shared Function ChangeSettings(ParamArray pairs() As String) As Action
-        Configuration.ConfigurationManager.AppSettings.Get(0) ' loads the configuration
-        Dim sysField = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim sys = sysField.GetValue(Nothing)
-        Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Configuration.Configuration))
-        Dim cfg = CType(cfgField.GetValue(sys), Configuration.Configuration)
-        Dim old As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 2 Step 2
-            old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
-            cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
-        Next
-        Return Sub()
-                   For Each k In old.Keys
-                       cfg.AppSettings.Settings(k).Value = old(k)
-                   Next
-               End Sub
-    End Function
-
     ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
     Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
         Dim restore = ChangeSettings(pairs)

@@ -7,16 +7,6 @@ Public Class PartCTests
 
 #Region "Master data and helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewClient(name As String, mobile As String, email As String) As Decimal
         Exec("insert into Clients (Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (@p0,@p1,@p2,'Beirut','','','',@p0,'0',0,0,'0')", name, mobile, email)
         Return CDec(Db.Scalar("select max(ID) from Clients where Name=@p0", name))
@@ -29,12 +19,6 @@ Public Class PartCTests
 
     Private Shared Sub EnsureMain()
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
-    End Sub
-
-    ''' <summary>Calls a form's own (private) event handler, as the control's event would.</summary>
-    Private Shared Sub Raise(form As Object, handler As String, ParamArray args() As Object)
-        Dim m = form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-        m.Invoke(form, args)
     End Sub
 
     ''' <summary>Picks a client in the shared lookup (Frm_LookUp) by name, as the user does.</summary>

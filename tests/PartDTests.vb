@@ -16,16 +16,6 @@ Public Class PartDTests
 
 #Region "Master data (setup screens of other parts) and reads"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function CloudQuery(sql As String, ParamArray values() As Object) As DataTable
         Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud), cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1

@@ -6,16 +6,6 @@ Public Class PartETests
 
 #Region "Master data (setup screens of other parts) and helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>
     ''' Mono's DataGridView makes no column for a byte[] field, so with "Images Location" = "DB" the
     ''' Image_DB column the stock grids select never shows and every fixed column position after it

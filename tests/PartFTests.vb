@@ -9,16 +9,6 @@ Public Class PartFTests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Count(sql As String, ParamArray values() As Object) As Integer
         Return CInt(Db.Scalar(sql, values))
     End Function
@@ -30,11 +20,6 @@ Public Class PartFTests
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
         Return Forms.Frm_Main
     End Function
-
-    ''' <summary>Calls a form's own (private) event handler, as the control's event would.</summary>
-    Private Shared Sub Raise(target As Object, handler As String, ParamArray args() As Object)
-        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
-    End Sub
 
     ''' <summary>Selects a grid row and presses its button column, as the user does.</summary>
     Private Shared Function ClickRow(form As Object, dg As DataGridView, handler As String, row As Integer, Optional col As Integer = 0) As List(Of String)

@@ -8,16 +8,6 @@ Public Class PartGTests
 
 #Region "Master data and helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewClient(name As String, balance As Decimal) As String
         Exec("insert into Clients (Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (@p0,'03111222','','Beirut','','','',@p0,'0',@p1,0,'0')", name, balance)
         Return Db.Scalar("select max(ID) from Clients where Name=@p0", name).ToString()
@@ -46,12 +36,6 @@ Public Class PartGTests
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
         If Forms.Frm_Main.DAY_FLAG <> 1 Then Ui.Click(Forms.Frm_Main.MI_Start_Day)
         EnsureWarehouse()
-    End Sub
-
-    ''' <summary>Calls a form's own (private) event handler, as the control's event would.</summary>
-    Private Shared Sub Raise(form As Object, handler As String, ParamArray args() As Object)
-        Dim m = form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-        m.Invoke(form, args)
     End Sub
 
     ''' <summary>Picks a client / account in the shared lookup (Frm_LookUp) by name, as the user does.</summary>

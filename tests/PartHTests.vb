@@ -8,45 +8,12 @@ Public Class PartHTests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Num(v As Object) As Decimal
         If v Is Nothing OrElse IsDBNull(v) Then Return 0D
         Return CDec(v)
     End Function
 
     ' Changes app.config keys in the loaded configuration (as tests/PartBTests.vb does) and returns what puts them back.
-    Friend Shared Function ChangeSettings(ParamArray pairs() As String) As Action
-        Configuration.ConfigurationManager.AppSettings.Get(0)
-        Dim sysField = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim sys = sysField.GetValue(Nothing)
-        Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Configuration.Configuration))
-        Dim cfg = CType(cfgField.GetValue(sys), Configuration.Configuration)
-        Dim old As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 2 Step 2
-            old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
-            cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
-        Next
-        Return Sub()
-                   For Each k In old.Keys
-                       cfg.AppSettings.Settings(k).Value = old(k)
-                   Next
-               End Sub
-    End Function
-
-    Private Shared Sub Raise(form As Object, handler As String, ParamArray args() As Object)
-        Dim m = form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-        m.Invoke(form, args)
-    End Sub
-
     Private Shared Function Field(form As Object, name As String) As Object
         Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
     End Function
@@ -114,10 +81,6 @@ Public Class PartHTests
                           f.Button1.PerformClick()
                       End Sub)
     End Function
-
-    Private Shared Sub CloseForm(f As Form)
-        If f.Visible Then Ui.Run(Sub() f.Close())
-    End Sub
 
 #End Region
 

@@ -7,16 +7,6 @@ Public Class PartI1Tests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewClient(name As String) As String
         Exec("insert into Clients (Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (@p0,'03111222','','Beirut','','','',@p0,'0',0,0,'0')", name)
         Return Db.Scalar("select max(ID) from Clients where Name=@p0", name).ToString()
@@ -51,35 +41,11 @@ Public Class PartI1Tests
         Return Db.Scalar("select max(ID) from Setup_Therapists where Therapist='PartI1 Staff'").ToString()
     End Function
 
-    Private Shared Sub Raise(form As Object, handler As String, ParamArray args() As Object)
-        Dim m = form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-        m.Invoke(form, args)
-    End Sub
-
     Private Shared Sub CloseAll(ParamArray forms() As Form)
         For Each f In forms
             Ui.Run(Sub() f.Close())
         Next
     End Sub
-
-    ''' <summary>The rows a report viewer shows (the Crystal stand-in lists the report's data in grids), as "a|b|c".</summary>
-    Private Shared Function ViewerRows(viewer As Control) As List(Of String)
-        Dim l As New List(Of String)
-        Dim walk As Action(Of Control) = Nothing
-        walk = Sub(c)
-                   Dim g = TryCast(c, DataGridView)
-                   If g IsNot Nothing Then
-                       For Each r As DataGridViewRow In g.Rows
-                           If Not r.IsNewRow Then l.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(x) If(x.Value Is Nothing, "", x.Value.ToString()))))
-                       Next
-                   End If
-                   For Each ch As Control In c.Controls
-                       walk(ch)
-                   Next
-               End Sub
-        walk(viewer)
-        Return l
-    End Function
 
     Private Shared Function GridColumn(dg As DataGridView, column As String) As List(Of String)
         Dim l As New List(Of String)

@@ -8,16 +8,6 @@ Public Class PartI2Tests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function NewClient(name As String) As String
         Exec("insert into Clients (Name,Mobile,Email,address,MOF,Room,Remarks,Code,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag) values (@p0,'03444555','','Beirut','','','',@p0,'0',0,0,'0')", name)
         Return Db.Scalar("select max(ID) from Clients where Name=@p0", name).ToString()
@@ -70,45 +60,8 @@ Public Class PartI2Tests
         Return dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
     End Function
 
-    ''' <summary>The rows a report viewer shows (the Crystal stand-in lists the report's data in grids), as "a|b|c".</summary>
-    Private Shared Function ViewerRows(viewer As Control) As List(Of String)
-        Dim l As New List(Of String)
-        Dim walk As Action(Of Control) = Nothing
-        walk = Sub(c)
-                   Dim g = TryCast(c, DataGridView)
-                   If g IsNot Nothing Then
-                       For Each r As DataGridViewRow In g.Rows
-                           If Not r.IsNewRow Then l.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(x) If(x.Value Is Nothing, "", x.Value.ToString()))))
-                       Next
-                   End If
-                   For Each ch As Control In c.Controls
-                       walk(ch)
-                   Next
-               End Sub
-        walk(viewer)
-        Return l
-    End Function
-
     ' Changes app.config keys in the loaded configuration (Mono rebuilds AppSettings from it on every read)
     ' and returns what puts them back.
-    Private Shared Function ChangeSettings(ParamArray pairs() As String) As Action
-        Configuration.ConfigurationManager.AppSettings.Get(0)
-        Dim sysField = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim sys = sysField.GetValue(Nothing)
-        Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(Configuration.Configuration))
-        Dim cfg = CType(cfgField.GetValue(sys), Configuration.Configuration)
-        Dim old As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 2 Step 2
-            old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
-            cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
-        Next
-        Return Sub()
-                   For Each k In old.Keys
-                       cfg.AppSettings.Settings(k).Value = old(k)
-                   Next
-               End Sub
-    End Function
-
     Private Shared Sub Shot(name As String)
         Ui.Pump(300)
         Ui.Screenshot("/tmp/parti2_" & name & ".png")

@@ -10,16 +10,6 @@ Public Class PartJTests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Main() As POS.Frm_Main
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
         Return Forms.Frm_Main
@@ -60,10 +50,6 @@ Public Class PartJTests
         Next
         Return l
     End Function
-
-    Private Shared Sub CloseForm(f As Form)
-        If f.Visible Then Ui.Run(Sub() f.Close())
-    End Sub
 
 #End Region
 

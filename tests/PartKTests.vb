@@ -7,16 +7,6 @@ Public Class PartKTests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Count(sql As String, ParamArray values() As Object) As Integer
         Return CInt(Db.Scalar(sql, values))
     End Function

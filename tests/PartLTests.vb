@@ -8,16 +8,6 @@ Public Class PartLTests
 
 #Region "Helpers"
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Db.ConnectionString), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Sub Shot(name As String)
         IO.Directory.CreateDirectory("/tmp/partl")
         Ui.Screenshot("/tmp/partl/" & name & ".png")
@@ -29,10 +19,6 @@ Public Class PartLTests
         Catch ex As TargetInvocationException
             Throw ex.InnerException
         End Try
-    End Sub
-
-    Private Shared Sub CloseForm(f As Form)
-        If f.Visible Then Ui.Run(Sub() f.Close())
     End Sub
 
     Private Shared Function Scratch(name As String) As String
@@ -114,7 +100,7 @@ Public Class PartLTests
     Public Sub L1_Closing_On_The_Server_Backs_Up_The_Database_Files_Into_Weekday_Folders_And_L2_Restores_Them()
         Dim db = DatabaseFolder()
         Dim root = Scratch("backup")
-        Dim restore = PartHTests.ChangeSettings("Source", db, "MDF", "POS.db", "LDF", "POS.db-wal",
+        Dim restore = Ui.ChangeSettings("Source", db, "MDF", "POS.db", "LDF", "POS.db-wal",
                                                 "PC_Drive", root & "pc/", "USB_Drive", root & "usb/", "Google_Drive", root & "gdrive/",
                                                 "Import Data From Backup", "True")
         Dim server = Forms.Frm_LOGO.Server_NAME
@@ -147,7 +133,7 @@ Public Class PartLTests
 
             ' L2: restore into a scratch target (the live database stays as it is while other tests run).
             Dim target = Scratch("restore")
-            PartHTests.ChangeSettings("Source", target)
+            Ui.ChangeSettings("Source", target)
             main = Ui.OpenMain()
             ' Closing the main window closed Frm_LOGO too; its new instance is given the server name again.
             Forms.Frm_LOGO.Server_NAME = My.Computer.Name
@@ -428,6 +414,7 @@ Public Class PartLTests
         ' Compare VS RESX lists the extracted keys the language resource lacks.
         Dim dev = "C:/Users/devuser/Desktop/CydeVik Version7.1/POS_V7.1.0/POS/"
         Dim office = "C:/Backoffice/"
+        Dim source = "C:\Users\devuser\Desktop\CydeVik Version7.1\POS_V7.1.0\POS\"
         Dim made = Not IO.Directory.Exists("C:")
         Try
             IO.Directory.CreateDirectory(dev)
@@ -439,11 +426,27 @@ Public Class PartLTests
             Dim report = IO.File.ReadAllLines(office & "MissingControls.txt")
             Assert.Contains("EXECUTEQUERY", report)
             Assert.DoesNotContain("SAVE", report)
-            ' Remove All Background Images walks the *.designer.vb files of that folder with Directory.GetFiles, which
-            ' under Mono does not map the Windows path the way the file reads above do: the folder is not found there.
-            IO.File.WriteAllText(dev & "Sample.designer.vb", "Me.B_Save.BackgroundImage = Nothing" & vbLf)
-            Assert.Throws(Of IO.DirectoryNotFoundException)(Sub() Raise(f, "Button19_Click", f.Button19, EventArgs.Empty))
+            ' Extract MSG box and Remove All Background Images list that folder with Directory.GetFiles, which Mono
+            ' does not map: the folder they list is the one named by the Windows path itself (moved into place, as
+            ' Mono maps the Windows path of a file being made; its files are listed as "<folder>/<name>"). The
+            ' extracted list, a new file, goes to the mapped folder.
+            Dim staged = IO.Path.Combine(IO.Path.GetTempPath(), Unique("source"))
+            IO.Directory.CreateDirectory(staged)
+            IO.File.WriteAllText(IO.Path.Combine(staged, "Sample.vb"), "MsgBox(""Saved OK"")" & vbLf)
+            IO.File.WriteAllText(IO.Path.Combine(staged, "Sample.designer.vb"), "Me.B_Save.BackgroundImage = Nothing" & vbLf & "Me.B_Save.Text = ""Save""" & vbLf)
+            IO.Directory.Move(staged, source)
+            Assert.Contains(Ui.Click(f.Button4), Function(m) m.StartsWith("Messages have been successfully extracted"))
+            Assert.Contains("Message: ""Saved OK""", IO.File.ReadAllText(dev & "ExtractedMessagesMSGBX.txt"))
+            Ui.Click(f.Button19)
+            Dim designer = IO.File.ReadAllText(source & "/Sample.designer.vb")
+            Assert.DoesNotContain("BackgroundImage", designer)
+            Assert.Contains("Me.B_Save.Text", designer)
         Finally
+            If IO.Directory.Exists(source) Then
+                Dim gone = IO.Path.Combine(IO.Path.GetTempPath(), Unique("gone"))
+                IO.Directory.Move(source, gone)
+                IO.Directory.Delete(gone, True)
+            End If
             If made Then IO.Directory.Delete("C:", True)
         End Try
 

@@ -104,6 +104,57 @@ Friend Module Ui
                    End Sub)
     End Function
 
+    ''' <summary>Calls a form's own (private) event handler, as the control's event would.</summary>
+    Public Sub Raise(form As Object, handler As String, ParamArray args() As Object)
+        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(form, args)
+    End Sub
+
+    ''' <summary>Closes a shown form and answers the boxes its closing shows.</summary>
+    Public Sub CloseForm(f As Form)
+        If f.Visible Then Run(Sub() f.Close())
+    End Sub
+
+    ''' <summary>
+    ''' Sets appSettings values in memory, as the program reads them (ConfigurationManager), and returns the
+    ''' action that puts the old values back.
+    ''' </summary>
+    Public Function ChangeSettings(ParamArray pairs() As String) As Action
+        ConfigurationManager.AppSettings.Get(0) ' loads the configuration
+        Dim sysField = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim sys = sysField.GetValue(Nothing)
+        Dim cfgField = sys.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(x) x.FieldType Is GetType(System.Configuration.Configuration))
+        Dim cfg = CType(cfgField.GetValue(sys), System.Configuration.Configuration)
+        Dim old As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 2 Step 2
+            old(pairs(i)) = cfg.AppSettings.Settings(pairs(i)).Value
+            cfg.AppSettings.Settings(pairs(i)).Value = pairs(i + 1)
+        Next
+        Return Sub()
+                   For Each k In old.Keys
+                       cfg.AppSettings.Settings(k).Value = old(k)
+                   Next
+               End Sub
+    End Function
+
+    ''' <summary>The rows a report viewer shows (the Crystal stand-in lists the report's data in grids), as "a|b|c".</summary>
+    Public Function ViewerRows(viewer As Control) As List(Of String)
+        Dim l As New List(Of String)
+        Dim walk As Action(Of Control) = Nothing
+        walk = Sub(c)
+                   Dim g = TryCast(c, DataGridView)
+                   If g IsNot Nothing Then
+                       For Each r As DataGridViewRow In g.Rows
+                           If Not r.IsNewRow Then l.Add(String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(x) If(x.Value Is Nothing, "", x.Value.ToString()))))
+                       Next
+                   End If
+                   For Each ch As Control In c.Controls
+                       walk(ch)
+                   Next
+               End Sub
+        walk(viewer)
+        Return l
+    End Function
+
     ''' <summary>Saves a picture of the screen (Xvfb) for a person to look at.</summary>
     Public Sub Screenshot(path As String)
         Dim b = Screen.PrimaryScreen.Bounds
@@ -133,6 +184,16 @@ Public Module Db
             Return dt
         End Using
     End Function
+
+    Public Sub Exec(sql As String, ParamArray values() As Object)
+        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 
     Public Function Scalar(sql As String, ParamArray values() As Object) As Object
         Dim dt = Query(sql, values)
