@@ -21,22 +21,6 @@ Public Class PartCTests
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
     End Sub
 
-    ''' <summary>Picks a client in the shared lookup (Frm_LookUp) by name, as the user does.</summary>
-    Private Shared Sub PickInLookUp(name As String)
-        Ui.Run(Sub()
-                   Forms.Frm_LookUp.T_LookUp.Text = name
-                   Forms.Frm_LookUp.B_Search.PerformClick()
-               End Sub)
-        ' One match is taken by the lookup itself (its "direct bind"); several need a click.
-        If Not Forms.Frm_LookUp.Visible OrElse Forms.Frm_LookUp.DG.RowCount < 2 Then Return
-        Ui.Run(Sub()
-                   Dim dg = Forms.Frm_LookUp.DG
-                   dg.CurrentCell = dg(1, 0)
-                   dg.Rows(0).Selected = True
-                   Raise(Forms.Frm_LookUp, "DataGridView1_CellContentClick", dg, New DataGridViewCellEventArgs(0, 0))
-               End Sub)
-    End Sub
-
     Private Shared Sub ClickRow(form As Object, dg As DataGridView, handler As String, row As Integer)
         Ui.Run(Sub()
                    dg.CurrentCell = dg(If(dg.Columns(0).Visible, 0, 1), row)

@@ -190,19 +190,7 @@ Public Class PartHTests
             Assert.Contains("Client Selection is mandatory for On Account Transfers", Ui.Click(f.B_S_On_Account))
             Ui.Click(f.BP_S_Load_Client)
             Assert.True(Forms.Frm_LookUp.Visible)
-            Ui.Run(Sub()
-                       Forms.Frm_LookUp.T_LookUp.Text = client
-                       Forms.Frm_LookUp.B_Search.PerformClick()
-                   End Sub)
-            ' One match is taken by the lookup at once; otherwise the first row is clicked.
-            If Forms.Frm_LookUp.Visible AndAlso Forms.Frm_LookUp.DG.RowCount >= 2 Then
-                Ui.Run(Sub()
-                           Dim dg = Forms.Frm_LookUp.DG
-                           dg.CurrentCell = dg(1, 0)
-                           dg.Rows(0).Selected = True
-                           Raise(Forms.Frm_LookUp, "DataGridView1_CellContentClick", dg, New DataGridViewCellEventArgs(0, 0))
-                       End Sub)
-            End If
+            PickInLookUp(client)
             Assert.Equal(cid, f.C_ID)
             Assert.Equal(client, f.T_Client_Name.Text)
             Assert.Contains("Successfully Saved", Ui.Click(f.B_S_On_Account))

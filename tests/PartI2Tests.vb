@@ -219,17 +219,7 @@ Public Class PartI2Tests
         Dim adj = Forms.Frm_Operations_Adjustments_New
         Ui.Run(Sub() adj.CB_Type.Text = "Client")
         Ui.Click(adj.BP_Load)
-        Ui.Run(Sub()
-                   Forms.Frm_LookUp.T_LookUp.Text = client
-                   Forms.Frm_LookUp.B_Search.PerformClick()
-               End Sub)
-        If Forms.Frm_LookUp.Visible AndAlso Forms.Frm_LookUp.DG.RowCount >= 2 Then
-            Ui.Run(Sub()
-                       Forms.Frm_LookUp.DG.CurrentCell = Forms.Frm_LookUp.DG(1, 0)
-                       Forms.Frm_LookUp.DG.Rows(0).Selected = True
-                   End Sub)
-            Raise(Forms.Frm_LookUp, "DataGridView1_CellContentClick", Forms.Frm_LookUp.DG, New DataGridViewCellEventArgs(0, 0))
-        End If
+        PickInLookUp(client)
         Assert.Equal(client, adj.T_Name.Text)
         Assert.Contains("Adjustment Saved Successfully", Ui.Run(Sub()
                                                                     adj.RB_CR.Checked = True

@@ -109,6 +109,22 @@ Friend Module Ui
         form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(form, args)
     End Sub
 
+    ''' <summary>Picks a client in the shared lookup (Frm_LookUp) by name, as the user does.</summary>
+    Public Sub PickInLookUp(name As String)
+        Run(Sub()
+                Forms.Frm_LookUp.T_LookUp.Text = name
+                Forms.Frm_LookUp.B_Search.PerformClick()
+            End Sub)
+        ' One match is taken by the lookup itself (its "direct bind"); several need a click.
+        If Not Forms.Frm_LookUp.Visible OrElse Forms.Frm_LookUp.DG.RowCount < 2 Then Return
+        Run(Sub()
+                Dim dg = Forms.Frm_LookUp.DG
+                dg.CurrentCell = dg(1, 0)
+                dg.Rows(0).Selected = True
+                Raise(Forms.Frm_LookUp, "DataGridView1_CellContentClick", dg, New DataGridViewCellEventArgs(0, 0))
+            End Sub)
+    End Sub
+
     ''' <summary>Closes a shown form and answers the boxes its closing shows.</summary>
     Public Sub CloseForm(f As Form)
         If f.Visible Then Run(Sub() f.Close())
