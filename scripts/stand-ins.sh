@@ -27,7 +27,8 @@ fi
 nohup /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox /tmp/pos/mail >"$run/smtp.log" 2>&1 &
 echo $! >"$run/smtp.pid"
 if [ -z "${DISPLAY:-}" ] || [ "${POS_XVFB:-}" = 1 ]; then
-  nohup Xvfb :99 -screen 0 1600x1000x24 -nolisten tcp >"$run/xvfb.log" 2>&1 &
+  size=$(sed -n 's/.*key="Screen Resolution" value="\([0-9x]*\)".*/\1/p' src/App.config)
+  nohup Xvfb :99 -screen 0 "${size}x24" -nolisten tcp >"$run/xvfb.log" 2>&1 &
   echo $! >"$run/xvfb.pid"
 fi
 for i in $(seq 1 120); do
