@@ -401,8 +401,8 @@ Public Class Frm_Operations_Close_Consignment_Order
         Try
             Dim y As Int16 = 0
             Do
-                ' Trailing ".00" is dropped for the receipt, so "12.00" prints as "12".
-                Dim price As String = (DG2.Item(2, y).Value.ToString).Replace(".00", "")
+                ' Trailing ".00" (".000" on the three-decimal price) is dropped for the receipt, so "12.00" prints as "12".
+                Dim price As String = (DG2.Item(2, y).Value.ToString).Replace(".000", "")
                 Dim item_DISC As String = (DG2.Item(4, y).Value.ToString).Replace(".00", "")
                 Dim T_Price As String = (DG2.Item(6, y).Value.ToString).Replace(".00", "")
                 Dim ITEM_ID As String

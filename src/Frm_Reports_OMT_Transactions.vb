@@ -149,7 +149,7 @@ Public Class Frm_Reports_OMT_Transactions
                 End If
                 ' Column 12 is Revenue_LBP or Revenue_USD, depending on the setting. All indexes
                 ' follow the select list order.
-                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) - CDbl(DG_Details.Item(12, Rd).Value.ToString)
+                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) + CDbl(DG_Details.Item(12, Rd).Value.ToString)
                 Rd = Rd + 1
             Loop Until Rd = DG_Details.RowCount - 1
 

@@ -324,6 +324,7 @@ Public Class PartCTests
         Assert.Equal(7D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s2)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Consignment_Order_Buffer where O_ID=@p0 and O_Date=@p1", CDec(c.O_ID), CDate(c.Entry_date))))
         CloseConsignment(c)
+        Forms.Frm_Print_Consignment_A4.Close()
     End Sub
 
     ' Add Gift Voucher on the consignment screen records a voucher from the consignee to a friend.
@@ -369,9 +370,9 @@ Public Class PartCTests
         Dim client = Unique("CK")
         Dim cid = NewClient(client, "71123457", "")
         Dim b1 = Unique("CK1"), b2 = Unique("CK2")
-        NewStock(b1, "Pearl earrings", 60D, 4D)
-        NewStock(b2, "Bracelet", 45D, 4D)
-        Dim c = NewConsignment(client, Item(b1, "2"), Item(b2, "1"))
+        NewStock(b1, "Pearl earrings", 240D, 4D)
+        NewStock(b2, "Bracelet", 55D, 4D)
+        Dim c = NewConsignment(client, Item(b1, "2"), Item(b2, "3"))
         Dim oid = CDec(c.O_ID), odate = CDate(c.Entry_date)
 
         Dim close = CloseConsignment(c)
@@ -379,7 +380,7 @@ Public Class PartCTests
         Dim main = Db.Query("select O_Status,I_ID,Total,Total_After_Tax,Payment_Flag,Credit_Flag from Consignment_Order_Main where O_ID=@p0 and O_Date=@p1", oid, odate)
         Assert.Equal(1, main.Rows.Count)
         Assert.Equal("1", main.Rows(0)("O_Status").ToString.Trim)
-        Assert.Equal(165D, CDec(main.Rows(0)("Total")))
+        Assert.Equal(645D, CDec(main.Rows(0)("Total")))
         Assert.Equal("1", main.Rows(0)("Payment_Flag").ToString.Trim)
         Dim iid = CDec(main.Rows(0)("I_ID"))
         Assert.NotEqual(0D, iid)
@@ -389,6 +390,10 @@ Public Class PartCTests
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_Receipt where Client=@p0 and I_ID=@p1", client, iid)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receipt_Details")))
         Assert.True(Forms.Frm_Print_Consignment_A4.Visible)
+        ' The A4 shows the unit prices (Description|Price), not ten times them.
+        Dim a4 = ViewerRows(Forms.Frm_Print_Consignment_A4)
+        Assert.Contains(a4, Function(r) r.Contains("|Pearl earrings|240.00|"))
+        Assert.Contains(a4, Function(r) r.Contains("|Bracelet|55.00|"))
         Forms.Frm_Print_Consignment_A4.Close()
     End Sub
 
@@ -430,7 +435,7 @@ Public Class PartCTests
         Dim client = Unique("CR")
         Dim cid = NewClient(client, "71333444", "")
         Dim b1 = Unique("CRA")
-        NewStock(b1, "Necklace", 150D, 3D)
+        NewStock(b1, "Necklace", 240D, 3D)
         Dim c = NewConsignment(client, Item(b1, "2"))
         CloseConsignment(c)
         Forms.Frm_Print_Consignment_A4.Close()
@@ -453,6 +458,7 @@ Public Class PartCTests
         Assert.False(close.Visible)
         Assert.True(Forms.Frm_Print_Consignment_A4.Visible)
         Ui.Screenshot("/tmp/partc/c8_print.png")
+        Assert.Contains(ViewerRows(Forms.Frm_Print_Consignment_A4), Function(r) r.Contains("|Necklace|240.00|"))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_Receipt where Client=@p0 and I_ID=@p1", client, iid)))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Client_Statement where C_ID=@p0", cid)))
         Forms.Frm_Print_Consignment_A4.Close()

@@ -232,6 +232,10 @@ Public Class PartHTests
             Dim shown = Enumerable.Range(0, rep.DG_Details.RowCount).Where(Function(r) rep.DG_Details(2, r).Value IsNot Nothing AndAlso rep.DG_Details(2, r).Value.ToString() = acc).Count()
             Assert.Equal(3, shown)
             Assert.True(CInt(rep.T_Total_Transactions.Text) >= 3)
+            ' Total Revenue adds the rows' revenue (column 12).
+            Dim revenue = Enumerable.Range(0, rep.DG_Details.RowCount - 1).Sum(Function(r) CDbl(rep.DG_Details(12, r).Value))
+            Assert.True(revenue > 0)
+            Assert.Equal(revenue, CDbl(rep.T_Total_Revenue.Text), 6)
             Shot("h3_report_complex")
             CloseForm(rep)
             CloseForm(f)
@@ -309,6 +313,7 @@ Public Class PartHTests
         Dim restore = ChangeSettings("Money Transfer Type", "Simple", "Sessions Counter Feature", "False")
         Try
             Dim main = Ui.OpenMain()
+            If main.DAY_FLAG <> 1 Then Ui.Click(main.MI_Start_Day)
             CloseForm(Forms.Frm_Operations_OMT_IN_OUT)
             CloseForm(Forms.Frm_Operations_Money_Tranfer)
             Ui.Click(main.B_Money_Transfer)
@@ -336,6 +341,10 @@ Public Class PartHTests
             Assert.Equal(-15000D, Num(rows.Rows(1)("Amount_LBP")))
             Assert.True(Num(rows.Rows(1)("Total_Amount")) < -30D)
             Assert.Equal(1, CInt(Db.Scalar("select count(*) from Client_Statement where C_ID=1 and Reference='Money Transfer IN' and Credit=20")))
+            ' The receipts go to the open operation day and shift, where the day's cash and shift reports find them.
+            Dim pd = Db.Query("select operation_day,Shift_Id from Payment_Details where C_ID=1 and O_Date in (select Entry_Date from OMT_Details where Modified_By=@p0)", user.ToUpper())
+            Assert.Equal(2, pd.Rows.Count)
+            Assert.All(pd.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(CDate(main.T_Operation_Day.Text) & "|" & main.T_Shift_ID.Text, CDate(r(0)) & "|" & r(1).ToString()))
             Assert.Equal("", f.T_Amount_USD.Text)
             Shot("h2_omt_in_out")
 

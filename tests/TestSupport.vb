@@ -173,6 +173,7 @@ Friend Module Ui
 
     ''' <summary>Saves a picture of the screen (Xvfb) for a person to look at.</summary>
     Public Sub Screenshot(path As String)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
         Dim b = Screen.PrimaryScreen.Bounds
         Using bmp As New Drawing.Bitmap(b.Width, b.Height), g = Drawing.Graphics.FromImage(bmp)
             g.CopyFromScreen(0, 0, 0, 0, b.Size)
