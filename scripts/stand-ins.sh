@@ -15,6 +15,10 @@ rm -rf /tmp/pos/db
 mkdir -p "$run" /tmp/pos/{db,reports,invoices,csv,consultations,users,po,stock,therapists,excel1,excel2,images,sms} \
          /tmp/pos/backup/{pc,usb,gdrive}
 for r in CR_Client_Consultation CR_P1_C2 CR_TEST; do : > /tmp/pos/reports/$r.rpt; done
+# The dynamic layouts the Setup_Crystal_Reports rows name (C:\Backoffice\Crystal_Reports\Dynamic_Reports\CR_*.rpt), blank,
+# where the Crystal stand-in opens them: C:/Backoffice/... under the folder the program and the tests run in.
+for d in src/bin/Debug tests/bin/Debug; do mkdir -p "$d/C:/Backoffice/Crystal_Reports/Dynamic_Reports"
+  for r in $(grep -o "N'CR_[A-Za-z0-9_]*\.rpt'" src/Database/POS.sql | sed "s/^N'//; s/'$//" | sort -u); do : > "$d/C:/Backoffice/Crystal_Reports/Dynamic_Reports/$r"; done; done
 dotnet build stubs/SqlServer -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SqlServer stand-in: build failed"; exit 1; }
 [ -d stubs/SmsGateway ] && { dotnet build stubs/SmsGateway -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SmsGateway: build failed"; exit 1; }; }
 nohup dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll 14333 /tmp/pos/db \

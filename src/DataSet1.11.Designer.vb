@@ -136,7 +136,7 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddZ_Sales_ReportRow(ByVal Total_Sales As Decimal, ByVal Total_Discounts As Decimal, ByVal Date_From As Date, ByVal Date_To As Date, ByVal Filter As Date) As Z_Sales_ReportRow
+        Public Overloads Function AddZ_Sales_ReportRow(ByVal Total_Sales As Decimal, ByVal Total_Discounts As Decimal, ByVal Date_From As Date, ByVal Date_To As Date, ByVal Filter As String) As Z_Sales_ReportRow
             Dim rowZ_Sales_ReportRow As Z_Sales_ReportRow = CType(Me.NewRow,Z_Sales_ReportRow)
             Dim columnValuesArray() As Object = New Object() {Total_Sales, Total_Discounts, Date_From, Date_To, Filter}
             rowZ_Sales_ReportRow.ItemArray = columnValuesArray
@@ -179,7 +179,7 @@ Partial Public Class DataSet1
             MyBase.Columns.Add(Me.columnDate_From)
             Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_To)
-            Me.columnFilter = New Global.System.Data.DataColumn("Filter", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFilter = New Global.System.Data.DataColumn("Filter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFilter)
         End Sub
         
@@ -383,10 +383,10 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Filter() As Date
+        Public Property Filter() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableZ_Sales_Report.FilterColumn),Date)
+                    Return CType(Me(Me.tableZ_Sales_Report.FilterColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Filter' in table 'Z_Sales_Report' is DBNull.", e)
                 End Try

@@ -6502,7 +6502,7 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddSales_DT2Row(ByVal Total_Sales As Decimal, ByVal Total_Discounts As Decimal, ByVal Date_From As Date, ByVal Date_To As Date, ByVal Filter As Date, ByVal Employee As String, ByVal Name As String, ByVal I_ID As String, ByVal [Date] As Date, ByVal O_ID As Decimal, ByVal Description As String, ByVal Price As Decimal, ByVal Qty As Decimal, ByVal Total_Price As Decimal, ByVal Item_Discount As Decimal, ByVal Final_Price As Decimal, ByVal Discount As String, ByVal After_Discount As Decimal, ByVal Discounted_Amount As Decimal, ByVal Type As String) As Sales_DT2Row
+        Public Overloads Function AddSales_DT2Row(ByVal Total_Sales As Decimal, ByVal Total_Discounts As Decimal, ByVal Date_From As Date, ByVal Date_To As Date, ByVal Filter As String, ByVal Employee As String, ByVal Name As String, ByVal I_ID As String, ByVal [Date] As Date, ByVal O_ID As Decimal, ByVal Description As String, ByVal Price As Decimal, ByVal Qty As Decimal, ByVal Total_Price As Decimal, ByVal Item_Discount As Decimal, ByVal Final_Price As Decimal, ByVal Discount As String, ByVal After_Discount As Decimal, ByVal Discounted_Amount As Decimal, ByVal Type As String) As Sales_DT2Row
             Dim rowSales_DT2Row As Sales_DT2Row = CType(Me.NewRow,Sales_DT2Row)
             Dim columnValuesArray() As Object = New Object() {Total_Sales, Total_Discounts, Date_From, Date_To, Filter, Employee, Name, I_ID, [Date], O_ID, Description, Price, Qty, Total_Price, Item_Discount, Final_Price, Discount, After_Discount, Discounted_Amount, Type}
             rowSales_DT2Row.ItemArray = columnValuesArray
@@ -6560,7 +6560,7 @@ Partial Public Class DataSet1
             MyBase.Columns.Add(Me.columnDate_From)
             Me.columnDate_To = New Global.System.Data.DataColumn("Date_To", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDate_To)
-            Me.columnFilter = New Global.System.Data.DataColumn("Filter", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFilter = New Global.System.Data.DataColumn("Filter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFilter)
             Me.columnEmployee = New Global.System.Data.DataColumn("Employee", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmployee)
@@ -6794,10 +6794,10 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Filter() As Date
+        Public Property Filter() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableSales_DT2.FilterColumn),Date)
+                    Return CType(Me(Me.tableSales_DT2.FilterColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Filter' in table 'Sales_DT2' is DBNull.", e)
                 End Try

@@ -153,7 +153,7 @@ Public Class PartATests
         Dim renewal = Forms.Frm_License_Renewal
         Ui.Run(Sub() renewal.Show())
         Assert.True(renewal.Visible)
-        Assert.Equal("1", renewal.T_Counter.Text)
+        Assert.Equal("Counter1", renewal.T_Counter.Text)
         Ui.Click(renewal.B_Renew)
 
         renewal.T_Key1.Text = ""

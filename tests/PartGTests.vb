@@ -264,34 +264,31 @@ Public Class PartGTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
     End Sub
 
-    ' Needs the SMTP server that scripts/stand-ins.sh starts (App.config "SMTP Port", Maildir /tmp/pos/mail).
+    ' Needs the SMTP server that scripts/stand-ins.sh starts (App.config "SMTP Port", Maildir /tmp/pos/mail) and the
+    ' blank layout files it puts where the counter's Setup_Crystal_Reports row names them.
     <Fact>
     Public Sub G2_ReceiptVoucher_DynamicLayout_ShowsTheReport_AndMailsItAsPdf()
         Dim client = Unique("RVM")
         Dim email = client.ToLower() & "@example.com"
         Dim cid = NewClient(client, 0D)
         Exec("update Clients set Email=@p0 where ID=@p1", email, cid)
-        ' The dynamic layouts are read per counter (Setup_Crystal_Reports) when Frm_Main loads.
-        Dim counter = System.Configuration.ConfigurationManager.AppSettings.Get("Counter")
-        If CInt(Db.Scalar("select count(*) from Setup_Crystal_Reports where Counter=@p0", counter)) = 0 Then
-            Exec("insert into Setup_Crystal_Reports (Counter,Location,Client_RV) select top 1 @p0,Location,Client_RV from Setup_Crystal_Reports where Client_RV is not null", counter)
-        End If
         Ui.OpenMain()
         EnsureMainWithDay()
-        ' The layout file the counter's row names, as installed on the program's machine.
-        Dim layout = (Forms.Frm_Main.ds_CrystalReports.Rows(0)("Location").ToString() & Forms.Frm_Main.ds_CrystalReports.Rows(0)("Client_RV").ToString()).Replace("\"c, "/"c)
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(layout))
-        If Not IO.File.Exists(layout) Then IO.File.WriteAllText(layout, "")
-        Dim layouts = Forms.Frm_Main.Dynamic_Print_Layouts
+        ' Help > Admin Portal turns the dynamic layouts on.
+        Ui.Click(Forms.Frm_Main.MI_Admin_Portal)
+        Dim portal = Forms.Frm_Admin_Portal
         Dim pdf As String
         Try
-            Forms.Frm_Main.Dynamic_Print_Layouts = "1"
+            Ui.Run(Sub() portal.CB_Dynamic_Print_out.Checked = True)
+            Ui.Click(portal.B_Update_Dynamic_Print_Layout)
             Dim v = OpenReceiptVoucher(client)
             AddPayment(v, "12")
+            AddPayment(v, "30")
             Ui.Click(v.B_Save_Close)
             Dim d = Forms.Frm_Print_Receipt_Dynamic
             Assert.True(d.Visible)
             Assert.Equal(email, d.Email)
+            Assert.Contains(ViewerRows(d), Function(r) r.Contains(client) AndAlso r.Contains("42"))
             Shot("g2_dynamic")
             ' SEND BY EMAIL: the voucher as PDF to the client's address.
             Dim shown = Ui.Click(d.Button1)
@@ -300,7 +297,9 @@ Public Class PartGTests
             Assert.True(IO.File.Exists(pdf))
             Assert.False(d.Visible)
         Finally
-            Forms.Frm_Main.Dynamic_Print_Layouts = layouts
+            Ui.Run(Sub() portal.CB_Dynamic_Print_out.Checked = False)
+            Ui.Click(portal.B_Update_Dynamic_Print_Layout)
+            Ui.Run(Sub() portal.Close())
         End Try
         Dim mail As String = Nothing
         For i = 1 To 50

@@ -283,6 +283,18 @@ Public Class PartI1Tests
         Assert.Contains(ViewerRows(printForm), Function(r) r.Contains("SalB"))
         CloseAll(printForm)
 
+        ' a description typed in the filter: its line only, and the header keeps the text
+        Ui.Run(Sub() f.T_Description.Text = "SalB")
+        Assert.Empty(Ui.Click(f.B_Load_Details))
+        Assert.Equal({"SalB"}, GridColumn(f.DG, "Description"))
+        Assert.Empty(Ui.Click(f.B_Print))
+        Assert.Equal("SalB", Db.Scalar("select Filter from Z_Sales_Report").ToString())
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_Sales_Report_Details")))
+        printForm = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Sales_Details_Dynamic, Form), Forms.Frm_Print_Sales_Details)
+        Assert.Contains(ViewerRows(printForm), Function(r) r.Contains("SalB"))
+        CloseAll(printForm)
+        Ui.Run(Sub() f.T_Description.Text = "")
+
         ' item groups, printed
         Assert.Empty(Ui.Click(f.B_Grouped_Items))
         Assert.Equal({"SalA", "SalB"}, GridColumn(f.DG, "DESCRIPTION").OrderBy(Function(x) x).ToArray())
@@ -309,6 +321,88 @@ Public Class PartI1Tests
         Assert.Contains("SalA", text)
         Assert.Contains("SalB", text)
         CloseAll(f)
+    End Sub
+
+    ''' <summary>Help > Admin Portal turns the dynamic layouts on: each print form loads the layout file the counter's
+    ''' Setup_Crystal_Reports row names (blank placeholders from scripts/stand-ins.sh) and shows the report's data.</summary>
+    <Fact>
+    Public Sub Dynamic_layouts_show_the_sales_expense_cash_and_invoice_reports()
+        Dim d As New DateTime(2032, 4, 20)
+        Dim cName = Unique("DynC")
+        Dim c = NewClient(cName)
+        Dim a = NewItem(Unique("DynA"), 5, 30), b = NewItem(Unique("DynB"), 5, 20)
+        Dim oid = NewSale(c, d.AddHours(10), 0, New Object() {a, 30D, 5D, 1D, "DynA"}, New Object() {b, 40D, 5D, 2D, "DynB"})
+        ' the day and shift the re-print reads the lines by
+        Exec("update Order_Main set Operation_Day=@p1,Operation_Day_Order_Id=1,Shift_ID=1 where O_ID=@p0; update Order_Details set Operation_Day=@p1,Operation_Day_Order_Id=1,Shift_ID=1 where O_ID=@p0", oid, d)
+        Exec("insert into Suppliers (Name,Type,account_balance,Phone,mobile,email,address,Active_Date,remarks,MOF,delete_Flag) values (@p0,'Supplier',0,'01','03','','Beirut',GETDATE(),'','','0')", cName & "S")
+        Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Rate,Expense_Type,modified_by,Remarks,S_ID,Total,Warehouse) values (91,@p0,@p0,'0',0,15,1,'Rent','ADMIN','dyn rent',@p1,15,'Main')", d, Db.Scalar("select max(ID) from Suppliers where Name=@p0", cName & "S"))
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Exchange_Rate,Total_Amount,Total) values ('Main',41,@p0,@p1,'CASH',70,0,1,70,70)", c, d.AddHours(11))
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.MI_Admin_Portal)
+        Dim portal = Forms.Frm_Admin_Portal
+        Dim shows = Sub(form As Form, text As String)
+                        Assert.True(form.Visible, form.Name)
+                        Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_" & form.Name & ".png")
+                        Assert.Contains(ViewerRows(form), Function(r) r.Contains(text))
+                        CloseAll(form)
+                    End Sub
+        Try
+            Ui.Run(Sub() portal.CB_Dynamic_Print_out.Checked = True)
+            Ui.Click(portal.B_Update_Dynamic_Print_Layout)
+            Ui.Click(main.SalesReportToolStripMenuItem)
+            Dim f = Forms.Frm_Reports_Sales
+            Ui.Run(Sub()
+                       f.DTP_From.Value = d
+                       f.DTP_TO.Value = d
+                   End Sub)
+            Ui.Click(f.B_Load_Details) : Assert.Empty(Ui.Click(f.B_Print))
+            shows(Forms.Frm_Print_Sales_Details_Dynamic, "DynB")
+            Ui.Click(f.B_Grouped_Items) : Assert.Empty(Ui.Click(f.B_Print))
+            shows(Forms.Frm_Print_Sales_Group_Dynamic, "DynA")
+            Ui.Click(f.B_Load_Sales_Summary) : Assert.Empty(Ui.Click(f.B_Print))
+            shows(Forms.Frm_Print_Sales_Summary_Dynamic, "70")
+            CloseAll(f)
+
+            Ui.Click(main.ExpensesReportToolStripMenuItem)
+            Dim e = Forms.Frm_Reports_Expenses
+            Ui.Run(Sub()
+                       e.DTP_From.Value = d
+                       e.DTP_TO.Value = d
+                   End Sub)
+            Ui.Click(e.Button1) : Assert.Empty(Ui.Click(e.B_Print))
+            shows(Forms.Frm_Print_Expenses_Dynamic, "dyn rent")
+            CloseAll(e)
+
+            Ui.Click(main.ReceivablesReportToolStripMenuItem1)
+            Dim r = Forms.Frm_Reports_Receivables_Date_Range
+            Ui.Run(Sub()
+                       r.DTP_From.Value = d
+                       r.DTP_TO.Value = d
+                       r.RB_All.Checked = True
+                   End Sub)
+            Ui.Click(r.B_Search) : Assert.Empty(Ui.Click(r.B_Print_Report))
+            shows(Forms.Frm_Print_Cash_Report_Dynamic, cName)
+            CloseAll(r)
+
+            ' Operations > Re-Print Order: the invoice in its dynamic layout
+            Ui.Click(main.RePrintInvoiceToolStripMenuItem)
+            Dim look = Forms.Frm_lookUp_Invoice
+            Ui.Run(Sub()
+                       look.T_Invoice_Number.Text = oid.ToString()
+                       look.Button2.PerformClick()
+                   End Sub)
+            Ui.Run(Sub()
+                       look.DG.ClearSelection()
+                       look.DG.Rows(0).Selected = True
+                       Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+                   End Sub)
+            Assert.Empty(Ui.Click(Forms.Frm_Operation_Close_Order.B_Save_And_Close))
+            shows(Forms.Frm_Print_Invoice_Dynamic, "DynB")
+        Finally
+            Ui.Run(Sub() portal.CB_Dynamic_Print_out.Checked = False)
+            Ui.Click(portal.B_Update_Dynamic_Print_Layout)
+            CloseAll(portal)
+        End Try
     End Sub
 
     <Fact>

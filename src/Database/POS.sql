@@ -2522,7 +2522,7 @@ CREATE TABLE [dbo].[Z_Sales_Report](
     [Total_Discounts] [numeric](18, 2) NULL,
     [Date_From] [datetime] NULL,
     [Date_To] [datetime] NULL,
-    [Filter] [datetime] NULL
+    [Filter] [nvarchar](max) NULL
 )
 GO
 
