@@ -9,7 +9,7 @@ Imports System.IO
 ''' picture. The form then stores the picture in its own folder when it saves.
 ''' </summary>
 Public Class Frm_Capture_Image
-    ''' <summary>"User", "Therapist", "PO", "PO Update" or "Consultation1" to "Consultation4".</summary>
+    ''' <summary>"User", "Therapist", "PO", "PO Update", "Stock Update" or "Consultation1" to "Consultation4".</summary>
     Public Receiver As String
 
     Private OpenFileDialog1 As New OpenFileDialog
@@ -55,6 +55,9 @@ Public Class Frm_Capture_Image
                 If f IsNot Nothing Then f.Directory = Directory : f.File_Name = File_Name : Show_Picture(f.PB_Gallery1, Directory)
             Case "PO Update"
                 Dim f = Open_Form(Of Frm_Operations_Move_PO_To_Stock_Item_Update)()
+                If f IsNot Nothing Then f.Directory = Directory : f.File_Name = File_Name : Show_Picture(f.PB_Gallery1, Directory)
+            Case "Stock Update"
+                Dim f = Open_Form(Of Frm_Operations_Stock_Update)()
                 If f IsNot Nothing Then f.Directory = Directory : f.File_Name = File_Name : Show_Picture(f.PB_Gallery1, Directory)
             Case "PO"
                 ' Both purchase-order screens send "PO"; the picture goes to the one that is open.

@@ -5,8 +5,8 @@ Imports System.Data.SqlClient
 ''' (Purchase_Order_Details); a click on a line opens Frm_Operations_Move_PO_To_Stock_Item_Update to
 ''' edit or delete it. Move To Stock adds each line to Stock (the live row with the same barcode and
 ''' warehouse grows, otherwise a new row is made), writes a Stock_Trace line per item, charges the
-''' supplier's account with the order's cost unless it is a consignment order, and sets the order's
-''' Move_Flag to '1' so Frm_Lookup_PO no longer offers it. Same rules as Frm_Operations_PO_New.
+''' supplier's account with the cost of the lines received unless it is a consignment order, and sets
+''' the order's Move_Flag to '1' so Frm_Lookup_PO no longer offers it. Same rules as Frm_Operations_PO_New.
 ''' </summary>
 Public Class Frm_Operations_Move_PO_To_Stock
     Dim sql As String
@@ -16,7 +16,6 @@ Public Class Frm_Operations_Move_PO_To_Stock
     Dim transaction As SqlTransaction
     Public S_ID As String
     Dim Consignment_Flag As String
-    Dim Total_Cost_Price As Double
 
     Private Sub Frm_Operations_Move_PO_To_Stock_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
@@ -32,7 +31,6 @@ Public Class Frm_Operations_Move_PO_To_Stock
             "@PO_ID", T_PO_ID.Text)
         If dt.Rows.Count > 0 Then
             T_Entry_Date.Text = Text_Of(dt.Rows(0)(0), "")
-            Total_Cost_Price = Val_Of(dt.Rows(0)(1))
             CB_Warehouse.Text = Text_Of(dt.Rows(0)(2), "")
             Consignment_Flag = Text_Of(dt.Rows(0)(3), "0").Trim
             T_Supplier_Name.Text = Text_Of(dt.Rows(0)(5), "")
@@ -51,7 +49,8 @@ Public Class Frm_Operations_Move_PO_To_Stock
     End Sub
 
     ''' <summary>
-    ''' Lists the order's live lines; ID (column 0) is the line the update dialog edits.
+    ''' Lists the order's live lines; ID (column 0) is the line the update dialog edits. The total is
+    ''' the cost of these lines, so it follows each change the dialog makes.
     ''' </summary>
     Public Sub Load_Grid()
         If con Is Nothing Then Exit Sub
@@ -62,11 +61,7 @@ Public Class Frm_Operations_Move_PO_To_Stock
         For Each r As DataRow In dt.Rows
             Total += Val_Of(r("Cost_Price_Usd")) * Val_Of(r("QTY"))
         Next
-        If Total_Cost_Price = 0 Then
-            T_Total_Cost.Text = CStr(Total)
-        Else
-            T_Total_Cost.Text = CStr(Total_Cost_Price)
-        End If
+        T_Total_Cost.Text = CStr(Total)
     End Sub
 
     Private Sub DG_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellDoubleClick
@@ -128,8 +123,8 @@ Public Class Frm_Operations_Move_PO_To_Stock
                     "@Selling_Price_EUR", Val_Of(r("Selling_Price_EUR")), "@Entry_Date", Entry_Date, "@Last_Modified_By", User)
             Next
 
-            ' The supplier is charged the order's cost (a credit on his statement), as a new stock
-            ' order does; consignment goods are not charged.
+            ' The supplier is charged the cost of the lines received (a credit on his statement), as a
+            ' new stock order does; consignment goods are not charged.
             Dim Cost As Double = Val_Of(T_Total_Cost.Text)
             If Consignment_Flag <> "1" And Cost <> 0 And S_ID <> "" And S_ID <> "0" Then
                 Dim sb As DataTable = Read_Table("Select Account_Balance from suppliers where ID=@S_ID", "@S_ID", S_ID)

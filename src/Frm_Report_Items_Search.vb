@@ -87,10 +87,10 @@ Public Class Frm_Report_Items_Search
             ' body still runs once on the placeholder, its Nothing value throws, and the Catch
             ' leaves the total at 0.
             Do
-                ' Column 7 is read by position, so adding or reordering columns in the select list
-                ' changes which value is totalled. A value CInt cannot convert throws, and the
-                ' Catch leaves the partial sum on screen.
-                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(7, i).Value.ToString)
+                ' Column 5 (QTY, after Tenant) is read by position, so adding or reordering columns
+                ' in the select list changes which value is totalled. A value CInt cannot convert
+                ' throws, and the Catch leaves the partial sum on screen.
+                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(5, i).Value.ToString)
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch
@@ -138,7 +138,8 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
             Dim i As Integer = 0
             T_TOTAL_COUNT.Text = 0
             Do
-                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(7, i).Value.ToString)
+                ' Column 4 is QTY in this select list.
+                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(4, i).Value.ToString)
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch

@@ -621,7 +621,9 @@ Public Class PartBTests
         Dim token = Unique("Srch")
         NewStock(token & "1", token & " Gel", 4, 9, 3)
         CloudExec("insert into Users (User_Name,Tenant,Shop_Name,ShopName) values ('B2','Branch2','POS','POS')")
-        CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',6,'','','','','','',9,0,0,'0')", token & "1", token & " Gel")
+        For Each q In {7, 2}
+            CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',@p2,'','','','','','',9,0,0,'0')", token & "1", token & " Gel", q)
+        Next
         ' A shop without reservations or helpers shows ITEM SEARCH on that home button.
         WithSettings(Sub() Ui.Click(Forms.Frm_Main.B_Reservations), "Reservations", "False", "Helper Module", "False")
         Dim f = Forms.Frm_Report_Items_Search
@@ -635,15 +637,16 @@ Public Class PartBTests
                End Sub)
         Assert.Equal(token & " Gel", f.DG.Rows(0).Cells("Description").Value.ToString)
         Assert.Equal(4D, CDec(f.DG.Rows(0).Cells("QTY").Value))
+        Assert.Equal("4", f.T_TOTAL_COUNT.Text)
 
         Ui.Run(Sub()
                    f.T_Barcode.Text = ""
                    f.T_Description.Text = token
                    f.B_Search_Other_Branches.PerformClick()
                End Sub)
-        Assert.Equal(1, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        Assert.Equal(6D, CDec(f.DG.Rows(0).Cells("QTY").Value))
+        Assert.Equal(2, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.Equal("Branch2", f.DG_ALL.Rows(0).Cells("Tenant").Value.ToString)
+        Assert.Equal("9", f.T_TOTAL_COUNT.Text)
         Shot(f, "/tmp/partb_b10.png")
     End Sub
 

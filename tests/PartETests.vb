@@ -267,12 +267,15 @@ Public Class PartETests
         Ui.Click(dialog.Button1)
         Assert.False(dialog.Visible)
         Assert.Equal(6D, CDec(Db.Scalar("select QTY from Purchase_Order_Details where PO_ID=@p0 and Barcode=@p1", CDec(po), bc1)))
+        ' The total follows the corrected lines (6 x 4 + 2 x 30), and so does the supplier's charge.
+        Assert.Equal(84D, CDec(move.T_Total_Cost.Text))
 
         Ui.Screenshot("/tmp/parte_move_po.png")
         Ui.Click(move.B_Move_To_Stock)
         Assert.Equal("1", Db.Scalar("select Move_Flag from Purchase_Order where PO_ID=@p0", CDec(po)).ToString.Trim)
         Assert.Equal(6D, CDec(Db.Scalar("select QTY from Stock where Barcode=@p0 and delete_Flag='0'", bc1)))
         Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock where Barcode=@p0 and delete_Flag='0'", bc2)))
+        Assert.Equal(84D, CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier)))
         If move.Visible Then move.Close()
         ' A received order no longer shows for moving.
         Ui.Click(look.B_Load_Report)
@@ -442,10 +445,17 @@ Public Class PartETests
                    f.T_Selling_Price_USD.Text = "30"
                    f.CB_Supplier_Account_Adjustment.Checked = True
                End Sub)
+        ' A camera picture goes with the update into the item's folder.
+        Ui.Click(f.BP_Capture_Image)
+        Ui.Click(Forms.Frm_Capture_Image.B_Capture)
+        Dim photo = f.File_Name
+        Assert.StartsWith("Capture_", photo)
         Assert.Contains("Updated Successfully", Ui.Click(f.B_Update))
-        Dim row = Db.Query("select QTY,Selling_Price_USd from Stock where Barcode=@p0 and delete_Flag='0'", bc1).Rows(0)
+        Dim row = Db.Query("select QTY,Selling_Price_USd,Image_File_Name,Image_File_Directory from Stock where Barcode=@p0 and delete_Flag='0'", bc1).Rows(0)
         Assert.Equal(6D, CDec(row("QTY")))
         Assert.Equal(30D, CDec(row("Selling_Price_USd")))
+        Assert.Equal(photo, row("Image_File_Name").ToString)
+        Assert.True(IO.File.Exists(row("Image_File_Directory").ToString), row("Image_File_Directory").ToString)
         Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0 and Source='Stock Update'", bc1)))
         ' Two more units at cost 10 are owed to the supplier.
         Assert.Equal(balance + 20D, CDec(Db.Scalar("select account_balance from Suppliers where ID=@p0", supplier)))
