@@ -72,7 +72,8 @@ Partial Public Class Frm_Operations_Stock_Update
                 Dim ms As New System.IO.MemoryStream(DirectCast(DG.Item(1, i).Value, Byte()))
                 PB_Gallery1.BackgroundImage = Image.FromStream(ms)
             Else
-                PB_Gallery1.BackgroundImage = System.Drawing.Bitmap.FromFile(Directory)
+                ' Read through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
+                PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Directory)))
             End If
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
         Catch

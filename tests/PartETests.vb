@@ -469,6 +469,7 @@ Public Class PartETests
         Ui.Run(Sub() f.T_Barcode.Text = alt)
         Ui.Click(f.B_Search)
         Assert.Equal(bc1, f.L_Barcode.Text)
+        Assert.NotNull(f.PB_Gallery1.BackgroundImage)
 
         ' Labels: QTY TO PRINT of the item shown.
         Ui.Run(Sub() f.T_Qty_Print.Text = "2")
