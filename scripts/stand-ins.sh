@@ -14,6 +14,7 @@ bash "$0" stop
 rm -rf /tmp/pos/db
 mkdir -p "$run" /tmp/pos/{db,reports,invoices,csv,consultations,users,po,stock,therapists,excel1,excel2,images,sms} \
          /tmp/pos/backup/{pc,usb,gdrive}
+cp scripts/Empty.jpg /tmp/pos/therapists/Empty.jpg   # "Therapist Directory": the blank photo of a therapist without one
 for r in CR_Client_Consultation CR_P1_C2 CR_TEST; do : > /tmp/pos/reports/$r.rpt; done
 dotnet build stubs/SqlServer -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SqlServer stand-in: build failed"; exit 1; }
 [ -d stubs/SmsGateway ] && { dotnet build stubs/SmsGateway -c Release -v q -nologo -clp:ErrorsOnly >/dev/null || { echo "SmsGateway: build failed"; exit 1; }; }

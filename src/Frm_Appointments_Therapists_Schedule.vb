@@ -4,7 +4,8 @@ Imports System.Configuration
 ''' <summary>
 ''' Working hours and days off of the therapists (Appointment_Therapist_Schedule), as the
 ''' appointment book reads them: one row per therapist and day, Start_Time/End_Time as time text,
-''' Day_Off 1 for a day off. ST_ID/ET_ID hold the index of the chosen time in the half-hour list.
+''' Day_Off 1 for a day off (its times empty text, as the book's typed rows read them, not NULL).
+''' ST_ID/ET_ID hold the index of the chosen time in the half-hour list.
 ''' </summary>
 Public Class Frm_Appointments_Therapists_Schedule
     Dim sql As String
@@ -106,7 +107,7 @@ Public Class Frm_Appointments_Therapists_Schedule
         Dim Start_Time, End_Time As Object
         Dim ST_ID, ET_ID, Start_Date_Time, End_Date_Time As Object
         If CB_Day_Off.Checked Then
-            Start_Time = DBNull.Value : End_Time = DBNull.Value
+            Start_Time = "" : End_Time = ""
             ST_ID = DBNull.Value : ET_ID = DBNull.Value
             Start_Date_Time = DBNull.Value : End_Date_Time = DBNull.Value
         Else

@@ -31,8 +31,8 @@ Public Class Frm_Setup_Therapist
         Call load_grid()
     End Sub
     ''' <summary>
-    ''' Reloads live therapists sorted by Order_Flag and clears the inputs. After this, Directory is
-    ''' empty until a row or a file is picked.
+    ''' Reloads live therapists sorted by Order_Flag and clears the inputs. After this, Directory and
+    ''' File_Name are empty until a row or a file is picked.
     ''' </summary>
     Sub load_grid()
 
@@ -53,6 +53,7 @@ Public Class Frm_Setup_Therapist
         DG.Columns(1).Visible = False
         DG.Columns(4).Visible = False
         Directory = ""
+        File_Name = ""
         T_Order_Flag.Clear()
         CB_Show.Checked = False
         T_Therapist.Clear()
@@ -135,6 +136,9 @@ Public Class Frm_Setup_Therapist
             Show_Flag = "1"
         Else
             Show_Flag = "0"
+        End If
+        If File_Name = "" Then
+            File_Name = "Empty.jpg"
         End If
         Call Create_Image()
         sql = "insert into Setup_Therapists (Therapist,Delete_Flag,Image_Location,Order_Flag,Show_Flag)

@@ -541,12 +541,22 @@ Public Class AppointmentBookTests
         End Try
     End Sub
 
-    ' A therapist's day off (Appointment_Therapist_Schedule, kept by the therapist schedule screen) hatches
-    ' the column, a double-click there opens no booking and an appointment dragged onto it stays put.
+    ' A therapist's day off, kept through Tools > Therapist Schedule, hatches the column, a double-click
+    ' there opens no booking and an appointment dragged onto it stays put.
     <Fact>
     Public Sub TherapistsDayOffRefusesCreateAndDrop()
         Dim b = NewBook()
-        Exec("insert into Appointment_Therapist_Schedule (Therapist_ID,Start_Time,End_Time,App_Date,Day_Off,Delete_Flag) values (@p0,'08:00 AM','10:00 PM',@p1,1,'0')", b.TherapistB, b.Day)
+        Ui.OpenMain()
+        Ui.Click(Forms.Frm_Main.TherapistScheduleToolStripMenuItem)
+        Dim s = Forms.Frm_Appointments_Therapists_Schedule
+        Ui.Run(Sub()
+                   s.DTP_Date.Value = b.Day
+                   s.CB_Therapist.SelectedValue = b.TherapistB
+                   s.CB_Day_Off.Checked = True
+                   s.B_Add.PerformClick()
+                   s.Close()
+               End Sub)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Appointment_Therapist_Schedule where Therapist_ID=@p0 and Day_Off=1 and Delete_Flag='0'", b.TherapistB)))
         Try
             Dim mgr = OpenBookOn(b.Day)
             Dim aid = Booked(mgr, b)

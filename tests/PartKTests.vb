@@ -642,7 +642,7 @@ Public Class PartKTests
     Public Sub K17_Therapists_WithACapturedPhoto_AddUpdateDelete()
         Dim m = Main()
         Dim f = Open(m.TherpistsToolStripMenuItem, Function() Forms.Frm_Setup_Therapist)
-        Dim a = Unique("Rita"), b = Unique("Maya")
+        Dim a = Unique("Rita"), b = Unique("Maya"), c = Unique("Sami")
         f.T_Therapist.Text = a : f.T_Order_Flag.Text = ""
         Assert.Contains("Appointment Order Number is mandatory", Ui.Click(f.B_Add))
         Ui.Click(f.BP_Capture_Image)
@@ -651,13 +651,20 @@ Public Class PartKTests
         Assert.Contains("Entry succeffuly Saved", Ui.Click(f.B_Add))
         f.T_Therapist.Text = b : f.T_Order_Flag.Text = "2"
         Assert.Contains("Entry succeffuly Saved", Ui.Click(f.B_Add))
+        f.T_Therapist.Text = c : f.T_Order_Flag.Text = "4"
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.B_Add))
         f.T_Therapist.Text = a : f.T_Order_Flag.Text = "3"
         Assert.Contains("Therapist Already Exists!", Ui.Click(f.B_Add))
         Dim r = Db.Query("select Image_Location,Show_Flag,Order_Flag from Setup_Therapists where Therapist=@p0", a).Rows(0)
-        Dim photo = r(0).ToString.Trim
-        Assert.StartsWith(Configuration.ConfigurationManager.AppSettings.Get("Therapist Directory"), photo)
+        Dim photo = r(0).ToString.Trim, folder = Configuration.ConfigurationManager.AppSettings.Get("Therapist Directory")
+        Assert.StartsWith(folder, photo)
         Assert.True(IO.File.Exists(photo), photo)
         Assert.Equal("1", r(1).ToString.Trim)
+        ' The two without a photo get the blank placeholder, not the first one's photo.
+        For Each t In {b, c}
+            Assert.Equal(folder & "Empty.jpg", Db.Scalar("select Image_Location from Setup_Therapists where Therapist=@p0", t).ToString.Trim)
+        Next
+        Assert.True(IO.File.Exists(folder & "Empty.jpg"))
 
         Pick(f.DG, 2, b)
         f.T_Order_Flag.Text = "5"
