@@ -85,6 +85,7 @@ Public Class Frm_Setup_Therapist
         T_Therapist.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
         T_Order_Flag.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString.Trim
         Directory = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
+        File_Name = IO.Path.GetFileName(Directory)
         Show_Flag = DG.Item(5, DG.SelectedRows(0).Index).Value.ToString.Trim
 
         ' Show_Flag "1" means the therapist appears on the appointment screen. Any other value

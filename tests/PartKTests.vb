@@ -665,6 +665,12 @@ Public Class PartKTests
             Assert.Equal(folder & "Empty.jpg", Db.Scalar("select Image_Location from Setup_Therapists where Therapist=@p0", t).ToString.Trim)
         Next
         Assert.True(IO.File.Exists(folder & "Empty.jpg"))
+        ' An update without a new photo keeps the therapist's own, and the placeholder stays blank.
+        Dim blank = IO.File.ReadAllBytes(folder & "Empty.jpg")
+        Pick(f.DG, 2, a)
+        Ui.Click(f.B_Update)
+        Assert.Equal(photo, Db.Scalar("select Image_Location from Setup_Therapists where Therapist=@p0", a).ToString.Trim)
+        Assert.Equal(blank, IO.File.ReadAllBytes(folder & "Empty.jpg"))
 
         Pick(f.DG, 2, b)
         f.T_Order_Flag.Text = "5"
