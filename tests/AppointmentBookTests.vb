@@ -594,4 +594,75 @@ Public Class AppointmentBookTests
         End Try
     End Sub
 
+    ' D2 check-in: Check In opens the sales order (Frm_Operations_New's Load inserts Order_Main on its own
+    ' connection while the details form's transaction is open) and the appointment is saved checked in.
+    <Fact>
+    Public Sub CheckInOpensTheSalesOrderAndSavesTheAppointmentCheckedIn()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Using d As New Dialogs()
+                d.On(Of POS.Frm_Appointments_Manager_Details)(Sub(f) f.B_CheckIN.PerformClick())
+                Assert.Empty(Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0)))))
+            End Using
+            Dim a = Db.Query("select StatusId,CheckIn_Date from Appointment where A_ID=@p0", aid).Rows(0)
+            Assert.Equal(3, CInt(a("StatusId")))                             ' Checked In
+            Assert.False(IsDBNull(a("CheckIn_Date")))
+            ' the order form takes the appointment's services, submits the order and closes
+            Dim o = Db.Query("select O_ID,Operation_Day,Shift_ID from Order_Main where A_ID=@p0", CStr(aid))
+            Assert.Equal(1, o.Rows.Count)
+            Dim lines = Db.Query("select description from Order_Details where O_ID=@p0 and Operation_Day=@p1 and Shift_ID=@p2 order by Item_ID", o.Rows(0).ItemArray)
+            Assert.Equal({b.MassageName, b.FacialName}, lines.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString.Trim).ToArray())
+            Ui.Pump(300)
+            Assert.False(Drawn(mgr, aid).HasValue, "still drawn at 13:00; check-in moves it to now")
+            Ui.Screenshot("/tmp/appt_checkin.png")
+        Finally
+            Exec("delete from Order_Buffer where Counter=@p0", Forms.Frm_Main.Counter & "")
+            Ui.Run(Sub() Forms.Frm_Operations_New = Nothing)
+            CloseBook()
+        End Try
+    End Sub
+
+    ' The book's typed TableAdapters reach the database the configuration's connectionStrings name: pointed
+    ' at another port (a relay to the stand-in), the book loads the day through it.
+    <Fact>
+    Public Sub BookLoadsFromTheConfiguredConnectionStrings()
+        Dim b = NewBook()
+        Dim relay As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Dim relayed = 0
+        Dim target = New SqlConnectionStringBuilder(Db.ConnectionString).DataSource.Split(","c)
+        relay.Start()
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              Do
+                                                  Dim c = relay.AcceptTcpClient(), s As New Net.Sockets.TcpClient(target(0), CInt(target(1)))
+                                                  Threading.Interlocked.Increment(relayed)
+                                                  c.GetStream().CopyToAsync(s.GetStream()) : s.GetStream().CopyToAsync(c.GetStream())
+                                              Loop
+                                          Catch ' the relay is stopped
+                                          End Try
+                                      End Sub) With {.IsBackground = True}
+        t.Start()
+        Dim configured = System.Configuration.ConfigurationManager.ConnectionStrings.Cast(Of System.Configuration.ConnectionStringSettings).Where(Function(c) c.Name.StartsWith("POS.My.MySettings.")).ToList()
+        Dim old = configured.Select(Function(c) c.ConnectionString).ToList()
+        Try
+            Dim aid = Booked(OpenBookOn(b.Day), b)
+            For Each c In configured
+                c.ConnectionString = New SqlConnectionStringBuilder(c.ConnectionString) With {.DataSource = "127.0.0.1," & CType(relay.LocalEndpoint, Net.IPEndPoint).Port}.ConnectionString
+            Next
+            Dim mgr = OpenBookOn(b.Day)
+            Assert.True(relayed > 0, "the book did not connect to the configured port")
+            Assert.True(Drawn(mgr, aid).HasValue, "the book on the configured port does not show the appointment")
+            Ui.Screenshot("/tmp/appt_configured_port.png")
+        Finally
+            For i = 0 To configured.Count - 1
+                configured(i).ConnectionString = old(i)
+            Next
+            CloseBook()
+            relay.Stop()
+            SqlConnection.ClearAllPools()
+        End Try
+    End Sub
+
 End Class

@@ -29,7 +29,8 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14333;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False")>  _
         Public ReadOnly Property ZalveLin_EliteConnectionString() As String
             Get
-                Return CType(Me("ZalveLin_EliteConnectionString"),String)
+                ' The config's connectionStrings, as .NET's settings provider reads them (Mono's answers the default above).
+                Return Global.System.Configuration.ConfigurationManager.ConnectionStrings("POS.My.MySettings.ZalveLin_EliteConnectionString").ConnectionString
             End Get
         End Property
 
@@ -39,7 +40,7 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14333;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False")>  _
         Public ReadOnly Property BeautySoft_EliteConnectionString() As String
             Get
-                Return CType(Me("BeautySoft_EliteConnectionString"),String)
+                Return Global.System.Configuration.ConfigurationManager.ConnectionStrings("POS.My.MySettings.BeautySoft_EliteConnectionString").ConnectionString
             End Get
         End Property
 
@@ -49,7 +50,7 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14333;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False")>  _
         Public ReadOnly Property CydeVik_EliteConnectionString() As String
             Get
-                Return CType(Me("CydeVik_EliteConnectionString"),String)
+                Return Global.System.Configuration.ConfigurationManager.ConnectionStrings("POS.My.MySettings.CydeVik_EliteConnectionString").ConnectionString
             End Get
         End Property
     End Class

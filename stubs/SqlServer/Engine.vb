@@ -152,6 +152,9 @@ Namespace SqlServerStandIn
         End Property
 
         Friend Function Cmd(sql As String) As SqliteCommand
+            ' As on SQL Server, a transaction takes no lock before its first write: SQLite's write lock
+            ' (BEGIN IMMEDIATE) is taken then, and reads before it see the latest committed data.
+            If TranCount > 0 AndAlso Tx Is Nothing AndAlso Not Regex.IsMatch(sql, "^\s*(SELECT\b|PRAGMA\s+\w+\s*(\(|$))", RegexOptions.IgnoreCase) Then Tx = Conn.BeginTransaction(False)
             Dim c = Conn.CreateCommand()
             c.CommandText = sql
             c.Transaction = Tx
@@ -467,28 +470,29 @@ Namespace SqlServerStandIn
         End Function
 
         Public Sub BeginTransaction() Implements ISqlSession.BeginTransaction
-            If Tx Is Nothing Then Tx = Conn.BeginTransaction(False)
             TranCount += 1
         End Sub
 
         Public Sub CommitTransaction() Implements ISqlSession.CommitTransaction
-            If Tx Is Nothing Then Throw New SqlErrorException(3902, "The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.")
+            If TranCount = 0 Then Throw New SqlErrorException(3902, "The COMMIT TRANSACTION request has no corresponding BEGIN TRANSACTION.")
             TranCount -= 1
             If TranCount <= 0 Then
-                Tx.Commit() : Tx.Dispose() : Tx = Nothing : TranCount = 0
+                If Tx IsNot Nothing Then Tx.Commit() : Tx.Dispose() : Tx = Nothing
+                TranCount = 0
                 _catalogKey = ""
             End If
         End Sub
 
         Public Sub RollbackTransaction() Implements ISqlSession.RollbackTransaction
-            If Tx Is Nothing Then Throw New SqlErrorException(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
-            Tx.Rollback() : Tx.Dispose() : Tx = Nothing : TranCount = 0
+            If TranCount = 0 Then Throw New SqlErrorException(3903, "The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.")
+            If Tx IsNot Nothing Then Tx.Rollback() : Tx.Dispose() : Tx = Nothing
+            TranCount = 0
             _catalogKey = ""
         End Sub
 
         Public ReadOnly Property InTransaction As Boolean Implements ISqlSession.InTransaction
             Get
-                Return Tx IsNot Nothing
+                Return TranCount > 0
             End Get
         End Property
 
@@ -497,7 +501,7 @@ Namespace SqlServerStandIn
                 If Tx IsNot Nothing Then Tx.Rollback()
             Catch
             End Try
-            Tx = Nothing
+            Tx = Nothing : TranCount = 0
             If Conn IsNot Nothing Then Conn.Dispose()
             Conn = Nothing
         End Sub

@@ -197,7 +197,7 @@ Namespace SqlServerStandIn
                 End Using
             End Using
             Dim tmp = "__rebuild_" & ti.SqlName
-            Dim ownTx = s.Tx Is Nothing
+            Dim ownTx = Not s.InTransaction
             s.ExecRaw("PRAGMA legacy_alter_table=ON")
             If ownTx Then s.BeginTransaction()
             Try
@@ -217,7 +217,7 @@ Namespace SqlServerStandIn
                 s.SaveCatalog(ti)
                 If ownTx Then s.CommitTransaction()
             Catch
-                If ownTx AndAlso s.Tx IsNot Nothing Then s.RollbackTransaction()
+                If ownTx AndAlso s.InTransaction Then s.RollbackTransaction()
                 Throw
             Finally
                 s.ExecRaw("PRAGMA legacy_alter_table=OFF")
