@@ -856,7 +856,12 @@ Partial Public Class Frm_Appointments_Manager_Details
                     Frm_Operations_New.Receiver_Appt = "One"
                     Frm_Operations_New.receiver = "New Order"
                     Frm_Operations_New.Duration = ServiceDuration.TotalMinutes
-                    Frm_Operations_New.Show()
+                    ' The order form adds the appointment's services, submits the order and closes inside
+                    ' its Load; under Mono that makes Show throw ObjectDisposedException afterwards.
+                    Try
+                        Frm_Operations_New.Show()
+                    Catch ex As ObjectDisposedException
+                    End Try
                 End If
                 ' Unless the block is fixed, start and end move by the same lapse, so the booked
                 ' length is kept. Booked 10:00 to 11:00 and checked in at 10:20 gives 10:20 to
