@@ -587,14 +587,7 @@ Public Class AppointmentBookTests
         Try
             Dim mgr = OpenBookOn(b.Day)
             Booked(mgr, b)
-            Dim rows As DataTable
-            Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud),
-                  cmd As New SqlCommand("select Client,Count_Sessions,Tenant,Employee from Appointment_Loyalty_Details where Client_Code=@p0", con)
-                cmd.Parameters.AddWithValue("@p0", code)
-                rows = New DataTable
-                con.Open()
-                rows.Load(cmd.ExecuteReader())
-            End Using
+            Dim rows = CloudQuery("select Client,Count_Sessions,Tenant,Employee from Appointment_Loyalty_Details where Client_Code=@p0", code)
             Assert.Equal(1, rows.Rows.Count)
             Assert.Equal(b.ClientName, rows.Rows(0)("Client").ToString)
             Assert.Equal(1D, CDec(rows.Rows(0)("Count_Sessions")))

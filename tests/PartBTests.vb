@@ -122,16 +122,6 @@ Public Class PartBTests
         End Try
     End Sub
 
-    Private Shared Sub CloudExec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Sub Shot(f As Form, path As String)
         Ui.Run(Sub()
                    If TypeOf f Is ScrollableControl Then CType(f, ScrollableControl).AutoScrollPosition = New Drawing.Point(0, 0)

@@ -1,6 +1,5 @@
 ' Part D: the old appointment loader and its entry screen, the therapist schedules, reservations,
 ' client sessions, the loyalty counter override, scheduled tasks and customers' licence renewals.
-Imports System.Data.SqlClient
 Imports System.Reflection
 
 Public Class PartDTests
@@ -15,28 +14,6 @@ Public Class PartDTests
     End Function
 
 #Region "Master data (setup screens of other parts) and reads"
-
-    Private Shared Function CloudQuery(sql As String, ParamArray values() As Object) As DataTable
-        Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Dim dt As New DataTable
-            con.Open()
-            dt.Load(cmd.ExecuteReader())
-            Return dt
-        End Using
-    End Function
-
-    Private Shared Sub CloudExec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(Forms.Frm_Main.Connection_String_Cloud), cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
 
     Private Shared Function NewTherapist(name As String) As Decimal
         Exec("insert into Setup_Therapists (Therapist,delete_flag,Show_Flag,Order_Flag) values (@p0,'0',1,1)", name)

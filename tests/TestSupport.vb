@@ -191,7 +191,16 @@ Public Module Db
 
     ''' <summary>Reads the program's database; values are passed as @p0, @p1 ...</summary>
     Public Function Query(sql As String, ParamArray values() As Object) As DataTable
-        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+        Return QueryOn(ConnectionString, sql, values)
+    End Function
+
+    ''' <summary>Query on the cloud database (the second database on the stand-in) that Frm_Main names.</summary>
+    Public Function CloudQuery(sql As String, ParamArray values() As Object) As DataTable
+        Return QueryOn(Forms.Frm_Main.Connection_String_Cloud, sql, values)
+    End Function
+
+    Private Function QueryOn(connection As String, sql As String, values() As Object) As DataTable
+        Using con As New SqlConnection(connection), cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, values(i))
             Next
@@ -203,7 +212,16 @@ Public Module Db
     End Function
 
     Public Sub Exec(sql As String, ParamArray values() As Object)
-        Using con As New SqlConnection(ConnectionString), cmd As New SqlCommand(sql, con)
+        ExecOn(ConnectionString, sql, values)
+    End Sub
+
+    ''' <summary>Exec on the cloud database.</summary>
+    Public Sub CloudExec(sql As String, ParamArray values() As Object)
+        ExecOn(Forms.Frm_Main.Connection_String_Cloud, sql, values)
+    End Sub
+
+    Private Sub ExecOn(connection As String, sql As String, values() As Object)
+        Using con As New SqlConnection(connection), cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, values(i))
             Next
