@@ -50,7 +50,8 @@ Public Class Frm_Operations_Move_PO_To_Stock
 
     ''' <summary>
     ''' Lists the order's live lines; ID (column 0) is the line the update dialog edits. The total is
-    ''' the cost of these lines, so it follows each change the dialog makes.
+    ''' the cost of these lines, so it follows each change the dialog makes; it is summed as the
+    ''' purchase order screen sums it (LBP and EUR costs at the buy rates, rounded to 2 places).
     ''' </summary>
     Public Sub Load_Grid()
         If con Is Nothing Then Exit Sub
@@ -59,9 +60,13 @@ Public Class Frm_Operations_Move_PO_To_Stock
         DG.DataSource = dt
         Dim Total As Double = 0
         For Each r As DataRow In dt.Rows
-            Total += Val_Of(r("Cost_Price_Usd")) * Val_Of(r("QTY"))
+            If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+                Total += (Val_Of(r("Cost_Price_LBP")) + Val_Of(r("Cost_Price_Usd")) * Frm_Main.LBP_RATE_Buy + Val_Of(r("Cost_Price_EUR")) * Frm_Main.EURO_RATE_BUY) * Val_Of(r("QTY"))
+            Else
+                Total += (Val_Of(r("Cost_Price_Usd")) + Val_Of(r("Cost_Price_LBP")) / Frm_Main.LBP_RATE_Buy + Val_Of(r("Cost_Price_EUR")) * Frm_Main.EURO_RATE_BUY) * Val_Of(r("QTY"))
+            End If
         Next
-        T_Total_Cost.Text = CStr(Total)
+        T_Total_Cost.Text = CStr(Math.Round(Total, 2))
     End Sub
 
     Private Sub DG_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellDoubleClick

@@ -151,7 +151,8 @@ Public Class PartETests
 
     '''<summary>Fills the item fields of the purchase order screen and presses Add.</summary>
     Private Shared Function AddPurchaseOrderItem(f As POS.Frm_Operations_Purchase_Order, barcode As String, category As String,
-                                                 description As String, qty As String, cost As String, selling As String) As List(Of String)
+                                                 description As String, qty As String, cost As String, selling As String,
+                                                 Optional costLbp As String = "") As List(Of String)
         Return Ui.Run(Sub()
                           f.T_Barcode.Text = barcode
                           f.CB_Category.SelectedIndex = -1
@@ -159,6 +160,7 @@ Public Class PartETests
                           f.T_Description.Text = description
                           f.T_QTY.Text = qty
                           f.T_Cost_Price_Usd.Text = cost
+                          f.T_Cost_Price_LBP.Text = costLbp
                           f.T_Selling_Price_USD.Text = selling
                           f.B_Add.PerformClick()
                       End Sub)
@@ -241,7 +243,8 @@ Public Class PartETests
         Dim bc1 = Unique("M")
         Dim bc2 = bc1 & "B"
         AddPurchaseOrderItem(f, bc1, cat, "Vase " & bc1, "5", "4", "12")
-        AddPurchaseOrderItem(f, bc2, cat, "Lamp " & bc2, "2", "30", "70")
+        ' The lamp is costed in LBP: 30 at the buy rate.
+        AddPurchaseOrderItem(f, bc2, cat, "Lamp " & bc2, "2", "", "70", CStr(30 * Forms.Frm_Main.LBP_RATE_Buy))
         Ui.Click(f.B_Save1)
 
         ' Move PO to Stock lists the order; a click opens it for receiving.
