@@ -429,8 +429,9 @@ Public Class PartLTests
             ' Extract MSG box and Remove All Background Images list that folder with Directory.GetFiles, which Mono
             ' does not map: the folder they list is the one named by the Windows path itself (moved into place, as
             ' Mono maps the Windows path of a file being made; its files are listed as "<folder>/<name>"). The
-            ' extracted list, a new file, goes to the mapped folder.
-            Dim staged = IO.Path.Combine(IO.Path.GetTempPath(), Unique("source"))
+            ' extracted list, a new file, goes to the mapped folder. Staged and removed beside it: a directory moves only
+            ' within one file system (/tmp may be another).
+            Dim staged = Unique("source")
             IO.Directory.CreateDirectory(staged)
             IO.File.WriteAllText(IO.Path.Combine(staged, "Sample.vb"), "MsgBox(""Saved OK"")" & vbLf)
             IO.File.WriteAllText(IO.Path.Combine(staged, "Sample.designer.vb"), "Me.B_Save.BackgroundImage = Nothing" & vbLf & "Me.B_Save.Text = ""Save""" & vbLf)
@@ -443,7 +444,7 @@ Public Class PartLTests
             Assert.Contains("Me.B_Save.Text", designer)
         Finally
             If IO.Directory.Exists(source) Then
-                Dim gone = IO.Path.Combine(IO.Path.GetTempPath(), Unique("gone"))
+                Dim gone = Unique("gone")
                 IO.Directory.Move(source, gone)
                 IO.Directory.Delete(gone, True)
             End If
