@@ -59,8 +59,9 @@ Public Class Frm_Operations_Move_PO_To_Stock
             "@PO_ID", T_PO_ID.Text)
         DG.DataSource = dt
         Dim Total As Double = 0
+        Dim Multiply As Boolean = ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply"
         For Each r As DataRow In dt.Rows
-            If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+            If Multiply Then
                 Total += (Val_Of(r("Cost_Price_LBP")) + Val_Of(r("Cost_Price_Usd")) * Frm_Main.LBP_RATE_Buy + Val_Of(r("Cost_Price_EUR")) * Frm_Main.EURO_RATE_BUY) * Val_Of(r("QTY"))
             Else
                 Total += (Val_Of(r("Cost_Price_Usd")) + Val_Of(r("Cost_Price_LBP")) / Frm_Main.LBP_RATE_Buy + Val_Of(r("Cost_Price_EUR")) * Frm_Main.EURO_RATE_BUY) * Val_Of(r("QTY"))
