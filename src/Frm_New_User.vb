@@ -218,7 +218,7 @@ Public Class Frm_New_User
             File_Name = dt.Rows(0).ItemArray(10).ToString
             Image_Directory = dt.Rows(0).ItemArray(11).ToString
             Try
-                PB_Gallery1.BackgroundImage = Image.FromFile(Image_Directory)
+                PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Image_Directory)))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
             Catch
                 ' If this placeholder file is also missing, the exception leaves

@@ -177,7 +177,7 @@ Public Class Frm_Operations_Attendance_Log
                                                            Try
                                                                ' If the stored image path is missing or unreadable,
                                                                ' the fixed gallery placeholder is used.
-                                                               PB_Gallery1.BackgroundImage = Image.FromFile(dr.GetString(3))
+                                                               PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dr.GetString(3))))
                                                                PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
                                                            Catch
                                                                PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")

@@ -53,7 +53,7 @@ Public Class Frm_Reports_Attendance_Log
             U_ID = dt_s.Rows(0).ItemArray(0)
             Try
                 ' A missing or unreadable image path falls back to the placeholder picture.
-                PB_Gallery1.BackgroundImage = Image.FromFile(dt_s.Rows(0).ItemArray(1))
+                PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dt_s.Rows(0).ItemArray(1))))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
             Catch ex As Exception
                 PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
@@ -130,7 +130,7 @@ Public Class Frm_Reports_Attendance_Log
             con.Close()
             U_ID = dt_s.Rows(0).ItemArray(0)
             Try
-                PB_Gallery1.BackgroundImage = Image.FromFile(dt_s.Rows(0).ItemArray(1))
+                PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dt_s.Rows(0).ItemArray(1))))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
             Catch ex As Exception
                 PB_Gallery1.BackgroundImage = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")

@@ -348,7 +348,7 @@ Public Class PartATests
         Assert.False(cam.Visible)
         Assert.StartsWith("Capture_", f.File_Name)
         Assert.True(File.Exists(f.Directory), f.Directory)
-        Assert.NotNull(f.PB_Gallery1.BackgroundImage)
+        Dim photoSize = f.PB_Gallery1.BackgroundImage.Size
 
         Dim name = Unique("PHOTO")
         f.T_User.Text = name
@@ -381,6 +381,18 @@ Public Class PartATests
         Assert.True(f.L_User_Exist.Visible, "duplicate name not flagged")
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from users where User_Name=@p0", name)))
         f.Close()
+
+        ' Reopened from User Maintenance, the user shows the stored photo; a user without one, the blank placeholder.
+        EnsurePlaceholderPicture()
+        Dim plain = Unique("NOPIC")
+        StartAndLoginTests.CreateUser(plain, "x", "Cashier")
+        For Each shown In {Tuple.Create(name, photoSize), Tuple.Create(plain, New Drawing.Size(8, 8))}
+            Ui.Click(main.MI_User_Maintenance)
+            Dim list = Forms.Frm_User_Maintenance
+            Ui.Run(Sub() ClickGridCell(list.DG, 0, list.DG.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = shown.Item1).Index))
+            Assert.Equal(shown.Item2, Forms.Frm_New_User.PB_Gallery1.BackgroundImage.Size)
+            Forms.Frm_New_User.Close()
+        Next
         CloseMain()
     End Sub
 
