@@ -254,7 +254,7 @@ Public Class Frm_Operations_Move_PO_To_Stock_Item_Update
 
             ' A missing or unreadable image file falls back to Empty.jpg, so the form still opens.
             Try
-                PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
+                PB_Gallery1.BackgroundImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Directory)))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
             Catch
                 PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")

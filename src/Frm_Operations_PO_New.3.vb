@@ -314,7 +314,7 @@ Partial Public Class Frm_Operations_PO_New
                     Do
                         Inv_ID = DG.Item(22, i).Value.ToString
 
-                        Me.DG.Rows(i).Cells(1).Value = Image.FromFile(Me.DG.Item(23, i).Value.ToString)
+                        Me.DG.Rows(i).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Me.DG.Item(23, i).Value.ToString)))
 
                         Me.DG.Rows(i).Height = 90
 

@@ -54,7 +54,7 @@ Partial Public Class Frm_Operations_Purchase_Order
                 Do
                     Dim Item_image_File As String
                     Item_image_File = DG(21, I).Value.ToString
-                    DG.Rows.Item(I).Cells(1).Value = Image.FromFile(DG(22, I).Value.ToString)
+                    DG.Rows.Item(I).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG(22, I).Value.ToString)))
                     DG.Rows.Item(I).Height = 90
                     I = I + 1
                 Loop Until I = DG.Rows.Count - 1

@@ -277,7 +277,7 @@ Partial Public Class Frm_Operations_Stock_Update
                     If ConfigurationManager.AppSettings.Get("Images Location") = "Local" Then
                         If CB_Show_Image.Checked = True Then
                             Try
-                                DG.Rows(I).Cells(1).Value = System.Drawing.Bitmap.FromFile(DG.Item(24, I).Value.ToString)
+                                DG.Rows(I).Cells(1).Value = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG.Item(24, I).Value.ToString)))
                             Catch
                                 ' If this fallback file is also missing, the exception reaches the
                                 ' outer Catch, which ends both image loading and the quantity

@@ -149,6 +149,15 @@ Public Class PartETests
         Return CDec(Db.Scalar("select " & column & " from Stock where Barcode=@p0 and Warehouse=@p1 and delete_Flag='0'", barcode, warehouse))
     End Function
 
+    '''<summary>A picture of the given size, made for upload, as a file in the temp folder.</summary>
+    Private Shared Function NewPicture(width As Integer, height As Integer) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Unique("PIC" & width & "x" & height & "_") & ".jpg")
+        Using bmp As New Drawing.Bitmap(width, height)
+            bmp.Save(path, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return path
+    End Function
+
     '''<summary>Fills the item fields of the purchase order screen and presses Add.</summary>
     Private Shared Function AddPurchaseOrderItem(f As POS.Frm_Operations_Purchase_Order, barcode As String, category As String,
                                                  description As String, qty As String, cost As String, selling As String,
@@ -187,7 +196,12 @@ Public Class PartETests
         Assert.Contains("Description Is Mandatory", AddPurchaseOrderItem(f, Unique("P"), cat, "", "1", "5", "9"))
         Dim bc1 = Unique("P")
         Dim bc2 = bc1 & "B"
+        ' The scarf and the hat get an uploaded picture (the upload button's dialog leaves the picked file in Directory and File_Name).
+        f.Directory = NewPicture(50, 40)
+        f.File_Name = IO.Path.GetFileName(f.Directory)
         AddPurchaseOrderItem(f, bc1, cat, "Scarf " & bc1, "4", "5", "9")
+        f.Directory = NewPicture(30, 20)
+        f.File_Name = IO.Path.GetFileName(f.Directory)
         AddPurchaseOrderItem(f, bc2, cat, "Hat " & bc2, "6", "2.5", "7")
         Assert.Equal(2, f.DG.RowCount - 1)
         Assert.Equal(35D, CDec(f.T_Total_Cost_Price.Text))
@@ -212,6 +226,14 @@ Public Class PartETests
         Assert.Equal(po, f.T_PO_ID.Text)
         Assert.Equal(2, f.DG.RowCount - 1)
         AddPurchaseOrderItem(f, bc1 & "C", cat, "Gloves", "1", "3", "8")
+        ' The grid's Image column shows each line's stored picture; the gloves, without one, the gallery's blank placeholder.
+        Dim shown = Function(bc As String)
+                        Dim pic = TryCast(f.DG(1, GridRowOf(f.DG, 3, bc)).Value, Drawing.Image)
+                        Return If(pic Is Nothing, "none", pic.Width & "x" & pic.Height)
+                    End Function
+        Assert.Equal("50x40", shown(bc1))
+        Assert.Equal("30x20", shown(bc2))
+        Assert.Equal("8x8", shown(bc1 & "C"))
         ' Filter narrows the lines to a description.
         Ui.Run(Sub() f.T_Filter.Text = "Glov")
         Ui.Click(f.Button3)
@@ -469,10 +491,15 @@ Public Class PartETests
         Ui.Click(f.BP_Add_Multiple_Barcode)
         Assert.Equal(bc1, Db.Scalar("select barcode from Stock_Multiple_Barcodes where Multiple_Barcode=@p0 and Delete_Flag='0'", alt))
         Assert.Equal(alt, f.DG_Multiple_Barcodes("Multiple_Barcode", 0).Value.ToString)
-        Ui.Run(Sub() f.T_Barcode.Text = alt)
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = alt
+                   f.CB_Show_Image.Checked = True
+               End Sub)
         Ui.Click(f.B_Search)
         Assert.Equal(bc1, f.L_Barcode.Text)
         Assert.NotNull(f.PB_Gallery1.BackgroundImage)
+        ' SHOW IMAGE ticked: the grid shows the item's stored picture (the camera's 640x480 frame).
+        Assert.Equal(New Drawing.Size(640, 480), CType(f.DG(1, 0).Value, Drawing.Image).Size)
 
         ' Labels: QTY TO PRINT of the item shown.
         Ui.Run(Sub() f.T_Qty_Print.Text = "2")
