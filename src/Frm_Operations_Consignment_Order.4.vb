@@ -468,7 +468,8 @@ Partial Public Class Frm_Operations_Consignment_Order
                     DG_Main.Columns(1).Visible = True
                     DG_Main.Columns(21).Visible = True
                     DG_Main.Columns(22).Visible = True
-                    DG_Main.Rows(x).Cells(1).Value = Image.FromFile(DG_Main.Item(22, x).Value.ToString())
+                    ' Read through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
+                    DG_Main.Rows(x).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, x).Value.ToString())))
                     DG_Main.Rows(x).Height = 90
                 Else
                     DG_Main.Columns(1).Visible = False

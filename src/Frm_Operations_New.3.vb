@@ -347,7 +347,8 @@ Where  delete_Flag='0'  "
                                 DG_Main.Columns(1).Visible = True
                                 DG_Main.Columns(24).Visible = True
                                 DG_Main.Columns(23).Visible = True
-                                DG_Main.Rows(i).Cells(1).Value = System.Drawing.Image.FromFile(DG_Main.Item(24, i).Value.ToString())
+                                ' Read through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
+                                DG_Main.Rows(i).Cells(1).Value = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(24, i).Value.ToString())))
                             Else
                                 DG_Main.Columns(1).Visible = False
                             End If

@@ -268,8 +268,9 @@ Public Class Frm_Operations_Quotation_New
                     DG_Main.Columns(1).Visible = True
                     DG_Main.Columns(21).Visible = True
                     DG_Main.Columns(22).Visible = True
-                    ' Image_File_Directory (column 22) is used as the full path of the image file.
-                    DG_Main.Rows(i).Cells(1).Value = Image.FromFile(DG_Main.Item(22, i).Value.ToString)
+                    ' Image_File_Directory (column 22) is used as the full path of the image file. It is read
+                    ' through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
+                    DG_Main.Rows(i).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, i).Value.ToString)))
                     DG_Main.Rows(i).Height = 90
                 Else
                     DG_Main.Columns(1).Visible = False

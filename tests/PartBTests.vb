@@ -33,6 +33,17 @@ Public Class PartBTests
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 
+    ''' <summary>A w x h picture for the item where Stock Update keeps it: STOCK_Directory &amp; ID &amp; "\" &amp; name.</summary>
+    Private Shared Sub NewPicture(stockId As Decimal, w As Integer, h As Integer)
+        Dim folder = Configuration.ConfigurationManager.AppSettings.Get("STOCK_Directory") & stockId & "\"
+        IO.Directory.CreateDirectory(folder)
+        Using bmp As New Drawing.Bitmap(w, h), ms As New IO.MemoryStream
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+            IO.File.WriteAllBytes(folder & "pic.jpg", ms.ToArray())
+        End Using
+        Exec("update Stock set Image_File_Name='pic.jpg',Image_File_Directory=@p0 where id=@p1", folder & "pic.jpg", stockId)
+    End Sub
+
     ' Windows an earlier test left open are thrown away, so each test starts from the home screen.
     Private Shared Sub CloseWindows()
         Ui.Run(Sub()
@@ -743,18 +754,23 @@ Public Class PartBTests
         Dim client = Unique("BoxClient")
         NewClient(client)
         Dim token = Unique("Tea")
-        NewStock(token & "P", token & " bag", 50, 2, 1)
+        NewPicture(NewStock(token & "P", token & " bag", 50, 2, 1), 20, 30)
         Dim box = NewStock(token & "X", token & " box", 10, 24, 12, 0, "box", 12)
+        NewPicture(box, 30, 20)
         Dim f = OpenSale(client)
-        ' A description search lists both; the box is picked in the list.
+        ' A description search lists both, with their stored pictures where "Images Location" is
+        ' spelt "lOCAL"; the box is picked in the list.
+        Dim restore = ChangeSettings("Images Location", "lOCAL")
         Ui.Run(Sub()
                    f.T_Item_Qty.Text = ""
                    f.T_Barcode.Text = ""
                    f.T_Description.Text = token
                    f.B_Search.PerformClick()
                End Sub)
+        restore()
         Assert.Equal(2, f.DG_Main.Rows.Count)
         Dim boxRow = f.DG_Main.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(6).Value.ToString.EndsWith("box"))
+        Assert.Equal(New Drawing.Size(30, 20), Assert.IsAssignableFrom(Of Drawing.Image)(boxRow.Cells(1).Value).Size)
         Ui.Run(Sub()
                    f.T_Item_Qty.Text = "6"
                    SelectRow(f.DG_Main, boxRow.Index)

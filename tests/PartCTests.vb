@@ -17,6 +17,17 @@ Public Class PartCTests
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 
+    ''' <summary>A w x h picture for the item where Stock Update keeps it: STOCK_Directory &amp; ID &amp; "\" &amp; name.</summary>
+    Private Shared Sub NewPicture(stockId As Decimal, w As Integer, h As Integer)
+        Dim folder = Configuration.ConfigurationManager.AppSettings.Get("STOCK_Directory") & stockId & "\"
+        IO.Directory.CreateDirectory(folder)
+        Using bmp As New Drawing.Bitmap(w, h), ms As New IO.MemoryStream
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+            IO.File.WriteAllBytes(folder & "pic.jpg", ms.ToArray())
+        End Using
+        Exec("update Stock set Image_File_Name='pic.jpg',Image_File_Directory=@p0 where id=@p1", folder & "pic.jpg", stockId)
+    End Sub
+
     Private Shared Sub EnsureMain()
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
     End Sub
@@ -543,7 +554,7 @@ Public Class PartCTests
     Public Sub Quotation_Entry_RefusesNoClientAndEmptyClose_AndDropsEmptyDrafts()
         EnsureMain()
         Dim b1 = Unique("QXA")
-        NewStock(b1, "Unquoted vase", 10D, 2D)
+        NewPicture(NewStock(b1, "Unquoted vase", 10D, 2D), 36, 24)
         ' A draft left without client by an earlier session is soft-deleted when management opens.
         Exec("insert into Quotation_Main (O_ID,O_Date,O_Status,Total,Counter,Delete_Flag,Operation_Day,Operation_Day_Order_Id,Shift_ID) values (9999,GETDATE(),'0',0,@p0,'0',GETDATE(),0,0)", Forms.Frm_Main.Counter & "")
         Ui.Click(Forms.Frm_Main.MI_Quotation_Management)
@@ -559,6 +570,8 @@ Public Class PartCTests
                                q.B_Search.PerformClick()
                            End Sub)
         Assert.Contains("Client Selection is Mandatory", shown)
+        ' The item found stays listed with its stored picture.
+        Assert.Equal(New Drawing.Size(36, 24), Assert.IsAssignableFrom(Of Drawing.Image)(q.DG_Main(1, 0).Value).Size)
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Order_Buffer where O_ID=@p0 and O_Date=@p1", oid, odate)))
         shown = Ui.Click(q.B_Close_Order)
         Assert.Contains("You Can't Close and empty Order", shown)
@@ -660,6 +673,7 @@ Public Class PartCTests
         NewClient(client, "71555666", "")
         Dim b1 = Unique("CXA")
         Dim s1 = NewStock(b1, "Rare brooch", 300D, 2D)
+        NewPicture(s1, 40, 30)
         Ui.Click(Forms.Frm_Main.NewOrderToolStripMenuItem1)
         Dim c = Forms.Frm_Operations_Consignment_Order
         Dim shown = Ui.Run(Sub()
@@ -675,6 +689,8 @@ Public Class PartCTests
                            c.B_Search.PerformClick()
                        End Sub)
         Assert.Contains("There is not enough Qty in the stock", shown)
+        ' The item found stays listed with its stored picture.
+        Assert.Equal(New Drawing.Size(40, 30), Assert.IsAssignableFrom(Of Drawing.Image)(c.DG_Main(1, 0).Value).Size)
         Assert.Equal(2D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s1)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Consignment_Order_Details where Item_ID=@p0", s1)))
         shown = Ui.Click(c.B_Close_Order)
