@@ -499,7 +499,7 @@ Public Class Frm_Reports_Stock
                             ' The image path comes from Image_File_Directory (column 26). If
                             ' loading fails, the fixed placeholder file is used; if that file is
                             ' missing too, the outer Catch ends the loop.
-                            DG.Rows(i).Cells(0).Value = Image.FromFile(DG.Item(26, i).Value.ToString)
+                            DG.Rows(i).Cells(0).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG.Item(26, i).Value.ToString)))
                         Catch ex As Exception
                             DG.Rows(i).Cells(0).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
                         End Try

@@ -33,17 +33,6 @@ Public Class PartBTests
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 
-    ''' <summary>A w x h picture for the item where Stock Update keeps it: STOCK_Directory &amp; ID &amp; "\" &amp; name.</summary>
-    Private Shared Sub NewPicture(stockId As Decimal, w As Integer, h As Integer)
-        Dim folder = Configuration.ConfigurationManager.AppSettings.Get("STOCK_Directory") & stockId & "\"
-        IO.Directory.CreateDirectory(folder)
-        Using bmp As New Drawing.Bitmap(w, h), ms As New IO.MemoryStream
-            bmp.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-            IO.File.WriteAllBytes(folder & "pic.jpg", ms.ToArray())
-        End Using
-        Exec("update Stock set Image_File_Name='pic.jpg',Image_File_Directory=@p0 where id=@p1", folder & "pic.jpg", stockId)
-    End Sub
-
     ' Windows an earlier test left open are thrown away, so each test starts from the home screen.
     Private Shared Sub CloseWindows()
         Ui.Run(Sub()

@@ -17,17 +17,6 @@ Public Class PartCTests
         Return CDec(Db.Scalar("select max(id) from Stock where Barcode=@p0", barcode))
     End Function
 
-    ''' <summary>A w x h picture for the item where Stock Update keeps it: STOCK_Directory &amp; ID &amp; "\" &amp; name.</summary>
-    Private Shared Sub NewPicture(stockId As Decimal, w As Integer, h As Integer)
-        Dim folder = Configuration.ConfigurationManager.AppSettings.Get("STOCK_Directory") & stockId & "\"
-        IO.Directory.CreateDirectory(folder)
-        Using bmp As New Drawing.Bitmap(w, h), ms As New IO.MemoryStream
-            bmp.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-            IO.File.WriteAllBytes(folder & "pic.jpg", ms.ToArray())
-        End Using
-        Exec("update Stock set Image_File_Name='pic.jpg',Image_File_Directory=@p0 where id=@p1", folder & "pic.jpg", stockId)
-    End Sub
-
     Private Shared Sub EnsureMain()
         If Not Forms.Frm_Main.Visible Then Ui.OpenMain()
     End Sub

@@ -288,6 +288,14 @@ Public Class PartI2Tests
         Assert.Equal(53D, CDec(f.T_TOTAL_COST.Text))          ' 2*10 + 8*4 + 1*1
         Assert.Equal(110D, CDec(f.T_TOTAL_Selling.Text))      ' 2*30 + 8*6 + 1*2
         Assert.Equal(57D, CDec(f.T_Total_Revenue.Text))
+        ' Where "Images Location" is spelt "lOCAL", each line shows its item's stored picture.
+        For Each bc In {a, b, c}
+            NewPicture(CDec(Db.Scalar("select id from Stock where Barcode=@p0", bc)), 24, 16)
+        Next
+        Dim restore = ChangeSettings("Images Location", "lOCAL")
+        Ui.Click(f.B_Load)
+        restore()
+        Assert.Equal(New Drawing.Size(24, 16), CType(f.DG(0, 0).Value, Drawing.Image).Size)
         Shot("stock_report")
 
         ' Qty <= needs a number.

@@ -211,6 +211,17 @@ Public Module Db
         End Using
     End Function
 
+    ''' <summary>A w x h picture for the item where Stock Update keeps it: STOCK_Directory &amp; ID &amp; "\" &amp; name.</summary>
+    Public Sub NewPicture(stockId As Decimal, w As Integer, h As Integer)
+        Dim folder = ConfigurationManager.AppSettings.Get("STOCK_Directory") & stockId & "\"
+        IO.Directory.CreateDirectory(folder)
+        Using bmp As New Drawing.Bitmap(w, h), ms As New IO.MemoryStream
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
+            IO.File.WriteAllBytes(folder & "pic.jpg", ms.ToArray())
+        End Using
+        Exec("update Stock set Image_File_Name='pic.jpg',Image_File_Directory=@p0 where id=@p1", folder & "pic.jpg", stockId)
+    End Sub
+
     Public Sub Exec(sql As String, ParamArray values() As Object)
         ExecOn(ConnectionString, sql, values)
     End Sub
