@@ -19,9 +19,10 @@ Public Class Cls_Other_Functions
         Dim tmp As New System.Data.DataTable
 
         Dim sr As New System.IO.StreamReader(filename)
-        ' Splits only on Environment.NewLine ("\r\n" on Windows), so a file with bare "\n" endings
-        ' is read as a single line.
-        Dim lines As String() = sr.ReadToEnd().Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+        ' Splits on "\r\n", "\n" and "\r", so files with any of these line endings are read
+        ' line by line.
+        Dim lines As String() = sr.ReadToEnd().Split(New String() {vbCrLf, vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
+        sr.Close()
 
         If lines.Count = 0 Then
             Return Nothing
@@ -73,11 +74,11 @@ Public Class Cls_Other_Functions
 
     End Function
     ''' <summary>
-    ''' Returns the response body as the short link. The whole URL is lowercased first, so the short
-    ''' link points at the lowercased address.
+    ''' Returns the response body as the short link. The URL is escaped before it is sent as the
+    ''' url parameter.
     ''' </summary>
     Public Shared Function ShrinkURL(ByVal strURL As String) As String
-        Dim strTinyURL As String = "http://tinyurl.com/api-create.php?url=" + strURL.ToLower()
+        Dim strTinyURL As String = "http://tinyurl.com/api-create.php?url=" + Uri.EscapeDataString(strURL)
         Dim objHttpReq = DirectCast(WebRequest.Create(strTinyURL), HttpWebRequest)
         objHttpReq.Method = "GET"
 
@@ -163,10 +164,12 @@ Public Class Cls_Other_Functions
             ElseIf TypeOf control Is MenuStrip Then
                 ' This handles menus and menu items
                 Dim menuStrip As MenuStrip = CType(control, MenuStrip)
-                ' Each top-level menu item is cast to ToolStripMenuItem, so any other
-                ' ToolStripItem at that level throws InvalidCastException.
-                For Each menuItem As ToolStripMenuItem In menuStrip.Items
-                    TranslateMenuItem(menuItem, resourceDictionary, resourceManager, culture, translationFound)
+                ' Only top-level ToolStripMenuItem entries are translated; other
+                ' ToolStripItem types at that level are skipped.
+                For Each menuItem As ToolStripItem In menuStrip.Items
+                    If TypeOf menuItem Is ToolStripMenuItem Then
+                        TranslateMenuItem(CType(menuItem, ToolStripMenuItem), resourceDictionary, resourceManager, culture, translationFound)
+                    End If
                 Next
             End If
 
