@@ -22,6 +22,7 @@ Public Class Cls_Print_Control
             FrontPageTableAdapter.Fill(FrontPagedataSet, DS_Name)
 
             Dim FrontPageReportDocument As New ReportDocument
+            Try
             ' The path is plain concatenation, so Frm_Main.Crystal_Report must end with a path
             ' separator.
             FrontPageReportDocument.Load(Frm_Main.Crystal_Report & CR_Name) 'Loading DS To CR
@@ -35,8 +36,11 @@ Public Class Cls_Print_Control
             PrinterSettings.PrinterName = Printer_Name 'Loading Printer Name
             FrontPageReportDocument.PrintToPrinter(PrinterSettings, PageSettings, False)
 
+            Finally
             FrontPageReportDocument.Close()
             FrontPageReportDocument.Dispose()
+            SQLConnection1.Dispose()
+            End Try
             GC.Collect()
         Catch ex As Exception
         End Try
