@@ -28,11 +28,11 @@ Public Class Cls_Reconcile_Missing_Translation
     End Sub
 
     ''' <summary>
-    ''' Matches the normalization in LoadResourceKeysFromResx. It does not strip $ or = as
-    ''' TranslateMessage does.
+    ''' Matches the normalization in LoadResourceKeysFromResx and also removes line breaks. It
+    ''' does not strip $ or = as TranslateMessage does.
     ''' </summary>
     Private Shared Function NormalizeKey(text As String) As String
-        Return text.ToUpper().Replace(" ", "").Trim()
+        Return text.ToUpper().Replace(" ", "").Replace(vbCr, "").Replace(vbLf, "").Trim()
     End Function
 
     Private Shared Sub ExtractControlTexts(controlData As List(Of String))
@@ -46,12 +46,14 @@ Public Class Cls_Reconcile_Missing_Translation
             If type.IsSubclassOf(GetType(Form)) Then
                 ' Create an instance of the form if the type supports it
                 Dim formInstance As Form = Nothing
+                Dim createdHere As Boolean = False
 
                 ' Check if the form has a default constructor
                 Dim defaultConstructor = type.GetConstructor(System.Type.EmptyTypes)
                 If defaultConstructor IsNot Nothing Then
                     ' Use the default constructor
                     formInstance = CType(Activator.CreateInstance(type), Form)
+                    createdHere = True
                 Else
                     ' Try to find the form among already opened forms
                     For Each openForm As Form In Application.OpenForms
@@ -68,6 +70,7 @@ Public Class Cls_Reconcile_Missing_Translation
                             ' only reaches a constructor with a single parameter that accepts
                             ' Nothing.
                             formInstance = CType(Activator.CreateInstance(type, New Object(0) {}), Form)
+                            createdHere = True
                         Catch ex As Exception
                             ' Forms that cannot be created are left out of the output.
                             Console.WriteLine($"Skipping form {type.Name}: {ex.Message}")
@@ -120,6 +123,7 @@ Public Class Cls_Reconcile_Missing_Translation
                             End If
                         Next
                     End While
+                    If createdHere Then formInstance.Dispose()
                 End If
             End If
         Next
