@@ -42,7 +42,7 @@ Public Class DRASATEC_Maintenance
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        If T_Query.Text.StartsWith("Select") Then
+        If T_Query.Text.TrimStart().StartsWith("Select", StringComparison.OrdinalIgnoreCase) Then
 
             sql = T_Query.Text
             cmd = New SqlCommand(sql, con)
@@ -51,9 +51,12 @@ Public Class DRASATEC_Maintenance
             Dim RV_UPDATE As New DataTable
 
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(RV_UPDATE)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(RV_UPDATE)
+            Finally
+                con.Close()
+            End Try
 
             DataGrid.DataSource = RV_UPDATE
             MsgBox("Select Successfully Executed")
@@ -64,8 +67,11 @@ Public Class DRASATEC_Maintenance
             cmd = New SqlCommand(sql, con)
 
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             MsgBox("Update/Delete Successfully Executed")
 
         End If
@@ -89,10 +95,15 @@ Public Class DRASATEC_Maintenance
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
 
-        con.Open()
-        Dim command = New SqlCommand("ALTER TABLE Adjustments Alter column Reason nvarchar(60)", con)
-        command.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            Dim command = New SqlCommand("ALTER TABLE Adjustments Alter column Reason nvarchar(60)", con)
+            command.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
+        End Try
 
     End Sub
 
@@ -152,9 +163,15 @@ Public Class DRASATEC_Maintenance
             cmd.Parameters.Add("@version", SqlDbType.NVarChar).Value = T_Database_Version.Text
             cmd.Parameters.Add("@entry_date", SqlDbType.NVarChar).Value = CStr(Now)
             cmd.Parameters.Add("@hf_id", SqlDbType.NVarChar).Value = HF_ID
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
             MsgBox("DB Version updated successfully")
         End If
     End Sub
@@ -172,6 +189,7 @@ Public Class DRASATEC_Maintenance
 
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        Dim skippedFiles As Integer = 0
 
         Dim sourceFolder As String = T_Image_Directory.Text
         Dim destinationFolder As String = Path.Combine(T_Image_Directory.Text, "Resized")
@@ -199,12 +217,17 @@ Public Class DRASATEC_Maintenance
                 End Using
             Catch ex As Exception
                 ' Handle any exceptions
+                skippedFiles += 1
             End Try
         Next
+        If skippedFiles > 0 Then
+            MsgBox(skippedFiles & " image(s) could not be processed.")
+        End If
 
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Dim skippedFiles As Integer = 0
 
         Dim sourceFolder As String = T_Image_Directory.Text
         Dim destinationFolder As String = Path.Combine(T_Image_Directory.Text, "Resized")
@@ -232,8 +255,12 @@ Public Class DRASATEC_Maintenance
                 End Using
             Catch ex As Exception
                 ' Handle any exceptions
+                skippedFiles += 1
             End Try
         Next
+        If skippedFiles > 0 Then
+            MsgBox(skippedFiles & " image(s) could not be processed.")
+        End If
 
     End Sub
 
@@ -269,11 +296,12 @@ Public Class DRASATEC_Maintenance
 
             Fichier = FDialog.FileName
 
-            Dim tmpStream As New IO.StreamReader(Fichier)
+            Using tmpStream As New IO.StreamReader(Fichier)
 
-            cmd.CommandText = tmpStream.ReadToEnd.Replace("GO", ";")
+                cmd.CommandText = tmpStream.ReadToEnd
+            End Using
 
-            Dim Scripts() As String = cmd.CommandText.Split(";")
+            Dim Scripts() As String = Regex.Split(cmd.CommandText, "^\s*GO\s*$|;(?=(?:[^']*'[^']*')*[^']*\z)", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
 
             If cmd.Connection.State <> ConnectionState.Open Then
                 cmd.Connection.Open()
@@ -287,6 +315,7 @@ Public Class DRASATEC_Maintenance
                     End If
                 Next
             Finally
+                cmd.Connection.Close()
             End Try
 
         Else
@@ -390,9 +419,15 @@ ORDER BY HF_ID DESC "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.Add("@query", SqlDbType.NVarChar).Value = T_Sales_Archive_Query.Text
 
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
+        End Try
         Frm_Main.Sales_Archive_Query = T_Sales_Archive_Query.Text
         MsgBox("Updated Successfully!")
     End Sub
@@ -406,9 +441,11 @@ ORDER BY HF_ID DESC "
             If type.IsSubclassOf(GetType(Form)) Then
                 ' Create an instance of the form
                 Dim formInstance As Form = Nothing
+                Dim ownsInstance As Boolean = False
                 Dim defaultCtor As ConstructorInfo = type.GetConstructor(Type.EmptyTypes)
                 If defaultCtor IsNot Nothing Then
                     formInstance = DirectCast(Activator.CreateInstance(type), Form)
+                    ownsInstance = True
                 Else
                     ' Look for an already opened instance
                     For Each openForm As Form In Application.OpenForms
@@ -422,6 +459,7 @@ ORDER BY HF_ID DESC "
                     If formInstance Is Nothing Then
                         Try
                             formInstance = DirectCast(Activator.CreateInstance(type, New Object(0) {}), Form)
+                            ownsInstance = True
                         Catch ex As Exception
                             Console.WriteLine($"Skipping form {type.Name}: {ex.Message}")
                             Continue For
@@ -493,6 +531,7 @@ ORDER BY HF_ID DESC "
                             End If
                         Next
                     End While
+                    If ownsInstance Then formInstance.Dispose()
                 End If
             End If
         Next
