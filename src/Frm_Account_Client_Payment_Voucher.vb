@@ -108,7 +108,7 @@ Public Class Frm_Account_Client_Payment_Voucher
             currencies.Add(New CurrencyInfo(CurrencyInfo.Currencies.USD))
         End If
         ' Balance_Before is captured from T_Account at load. The caller must fill T_Account before
-        ' showing the form, because Save_Payment builds on this value.
+        ' showing the form, because Save_Payment falls back on this value.
         Balance_Before = T_Account.Text
 
         load_drop_down_lists()
@@ -227,6 +227,7 @@ Public Class Frm_Account_Client_Payment_Voucher
         If RECEIVER = "NEW" Then
             If Transaction_Failed = "0" Then
                 Save_Payment()
+                If Transaction_Failed <> "0" Then Exit Sub
                 If ConfigurationManager.AppSettings.[Get]("Funds") = "True" Then
                     Generate_Funds()
                     Save_Warehouse_Funds()
@@ -539,6 +540,14 @@ Public Class Frm_Account_Client_Payment_Voucher
             ' save becomes 1.
             If T_S_ID.Text <> "0" Then
 
+                sql = "Select Account_Balance from Clients with (updlock) where ID=@ID"
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@ID", T_S_ID.Text)
+                cmd.Transaction = transaction
+                Dim Current_Balance As Object = cmd.ExecuteScalar()
+                ' The stored balance is already lowered by this voucher's cheque rows, so they are
+                ' added back to give the balance before the voucher.
+                If Current_Balance IsNot Nothing AndAlso Not IsDBNull(Current_Balance) Then Balance_Before = CDbl(Current_Balance) + CDbl(T_Total_Cheques.Text)
                 Balance_After = CDbl(Balance_Before) + CDbl(T_Total.Text)
                 sql = "Update Clients set Account_Balance=@Balance where ID=@ID"
                 cmd = New SqlCommand(sql, con)
@@ -771,7 +780,7 @@ Public Class Frm_Account_Client_Payment_Voucher
         If RB_Cashier.Checked = False And RB_Safe.Checked = False And RB_Bank_Account.Checked = False And RECEIVER = "NEW" Then
             Cls_Other_Functions.LocalizedMsgBox("Payment Source is mandatory")
             Exit Sub
-        ElseIf T_AMOUNT_Main.Text = "0" And T_Amount_Secondary.Text = "0" Then
+        ElseIf (T_AMOUNT_Main.Text = "0" Or T_AMOUNT_Main.Text = "") And (T_Amount_Secondary.Text = "0" Or T_Amount_Secondary.Text = "") Then
             Cls_Other_Functions.LocalizedMsgBox("Payment Amount is mandatory")
             Exit Sub
         ElseIf RB_Cash.Checked = False And RB_Cheque.Checked = False Then
@@ -890,7 +899,7 @@ Public Class Frm_Account_Client_Payment_Voucher
                     End If
 
                     ' Cheque rows reduce the client's balance at once by the converted amount,
-                    ' rounded in SQL to 2 decimals. FormClosing adds the whole total back if the
+                    ' rounded in SQL to 2 decimals. FormClosing adds the cheque total back if the
                     ' voucher is abandoned.
                     sql = "Update Clients set account_balance =round(account_balance-@Amount,2) where id= @ID"
                     cmd = New SqlCommand(sql, con)
@@ -1123,8 +1132,8 @@ Public Class Frm_Account_Client_Payment_Voucher
 
                     End If
                     Transaction_Failed = "0"
-                    ' Errors from the delete itself are swallowed, so the commit still runs. The
-                    ' grid reload then shows whether the row is gone.
+                    ' Errors from the delete are passed on to the outer handler, which rolls back and
+                    ' reports them.
                     Try
                         Dim Amount_To_Remove As Double
                         Amount_To_Remove = DG_PMT.Item(4, Me.DG_PMT.SelectedRows(0).Index).Value.ToString
@@ -1138,7 +1147,17 @@ Public Class Frm_Account_Client_Payment_Voucher
 
                         cmd.ExecuteNonQuery()
 
+                        If DG_PMT.Item(5, Me.DG_PMT.SelectedRows(0).Index).Value.ToString = "CHEQUE" Then
+                            sql = "Update Clients set account_balance =round(account_balance+@Amount,2) where id= @ID"
+                            cmd = New SqlCommand(sql, con)
+                            cmd.Parameters.AddWithValue("@Amount", Amount_To_Remove)
+                            cmd.Parameters.AddWithValue("@ID", T_S_ID.Text.ToString())
+                            cmd.Transaction = transaction
+                            cmd.ExecuteNonQuery()
+                        End If
+
                     Catch
+                        Throw
                     End Try
 
                     transaction.Commit()
@@ -1311,8 +1330,8 @@ Public Class Frm_Account_Client_Payment_Voucher
 
     ''' <summary>
     ''' Closing without Skip_Close_Confirmation asks first. If save is not 1, every
-    ''' Client_PV_Details row under this receipt number is deleted and T_Total is added back to the
-    ''' client's balance. For example, a total of 61 raises the balance by 61. Answering No cancels
+    ''' Client_PV_Details row under this receipt number is deleted and T_Total_Cheques is added back to the
+    ''' client's balance. For example, a cheque total of 50 raises the balance by 50. Answering No cancels
     ''' the close.
     ''' </summary>
     Private Sub Frm_Account_Client_Payment_Voucher_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -1323,8 +1342,8 @@ Public Class Frm_Account_Client_Payment_Voucher
                 If save <> 1 Then
 
 
-                    If T_Total.Text = "" Then
-                        T_Total.Text = "0"
+                    If T_Total_Cheques.Text = "" Then
+                        T_Total_Cheques.Text = "0"
                     End If
                     sql = "Delete Client_PV_Details where Receipt_Number = @Receipt_Number "
                     cmd = New SqlCommand(sql, con)
@@ -1335,7 +1354,7 @@ Public Class Frm_Account_Client_Payment_Voucher
                     con.Close()
                     sql = "Update Clients set account_balance =  round(account_balance +@Total,2) where id= @ID"
                     cmd = New SqlCommand(sql, con)
-                    cmd.Parameters.AddWithValue("@Total", CDbl(T_Total.Text))
+                    cmd.Parameters.AddWithValue("@Total", CDbl(T_Total_Cheques.Text))
                     cmd.Parameters.AddWithValue("@ID", T_S_ID.Text.ToString())
 
                     con.Open()
