@@ -88,8 +88,9 @@ Public Class Frm_Accounts_Client_Statement
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-            ' The body runs before the test, so with no rows DG.Item(3, 0) throws and the empty
-            ' Catch goes straight on to showing a print form.
+            ' The loop stops before the grid's new-row line. The body runs before the test, so with
+            ' no rows DG.Item(3, 0) throws and the Catch reports it and stops before any print form
+            ' is shown.
             Dim i As Int16 = 0
             Do
                 Dim ITM_QT_1 As String = DG.Item(3, i).Value.ToString()
@@ -113,9 +114,13 @@ Public Class Frm_Accounts_Client_Statement
                 cmd.ExecuteNonQuery()
                 con.Close()
                 i = i + 1
-            Loop Until i = DG.Rows.Count
+            Loop Until i = DG.Rows.Count - 1
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
         ' Only the exact value "A4" picks the A4 form. Any other value, or no setting at all,
         ' prints on the receipt printer.
