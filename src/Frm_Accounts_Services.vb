@@ -182,16 +182,18 @@ Public Class Frm_Accounts_Services
         Try
             If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Delete !") = MsgBoxResult.Yes Then
 
-                sql = " update Setup_Accounts_Services set delete_Flag='1',delete_user=@User,delete_date='" & Now & "'  where id=@ID"
+                sql = " update Setup_Accounts_Services set delete_Flag='1',delete_user=@User,delete_date=@Date  where id=@ID"
                 cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Date", Now)
                 cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper)
                 cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
 
@@ -228,7 +230,9 @@ Public Class Frm_Accounts_Services
 
             load_grid()
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -281,8 +285,10 @@ Public Class Frm_Accounts_Services
                     If CDbl(Balance) > CDbl(T_Account_Balance.Text) Then
                         Ref = "Deduct Adjustment-" & Frm_Login.T_USER.Text.ToUpper
                         sql = " Insert Into Service_Account_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,A_ID,C_ID,R_ID,Priority) values " &
-                       "(N'" & Now & "','0',N'" & Amount & "',@Before,@After,@Ref ,@A_ID,'0','0','3')"
+                       "(@Date,'0',@Amount,@Before,@After,@Ref ,@A_ID,'0','0','3')"
                         cmd = New SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@Date", Now)
+                        cmd.Parameters.AddWithValue("@Amount", CDbl(Amount).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         cmd.Parameters.AddWithValue("@Before", Balance)
                         cmd.Parameters.AddWithValue("@After", T_Account_Balance.Text)
                         cmd.Parameters.AddWithValue("@Ref", Ref)
@@ -294,8 +300,10 @@ Public Class Frm_Accounts_Services
                         Amount = CDbl(Amount) * -1
                         Ref = "Add Adjustment-" & Frm_Login.T_USER.Text.ToUpper
                         sql = " Insert Into Service_Account_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,A_ID,C_ID,R_ID,Priority) values " &
-                       "(N'" & Now & "',N'" & Amount & "','0',@Before,@After,@Ref ,@A_ID,'0','0','3')"
+                       "(@Date,@Amount,'0',@Before,@After,@Ref ,@A_ID,'0','0','3')"
                         cmd = New SqlCommand(sql, con)
+                        cmd.Parameters.AddWithValue("@Date", Now)
+                        cmd.Parameters.AddWithValue("@Amount", CDbl(Amount).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         cmd.Parameters.AddWithValue("@Before", Balance)
                         cmd.Parameters.AddWithValue("@After", T_Account_Balance.Text)
                         cmd.Parameters.AddWithValue("@Ref", Ref)
@@ -307,8 +315,9 @@ Public Class Frm_Accounts_Services
                     End If
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' Runs whether the save succeeded, failed or was declined. The form always returns to a
         ' cleared, nothing-selected state, and a row must be picked again before Update, Delete or
