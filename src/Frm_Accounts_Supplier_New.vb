@@ -77,18 +77,21 @@ Public Class Frm_Accounts_Supplier_New
         cmd.Parameters.AddWithValue("@mobile", T_Mobile.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' The count query returns one row with one column, so cell (0,0) of the hidden grid holds
         ' the number of live accounts with this name and mobile.
         Dim numAcc As Integer = DG.Item(0, 0).Value
 
-        ' Save is refused when that count is 1; the match needs both name and mobile, so the same
+        ' Save is refused when that count is 1 or more; the match needs both name and mobile, so the same
         ' name with a different mobile is accepted.
-        If numAcc = 1 Then
+        If numAcc >= 1 Then
             MsgBox("Supplier Already Exists")
         Else
 
