@@ -40,8 +40,8 @@ Public Class Frm_Accounts_Supplier_Payment
 
     ''' <summary>
     ''' Closing asks for confirmation unless Skip_Close_Confirmation is 1. When save is not 1, the
-    ''' rows B_Add already inserted for this receipt number are deleted, and T_Total is added back
-    ''' to the supplier balance.
+    ''' rows B_Add already inserted for this receipt number are deleted. The supplier balance is
+    ''' left alone, because only Save_Payment changes it.
     ''' </summary>
     Private Sub Frm_Accounts_Supplier_Payment_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyClass.FormClosing
         If Skip_Close_Confirmation <> 1 Then
@@ -49,20 +49,53 @@ Public Class Frm_Accounts_Supplier_Payment
                 e.Cancel = True
             Else
                 If save <> 1 Then
-                    ' An empty total becomes 0 so the CDbl below does not throw.
-                    If T_Total.Text = "" Then T_Total.Text = "0"
+                    ' Rows paid from a bank account lowered that account when added, so the bank
+                    ' balance is restored and a history row is written before the rows go.
+                    Dim r As Integer
+                    For r = 0 To DG_PMT.Rows.Count - 2
+                        If DG_PMT.Item("A_ID", r).Value.ToString <> "" Then
+                            A_ID = DG_PMT.Item("A_ID", r).Value.ToString
+                            Dim amount_to_be_reversed As Double = DG_PMT.Item(4, r).Value.ToString
+
+                            sql = " Select Balance from Setup_accounts where ID =@ID"
+                            cmd = New SqlCommand(sql, con)
+                            cmd.Parameters.AddWithValue("@ID", A_ID)
+                            adp = New SqlDataAdapter(cmd)
+                            Dim dtb As New DataTable
+                            con.Open()
+                            adp.SelectCommand.ExecuteNonQuery()
+                            adp.Fill(dtb)
+                            con.Close()
+                            A_Balance_Before = dtb.Rows(0).ItemArray(0).ToString
+
+                            A_Balance_After = CDbl(A_Balance_Before) + amount_to_be_reversed
+                            sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID) values (@Warehouse,@Entry_Date,'0',@Credit,@Balance_Before,@Balance_After,'Delete Supplier PV',@S_ID,@R_ID,@A_ID)"
+                            cmd = New SqlCommand(sql, con)
+                            cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+                            cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
+                            cmd.Parameters.AddWithValue("@Credit", CStr(amount_to_be_reversed))
+                            cmd.Parameters.AddWithValue("@Balance_Before", A_Balance_Before)
+                            cmd.Parameters.AddWithValue("@Balance_After", A_Balance_After)
+                            cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
+                            cmd.Parameters.AddWithValue("@R_ID", T_Receipt_Number.Text)
+                            cmd.Parameters.AddWithValue("@A_ID", A_ID)
+                            con.Open()
+                            cmd.ExecuteNonQuery()
+                            con.Close()
+
+                            sql = " Update Setup_accounts set Balance = @Balance where ID =@ID"
+                            cmd = New SqlCommand(sql, con)
+                            cmd.Parameters.AddWithValue("@Balance", A_Balance_After)
+                            cmd.Parameters.AddWithValue("@ID", A_ID)
+                            con.Open()
+                            cmd.ExecuteNonQuery()
+                            con.Close()
+                        End If
+                    Next
 
                     sql = "Delete Supplier_payment_Details where Receipt_Number = @Receipt_Number "
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Receipt_Number", T_Receipt_Number.Text)
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-
-                    sql = "Update Suppliers set account_balance =  round(account_balance + @Total,2) where id= @ID"
-                    cmd = New SqlCommand(sql, con)
-                    cmd.Parameters.AddWithValue("@Total", CDbl(T_Total.Text))
-                    cmd.Parameters.AddWithValue("@ID", T_S_ID.Text.ToString)
                     con.Open()
                     cmd.ExecuteNonQuery()
                     con.Close()
@@ -277,8 +310,8 @@ Public Class Frm_Accounts_Supplier_Payment
         Safe_Cheques_After = Safe_Cheques_Before - T_Total_Cheques.Text
         Cashier_Cheques_After = Cashier_Cheques_Before - T_Total_Cheques.Text
 
-        ' Any Source other than "Cashier" takes the Safe branch, and that includes "Bank Account".
-        If Source = "Safe" Or Source <> "Cashier" Then
+        ' Only the Safe and Cashier sources write funds here; a "Bank Account" source writes none.
+        If Source = "Safe" Then
 
             sql = "Insert into funds(Warehouse,Safe_Cash,Cashier_Cash,Safe_Cheques,Cashier_Cheques,Last_modified,Modified_By) values (@Warehouse,@Safe_Cash,@Cashier_Cash,@Safe_Cheques,@Cashier_Cheques,@Last_Modified,@Modified_By)"
             cmd = New SqlCommand(sql, con)
@@ -450,7 +483,7 @@ Public Class Frm_Accounts_Supplier_Payment
             Try
                 ' This takes E_ID from the first grid row when that cell exists; otherwise the
                 ' earlier value stays.
-                E_ID = DG_PMT.Item(10, 0).Value.ToString
+                E_ID = DG_PMT.Item("E_ID", 0).Value.ToString
             Catch
             End Try
             Receipt_Number = T_Receipt_Number.Text
@@ -590,7 +623,7 @@ Public Class Frm_Accounts_Supplier_Payment
         ' A payment source is required only for new payments.
         If RB_Cashier.Checked = False And RB_Safe.Checked = False And RB_Bank_Account.Checked = False And RECEIVER = "NEW" Then
             Cls_Other_Functions.LocalizedMsgBox("Payment Source is mandatory")
-        ElseIf T_AMOUNT_Main.Text = "0" And T_Amount_Secondary.Text = "0" Then
+        ElseIf (T_AMOUNT_Main.Text = "0" Or T_AMOUNT_Main.Text = "") And (T_Amount_Secondary.Text = "0" Or T_Amount_Secondary.Text = "") Then
             Cls_Other_Functions.LocalizedMsgBox("Payment Amount is mandatory")
         ElseIf RB_Cash.Checked = False And RB_Cheque.Checked = False Then
             Cls_Other_Functions.LocalizedMsgBox("Payment Method is mandatory")
@@ -655,14 +688,15 @@ Currency_Rate,Payment_Type,S_ID,Operator,Operation_Day,operation_day_order_id,sh
                     Cls_Other_Functions.LocalizedMsgBox("Cheque Number is mandatory")
                 ElseIf CB_Bank.Text = "" And RB_Bank_Account.Checked = False Then
                     Cls_Other_Functions.LocalizedMsgBox("Bank Selection is mandatory")
-                ElseIf A_ID = "" Then
+                ElseIf A_ID = "" And RB_Bank_Account.Checked = True Then
                     Cls_Other_Functions.LocalizedMsgBox("Bank Account is mandatory")
                 Else
                     sql = "Insert into Supplier_Payment_Details (A_ID,Warehouse,Receipt_Number,Entry_Date,Value_Date,Amount_USD,Amount_LBP,
 Currency_Rate,Payment_Type,S_ID,Operator,Bank,Bank_Number,Cash_Date,Operation_Day,Operation_Day_Order_ID,shift_id) values 
 (@A_ID,@Warehouse,@Receipt_Number,@Entry_Date,@Value_Date,@Amount_USD,@Amount_LBP,@Currency_Rate,@Payment_Type,@S_ID,@Operator,@Bank,@Bank_Number,@Cash_Date,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID)"
                     cmd = New SqlCommand(sql, con)
-                    cmd.Parameters.AddWithValue("@A_ID", A_ID)
+                    ' Cheques from the safe or cashier have no account; A_ID is numeric, so they store NULL.
+                    cmd.Parameters.AddWithValue("@A_ID", If(A_ID = "", DBNull.Value, CObj(A_ID)))
                     cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
                     cmd.Parameters.AddWithValue("@Receipt_Number", T_Receipt_Number.Text.ToString)
                     cmd.Parameters.AddWithValue("@Entry_Date", T_Entry_Date.Text.ToString)
@@ -826,8 +860,8 @@ Currency_Rate,Payment_Type,S_ID,Operator,Bank,Bank_Number,Cash_Date,Operation_Da
             Loop Until x = DG_PMT.Rows.Count - 1
         Catch
         End Try
-        ' The label shows T_Account minus the grid total. Example: 500 - 150 = 350.
-        Account_Balance = CDbl(T_Account.Text) - CDbl(T_Total.Text)
+        ' The label shows the balance captured at load minus the grid total. Example: 500 - 150 = 350.
+        Account_Balance = CDbl(Balance_Before) - CDbl(T_Total.Text)
         L_Balance.Text = "Balance: " & Account_Balance
 
         If DG_PMT.Rows.Count = 1 Then
@@ -1078,7 +1112,7 @@ Currency_Rate,Payment_Type,S_ID,Operator,Bank,Bank_Number,Cash_Date,Operation_Da
     Dim Total_Cash_Secondary As String
     ''' <summary>
     ''' The account ID and balance are looked up by name among undeleted accounts. When no row
-    ''' matches, A_ID is cleared, which blocks adding a cheque.
+    ''' matches, A_ID is cleared, which blocks adding a bank account cheque.
     ''' </summary>
     Private Sub CB_Account_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Account.SelectedIndexChanged
         Try
