@@ -74,7 +74,7 @@ Partial Class Frm_Admin_Portal
         '
         Me.CB_DEFAULT_Sales_Source.BackColor = System.Drawing.Color.White
         Me.CB_DEFAULT_Sales_Source.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_DEFAULT_Sales_Source.ForeColor = System.Drawing.Color.White
+        Me.CB_DEFAULT_Sales_Source.ForeColor = System.Drawing.Color.Black
         Me.CB_DEFAULT_Sales_Source.FormattingEnabled = True
         Me.CB_DEFAULT_Sales_Source.Items.AddRange(New Object() {"Days Before Expiry Date", "Days After Entry Date"})
         Me.CB_DEFAULT_Sales_Source.Location = New System.Drawing.Point(16, 73)
