@@ -26,14 +26,19 @@ Partial Public Class Frm_Appointment_Load
         adp = New SqlDataAdapter(cmd)
         Dim DT_TEMP As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_TEMP)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_TEMP)
+        Finally
+            con.Close()
+        End Try
         ' Item takes the column first and then the row, so Item(4, 0) is the fifth therapist of
         ' the first returned row.
         DG_TEMP.DataSource = DT_TEMP
         ' The select list order st1..st20 maps to T_DOC1..T_DOC20, so reordering the query shifts
-        ' the headers. Only the first row is read.
+        ' the headers. Only the first row is read. A date with no column setup returns no row and
+        ' is not shown.
+        If DT_TEMP.Rows.Count = 0 Then Exit Sub
         T_DOC1.Text = DG_TEMP.Item(0, 0).Value.ToString
         T_DOC2.Text = DG_TEMP.Item(1, 0).Value.ToString
         T_DOC3.Text = DG_TEMP.Item(2, 0).Value.ToString
@@ -71,9 +76,12 @@ Partial Public Class Frm_Appointment_Load
         adp = New SqlDataAdapter(cmd)
         Dim DT_TEMP As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_TEMP)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_TEMP)
+        Finally
+            con.Close()
+        End Try
         DG_TEMP.DataSource = DT_TEMP
         ' COUNT always returns exactly one row, so cell (0, 0) exists even for an empty day.
         If DG_TEMP.Item(0, 0).Value = 0 Then
