@@ -31,9 +31,12 @@ Partial Public Class Frm_Appointment_Load
         Dim dt As New DataTable
         ' Fill leaves an already open connection open, so the Close below is required.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_APPT.DataSource = dt
         ' Freezing TIME keeps the slot times in view while scrolling across therapists.
@@ -177,9 +180,9 @@ Partial Public Class Frm_Appointment_Load
         Dim j As Integer
         Dim Work_Details As String
         i = 0
-        ' The test comes after the body, so row 0 is always read. Rows 0 to RowCount-2 are
-        ' processed here, and the last row is handled after the loop.
-        Do
+        ' The test comes before the body, so no row is read when there are fewer than two. Rows 0
+        ' to RowCount-2 are processed here, and the last row is handled after the loop.
+        Do While i < DG_APPT.RowCount - 1
             Work_Details = DG_APPT(1, i).Value.ToString()
 
             Work_Details = DG_APPT(2, i).Value.ToString()
@@ -292,11 +295,11 @@ Partial Public Class Frm_Appointment_Load
                 DG_APPT.Rows(i).Height = Cell_Height
             Next
             i += 1
-        Loop Until i = DG_APPT.RowCount - 1
+        Loop
         ' The final row is skipped by the loop, so it is hidden here when Row_Tail is not "0".
         If Row_Tail = "0" Then
 
-        Else
+        ElseIf DG_APPT.RowCount > 0 Then
             DG_APPT.Rows(DG_APPT.RowCount - 1).Visible = False
         End If
         ' FirstDisplayedScrollingRowIndex throws for a hidden or out-of-range row. Because the
