@@ -18,9 +18,13 @@ Partial Public Class Frm_Appointment_Set
                 End If
 
             End If
-            ' Skipped if the update throws, leaving Source_Receiver set.
+            ' Also cleared in the Catch block if the update throws.
             Me.Source_Receiver = ""
-        Catch
+        Catch ex As Exception
+            Me.Source_Receiver = ""
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        Finally
+            If con IsNot Nothing AndAlso con.State <> System.Data.ConnectionState.Closed Then con.Close()
         End Try
         ' Runs outside the Try, so the display screen closes even when the update fails.
         Frm_Display_Screen_Appointment.Close()
