@@ -14,6 +14,7 @@ Partial Public Class Frm_Appointment_Set
     ''' </summary>
     Public Sub Fill_Appointment_Loader()
         Try
+            transaction = Nothing
             ' SqlConnection.Open throws on a connection that is already open, so an open
             ' connection is closed first. Closing it also discards any transaction still pending
             ' on it.
@@ -534,9 +535,9 @@ Partial Public Class Frm_Appointment_Set
                     ' command, so each slot is advanced before its command is created. With Units
                     ' = 5, the loop body runs for i = 3 and i = 4 and writes slots start+3 and
                     ' start+4.
-                    Appointment_Time_Range = CInt(Appointment_Time_Range) - Units
 
                 End If
+                Appointment_Time_Range = CInt(Appointment_Time_Range) - (CInt(Units) - 1)
             End If
             ' Commit happens only after every slot has been updated, so a failure on any slot also
             ' undoes the slots before it.
