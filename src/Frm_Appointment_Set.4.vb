@@ -427,8 +427,8 @@ Partial Public Class Frm_Appointment_Set
                         cmd.ExecuteNonQuery()
                         il = il + 1
                     Loop Until il = Units
-                    Appointment_Time_Range = CInt(Appointment_Time_Range) - Units
                 End If
+                Appointment_Time_Range = CInt(Appointment_Time_Range) - (CInt(Units) - 1)
 
 
             End If
@@ -437,7 +437,7 @@ Partial Public Class Frm_Appointment_Set
             transaction.Commit()
         Catch ex As Exception
             ' Rollback needs the connection still open, so it runs before the close below.
-            If Not IsNothing(transaction) Then transaction.Rollback()
+            If Not IsNothing(transaction) AndAlso Not IsNothing(transaction.Connection) Then transaction.Rollback()
 
             If con.State = ConnectionState.Open Then
                 con.Close()
