@@ -102,6 +102,7 @@ Partial Public Class Frm_Appointment_Set
     ''' </summary>
     Public Sub Add_Appointment_Details()
         Try
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction
@@ -219,6 +220,7 @@ Partial Public Class Frm_Appointment_Set
         ' Clicks on the last row are ignored, matching the row excluded from the duration sum.
         If DG_Details.SelectedRows(0).Index <> DG_Details.RowCount - 1 Then
             Try
+                transaction = Nothing
                 If con.State = ConnectionState.Open Then con.Close()
                 con.Open()
                 ' The transaction is opened before the prompt. Answering No commits it empty and
@@ -294,6 +296,7 @@ Partial Public Class Frm_Appointment_Set
                 If ConfigurationManager.AppSettings.Get("Appointment_Loyalty_Feature") = "True" And Magnetic_Card_Swipe = "1" And CDate(Last_Session_Date) < Today Then 'Add fm customer, if the Last Session date is less that today (only one update per day)
                     Total_Sessions += 1
                     Try
+                        transaction = Nothing
                         If con2.State = ConnectionState.Open Then con2.Close()
                         con2.Open()
                         ' The shared transaction field is reused here for the con2 insert, which
@@ -320,9 +323,10 @@ Partial Public Class Frm_Appointment_Set
                         End If
                         If con2.State = ConnectionState.Open Then con2.Close()
                         Transaction_Failed = "1"
+                        Total_Sessions -= 1
                         Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
                     Finally
-                        If con.State = ConnectionState.Open Then con.Close()
+                        If con2.State = ConnectionState.Open Then con2.Close()
                     End Try
                     If Transaction_Failed = "0" Then
                         ' Resetting the swipe flag stops later services added in this same form
