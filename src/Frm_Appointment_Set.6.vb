@@ -20,6 +20,7 @@ Partial Public Class Frm_Appointment_Set
                 Exit Sub
             End If
             Try
+                transaction = Nothing
                 If Con.State = ConnectionState.Open Then
                     Con.Close()
                 End If
@@ -152,11 +153,11 @@ Partial Public Class Frm_Appointment_Set
                 If Transaction_Failed = "0" Then
                     B_Update_Click(Nothing, Nothing)
                 End If
-                ' The form closes whether checkout succeeded or failed. The outer catch silently
-                ' drops errors such as a failed Open.
+                ' The form closes whether checkout succeeded or failed. The outer catch reports
+                ' errors such as a failed Open.
                 Close()
             Catch ex As Exception
-
+                Cls_Other_Functions.LocalizedMsgBox("Operation Failed.")
             End Try
         End If
         ' The grid reloads after any CheckOut change except a declined confirmation.
@@ -196,8 +197,8 @@ Partial Public Class Frm_Appointment_Set
 
     ''' <summary>
     ''' Lookup is by description text, and the first matching row wins. If nothing matches, or Con
-    ''' is already open, the exception is swallowed and Service_ID and Service_Duration keep their
-    ''' previous values.
+    ''' is already open, the exception is swallowed and Service_ID and Service_Duration are
+    ''' cleared.
     ''' </summary>
     Private Sub CB_Services_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Services.SelectedIndexChanged
         Try
@@ -215,6 +216,8 @@ Partial Public Class Frm_Appointment_Set
             Service_ID = DG_TEMP.Item(0, 0).Value.ToString
             Service_Duration = DG_TEMP.Item(1, 0).Value.ToString
         Catch ex As Exception
+            Service_ID = Nothing
+            Service_Duration = Nothing
         End Try
     End Sub
 
@@ -228,7 +231,7 @@ Partial Public Class Frm_Appointment_Set
 
     ''' <summary>
     ''' Lookup is by room name, and the first matching row wins. On no match or an open Con, Room_ID
-    ''' and Room_Allowed_Reservations keep their previous values.
+    ''' is cleared and Room_Allowed_Reservations keeps its previous value.
     ''' </summary>
     Private Sub CB_Room_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Room.SelectedIndexChanged
         Try
@@ -246,6 +249,7 @@ Partial Public Class Frm_Appointment_Set
             Room_ID = DG_TEMP.Item(0, 0).Value.ToString
             Room_Allowed_Reservations = DG_TEMP.Item(1, 0).Value.ToString
         Catch ex As Exception
+            Room_ID = Nothing
         End Try
     End Sub
 
@@ -374,6 +378,7 @@ Partial Public Class Frm_Appointment_Set
         response = Cls_Other_Functions.LocalizedMsgBox(msg, style, title)
         If response = vbYes Then    ' User chose Yes.
             Try
+                transaction = Nothing
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
@@ -434,11 +439,18 @@ Partial Public Class Frm_Appointment_Set
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable()
-            con.Open()
+            Dim Opened_Here As Boolean = con.State <> ConnectionState.Open
+            If Opened_Here Then
+                con.Open()
+            Else
+                cmd.Transaction = transaction
+            End If
             cmd.CommandTimeout = 360
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt)
-            con.Close()
+            If Opened_Here Then
+                con.Close()
+            End If
             DG_TEMP.DataSource = dt
             ' Do...Loop Until runs the body at least once and stops when i reaches RowCount - 1.
             ' Example: RowCount 4 joins rows 0, 1 and 2 as "a,b,c". A read past the last row ends
@@ -466,11 +478,17 @@ Partial Public Class Frm_Appointment_Set
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim dt1 As New DataTable()
-                con.Open()
+                If Opened_Here Then
+                    con.Open()
+                Else
+                    cmd.Transaction = transaction
+                End If
                 cmd.CommandTimeout = 360
                 adp.SelectCommand.ExecuteNonQuery()
                 adp.Fill(dt1)
-                con.Close()
+                If Opened_Here Then
+                    con.Close()
+                End If
                 DG_TEMP.DataSource = dt1
                 ' MAX over an empty table returns NULL, which reads as "", so the first ID is "1".
                 ' Otherwise the ID is max + 1.
