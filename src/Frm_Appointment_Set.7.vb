@@ -7,6 +7,7 @@ Partial Public Class Frm_Appointment_Set
     Private Sub B_Confirm_Move_Click(sender As Object, e As EventArgs) Handles B_Confirm_Move.Click
         new_flag = 1
         Try
+            transaction = Nothing
             ' The form shares one connection, and Open throws on a connection that is already
             ' open.
             If con.State = ConnectionState.Open Then con.Close()
@@ -74,6 +75,7 @@ Partial Public Class Frm_Appointment_Set
             If con.State = ConnectionState.Open Then con.Close()
         End Try
         '---------------------'SAVE APPOINTMENT DETAILS----------------------------------------------
+        If Transaction_Failed = "1" Then Exit Sub
         If C_ID = "" Then
             MsgBox("Client Selection is mandatory")
             Exit Sub
@@ -86,6 +88,7 @@ Partial Public Class Frm_Appointment_Set
         End If
 
         Try
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction
@@ -132,13 +135,14 @@ Partial Public Class Frm_Appointment_Set
         End If
 
         '-----------------------------------------
-        If Not (Skip_Value = "1") Then
+        If Not (Skip_Value = "1") AndAlso Transaction_Failed = "0" Then
             ' A_ID points at the source appointment for the delete and for Clear_APT_Loader. It is
             ' switched back only on success, so after a failure it still holds the source id.
             NEW_A_ID = A_ID
             A_ID = Source_A_ID
 
             Try
+                transaction = Nothing
                 If con.State = ConnectionState.Open Then con.Close()
                 con.Open()
                 transaction = con.BeginTransaction
@@ -204,7 +208,7 @@ Partial Public Class Frm_Appointment_Set
             cmd.Parameters.AddWithValue("@Description", CB_Services.Text)
             adp = New SqlDataAdapter(cmd)
             Dim dt6 = New DataTable
-            ' If the connection is already open, Open throws and the empty catch hides the error.
+            ' If the connection is already open, Open throws and the catch hides the error.
             con.Open()
             cmd.CommandTimeout = 360
             adp.SelectCommand.ExecuteNonQuery()
@@ -212,11 +216,14 @@ Partial Public Class Frm_Appointment_Set
             con.Close()
             DG_TEMP.DataSource = dt6
             ' Only the first matching service is used. With no match the exception is swallowed,
-            ' and the previous Service_ID and Service_Duration stay as they were.
+            ' and Service_ID and Service_Duration are cleared.
             Service_ID = DG_TEMP.Item(0, 0).Value.ToString
             Service_Duration = DG_TEMP.Item(1, 0).Value.ToString
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            Service_ID = Nothing
+            Service_Duration = Nothing
         End Try
     End Sub
 
