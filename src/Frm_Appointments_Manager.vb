@@ -12,6 +12,8 @@ Public Class Frm_Appointments_Manager
     Public Property VisibleTime() As TimeOfDayInterval
     Public Property ShowWorkTimeOnly() As Boolean = True
 
+    Private boldAppointmentFont As Font
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
@@ -65,7 +67,10 @@ Public Class Frm_Appointments_Manager
 
 
         Dim info As AppointmentViewInfo = e.ViewInfo
-        info.Appearance.Font = New Font(info.Appearance.Font, FontStyle.Bold)
+        If boldAppointmentFont Is Nothing Then
+            boldAppointmentFont = New Font(info.Appearance.Font, FontStyle.Bold)
+        End If
+        info.Appearance.Font = boldAppointmentFont
 
 
         ' Back colour comes from the map row matching StatusId, and fore colour from the row
@@ -77,7 +82,9 @@ Public Class Frm_Appointments_Manager
             info.Appearance.Options.UseForeColor = True
             info.Appearance.Options.UseBackColor = True
             info.Appearance.BackColor = Drawing.ColorTranslator.FromHtml(r.BackColor)
-            info.Appearance.ForeColor = Drawing.ColorTranslator.FromHtml(r1.ForeColor)
+            If r1 IsNot Nothing Then
+                info.Appearance.ForeColor = Drawing.ColorTranslator.FromHtml(r1.ForeColor)
+            End If
         End If
 
     End Sub
@@ -121,7 +128,7 @@ Public Class Frm_Appointments_Manager
             For Each row In schedule
                 Dim start As String = row.Start_Time
                 Dim endTime As String = row.End_Time
-                Dim DayOff As Boolean = If(Not row.IsDay_OffNull() And row.Day_Off = 1, True, False)
+                Dim DayOff As Boolean = If(Not row.IsDay_OffNull() AndAlso row.Day_Off = 1, True, False)
                 If DayOff Then
                     ' A day off blocks only an interval that starts on this day. An interval that
                     ' began on an earlier day and runs into the day off is let through.
@@ -133,13 +140,12 @@ Public Class Frm_Appointments_Manager
                 End If
                 Dim timeDifference As New System.TimeSpan(Convert.ToDateTime(start).Hour, Convert.ToDateTime(start).Minute, 0)
                 Dim start_date As Date = dayStart.Add(timeDifference)
-                timeDifference = New System.TimeSpan(If(Convert.ToDateTime(endTime).Hour = 0, 12, Convert.ToDateTime(endTime).Hour), Convert.ToDateTime(endTime).Minute, 0)
-                Dim end_date As Date = start_date.Add(timeDifference)
+                timeDifference = New System.TimeSpan(Convert.ToDateTime(endTime).Hour, Convert.ToDateTime(endTime).Minute, 0)
+                Dim end_date As Date = dayStart.Add(timeDifference)
 
                 'FOR NEXT DAY TIMINGS 
-                If end_date.Day > start_date.Day Then
-                    timeDifference = New System.TimeSpan(-Convert.ToDateTime(start).Hour, -Convert.ToDateTime(start).Minute, 0)
-                    end_date = end_date.Add(timeDifference)
+                If end_date <= start_date Then
+                    end_date = end_date.AddDays(1)
                 End If
 
                 Dim therapist_available_interval As New TimeInterval(start_date, end_date)
@@ -186,18 +192,19 @@ Public Class Frm_Appointments_Manager
         ' when no hatch was drawn.
         e.Handled = True
 
-        ' The cell is hatched if the check fails for any day in the visible range, not only the
-        ' cell's own day.
+        ' The cell is hatched if the check fails for any day in the visible range that the
+        ' cell's interval overlaps.
         For i As Integer = 0 To span.Days - 1
             Dim dayStart As Date = first
             dayStart = dayStart.AddDays(i)
 
-            If Not IsIntervalAllowed(CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Interval, TimeInterval), dayStart, resource_) Then
+            If dayStart < viewInfoInterval.End AndAlso dayStart.AddDays(1) > viewInfoInterval.Start AndAlso Not IsIntervalAllowed(CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Interval, TimeInterval), dayStart, resource_) Then
                 drawHatch = True
                 Dim rect As New System.Drawing.Rectangle(CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Bounds.X, Integer), CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Bounds.Y, Integer), CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Bounds.Width, Integer), _
                 CType(TryCast(e.ObjectInfo, Drawing.SchedulerViewCellBase).Bounds.Height, Integer))
-                Dim HatchBrush As HatchBrush = New System.Drawing.Drawing2D.HatchBrush(System.Drawing.Drawing2D.HatchStyle.DiagonalCross, System.Drawing.Color.DarkGray, System.Drawing.Color.LightGray)
-                cell.Graphics.FillRectangle(HatchBrush, rect)
+                Using HatchBrush As HatchBrush = New System.Drawing.Drawing2D.HatchBrush(System.Drawing.Drawing2D.HatchStyle.DiagonalCross, System.Drawing.Color.DarkGray, System.Drawing.Color.LightGray)
+                    cell.Graphics.FillRectangle(HatchBrush, rect)
+                End Using
             End If
         Next
 
@@ -227,6 +234,7 @@ Public Class Frm_Appointments_Manager
                 If Status_Id = "3" Then
                     DevExpress.XtraEditors.XtraMessageBox.Show("Appointment Already Checked In. Move is not allowed.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.None)
                     e.Allow = False
+                    Return
                 End If
 
             End If
@@ -500,7 +508,7 @@ Public Class Frm_Appointments_Manager
         If dt.Rows.Count = 0 Then
             New_BULK_ID = "1"
         Else
-            New_BULK_ID = dt.Rows(0).ItemArray(0)
+            New_BULK_ID = dt.Rows(0).ItemArray(0).ToString()
             If New_BULK_ID = "" Then
                 New_BULK_ID = "1"
             Else
