@@ -529,7 +529,7 @@ Partial Class Frm_Appointments_Manager_Details
         '
         Me.CB_Extra_Therapist.BackColor = System.Drawing.Color.White
         resources.ApplyResources(Me.CB_Extra_Therapist, "CB_Extra_Therapist")
-        Me.CB_Extra_Therapist.ForeColor = System.Drawing.Color.White
+        Me.CB_Extra_Therapist.ForeColor = System.Drawing.Color.Black
         Me.CB_Extra_Therapist.FormattingEnabled = True
         Me.CB_Extra_Therapist.Name = "CB_Extra_Therapist"
         '
