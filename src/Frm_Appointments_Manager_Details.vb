@@ -568,7 +568,7 @@ Partial Public Class Frm_Appointments_Manager_Details
         Dim TotalPrice As Double = 0
         For Each Dg_Row As DataGridViewRow In DG.Rows
             total = total + Convert.ToInt32(Dg_Row.Cells("Duration").Value)
-            TotalPrice = TotalPrice + Convert.ToInt32(Dg_Row.Cells("Price").Value)
+            TotalPrice = TotalPrice + Convert.ToDouble(Dg_Row.Cells("Price").Value)
         Next
         Dim TotalDate As DateTime = startdate.AddMinutes(total)
         ToDate.DateTime = New DateTime(TotalDate.Year, TotalDate.Month, TotalDate.Day)
@@ -645,7 +645,7 @@ Partial Public Class Frm_Appointments_Manager_Details
             ' A session counts at most once per day and only after a card swipe. Clearing
             ' Magnetic_Card_Swipe below stops further services added in this form from counting
             ' again.
-            If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment_Loyalty_Feature") = "True" And Magnetic_Card_Swipe = "1" And Last_Session_Date < Today Then
+            If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment_Loyalty_Feature") = "True" And Magnetic_Card_Swipe = "1" And Last_Session_Date < Today And No_Internet <> "1" Then
                 Total_Sessions += 1
 
                 sql = " Insert into  Appointment_Loyalty_Details (Tenant,Employee,Client,Client_Code,Entry_Date,Count_Sessions)
@@ -822,6 +822,16 @@ Partial Public Class Frm_Appointments_Manager_Details
         Appointment_DetailsTableAdapter.Fill(Me.DataSet1.Appointment_Details)
         AppointmentTableAdapter.Fill(m_dataset.Appointment)
         Appointment_DetailsTableAdapter.Fill(m_dataset.Appointment_Details)
+        ' Rows just inserted take their stored IDs so a later save does not insert them again.
+        For Each item As DataGridViewRow In DG.Rows
+            If String.IsNullOrEmpty(item.Cells("ID").Value) Then
+                Dim row As DataGridViewRow = item
+                Dim saved = m_dataset.Appointment_Details.Where(Function(x) x.A_ID = m_AID AndAlso CStr(x.Service_ID) = CStr(row.Cells("SID").Value) AndAlso Not DG.Rows.Cast(Of DataGridViewRow)().Any(Function(r) CStr(r.Cells("ID").Value) = CStr(x.ID))).OrderByDescending(Function(x) x.ID).FirstOrDefault()
+                If saved IsNot Nothing Then
+                    row.Cells("ID").Value = CStr(saved.ID)
+                End If
+            End If
+        Next
 
         ' Only the status updates below run inside this transaction. The appointment and detail
         ' rows written above are already stored and stay if it rolls back.
@@ -1039,7 +1049,7 @@ Partial Public Class Frm_Appointments_Manager_Details
             ' OK.
             DialogResult = DialogResult.Abort
 
-            If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment Cancellation Send SMS") = "True" Then
+            If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment Cancellation Send SMS") = "True" And CB_Status.Text = "Cancelled" Then
                 Call Send_Cancellation_SMS()
             Else
                 CB_Cancellation_Reason.Text = ""
@@ -1154,6 +1164,9 @@ Partial Public Class Frm_Appointments_Manager_Details
                 End If
             End If
         Catch
+            If con2 IsNot Nothing Then
+                con2.Close()
+            End If
             ' Any failure in this method lands here and sets No_Internet, including a failed cloud
             ' connection or a counter setting that is not a number.
             Cls_Other_Functions.LocalizedMsgBox(
