@@ -24,10 +24,13 @@ Public Class Frm_Bulk_SMS_Birthday_New
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt1 As DataTable = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt1)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt1)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt1
 
         ' Any error while reading ends the loop silently and keeps the entries already added.
@@ -59,10 +62,13 @@ Public Class Frm_Bulk_SMS_Birthday_New
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim dt As DataTable = New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Temp.DataSource = dt
             Bulk_ID = DG_Temp.Item(0, 0).Value.ToString
             If Bulk_ID = "" Then
