@@ -73,7 +73,7 @@ Public Class Frm_Bulk_SMS_Call_Log
         con.Close()
         DG_Temp.DataSource = dt4
         Dim cnt As String = DG_Temp.RowCount - 1
-        Dim i As Int16 = 0
+        Dim i As Integer = 0
         ' The grid keeps a blank new-row placeholder as its last row, so stopping at Count - 1
         ' reads only real numbers.
         Do While i < DG_Temp.Rows.Count - 1
@@ -337,6 +337,7 @@ skip_No:
             Mob = "961" + Mob
         Else
             Cls_Other_Functions.LocalizedMsgBox("Invalid Mobile Number entered")
+            Exit Sub
         End If
 
         Mobiles_String = Mob
@@ -345,6 +346,7 @@ skip_No:
         ' Unlike Load_Grid, this does not clear Z_Bulk_SMS first, so rows from earlier runs stay.
         If Mobiles_String <> "" Then
             Dim val As String = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobiles_String, T_SMS_Body.Text, CB_Sender_ID.Text)
+            Mobiles_String = ""
             Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed")
             sql = "select Count(*) from Bulk_SMS_Details where  Bulk_ID=@Bulk_ID"
             cmd = New SqlCommand(sql, con)
@@ -373,18 +375,21 @@ skip_No:
             Do
 
                 con.Open()
-                Using Insert_Line As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) VALUES(@val1, @val2,@val3, @val4,@val5, @val6,@val7,@val8)", con)
-                    Insert_Line.Parameters.AddWithValue("@val1", Total)
-                    Insert_Line.Parameters.AddWithValue("@val2", DG.Item(1, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val3", DG.Item(2, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val4", DG.Item(3, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val5", DG.Item(4, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val6", DG.Item(5, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val7", DG.Item(6, i).Value.ToString)
-                    Insert_Line.Parameters.AddWithValue("@val8", DG.Item(7, i).Value.ToString)
-                    Insert_Line.ExecuteNonQuery()
-                End Using
-                con.Close()
+                Try
+                    Using Insert_Line As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) VALUES(@val1, @val2,@val3, @val4,@val5, @val6,@val7,@val8)", con)
+                        Insert_Line.Parameters.AddWithValue("@val1", Total)
+                        Insert_Line.Parameters.AddWithValue("@val2", DG.Item(1, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val3", DG.Item(2, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val4", DG.Item(3, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val5", DG.Item(4, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val6", DG.Item(5, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val7", DG.Item(6, i).Value.ToString)
+                        Insert_Line.Parameters.AddWithValue("@val8", DG.Item(7, i).Value.ToString)
+                        Insert_Line.ExecuteNonQuery()
+                    End Using
+                Finally
+                    con.Close()
+                End Try
 
                 i = i + 1
             Loop Until i = DG.Rows.Count - 1
