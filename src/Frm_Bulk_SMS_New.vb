@@ -83,7 +83,7 @@ Public Class Frm_Bulk_SMS_New
         con.Close()
         DG_Temp.DataSource = DT_Customers
 
-        Dim i As Int16
+        Dim i As Integer
         i = 0
         ' The grid keeps its default empty new-row at the end, so the last row is left out.
         ' Batches are cut every ten rows read, including skipped ones, so a batch can carry fewer
@@ -373,6 +373,7 @@ Skip_Number:
 
             Cls_Other_Functions.LocalizedMsgBox("SMS Sending in progress...Please wait until page is closed")
             T_Test_Mobile.Clear()
+            Mobiles_String = ""
         End If
 
     End Sub
