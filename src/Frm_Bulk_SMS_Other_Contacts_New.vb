@@ -55,9 +55,10 @@ Public Class Frm_Bulk_SMS_Other_Contacts_New
         Dim Tot As String
         Dim RC As String
         RC = DG_Temp.RowCount - 1
-        Dim k As Int16
+        Dim k As Integer
         k = 0
-        Do
+        Mobiles_String = ""
+        Do Until k >= DG_Temp.Rows.Count - 1
             Mob = DG_Temp.Item(0, k).Value.ToString.Trim
             ' Only two 8-character forms are sent. For "03123456", the leading 0 is dropped and
             ' 961 is added, giving "9613123456". For "71123456", 961 is added in front, giving
@@ -82,7 +83,7 @@ skip0:
                 Tot = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobiles_String, T_SMS_Body.Text, CB_Sender_ID.Text)
                 Mobiles_String = ""
             End If
-        Loop Until k = DG_Temp.Rows.Count - 1
+        Loop
         ' This sends whatever is left after the last full batch of 100.
         If Mobiles_String <> "" Then
             Tot = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobiles_String, T_SMS_Body.Text, CB_Sender_ID.Text)
@@ -93,7 +94,7 @@ skip0:
         Try
             Load_Grid()
         Catch
-
+            con.Close()
         End Try
         Me.Close()
     End Sub
@@ -131,7 +132,7 @@ skip0:
         con.Close()
         DG.DataSource = dtp
         DG.Columns(0).Visible = False
-        Dim i As Int16
+        Dim i As Integer
         i = 0
         Do
             con.Open()
