@@ -109,10 +109,9 @@ Public Class Frm_Bulk_SMS_Personalised_New
         con.Close()
         DG_Temp.DataSource = dt1
 
-        ' An Int16 counter limits a run to 32767 clients.
-        Dim x As Int16 = 0
+        Dim x As Integer = 0
         With DG_Temp
-            Do
+            Do While x < DG_Temp.Rows.Count - 1
                 Mob = .Item(0, x).Value.ToString().Trim()
                 ' Local numbers become 961 plus the number without its leading 0; for example,
                 ' 03123456 becomes 9613123456.
@@ -172,7 +171,7 @@ Done:
                 ' The grid keeps a blank new-row at the end, so the loop stops at Rows.Count - 1
                 ' and skips it.
                 x += 1
-            Loop Until x = DG_Temp.Rows.Count - 1
+            Loop
         End With
         MsgBox("SMS Sending Process Finalized, Report will be populated Shortly")
         Load_Grid()
@@ -212,10 +211,10 @@ Done:
         con.Close()
         DG.DataSource = dt3
         DG.Columns(0).Visible = False
-        Dim X As Int16 = 0
+        Dim X As Integer = 0
         Dim dt2 As DataTable
         With DG
-            Do
+            Do While X < DG.Rows.Count - 1
 
                 con.Open()
                 Using command As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) VALUES(@val1, @val2,@val3, @val4,@val5, @val6,@val7,@val8)", con)
@@ -235,7 +234,7 @@ Done:
                 con.Close()
 
                 X += 1
-            Loop Until X = DG.Rows.Count - 1
+            Loop
         End With
 
         sql = "select * from Bulk_SMS_Details where  id='0'"
