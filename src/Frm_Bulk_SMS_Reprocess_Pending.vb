@@ -36,8 +36,8 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
     End Sub
 
     Sub Count_Pending()
-        ' Only 'R0' rows are counted, while the grid also lists status '0'. The label is set only
-        ' when the form loads.
+        ' Only 'R0' rows are counted, while the grid also lists status '0'. The label is set when
+        ' the form loads and whenever the grid is reloaded.
         sql = "select count(ID) FROM Bulk_SMS_Failure where Status='R0' "
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
@@ -68,6 +68,7 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
         ' Column 0 is the designer's Cancel button column, so the query's columns start at index
         ' 1: ID = 1, Mobile = 4, Body = 5, Sender_ID = 6, Status = 7.
         DG.Columns.Item(1).Visible = False
+        Count_Pending()
 
 
     End Sub
@@ -98,7 +99,10 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                 Call B_Load_Details_Click(Nothing, Nothing)
             End If
 
-        Catch : End Try
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox("The SMS was not cancelled: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
     Private Sub B_Cancel_Click(sender As Object, e As EventArgs) Handles B_Cancel.Click
         Try
@@ -113,7 +117,7 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                 Dim i As Integer = 0
                 ' All rows cancelled in one click share this one timestamp.
                 Dim Entry_Date As String = Now
-                Do
+                Do While i < DG.RowCount - 1
                     sql = " update Bulk_SMS_Failure set status ='2',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
                     cmd = New SqlClient.SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
@@ -123,12 +127,15 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                     cmd.ExecuteNonQuery()
                     con.Close()
                     i += 1
-                Loop Until i = DG.RowCount - 1
+                Loop
 
                 Call B_Load_Details_Click(Nothing, Nothing)
             End If
 
-        Catch : End Try
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox("Cancellation stopped before all SMS were cancelled: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     Sub Send_SMS_To_Client()
@@ -153,7 +160,7 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
         Try
             Dim i As Integer = 0
             Entry_Date = Now
-            Do
+            Do While i < DG.RowCount - 1
                 Mobile = DG.Item(4, i).Value.ToString
                 message_Body = DG.Item(5, i).Value.ToString
                 Sender_ID = DG.Item(6, i).Value.ToString
@@ -176,10 +183,13 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                 con.Close()
 
                 i += 1
-            Loop Until i = DG.RowCount - 1
+            Loop
 
             Call B_Load_Details_Click(Nothing, Nothing)
-        Catch : End Try
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox("Sending stopped; the remaining SMS were not processed: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
 
 
     End Sub
