@@ -85,8 +85,10 @@ Sender_ID_loop:
         DG.DataSource = dt
         DG.Columns(0).Visible = False
         Dim j As Int16 = 0
+        If DG.Rows.Count - 1 <= 0 Then GoTo Bulk_SMS_Done
 Bulk_SMS_Loop:
         con.Open()
+        Try
         Using command As New SqlCommand("INSERT INTO Z_Bulk_SMS (Total,Bulk_ID, Trasaction_Date, Sender_ID, Mobile_Number, SMS_Body, Response_Code, Status) VALUES(@val1, @val2,@val3, @val4,@val5, @val6,@val7,@val8)", con)
             command.Parameters.AddWithValue("@val1", Total_SMS)
             ' Columns are read by position 1 to 7, so this depends on the column order of
@@ -101,10 +103,13 @@ Bulk_SMS_Loop:
             command.ExecuteNonQuery()
 
         End Using
+        Finally
         con.Close()
+        End Try
         j = j + 1
         ' This stops before the new-row placeholder, the same way as the sender loop.
         If j <> DG.Rows.Count - 1 Then GoTo Bulk_SMS_Loop
+Bulk_SMS_Done:
 
         sql = "select * from Bulk_SMS_Details where  id='0'"
         cmd = New SqlCommand(sql, con)
@@ -231,15 +236,15 @@ Bulk_SMS_Loop:
 
         Dim Response_Code As String
         If CB_SMS_Client_Name.Checked Then
-            ' Setting the box fires TextChanged while the name box is checked, so the greeted text
-            ' is cut to 120 characters before it is sent.
-            T_SMS_Body.Text = "Dear " + T_Name.Text + ", " + T_SMS_Body.Text
+            ' The greeted text is kept apart from the box, so the 120-character trim in
+            ' TextChanged does not apply to it.
+            Dim Greeted_Body As String = "Dear " + T_Name.Text + ", " + T_SMS_Body.Text
             ' The "961" prefix alone picks the local send routine. A number typed with "961"
             ' already in it also goes through FnSendSMSType3.
             If Mob.StartsWith("961") Then
-                Response_Code = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mob, T_SMS_Body.Text, CB_Sender_ID.Text)
+                Response_Code = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mob, Greeted_Body, CB_Sender_ID.Text)
             Else
-                Response_Code = Cls_Send_SMS_Broadnet.FnSendSMSType3_Int(Bulk_ID, Mob, T_SMS_Body.Text, CB_Sender_ID.Text)
+                Response_Code = Cls_Send_SMS_Broadnet.FnSendSMSType3_Int(Bulk_ID, Mob, Greeted_Body, CB_Sender_ID.Text)
             End If
 
         Else
