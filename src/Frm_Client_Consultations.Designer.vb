@@ -628,7 +628,7 @@ Partial Class Frm_Client_Consultations
         '
         Me.CB_Hair_Replacement.BackColor = System.Drawing.Color.White
         Me.CB_Hair_Replacement.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Hair_Replacement.ForeColor = System.Drawing.Color.White
+        Me.CB_Hair_Replacement.ForeColor = System.Drawing.Color.Black
         Me.CB_Hair_Replacement.FormattingEnabled = True
         Me.CB_Hair_Replacement.Items.AddRange(New Object() {"Evmeria Exclusive", "Evmeria VIP", "Evmeria Elite", "Stars Program"})
         Me.CB_Hair_Replacement.Location = New System.Drawing.Point(118, 143)
@@ -681,7 +681,7 @@ Partial Class Frm_Client_Consultations
         '
         Me.CB_Result_Hair_Condition.BackColor = System.Drawing.Color.White
         Me.CB_Result_Hair_Condition.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Result_Hair_Condition.ForeColor = System.Drawing.Color.White
+        Me.CB_Result_Hair_Condition.ForeColor = System.Drawing.Color.Black
         Me.CB_Result_Hair_Condition.FormattingEnabled = True
         Me.CB_Result_Hair_Condition.Items.AddRange(New Object() {"Good", "Average", "Poor"})
         Me.CB_Result_Hair_Condition.Location = New System.Drawing.Point(724, 112)
@@ -752,7 +752,7 @@ Partial Class Frm_Client_Consultations
         '
         Me.CB_Result_Treatment.BackColor = System.Drawing.Color.White
         Me.CB_Result_Treatment.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Result_Treatment.ForeColor = System.Drawing.Color.White
+        Me.CB_Result_Treatment.ForeColor = System.Drawing.Color.Black
         Me.CB_Result_Treatment.FormattingEnabled = True
         Me.CB_Result_Treatment.Items.AddRange(New Object() {"Dandruff", "Alopecia", "Weak Hair Follicles", "Greasy Hair", "Oily Hair", "Falling Hair"})
         Me.CB_Result_Treatment.Location = New System.Drawing.Point(118, 98)
