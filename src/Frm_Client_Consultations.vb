@@ -32,41 +32,50 @@ Public Class Frm_Client_Consultations
     Dim OpenFileDialog1 As New OpenFileDialog
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
-            ' The path and name are assigned before the image is loaded. If the load fails they
-            ' stay set, and the next save will still store them.
+            ' The image is loaded before the path and name are assigned. If the load fails they
+            ' keep their earlier values.
+            Dim img As Image = Load_Image(OpenFileDialog1.FileName)
             Directory2 = OpenFileDialog1.FileName
             File_Name2 = OpenFileDialog1.SafeFileName
-            PB_Gallery2.BackgroundImage =
-                Image.FromFile(Directory2)
+            Release_Image(PB_Gallery2)
+            PB_Gallery2.BackgroundImage = img
             PB_Gallery2.BackgroundImageLayout = ImageLayout.Stretch
         Catch
         End Try
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
+            Dim img As Image = Load_Image(OpenFileDialog1.FileName)
             Directory3 = OpenFileDialog1.FileName
             File_Name3 = OpenFileDialog1.SafeFileName
-            PB_Gallery3.BackgroundImage =
-                Image.FromFile(Directory3)
+            Release_Image(PB_Gallery3)
+            PB_Gallery3.BackgroundImage = img
             PB_Gallery3.BackgroundImageLayout = ImageLayout.Stretch
         Catch
         End Try
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
+            Dim img As Image = Load_Image(OpenFileDialog1.FileName)
             Directory4 = OpenFileDialog1.FileName
             File_Name4 = OpenFileDialog1.SafeFileName
-            PB_Gallery4.BackgroundImage =
-                Image.FromFile(Directory4)
+            Release_Image(PB_Gallery4)
+            PB_Gallery4.BackgroundImage = img
             PB_Gallery4.BackgroundImageLayout = ImageLayout.Stretch
         Catch
         End Try
@@ -120,8 +129,11 @@ Public Class Frm_Client_Consultations
         cmd.Parameters.Add("@Directory3", SqlDbType.NVarChar).Value = Directory3
         cmd.Parameters.Add("@Directory4", SqlDbType.NVarChar).Value = Directory4
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The row is already written at this point. Each slot's copy is wrapped on its own, so a
         ' failure in one slot does not stop the others and does not undo the insert.
         Try
@@ -146,10 +158,10 @@ Public Class Frm_Client_Consultations
     End Sub
 
     Sub Print_Consultation()
-        PB_Gallery1.BackgroundImage = Nothing
-        PB_Gallery2.BackgroundImage = Nothing
-        PB_Gallery3.BackgroundImage = Nothing
-        PB_Gallery4.BackgroundImage = Nothing
+        Release_Image(PB_Gallery1)
+        Release_Image(PB_Gallery2)
+        Release_Image(PB_Gallery3)
+        Release_Image(PB_Gallery4)
 
         ' The print form finds the consultation by its reference number.
         Frm_Print_Client_Consultations.Reference_Number = T_Ref_Number.Text
@@ -217,28 +229,31 @@ Public Class Frm_Client_Consultations
         CB_Hair_Replacement.Text = dt.Rows(0).ItemArray(14).ToString
         T_Result_Session_Required2.Text = dt.Rows(0).ItemArray(15).ToString
 
-        If File_Name1 <> "" Then
-            ' Only a non-empty file name triggers a load. If the stored path no longer exists,
-            ' Image.FromFile throws, and that error is not caught here.
-            PB_Gallery1.BackgroundImage = Image.FromFile(Directory1)
+        If File_Name1 <> "" AndAlso File.Exists(Directory1) Then
+            ' Only a non-empty file name whose stored path still exists triggers a load.
+            Release_Image(PB_Gallery1)
+            PB_Gallery1.BackgroundImage = Load_Image(Directory1)
         Else
-            PB_Gallery1.BackgroundImage = Nothing
+            Release_Image(PB_Gallery1)
         End If
-        If File_Name2 <> "" Then
-            PB_Gallery2.BackgroundImage = Image.FromFile(Directory2)
+        If File_Name2 <> "" AndAlso File.Exists(Directory2) Then
+            Release_Image(PB_Gallery2)
+            PB_Gallery2.BackgroundImage = Load_Image(Directory2)
         Else
-            PB_Gallery2.BackgroundImage = Nothing
+            Release_Image(PB_Gallery2)
         End If
-        If File_Name3 <> "" Then
-            PB_Gallery3.BackgroundImage = Image.FromFile(Directory3)
+        If File_Name3 <> "" AndAlso File.Exists(Directory3) Then
+            Release_Image(PB_Gallery3)
+            PB_Gallery3.BackgroundImage = Load_Image(Directory3)
         Else
-            PB_Gallery3.BackgroundImage = Nothing
+            Release_Image(PB_Gallery3)
         End If
 
-        If File_Name4 <> "" Then
-            PB_Gallery4.BackgroundImage = Image.FromFile(Directory4)
+        If File_Name4 <> "" AndAlso File.Exists(Directory4) Then
+            Release_Image(PB_Gallery4)
+            PB_Gallery4.BackgroundImage = Load_Image(Directory4)
         Else
-            PB_Gallery4.BackgroundImage = Nothing
+            Release_Image(PB_Gallery4)
         End If
     End Sub
     Private Sub B_Back_Click(sender As Object, e As EventArgs) Handles B_Back.Click
@@ -290,13 +305,16 @@ Public Class Frm_Client_Consultations
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
         Try
+            Dim img As Image = Load_Image(OpenFileDialog1.FileName)
             Directory1 = OpenFileDialog1.FileName
             File_Name1 = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage =
-                Image.FromFile(Directory1)
+            Release_Image(PB_Gallery1)
+            PB_Gallery1.BackgroundImage = img
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
         Catch
         End Try
@@ -367,7 +385,7 @@ Public Class Frm_Client_Consultations
             ' The slot folder is emptied first so that it holds only the image being saved. Errors
             ' during the clearing are ignored.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Consultation_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.AllDialogs, RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
             Next
         Catch
         End Try
@@ -389,7 +407,7 @@ Public Class Frm_Client_Consultations
         'CLEAR FOLDER
         Try
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Consultation_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.AllDialogs, RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
             Next
         Catch
         End Try
@@ -412,7 +430,7 @@ Public Class Frm_Client_Consultations
         'CLEAR FOLDER
         Try
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Consultation_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.AllDialogs, RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
             Next
         Catch
         End Try
@@ -435,7 +453,7 @@ Public Class Frm_Client_Consultations
         'CLEAR FOLDER
         Try
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Consultation_Directory, "*.*")
-                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.AllDialogs, RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(foundFile, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
             Next
         Catch
         End Try
@@ -492,6 +510,9 @@ Public Class Frm_Client_Consultations
             ' prefix, or the maximum does not convert to an integer, the conversion throws and
             ' numbering starts at 101.
             Next_Ref = CStr(CInt(DG_Temp.Item(0, 0).Value.ToString) + 1)
+        Catch ex As SqlException
+            con.Close()
+            Throw
         Catch
             Next_Ref = "101"
             con.Close()
@@ -504,16 +525,30 @@ Public Class Frm_Client_Consultations
         T_Consultant_Name.Clear()
         T_Result_Comments.Clear()
         T_Result_Session_Required.Clear()
+        T_Result_Session_Required2.Clear()
 
         CB_Result_Hair_Condition.Text = ""
         CB_Result_Treatment.Text = ""
+        CB_Hair_Replacement.Text = ""
 
 
-        PB_Gallery1.BackgroundImage = Nothing
-        PB_Gallery2.BackgroundImage = Nothing
-        PB_Gallery3.BackgroundImage = Nothing
-        PB_Gallery4.BackgroundImage = Nothing
+        Release_Image(PB_Gallery1)
+        Release_Image(PB_Gallery2)
+        Release_Image(PB_Gallery3)
+        Release_Image(PB_Gallery4)
 
+    End Sub
+
+    Private Function Load_Image(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
+
+    Private Sub Release_Image(pb As PictureBox)
+        Dim old As Image = pb.BackgroundImage
+        pb.BackgroundImage = Nothing
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
 
