@@ -30,8 +30,11 @@ Public Class Frm_Client_Medical_Summary
         cmd.Parameters.Add("@Note4", SqlDbType.NVarChar).Value = T_Note4.Text
         cmd.Parameters.Add("@CID", SqlDbType.NVarChar).Value = T_ID.Text
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         MsgBox("Client Details successfully Saved")
         Me.Close()
     End Sub
