@@ -102,7 +102,7 @@ Public Class Frm_Clients_List
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         ' The last grid row is the empty new-row placeholder, so it is never offered for deletion.
-        If DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
+        If e.ColumnIndex = 0 AndAlso DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
             Dim result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete this client ?", 276, "Confirm Delete !")
             If result = MsgBoxResult.Yes Then
                 ' Rows are only flagged, not removed; Load_Details filters on delete_flag='0', so
@@ -114,8 +114,11 @@ Public Class Frm_Clients_List
                 ' Index 1 is the hidden ID column, not the first bound column shown.
                 cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 Cls_Other_Functions.LocalizedMsgBox("Client Successfully Deleted")
 
@@ -150,15 +153,18 @@ Public Class Frm_Clients_List
         cmd.Parameters.AddWithValue("@Mobile", T_Mobile.Text)
         cmd.Parameters.AddWithValue("@Active_Date", CStr(Now))
         cmd.Parameters.AddWithValue("@Remarks", T_Remarks.Text)
-        ' bday_flag stays Nothing until the check box changes once, so the first add can store ""
-        ' rather than "0".
-        cmd.Parameters.AddWithValue("@Bday_Flag", If(bday_flag, ""))
+        ' bday_flag stays Nothing until the check box changes once, so the first add reads the
+        ' check box directly.
+        cmd.Parameters.AddWithValue("@Bday_Flag", If(bday_flag, If(CB_Birthday.Checked, "1", "0")))
         ' The picker's date is sent even when Birthday is unchecked; only Bday_Flag records
         ' whether it was chosen.
         cmd.Parameters.AddWithValue("@Bday_Date", DTP_DOB.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         Cls_Other_Functions.LocalizedMsgBox("Successfully Added")
 
