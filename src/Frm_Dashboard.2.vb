@@ -152,9 +152,12 @@ Partial Public Class Frm_Dashboard
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' Reset first so that an empty result shows 0 rather than the previous total.
         T_Money_Transfers.Text = "0"
         ' Do...Loop Until tests only after the first pass, so this guard keeps an empty table from
@@ -162,7 +165,7 @@ Partial Public Class Frm_Dashboard
         If dt.Rows.Count <> 0 Then
             Dim x As Int16 = 0
             Do
-                T_Money_Transfers.Text = T_Money_Transfers.Text - dt.Rows(x).ItemArray(0).ToString
+                T_Money_Transfers.Text = CDbl(T_Money_Transfers.Text) + CDbl(dt.Rows(x).ItemArray(0).ToString)
                 x = x + 1
             Loop Until x = dt.Rows.Count
         End If
