@@ -163,10 +163,13 @@ and o.delete_Flag='0'  and od.O_ID=o.O_ID and  Od.O_Date between '" & DTP_From.T
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
         T_Sales_Gross_Sales.Text = DG_Temp.Item(0, 0).Value.ToString
         T_Sales_Discounts.Text = DG_Temp.Item(1, 0).Value.ToString
@@ -341,6 +344,7 @@ and o.delete_Flag='0'  and od.O_ID=o.O_ID and  Od.O_Date between '" & DTP_From.T
         If DG_Temp.Item(0, 0).Value.ToString = "" Or DG_Temp.Item(0, 0).Value.ToString = "0" Then
 
         Else
+            If T_Total_LBP_Cash.Text = "" Then T_Total_LBP_Cash.Text = "0"
             T_Total_LBP_Cash.Text = CDbl(T_Total_LBP_Cash.Text) + CDbl(DG_Temp.Item(0, 0).Value.ToString)
 
         End If
@@ -412,7 +416,8 @@ and o.delete_Flag='0'  and od.O_ID=o.O_ID and  Od.O_Date between '" & DTP_From.T
         DG_Temp.DataSource = dt
         T_S_DR.Text = DG_Temp.Item(0, 0).Value.ToString
         T_S_DR.Text = Format(T_S_DR.Text, "Standard")
-        sql = " Select sum(CREDIT) from adjustments where ref='Account' and 
+        ' Supplier credits come from supplier adjustments (ref 'Account') and credit notes (ref 'Supplier').
+        sql = " Select sum(CREDIT) from adjustments where ref in ('Supplier','Account') and 
             entry_date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_TO.Text & " 11:59:59 PM'"
         If CB_Warehouse.Text <> "" Then
             sql += " and Warehouse=@Warehouse "
