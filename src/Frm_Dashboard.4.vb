@@ -206,6 +206,7 @@ Partial Public Class Frm_Dashboard
             T_Total_Cost.Text = CDbl(T_Total_Cost.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
 
         Catch
+            con.Close()
         End Try
         Try
             ' If T_Sales_After_Returns is not numeric, this block is skipped and the revenue and
@@ -217,7 +218,7 @@ Partial Public Class Frm_Dashboard
             T_Revenues.Text = Format(T_Revenues.Text, "Standard")
             ' With revenue 250 and sales 1000 this gives 25. The / operator divides as Double, so
             ' a zero sales total yields Infinity or NaN rather than an exception.
-            T_Revenue_Percentage.Text = (CInt(T_Revenues.Text) / (CInt(T_Sales_After_Returns.Text))) * 100
+            T_Revenue_Percentage.Text = (CDbl(T_Revenues.Text) / (CDbl(T_Sales_After_Returns.Text))) * 100
             T_Revenue_Percentage.Text = Format(T_Revenue_Percentage.Text, "Standard")
 
         Catch
