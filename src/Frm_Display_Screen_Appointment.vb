@@ -50,7 +50,7 @@ Public Class Frm_Display_Screen_Appointment
             L_FREE.Text = "FREE SESSION   جلسة مجانية"
             L_FREE.Visible = True
         Else
-            L_FREE.Visible = True
+            L_FREE.Visible = Frm_Appointment_Set.L_Free_Session.Visible
             If Frm_Appointment_Set.L_Free_Session.Text <> "Client Is Eligible for a Free Session" Then
                 L_FREE.Text = Frm_Appointment_Set.L_Free_Session.Text
             End If
