@@ -32,11 +32,14 @@ Public Class Frm_End_Day_Management
         adp = New SqlDataAdapter(cmd)
         Dim data As New DataTable
         con.Open()
-        ' ExecuteNonQuery runs the select once and discards the result; Fill then runs it again to
-        ' load the table.
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(data)
-        con.Close()
+        Try
+            ' ExecuteNonQuery runs the select once and discards the result; Fill then runs it again to
+            ' load the table.
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(data)
+        Finally
+            con.Close()
+        End Try
         ' The grid is hidden; it only holds the rows the writer loop reads below.
         DG_Temp.DataSource = data
         ' This local hides the field of the same name. The path comes from "Export_CSV_Directory",
@@ -61,31 +64,33 @@ Public Class Frm_End_Day_Management
         End Try
         Dim Line As String = ""
 
-        Dim vWriter As StreamWriter
+        Dim vWriter As StreamWriter = Nothing
         Try
             vWriter = File.AppendText(FILE_NAME)
             If File.Exists(FILE_NAME) Then
                 Dim i As Integer = 0
-                Do
+                Do While i < DG_Temp.RowCount - 1
                     vWriter.Write(DG_Temp.Item(0, i).Value.ToString & ",")
                     vWriter.Write(DG_Temp.Item(1, i).Value.ToString)
                     vWriter.Write(System.Environment.NewLine)
                     i = i + 1
-                Loop Until i = DG_Temp.RowCount - 1
+                Loop
             End If
             vWriter.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+        Finally
+            If vWriter IsNot Nothing Then vWriter.Close()
         End Try
     End Sub
     ''' <summary>
     ''' RESEND EMAIL. Frm_Main is pointed at the picked day so the report forms opened below read
-    ''' it. Only the order ID is put back afterwards; T_Operation_Day keeps the picked day.
+    ''' it. The order ID and T_Operation_Day are put back afterwards.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim current_date As String
         Dim Current_ID As String
-        current_date = DTP_Operation_Day.Text
+        current_date = Frm_Main.T_Operation_Day.Text
         Current_ID = Frm_Main.T_Operation_Day_Order_ID.Text
         Frm_Main.T_Operation_Day.Text = DTP_Operation_Day.Text
         Frm_Main.T_Operation_Day_Order_ID.Text = "1"
@@ -124,11 +129,12 @@ Public Class Frm_End_Day_Management
                 Frm_Reports_Email_Sales_Details.Receiver_Email = "EMAIL REPORT DETAILS Management"
                 Show_Report(Frm_Reports_Email_Sales_Details)
             End If
-            DTP_Operation_Day.Text = current_date
+            Frm_Main.T_Operation_Day.Text = current_date
             Frm_Main.T_Operation_Day_Order_ID.Text = Current_ID
-        Catch
-            DTP_Operation_Day.Text = current_date
+        Catch ex As Exception
+            Frm_Main.T_Operation_Day.Text = current_date
             Frm_Main.T_Operation_Day_Order_ID.Text = Current_ID
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -546,9 +552,9 @@ and sc.operation_Day=@Operation_Day "
             Total_Sales = Format(Total_Sales, "Standard")
 
             If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
-                ' Under Multiply this adds LBP to USD times the rate, the reverse of Send_SMS, so
-                ' the result is in LBP. With USD 10, LBP 3 and rate 2 it gives 23.
-                sql = " select sum(Amount_LBP)+sum(Amount_USD)*@LBP_Rate  from Expenses  " &
+                ' Under Multiply this adds USD to LBP times the rate, as in Send_SMS. With USD 10,
+                ' LBP 3 and rate 2 it gives 16.
+                sql = " select sum(Amount_USD)+sum(Amount_LBP)*@LBP_Rate  from Expenses  " &
               " where   operation_Day=@Operation_Day " &
               " and delete_flag ='0'"
             ElseIf ConfigurationManager.AppSettings.Get("Currency Control") = "Divide" Then
