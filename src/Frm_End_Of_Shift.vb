@@ -43,9 +43,11 @@ Public Class Frm_End_Of_Shift
             cmd.Parameters.AddWithValue("@Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text.ToString.ToUpper)
             cmd.Parameters.AddWithValue("@Shift_ID", Frm_Main.T_Shift_ID.Text.ToString.ToUpper)
             con.Open()
-
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             Cls_Other_Functions.LocalizedMsgBox("END OF Shift Successfully Done!")
 
