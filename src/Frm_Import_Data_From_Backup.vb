@@ -101,6 +101,11 @@ Public Class Frm_Import_Data_From_Backup
                 If service.Status = ServiceControllerStatus.Running Then
                     Exit While
                 End If
+                ' Stopped again after Start: the service did not start, so the import failed.
+                If service.Status = ServiceControllerStatus.Stopped Then
+                    Cls_Other_Functions.LocalizedMsgBox("Backup Import Failed - Retry Again")
+                    Exit Sub
+                End If
                 service.Refresh()
             End While
             Catch
@@ -108,7 +113,17 @@ Public Class Frm_Import_Data_From_Backup
             Cls_Other_Functions.LocalizedMsgBox("Backup Import succeeded")
             Me.Close()
         Catch ex As Exception
+            Try
+                service.Refresh()
+                If service.Status = ServiceControllerStatus.Stopped Then
+                    service.Start()
+                End If
+            Catch
+
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Backup Import Failed - Retry Again")
+        Finally
+            If service IsNot Nothing Then service.Dispose()
         End Try
     End Sub
 End Class
