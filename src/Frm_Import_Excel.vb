@@ -58,7 +58,7 @@ Public Class Frm_Import_Excel
 
         ' CSV loader for Template1. The first line is the header and supplies the column names, so
         ' the file must start with a header line and its 16 names must be distinct.
-        Dim readStream As New StreamReader(path)
+        Using readStream As New StreamReader(path)
 
 
         Dim MyTable As New DataTable
@@ -99,6 +99,7 @@ Public Class Frm_Import_Excel
 
         ' Every column holds strings, so numbers are only converted when the rows are saved.
         DG.DataSource = MyTable
+        End Using
 
     End Sub
 
@@ -119,7 +120,8 @@ Public Class Frm_Import_Excel
         Dim Cost_Price_USD As String
         Dim Cost_Price_LBP As String
 
-        Do
+        Try
+        Do While Counter < DG.RowCount - 1
             'Checking if the Item exists previously
             sql = " Select count(id) FROM Stock  where Barcode=@Barcode and delete_Flag='0'"
             cmd = New SqlCommand(sql, con)
@@ -258,7 +260,10 @@ Public Class Frm_Import_Excel
             End If
 
             Counter = Counter + 1
-        Loop While Counter <> DG.RowCount - 1
+        Loop
+        Finally
+            con.Close()
+        End Try
         MsgBox("Stock Successfully saved")
         Me.Close()
     End Sub
@@ -304,7 +309,8 @@ Public Class Frm_Import_Excel
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         Entry_Date = Now
         Dim Counter As Short = 0
-        Do
+        Try
+        Do While Counter < DG.RowCount - 1
             sql = "Insert into Clients(Name,Account_Balance,Mobile,Mobile2,Active_Date,
                 Fidelity_Discount,Code,Bday_Flag,Tenant,Sessions,
         Last_Transaction_Date,Reset_Date,Delete_Flag
@@ -322,7 +328,10 @@ Public Class Frm_Import_Excel
             cmd.ExecuteNonQuery()
             con.Close()
             Counter = Counter + 1
-        Loop While Counter <> DG.RowCount - 1
+        Loop
+        Finally
+            con.Close()
+        End Try
         MsgBox("Stock Successfully saved")
         Me.Close()
     End Sub
@@ -337,7 +346,7 @@ Public Class Frm_Import_Excel
 
         Dim path As String = T_Directory.Text
 
-        Dim readStream As New StreamReader(path)
+        Using readStream As New StreamReader(path)
 
 
         Dim MyTable As New DataTable
@@ -359,6 +368,7 @@ Public Class Frm_Import_Excel
         Loop
 
         DG.DataSource = MyTable
+        End Using
 
     End Sub
 
@@ -391,7 +401,8 @@ Public Class Frm_Import_Excel
         ' Template2 column order differs from Template1: 0 Barcode, 1 Description, 2 Category, 3
         ' UOM, 4 Qty, 5 Qty_Pack, 6 Brand, 7 Expiry, 8 Cost USD, 9 Cost LBP, 10 Selling USD, 11
         ' Selling LBP, 12 Warehouse.
-        Do
+        Try
+        Do While Counter < DG.RowCount - 1
 
             Barcode = DG.Item(0, Counter).Value.ToString.Trim
             Description = DG.Item(1, Counter).Value.ToString.Trim
@@ -602,7 +613,10 @@ VALUES  ('0',@CT_ID,@Warehouse,@UOM,@Qty_Pack,@Expiry_Flag,
             End If
 
             Counter = Counter + 1
-        Loop While Counter <> DG.RowCount - 1
+        Loop
+        Finally
+            con.Close()
+        End Try
         MsgBox("Stock Successfully saved")
         Me.Close()
     End Sub
@@ -615,7 +629,7 @@ VALUES  ('0',@CT_ID,@Warehouse,@UOM,@Qty_Pack,@Expiry_Flag,
         Dim File As String = ""
         Dim ext As String = ".xls"
         Dim path As String = T_Directory.Text
-        Dim readStream As New StreamReader(path)
+        Using readStream As New StreamReader(path)
         Dim MyTable As New DataTable
         Dim Fields() As String
         Fields = readStream.ReadLine().Split(",")
@@ -640,6 +654,7 @@ VALUES  ('0',@CT_ID,@Warehouse,@UOM,@Qty_Pack,@Expiry_Flag,
             MyTable.Rows.Add(row) 'Add created row with data to datatable
         Loop
         DG.DataSource = MyTable
+        End Using
     End Sub
 
     ''' <summary>
