@@ -88,6 +88,7 @@ Public Class Frm_Inventory_Validation_New
         End If
         If CB_Warehouse.Text = "" Then
             Cls_Other_Functions.LocalizedMsgBox("Warehouse is mandatory")
+            Exit Sub
         End If
 
         ' Only the first non-deleted row for this barcode in the chosen warehouse is used.
@@ -103,8 +104,8 @@ Public Class Frm_Inventory_Validation_New
         adp.Fill(dt)
         con.Close()
         DG_Temp.DataSource = dt
-        ' Any failure in this block ends in the Catch and is logged as not in stock. That includes
-        ' a missing stock row and a quantity CInt cannot read.
+        ' A missing stock row ends in the first Catch and is logged as not in stock. Any other
+        ' failure only shows its message.
         Try
             ID = DG_Temp.Item(0, 0).Value.ToString
             Qty = DG_Temp.Item(1, 0).Value.ToString
@@ -153,7 +154,7 @@ Public Class Frm_Inventory_Validation_New
 
             End If
 
-        Catch
+        Catch When dt.Rows.Count = 0
             ' Stock is left unchanged. The check is logged under category 'ERROR NOT IN STOCK', so
             ' it still shows in lists and totals.
             Cls_Other_Functions.LocalizedMsgBox(T_S_Barcode.Text & " Doesn't exist")
@@ -167,6 +168,9 @@ Public Class Frm_Inventory_Validation_New
             cmd.ExecuteNonQuery()
             con.Close()
 
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MessageBox.Show(ex.Message)
         End Try
         ' The category is kept so a run of scans shares it; only barcode and quantity are cleared.
         T_QTY.Clear()
@@ -233,8 +237,7 @@ Public Class Frm_Inventory_Validation_New
 
         Try
             ' Returns log the negated quantity, so a check of 4 and its return total 0. With no
-            ' matching rows SUM is NULL, converting it fails, and the Catch keeps the previous
-            ' total.
+            ' matching rows SUM is NULL and the total is shown empty.
             sql = " Select Sum(Qty) from inventory_validation 
             where  Entry_Date between '" & DTP_From.Text & " 00:00:00 AM' and '" & DTP_To.Text & " 11:59:59 PM' and delete_flag='0' "
 
@@ -255,7 +258,7 @@ Public Class Frm_Inventory_Validation_New
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt1)
             con.Close()
-            T_Total_Qty.Text = dt1.Rows(0).ItemArray(0)
+            T_Total_Qty.Text = dt1.Rows(0).ItemArray(0).ToString
         Catch
             'do nothing
         End Try
@@ -264,11 +267,13 @@ Public Class Frm_Inventory_Validation_New
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The inner join drops rows with no stock row, such as 'ERROR NOT IN STOCK' entries. It
         ' repeats a check once per matching stock row. An empty filter matches every category.
-        sql = "Select  IV.Entry_Date,IV.Barcode,iv.Category, Description,i.warehouse  From Stock I, Inventory_Validation IV Where iv.CAtegory like '%' + @Category + '%' 
+        sql = "Select  IV.Entry_Date,IV.Barcode,iv.Category, Description,i.warehouse  From Stock I, Inventory_Validation IV Where iv.CAtegory like '%' + @Category + '%' and iv.Entry_Date between @From_Date and @To_Date 
                 and iv.delete_flag='0' and I.delete_flag='0' 
                 and I.Barcode = IV.Barcode  "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Category", T_Category_Filter.Text)
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
+        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text & " 11:59:59 PM")
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
@@ -288,7 +293,7 @@ Public Class Frm_Inventory_Validation_New
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt1)
             con.Close()
-            T_Total_Qty.Text = dt1.Rows(0).ItemArray(0)
+            T_Total_Qty.Text = dt1.Rows(0).ItemArray(0).ToString
         Catch
             'do nothing
         End Try
@@ -310,10 +315,10 @@ Public Class Frm_Inventory_Validation_New
             Else
                 ' Each line must read "barcode,qty" and runs a full check; "123456,3" sets barcode
                 ' 123456 and quantity 3. A line without a comma throws and stops the import, and
-                ' the lines before it stay applied. The file needs at least one line.
+                ' the lines before it stay applied. An empty file imports nothing.
                 Dim dt As DataTable = Cls_Other_Functions.txt_to_data(T_Directory.Text, False, ";")
                 Dim l As Integer
-                Do
+                Do While dt IsNot Nothing AndAlso l < dt.Rows.Count
                     Dim mystring As String = dt.Rows(l).ItemArray(0).ToString()
                     Dim Arr() As String
                     Arr = mystring.Split(New String() {","}, StringSplitOptions.None)
@@ -321,7 +326,7 @@ Public Class Frm_Inventory_Validation_New
                     T_QTY.Text = Arr(1)
                     B_Check_Click(Nothing, Nothing)
                     l = l + 1
-                Loop Until l = dt.Rows.Count
+                Loop
 
             End If
 
@@ -339,14 +344,16 @@ Public Class Frm_Inventory_Validation_New
     ''' Barcode, 3 is Qty and 4 is Category. The indices assume that layout.
     ''' </summary>
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.RowIndex < 0 Or e.ColumnIndex <> 0 Then Exit Sub
         Dim result = MessageBox.Show("Are you Sure you want to Return the validated item?", "Proceed Confirmaiton", MessageBoxButtons.YesNo)
         If result = DialogResult.Yes Then
-            ' Any failure ends the return silently, and steps already run stay applied.
+            ' Any failure shows its message; the stock update and the log insert share one transaction.
             Try
-                ' The stock row is found by barcode alone, in any warehouse.
-                sql = " Select ID,Qty_inv  From Stock  where Barcode = @Barcode and delete_flag='0'"
+                ' The stock row is found by barcode in the warehouse the check was logged under.
+                sql = " Select ID,Qty_inv  From Stock  where Barcode = @Barcode and Warehouse=@Warehouse and delete_flag='0'"
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Barcode", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+                cmd.Parameters.AddWithValue("@Barcode", DG.Item(2, e.RowIndex).Value.ToString)
+                cmd.Parameters.AddWithValue("@Warehouse", DG.Item(5, e.RowIndex).Value.ToString)
                 adp = New SqlDataAdapter(cmd)
                 Dim dt As New DataTable
                 con.Open()
@@ -357,26 +364,27 @@ Public Class Frm_Inventory_Validation_New
                 ID = DG_Temp.Item(0, 0).Value.ToString
                 Qty = DG_Temp.Item(1, 0).Value.ToString
                 ' Stock 6 with a returned 4 becomes 10.
-                Qty = CStr(CInt(Qty) + CInt(DG.Item(3, DG.SelectedRows(0).Index).Value.ToString))
+                Qty = CStr(CInt(Qty) + CInt(DG.Item(3, e.RowIndex).Value.ToString))
                 sql = "Update Stock set qty_inv = '" & Qty & "' where id ='" & ID & "' "
-                cmd = New SqlCommand(sql, con)
                 con.Open()
+                Dim tr As SqlTransaction = con.BeginTransaction()
+                cmd = New SqlCommand(sql, con, tr)
                 cmd.ExecuteNonQuery()
-                con.Close()
                 ' The original check stays; this new row with the negated quantity cancels it in
                 ' totals.
                 sql = "Insert into Inventory_Validation (Entry_Date,Barcode,Qty,Category, Delete_Flag) Values  ('" & Now & "',@Barcode,@Qty,@Category,'0' )"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Barcode", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
-                cmd.Parameters.AddWithValue("@Qty", "-" & DG.Item(3, DG.SelectedRows(0).Index).Value.ToString)
-                cmd.Parameters.AddWithValue("@Category", DG.Item(4, DG.SelectedRows(0).Index).Value.ToString)
-                con.Open()
+                cmd = New SqlCommand(sql, con, tr)
+                cmd.Parameters.AddWithValue("@Barcode", DG.Item(2, e.RowIndex).Value.ToString)
+                cmd.Parameters.AddWithValue("@Qty", "-" & DG.Item(3, e.RowIndex).Value.ToString)
+                cmd.Parameters.AddWithValue("@Category", DG.Item(4, e.RowIndex).Value.ToString)
                 cmd.ExecuteNonQuery()
+                tr.Commit()
                 con.Close()
                 Cls_Other_Functions.LocalizedMsgBox("Item Returned successfully")
                 B_Search_Click(Nothing, Nothing)
-            Catch
-
+            Catch ex As Exception
+                If con.State = ConnectionState.Open Then con.Close()
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
