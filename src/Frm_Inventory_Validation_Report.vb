@@ -133,6 +133,7 @@ Public Class Frm_Inventory_Validation_Report
             DG_TEMP.DataSource = apps
             CT_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             CB_S_Category.Text = ""
             CT_ID = ""
         End Try
@@ -158,6 +159,7 @@ Public Class Frm_Inventory_Validation_Report
             DG_TEMP.DataSource = apps
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
+            con.Close()
             CB_Supplier.Text = ""
             S_ID = ""
         End Try
@@ -198,9 +200,12 @@ Public Class Frm_Inventory_Validation_Report
         adp = New SqlDataAdapter(cmd)
         Dim apps As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(apps)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(apps)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = apps
         T_Total_Qty.Text = "0"
         If Not DG.RowCount = 1 Then
@@ -218,7 +223,7 @@ Public Class Frm_Inventory_Validation_Report
     End Sub
 
     ''' <summary>
-    ''' This runs on every keystroke. Setting Text in the Catch raises this event again.
+    ''' This runs on every keystroke. A name with no matching supplier keeps the typed text and clears S_ID.
     ''' </summary>
     Private Sub CB_Supplier_TextChanged(sender As Object, e As EventArgs) Handles CB_Supplier.TextChanged
         Try
@@ -234,7 +239,7 @@ Public Class Frm_Inventory_Validation_Report
             DG_TEMP.DataSource = apps
             S_ID = DG_TEMP.Item(0, 0).Value.ToString
         Catch
-            CB_Supplier.Text = ""
+            con.Close()
             S_ID = ""
         End Try
     End Sub
