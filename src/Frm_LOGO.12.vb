@@ -29,9 +29,9 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            ' Now is concatenated as text in the current culture's date format. The exception is
+            ' Now is concatenated as text in a culture-independent ISO 8601 format. The exception is
             ' not recorded; only Ok or FAILURE reaches the log.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "','5.4.0','27','1','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             ' The connection is closed before logging, so the next step's Open always starts from
