@@ -184,16 +184,16 @@ Partial Public Class Frm_LOGO
         Try
             con.Open()
             Dim CMD8 As SqlCommand
-            CMD8 = New SqlCommand(" Alter Table Order_Main
+            CMD8 = New SqlCommand(" IF COL_LENGTH('Order_Main','Payment_Method') IS NULL Alter Table Order_Main
             Add  Payment_Method nvarchar(50)
             ", con)
             CMD8.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.7.6','33','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.7.7','34','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.7.6','33','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.7.7','34','3','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
