@@ -188,7 +188,7 @@ BEGIN
       DECLARE @StartIndex INT, @EndIndex INT  
    
       SET @StartIndex = 1  
-      IF SUBSTRING(@Input, LEN(@Input) - 1, LEN(@Input)) <> @Character  
+      IF SUBSTRING(@Input, LEN(@Input), 1) <> @Character  
       BEGIN  
             SET @Input = @Input + @Character  
       END  
@@ -363,7 +363,7 @@ End
             ' non-empty one opens the WHERE. The values are never pasted into the text. Each LIKE
             ' joins the % signs to the parameter inside the dynamic statement, and sp_executesql
             ' binds all four parameters. Example: with only @name='ann' the query becomes "select
-            ' * from Clients where Name like '%'+@name+'%' and delete_Flag='0'". The CHARINDEX
+            ' * from Clients where (Name like '%'+@name+'%') and delete_Flag='0'". The CHARINDEX
             ' test works because every criterion adds the word like, so it shows whether a WHERE
             ' already exists. With no criteria, only the delete_Flag filter is added.
             Dim scmd As New SqlClient.SqlCommand(" 
@@ -398,7 +398,7 @@ Begin
 
 If CHARINDEX('like',@query) > 0   
 begin  
-   set @query=@query +' and delete_Flag=''0'''
+   set @query=replace(@query,' where ',' where (') +') and delete_Flag=''0'''
 end  
 else  
 begin
