@@ -27,7 +27,7 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' One log row is written per sub-step. DB_Version and HF_ID name the step, HF_SUB_ID
             ' names the statement within it, and Status is 'Ok' or 'FAILURE'.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.1','41','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.0.1','41','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' If ExecuteNonQuery threw, the connection is still open here. Open on an open
@@ -226,11 +226,11 @@ Alter  Column Mobile_Number nvarchar(MAX)
             ", con)
             Ocmd_1033.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.1.2','45','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.1.2','45','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.1.2','45','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.1.2','45','4','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
