@@ -340,12 +340,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','3','FAILURE')"
             Create_DB_Version()
         End Try
         'END 3
@@ -361,12 +361,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','4','FAILURE')"
             Create_DB_Version()
         End Try
         'END 4
