@@ -125,13 +125,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','5','Ok')"
+                        "('" & Now & "','6.6.5','56','6','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','5','FAILURE')"
+               "('" & Now & "','6.6.5','56','6','FAILURE')"
             Call Create_DB_Version()
         End Try
     End Sub
