@@ -49,9 +49,10 @@ Partial Public Class Frm_LOGO
                  Alter Table Setup_Warehouses
    Add Account_USD numeric(18,2);
    
-   Update Setup_Warehouse Set Account_USD=0 where account_USD is null;
-   
             ", con)
+            Cmd2.ExecuteNonQuery()
+            ' A command of its own: a batch is compiled whole, before its ALTER has added Account_USD.
+            Cmd2.CommandText = "Update Setup_Warehouses Set Account_USD=0 where account_USD is null"
             Cmd2.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'2'" & ",'Ok')"
@@ -219,17 +220,20 @@ Partial Public Class Frm_LOGO
         End Try
 
         ' Seeding runs only when Setup_Crystal_Reports is empty, so running this method again adds
-        ' no second set of rows and does not collide with the fixed IDs. This query sits outside
-        ' any Try, so if the table does not exist the exception leaves the method and the later
-        ' steps do not run.
+        ' no second set of rows and does not collide with the fixed IDs. This query has no
+        ' Catch, so if the table does not exist the exception leaves the method (with the
+        ' connection closed) and the later steps do not run.
         sql = "Select count(*) from Setup_Crystal_Reports "
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim DS As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DS)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DS)
+        Finally
+            con.Close()
+        End Try
         ' COUNT(*) always returns exactly one row, so Rows(0) exists even when the table is empty.
         If DS.Rows(0).ItemArray(0) = 0 Then
             Try
