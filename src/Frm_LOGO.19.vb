@@ -29,10 +29,9 @@ Partial Public Class Frm_LOGO
 
             SQL.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text with the machine's current culture and sent as a literal.
-            ' The date must therefore be in a form SQL Server can read under its own date
-            ' settings.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','58','1','Ok')"
+            ' Now is turned into text in a fixed ISO 8601 form and sent as a literal, which SQL
+            ' Server reads the same way under any of its date settings.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','6.6.7','58','1','Ok')"
             ' Create_DB_Version is called inside the Try. If it throws, the Catch below also runs,
             ' and a FAILURE row for the same step is attempted after the Ok one.
             Create_DB_Version()
@@ -125,12 +124,12 @@ Partial Public Class Frm_LOGO
 
             SQL.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','2','Ok')"
             Create_DB_Version()
 
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','2','FAILURE')"
             Create_DB_Version()
         End Try
         '------------3rd hotfix----------------------
@@ -145,12 +144,12 @@ Partial Public Class Frm_LOGO
 
             SQL.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','3','Ok')"
             Create_DB_Version()
 
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.7','59','3','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -374,12 +373,12 @@ Partial Public Class Frm_LOGO
 
             SQL.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.9','62','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.9','62','2','Ok')"
             Create_DB_Version()
 
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.9','62','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.9','62','2','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -445,12 +444,12 @@ Partial Public Class Frm_LOGO
 
             SQL.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','7.0.0','65','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','7.0.0','64','2','Ok')"
             Create_DB_Version()
 
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','7.0.0','65','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','7.0.0','64','2','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
