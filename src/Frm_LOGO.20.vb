@@ -3,7 +3,7 @@ Partial Class Frm_LOGO
 
     ''' <summary>
     ''' Adds service and invoice print counts to TJS_Config and gives them defaults, then replaces
-    ''' NULL Sales_Archive_Query values. Its log rows use HF_ID '65' with sub IDs 1 to 6.
+    ''' NULL Sales_Archive_Query values. Its log rows use HF_ID '66' with sub IDs 1 to 6.
     ''' </summary>
     Public Sub Execute_HF_66()
         '-------------------------------------------------------------------------------------------------
@@ -23,14 +23,14 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Closing here frees the shared connection. Without it, the next step's con.Open would
             ' fail on a connection that is already open.
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -47,12 +47,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -67,12 +67,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','3','FAILURE')"
             Create_DB_Version()
         End Try
         '------------------------------------
@@ -91,12 +91,12 @@ Partial Class Frm_LOGO
                 cmd.ExecuteNonQuery()
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','4','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','4','Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','4','FAILURE')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','4','FAILURE')"
                 Create_DB_Version()
             End Try
         Else
@@ -113,12 +113,12 @@ Partial Class Frm_LOGO
                 cmd.ExecuteNonQuery()
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','5','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','5','Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','5','FAILURE')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','5','FAILURE')"
                 Create_DB_Version()
             End Try
         End If
@@ -136,12 +136,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','65','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','6','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -375,12 +375,15 @@ CREATE TABLE [dbo].[TJS_Layout_Config](
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim x As New DataTable
-        con.Open()
-        ' ExecuteNonQuery runs the count once on its own, and the result used comes from Fill.
-        ' Fill keeps an already open connection open, so the Close below is still needed.
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(x)
-        con.Close()
+        Try
+            con.Open()
+            ' ExecuteNonQuery runs the count once on its own, and the result used comes from Fill.
+            ' Fill keeps an already open connection open, so the Close below is still needed.
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(x)
+        Finally
+            con.Close()
+        End Try
         ' Count(*) always returns exactly one row, so Rows(0) exists. The three default themes are
         ' inserted only when the table has no rows, so a rerun does not insert the fixed IDs a
         ' second time.
@@ -446,11 +449,11 @@ SET IDENTITY_INSERT [dbo].[TJS_Layout_Config] OFF
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','6','Failure')"
             Create_DB_Version()
         End Try
 
