@@ -18,13 +18,14 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            ' Now is turned into text with the current culture, so Entry_Date arrives in the
+            ' Now is turned into text in the yyyyMMdd form, so Entry_Date does not depend on the
             ' machine's date format. HF_SUB_ID numbers the steps of one hotfix from 1, in the
             ' order they run.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.0','3','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','1.16.0','3','1','Ok')"
 
             Create_DB_Version()
         Catch
+            con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.0','3','1','FAILURE')"
 
             Create_DB_Version()
