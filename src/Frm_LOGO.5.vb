@@ -20,7 +20,7 @@ add mobile nvarchar(50)", con)
             con.Close()
             ' Ok is written only when ExecuteNonQuery returned without throwing; its row count is
             ' not checked.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now().ToString("yyyy-MM-dd'T'HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "','2.2.0','8','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Reached when either Open or the command throws; only the status is logged, nothing
@@ -296,7 +296,6 @@ Add Image_File_name nvarchar(300)", con)
     [Prefix] [nvarchar](255) NULL,
     [Col_ID] [numeric](18, 0) NULL,
     [A_ID] [numeric](18, 0) NULL,
-    [Modified_By] [nvarchar](50) NULL,
     [tenant] [nvarchar](50) NULL
 ) ON [PRIMARY]", con)
             cmd.ExecuteNonQuery()
