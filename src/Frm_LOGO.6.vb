@@ -19,9 +19,9 @@ Partial Public Class Frm_LOGO
 ) ON [PRIMARY]", con)
             command.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text with the current culture's date format, so Entry_Date relies
-            ' on SQL Server reading that format.
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','1','Ok')"
+            ' Now is turned into ISO 8601 text with the invariant culture, so Entry_Date does not
+            ' depend on the machine's date format.
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now.ToString("yyyy-MM-dd'T'HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "','3.2.0','10','1','Ok')"
             ' This call comes only after ExecuteNonQuery returned, so the Ok status is set only
             ' for a step that ran without an exception.
             Create_DB_Version()
@@ -129,11 +129,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','5','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','5','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -206,10 +206,11 @@ add Remarks nvarchar(250)", con)
         End Try
     End Sub
     ''' <summary>
-    ''' Unlike the other steps there is no Try here. If the CREATE fails, the exception goes to the
-    ''' caller and no HF_LOG row, Ok or FAILURE, is written.
+    ''' Unlike the other steps there is no Catch here. If the CREATE fails, the connection is closed,
+    ''' the exception goes to the caller and no HF_LOG row, Ok or FAILURE, is written.
     ''' </summary>
     Public Sub Execute_HF_11()
+        Try
         con.Open()
         Dim command As New SqlCommand("
         CREATE TABLE [dbo].[OMT_Details](
@@ -228,7 +229,9 @@ add Remarks nvarchar(250)", con)
 ) ON [PRIMARY]
 ", con)
         command.ExecuteNonQuery()
+        Finally
         con.Close()
+        End Try
         Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.3.0','11','1','Ok')"
         Create_DB_Version()
 
