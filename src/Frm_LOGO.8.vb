@@ -432,12 +432,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','23','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','23','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -449,12 +449,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','24','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','24','FAILURE')"
             Call Create_DB_Version()
         End Try
 
