@@ -132,9 +132,12 @@ Partial Public Class Frm_LOGO
             adp = New SqlDataAdapter(cmd)
             Dim DT_T1 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DT_T1)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(DT_T1)
+            Finally
+                con.Close()
+            End Try
             If DT_T1.Rows.Count > 0 Then
                 My.Forms.Frm_Login.T_USER.Text = DT_T1.Rows(0).ItemArray(0).ToString
                 My.Forms.Frm_Login.t_password.Text = DT_T1.Rows(0).ItemArray(1).ToString
@@ -181,6 +184,7 @@ Partial Public Class Frm_LOGO
             Brushes.Black, _
             xCoord, _
             yCoord)
+        ProgressBarGraphics.Dispose()
 
 
     End Sub
