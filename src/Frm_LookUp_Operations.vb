@@ -12,15 +12,18 @@ Public Class Frm_LookUp_Operations
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
         sql = " Select Operation_Day as [OPERATION DAY],order_id [ORDER #] from operation_day where operation_day between @From and @To ORDER BY Operation_Day DESC, Order_ID DESC"
         cmd = New SqlCommand(sql, con)
-        ' The parameters carry the pickers' short-date text, not DateTime values.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text)
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text)
+        ' The parameters carry the pickers' dates as DateTime values.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
