@@ -55,9 +55,12 @@ Public Class Frm_LookUp_Orders
         adp = New SqlDataAdapter(cmd)
         dtc = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtc)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtc)
+        Finally
+            con.Close()
+        End Try
 
         CB_COUNTER.Items.Clear()
         ' The current counter is shown as text before the list is filled.
@@ -97,9 +100,12 @@ and Operation_Day=@Operation_Day
         Dim dtpp As DataTable
         dtpp = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtpp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtpp)
+        Finally
+            con.Close()
+        End Try
 
         ' This soft-deletes open zero-total orders that have no client on this counter, on every
         ' operation day.
@@ -111,8 +117,11 @@ and Operation_Day=@Operation_Day
         cmd.Parameters.AddWithValue("@Delete_Date", CStr(Now))
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
 
         ' The join with Clients leaves out orders whose C_ID is null or has no client row.
@@ -127,9 +136,12 @@ and Operation_Day=@Operation_Day
         Dim dtp As DataTable
         dtp = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtp)
+        Finally
+            con.Close()
+        End Try
 
         DG_Open_Orders.DataSource = dtp
         ' The designer's button column sits at index 0, so the bound columns start at 1: 4 to 9
@@ -192,7 +204,8 @@ and Operation_Day=@Operation_Day
                 Frm_Operations_New.Show()
                 Me.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
