@@ -37,13 +37,17 @@ Public Class Frm_LookUp_Quotations
         ' This runs before the list query and soft-deletes this counter's quotations that have no
         ' client, status 0 and total 0. The inner join with Clients below would drop rows with no
         ' client anyway.
-        sql = "update Quotation_Main  set delete_flag ='1', delete_date='" & Now() & "', delete_by= 'SYSADMIN' where C_ID is null and O_Status ='0' and total ='0' and counter = @Counter"
+        sql = "update Quotation_Main  set delete_flag ='1', delete_date=@Delete_Date, delete_by= 'SYSADMIN' where C_ID is null and O_Status ='0' and total ='0' and counter = @Counter"
 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Counter", Frm_Main.Counter)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        cmd.Parameters.AddWithValue("@Delete_Date", Now())
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         sql = " Select O_ID as [Order#]," &
               "OM.O_Date as [Date]," &
@@ -62,10 +66,13 @@ Public Class Frm_LookUp_Quotations
         cmd.Parameters.AddWithValue("@Shift_ID", Shift_ID)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim tabp As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tabp)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tabp)
+        Finally
+            con.Close()
+        End Try
         DG_Open_Orders.DataSource = tabp
 
         ' Column 0 is the designer's "Select Order" button column, so the query's fields start at
