@@ -54,9 +54,12 @@ Public Class Frm_LookUp_Transfers
         adp = New SqlDataAdapter(cmd)
         Dim ds As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
         DG_Open_Orders.DataSource = ds
 
         ' This has no day, order or shift filter, and it runs after the fill, so zero-total rows
