@@ -48,9 +48,12 @@ Public Class Frm_Lookup_Bank_Account
         Dim ds As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(ds)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(ds)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = ds
     End Sub
