@@ -68,7 +68,8 @@ Public Class Frm_Lookup_Consignment
             If Asc(e.KeyChar) = Keys.Enter Then
                 Button1_Click(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -100,16 +101,19 @@ Public Class Frm_Lookup_Consignment
         ' Wrapping in % gives a substring match on name or mobile; an empty filter becomes %% and
         ' matches any name.
         cmd.Parameters.AddWithValue("@Filter", "%" & T_Client_Filter.Text & "%")
-        ' Appending the day's first and last second makes the range cover whole days, so From and
+        ' Using the day's first and last second makes the range cover whole days, so From and
         ' To on the same date return that day's orders.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_To.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_To.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim DT_rtv As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_rtv)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_rtv)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT_rtv
         ' These grid indices hide client id through shift id, leaving SELECT, INVOICE#, DATE,
         ' CLIENT and Prefix.
@@ -138,7 +142,7 @@ Public Class Frm_Lookup_Consignment
 
     Private Sub T_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Barcode.KeyPress
 
-        If Asc(e.KeyChar) = Keys.OemQuotes Then
+        If e.KeyChar = "'"c Then
             e.Handled = True
         Else
             e.Handled = False
@@ -154,7 +158,7 @@ Public Class Frm_Lookup_Consignment
     End Sub
 
     Private Sub T_Client_Filter_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Client_Filter.KeyPress
-        If Asc(e.KeyChar) = Keys.OemQuotes Then
+        If e.KeyChar = "'"c Then
             e.Handled = True
         Else
             e.Handled = False
