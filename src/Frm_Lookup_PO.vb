@@ -50,14 +50,17 @@ Public Class Frm_Lookup_PO
 " and  po.delete_flag='0' order by po.id desc"
         cmd = New SqlCommand(sql, con)
         ' Both bounds span whole days, so a PO entered at 3 PM on the To date is still listed.
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
 End Class
