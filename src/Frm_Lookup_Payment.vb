@@ -36,14 +36,17 @@ Public Class Frm_Lookup_Payment
         ' One command serves both queries, so all three parameters are always added and each query
         ' uses only its own.
         cmd.Parameters.AddWithValue("@Receipt_Number", T_Payment_Number.Text)
-        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text)
-        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Text)
+        cmd.Parameters.AddWithValue("@From_Date", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To_Date", DTP_To.Value.Date)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column 0 is the SELECT button column, so bound columns start at 1 and 5 to 7 are Mobile,
         ' Address and MOF.
