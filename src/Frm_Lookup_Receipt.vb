@@ -29,9 +29,12 @@ Public Class Frm_Lookup_Receipt
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Indexes 4 to 7 hide ID, mobile, address and balance. These columns are still read when a
         ' row is picked.
