@@ -52,9 +52,14 @@ Partial Public Class Frm_Main
                     ' The row is found by the name still in the login box, so that box must not be
                     ' cleared before this point.
                     cmd.Parameters.AddWithValue("@user_name", Frm_Login.T_USER.Text)
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                    Catch ex As Exception
+                        MessageBox.Show(ex.Message)
+                    Finally
+                        con.Close()
+                    End Try
                 End If
 
                 ' Closing Frm_LOGO is what ends the program. Closing this form alone does not.
