@@ -172,10 +172,14 @@ Partial Public Class Frm_Main
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
 
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dtb)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dtb)
+        Finally
+            con.Close()
+            con.Dispose()
+        End Try
         CB_Template.DataSource = dtb
         CB_Template.DisplayMember = dtb.Columns("Template_Name").ToString
         CB_Template.ValueMember = dtb.Columns("ID").ToString
