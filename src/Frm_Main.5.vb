@@ -152,14 +152,12 @@ Partial Public Class Frm_Main
 
             If MessageBox.Show("Update is ready to be installed, Press Yes to Continue?", " Confirmation", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 Try
-                    ' If the updater fails to start, the error is ignored and the notice below is
-                    ' still shown.
+                    ' The notice below is shown only when the updater starts.
                     Process.Start(Application_Update_Location)
-                Catch
-
+                    MsgBox("Once the Download is finished, the system will be stopped automatically. In the meantime do not work on the system.")
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, " ")
                 End Try
-
-                MsgBox("Once the Download is finished, the system will be stopped automatically. In the meantime do not work on the system.")
 
             End If
 
@@ -475,14 +473,14 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub RePrintReceiptVoucherToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RePrintReceiptVoucherToolStripMenuItem.Click
-        Cls_Common.CheckMinimized(Frm_LookUp)
+        Cls_Common.CheckMinimized(Frm_Lookup_Receipt)
         ' The receiver value picks the reprint mode of the receipt lookup.
         Frm_Lookup_Receipt.receiver = "PRINT"
         Frm_Lookup_Receipt.Show()
     End Sub
 
     Private Sub UpdateReceiptVoucherToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        Cls_Common.CheckMinimized(Frm_LookUp)
+        Cls_Common.CheckMinimized(Frm_Lookup_Receipt)
         Frm_Lookup_Receipt.receiver = "DELETE"
         Frm_Lookup_Receipt.Show()
     End Sub
@@ -601,8 +599,8 @@ Partial Public Class Frm_Main
         ' bytes have arrived.
         ss += com1.ReadExisting
 
-        ' Without the marker, whatever was read is dropped, so the next tick starts from an empty
-        ' buffer.
+        ' Without the marker, only the last 3 characters read are kept, so a marker split across
+        ' two reads is still found on the next tick.
         If ss.Contains("NMBR") Then
 
             ' The number starts 5 characters after "NMBR": the 4 marker letters plus one
@@ -633,7 +631,7 @@ Partial Public Class Frm_Main
             Retreive_Name()
             ss = ""
         Else
-            ss = ""
+            ss = ss.Substring(Math.Max(0, ss.Length - 3))
         End If
 
         ' The timer is switched back on after every read.
@@ -651,9 +649,12 @@ Partial Public Class Frm_Main
         adp = New SqlDataAdapter(cmd)
         Dim DT_temp As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT_temp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT_temp)
+        Finally
+            con.Close()
+        End Try
 
         DG_Temp.DataSource = DT_temp
 
@@ -684,7 +685,7 @@ Partial Public Class Frm_Main
             cmd.ExecuteNonQuery()
             con.Close()
         Catch
-
+            con.Close()
         End Try
 
     End Sub
