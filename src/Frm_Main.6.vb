@@ -35,6 +35,10 @@ Partial Public Class Frm_Main
         ' would fall into the Else branch instead.
         If DG_Temp.RowCount = 1 Then
             MsgBox(" Start Day is not Executed Yet", MsgBoxStyle.Exclamation, "")
+            T_Operation_Day.Text = ""
+            T_Operation_Day_Order_ID.Text = ""
+            DAY_FLAG = 0
+            FLAG = 0
             MI_Order_Management.Enabled = False
             MI_Operations.Enabled = False
             MI_Order_Return.Enabled = False
@@ -54,8 +58,8 @@ Partial Public Class Frm_Main
             ' order, so which day comes first is not fixed.
             T_Operation_Day.Text = DG_Temp.Item(0, 0).Value.ToString
             T_Operation_Day_Order_ID.Text = DG_Temp.Item(1, 0).Value.ToString
-            ' DAY_FLAG and FLAG are set to 1 only on this branch. The other branch does not reset
-            ' them.
+            ' DAY_FLAG and FLAG are set to 1 only on this branch. The other branch resets them
+            ' to 0.
             DAY_FLAG = 1
             MI_Start_Day.Text = "End Day"
 
@@ -157,9 +161,10 @@ Partial Public Class Frm_Main
             End Try
 
         End Try
-        ' This block has no Try. A failed query here propagates to the caller, so the counters and
-        ' labels after it are not set.
+        ' A failed query here closes the connection and leaves Helper_Reminders at its previous
+        ' value.
         If ConfigurationManager.AppSettings.Get("Helper Module") = "True" Then
+            Try
 
             ' The count includes overdue reminders as well as those due up to tomorrow.
             sql = "select count(ID) FROM Helpers_Reminders where Delete_Flag='0' and Reminder_Date <= '" & Today.AddDays(1) & "'  "
@@ -174,6 +179,10 @@ Partial Public Class Frm_Main
             con.Close()
             DG_Temp.DataSource = dt5
             Helper_Reminders = "Reminders: " & DG_Temp.Item(0, 0).Value.ToString
+            Catch ex As Exception
+                con.Close()
+
+            End Try
         End If
         If ConfigurationManager.AppSettings.Get("STOCK") = "True" Then
 
@@ -355,7 +364,7 @@ Partial Public Class Frm_Main
              and om.shift_id=@shift_id  "
             cmd = New SqlClient.SqlCommand(sql, con)
             ' The parameters come from the text boxes set by Load_Operation_Day. If no day is
-            ' open, they hold whatever text those boxes had before.
+            ' open, those boxes are empty.
             cmd.Parameters.AddWithValue("@operation_day", T_Operation_Day.Text)
             cmd.Parameters.AddWithValue("@operation_day_order_id", T_Operation_Day_Order_ID.Text)
             cmd.Parameters.AddWithValue("@shift_id", T_Shift_ID.Text)
@@ -593,7 +602,7 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub RePrintOrderReturnToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RePrintOrderReturnToolStripMenuItem.Click
-        Cls_Common.CheckMinimized(Frm_lookUp_Invoice)
+        Cls_Common.CheckMinimized(Frm_Lookup_Invoice_Return)
 
         ' The return lookup is given "PRINT", which is a different receiver from the "RETURN" used
         ' by the order-return menu item.
