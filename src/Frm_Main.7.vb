@@ -145,13 +145,14 @@ Partial Public Class Frm_Main
     End Sub
 
     Private Sub MI_Quotation_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_Quotation_New.Click
-        ' Any exception while preparing or showing the quotation form is discarded without a
-        ' message.
+        ' Any exception while preparing or showing the quotation form is reported to the user
+        ' in a message.
         Try
             Cls_Common.CheckMinimized(Frm_Operations_Quotation_New)
             Frm_Operations_Quotation_New.receiver = "New Order"
             Frm_Operations_Quotation_New.Show()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -461,8 +462,11 @@ Partial Public Class Frm_Main
         ' must exist and be closed on entry, because Open on an already open SqlConnection throws
         ' InvalidOperationException.
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         ' The order panel is hidden only after the update returns, so an exception leaves it open
         ' with the entered values.
         P_Order.Visible = False
