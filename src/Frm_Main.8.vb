@@ -215,18 +215,22 @@ Partial Public Class Frm_Main
             ' The reset runs in two steps: first the inventory count is set back to the system
             ' quantity, then every validation row is soft-deleted. These are separate statements,
             ' so if the second one fails the stock counts have already been reset.
-            sql = "Update Stock set Qty_Inv = Qty"
-            cmd = New SqlCommand(sql, con)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                sql = "Update Stock set Qty_Inv = Qty"
+                cmd = New SqlCommand(sql, con)
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
 
-            sql = "Update Inventory_Validation set Delete_Flag = '1' "
-            cmd = New SqlCommand(sql, con)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            MsgBox("Inventory Validation Reset Successfully done.")
+                sql = "Update Inventory_Validation set Delete_Flag = '1' "
+                cmd = New SqlCommand(sql, con)
+                con.Open()
+                cmd.ExecuteNonQuery()
+                con.Close()
+                MsgBox("Inventory Validation Reset Successfully done.")
+            Finally
+                con.Close()
+            End Try
         End If
 
     End Sub
@@ -263,12 +267,13 @@ Partial Public Class Frm_Main
                 MsgBox("Option Not Configured, Contact Support")
                 Exit Sub
             End If
-            ' A failure to launch the update location is swallowed, and the stop message below
-            ' still appears.
+            ' A failure to launch the update location is reported, and the stop message below
+            ' is then not shown.
             Try
                 Process.Start(Application_Update_Location)
-            Catch
-
+            Catch ex As Exception
+                MsgBox("Unable to start the update: " & ex.Message)
+                Exit Sub
             End Try
 
             MsgBox("System will stop in while to perform the update !")
@@ -520,10 +525,13 @@ Partial Public Class Frm_Main
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG_Temp.DataSource = dt
             ' When the grid's add-row is enabled, an empty result still shows one placeholder row.
             ' So a count of 1 means no live stock row matched the barcode.
