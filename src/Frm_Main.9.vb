@@ -103,6 +103,7 @@ Partial Public Class Frm_Main
                 T_O_Number.Clear()
                 B_O_Close.Focus()
             Catch
+                con.Close()
                 MsgBox("Order doesn't exist")
             End Try
         End If
