@@ -37,7 +37,7 @@ Public Class Frm_Operation_Close_Quotation_Order
     Public Discount As String
     Dim currencies As New List(Of CurrencyInfo)
     ''' <summary>
-    ''' 1 after Calculate Discount derived the percentage from a typed total.
+    ''' 1 after Calculate Discount derived the percentage from a typed total, or in Report mode.
     ''' </summary>
     Dim DISC_Flag As Integer
     Dim Email As String
@@ -168,6 +168,7 @@ Public Class Frm_Operation_Close_Quotation_Order
             T_Remarks.Enabled = False
             CB_Settle_Payment.Visible = False
             flag = "1"
+            DISC_Flag = 1
         End If
         Trigger_Discounts()
         If System.Configuration.ConfigurationManager.AppSettings.Get("Send SMS") = "True" Then
@@ -281,8 +282,12 @@ Public Class Frm_Operation_Close_Quotation_Order
         If CInt(Total_After_Tax) < 1 Then
             Final_Total_USD = "0"
             Final_Total_LBP = "0"
-        Else
+        ElseIf System.Configuration.ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+            ' Under Multiply the main currency is LBP, so the total is already the LBP amount.
             Final_Total_USD = CDbl(Total_After_Tax) / Frm_Main.LBP_RATE_SELL
+            Final_Total_LBP = CDbl(Total_After_Tax)
+        Else
+            Final_Total_USD = CDbl(Total_After_Tax)
             Final_Total_LBP = CDbl(Total_After_Tax) * Frm_Main.LBP_RATE_SELL
         End If
 
@@ -322,12 +327,12 @@ Public Class Frm_Operation_Close_Quotation_Order
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        ' Rows.Count - 1 leaves out the grid's trailing new row. With no items the first read
-        ' throws and Z_Receipt_Details stays empty; a failure mid-loop stops the remaining lines
-        ' without notice.
+        ' Rows.Count - 1 leaves out the grid's trailing new row. With no items the loop does not
+        ' run and Z_Receipt_Details stays empty; a failure mid-loop stops the remaining lines
+        ' and shows a message.
         Try
             Dim X As Short = 0
-            Do
+            Do While X < DG2.Rows.Count - 1
                 ' Removes ".00", so "12.00" prints as "12" while "12.50" stays.
                 Dim Price As String = DG2.Item(1, X).Value.ToString.Replace(".00", "")
                 Dim Total_Price As String = DG2.Item(3, X).Value.ToString.Replace(".00", "")
@@ -348,7 +353,11 @@ Public Class Frm_Operation_Close_Quotation_Order
                     adp.Fill(DT7)
                     con.Close()
                     DG_Temp.DataSource = DT7
-                    Barcode = DG_Temp.Item(0, 0).Value.ToString
+                    If DT7.Rows.Count = 0 Then
+                        Barcode = ""
+                    Else
+                        Barcode = DG_Temp.Item(0, 0).Value.ToString
+                    End If
                 End If
                 If Barcode = "0" Then
                     Barcode = ""
@@ -366,8 +375,10 @@ Public Class Frm_Operation_Close_Quotation_Order
                 cmd.ExecuteNonQuery()
                 con.Close()
                 X += 1
-            Loop Until X = DG2.Rows.Count - 1
-        Catch
+            Loop
+        Catch ex As Exception
+            con.Close()
+            MsgBox("Some receipt lines could not be printed: " & ex.Message)
         End Try
         ' With Send Email checked the email-capable print form gets the address and order number
         ' before it is first shown (it loads once); the A4 setting also prints through it.
