@@ -87,9 +87,12 @@ Public Class Frm_Operation_Delete_Expense
         adp = New SqlDataAdapter(cmd)
         Dim DS = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DS)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DS)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DS
 
 
