@@ -76,8 +76,11 @@ Public Class Frm_Operation_Discount
             cmd.Parameters.AddWithValue("@Final_Price", T_New_Price_Main.Text)
             cmd.Parameters.AddWithValue("@ID", If(Sales_Charge_Details_ID, ""))
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' This is a separate statement because SQL Server reads the old column values on the
             ' right of an UPDATE. Here the VAT is worked out from the Final_Price just written.
@@ -248,7 +251,7 @@ Public Class Frm_Operation_Discount
         ' This must run after Total_Price is written, because Final_Price is rebuilt from the
         ' stored Total_Price and Item_Discount.
         sql = " Update Order_Details set Final_Price=(total_Price - Total_Price*0.01*Item_Discount),
-                VAT_Amount= Vat_Percentage*0.01*Final_Price
+                VAT_Amount= Vat_Percentage*0.01*(total_Price - Total_Price*0.01*Item_Discount)
                 where ID = @ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@ID", If(Sales_Charge_Details_ID, ""))
@@ -336,7 +339,7 @@ Public Class Frm_Operation_Discount
         con.Close()
 
         sql = " Update Order_Details set Final_Price=(total_Price - Total_Price*0.01*Item_Discount),
-                VAT_Amount= Vat_Percentage*0.01*Final_Price
+                VAT_Amount= Vat_Percentage*0.01*(total_Price - Total_Price*0.01*Item_Discount)
                 where ID = @ID"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@ID", If(Sales_Charge_Details_ID, ""))
