@@ -39,11 +39,14 @@ Public Class Frm_Operation_Override_Loyalty_Program_Counter
             ' Sent as text, so the date format follows the current culture settings.
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = CStr(Now())
             cmd.Parameters.Add("@Count_Sessions", SqlDbType.NVarChar).Value = T_Counter.Text
-            ' An exception from Open or ExecuteNonQuery skips Close, the message and closing the
-            ' form.
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            ' An exception from Open or ExecuteNonQuery skips the message and closing the
+            ' form; the connection is still closed.
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Updated Successfully")
             Me.Close()
         End If
