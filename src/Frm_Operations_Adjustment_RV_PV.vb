@@ -124,6 +124,7 @@ Public Class Frm_Operations_Adjustment_RV_PV
     End Sub
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.ColumnIndex <> 0 Then Exit Sub
 
         Dim Confirm = LocalizedMsgBox("Are you sure you want to Delete the selected transaction ?", Microsoft.VisualBasic.MsgBoxStyle.YesNo + Microsoft.VisualBasic.MsgBoxStyle.Critical + Microsoft.VisualBasic.MsgBoxStyle.DefaultButton2, "Confirm Delete !")
         If Confirm = MsgBoxResult.Yes Then
@@ -294,8 +295,10 @@ Public Class Frm_Operations_Adjustment_RV_PV
 
                 If Total_Visa <> "0" Then
 
-                    sql = "select ID,Rate,A_ID from Setup_Cards_Type where delete_flag='0' order by id asc "
+                    ' The receipt's own card type; a receipt saved without one takes the first card type.
+                    sql = "select ID,Rate,A_ID from Setup_Cards_Type where delete_flag='0' and (ID=@Card_ID or @Card_ID is null) order by id asc "
                     cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Card_ID", Me.DG.Item("Credit_Card_Id", DG.SelectedRows(0).Index).Value)
                     adp = New SqlDataAdapter(cmd)
                     Dim dtt As New DataTable
                     cmd.Transaction = transaction
@@ -493,6 +496,7 @@ Public Class Frm_Operations_Adjustment_RV_PV
                 cmd.Transaction = transaction
                 adp.SelectCommand.ExecuteNonQuery()
                 adp.Fill(dttv)
+                If dttv.Rows.Count <> 0 Then
                 Source = dttv.Rows(0).ItemArray(0)
                 sql = "Select TOP (5) Safe_Cash, Cashier_Cash,Safe_Cheques,Cashier_Cheques from Funds order by ID desc"
                 cmd = New SqlCommand(sql, con)
@@ -566,6 +570,7 @@ Public Class Frm_Operations_Adjustment_RV_PV
                     cmd.Parameters.AddWithValue("@Receipt_Number", Receipt_Number)
                     cmd.Transaction = transaction
                     cmd.ExecuteNonQuery()
+                End If
                 End If
             End If
             If Payment_Type = "CASH" Then
@@ -662,9 +667,12 @@ Public Class Frm_Operations_Adjustment_RV_PV
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Columns(7).Visible = False
             DG.Columns(6).Visible = False
@@ -687,9 +695,12 @@ Amount_USD as [" & Frm_Main.Main_Currency_Label & "],Payment_Type,S_ID,Receipt_N
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dt
             DG.Columns(7).Visible = False
             DG.Columns(8).Visible = False
