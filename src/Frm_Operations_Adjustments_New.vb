@@ -1,8 +1,8 @@
 Imports System.Configuration
 Imports System.Data.SqlClient
 ''' <summary>
-''' Records one manual debit or credit adjustment. Ref_ID and Balance_Before are never assigned in
-''' this class, so they must be set from outside before Save is pressed.
+''' Records one manual debit or credit adjustment. Ref_ID and Balance_Before are only cleared in
+''' this class when the type changes, so they must be set from outside before Save is pressed.
 ''' </summary>
 Public Class Frm_Operations_Adjustments_New
     Dim sql As String
@@ -54,7 +54,7 @@ Public Class Frm_Operations_Adjustments_New
 
         ' DG_DROP is a hidden grid that only holds the max(A_ID) result. On an empty Adjustments
         ' table max returns NULL, which reads back as "", so numbering starts at 1. Otherwise the
-        ' new number is max + 1, e.g. 41 gives 42. A_ID is fixed at load time, not at save.
+        ' new number is max + 1, e.g. 41 gives 42. Save takes A_ID again inside its transaction.
         A_ID = DG_DROP.Item(0, 0).Value.ToString
         If A_ID = "" Then
             A_ID = "1"
@@ -160,6 +160,9 @@ Public Class Frm_Operations_Adjustments_New
     ''' Any type other than Client, including Bank Account, shows "Select Account".
     ''' </summary>
     Private Sub CB_Type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Type.SelectedIndexChanged
+        ' A selection made for the previous type does not carry over.
+        Ref_ID = ""
+        Balance_Before = Nothing
         If CB_Type.Text = "Client" Then
             T_Name.Text = "Select Client"
             Panel1.Visible = True
@@ -186,7 +189,7 @@ Public Class Frm_Operations_Adjustments_New
             Exit Sub
         End If
         'If Amount is not selected
-        If T_Amount.Text = "" Then
+        If T_Amount.Text = "" Or Not IsNumeric(T_Amount.Text) Then
             Call Cls_Other_Functions.LocalizedMsgBox("Amount is mandatory")
             Exit Sub
         End If
@@ -210,6 +213,21 @@ Public Class Frm_Operations_Adjustments_New
 
         End If
 
+        Dim tr As SqlTransaction = Nothing
+        con.Open()
+        Try
+            tr = con.BeginTransaction()
+            ' The number is read again under a range lock, so a second save waits for this one
+            ' and then takes the next number.
+            sql = " select max(A_ID) FROM Adjustments WITH (UPDLOCK, HOLDLOCK) "
+            cmd = New SqlCommand(sql, con, tr)
+            A_ID = cmd.ExecuteScalar().ToString
+            If A_ID = "" Then
+                A_ID = "1"
+            Else
+                A_ID = CInt(A_ID) + 1
+            End If
+
         ' Sign rules follow the form legend. For Client and Bank Account, debit adds and credit
         ' subtracts. For Account (Suppliers) the reverse holds. Example: Balance_Before 100 and
         ' amount 25.5 give 125.5 for a client debit and 74.5 for a supplier debit.
@@ -224,9 +242,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into Customer statement Start
                 sql = " Insert Into Client_Statement ( Remarks,Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (@Remarks,@Warehouse,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
                 cmd = New SqlCommand(sql, con)
@@ -239,9 +256,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
             ElseIf RB_CR.Checked Then
                 ' String minus string: VB converts both Balance_Before and the amount text to
                 ' Double here.
@@ -252,9 +268,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into Customer statement Start
                 sql = " Insert Into Client_Statement ( Remarks,Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (@Remarks,@Warehouse,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
                 cmd = New SqlCommand(sql, con)
@@ -266,9 +281,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
             End If
 
         ElseIf CB_Type.Text = "Bank Account" Then
@@ -283,9 +297,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into  Bank Account statement 
                 sql = " Insert Into Bank_History ( Warehouse, Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Modified_By ) values (@Warehouse,@Remarks,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,@Ref_ID,@Modified_By)"
                 cmd = New SqlCommand(sql, con)
@@ -298,9 +311,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
                 cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
             ElseIf RB_CR.Checked Then
                 Balance_After = Balance_Before - (T_Amount.Text)
                 'decrease Bank Account
@@ -308,9 +320,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into  Bank Account statement 
                 sql = " Insert Into Bank_History ( Warehouse,Remarks,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Modified_By) values (@Warehouse,@Remarks,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,@Ref_ID,@Modified_By)"
                 cmd = New SqlCommand(sql, con)
@@ -323,9 +334,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
                 cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
             End If
 
         ElseIf CB_Type.Text = "Account" Then
@@ -339,9 +349,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into Supplier statement
 
                 sql = " Insert Into Supplier_Statement ( Remarks,Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,Priority) values (@Remarks,@Warehouse,@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
@@ -354,9 +363,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
 
             ElseIf RB_CR.Checked Then
                 Balance_After = CDbl(Balance_Before) + CDbl(T_Amount.Text)
@@ -366,9 +374,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
                 'Insert Into Supplier statement
 
                 sql = " Insert Into Supplier_Statement (Remarks,Warehouse, Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,Priority) values (@Remarks,@Warehouse,@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Adjustment',@Ref_ID,@A_ID,'5')"
@@ -381,9 +388,8 @@ Public Class Frm_Operations_Adjustments_New
                 cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
                 cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
                 cmd.Parameters.AddWithValue("@A_ID", A_ID)
-                con.Open()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
 
             End If
         End If
@@ -398,8 +404,8 @@ Public Class Frm_Operations_Adjustments_New
             DR = T_Amount.Text
         End If
         ' Steps run in a fixed order: balance update, then statement line, then this Adjustments
-        ' row. Each opens and closes the connection on its own, with no transaction enclosing
-        ' them.
+        ' row. They share one open connection and one transaction, so a failed step undoes the
+        ' earlier ones.
         sql = " Insert Into Adjustments ( Warehouse, A_ID, Entry_Date, Adjustment_Type, Debit, Credit, Reason, Ref, Ref_Id,Last_Modified,Employee) values (@Warehouse,@A_ID,@Entry_Date,@Adjustment_Type,@Debit,@Credit,@Reason,@Ref,@Ref_Id,'" & Now & "',@Employee)"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
@@ -412,9 +418,15 @@ Public Class Frm_Operations_Adjustments_New
         cmd.Parameters.AddWithValue("@Ref", Ref)
         cmd.Parameters.AddWithValue("@Ref_Id", Ref_ID)
         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text.ToUpper)
-        con.Open()
+        cmd.Transaction = tr
         cmd.ExecuteNonQuery()
-        con.Close()
+        tr.Commit()
+        Catch
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+            Throw
+        Finally
+            con.Close()
+        End Try
         Call Cls_Other_Functions.LocalizedMsgBox("Adjustment Saved Successfully")
         ' Set before Close so FormClosing skips the confirmation after a save.
         Skip_Close_Confirmation = 1
