@@ -79,7 +79,7 @@ Public Class Frm_Operations_Attendance_Log
 
                 sql = "Insert into Attendance_Log (Operation_Day,U_ID,Status,Modified_By,Entry_Date,Tenant)  values (@Operation_Day,@U_ID,@Status,@Modified_By,@Entry_Date,@Tenant) "
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.T_Operation_Day.Text
+                cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = T_Operation_Day.Text
                 cmd.Parameters.Add("@U_ID", SqlDbType.VarChar).Value = dtb55.Rows(i).ItemArray(0)
                 cmd.Parameters.Add("@Status", SqlDbType.NVarChar).Value = "N/A"
                 cmd.Parameters.Add("@Modified_By", SqlDbType.VarChar).Value = Frm_Login.T_USER.Text.ToUpper
@@ -129,7 +129,10 @@ Public Class Frm_Operations_Attendance_Log
     End Sub
     Private Sub DrawPicture(bitmap As Bitmap)
         ' A resized copy is stored, so the SDK bitmap is not shown directly.
+        Dim OldImage As Image = PictureBox1.Image
         PictureBox1.Image = New Bitmap(bitmap, PictureBox1.Size)    ' Fit the picture to PictureBox.
+        If OldImage IsNot Nothing Then OldImage.Dispose()
+        bitmap.Dispose()
     End Sub
     Protected Function ConvertSampleToBitmap(ByVal Sample As DPFP.Sample) As Bitmap
         Dim Convertor As New DPFP.Capture.SampleConversion()    ' Create a sample convertor.
@@ -149,7 +152,7 @@ Public Class Frm_Operations_Attendance_Log
             ' Compare the feature set with our template
             Dim Result As DPFP.Verification.Verification.Result = New DPFP.Verification.Verification.Result
             ' Me.Invoke runs this on the UI thread and waits for it. The reader and connection
-            ' below are used on the thread that raised OnComplete.
+            ' below are also used on the UI thread, since OnComplete hands the sample over to it.
             Me.Invoke(New FunctionCall(Sub()
                                            sql = "select ThumbImp, User_name,ID,Image_File_Directory from users ;"
                                        End Sub))
@@ -158,6 +161,7 @@ Public Class Frm_Operations_Attendance_Log
             con.Open()
             Dim dr As SqlDataReader
             dr = cmd.ExecuteReader
+            Try
 
             If dr.HasRows Then      ' Read each row from the reader.
                 Do While dr.Read
@@ -204,6 +208,10 @@ Public Class Frm_Operations_Attendance_Log
             dr.Close()
             Cls_Other_Functions.LocalizedMsgBox("Finger Print not found.")
             con.Close()
+            Finally
+                dr.Close()
+                con.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
@@ -211,7 +219,7 @@ Public Class Frm_Operations_Attendance_Log
     ''' template.
     ''' </summary>
     Sub OnComplete(Capture As Object, ReaderSerialNumber As String, Sample As Sample) Implements DPFP.Capture.EventHandler.OnComplete
-        Process_Login(Sample)
+        Me.Invoke(New FunctionCall(Sub() Process_Login(Sample)))
     End Sub
     Sub Load_Status()
         ' Ordering by id descending makes row 0 the latest entry for this user on this day. A_ID
@@ -267,10 +275,10 @@ Public Class Frm_Operations_Attendance_Log
         If A_ID <> "" Then
             Entry_Date = Now
             '------------Check_In-------------------
-            If Status = "Check Out" Then
+            If Status = "Check Out" OrElse A_ID = "0" Then
                 sql = "Insert into Attendance_Log (Operation_Day,U_ID,Status,Modified_By,Entry_Date,Check_In_Date)  values (@Operation_Day,@U_ID,@Status,@Modified_By,@Entry_Date,@Check_In_Date) "
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = Frm_Main.T_Operation_Day.Text
+                cmd.Parameters.Add("@Operation_Day", SqlDbType.NVarChar).Value = T_Operation_Day.Text
                 cmd.Parameters.Add("@U_ID", SqlDbType.VarChar).Value = U_ID
                 cmd.Parameters.Add("@Status", SqlDbType.NVarChar).Value = "Check In"
                 cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
