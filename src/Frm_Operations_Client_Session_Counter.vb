@@ -40,6 +40,7 @@ Public Class Frm_Operations_Client_Session_Counter
 
     Private Sub Init()
         Try
+            If (Not Capturer Is Nothing) Then Capturer.StopCapture()
             Me.Capturer = New DPFP.Capture.Capture()
             Me.Enroller = New DPFP.Processing.Enrollment()
             Me.Verificator = New DPFP.Verification.Verification()
@@ -214,16 +215,18 @@ Public Class Frm_Operations_Client_Session_Counter
 
                                     MsgBox("Not Eligible CLient")
                                     C_ID = ""
-                                    con.Close()
                                 End If
                             End If
                         Loop
                     Catch ex As Exception
+                        Throw
                     End Try
 
                 Else
                     Cls_Other_Functions.LocalizedMsgBox("Client Doesnt exist or No operations detected today.")
+                    reader.Close()
                     con.Close()
+                    Exit Sub
                 End If
                 reader.Close()
 
@@ -233,13 +236,17 @@ Public Class Frm_Operations_Client_Session_Counter
 
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub DrawPicture(ByVal bitmap As Bitmap)
         ' The picture is copied and scaled to the box size.
-        Me.PictureBox1.Image = New Bitmap(bitmap, Me.PictureBox1.Size)
+        Me.Invoke(DirectCast(Sub()
+                                 Me.PictureBox1.Image = New Bitmap(bitmap, Me.PictureBox1.Size)
+                             End Sub, FunctionCall))
     End Sub
 
     Protected Function ConvertSampleToBitmap(ByVal Sample As DPFP.Sample) As Bitmap
