@@ -127,8 +127,10 @@ Public Class Frm_Operations_Close_Consignment_Order
             T_Total.Enabled = False
             T_Remarks.Enabled = False
             B_Save_Order.Text = "Reprint Order"
-            ' Setting flag to 1 stops FormClosing from rewriting the stored totals.
+            ' Setting flag to 1 stops FormClosing from rewriting the stored totals; DISC_Flag = 1
+            ' keeps the stored total from being recomputed from the rounded percentage.
             flag = "1"
+            DISC_Flag = 1
 
         End If
         Trigger_Discounts()
@@ -313,7 +315,7 @@ Public Class Frm_Operations_Close_Consignment_Order
             cmd.Parameters.AddWithValue("@Entry_Date", T_Entry_Date.Text)
             cmd.Parameters.AddWithValue("@Debit", Total_After_Tax)
             cmd.Parameters.AddWithValue("@Balance_Before", Balance_Before)
-            cmd.Parameters.AddWithValue("@Balance_After", Balance_Before)
+            cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
             cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
             cmd.Parameters.AddWithValue("@R_ID", T_I_ID.Text)
             con.Open()
@@ -350,9 +352,13 @@ Public Class Frm_Operations_Close_Consignment_Order
         If CInt(Total_After_Tax) < 1 Then
             vat_in_USD = "0"
             vat_in_LBP = "0"
-        Else
-            ' Plain division and multiplication by the rate. Total 100 at rate 4 gives 25 and 400.
+        ElseIf System.Configuration.ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+            ' Under Multiply the main currency is LBP: total 100 at rate 4 gives 25 and 100.
             vat_in_USD = Total_After_Tax / Frm_Main.LBP_RATE_SELL
+            vat_in_LBP = Total_After_Tax
+        Else
+            ' Otherwise the main currency is USD: total 100 at rate 4 gives 100 and 400.
+            vat_in_USD = Total_After_Tax
             vat_in_LBP = Total_After_Tax * Frm_Main.LBP_RATE_SELL
         End If
         Dim CONVO As String
@@ -398,8 +404,8 @@ Public Class Frm_Operations_Close_Consignment_Order
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
+        Dim y As Int16 = 0
         Try
-            Dim y As Int16 = 0
             Do
                 ' Trailing ".00" (".000" on the three-decimal price) is dropped for the receipt, so "12.00" prints as "12".
                 Dim price As String = (DG2.Item(2, y).Value.ToString).Replace(".000", "")
@@ -421,7 +427,11 @@ Public Class Frm_Operations_Close_Consignment_Order
                     adp.Fill(dt12)
                     con.Close()
                     DG_Temp.DataSource = dt12
-                    ITEM_ID = DG_Temp.Item(0, 0).Value.ToString
+                    If dt12.Rows.Count = 0 Then
+                        ITEM_ID = ""
+                    Else
+                        ITEM_ID = DG_Temp.Item(0, 0).Value.ToString
+                    End If
                 End If
 
 
@@ -441,6 +451,11 @@ Public Class Frm_Operations_Close_Consignment_Order
                 y = y + 1
             Loop Until y = DG2.Rows.Count - 1
         Catch
+            If y < DG2.Rows.Count - 1 Then
+                con.Close()
+                MsgBox("The invoice lines could not be copied")
+                Exit Sub
+            End If
         End Try
 
         If CB_Print_Invoice.Checked = True Then
@@ -591,17 +606,18 @@ Public Class Frm_Operations_Close_Consignment_Order
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-            ' Detail lines are moved to the new day by O_ID and O_Date. Shift_ID is not changed
-            ' here.
-            sql = " update Consignment_Order_Details set  operation_Day=@New_Operation_Day, operation_Day_order_ID=@New_Operation_Day_Order_ID where O_ID =@O_ID and O_Date=@O_Date"
+            ' Detail lines are moved to the new day and shift by O_ID and O_Date.
+            sql = " update Consignment_Order_Details set  operation_Day=@New_Operation_Day, operation_Day_order_ID=@New_Operation_Day_Order_ID, Shift_ID=@New_Shift_ID where O_ID =@O_ID and O_Date=@O_Date"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@New_Operation_Day", Frm_Main.T_Operation_Day.Text)
             cmd.Parameters.AddWithValue("@New_Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
+            cmd.Parameters.AddWithValue("@New_Shift_ID", Frm_Main.T_Shift_ID.Text)
             cmd.Parameters.AddWithValue("@O_ID", T_O_ID.Text)
             cmd.Parameters.AddWithValue("@O_Date", T_Entry_Date.Text)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            flag = 1
         Else
             Skip_Close_Confirmation = 1
         End If
