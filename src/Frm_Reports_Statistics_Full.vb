@@ -292,6 +292,7 @@ Public Class Frm_Reports_Statistics_Full
         ' An empty or zero sum leaves the LBP cash total unchanged.
         If DG_Temp.Item(0, 0).Value.ToString = "" Or DG_Temp.Item(0, 0).Value.ToString = "0" Then
         Else
+            If T_Total_LBP_Cash.Text = "" Then T_Total_LBP_Cash.Text = "0"
             T_Total_LBP_Cash.Text = (T_Total_LBP_Cash.Text) + CDbl(DG_Temp.Item(0, 0).Value.ToString)
         End If
 
@@ -346,8 +347,8 @@ Public Class Frm_Reports_Statistics_Full
 
     End Sub
     Sub Load_Adjustments()
-        ' Supplier adjustments show their debits and 'Account' adjustments their credits. There is
-        ' no delete flag filter, so every row in range counts.
+        ' Supplier adjustments show their debits; supplier credits come from 'Account' adjustments
+        ' and 'Supplier' credit notes. There is no delete flag filter, so every row in range counts.
         sql = " Select sum(Debit) from adjustments where ref='Supplier' and entry_date between @From_Date and @To_Date"
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
@@ -363,7 +364,7 @@ Public Class Frm_Reports_Statistics_Full
         T_S_DR.Text = DG_Temp.Item(0, 0).Value.ToString
         T_S_DR.Text = Format(T_S_DR.Text, "Standard")
 
-        sql = " Select sum(CREDIT) from adjustments where ref='Account' and entry_date between @From_Date and @To_Date"
+        sql = " Select sum(CREDIT) from adjustments where ref in ('Supplier','Account') and entry_date between @From_Date and @To_Date"
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
@@ -580,9 +581,8 @@ Public Class Frm_Reports_Statistics_Full
             T_Total_Cost.Text = Format(T_Total_Cost.Text, "Standard")
             T_Revenues.Text = Format(T_Revenues.Text, "Standard")
 
-            ' CInt rounds both values to whole numbers before dividing. Example: revenue 25.40 and
-            ' sales 100.60 give 25 / 101 * 100 = 24.75.
-            T_Revenue_Percentage.Text = CInt(T_Revenues.Text) / CInt(T_Sales_After_Returns.Text) * 100
+            ' Example: revenue 25.40 and sales 100.60 give 25.40 / 100.60 * 100 = 25.25.
+            T_Revenue_Percentage.Text = CDbl(T_Revenues.Text) / CDbl(T_Sales_After_Returns.Text) * 100
             T_Revenue_Percentage.Text = Format(T_Revenue_Percentage.Text, "Standard")
 
         Catch ex As Exception
