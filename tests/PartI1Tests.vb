@@ -152,6 +152,35 @@ Public Class PartI1Tests
         CloseAll(dash)
     End Sub
 
+    <Fact>
+    Public Sub Dashboard_adds_lbp_refunds_and_supplier_credits_and_takes_the_exact_revenue_percentage()
+        Dim d As New DateTime(2031, 3, 27)
+        Dim c = NewClient(Unique("DashP"))
+        Dim a = NewItem(Unique("DashPA"), 7.5D, 10)
+        ' sales 10, cost 7.50: revenue 2.50, 25% of the sales
+        NewSale(c, d.AddHours(9), 0, New Object() {a, 10D, 7.5D, 1D, "DashPA"})
+        ' a refund paid in LBP on a day without LBP cash receipts
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',7,@p0,@p1,'RETURN',0,45000,0)", c, d.AddHours(11))
+        ' a supplier credited by an adjustment (ref 'Account') and by a credit note (ref 'Supplier', no warehouse)
+        Exec("insert into Adjustments (Warehouse,A_ID,entry_date,Adjustment_Type,Debit,Credit,Reason,ref,Ref_Id,Last_Modified,Employee) values ('Main',911,@p0,'Account',0,30,'Discount received','Account',1,@p0,'ADMIN')", d.AddHours(10))
+        Exec("insert into Adjustments (A_ID,entry_date,Adjustment_Type,Debit,Credit,Reason,ref,Ref_Id,Last_Modified,Employee) values (912,@p0,'Supplier',0,15,'Credit note','Supplier',1,@p0,'ADMIN')", d.AddHours(10))
+
+        Dim main = Ui.OpenMain("2")
+        Ui.Click(main.BP_Dashboard)
+        Dim dash = Forms.Frm_Dashboard
+        Ui.Run(Sub()
+                   dash.DTP_From.Value = d
+                   dash.DTP_TO.Value = d
+                   dash.CB_Warehouse.Text = ""
+               End Sub)
+        Assert.Empty(Ui.Click(dash.B_Sales))
+        Assert.Equal("2.50", dash.T_Revenues.Text)
+        Assert.Equal("25.00", dash.T_Revenue_Percentage.Text)
+        Assert.Equal("45,000.00", dash.T_Total_LBP_Cash.Text)
+        Assert.Equal("45.00", dash.T_S_CR.Text)
+        CloseAll(dash)
+    End Sub
+
 #End Region
 
 #Region "I3 sales archive, I8 warehouse funds, I9 bank statement"
