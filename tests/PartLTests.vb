@@ -329,6 +329,14 @@ Public Class PartLTests
         f.T_Query.Text = "Select DB_Version,HF_ID from DB_Version order by ID"
         Assert.Contains("Select Successfully Executed", Ui.Click(f.Button1))
         Assert.Equal(CInt(Db.Scalar("select count(*) from DB_Version")), f.DataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' In lower case a select fills the grid too; a query that fails leaves the console working.
+        f.T_Query.Text = "select DB_Version from DB_Version"
+        Assert.Contains("Select Successfully Executed", Ui.Click(f.Button1))
+        Assert.Equal(CInt(Db.Scalar("select count(*) from DB_Version")), f.DataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        f.T_Query.Text = "Select DB_Version from No_Such_Table"
+        Assert.ThrowsAny(Of Exception)(Sub() Ui.Click(f.Button1))
+        f.T_Query.Text = "Select DB_Version,HF_ID from DB_Version order by ID"
+        Assert.Contains("Select Successfully Executed", Ui.Click(f.Button1))
         Dim tag = Unique("L7")
         f.T_Query.Text = "insert into Other_Contacts (Mobile,Delete_Flag) values ('" & tag & "','0')"
         Assert.Contains("Update/Delete Successfully Executed", Ui.Click(f.Button1))
@@ -382,9 +390,11 @@ Public Class PartLTests
         Ui.Click(f.Button1)
         Dim hf = Scratch("hf") & "hotfix.sql"
         IO.File.WriteAllText(hf, "insert into Other_Contacts (Mobile,Delete_Flag) values ('" & tag & "A','0')" & vbLf & "GO" & vbLf &
-                                 "insert into Other_Contacts (Mobile,Delete_Flag) values ('" & tag & "B','0')" & vbLf)
+                                 "insert into Other_Contacts (Mobile,Delete_Flag) values ('" & tag & "B','0')" & vbLf & "GO" & vbLf &
+                                 "insert into Other_Contacts (Mobile,Delete_Flag) values ('" & tag & "GOLD','0')" & vbLf)
         RunPickingFile(hf, Sub() f.Button15.PerformClick())
-        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Other_Contacts where Mobile like @p0", tag & "%")))
+        Assert.Equal(3, CInt(Db.Scalar("select count(*) from Other_Contacts where Mobile like @p0", tag & "%")))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Other_Contacts where Mobile=@p0", tag & "GOLD")))
 
         ' TEST SMS sends to the two test numbers through the gateway and records them; the balance is asked for.
         Dim before = CInt(Db.Scalar("select count(*) from Bulk_SMS_Details where Bulk_ID=123"))
