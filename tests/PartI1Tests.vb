@@ -610,6 +610,8 @@ Public Class PartI1Tests
         Dim a = NewItem(Unique("FullA"), 10, 100)
         NewSale(c, d.AddHours(10), 0, New Object() {a, 100D, 10D, 3D, "FullA"})
         Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Expense_Type,modified_by,Remarks,Total,Warehouse) values (81,@p0,@p0,'0',0,12,'Rent','ADMIN','',12,'Main')", d)
+        ' a refund paid in LBP on a day without LBP cash receipts
+        Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',8,@p0,@p1,'RETURN',0,45000,0)", c, d.AddHours(11))
         Dim main = Ui.OpenMain("2")
         Ui.Click(main.StatisticsReportFullToolStripMenuItem)
         Dim f = Forms.Frm_Reports_Statistics_Full
@@ -621,6 +623,7 @@ Public Class PartI1Tests
         Assert.Equal(100D, CDec(f.T_Sales_Gross_Sales.Text))
         Assert.Equal(30D, CDec(f.T_Total_Cost.Text))
         Assert.Equal(70D, CDec(f.T_Revenues.Text))
+        Assert.Equal(45000D, CDec(f.T_Total_LBP_Cash.Text))
         Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_full.png")
         CloseAll(f)
     End Sub
