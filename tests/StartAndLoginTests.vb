@@ -14,6 +14,24 @@ Public Class StartAndLoginTests
     End Sub
 
     <Fact>
+    Public Sub HotFix57_OnWarehousesWithoutTheUsdAccount_AddsItAtZero_AndLogsTheStepOk()
+        ' Setup_Warehouses as it was before hot fix 57: no Account_USD.
+        Exec("alter table Setup_Warehouses drop column Account_USD")
+        Dim name = Unique("WH")
+        Exec("insert into Setup_Warehouses (Warehouse,Account,Account_Secondary,Delete_Flag) values (@p0,0,0,'0')", name)
+        Exec("delete from HF_LOG where HF_ID=57")
+        Ui.Run(Sub() Forms.Frm_LOGO.Show())
+        Forms.Frm_License_Renewal.Hide()
+
+        Forms.Frm_LOGO.Execute_HF_57()
+        ' Closed, so the next start runs its checks again.
+        Ui.Run(Sub() Forms.Frm_LOGO.Close())
+
+        Assert.Equal(0D, CDec(Db.Scalar("select Account_USD from Setup_Warehouses where Warehouse=@p0", name)))
+        Assert.Equal("Ok", Db.Scalar("select Status from HF_LOG where HF_ID=57 and HF_SUB_ID=2").ToString())
+    End Sub
+
+    <Fact>
     Public Sub NewUser_LogsIn_AndMainShowsTheMenusOfItsRole()
         Dim name = Unique("MGR")
         CreateUser(name, "secret1", "Manager")
