@@ -99,7 +99,8 @@ Public Class Frm_Accounts_Supplier_Statement
             con.Close()
 
             ' The loop stops one short of Rows.Count because the grid keeps its blank new-row line
-            ' last. With no data rows, the first read hits that blank row and the copy ends there.
+            ' last. With no data rows, the first read hits that blank row, and the Catch reports it
+            ' and stops before any print form is shown.
             Dim index As Short = 0
             Do
                 ' Columns 3 to 6 are DEBIT, CREDIT, BALANCE_BEFORE and BALANCE_AFTER in both
@@ -129,7 +130,10 @@ Public Class Frm_Accounts_Supplier_Statement
             Loop Until index = DG.Rows.Count - 1
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
 
         ' Any other value, or a missing setting, opens the thermal printout.
