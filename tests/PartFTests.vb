@@ -298,8 +298,12 @@ Public Class PartFTests
         Ui.Click(l.B_Add)
         Assert.Equal(2, Count("select count(*) from Clients_List where C_ID=@p0 and delete_flag='0'", id))
         Assert.Equal("1", Db.Scalar("select Bday_Flag from Clients_List where Name=@p0", "Wife of " & a).ToString.Trim)
+        Assert.Equal("0", Db.Scalar("select Bday_Flag from Clients_List where Name=@p0", "Son of " & a).ToString.Trim)
         Assert.Equal(2, l.DG.RowCount - 1)
         Shot("F1_list")
+        ' A click on a name is no delete.
+        Assert.Empty(ClickRow(l, l.DG, "DG_CellContentClick", RowOf(l.DG, 2, "Son of " & a), 2))
+        Assert.Equal(2, Count("select count(*) from Clients_List where C_ID=@p0 and delete_flag='0'", id))
         ' The grid's button removes a contact.
         Dim row = RowOf(l.DG, 2, "Son of " & a)
         Assert.Contains("Client Successfully Deleted", ClickRow(l, l.DG, "DG_CellContentClick", row))

@@ -354,6 +354,68 @@ Public Class PartGTests
         Assert.Equal("Fifty-Five US Dollars", Db.Scalar("select Invoice_txt from Z_Receipt where Invoice_Id=@p0", pv).ToString())
     End Sub
 
+    <Fact>
+    Public Sub G4_ClientPaymentVoucher_WithACheque_IsBookedOnce_AndClosedUnsavedGivesOnlyTheChequeBack()
+        Dim client = Unique("PVQ")
+        Dim cid = NewClient(client, -60D)
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
+        PickInLookUp(client)
+        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Dim pv = v.T_Receipt_Number.Text
+        Dim addCheque = Sub(amount As String)
+                            Ui.Run(Sub()
+                                       v.RB_Cashier.Checked = True
+                                       v.RB_Cheque.Checked = True
+                                       v.T_AMOUNT_Main.Text = amount
+                                       v.T_ChequeNum.Text = "CQ-" & amount
+                                       v.CB_Bank.Text = "BLOM"
+                                       v.B_Add.PerformClick()
+                                   End Sub)
+                        End Sub
+
+        ' 10 cash and a cheque of 50; the cheque lowers the stored balance at once.
+        Ui.Run(Sub()
+                   v.RB_Cashier.Checked = True
+                   v.RB_Cash.Checked = True
+                   v.T_AMOUNT_Main.Text = "10"
+                   v.B_Add.PerformClick()
+               End Sub)
+        addCheque("50")
+        ' Both amount boxes empty, as each add leaves them: refused.
+        Dim shown = Ui.Run(Sub()
+                               v.RB_Cash.Checked = True
+                               v.T_AMOUNT_Main.Text = ""
+                               v.T_Amount_Secondary.Text = ""
+                               v.B_Add.PerformClick()
+                           End Sub)
+        Assert.Contains("Payment Amount is mandatory", shown)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Client_PV_Details where Receipt_Number=@p0", pv)))
+        Assert.Equal(-110D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+
+        ' Closed unsaved: the rows go and only the cheque is given back.
+        Ui.Run(Sub() v.B_CLOSE.PerformClick())
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Client_PV_Details where Receipt_Number=@p0", pv)))
+        Assert.Equal(-60D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+
+        ' A new voucher with a cheque of 50, saved after another counter booked 100 to the client:
+        ' both stay, and the statement starts from the balance before this voucher.
+        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
+        PickInLookUp(client)
+        v = Forms.Frm_Account_Client_Payment_Voucher
+        pv = v.T_Receipt_Number.Text
+        addCheque("50")
+        Exec("update Clients set Account_Balance=Account_Balance+100 where ID=@p0", cid)
+        shown = Ui.Click(v.B_Save_Close)
+        Assert.DoesNotContain(shown, Function(m) m.Contains("Failed"))
+        Assert.False(v.Visible)
+        Assert.Equal(90D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Dim st = Db.Query("select Debit,Balance_Before,Balance_After from Client_Statement where C_ID=@p0 and R_ID=@p1 and Reference='Client PV'", cid, pv)
+        Assert.Equal(50D, Num(st.Rows(0)(0)))
+        Assert.Equal(40D, Num(st.Rows(0)(1)))
+        Assert.Equal(90D, Num(st.Rows(0)(2)))
+    End Sub
+
 #End Region
 
 #Region "G5 account payment voucher and its print, G6 its re-print"
@@ -424,6 +486,54 @@ Public Class PartGTests
         Ui.Run(Sub() Forms.Frm_Print_Payment_Voucher.Close())
         Assert.Equal(350D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where Receipt_Number=@p0", pv)))
+    End Sub
+
+    <Fact>
+    Public Sub G5_PaymentVoucher_ChequeFromTheCashier_IsTaken_AndClosedUnsavedGivesTheBankAndSupplierBack()
+        Dim supplier = Unique("PVQ")
+        Dim sid = NewSupplier(supplier, 500D)
+        Dim bank = Unique("PVA")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+        Dim v = OpenPaymentVoucher(supplier)
+        Dim pv = v.T_Receipt_Number.Text
+
+        ' Both amount boxes empty, as each add leaves them: refused.
+        Dim shown = Ui.Run(Sub()
+                               v.RB_Cashier.Checked = True
+                               v.RB_Cash.Checked = True
+                               v.T_AMOUNT_Main.Text = ""
+                               v.T_Amount_Secondary.Text = ""
+                               v.B_Add.PerformClick()
+                           End Sub)
+        Assert.Contains("Payment Amount is mandatory", shown)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where Receipt_Number=@p0", pv)))
+
+        ' A cheque from the cashier needs no bank account.
+        shown = Ui.Run(Sub()
+                           v.RB_Cheque.Checked = True
+                           v.T_AMOUNT_Main.Text = "30"
+                           v.T_ChequeNum.Text = "CQ-1"
+                           v.CB_Bank.Text = "BLOM"
+                           v.B_Add.PerformClick()
+                       End Sub)
+        Assert.DoesNotContain(shown, Function(m) m.Contains("mandatory"))
+        ' A cheque from a bank account lowers that account at once.
+        Ui.Run(Sub()
+                   v.RB_Bank_Account.Checked = True
+                   v.CB_Account.SelectedItem = bank
+                   v.T_AMOUNT_Main.Text = "100"
+                   v.B_Add.PerformClick()
+               End Sub)
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where Receipt_Number=@p0 and Payment_Type='CHEQUE'", pv)))
+        Assert.Equal(900D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal("Balance: 370", v.L_Balance.Text)
+
+        ' Closed unsaved: the rows go, the bank account gets its 100 back and the supplier owes what it did.
+        Ui.Run(Sub() v.B_CLOSE.PerformClick())
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Supplier_Payment_Details where Receipt_Number=@p0", pv)))
+        Assert.Equal(1000D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(500D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
     End Sub
 
 #End Region
