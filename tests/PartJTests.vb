@@ -99,6 +99,31 @@ Public Class PartJTests
         CloseForm(menu)
     End Sub
 
+    ' J1: a test SMS sent first from the bulk SMS screen goes to the test number only, not again with the bulk SMS.
+    <Fact>
+    Public Sub J1_TestSmsBeforeTheBulkSmsGoesToTheTestNumberOnly()
+        Dim group = Unique("TGR")
+        Dim m1 = Mobile("7"), tester = Mobile("8")
+        Exec("insert into Setup_Group (Groups,Discount,Delete_Flag) values (@p0,'0','0')", group)
+        AddClient(Unique("Gus"), m1, group)
+        Dim home = Main()
+        Ui.Click(home.B_Send_SMS)
+        Dim menu = Forms.Frm_Bulk_SMS_Main
+        Ui.Click(menu.B_SMS_All)
+        Dim f = Forms.Frm_Bulk_SMS_New
+        f.CB_Group.Text = group
+        f.CB_Sender_ID.Text = "POS"
+        f.T_SMS_Body.Text = Unique("Offer ")
+        f.T_Test_Mobile.Text = tester
+        Ui.Click(f.Button2)
+        Assert.Equal(1, Sms("961" & tester).Rows.Count)
+
+        Ui.Click(f.Button1)
+        Assert.Equal(1, Sms("961" & m1).Rows.Count)
+        Assert.Equal(1, Sms("961" & tester).Rows.Count)
+        CloseForm(menu)
+    End Sub
+
     ' J1: the personalised, single-client, other-contacts and callers screens of the SEND SMS screen.
     <Fact>
     Public Sub J1_PersonalisedSingleClientAndOtherContactsScreensSendTheirText()
@@ -150,6 +175,46 @@ Public Class PartJTests
         Ui.Click(o.Button1)
         Assert.Equal("open day", Sms("961" & other).Rows(0)("SMS_Body").ToString)
         CloseForm(Forms.Frm_Print_Bulk_SMS)
+        CloseForm(menu)
+    End Sub
+
+    ' J1: the personalised screen on a group without clients sends nothing and shows the empty report.
+    <Fact>
+    Public Sub J1_PersonalisedSmsToAGroupWithoutClientsShowsAnEmptyReport()
+        Dim group = Unique("EGR")
+        Exec("insert into Setup_Group (Groups,Discount,Delete_Flag) values (@p0,'0','0')", group)
+        Dim home = Main()
+        Ui.Click(home.B_Send_SMS)
+        Dim menu = Forms.Frm_Bulk_SMS_Main
+        Ui.Click(menu.B_SMS_Personalised)
+        Dim p = Forms.Frm_Bulk_SMS_Personalised_New
+        p.CB_Sender_ID.Text = "POS"
+        p.CB_Group.Text = group
+        p.T_SMS_Body_2.Text = "see you soon"
+        Ui.Click(p.Button1)
+        Assert.True(Forms.Frm_Print_Bulk_SMS.Visible)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Z_Bulk_SMS")))
+        CloseForm(Forms.Frm_Print_Bulk_SMS)
+        CloseForm(menu)
+    End Sub
+
+    ' J1: with the client name ticked, the single-client SMS is "Dear <name>, " and the whole body, near its 120 characters too.
+    <Fact>
+    Public Sub J1_SingleClientSmsWithTheNameKeepsTheWholeBody()
+        Dim home = Main()
+        Ui.Click(home.B_Send_SMS)
+        Dim menu = Forms.Frm_Bulk_SMS_Main
+        Ui.Click(menu.B_SMS_Single_Client)
+        Dim s = Forms.Frm_Bulk_SMS_Single_Client
+        Dim m = Mobile("7")
+        s.T_Mobile.Text = m
+        s.T_Name.Text = "Eve"
+        s.CB_SMS_Client_Name.Checked = True
+        Dim body = "Your appointment is confirmed for tomorrow at ten. Please come ten minutes early and bring your card. Thank you"
+        s.T_SMS_Body.Text = body
+        s.CB_Sender_ID.Text = "POS"
+        Ui.Click(s.Button3)
+        Assert.Equal("Dear Eve, " & body, Sms("961" & m).Rows(0)("SMS_Body").ToString)
         CloseForm(menu)
     End Sub
 
@@ -250,6 +315,7 @@ Public Class PartJTests
 
         Ui.Click(f.B_Save)
         Assert.Equal("pending text", Sms(m1).Rows(0)("SMS_Body").ToString)
+        Assert.Equal("Pending SMS: " & Db.Scalar("select count(ID) from Bulk_SMS_Failure where Status='R0'").ToString, f.L_Pending_SMS.Text)
         Assert.Equal("Sent", Sms(m2).Rows(0)("Status").ToString)
         Assert.Equal("1", Db.Scalar("select Status from Bulk_SMS_Failure where Mobile=@p0", m1).ToString.Trim)
         Assert.DoesNotContain(m1, Texts(f.DG, "Mobile"))
