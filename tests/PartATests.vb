@@ -624,6 +624,42 @@ Public Class PartATests
         CloseMain()
     End Sub
 
+    ' A13: the attendance screen makes the day's rows when it first opens; a user added after that checks in by
+    ' fingerprint (after another user's scan) and the check-in is recorded.
+    <Fact>
+    Public Sub Attendance_AUserAddedAfterTheDaysRowsChecksInByFingerprint()
+        EnsurePlaceholderPicture()
+        Dim early = Unique("ATTE")
+        Dim late = Unique("ATTL")
+        StartAndLoginTests.CreateUser(early, "x", "Cashier")
+        Dim main = FreshMain("2")
+        If Not main.P1.Enabled Then Ui.Click(main.MI_Start_Day)
+        Dim f = Forms.Frm_Operations_Attendance_Log
+        Ui.Run(Sub() f.Show())
+        ' A day whose rows were made earlier (a test run again) gets the first user's row as the screen makes it.
+        If CInt(Db.Scalar("select count(*) from Attendance_Log where U_ID=@p0", UserId(early))) = 0 Then
+            Exec("insert into Attendance_Log (Operation_Day,U_ID,Status) values (@p0,@p1,'N/A')", f.T_Operation_Day.Text, UserId(early))
+        End If
+        StartAndLoginTests.CreateUser(late, "x", "Cashier")
+        Dim finger = Function(name As String)
+                         Dim bytes = Enumerable.Range(0, 64).Select(Function(i) CByte((i * 11 + CInt(UserId(name))) Mod 256)).ToArray()
+                         Dim stored = BitConverter.GetBytes(bytes.Length).Concat(bytes).ToArray()
+                         Exec("update users set ThumbImp=@p0 where ID=@p1", stored, UserId(name))
+                         Return New DPFP.Sample(New IO.MemoryStream(stored))
+                     End Function
+        Dim earlyFinger = finger(early), lateFinger = finger(late)
+
+        Ui.Click(f.BP_Finger_Print)
+        Ui.Run(Sub() f.OnComplete(Nothing, "", earlyFinger))
+        Assert.True(f.P_Check.Visible)
+        Ui.Run(Sub() f.OnComplete(Nothing, "", lateFinger))
+        Assert.Equal("WELCOME " & late, f.L_Welcome.Text)
+        Ui.Click(f.B_Check_In)
+        Assert.False(f.Visible)
+        Assert.Equal("Check In", Db.Scalar("select Status from Attendance_Log where U_ID=@p0 order by ID desc", UserId(late)))
+        CloseMain()
+    End Sub
+
 #End Region
 
 End Class
