@@ -408,8 +408,14 @@ Public Class Frm_Operation_Close_Order
         Dim Final_Total_USD As String = "0"
         Dim Final_Total_LBP As String = "0"
         If Val_Of(Total_After_Tax) >= 1 And Frm_Main.LBP_RATE_SELL <> 0 Then
-            Final_Total_USD = CStr(Val_Of(Total_After_Tax) / Frm_Main.LBP_RATE_SELL)
-            Final_Total_LBP = CStr(Val_Of(Total_After_Tax) * Frm_Main.LBP_RATE_SELL)
+            ' The total is in the main currency (LBP under Multiply, else USD); only the other is converted.
+            If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
+                Final_Total_USD = CStr(To_Secondary(Val_Of(Total_After_Tax)))
+                Final_Total_LBP = Total_After_Tax
+            Else
+                Final_Total_USD = Total_After_Tax
+                Final_Total_LBP = CStr(To_Secondary(Val_Of(Total_After_Tax)))
+            End If
         End If
         Dim Invoice_txt As String
         Try
