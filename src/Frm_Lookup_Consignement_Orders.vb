@@ -30,13 +30,16 @@ Public Class Frm_Lookup_Consignement_Orders
         ' total, so abandoned empty orders do not pile up.
         sql = "update Consignment_Order_Main  set delete_flag ='1', delete_date=@delete_date, delete_by= 'SYSADMIN' where C_ID is null and O_Status ='0' and total ='0' and counter =@counter"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@delete_date", CStr(Now))
+        cmd.Parameters.AddWithValue("@delete_date", Now())
         ' Appending "" turns Nothing into an empty string, so the parameter always carries a
         ' value.
         cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         ' The inner join on Clients means orders without a client are never listed; only open
         ' orders of the current day, day order and shift appear.
@@ -47,10 +50,13 @@ Public Class Frm_Lookup_Consignement_Orders
         cmd.Parameters.AddWithValue("@Shift_ID", Shift_ID & "")
         adp = New SqlDataAdapter(cmd)
         dt = New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Open_Orders.DataSource = dt
         ' Column 0 is the designer's Select Order button column, so query columns start at 1; C.ID
         ' through Col_ID (4 to 9) are hidden but still read when an order is opened.
