@@ -687,6 +687,28 @@ Public Class PartBTests
     End Sub
 
     <Fact>
+    Public Sub B1_LineQuantity_DeductedInTheDiscountScreen_TakesTheVatOfTheNewPrice()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim mask = f.DG_Details.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString.StartsWith("Mask"))
+        Dim lineId = mask.Cells(8).Value
+        ' The line of two masks at 10 carries a VAT of 10 percent: 2 on 20.
+        Exec("update Order_Details set VAT_Percentage=10,VAT_Amount=2 where ID=@p0", lineId)
+        Ui.Run(Sub()
+                   SelectRow(f.DG_Details, mask.Index)
+                   Handler(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
+               End Sub)
+        Dim d = Forms.Frm_Operation_Discount
+        Assert.True(d.Visible)
+        Ui.Run(Sub() d.T_Modified_QTY.Text = "1")
+        Ui.Click(d.BP_Deduct)
+        Dim line = Db.Query("select qty,final_price,VAT_Amount from Order_Details where ID=@p0", lineId).Rows(0)
+        Assert.Equal(1D, CDec(line("qty")))
+        Assert.Equal(10D, CDec(line("final_price")))
+        Assert.Equal(1D, CDec(line("VAT_Amount")))
+    End Sub
+
+    <Fact>
     Public Sub B1_LicensedService_NeedsARenewalDate_AndRecordsTheLicence()
         Dim client = Unique("LicClient")
         Dim cid = NewClient(client)

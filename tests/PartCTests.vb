@@ -222,6 +222,48 @@ Public Class PartCTests
     End Sub
 
     <Fact>
+    Public Sub C3_Quotation_WithATypedTotal_IsReprintedWithItsStoredTotal()
+        Dim client = Unique("QT")
+        NewClient(client, "70333555", "")
+        Dim b1 = Unique("QTA")
+        NewStock(b1, "Armchair", 700D, 3D)
+        Dim q = NewQuotation(client, b1)
+        Dim oid = CDec(q.O_ID), odate = CDate(q.Entry_date)
+        Ui.Click(q.B_Close_Order)
+        Dim close = Forms.Frm_Operation_Close_Quotation_Order
+        ' A total typed by hand: 500 of 700 is a discount of 28.57 percent once rounded.
+        Ui.Run(Sub()
+                   close.T_Total.Text = "500"
+                   close.T_Remarks.Text = "Agreed price"
+               End Sub)
+        Ui.Click(close.B_Save_And_Close)
+        Forms.Frm_Print_Quotation_Email.Close()
+        Dim m = Db.Query("select I_ID,Total from Quotation_Main where O_ID=@p0 and O_Date=@p1", oid, odate)
+        Assert.Equal(500D, CDec(m.Rows(0)("Total")))
+        Dim iid = CDec(m.Rows(0)("I_ID"))
+
+        Ui.Click(Forms.Frm_Main.MI_Quotation_Reprint)
+        Dim lk = Forms.Frm_Lookup_Reprint_Quotations
+        Ui.Run(Sub()
+                   lk.T_Invoice_Number.Text = iid.ToString
+                   lk.B_Search.PerformClick()
+               End Sub)
+        ClickRow(lk, lk.DG, "DG_CellContentClick", 0)
+        close = Forms.Frm_Operation_Close_Quotation_Order
+        Assert.True(close.Visible)
+        ' The stored total, not one recomputed from the rounded percentage (500.01).
+        Assert.Equal(500D, CDec(close.T_Total.Text))
+        Ui.Click(close.B_Save_And_Close)
+        Dim r = Db.Query("select Total,Total_After_Tax,Total_USD,Total_LBP from Z_Receipt").Rows(0)
+        Assert.Equal(500D, CDec(r("Total")))
+        ' Currency Control Divide: the total is in USD, and LBP is the total at the rate.
+        Dim afterTax = CDec(r("Total_After_Tax"))
+        Assert.Equal(afterTax, CDec(r("Total_USD")))
+        Assert.Equal(Math.Round(afterTax * CDec(Forms.Frm_Main.LBP_RATE_SELL)), Math.Round(CDec(r("Total_LBP"))))
+        Forms.Frm_Print_Quotation_Email.Close()
+    End Sub
+
+    <Fact>
     Public Sub C4_Quotation_IsMovedToASalesOrder()
         Dim client = Unique("QO")
         Dim cid = NewClient(client, "70444555", "")
@@ -384,9 +426,11 @@ Public Class PartCTests
         Assert.Equal("1", main.Rows(0)("Payment_Flag").ToString.Trim)
         Dim iid = CDec(main.Rows(0)("I_ID"))
         Assert.NotEqual(0D, iid)
-        Dim st = Db.Query("select Debit from Client_Statement where Reference='CONSIGNMENT' and C_ID=@p0 and R_ID=@p1", cid, iid)
+        Dim st = Db.Query("select Debit,balance_before,balance_after from Client_Statement where Reference='CONSIGNMENT' and C_ID=@p0 and R_ID=@p1", cid, iid)
         Assert.Equal(1, st.Rows.Count)
         Assert.Equal(CDec(main.Rows(0)("Total_After_Tax")), CDec(st.Rows(0)("Debit")))
+        ' The statement line's balance after is the balance before plus the order.
+        Assert.Equal(CDec(st.Rows(0)("balance_before")) + CDec(st.Rows(0)("Debit")), CDec(st.Rows(0)("balance_after")))
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Z_Receipt where Client=@p0 and I_ID=@p1", client, iid)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receipt_Details")))
         Assert.True(Forms.Frm_Print_Consignment_A4.Visible)
