@@ -766,6 +766,37 @@ Public Class PartETests
         Ui.Click(r.Button5)
     End Sub
 
+    <Fact>
+    Public Sub InventoryCount_ReturnGoesBackToTheWarehouseCounted_AndAnEmptyFileImportsNothing()
+        EnsureMain()
+        Dim bc = Unique("VW")
+        ' The same item in two warehouses; the Depot row comes first.
+        Exec("insert into Stock (Barcode,Description,Category,QTY,Qty_Inv,Warehouse,delete_Flag) values (@p0,'Jug','',4,4,'Depot','0')", bc)
+        Exec("insert into Stock (Barcode,Description,Category,QTY,Qty_Inv,Warehouse,delete_Flag) values (@p0,'Jug','',6,6,'Main','0')", bc)
+        Ui.Click(Forms.Frm_Main.InventoryValidationToolStripMenuItem1)
+        Dim f = Forms.Frm_Inventory_Validation_New
+        Ui.Run(Sub()
+                   f.CB_Warehouse.Text = "Main"
+                   f.T_S_Barcode.Text = bc
+                   f.T_QTY.Text = "2"
+               End Sub)
+        Ui.Click(f.B_Check)
+        Assert.Equal(4D, StockQty(bc, "Main", "Qty_Inv"))
+        ' The count given back goes to the warehouse it was taken from.
+        Assert.Contains("Item Returned successfully", ClickCell(f.DG, 0, GridRowOf(f.DG, 2, bc)))
+        Assert.Equal(6D, StockQty(bc, "Main", "Qty_Inv"))
+        Assert.Equal(4D, StockQty(bc, "Depot", "Qty_Inv"))
+
+        ' An empty collector file imports nothing.
+        Dim before = CInt(Db.Scalar("select count(*) from Inventory_Validation"))
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Unique("collector") & ".txt")
+        IO.File.WriteAllText(file, "")
+        Ui.Run(Sub() f.T_Directory.Text = file)
+        Ui.Click(f.Button3)
+        Assert.Equal(before, CInt(Db.Scalar("select count(*) from Inventory_Validation")))
+        Ui.Click(f.Button1)
+    End Sub
+
 #End Region
 
 #Region "E11 import stock and clients from CSV"
