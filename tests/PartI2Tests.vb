@@ -256,6 +256,35 @@ Public Class PartI2Tests
         Ui.Click(r.B_Close)
     End Sub
 
+    <Fact>
+    Public Sub I19_Adjustment_TypeChangedAfterTheLookup_AsksForTheAccountAgain()
+        EnsureMain()
+        Dim client = Unique("PAdj")
+        Dim cid = NewClient(client)
+        Ui.Click(Forms.Frm_Main.AdjustmentNewToolStripMenuItem)
+        Dim adj = Forms.Frm_Operations_Adjustments_New
+        Ui.Run(Sub() adj.CB_Type.Text = "Client")
+        Ui.Click(adj.BP_Load)
+        PickInLookUp(client)
+        ' A lone period is no amount.
+        Assert.Contains("Amount is mandatory", Ui.Run(Sub()
+                                                          adj.RB_DR.Checked = True
+                                                          adj.T_Amount.Text = "."
+                                                          adj.T_Reason.Text = "Switched " & client
+                                                          adj.B_Save_Close.PerformClick()
+                                                      End Sub))
+        ' The client picked does not stand for a supplier account.
+        Ui.Run(Sub() adj.CB_Type.SelectedIndex = adj.CB_Type.Items.IndexOf("Account"))
+        Assert.Contains("Account is mandatory", Ui.Run(Sub()
+                                                           adj.T_Amount.Text = "5"
+                                                           adj.B_Save_Close.PerformClick()
+                                                       End Sub))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Adjustments where Reason=@p0", "Switched " & client)))
+        Assert.Equal(0D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        Ui.Answers.Enqueue(DialogResult.Yes)
+        Ui.Click(adj.B_CLOSE)
+    End Sub
+
 #End Region
 
 #Region "I13 stock report, I14 stock trace, I15 expiry log, I16 items sold, I17 stock summary"
