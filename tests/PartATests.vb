@@ -324,6 +324,22 @@ Public Class PartATests
         CloseMain()
     End Sub
 
+    <Fact>
+    Public Sub HomeScreen_Refresh_AfterTheDayEndedAtAnotherCounter_ShowsNoDay_AndStartDayOpensANewOne()
+        Dim main = FreshMain("2")
+        If main.DAY_FLAG <> 1 Then Ui.Click(main.MI_Start_Day)
+        ' Another counter ends the day.
+        Exec("update operation_Shift set status='1' where status='0'")
+        Exec("update operation_day set status='1' where status='0'")
+        Assert.Contains(Ui.Click(main.BP_Refresh), Function(m) m.Contains("Start Day is not Executed Yet"))
+        Assert.Equal("", main.T_Operation_Day.Text)
+        Assert.Equal(0, main.DAY_FLAG)
+        ' Start Day now starts the next day, rather than opening End Of Day for the ended one.
+        Assert.Contains("Start DAY Successfully Done!", Ui.Click(main.MI_Start_Day))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from operation_day where status='0'")))
+        CloseMain()
+    End Sub
+
 #End Region
 
 #Region "A5-A7 users and password"

@@ -545,6 +545,26 @@ Public Class PartBTests
     End Sub
 
     <Fact>
+    Public Sub B13_CheckOrderStatus_AfterAMistypedNumber_StillFindsTheNextOrder()
+        EnsureMain()
+        Dim client = Unique("RepairClient")
+        Dim cid = NewClient(client)
+        Exec("insert into Product (Client_ID,C_ID,product,status,Type,Delivery_Status,delete_flag) values (@p0,@p0,'Watch','Pending','Repair','Pending','0')", cid)
+        Dim id = CDec(Db.Scalar("select max(ID) from Product where Client_ID=@p0", cid))
+        Dim main = Forms.Frm_Main
+        Dim lookUp = Function(number As String) Ui.Run(Sub()
+                                                            main.T_O_Number.Text = number
+                                                            Handler(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
+                                                        End Sub)
+        Ui.Click(main.B_Check_Order_Status)
+        ' A slip of the finger: the server can't read "12a" as an order number.
+        Assert.Contains("Order doesn't exist", lookUp("R12a"))
+        ' The next lookup, typed right, finds its order.
+        Assert.Empty(lookUp("R" & id))
+        Assert.Contains(client, main.L_O_Client.Text)
+    End Sub
+
+    <Fact>
     Public Sub B9_CheckPrice_ByBarcode_ShowsPriceAndGoldPrice()
         EnsureMain()
         Dim bc = Unique("CP"), gold = Unique("AU")
