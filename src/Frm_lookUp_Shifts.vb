@@ -15,14 +15,17 @@ Public Class Frm_lookUp_Shifts
         sql = " Select Operation_Day as [OPERATION DAY],order_id [ORDER #],SHIFT_ID AS [SHIFT #],EMPLOYEE from operation_Shift where operation_day between @From and @To ORDER BY Operation_Day DESC, Order_ID DESC, Shift_ID DESC"
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text)
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text)
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date)
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = dt
         DG.Visible = True
