@@ -266,7 +266,14 @@ Public Class PartDTests
         Assert.Equal("11:00 AM", row("Time_Range"))
         Assert.Equal("0", row("delete_flag").ToString.Trim)
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Appointment_Details where A_ID=@p0 and delete_flag='0'", CDec(newAid))))
-        appt.Close()
+
+        ' Updated from the same screen after the move, it stays at 11:00.
+        Ui.Click(appt.B_Update)
+        Assert.False(appt.Visible)
+        Assert.Equal(37D, CDec(Db.Scalar("select App_Time_Range from Appointment where A_ID=@p0", CDec(newAid))))
+        slots = LoaderSlots(b.Day, 2, newAid)
+        Assert.Equal(6, slots.Rows.Count)
+        Assert.Equal(37D, CDec(slots.Rows(0)("App_Time_Range")))
         loader.Close()
     End Sub
 
