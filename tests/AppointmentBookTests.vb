@@ -384,6 +384,33 @@ Public Class AppointmentBookTests
         End Try
     End Sub
 
+    ' With moving checked-in appointments turned off (Move_CheckIN_Appt "1"), a checked-in appointment
+    ' dragged to another time is refused and stays stored where it was.
+    <Fact>
+    Public Sub CheckedInAppointmentIsNotMovedWhenMovingCheckedInIsOff()
+        Dim b = NewBook()
+        Dim before = Forms.Frm_Main.Move_CheckIN_Appt
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Exec("update Appointment set StatusId=3 where A_ID=@p0", aid)
+            mgr = OpenBookOn(b.Day)
+            Forms.Frm_Main.Move_CheckIN_Appt = "1"
+            Dim shown = Ui.Run(Sub() Drag(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 0, 0)), Cell(mgr, b.TherapistB, New TimeSpan(15, 0, 0))))
+            Assert.Equal({"Appointment Already Checked In. Move is not allowed."}, shown.ToArray())
+            Dim a = Appointments(b).Rows(0)
+            Assert.Equal(b.Day.AddHours(13), CDate(a("App_Date")))
+            Assert.Equal(b.TherapistA, CDec(a("Therapist_Id")))
+            For Each r As DataRow In Db.Query("select Therapist_ID,App_Date from Appointment_Details where A_ID=@p0", aid).Rows
+                Assert.Equal(b.TherapistA, CDec(r("Therapist_ID")))
+                Assert.Equal(b.Day.AddHours(13), CDate(r("App_Date")))
+            Next
+        Finally
+            Forms.Frm_Main.Move_CheckIN_Appt = before
+            CloseBook()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EditAppointment_RoomRemarksAndServices()
         Dim b = NewBook()
