@@ -459,6 +459,35 @@ Public Class AppointmentBookTests
         End Try
     End Sub
 
+    ' A save whose status step fails (checked out while the appointment has no sales order) leaves the
+    ' form open; saving it again does not store the service added a second time.
+    <Fact>
+    Public Sub SavingAgainAfterAFailedCheckOutStoresTheAddedServiceOnce()
+        Dim b = NewBook()
+        Try
+            Dim mgr = OpenBookOn(b.Day)
+            Dim aid = Booked(mgr, b)
+            Dim msgs As List(Of String)
+            Using d As New Dialogs()
+                d.On(Of POS.Frm_Appointments_Manager_Details)(
+                    Sub(f)
+                        f.CB_Services.SelectedValue = b.FacialName
+                        f.B_AddService.PerformClick()
+                        f.CB_Status.Text = "Checked Out"
+                        f.CB_Payment.SelectedIndex = 0
+                        f.B_Save.PerformClick()
+                        f.B_Save.PerformClick()
+                        f.Close()
+                    End Sub)
+                msgs = Gesture(d, Sub() DoubleClick(mgr.SchedulerControl1, Cell(mgr, b.TherapistA, New TimeSpan(13, 30, 0))))
+            End Using
+            Assert.Equal({"Operation Failed.", "Operation Failed."}, msgs.ToArray())
+            Assert.Equal({b.Massage, b.Facial, b.Facial}, Services(aid).ToArray())
+        Finally
+            CloseBook()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DeleteAppointmentWithTheDeleteKey()
         Dim b = NewBook()
