@@ -192,6 +192,22 @@ Public Class PartDTests
         loader.Close()
     End Sub
 
+    ' LOAD on a date that no therapist column setup covers leaves the book as it was.
+    <Fact>
+    Public Sub OldBook_Load_OnADateWithoutColumnSetup_LeavesTheBookAsItWas()
+        Dim b = NewBook(2)
+        Dim loader = Forms.Frm_Appointment_Load
+        Dim other = b.Day.AddYears(20)
+        Ui.Run(Sub()
+                   loader.DTP_1.Value = other
+                   loader.B_Load.PerformClick()
+               End Sub)
+        Assert.Equal(b.Therapist, loader.DG_APPT.Columns(1).HeaderText)
+        Assert.Equal(168, loader.DG_APPT.RowCount)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from appointment_loader where Entry_date=@p0", other.Date)))
+        loader.Close()
+    End Sub
+
     <Fact>
     Public Sub OldBook_Appointment_IsUpdatedThenDeleted()
         Dim b = NewBook(2)
