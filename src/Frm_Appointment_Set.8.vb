@@ -82,6 +82,7 @@ Partial Public Class Frm_Appointment_Set
     ''' </summary>
     Private Sub New_Appointment_ID()
         Try
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction
@@ -428,6 +429,7 @@ Partial Public Class Frm_Appointment_Set
             Exit Sub
         End If
         Try
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction
@@ -466,6 +468,7 @@ Partial Public Class Frm_Appointment_Set
         Evaluate_Color()
         Check_Payment_Flags()
         Try
+            transaction = Nothing
             If con.State = ConnectionState.Open Then con.Close()
             con.Open()
             transaction = con.BeginTransaction
