@@ -76,11 +76,11 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
         End If
         T_Branch.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
         I_ID = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
-        T_Barcode_Sold.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
-        T_Sold_Price.Text = DG.Item(7, DG.SelectedRows(0).Index).Value.ToString
+        T_Barcode_Sold.Text = DG.Item(14, DG.SelectedRows(0).Index).Value.ToString
+        T_Sold_Price.Text = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
         Weight_Gold = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
         Cost_Price = DG.Item(9, DG.SelectedRows(0).Index).Value.ToString
-        Description = DG.Item(6, DG.SelectedRows(0).Index).Value.ToString
+        Description = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
         ' Setting these two boxes fires their TextChanged handlers. The Check_Trigger and
         ' Check_Stop_Discount flags decide whether either box recomputes the other.
         T_New_Price.Text = T_Sold_Price.Text
@@ -135,7 +135,7 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
 
     End Sub
     Private Sub T_New_Price_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_New_Price.KeyPress
-        If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 8 Then
+        If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 46 Then
             ' Marks the price box as the source, so the discount's TextChanged does not overwrite
             ' the price while it is being typed.
             Check_Stop_Discount = "1"
@@ -197,18 +197,21 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
     ''' </summary>
     Sub Return_Submit()
         Dim Entry_Date As String = Date.Now
+        Dim tx As SqlTransaction = Nothing
+        Try
 
-        sql = " Insert Into Order_Return ( Return_number,Invoice_number,Entry_Date,Employee,Branch) values ('0',@Invoice_Number,N'" & Entry_Date & "' ,@Employee,@Branch)"
+        sql = " Insert Into Order_Return WITH (TABLOCKX) ( Return_number,Invoice_number,Entry_Date,Employee,Branch) values ('0',@Invoice_Number,N'" & Entry_Date & "' ,@Employee,@Branch)"
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Invoice_Number", I_ID)
         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
         cmd.Parameters.AddWithValue("@Branch", T_Branch.Text)
         con.Open()
+        tx = con.BeginTransaction()
+        cmd.Transaction = tx
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = " Insert Into Order_Return_Details ( Weight_Gold,Delete_Flag,Return_Number,Invoice_number,Entry_Date,Description,Price,Qty,Total_Price,Item_Discount,Final_Price,Total_Cost,Stock_ID,Employee,od_id) values (@Weight_Gold,'0','0',@Invoice_Number,N'" & Entry_Date & "',@Description,@Price, N'1',@Total_Price,@Item_Discount,@Final_Price,@Total_Cost,N'0', @Employee,'0')"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Weight_Gold", Weight_Gold)
         cmd.Parameters.AddWithValue("@Invoice_Number", I_ID)
         cmd.Parameters.AddWithValue("@Description", "Branch " & T_Branch.Text & "-" & Description)
@@ -218,19 +221,15 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
         cmd.Parameters.AddWithValue("@Final_Price", T_New_Price.Text)
         cmd.Parameters.AddWithValue("@Total_Cost", Cost_Price)
         cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         '***New Method***
         sql = " select max(Return_number)  from Order_Return "
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
-        con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
-        con.Close()
         DG_TEMP.DataSource = dt
         ' The next return number is the highest stored number plus one, for example 41 gives 42.
         Return_Number = DG_TEMP.Item(0, 0).Value.ToString
@@ -241,34 +240,28 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
 
         ' Replaces the '0' placeholder. It matches rows by the exact Entry_Date text written by
         ' the inserts above.
-        sql = "Update Order_Return set Return_number=@Return_Number,Modified_By=@Modified_By,Total=@Total,C_ID=@C_ID where Entry_Date='" & Entry_Date & "'"
-        cmd = New SqlCommand(sql, con)
+        sql = "Update Order_Return set Return_number=@Return_Number,Modified_By=@Modified_By,Total=@Total,C_ID=@C_ID where Entry_Date='" & Entry_Date & "' and Return_number='0'"
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Return_Number", Return_Number)
         cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         cmd.Parameters.AddWithValue("@Total", T_New_Price.Text)
         cmd.Parameters.AddWithValue("@C_ID", Client_ID)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
-        sql = "Update Order_Return_Details set  Stock_Type=@Stock_Type, ref_Number=@Ref_Number, Return_number=@Return_Number where Entry_Date='" & Entry_Date & "'"
-        cmd = New SqlCommand(sql, con)
+        sql = "Update Order_Return_Details set  Stock_Type=@Stock_Type, ref_Number=@Ref_Number, Return_number=@Return_Number where Entry_Date='" & Entry_Date & "' and Return_number='0'"
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Stock_Type", Stock_Type)
         cmd.Parameters.AddWithValue("@Ref_Number", T_Barcode_Sold.Text)
         cmd.Parameters.AddWithValue("@Return_Number", Return_Number)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = "Select account_balance from clients where id=@C_ID"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@C_ID", Client_ID)
         adp = New SqlDataAdapter(cmd)
         Dim dt3 As New DataTable()
-        con.Open()
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt3)
-        con.Close()
         DG_TEMP.DataSource = dt3
         Balance_Before = DG_TEMP.Item(0, 0).Value.ToString
         ' A return credits the client, so the balance goes down by the new price, for example 500
@@ -277,23 +270,28 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
         ' This statement row records the same amount that the Clients update below subtracts. Both
         ' must use T_New_Price so the statement and the balance agree.
         sql = " Insert Into Client_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (N'" & Date.Now & "','0',@Credit,@Balance_Before,@Balance_After,@Reference ,@C_ID,@R_ID,'5')"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Credit", T_New_Price.Text)
         cmd.Parameters.AddWithValue("@Balance_Before", Balance_Before)
         cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
         cmd.Parameters.AddWithValue("@Reference", "INV RETURN BRANCH " & T_Branch.Text)
         cmd.Parameters.AddWithValue("@C_ID", Client_ID)
         cmd.Parameters.AddWithValue("@R_ID", Return_Number)
-        con.Open()
         cmd.ExecuteNonQuery()
-        con.Close()
         sql = " Update Clients Set Last_Transaction ='" & Date.Now & "' ,  Account_Balance = Account_Balance - @Amount where ID=@C_ID"
-        cmd = New SqlCommand(sql, con)
+        cmd = New SqlCommand(sql, con, tx)
         cmd.Parameters.AddWithValue("@Amount", CDbl(T_New_Price.Text))
         cmd.Parameters.AddWithValue("@C_ID", Client_ID)
-        con.Open()
         cmd.ExecuteNonQuery()
+        tx.Commit()
         con.Close()
+        Catch
+            If tx IsNot Nothing Then
+                Try : tx.Rollback() : Catch : End Try
+            End If
+            con.Close()
+            Throw
+        End Try
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BP_Button1.Click
