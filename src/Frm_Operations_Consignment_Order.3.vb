@@ -60,12 +60,12 @@ Partial Public Class Frm_Operations_Consignment_Order
         con.Close()
         DG_Temp.DataSource = t
 
-        ' A missing row or null cell is swallowed, and the check below then goes by whatever
-        ' Service_ID already holds.
+        ' A missing row or null cell is swallowed and leaves Service_ID empty, so the check
+        ' below adds nothing.
         Try
             Service_ID = DG_Temp.Item(0, 0).Value.ToString.Trim
         Catch ee As Exception
-
+            Service_ID = ""
         End Try
 
         ' Empty or "0" means the quick-sale cell has no service.
@@ -91,13 +91,14 @@ Partial Public Class Frm_Operations_Consignment_Order
             End If
             ' Line total is unit price times quantity, for example 25 x 3 = 75.
             Total_Price = CDbl(DG_Temp.Item(1, 0).Value.ToString) * CDbl(T_Item_Qty.Text)
-            ' Client_Discount is a form field, so once it is set to 0 here it stays 0 for later
-            ' items until it is assigned again.
+            ' Client_Discount is a form field, so the line discount is kept apart and the
+            ' client's percentage stays for later items.
+            Dim Line_Discount As String = Client_Discount
             If Client_Discount = "" Or Discount_Flag = "0" Then
-                Client_Discount = "0"
+                Line_Discount = "0"
             End If
             ' The discount is a percentage, for example 75 - 75 x 0.01 x 10 = 67.5.
-            Final_Price = Total_Price - (Total_Price * 0.01 * CDbl(Client_Discount))
+            Final_Price = Total_Price - (Total_Price * 0.01 * CDbl(Line_Discount))
             ' Without appointment mode, room and therapist are stored as 0.
             If ConfigurationManager.AppSettings.Get("Appointment") = "False" Then
                 Room_ID = 0
@@ -114,7 +115,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             Add_Parameter("@Price", Price)
             Add_Parameter("@Qty", T_Item_Qty.Text)
             Add_Parameter("@Total_Price", Total_Price)
-            Add_Parameter("@Item_Discount", Client_Discount)
+            Add_Parameter("@Item_Discount", Line_Discount)
             Add_Parameter("@Final_Price", Final_Price)
             Add_Parameter("@Category", Category)
             Add_Parameter("@Therapist_Id", Therapist_Id)
@@ -332,7 +333,7 @@ Partial Public Class Frm_Operations_Consignment_Order
                 Dim n As Int16 = 1
                 Do
                     n = CInt(n) + 1
-                Loop Until n = CDbl(Number_Of_Sessions) + 1
+                Loop Until n >= CDbl(Number_Of_Sessions) + 1
             Else
 
                 ' Id 0 means none, so the ticket shows a blank name.
@@ -547,8 +548,8 @@ Partial Public Class Frm_Operations_Consignment_Order
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
 
 
