@@ -17,8 +17,8 @@ Partial Public Class Frm_Operations_Consignment_Order
         Dim result As Object
         result = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Close Order #" & O_ID & " ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm Delete !")
         If result = vbYes Then
-            ' Only an open order ('0') with this ID and date is updated. Zero matched rows are not
-            ' checked, so the closing screen opens anyway.
+            ' Only an open order ('0') with this ID and date is updated. If no row matches, the
+            ' closing screen is not opened.
             sql = " Update Consignment_Order_Main set A_ID=@A_ID,Col_ID=@Col_ID,C_ID=@C_ID,O_status ='1' " _
                   & "where O_ID =@O_ID  and O_date=@O_date and O_status='0'"
             cmd = New SqlCommand(sql, con)
@@ -29,11 +29,18 @@ Partial Public Class Frm_Operations_Consignment_Order
             cmd.Parameters.AddWithValue("@C_ID", If(C_ID, ""))
             cmd.Parameters.AddWithValue("@O_ID", If(O_ID, ""))
             cmd.Parameters.AddWithValue("@O_date", If(Entry_date, ""))
-            ' If ExecuteNonQuery throws, Close is skipped, the connection stays open and nothing
-            ' is handed over.
+            ' The connection is closed even if ExecuteNonQuery throws; nothing is handed over then.
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Dim rows As Integer
+            Try
+                rows = cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
+            If rows = 0 Then
+                Cls_Other_Functions.LocalizedMsgBox("Order #" & O_ID & " is already closed or could not be found")
+                Exit Sub
+            End If
             If Client_Discount <> "" And Client_Discount <> "0" Then Frm_Operations_Close_Consignment_Order.T_Remarks.Text = "Fidelity Client Discount"
             ' The database already received "" for an empty A_ID; only the closing screen gets
             ' "0".
