@@ -82,8 +82,11 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                     ' no transaction. An exception part-way through leaves the earlier updates
                     ' applied and the grid not reloaded.
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        con.Close()
+                    End Try
                     Frm_Operations_New.T_Barcode.Text = Barcode
                     Frm_Operations_New.B_Search_Click(Nothing, Nothing)
                     sql = " Update Consignment_Order_Details set Status='Sold',Delete_Date=@Delete_Date,Modified_By=@Modified_By where ID= @ID"
@@ -352,7 +355,7 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                     ' Qty_R drops by the sold amount. With 5 remaining, selling 2 leaves 3 and
                     ' sets 'Partially Sold'; selling 5 leaves 0 and sets 'Sold'. Partially sold
                     ' rows still match B_Load_Click's status filter, so they stay listed.
-                    If Qty = T_Item_Qty.Text Then
+                    If CDbl(Qty) = CDbl(T_Item_Qty.Text) Then
                         sql = " Update Consignment_Order_Details set Qty_R= QTY_R -@Qty,Status='Sold',Delete_Date=@Delete_Date,Modified_By=@Modified_By where ID= @ID"
                     Else
                         sql = " Update Consignment_Order_Details set Qty_R= QTY_R -@Qty,Status='Partially Sold',Delete_Date=@Delete_Date,Modified_By=@Modified_By where ID= @ID"
@@ -361,10 +364,11 @@ Public Class Frm_Operations_Consignment_Orders_Actions
                     cmd.Parameters.AddWithValue("@Qty", CDbl(T_Item_Qty.Text))
                     cmd.Parameters.AddWithValue("@Delete_Date", CStr(Now))
                     cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                    cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    cmd.Parameters.AddWithValue("@ID", ID)
                     con.Open()
                     cmd.ExecuteNonQuery()
                     con.Close()
+                    Panel1.Visible = False
                     B_Load_Click(Nothing, Nothing)
                 Else
                     Cls_Other_Functions.LocalizedMsgBox("Another Sales Order is already open for a different client. you need to close it first before proceeding")
