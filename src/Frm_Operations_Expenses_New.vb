@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Configuration
+Imports System.Globalization
 
 ''' <summary>
 ''' This form creates or updates one expense and posts it to the supplier's balance and statement in
@@ -306,6 +307,7 @@ Public Class Frm_Operations_Expenses_New
             If (con.State = ConnectionState.Open) Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
 
             transaction = con.BeginTransaction
@@ -332,7 +334,7 @@ Public Class Frm_Operations_Expenses_New
                 cmd.ExecuteNonQuery()
             End If
 
-            sql = "update expenses set Warehouse=@Warehouse,modified_by=@Modified_By, Amount_USD=@Amount_USD, Amount_LBP=@Amount_LBP,Rate='" & LBP_RATE & "', Total='" & Expense_Amount & "',Expense_Type=@Expense_Type,Remarks=@Remarks,S_ID=@S_ID, Value_Date =@Value_Date where E_id=@E_ID"
+            sql = "update expenses set Warehouse=@Warehouse,modified_by=@Modified_By, Amount_USD=@Amount_USD, Amount_LBP=@Amount_LBP,Rate='" & LBP_RATE.ToString(CultureInfo.InvariantCulture) & "', Total='" & Expense_Amount.ToString(CultureInfo.InvariantCulture) & "',Expense_Type=@Expense_Type,Remarks=@Remarks,S_ID=@S_ID, Value_Date =@Value_Date where E_id=@E_ID"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
             cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
@@ -346,8 +348,9 @@ Public Class Frm_Operations_Expenses_New
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
 
-            sql = " Update Suppliers set Account_Balance = Account_Balance +" & Expense_Amount & " where ID=@S_ID"
+            sql = " Update Suppliers set Account_Balance = Account_Balance + @Amount where ID=@S_ID"
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Amount", If(Receiver = "UPDATE", Expense_Amount - Old_Expense_Amount, Expense_Amount))
             cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
@@ -355,8 +358,10 @@ Public Class Frm_Operations_Expenses_New
             If Receiver = "UPDATE" Then
                 ' This shifts the statement row by the difference between the amounts. For
                 ' example, an old amount of 50 and a new one of 80 raise balance_after by 30.
-                sql = " Update Supplier_Statement set Warehouse=@Warehouse, Credit='" & Expense_Amount & "' , balance_after= balance_after -" & Old_Expense_Amount & " + " & Expense_Amount & " where S_ID=@S_ID and Reference='EXPENSE' and R_ID =@E_ID "
+                sql = " Update Supplier_Statement set Warehouse=@Warehouse, Credit='" & Expense_Amount.ToString(CultureInfo.InvariantCulture) & "' , balance_after= balance_after - @Old_Amount + @New_Amount where S_ID=@S_ID and Reference='EXPENSE' and R_ID =@E_ID "
                 cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Old_Amount", Old_Expense_Amount)
+                cmd.Parameters.AddWithValue("@New_Amount", Expense_Amount)
                 cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
                 cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
                 cmd.Parameters.AddWithValue("@E_ID", T_E_ID.Text)
@@ -368,7 +373,7 @@ Public Class Frm_Operations_Expenses_New
                 ' T_Account must hold a number, or CDbl throws.
                 T_Balance_After.Text = (CDbl(T_Account.Text) + (Expense_Amount))
 
-                sql = " Insert Into Supplier_Statement ( warehouse,Entry_date,Debit,Credit,balance_before,Balance_After,Reference,S_ID,R_ID,Priority) values ( @Warehouse,@Entry_Date,'0',N'" & CStr(Expense_Amount) & "',@Balance_Before,@Balance_After, 'EXPENSE',@S_ID,@E_ID,'2')"
+                sql = " Insert Into Supplier_Statement ( warehouse,Entry_date,Debit,Credit,balance_before,Balance_After,Reference,S_ID,R_ID,Priority) values ( @Warehouse,@Entry_Date,'0',N'" & Expense_Amount.ToString(CultureInfo.InvariantCulture) & "',@Balance_Before,@Balance_After, 'EXPENSE',@S_ID,@E_ID,'2')"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
                 cmd.Parameters.AddWithValue("@Entry_Date", DTP_Expense_Date.Text)
