@@ -6,6 +6,7 @@ Public Class Frm_Operations_Gift_Voucher_New
     Dim con As SqlConnection
     Dim cmd As SqlCommand
     Dim adp As SqlDataAdapter
+    Dim trn As SqlTransaction
     Public Entry_Date As String
     Public O_ID As String
     Public Counter As String
@@ -82,9 +83,11 @@ Public Class Frm_Operations_Gift_Voucher_New
             Cls_Other_Functions.LocalizedMsgBox("Voucher Ref# is Mandatory")
             Exit Sub
         End If
-        ' The voucher and statement rows are written first, each insert on its own open and close
-        ' with no shared transaction, so an exception in the order-line insert below leaves them
-        ' stored.
+        ' The voucher and statement rows are written first, in one transaction with the order-line
+        ' insert below, so an exception in any of them leaves none stored.
+        Try
+        con.Open()
+        trn = con.BeginTransaction()
         Save_Voucher()
         Dim Amount As String
         Dim The_Reference As String
@@ -102,9 +105,16 @@ Public Class Frm_Operations_Gift_Voucher_New
         AddParam("@Total_Price", Amount)
         AddParam("@Final_Price", Amount)
         AddParam("@Counter", Counter)
-        con.Open()
+        cmd.Transaction = trn
         cmd.ExecuteNonQuery()
-        con.Close()
+        trn.Commit()
+        Catch
+            If trn IsNot Nothing Then trn.Rollback()
+            Throw
+        Finally
+            trn = Nothing
+            con.Close()
+        End Try
         If Application.OpenForms().OfType(Of Frm_Operations_New).Any() Then
         Frm_Operations_New.Order_Buffer_Flag = 0
         Frm_Operations_New.Load_Order_Buffer()
@@ -137,19 +147,17 @@ Public Class Frm_Operations_Gift_Voucher_New
         AddParam("@Reference", T_REF.Text)
         AddParam("@Amount", T_AMOUNT.Text)
         AddParam("@Remarks", T_Remarks.Text)
-        con.Open()
+        cmd.Transaction = trn
         cmd.ExecuteNonQuery()
-        con.Close()
 
         sql = "Select Id from Vouchers where Entry_Date=@Entry_Date"
         cmd = New SqlCommand(sql, con)
         AddParam("@Entry_Date", Entry_Date)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
+        cmd.Transaction = trn
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt)
-        con.Close()
         ' The first row matching Entry_Date is taken as this voucher's Id, so Entry_Date must
         ' identify only the row just inserted; no match throws on Rows(0).
         Dim R_ID As String = dt.Rows(0).ItemArray(0).ToString
@@ -159,10 +167,9 @@ Public Class Frm_Operations_Gift_Voucher_New
         AddParam("@ID", C_ID_From)
         adp = New SqlDataAdapter(cmd)
         Dim dt2 As New DataTable
-        con.Open()
+        cmd.Transaction = trn
         adp.SelectCommand.ExecuteNonQuery()
         adp.Fill(dt2)
-        con.Close()
         Balance_Before = dt2.Rows(0).ItemArray(0).ToString
         ' Both balance columns get the same value, so the statement row records the debit without
         ' changing the buyer's stored balance here.
@@ -177,9 +184,8 @@ Public Class Frm_Operations_Gift_Voucher_New
         AddParam("@Balance_After", Balance_After)
         AddParam("@C_ID", C_ID_From)
         AddParam("@R_ID", R_ID)
-        con.Open()
+        cmd.Transaction = trn
         cmd.ExecuteNonQuery()
-        con.Close()
 
     End Sub
     ''' <summary>
