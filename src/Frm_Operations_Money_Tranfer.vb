@@ -191,7 +191,7 @@ Public Class Frm_Operations_Money_Tranfer
             @Rate, @AMT_Sent,@Comission,
             @Name_From, @Name_To, @Remarks, @Payment_Type, @Modified_By, @Delete_Flag)"
 
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql & "; Select SCOPE_IDENTITY()", con)
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
             cmd.Parameters.Add("@Tranfer_Type", SqlDbType.NVarChar).Value = "Send Money"
             cmd.Parameters.Add("@T_ID", SqlDbType.NVarChar).Value = T_ID
@@ -203,7 +203,7 @@ Public Class Frm_Operations_Money_Tranfer
             cmd.Parameters.Add("@USD", SqlDbType.NVarChar).Value = T_S_USD.Text
             cmd.Parameters.Add("@LBP", SqlDbType.NVarChar).Value = T_S_LBP.Text
             cmd.Parameters.Add("@Multiplier", SqlDbType.NVarChar).Value = T_S_Multiplier.Text
-            cmd.Parameters.Add("@Currency", SqlDbType.NVarChar).Value = Currency
+            cmd.Parameters.Add("@Currency", SqlDbType.NVarChar).Value = T_S_Currency.Text
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
 
             If CB_S_Include_Fees.Checked = True Then
@@ -222,16 +222,17 @@ Public Class Frm_Operations_Money_Tranfer
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper()
             con.Open()
 
-            cmd.ExecuteNonQuery()
+            MT_ID = cmd.ExecuteScalar().ToString
             con.Close()
 
             'update money transfer id
-            sql = "Select ID from Money_Transfers where Entry_Date =@Entry_Date"
+            sql = "Select ID from Money_Transfers where Entry_Date =@Entry_Date and ID =@ID"
             cmd = New SqlCommand(sql, con)
-            ' The new row's ID is found by matching the Entry_Date text just inserted, and the
-            ' first matching row is taken. Entry_Date must therefore not change between the insert
+            ' The new row's ID is returned by the insert and read back here together with the
+            ' Entry_Date text just inserted. Entry_Date must therefore not change between the insert
             ' and this lookup.
             Add_Parameter("@Entry_Date", Entry_Date)
+            Add_Parameter("@ID", MT_ID)
             adp = New SqlDataAdapter(cmd)
             Dim Transfer_reader As New DataTable
             con.Open()
@@ -581,7 +582,7 @@ Public Class Frm_Operations_Money_Tranfer
             @Multiplier, @Currency, @Include_Fees, @USD, @LBP, 
             @Rate, @AMT_Sent,@Comission,
             @Name_From, @Name_To, @Remarks, @Payment_Type, @Modified_By, @Delete_Flag)"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql & "; Select SCOPE_IDENTITY()", con)
             cmd.Parameters.Add("@Entry_Date", SqlDbType.NVarChar).Value = Entry_Date
             cmd.Parameters.Add("@Tranfer_Type", SqlDbType.NVarChar).Value = "Receive Money"
             cmd.Parameters.Add("@Warehouse", SqlDbType.NVarChar).Value = CB_Warehouse.Text
@@ -607,7 +608,7 @@ Public Class Frm_Operations_Money_Tranfer
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper()
             con.Open()
-            cmd.ExecuteNonQuery()
+            MT_ID = cmd.ExecuteScalar().ToString
             con.Close()
             'taking receipt number
             sql = " select max(receipt_number) FROM Payment_Details  "
@@ -812,7 +813,7 @@ Public Class Frm_Operations_Money_Tranfer
                         amt_sent = CDbl(Lbp) + CDbl(Usd) * Frm_Main.LBP_RATE_Buy
                     End If
                     ' Same inclusive band lookup as on the send side, restricted to the RECEIVE
-                    ' section. No matching band means Rows(0) throws.
+                    ' section. No matching band clears the rate.
                     sql = "Select Rate,Comission from Money_Transfer_Configuration
                     Where Delete_Flag='0' and Section='RECEIVE' and A_ID=@A_ID and T_ID=@T_ID and @Amount between Min and Max "
                     cmd = New SqlCommand(sql, con)
@@ -825,6 +826,10 @@ Public Class Frm_Operations_Money_Tranfer
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(rate_Configuration_reader_R)
                     con.Close()
+                    If rate_Configuration_reader_R.Rows.Count = 0 Then
+                        T_R_Rate.Clear()
+                        Exit Sub
+                    End If
                     ' The receive fee is multiplied by T_S_Multiplier, the send-side box; the
                     ' receive panel has no multiplier box of its own.
                     T_R_Rate.Text = (rate_Configuration_reader_R.Rows(0).Item(0).ToString) * CDbl(T_S_Multiplier.Text)
@@ -918,7 +923,7 @@ Public Class Frm_Operations_Money_Tranfer
                     End If
                     ' BETWEEN includes both ends, so an amount equal to one band's Max and the
                     ' next band's Min can match both; the first returned row is used. When no band
-                    ' matches, Rows(0) throws, and nothing in this routine catches it.
+                    ' matches, the rate is cleared so the transfer cannot be saved.
                     sql = "Select Rate,Comission from Money_Transfer_Configuration
                     Where Delete_Flag='0' and Section='SEND' and A_ID=@A_ID and T_ID=@T_ID and @Amount between Min and Max "
                     cmd = New SqlCommand(sql, con)
@@ -931,6 +936,10 @@ Public Class Frm_Operations_Money_Tranfer
                     adp.SelectCommand.ExecuteNonQuery()
                     adp.Fill(rate_Configuration_reader)
                     con.Close()
+                    If rate_Configuration_reader.Rows.Count = 0 Then
+                        T_S_Rate.Clear()
+                        Exit Sub
+                    End If
                     T_S_Rate.Text = (rate_Configuration_reader.Rows(0).Item(0).ToString) * CDbl(T_S_Multiplier.Text)
                     Comission_S = (rate_Configuration_reader.Rows(0).Item(1).ToString)
                     If CB_S_Include_Fees.Checked = True Then
