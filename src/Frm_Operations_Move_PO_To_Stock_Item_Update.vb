@@ -63,16 +63,19 @@ Public Class Frm_Operations_Move_PO_To_Stock_Item_Update
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
 
         ' Allow the user to select an image.
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Display the selected image in a PictureBox if one was chosen.
-        ' Surround with a Try block to avoid errors if the user cancels.
+        ' Surround with a Try block to avoid errors if the file is not a readable image.
         Try
+            Dim New_Image As System.Drawing.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+            Dim Old_Image As System.Drawing.Image = PB_Gallery1.BackgroundImage
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
+            PB_Gallery1.BackgroundImage = New_Image
             PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch
+            If Old_Image IsNot Nothing Then Old_Image.Dispose()
 
         Catch
 
@@ -150,8 +153,11 @@ Public Class Frm_Operations_Move_PO_To_Stock_Item_Update
             ' & "" turns a Nothing ID into an empty string, so the parameter is never null.
             cmd.Parameters.AddWithValue("@ID", ID & "")
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' Refreshes the parent grid before closing so the edited line shows at once.
             Call Frm_Operations_Move_PO_To_Stock.Load_Grid()
