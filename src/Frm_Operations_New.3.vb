@@ -114,8 +114,11 @@ Partial Public Class Frm_Operations_New
             ' The connection is opened and closed around each command. Opening it while it is
             ' already open throws.
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' Without the tax-inclusive flag, VAT is added on top: 11 percent of 100 is 11. With
             ' it, VAT is extracted from the price: 111 - 111 / 1.11 = 11.
@@ -211,9 +214,12 @@ Where  delete_Flag='0'  "
             adp = New SqlDataAdapter(cmd)
             Dim DT As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(DT)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(DT)
+            Finally
+                con.Close()
+            End Try
 
             ' The secondary database is used only when the primary returned no rows. Its rows go
             ' into the same table.
