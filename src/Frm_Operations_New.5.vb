@@ -26,10 +26,10 @@ Partial Public Class Frm_Operations_New
         DG_Temp.DataSource = dt
 
         Dim i As Int32 = 0
-        ' The body runs before the exit test, so row 0 is always read. The loop stops when i
-        ' reaches RowCount - 1, so the grid's last row is never copied: with RowCount 4, rows 0, 1
+        ' The loop tests before each row and stops when i reaches RowCount - 1, so the grid's
+        ' last row is never copied: with RowCount 4, rows 0, 1
         ' and 2 are inserted.
-        Do While True
+        Do While i < DG_Temp.RowCount - 1
             ' Column 11 is qd.Item_ID, which is also the Stock ID. Column 9, the detail row's own
             ' ID, is not read.
             D_ID = DG_Temp.Item(11, i).Value.ToString
@@ -101,15 +101,14 @@ Partial Public Class Frm_Operations_New
             cmd.ExecuteNonQuery()
             con.Close()
 
-            ' Reload and submit run once per row, so each quotation line is submitted before the
-            ' next one is inserted. Both handlers get Nothing for sender and e, so they must not
-            ' use them.
-            Load_Order_Buffer()
-            B_Submit_Order_Click(Nothing, Nothing)
-
             i += 1
             If i = DG_Temp.RowCount - 1 Then Exit Do
         Loop
+
+        ' Reload and submit run once after all rows. Both handlers get Nothing for sender and
+        ' e, so they must not use them.
+        Load_Order_Buffer()
+        B_Submit_Order_Click(Nothing, Nothing)
     End Sub
 
     ''' <summary>
@@ -204,7 +203,7 @@ Partial Public Class Frm_Operations_New
             End If
 
             Dim i As Int32 = 0
-            Do While True
+            Do While i < DG_Temp.RowCount - 1
                 Description = DG_Temp.Item(0, i).Value.ToString
                 Price = DG_Temp.Item(1, i).Value.ToString
                 Qty = DG_Temp.Item(2, i).Value.ToString
@@ -264,7 +263,7 @@ Partial Public Class Frm_Operations_New
                 i += 1
                 If i = DG_Temp.RowCount - 1 Then Exit Do
             Loop
-            ' Unlike the quotation copy, the buffer is reloaded and submitted once after all rows,
+            ' As in the quotation copy, the buffer is reloaded and submitted once after all rows,
             ' and then the form closes.
             Load_Order_Buffer()
             B_Submit_Order_Click(Nothing, Nothing)
@@ -277,6 +276,13 @@ Partial Public Class Frm_Operations_New
     ''' either as coloured text or as a picture.
     ''' </summary>
     Sub Load_Grid_Main()
+        For Each r As DataGridViewRow In DG_Menu.Rows
+            If Not r.IsNewRow Then
+                For Each c As DataGridViewCell In r.Cells
+                    If TypeOf c.Value Is System.Drawing.Image Then CType(c.Value, System.Drawing.Image).Dispose()
+                Next
+            End If
+        Next
         DG_Menu.Columns.Clear()
         Try
             If Col1 = "Image" Then DG_Menu.Columns.RemoveAt(0)
