@@ -44,11 +44,13 @@ Partial Public Class Frm_Operations_New
         Try
             Service_ID = DG_Temp.Item(0, 0).Value.ToString.Trim
         Catch
+            Service_ID = ""
         End Try
 
 
         ' An empty or zero cell in the grid adds nothing.
         If Service_ID <> "" And Service_ID <> "0" Then
+            Dim Saved_Client_Discount As String = Client_Discount
 
             sql = " select description,Price,Category,Discount_Flag,Predefined_Package,Number_Of_Sessions,Bundle  ,Invoice_Display_Flag,Cost_Price,Link_Account,A_ID,Account_Action,Link_Stock,Barcode,Action_Amount,Scaled_Item,VAT_Percentage  from setup_description where id =@ID"
             cmd = New SqlCommand(sql, con)
@@ -101,7 +103,7 @@ Partial Public Class Frm_Operations_New
                 'This part includes the discount per unit
                 Original_Unit_Price = Price
                 ' A blank discount, or a service flagged as not discountable, is treated as 0%.
-                ' The reset stays in the public field after this call.
+                ' The client's own discount is put back at the end of this call.
                 If Client_Discount = "" Or Discount_Flag = "0" Then
                     Client_Discount = "0"
                 End If
@@ -149,8 +151,8 @@ Partial Public Class Frm_Operations_New
                 cmd.Parameters.AddWithValue("@O_Date", If(Entry_date, ""))
                 cmd.Parameters.AddWithValue("@Item_ID", If(Service_ID, ""))
                 cmd.Parameters.AddWithValue("@Description", If(Description, ""))
-                ' The bundle header stores Original_Unit_Price. The plain service path below
-                ' stores Price in that column instead.
+                ' The bundle header stores Original_Unit_Price, as does the plain service path
+                ' below.
                 cmd.Parameters.AddWithValue("@Original_Unit_Price", If(Original_Unit_Price, ""))
                 cmd.Parameters.AddWithValue("@Price", If(Price, ""))
                 cmd.Parameters.AddWithValue("@Cost_Price", If(Service_Cost_Price, ""))
@@ -298,7 +300,7 @@ Partial Public Class Frm_Operations_New
                 cmd.Parameters.AddWithValue("@O_Date", If(Entry_date, ""))
                 cmd.Parameters.AddWithValue("@Item_ID", If(Service_ID, ""))
                 cmd.Parameters.AddWithValue("@Description", If(Description, ""))
-                cmd.Parameters.AddWithValue("@Original_Unit_Price", If(Price, ""))
+                cmd.Parameters.AddWithValue("@Original_Unit_Price", If(Original_Unit_Price, ""))
                 cmd.Parameters.AddWithValue("@Price", If(Price, ""))
                 cmd.Parameters.AddWithValue("@Cost_Price", If(Service_Cost_Price, ""))
                 cmd.Parameters.AddWithValue("@Qty", T_Item_Qty.Text)
@@ -342,6 +344,7 @@ Partial Public Class Frm_Operations_New
 
 
             End If
+            Client_Discount = Saved_Client_Discount
 
 
         End If
