@@ -80,7 +80,7 @@ Partial Public Class Frm_Operations_New
             DG_Details.Columns(1).Width = 180
             DG_Details.Columns(12).Width = 120
 
-            DG_Details.SelectedRows(0).Selected = False
+            If DG_Details.SelectedRows.Count > 0 Then DG_Details.SelectedRows(0).Selected = False
             T_Total.Text = "0"
             T_Total_TTC.Text = "0"
             T_Total_VAT.Text = "0"
@@ -162,6 +162,7 @@ Partial Public Class Frm_Operations_New
             End If
 
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
         ' In multiple-select inventory mode the typed quantity is kept for the next item.
         If Frm_Main.Multiple_Select_Inventory.Trim <> "1" Then T_Item_Qty.Clear()
@@ -269,7 +270,7 @@ Partial Public Class Frm_Operations_New
                 Item_Discount = DG_Details(5, DG_Details.SelectedRows(0).Index).Value.ToString
                 Final_Price = DG_Details(6, DG_Details.SelectedRows(0).Index).Value.ToString
                 T_Original_Unit_Price.Text = DG_Details(20, DG_Details.SelectedRows(0).Index).Value.ToString
-                Warehouse = DG_Details(21, DG_Details.SelectedRows(0).Index).Value.ToString
+                Warehouse = DG_Details(23, DG_Details.SelectedRows(0).Index).Value.ToString
                 VAT_Percentage = DG_Details("VAT_Percentage", DG_Details.SelectedRows(0).Index).Value.ToString
                 T_Item_Discount.Text = Item_Discount
                 ' With per-unit discount, editing starts from the unit price. Otherwise it starts
