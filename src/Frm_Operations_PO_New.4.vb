@@ -27,12 +27,13 @@ Partial Public Class Frm_Operations_PO_New
         Response = Cls_Other_Functions.LocalizedMsgBox(Message, Buttons, Title)
         If Response = vbYes Then
             Try
-                ' A transaction is begun only when the connection is closed here. Every command
-                ' below is enlisted in whatever the transaction field then holds.
-                If con.State = ConnectionState.Closed Then
-                    con.Open()
-                    transaction = con.BeginTransaction()
+                ' Any open connection is closed first so the transaction always starts on a freshly
+                ' opened connection. Every command below is enlisted in that transaction.
+                If con.State = ConnectionState.Open Then
+                    con.Close()
                 End If
+                con.Open()
+                transaction = con.BeginTransaction()
                 Transaction_Failed = "0"
 
                 sql = "Update Purchase_Order_Details set delete_flag='1', delete_date=@Delete_Date, 
@@ -406,9 +407,12 @@ Partial Public Class Frm_Operations_PO_New
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
 
         Try
@@ -464,16 +468,16 @@ Partial Public Class Frm_Operations_PO_New
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As System.Object, e As System.EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         Try
-            ' A cancelled dialog leaves FileName empty. FromFile then throws, and the picture
-            ' stays as it was.
+            ' A file that is not a readable image makes FromFile throw before Directory and
+            ' File_Name are set, and the picture stays as it was.
+            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
-            PB_Gallery1.BackgroundImage = System.Drawing.Image.FromFile(Directory)
             PB_Gallery1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Catch
         End Try
@@ -606,8 +610,11 @@ Partial Public Class Frm_Operations_PO_New
         cmd.Parameters.AddWithValue("@Qty", T_Qty1.Text)
         cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         Load_Multiple_Qty_Grid()
 
 
