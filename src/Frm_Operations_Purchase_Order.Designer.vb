@@ -363,7 +363,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General1_1.BackColor = System.Drawing.Color.White
         Me.CB_General1_1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General1_1.ForeColor = System.Drawing.Color.White
+        Me.CB_General1_1.ForeColor = System.Drawing.Color.Black
         Me.CB_General1_1.FormattingEnabled = True
         Me.CB_General1_1.Location = New System.Drawing.Point(53, 39)
         Me.CB_General1_1.Margin = New System.Windows.Forms.Padding(4)
@@ -458,7 +458,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General2_1.BackColor = System.Drawing.Color.White
         Me.CB_General2_1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General2_1.ForeColor = System.Drawing.Color.White
+        Me.CB_General2_1.ForeColor = System.Drawing.Color.Black
         Me.CB_General2_1.FormattingEnabled = True
         Me.CB_General2_1.Location = New System.Drawing.Point(53, 4)
         Me.CB_General2_1.Margin = New System.Windows.Forms.Padding(4)
@@ -1127,7 +1127,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Location = New System.Drawing.Point(869, 110)
         Me.CB_General4.Margin = New System.Windows.Forms.Padding(4)
@@ -1151,7 +1151,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General3.BackColor = System.Drawing.Color.White
         Me.CB_General3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General3.ForeColor = System.Drawing.Color.White
+        Me.CB_General3.ForeColor = System.Drawing.Color.Black
         Me.CB_General3.FormattingEnabled = True
         Me.CB_General3.Location = New System.Drawing.Point(668, 110)
         Me.CB_General3.Margin = New System.Windows.Forms.Padding(4)
@@ -1175,7 +1175,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_Choice.BackColor = System.Drawing.Color.White
         Me.CB_Choice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Choice.ForeColor = System.Drawing.Color.White
+        Me.CB_Choice.ForeColor = System.Drawing.Color.Black
         Me.CB_Choice.FormattingEnabled = True
         Me.CB_Choice.Location = New System.Drawing.Point(1072, 110)
         Me.CB_Choice.Margin = New System.Windows.Forms.Padding(4)
@@ -1187,7 +1187,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General2.BackColor = System.Drawing.Color.White
         Me.CB_General2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General2.ForeColor = System.Drawing.Color.White
+        Me.CB_General2.ForeColor = System.Drawing.Color.Black
         Me.CB_General2.FormattingEnabled = True
         Me.CB_General2.Location = New System.Drawing.Point(460, 110)
         Me.CB_General2.Margin = New System.Windows.Forms.Padding(4)
@@ -1211,7 +1211,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_General1.BackColor = System.Drawing.Color.White
         Me.CB_General1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General1.ForeColor = System.Drawing.Color.White
+        Me.CB_General1.ForeColor = System.Drawing.Color.Black
         Me.CB_General1.FormattingEnabled = True
         Me.CB_General1.Location = New System.Drawing.Point(247, 110)
         Me.CB_General1.Margin = New System.Windows.Forms.Padding(4)
@@ -1247,7 +1247,7 @@ Partial Class Frm_Operations_Purchase_Order
         '
         Me.CB_Brand.BackColor = System.Drawing.Color.White
         Me.CB_Brand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Brand.ForeColor = System.Drawing.Color.White
+        Me.CB_Brand.ForeColor = System.Drawing.Color.Black
         Me.CB_Brand.FormattingEnabled = True
         Me.CB_Brand.Location = New System.Drawing.Point(12, 110)
         Me.CB_Brand.Margin = New System.Windows.Forms.Padding(4)
