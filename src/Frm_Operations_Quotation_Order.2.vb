@@ -172,9 +172,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             End If
 
             e.Handled = False
-            ' A minus sign is accepted only while T_Customized_Price is empty.
+            ' A minus sign is accepted only while T_New_Price is empty.
             If Asc(e.KeyChar) = 45 Then
-                If Me.T_Customized_Price.Text = "" Then
+                If Me.T_New_Price.Text = "" Then
                     e.Handled = False
                 Else
                     e.Handled = True
@@ -199,8 +199,8 @@ Partial Public Class Frm_Operations_Quotation_Order
                 End If
             End If
         Catch
-            ' An empty or non-numeric discount falls back to the line total.
-            Me.T_New_Price.Text = Me.T_Total.Text
+            ' An empty or non-numeric discount falls back to the undiscounted line price.
+            Me.T_New_Price.Text = If(ConfigurationManager.AppSettings.Get("Sales Discount Per Unit") = "True", Price, Total_Price)
         End Try
     End Sub
 
