@@ -55,13 +55,15 @@ Where  delete_Flag='0' and QTY >0 "
             Dim t As New DataTable
             ' The connection is opened here, so Fill leaves it open and the Close below is needed.
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(t)
+            Finally
+                con.Close()
+            End Try
             DG_Main.DataSource = t
-            ' This throws when no row matched. The outer Catch then leaves the grid bound but
-            ' skips the layout and the automatic add.
-            DG_Main.Rows(0).Selected = False
+            ' This is skipped when no row matched, so the layout still runs.
+            If DG_Main.Rows.Count > 0 Then DG_Main.Rows(0).Selected = False
 
             With DG_Main
                 .EditMode = DataGridViewEditMode.EditOnEnter
@@ -92,8 +94,8 @@ Where  delete_Flag='0' and QTY >0 "
                     DG_Main.Columns(22).Visible = False
                 End If
                 Dim i As Int16
-                ' Any error in the row loop, such as a missing image file, silently stops styling
-                ' the remaining rows.
+                ' A missing or unreadable image file only skips that row's image; any other error
+                ' in the row loop silently stops styling the remaining rows.
                 Try
                     i = 0
                     Do
@@ -107,7 +109,10 @@ Where  delete_Flag='0' and QTY >0 "
                             DG_Main.Columns(24).Visible = True
                             DG_Main.Columns(23).Visible = True
                             ' Image.FromFile keeps the file locked while the image is alive.
-                            DG_Main.Rows(i).Cells(1).Value = Image.FromFile(DG_Main.Item(24, i).Value.ToString)
+                            Try
+                                DG_Main.Rows(i).Cells(1).Value = Image.FromFile(DG_Main.Item(24, i).Value.ToString)
+                            Catch
+                            End Try
                             DG_Main.Rows(i).Height = 90
                         Else
                             DG_Main.Columns(1).Visible = False
@@ -131,8 +136,8 @@ Where  delete_Flag='0' and QTY >0 "
                 Quotation_Main_Grid()
                 Exit Sub
             End If
-        Catch
-
+        Catch ex As Exception
+            Call Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
 
 
@@ -174,8 +179,11 @@ and O_status='0'"
             cmd.Parameters.AddWithValue("@O_ID", If(O_ID, ""))
             cmd.Parameters.AddWithValue("@O_date", If(Entry_date, ""))
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
             ' A Nothing discount compares equal to "", so it adds no remark.
             If Client_Discount <> "" And Client_Discount <> "0" Then
@@ -257,8 +265,9 @@ and O_status='0'"
                 con.Close()
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            Call Cls_Other_Functions.LocalizedMsgBox(ex.Message)
         End Try
 
 
