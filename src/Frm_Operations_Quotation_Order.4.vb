@@ -46,7 +46,9 @@ Partial Public Class Frm_Operations_Quotation_Order
             Catch
             End Try
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' Return quotations cannot be settled from this screen, so all payment buttons are hidden.
         If Order_Return_Flag = "1" Then
@@ -460,7 +462,7 @@ Partial Public Class Frm_Operations_Quotation_Order
             If System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Bold") = "True" Then
                 ' The configured font size must be numeric, and the same size applies with or
                 ' without bold.
-                DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CInt(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
+                DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CSng(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
             Else
                 DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font"))
             End If
