@@ -6,6 +6,7 @@ Partial Public Class Frm_Operations_Quotation_Order
 
 
     Public Sub Load_Grid_Main()
+        Dispose_Grid_Images()
         DG_Menu.Columns.Clear()
         Try
             If Col1 = "Image" Then DG_Menu.Columns.RemoveAt(0)
@@ -41,9 +42,12 @@ Partial Public Class Frm_Operations_Quotation_Order
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         If dt.Rows.Count > 0 Then
             Col1 = dt.Rows(0).ItemArray(0).ToString
             Col2 = dt.Rows(0).ItemArray(1).ToString
@@ -80,18 +84,21 @@ Partial Public Class Frm_Operations_Quotation_Order
         adp = New SqlDataAdapter(cmd)
         Dim dt1 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt1)
+        Finally
+            con.Close()
+        End Try
         ' Binding creates the grid columns in the query's select order, and every index used below
         ' relies on that order.
         DG_Menu.DataSource = dt1
 
         If ConfigurationManager.AppSettings.Get("Grid Cell Font") <> "" Then
-            ' The bold branch converts the size with CInt, so a fractional setting such as 10.5
-            ' becomes 10, while the regular branch keeps 10.5.
+            ' Both branches convert the size with CSng, so a fractional setting such as 10.5
+            ' is kept as 10.5.
             If ConfigurationManager.AppSettings.Get("Grid Cell Bold") = "True" Then
-                DG_Menu.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", CInt(ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
+                DG_Menu.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", CSng(ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
             Else
                 DG_Menu.RowTemplate.DefaultCellStyle.Font = New System.Drawing.Font("Microsoft Sans Serif", CSng(ConfigurationManager.AppSettings.Get("Grid Cell Font")))
             End If
@@ -164,7 +171,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Menu.Columns(28).Visible = False
         DG_Menu.Columns(29).Visible = False
 
-        DG_Menu.SelectedCells(0).Selected = False
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
         ' Only the first ten rows are styled. Any failure, such as fewer rows or an image file
         ' that cannot be loaded, ends the loop and leaves the remaining cells unstyled without a
         ' message.
@@ -175,15 +182,15 @@ Partial Public Class Frm_Operations_Quotation_Order
                     DG_Menu.Item(0, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(6, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(0, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(7, i).Value.ToString) ' BACK COLOR
                 Else
-                    ' Image.FromFile keeps the file locked for as long as the image is alive.
-                    DG_Menu.Rows(i).Cells(0).Value = Image.FromFile(DG_Menu.Item(19, i).Value.ToString.Trim)
+                    ' Load_Grid_Image copies the picture, so the file is not kept locked.
+                    DG_Menu.Rows(i).Cells(0).Value = Load_Grid_Image(DG_Menu.Item(19, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(0), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
                 If Col2 = "Text" Then
                     DG_Menu.Item(1, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(8, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(1, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(9, i).Value.ToString) ' BACK COLOR
                 Else
-                    DG_Menu.Rows(i).Cells(1).Value = Image.FromFile(DG_Menu.Item(21, i).Value.ToString.Trim)
+                    DG_Menu.Rows(i).Cells(1).Value = Load_Grid_Image(DG_Menu.Item(21, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(1), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
                 If Col3 = "Text" Then
@@ -192,28 +199,28 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Else
                     Dim ss As String
                     ss = DG_Menu.Item(23, i).Value.ToString.Trim
-                    DG_Menu.Rows(i).Cells(2).Value = Image.FromFile(DG_Menu.Item(23, i).Value.ToString.Trim)
+                    DG_Menu.Rows(i).Cells(2).Value = Load_Grid_Image(DG_Menu.Item(23, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
                 If Col4 = "Text" Then
                     DG_Menu.Item(3, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(12, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(3, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(13, i).Value.ToString) ' BACK COLOR
                 Else
-                    DG_Menu.Rows(i).Cells(3).Value = Image.FromFile(DG_Menu.Item(25, i).Value.ToString.Trim)
+                    DG_Menu.Rows(i).Cells(3).Value = Load_Grid_Image(DG_Menu.Item(25, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(3), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
                 If Col5 = "Text" Then
                     DG_Menu.Item(4, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(14, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(4, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(15, i).Value.ToString) ' BACK COLOR
                 Else
-                    DG_Menu.Rows(i).Cells(4).Value = Image.FromFile(DG_Menu.Item(27, i).Value.ToString.Trim)
+                    DG_Menu.Rows(i).Cells(4).Value = Load_Grid_Image(DG_Menu.Item(27, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(4), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
                 If Col6 = "Text" Then
                     DG_Menu.Item(5, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(16, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(5, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(17, i).Value.ToString) ' BACK COLOR
                 Else
-                    DG_Menu.Rows(i).Cells(5).Value = Image.FromFile(DG_Menu.Item(29, i).Value.ToString.Trim)
+                    DG_Menu.Rows(i).Cells(5).Value = Load_Grid_Image(DG_Menu.Item(29, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(5), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
             Next
@@ -222,6 +229,26 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Menu.Width = CInt(ConfigurationManager.AppSettings.Get("Grid Width"))
         DG_Menu.Height = CInt(ConfigurationManager.AppSettings.Get("Grid Height"))
 
+    End Sub
+
+    Private Function Load_Grid_Image(path As String) As Image
+        Using src As Image = Image.FromFile(path)
+            Return New Bitmap(src)
+        End Using
+    End Function
+
+    Private Sub Dispose_Grid_Images()
+        For Each col As DataGridViewColumn In DG_Menu.Columns
+            If TypeOf col Is DataGridViewImageColumn Then
+                For Each row As DataGridViewRow In DG_Menu.Rows
+                    Dim img = TryCast(row.Cells(col.Index).Value, Image)
+                    If img IsNot Nothing Then
+                        row.Cells(col.Index).Value = Nothing
+                        img.Dispose()
+                    End If
+                Next
+            End If
+        Next
     End Sub
 
     Private Sub DG_Menu_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Menu.CellClick
