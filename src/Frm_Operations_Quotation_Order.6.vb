@@ -49,6 +49,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         DG_Temp.DataSource = Tbl_Temp
         ' A tile with no row gives no value. The Catch swallows that read, and the test below
         ' skips ids that are "" or "0".
+        Service_ID = ""
         Try
             Service_ID = DG_Temp(0, 0).Value.ToString.Trim
         Catch : End Try
@@ -101,23 +102,24 @@ Partial Public Class Frm_Operations_Quotation_Order
             ' Per-unit mode discounts the unit price first. Otherwise the discount applies to the
             ' line total. Example with Price 200, discount 10 and qty 3: per-unit gives Price 180,
             ' Total 540 and Final 540. Per-line keeps Price 200, with Total 600 and Final 540.
+            Dim Line_Discount As String = Client_Discount
             If ConfigurationManager.AppSettings.Get("Sales Discount Per Unit") = "True" Then
                 Original_Unit_Price = Price
-                ' This writes "0" into the public Client_Discount itself, so it stays "0" for
-                ' later picks until the caller sets it again.
-                If Client_Discount = "" Or Discount_Flag = "0" Then
-                    Client_Discount = "0"
+                ' This writes "0" into a local copy only, so the public Client_Discount is kept
+                ' for later picks.
+                If Line_Discount = "" Or Discount_Flag = "0" Then
+                    Line_Discount = "0"
                 End If
-                Price = CDbl(Price) - (CDbl(Price) * 0.01 * CDbl(Client_Discount))
+                Price = CDbl(Price) - (CDbl(Price) * 0.01 * CDbl(Line_Discount))
                 Total_Price = CDbl(Price) * CDbl(T_Item_Qty.Text)
                 Final_Price = Total_Price
             Else
                 Original_Unit_Price = Price
                 Total_Price = CDbl(Price) * CDbl(T_Item_Qty.Text)
-                If Client_Discount = "" Or Discount_Flag = "0" Then
-                    Client_Discount = "0"
+                If Line_Discount = "" Or Discount_Flag = "0" Then
+                    Line_Discount = "0"
                 End If
-                Final_Price = CDbl(Total_Price) - (CDbl(Total_Price) * 0.01 * CDbl(Client_Discount))
+                Final_Price = CDbl(Total_Price) - (CDbl(Total_Price) * 0.01 * CDbl(Line_Discount))
             End If
 
             ' Only the exact value "False" clears these. A missing key leaves whatever room and
@@ -153,7 +155,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 cmd.Parameters.AddWithValue("@Cost_Price", If(Service_Cost_Price, ""))
                 cmd.Parameters.AddWithValue("@Qty", T_Item_Qty.Text)
                 cmd.Parameters.AddWithValue("@Total_Price", If(Total_Price, ""))
-                cmd.Parameters.AddWithValue("@Item_Discount", If(Client_Discount, ""))
+                cmd.Parameters.AddWithValue("@Item_Discount", If(Line_Discount, ""))
                 cmd.Parameters.AddWithValue("@Final_Price", If(Final_Price, ""))
                 cmd.Parameters.AddWithValue("@Category", If(Category, ""))
                 cmd.Parameters.AddWithValue("@Therapist_Id", If(Therapist_Id, ""))
@@ -217,8 +219,8 @@ Partial Public Class Frm_Operations_Quotation_Order
                         ' bundle.
                         T_Item_Qty.Text = "1"
                         Total_Price = "0"
-                        ' This also resets the public Client_Discount for any later pick.
-                        Client_Discount = "0"
+                        ' Only the line's copy is reset; the public Client_Discount is kept.
+                        Line_Discount = "0"
                         Final_Price = "0"
 
                         Invoice_Display_Flag = DG_Temp2(4, count).Value.ToString.Trim
@@ -251,7 +253,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                         cmd.Parameters.AddWithValue("@Cost_Price", If(Service_Cost_Price, ""))
                         cmd.Parameters.AddWithValue("@Qty", T_Item_Qty.Text)
                         cmd.Parameters.AddWithValue("@Total_Price", If(Total_Price, ""))
-                        cmd.Parameters.AddWithValue("@Item_Discount", If(Client_Discount, ""))
+                        cmd.Parameters.AddWithValue("@Item_Discount", If(Line_Discount, ""))
                         cmd.Parameters.AddWithValue("@Final_Price", If(Final_Price, ""))
                         cmd.Parameters.AddWithValue("@Category", If(Category, ""))
                         cmd.Parameters.AddWithValue("@Therapist_Id", If(Therapist_Id, ""))
@@ -309,7 +311,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 cmd.Parameters.AddWithValue("@Cost_Price", If(Service_Cost_Price, ""))
                 cmd.Parameters.AddWithValue("@Qty", T_Item_Qty.Text)
                 cmd.Parameters.AddWithValue("@Total_Price", If(Total_Price, ""))
-                cmd.Parameters.AddWithValue("@Item_Discount", If(Client_Discount, ""))
+                cmd.Parameters.AddWithValue("@Item_Discount", If(Line_Discount, ""))
                 cmd.Parameters.AddWithValue("@Final_Price", If(Final_Price, ""))
                 cmd.Parameters.AddWithValue("@Category", If(Category, ""))
                 cmd.Parameters.AddWithValue("@Therapist_Id", If(Therapist_Id, ""))
