@@ -180,15 +180,22 @@ Partial Public Class Frm_Operations_Quotation_Order
             Add_Parameter("@VAT_Percentage", VAT_Percentage)
             Add_Parameter("@VAT_Amount", VAT_AMOUNT)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
 
-            ' The highest id with this O_Date is taken as the row just inserted, and package
-            ' sessions are linked to it. This holds only while no other Quotation_Details row with
+            ' The highest id with this O_Date in this order is taken as the row just inserted, and package
+            ' sessions are linked to it. This holds only while no other row of this order with
             ' the same O_Date is written in between. An empty result throws at Rows(0).
-            sql = "Select id from Quotation_Details where O_Date=@O_Date order by id desc "
+            sql = "Select id from Quotation_Details where O_Date=@O_Date and O_ID=@O_ID and Operation_Day=@Operation_Day and Operation_Day_Order_ID=@Operation_Day_Order_ID and Shift_ID=@Shift_ID order by id desc "
             cmd = New SqlClient.SqlCommand(sql, con)
             Add_Parameter("@O_Date", Entry_date)
+            Add_Parameter("@O_ID", O_ID)
+            Add_Parameter("@Operation_Day", Operation_Day)
+            Add_Parameter("@Operation_Day_Order_ID", Operation_Day_Order_ID)
+            Add_Parameter("@Shift_ID", Shift_ID)
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dt As New DataTable
             con.Open()
@@ -361,7 +368,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         cmd.ExecuteNonQuery()
         con.Close()
         Category = ""
-        ' The empty Catch hides any failure in reloading or printing. Order_Buffer_Flag is set to
+        ' The Catch reports any failure in reloading or printing. Order_Buffer_Flag is set to
         ' 1 only when all of it succeeds.
         Try
 
@@ -397,7 +404,8 @@ Partial Public Class Frm_Operations_Quotation_Order
 
             Order_Buffer_Flag = 1
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
@@ -551,9 +559,11 @@ Partial Public Class Frm_Operations_Quotation_Order
                 DG_Details.Columns(11).Visible = False
                 DG_Details.Columns(13).Visible = False
             End With
-            ' With no row selected, as on an empty result, this throws. The outer Catch then skips
-            ' the totals and the visibility toggle below.
-            DG_Details.SelectedRows.Item(0).Selected = False
+            ' A selected row is deselected; with no row selected, as on an empty result, this is
+            ' skipped.
+            If DG_Details.SelectedRows.Count > 0 Then
+                DG_Details.SelectedRows.Item(0).Selected = False
+            End If
 
 
             T_Total.Text = "0"
@@ -733,7 +743,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                 Item_Discount = DG_Details.Item(5, DG_Details.SelectedRows.Item(0).Index).Value.ToString
                 Final_Price = DG_Details.Item(6, DG_Details.SelectedRows.Item(0).Index).Value.ToString
                 T_Original_Unit_Price.Text = DG_Details.Item(20, DG_Details.SelectedRows.Item(0).Index).Value.ToString
-                Warehouse = DG_Details.Item(21, DG_Details.SelectedRows.Item(0).Index).Value.ToString
+                Warehouse = DG_Details.Item(23, DG_Details.SelectedRows.Item(0).Index).Value.ToString
                 T_Item_Discount.Text = Item_Discount
                 ' With "Sales Discount Per Unit" the new price starts from the unit price;
                 ' otherwise it starts from the line's final price.
