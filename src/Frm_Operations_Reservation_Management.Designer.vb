@@ -254,7 +254,7 @@ Partial Class Frm_Operations_Reservation_Management
         '
         Me.T_Name.BackColor = System.Drawing.Color.White
         Me.T_Name.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.T_Name.ForeColor = System.Drawing.Color.White
+        Me.T_Name.ForeColor = System.Drawing.Color.Black
         Me.T_Name.Location = New System.Drawing.Point(9, 187)
         Me.T_Name.Margin = New System.Windows.Forms.Padding(4)
         Me.T_Name.Name = "T_Name"
@@ -310,7 +310,7 @@ Partial Class Frm_Operations_Reservation_Management
         '
         Me.CB_Status_Update.BackColor = System.Drawing.Color.White
         Me.CB_Status_Update.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CB_Status_Update.ForeColor = System.Drawing.Color.White
+        Me.CB_Status_Update.ForeColor = System.Drawing.Color.Black
         Me.CB_Status_Update.FormattingEnabled = True
         Me.CB_Status_Update.Items.AddRange(New Object() {"Free", "Reserved", "Not Available"})
         Me.CB_Status_Update.Location = New System.Drawing.Point(5, 37)
