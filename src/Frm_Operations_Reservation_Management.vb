@@ -147,9 +147,12 @@ Public Class Frm_Operations_Reservation_Management
         cmd.Parameters.AddWithValue("@Shift_ID", Shift_ID)
         cmd.Parameters.AddWithValue("@I_ID", I_ID)
         cmd.Parameters.AddWithValue("@Counter", If(Frm_Main.Counter, ""))
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 
         sql = "Insert into Order_Details ( Counter,Item_ID,Description,Price,Qty,Qty_R,Total_Price,Item_Discount,
             Final_Price,Category,O_ID,O_Date,Operation_Day,Operation_Day_Order_ID,
@@ -227,7 +230,7 @@ Public Class Frm_Operations_Reservation_Management
         cmd.Parameters.AddWithValue("@Now", CStr(Now()))
         cmd.Parameters.AddWithValue("@Category", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString())
         cmd.Parameters.AddWithValue("@Item", DG.Item(3, DG.SelectedRows(0).Index).Value.ToString())
-        cmd.Parameters.AddWithValue("@Old_Status", DG.Item(4, DG.SelectedRows(0).Index).Value.ToString())
+        cmd.Parameters.AddWithValue("@Old_Status", DG.Item(5, DG.SelectedRows(0).Index).Value.ToString())
         cmd.Parameters.AddWithValue("@Notes", T_Name.Text)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper())
         con.Open()
@@ -281,7 +284,7 @@ Public Class Frm_Operations_Reservation_Management
         cmd.Parameters.AddWithValue("@Now", CStr(Now()))
         cmd.Parameters.AddWithValue("@Category", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString())
         cmd.Parameters.AddWithValue("@Item", DG.Item(3, DG.SelectedRows(0).Index).Value.ToString())
-        cmd.Parameters.AddWithValue("@Old_Status", DG.Item(4, DG.SelectedRows(0).Index).Value.ToString())
+        cmd.Parameters.AddWithValue("@Old_Status", DG.Item(5, DG.SelectedRows(0).Index).Value.ToString())
         cmd.Parameters.AddWithValue("@Notes", T_Name.Text)
         cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper())
         con.Open()
@@ -458,7 +461,7 @@ Public Class Frm_Operations_Reservation_Management
             a = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update  ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm Update !")
             If a = vbYes Then
 
-                If CB_Status.Text = "Returned" Then
+                If CB_Status_Update.Text = "Returned" Then
 
 
                     Return_Item()
@@ -487,9 +490,9 @@ Public Class Frm_Operations_Reservation_Management
                     cmd.Parameters.AddWithValue("@Category", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString())
                     cmd.Parameters.AddWithValue("@Item", DG.Item(3, DG.SelectedRows(0).Index).Value.ToString())
                     cmd.Parameters.AddWithValue("@Price", DG.Item(4, DG.SelectedRows(0).Index).Value.ToString())
-                    cmd.Parameters.AddWithValue("@Old_Status", T_Name.Text)
+                    cmd.Parameters.AddWithValue("@Old_Status", DG.Item(5, DG.SelectedRows(0).Index).Value.ToString())
                     cmd.Parameters.AddWithValue("@New_Status", CB_Status_Update.Text)
-                    cmd.Parameters.AddWithValue("@Notes", DG.Item(6, DG.SelectedRows(0).Index).Value.ToString())
+                    cmd.Parameters.AddWithValue("@Notes", T_Notes.Text)
                     cmd.Parameters.AddWithValue("@User", Frm_Login.T_USER.Text.ToUpper())
                     con.Open()
                     cmd.ExecuteNonQuery()
@@ -578,6 +581,7 @@ Public Class Frm_Operations_Reservation_Management
             CT_ID = DG_TEMP.Item(0, 0).Value.ToString
 
         Catch
+            CT_ID = ""
         End Try
     End Sub
 
@@ -797,7 +801,7 @@ Public Class Frm_Operations_Reservation_Management
 
     Private Sub T_Name_DoubleClick(sender As Object, e As EventArgs) Handles T_Name.DoubleClick
 
-        If C_ID = "" Then
+        If C_ID = "" Or C_ID = "0" Then
             Exit Sub
         End If
 
