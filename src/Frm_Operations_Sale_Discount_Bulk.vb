@@ -31,6 +31,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
 
 
     Dim Total_Cost, Qty_Deducted, Total_Amount, PRICE_LBP, Price_USD, Expiry_Flag, Stock_ID As String
+    Dim Previewed_Filters As String = ""
 
 
     Private Sub CB_Supplier_S_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Supplier_S.SelectedIndexChanged
@@ -53,6 +54,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             Catch
             End Try
         Catch
+            con.Close()
         End Try
     End Sub
     Private Sub CB_Category_S_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Category_S.SelectedIndexChanged
@@ -73,6 +75,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             CT_ID_S = dti.Rows(0).ItemArray(0).ToString
         Catch
             CT_ID_S = ""
+            con.Close()
         End Try
     End Sub
 
@@ -82,13 +85,18 @@ Public Class Frm_Operations_Sale_Discount_Bulk
     ''' </summary>
     Private Sub B_Apply_Click(sender As Object, e As EventArgs) Handles B_Apply.Click
 
+        If Filter_Signature() <> Previewed_Filters Then
+            B_Apply.Enabled = False
+            Cls_Other_Functions.LocalizedMsgBox("Filters changed, please check the impacted items again")
+            Exit Sub
+        End If
 
         Dim response As Object = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to apply the sale discount for " & ItemsCount & " items ?", 276, "Do you want to proceed? ")
         If response = vbYes Then
             Dim params As New List(Of SqlParameter)
             sql = " Update Stock  
                     set Sale_Discount=@Sale_Discount Where 
-            delete_Flag ='0' "
+            delete_Flag ='0' and S_ID in (select ID from Suppliers) "
             ' The discount is passed as the entered text; any conversion to the column's type
             ' happens in SQL Server.
             params.Add(New SqlParameter("@Sale_Discount", T_DISCOUNT.Text))
@@ -97,7 +105,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
 
             ' Each filter is added only when its field is non-empty; an empty field means no
             ' restriction on that column.
-            If T_S_ID_S.Text <> "" Then
+            If T_S_ID_S.Text <> "" And CB_Supplier_S.Text <> "" Then
                 sql &= " and s_id=@S_ID "
                 params.Add(New SqlParameter("@S_ID", T_S_ID_S.Text))
             End If
@@ -146,8 +154,11 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddRange(params.ToArray)
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Sale Discount Successfully Applied!")
             ' The form closes after a successful update, so a new bulk change starts with fresh
             ' filters and a new count.
@@ -155,6 +166,10 @@ Public Class Frm_Operations_Sale_Discount_Bulk
         End If
 
     End Sub
+
+    Private Function Filter_Signature() As String
+        Return String.Join("|", T_S_ID_S.Text, CB_Supplier_S.Text, T_Description_S.Text, CB_Brand_S.Text, CT_ID_S, CB_Category_S.Text, T_Barcode.Text, CB_Warehouse_S.Text, CB_ALL_DATES.Checked, DTP_From.Text, DTP_TO.Text, RB_QTY_Greater_Zero.Checked, RB_QTY_Less_1.Checked, T_NUM.Text)
+    End Function
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' T_NUM is required only for the "<=" option, because only that option adds @Num.
@@ -224,6 +239,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             ' B_Apply starts disabled and is enabled only here, after the user accepts the
             ' previewed count.
             B_Apply.Enabled = True
+            Previewed_Filters = Filter_Signature()
         End If
 
 
@@ -320,7 +336,8 @@ Public Class Frm_Operations_Sale_Discount_Bulk
         Catch
         End Try
         'LOAD CATEGORY
-        sql = " select Item_category FROM Setup_Category  order by Item_category Asc"
+        CB_Category_S.Items.Clear()
+        sql = " select Item_category FROM Setup_Category Where Delete_Flag ='0' order by Item_category Asc"
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt1 As New DataTable
@@ -377,6 +394,7 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             CT_ID_S = dti.Rows(0).ItemArray(0).ToString
         Catch
             CT_ID_S = ""
+            con.Close()
         End Try
 
     End Sub
@@ -397,8 +415,10 @@ Public Class Frm_Operations_Sale_Discount_Bulk
             Try
                 T_S_ID_S.Text = DG_Temp.Item(0, 0).Value.ToString
             Catch
+                T_S_ID_S.Text = ""
             End Try
         Catch
+            con.Close()
         End Try
     End Sub
 End Class
