@@ -41,10 +41,13 @@ Public Class Frm_Operations_Scheduled_Tasks_Management
 
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If dt.Rows.Count > 0 Then
             ' The button column sits at index 0, so data columns shift by one: 1 is ID and 9 is
@@ -162,6 +165,7 @@ Public Class Frm_Operations_Scheduled_Tasks_Management
             End If
 
             Cls_Other_Functions.LocalizedMsgBox("Schedule Completed Successfully")
+            Panel1.Visible = False
             B_Load_Click(Nothing, Nothing)
         End If
     End Sub
@@ -189,6 +193,7 @@ Public Class Frm_Operations_Scheduled_Tasks_Management
 
 
             Cls_Other_Functions.LocalizedMsgBox("Schedule Delete Successfully")
+            Panel1.Visible = False
             B_Load_Click(Nothing, Nothing)
         End If
     End Sub
