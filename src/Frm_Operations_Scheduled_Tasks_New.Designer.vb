@@ -42,7 +42,7 @@ Partial Class Frm_Operations_Scheduled_Tasks_New
         '
         Me.CB_Schedule_Type.BackColor = System.Drawing.Color.White
         Me.CB_Schedule_Type.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CB_Schedule_Type.ForeColor = System.Drawing.Color.White
+        Me.CB_Schedule_Type.ForeColor = System.Drawing.Color.Black
         Me.CB_Schedule_Type.FormattingEnabled = True
         Me.CB_Schedule_Type.Items.AddRange(New Object() {"Personal", "Shop", "Emoloyees", "Other"})
         Me.CB_Schedule_Type.Location = New System.Drawing.Point(227, 137)
@@ -144,7 +144,7 @@ Partial Class Frm_Operations_Scheduled_Tasks_New
         '
         Me.CB_Recurrent_Type.BackColor = System.Drawing.Color.White
         Me.CB_Recurrent_Type.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CB_Recurrent_Type.ForeColor = System.Drawing.Color.White
+        Me.CB_Recurrent_Type.ForeColor = System.Drawing.Color.Black
         Me.CB_Recurrent_Type.FormattingEnabled = True
         Me.CB_Recurrent_Type.Items.AddRange(New Object() {"One Time", "Days", "Weeks", "Months"})
         Me.CB_Recurrent_Type.Location = New System.Drawing.Point(687, 41)
