@@ -15,6 +15,7 @@ Public Class Frm_Operations_Scheduled_Tasks_New
             L_Period.Visible = False
             T_Period.Visible = False
             T_Period.Clear()
+            DTP_Next_Date.Text = DTP_Start_Date.Text
 
         ElseIf (CB_Recurrent_Type.Text = "Days") Then
             L_Period.Visible = True
@@ -32,6 +33,7 @@ Public Class Frm_Operations_Scheduled_Tasks_New
             L_Period.Text = "# Of Months"
 
         End If
+        T_Period_TextChanged(T_Period, EventArgs.Empty)
     End Sub
 
     Private Sub T_Period_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Period.KeyPress
@@ -123,9 +125,12 @@ Public Class Frm_Operations_Scheduled_Tasks_New
             cmd.Parameters.AddWithValue("@Next_Date", DTP_Next_Date.Text)
             cmd.Parameters.AddWithValue("@Recurrent_Type", CB_Recurrent_Type.Text)
             cmd.Parameters.AddWithValue("@Recurrent_Period", T_Period.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Task Successfully Saved")
             Me.Close()
 
