@@ -24,6 +24,7 @@ Public Class Frm_Operations_Stock_Transfer
     Dim W_Qty_In_Stock As String
     Dim W_Stock_ID As String
     Dim W_Weight_In_Stock As String
+    Dim Barcode_Source As String
     ''' <summary>
     ''' Checks run in order and stop at the first failure. CInt throws on text that is not a whole
     ''' number, so both quantity boxes must hold integers by the time the comparisons run.
@@ -32,17 +33,21 @@ Public Class Frm_Operations_Stock_Transfer
 
         If CB_Warehouse_Source.Text = "" Or CB_Warehouse_Target.Text = "" Then
             LocalizedMsgBox("Warehouses are mandatory")
+        ElseIf String.Equals(CB_Warehouse_Source.Text, CB_Warehouse_Target.Text, StringComparison.OrdinalIgnoreCase) Then
+            LocalizedMsgBox("Error! Source and Target Warehouses should be different")
         Else
             If T_Qty_Target.Text = "" Then
                 LocalizedMsgBox("Target Qty is mandatory")
             Else
                 ' Zero passes this check.
-                If CInt(T_Qty_Target.Text) < 0 Then
+                If Not IsNumeric(T_Qty_Target.Text) OrElse CInt(T_Qty_Target.Text) < 0 Then
                     LocalizedMsgBox("Error! Target Qty should be Positive ")
                 Else
                     ' For example, with a source of 10, a target of 4 passes and a target of 12 is
                     ' rejected.
-                    If CInt(T_Qty_Target.Text) > CInt(T_Qty_Source.Text) Then
+                    If T_Qty_Source.Text = "" OrElse T_Barcode.Text <> Barcode_Source Then
+                        LocalizedMsgBox("Barcode Doesn't Exist")
+                    ElseIf CInt(T_Qty_Target.Text) > CInt(T_Qty_Source.Text) Then
                         LocalizedMsgBox("Error! Target Qty > Source Qty ")
                     Else
 
@@ -261,6 +266,7 @@ Public Class Frm_Operations_Stock_Transfer
                     Stock_ID_Source = dt.Rows(0)("ID").ToString
 
                     T_Qty_Source.Text = dt.Rows(0)("Qty").ToString
+                    Barcode_Source = T_Barcode.Text
                     T_Description.Text = dt.Rows(0)("Description").ToString
 
                 End If
