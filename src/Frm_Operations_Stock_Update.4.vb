@@ -45,6 +45,8 @@ Partial Class Frm_Operations_Stock_Update
             CT_ID = DT.Rows(0).ItemArray(0).ToString
         Catch ex As Exception
             CT_ID = ""
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -65,6 +67,8 @@ Partial Class Frm_Operations_Stock_Update
             CT_ID_S = DT.Rows(0).ItemArray(0).ToString
         Catch ex As Exception
             CT_ID_S = ""
+        Finally
+            con.Close()
         End Try
     End Sub
 End Class
