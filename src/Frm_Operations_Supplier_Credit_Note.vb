@@ -5,8 +5,8 @@ Imports CrystalDecisions.Shared
 Imports DevExpress.XtraPrinting.BarCode
 ''' <summary>
 ''' Records a supplier credit note. Saving updates the supplier balance, then adds a statement row,
-''' then an adjustment row. Each write opens and closes the connection itself, so they commit one at
-''' a time in that order.
+''' then an adjustment row. The writes run in that order in one transaction on one open connection,
+''' so they commit together.
 ''' </summary>
 Public Class Frm_Operations_Supplier_Credit_Note
     Dim sql As String
@@ -89,7 +89,7 @@ Public Class Frm_Operations_Supplier_Credit_Note
     Private Sub B_Save_Close_Click(sender As Object, e As EventArgs) Handles B_Save_Close.Click
         ' Ref_ID and Balance_Before are public and must be set before saving. An unset Ref_ID
         ' equals "" in VB, so it is caught here too.
-        If T_Amount.Text = "" Then
+        If T_Amount.Text = "" Or T_Amount.Text = "." Then
             Cls_Other_Functions.LocalizedMsgBox("Amount is mandatory")
 
         ElseIf Ref_ID = "" Then
@@ -104,34 +104,37 @@ Public Class Frm_Operations_Supplier_Credit_Note
             ' gives 130.25.
             Balance_After = Balance_Before - T_Amount.Text
             Balance_After = Math.Round(CDbl(Balance_After), 2)
+            con.Open()
+            Dim tr As SqlTransaction = con.BeginTransaction()
+            Try
             sql = "Update Suppliers set account_balance= @Balance_After where id= @Ref_ID"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
             cmd.Parameters.AddWithValue("@Ref_ID", Ref_ID)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
+            ' The adjustment id is read again under lock here, so two saves cannot take the same one.
+            cmd = New SqlCommand(" select max(A_ID) FROM Adjustments WITH (UPDLOCK, HOLDLOCK) ", con, tr)
+            Dim Last_ID As Object = cmd.ExecuteScalar()
+            A_ID = If(IsDBNull(Last_ID), "1", CStr(CInt(Last_ID.ToString) + 1))
 
             ' The statement row shows the amount as Debit with Credit '0' and links to the
             ' adjustment through R_ID = A_ID.
             sql = " Insert Into Supplier_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,Priority) values (@Entry_date,@Debit,'0',@Balance_Before,@Balance_After,'CREDIT NOTE',@S_ID,@R_ID,'5')"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.AddWithValue("@Entry_date", CStr(Now))
             cmd.Parameters.AddWithValue("@Debit", T_Amount.Text)
             cmd.Parameters.AddWithValue("@Balance_Before", If(Balance_Before, ""))
             cmd.Parameters.AddWithValue("@Balance_After", Balance_After)
             cmd.Parameters.AddWithValue("@S_ID", Ref_ID)
             cmd.Parameters.AddWithValue("@R_ID", If(A_ID, ""))
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
             ' The Adjustments row stores the same amount on the Credit side, with Debit 0.
             CR = T_Amount.Text
             DR = "0"
 
 
             sql = " Insert Into Adjustments (  A_ID, Entry_Date, Adjustment_Type, Debit, Credit, Reason, Ref, Ref_Id,Last_Modified,Employee) values (@A_ID,@Entry_Date,N'Supplier',@Debit,@Credit,@Reason,@Ref,@Ref_Id,@Last_Modified,@Employee)"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql, con, tr)
             cmd.Parameters.AddWithValue("@A_ID", If(A_ID, ""))
             cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
             cmd.Parameters.AddWithValue("@Debit", DR)
@@ -142,9 +145,14 @@ Public Class Frm_Operations_Supplier_Credit_Note
             cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now))
             ' Employee is the logged-in user name from the login form, upper-cased.
             cmd.Parameters.AddWithValue("@Employee", Frm_Login.T_USER.Text.ToUpper)
-            con.Open()
             cmd.ExecuteNonQuery()
-            con.Close()
+            tr.Commit()
+            Catch
+                tr.Rollback()
+                Throw
+            Finally
+                con.Close()
+            End Try
 
 
             Cls_Other_Functions.LocalizedMsgBox("Credit Note Saved Successfully")
