@@ -49,7 +49,7 @@ Public Class Frm_Other_Contacts
 
         Try
 
-            If Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbYesNo Or vbCritical Or vbDefaultButton2, "Confirm Delete !") = vbYes Then
+            If e.ColumnIndex = 0 AndAlso Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Delete the Selected Entry ?", vbYesNo Or vbCritical Or vbDefaultButton2, "Confirm Delete !") = vbYes Then
 
                 sql = " Update Other_Contacts set delete_flag='1', Delete_User =@Delete_User, Delete_Date =@Delete_Date " & _
                     " where ID= @ID"
@@ -67,7 +67,9 @@ Public Class Frm_Other_Contacts
             End If
 
         Catch ex As Exception
-
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+        Finally
+            If con.State = System.Data.ConnectionState.Open Then con.Close()
         End Try
         ' The grid reloads even when the delete is declined or fails.
         Load_Grid()
@@ -79,7 +81,7 @@ Public Class Frm_Other_Contacts
         ElseIf (Len(T_Mobile_Number.Text)) <> "8" Then
             Cls_Other_Functions.LocalizedMsgBox(" Wrong Mobile format ")
         Else
-            sql = " select count(Mobile) from Other_Contacts where Mobile=@Mobile"
+            sql = " select count(Mobile) from Other_Contacts where Mobile=@Mobile and Delete_Flag='0'"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Mobile", T_Mobile_Number.Text)
             adp = New SqlDataAdapter(cmd)
@@ -92,8 +94,8 @@ Public Class Frm_Other_Contacts
             ' 0).
             DG_Temp.DataSource = dt
 
-            ' The count also includes rows flagged as deleted, so a removed number is still
-            ' reported as existing. Only a count of exactly 0 inserts.
+            ' The count leaves out rows flagged as deleted, so a removed number can be added
+            ' again. Only a count of exactly 0 inserts.
             Dim exist As Integer = DG_Temp.Item(0, 0).Value
             If exist = 1 Then
                 Cls_Other_Functions.LocalizedMsgBox("Mobile Number already Exist")
