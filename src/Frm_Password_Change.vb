@@ -129,21 +129,24 @@ Public Class Frm_Password_Change
         ' matters.
         con.ConnectionString = ConfigurationManager.AppSettings.Get(0)
 
-        ' Passwords are compared in the form Security1.encryptString returns, and from here on the
-        ' box holds that text instead of what was typed.
-        T_Old.Text = Security1.encryptString(T_Old.Text)
+        ' Passwords are compared in the form Security1.encryptString returns, and the box keeps
+        ' what was typed.
+        Dim oldPassword As String = Security1.encryptString(T_Old.Text)
         sql = "select count(user_name) from users where user_name=@user_name and password" &
             " =@password"
 
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@user_name", tx_user.Text.ToString)
-        cmd.Parameters.AddWithValue("@password", T_Old.Text.ToString)
+        cmd.Parameters.AddWithValue("@password", oldPassword)
         adp = New SqlClient.SqlDataAdapter(cmd)
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dts)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dts)
+        Finally
+            con.Close()
+        End Try
         Dim result As String
         ' count() always returns exactly one row, so Rows(0) exists, and no match gives 0.
         result = dts.Tables(0).Rows(0).Item(0).ToString
@@ -160,8 +163,11 @@ Public Class Frm_Password_Change
                 cmd.Parameters.AddWithValue("@password", T_New.Text.ToString)
                 cmd.Parameters.AddWithValue("@user_name", tx_user.Text.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 LocalizedMsgBox("Password Succesfully Changed!", MsgBoxStyle.Exclamation, " Password Change Succeeded")
                 T_Old.Clear()
                 T_New.Clear()
