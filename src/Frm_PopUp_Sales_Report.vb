@@ -41,9 +41,13 @@ Public Class Frm_PopUp_Sales_Report
         cmd = New SqlCommand(sql, con)
         ' A missing ID is sent as an empty string rather than Nothing.
         cmd.Parameters.AddWithValue("@ID", If(ID, ""))
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+            cmd.Dispose()
+        End Try
         Me.Close()
 
     End Sub
