@@ -68,4 +68,10 @@ Public Class Frm_Print_Bulk_SMS
         Dim Subject As String = "Bulk SMS Report Attachement"
         Dim body As String = "Dear Client, Attached you may find your Bulk SMS Report in PDF format. Total SMS Sent is (" & Total_SMS & "). Best Regards, Sample Vendor"
     End Sub
+
+    Private Sub Frm_Print_Bulk_SMS_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
 End Class
