@@ -84,6 +84,7 @@ Public Class Frm_Print_Expenses_Simple
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -94,16 +95,24 @@ Public Class Frm_Print_Expenses_Simple
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
 
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_TEMP.DataSource = dt
         Dim i As Integer = 0
         Try
 
             Do
-                C_Send_Email.Fn_Send_Email(subject, "", MyPath, DG_TEMP.Item(0, i).Value.ToString)
+                Dim To_Address As String = DG_TEMP.Item(0, i).Value.ToString
+                Try
+                    If To_Address.Trim <> "" Then C_Send_Email.Fn_Send_Email(subject, "", MyPath, To_Address)
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                End Try
                 i = i + 1
                 ' The grid keeps its blank new row, so RowCount - 1 is the number of addresses.
                 ' With no addresses, reading that blank row's Nothing value throws, and the empty
@@ -114,7 +123,7 @@ Public Class Frm_Print_Expenses_Simple
             Loop
         Catch
         End Try
-        ' The form closes even when the export or sending failed.
+        ' The form closes even when sending failed.
         Me.Close()
     End Sub
 
