@@ -32,9 +32,8 @@ Public Class Frm_Print_Gift_Invoice
         ' Bound before the Try so the Catch can show it without another query.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim X As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-
-            Dim X As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             X.Load(Frm_Main.Crystal_Report & "CR_Invoice_Gift_DS.rpt")
             X.SetDataSource(objDataView)
             X.Refresh()
@@ -50,6 +49,7 @@ Public Class Frm_Print_Gift_Invoice
             Me.CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            X.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             Me.CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
