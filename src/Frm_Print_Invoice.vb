@@ -22,7 +22,7 @@ Public Class Frm_Print_Invoice
         ' Fill opens and closes the connection itself because it starts closed.
         Adapter1.Fill(DS1, "Invoice_DT")
 
-        Dim X As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim X As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
 
         Try
             X = New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -36,11 +36,16 @@ Public Class Frm_Print_Invoice
             X.PrintToPrinter(PrinterSettings, PageSettings, False)
             X.Close()
             X.Dispose()
+            X = Nothing
             GC.Collect()
             CrystalReportViewer1.ReportSource = Nothing
             Me.CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            If X IsNot Nothing Then
+                X.Close()
+                X.Dispose()
+            End If
             ' Builds the on-screen report only after printing fails, from the same filled table.
             Dim XS As New CR_Invoice_DS()
             Dim objDataView1 As New System.Data.DataView(DS1.Tables("Invoice_DT"))
