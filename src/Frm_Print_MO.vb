@@ -34,9 +34,10 @@ Public Class Frm_Print_MO
         objDataView = New DataView(ds.Tables("Z_MO"))
         ' The designer report gets the same view, so the catch block can show it on screen.
         objXrpFilter.SetDataSource(objDataView)
+        Dim rd As ReportDocument = Nothing
         Try
 
-            Dim rd As New ReportDocument
+            rd = New ReportDocument
             rd.Load(Frm_Main.Crystal_Report & "CR_MO.rpt")
             rd.SetDataSource(objDataView)
             rd.Refresh()
@@ -46,12 +47,17 @@ Public Class Frm_Print_MO
             rd.PrintToPrinter(pd, pg, False)
             rd.Close()
             rd.Dispose()
+            rd = Nothing
             GC.Collect()
             CrystalReportViewer1.ReportSource = Nothing
             CrystalReportViewer1.Refresh()
             ' Reached only when printing raised no error.
             Me.Close()
         Catch
+            If rd IsNot Nothing Then
+                rd.Close()
+                rd.Dispose()
+            End If
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
