@@ -28,8 +28,9 @@ Public Class Frm_Print_P1_C1
         ' Try.
         cmd1.Fill(ds1, "Order_Buffer_P1_C1")
 
+        Dim Crp As ReportDocument = Nothing
         Try
-            Dim Crp As New ReportDocument
+            Crp = New ReportDocument
             Crp.Load(Frm_Main.Crystal_Report & "CR_P1_C1.rpt")
             Crp.SetDataSource(ds1)
             Crp.Refresh()
@@ -43,6 +44,10 @@ Public Class Frm_Print_P1_C1
             ' Closing raises FormClosing, which counts this print job.
             Me.Close()
         Catch
+            If Crp IsNot Nothing Then
+                Crp.Close()
+                Crp.Dispose()
+            End If
             ' On any print failure, the compiled report is shown on screen instead.
             Dim cr As New CR_P1_C1
 
