@@ -27,8 +27,8 @@ Public Class Frm_Print_P2_C1
         ' This report is bound before the Try so that the Catch fallback already has the same rows
         ' to show.
         objXrpFilter.SetDataSource(objDataView)
+        Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Report.Load(Frm_Main.Crystal_Report & "CR_P2_C1.rpt")
             Report.SetDataSource(objDataView)
             Report.Refresh()
@@ -50,6 +50,8 @@ Public Class Frm_Print_P2_C1
             ' form.
             Me.Close()
         Catch
+            Report.Close()
+            Report.Dispose()
 
             ' The user can still print manually from the viewer.
             CrystalReportViewer1.ReportSource = objXrpFilter
