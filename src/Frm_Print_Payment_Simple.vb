@@ -28,8 +28,9 @@ Public Class Frm_Print_Payment_Simple
         adp1.Fill(DS1, "Invoice_DT")
         objDataView = New DataView(DS1.Tables("Invoice_DT"))
         objXrpFilter.SetDataSource(objDataView)
+        Dim Report As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         Try
-            Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            Report = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Report.Load(Frm_Main.Crystal_Report & "CR_Payment_Voucher_DS.rpt")
             Report.SetDataSource(objDataView)
             Report.Refresh()
@@ -49,6 +50,10 @@ Public Class Frm_Print_Payment_Simple
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            If Report IsNot Nothing Then
+                Report.Close()
+                Report.Dispose()
+            End If
 
             ' The fallback shows the same data, which was bound before the Try.
             CrystalReportViewer1.ReportSource = objXrpFilter
