@@ -35,8 +35,8 @@ Public Class Frm_Print_Payment_Voucher
         ' Bound before printing, so the on-screen fallback already has its data.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim Crp As New ReportDocument
         Try
-            Dim Crp As New ReportDocument
             Crp.Load(Frm_Main.Crystal_Report & "CR_PV_DS.rpt")
             Crp.SetDataSource(objDataView)
             Crp.Refresh()
@@ -59,6 +59,9 @@ Public Class Frm_Print_Payment_Voucher
             Me.CrystalReportViewer1.ReportSource = objXrpFilter
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
+        Finally
+            Crp.Close()
+            Crp.Dispose()
         End Try
 
 
