@@ -34,8 +34,8 @@ Public Class Frm_Print_Quotation
         objXrpFilter.SetDataSource(objDataView)
         ' Any failure loading the .rpt or printing falls through to the preview below; the form
         ' closes only after a successful print.
+        Dim crp As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim crp As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             crp.Load(Frm_Main.Crystal_Report & "CR_Quote_DS.rpt")
             crp.SetDataSource(objDataView)
             crp.Refresh()
@@ -49,6 +49,9 @@ Public Class Frm_Print_Quotation
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+        Finally
+            crp.Close()
+            crp.Dispose()
         End Try
 
     End Sub
