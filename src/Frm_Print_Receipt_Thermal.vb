@@ -34,8 +34,8 @@ Public Class Frm_Print_Receipt_Thermal
 
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim report As New ReportDocument()
         Try
-            Dim report As New ReportDocument()
             ' Only the exact value "Gift" picks the voucher layout; any other value, including
             ' Nothing, prints the receipt.
             If receiver = "Gift" Then
@@ -74,6 +74,7 @@ Public Class Frm_Print_Receipt_Thermal
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
+            report.Dispose()
         End Try
     End Sub
 End Class
