@@ -81,7 +81,7 @@ Public Class Frm_Print_Receivables_Date_Range
         file_name_dir = "C:\Backoffice\Cash_Report\" + "CASH_" + D + ".pdf"
 
         If Frm_Main.Main_Currency_Label = "LBP" And Frm_Main.Secondary_Currency_Label = "USD" Then
-            ' Export errors are only shown, so mailing below still runs with this path.
+            ' An export error is shown and nothing is mailed.
             Try
                 Dim CrExportOptions As ExportOptions
                 Dim CrDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions
@@ -97,6 +97,7 @@ Public Class Frm_Print_Receivables_Date_Range
                 objXrpFilter_LBP_USD.Export()
             Catch ex As Exception
                 Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
 
         ElseIf Frm_Main.Main_Currency_Label = "USD" And Frm_Main.Secondary_Currency_Label = "LBP" Then
@@ -115,6 +116,7 @@ Public Class Frm_Print_Receivables_Date_Range
                 objXrpFilter_USD_LBP.Export()
             Catch ex As Exception
                 Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
 
         Else
@@ -133,6 +135,7 @@ Public Class Frm_Print_Receivables_Date_Range
                 objXrpFilter.Export()
             Catch ex As Exception
                 Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
 
         End If
@@ -149,16 +152,20 @@ Public Class Frm_Print_Receivables_Date_Range
         ' The hidden grid holds the address list, and column 0 is Email.
         DG_TEMP.DataSource = dt
         Dim Z As Integer = 0
-        Try
-            ' The body runs before the test, so row 0 is always tried. It stops when Z reaches
-            ' RowCount - 1. Any exception ends the loop quietly and skips the rest of the
-            ' addresses.
-            Do
-                C_Send_Email.Fn_Send_Email(Subject_Email, "", file_name_dir, DG_TEMP.Item(0, Z).Value.ToString)
-                Z = Z + 1
-            Loop Until Z = DG_TEMP.RowCount - 1
-        Catch ex As Exception
-        End Try
+        ' The body runs before the test, so row 0 is always tried. It stops when Z reaches
+        ' RowCount - 1. Empty address cells are skipped, and a failure on one address is shown
+        ' before the remaining addresses are tried.
+        Do
+            Try
+                Dim Address_Value As Object = DG_TEMP.Item(0, Z).Value
+                If Address_Value IsNot Nothing AndAlso Not IsDBNull(Address_Value) AndAlso Address_Value.ToString.Trim <> "" Then
+                    C_Send_Email.Fn_Send_Email(Subject_Email, "", file_name_dir, Address_Value.ToString)
+                End If
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            End Try
+            Z = Z + 1
+        Loop Until Z >= DG_TEMP.RowCount - 1
 
         ' The form closes whatever the sending outcome, once Show returns: Mono's Show throws for a form
         ' that closes inside its own Load.
