@@ -32,9 +32,9 @@ Public Class Frm_Print_Return
         ' This is bound before the Try so the fallback preview has data.
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim oRS As New ReportDocument()
         Try
             'Print directly
-            Dim oRS As New ReportDocument()
             ' Frm_Main.Crystal_Report must end with a path separator.
             oRS.Load(Frm_Main.Crystal_Report & "CR_Invoice_Return_DS.rpt")
             oRS.SetDataSource(objDataView)
@@ -63,6 +63,8 @@ Public Class Frm_Print_Return
         Catch
 
             ' Any failure above, including a bad printer name or a missing .rpt file, leads here.
+            oRS.Close()
+            oRS.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
 
             CrystalReportViewer1.Refresh()
