@@ -44,8 +44,9 @@ Public Class Frm_Print_Sales_Details
             Dim CrDiskFileDestinationOptions As New DiskFileDestinationOptions()
             Dim CrFormatTypeOptions As New PdfRtfWordFormatOptions()
             CrDiskFileDestinationOptions.DiskFileName = path
-            ' This always exports the default layout object, whichever layout the viewer shows.
-            Dim CrExportOptions = objXrpFilter.ExportOptions
+            ' This exports the layout object that the viewer shows.
+            Dim objShownReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = DirectCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+            Dim CrExportOptions = objShownReport.ExportOptions
 
             With CrExportOptions
                 .ExportDestinationType = ExportDestinationType.DiskFile
@@ -53,7 +54,7 @@ Public Class Frm_Print_Sales_Details
                 .DestinationOptions = CrDiskFileDestinationOptions
                 .FormatOptions = CrFormatTypeOptions
             End With
-            objXrpFilter.Export()
+            objShownReport.Export()
         Catch ex As Exception
             LocalizedMsgBox(ex.ToString)
         End Try
@@ -114,7 +115,7 @@ Public Class Frm_Print_Sales_Details
         path = "C:\Backoffice\Sales_Report\Detailed_Sales_" & Date_str & ".pdf"
 
         ' These branches must match the ones in Load so the emailed layout is the one shown. If
-        ' the export fails, sending still goes ahead with this path.
+        ' the export fails, the error is shown and nothing is sent.
         If System.Configuration.ConfigurationManager.AppSettings.Get("Sales Report Print Template") = "Template1" Then
             Try
                 Dim CrDiskFileDestinationOptions As New DiskFileDestinationOptions()
@@ -131,6 +132,7 @@ Public Class Frm_Print_Sales_Details
                 objXrpFilter1.Export()
             Catch ex As Exception
                 LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
         ElseIf System.Configuration.ConfigurationManager.AppSettings.Get("Sales Report Print Template") = "Template_Time" Then
             Try
@@ -148,6 +150,7 @@ Public Class Frm_Print_Sales_Details
                 objXrpFilter_Time.Export()
             Catch ex As Exception
                 LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
         Else
             Try
@@ -165,6 +168,7 @@ Public Class Frm_Print_Sales_Details
                 objXrpFilter.Export()
             Catch ex As Exception
                 LocalizedMsgBox(ex.ToString)
+                Exit Sub
             End Try
         End If
         Dim sub_str As String = ConfigurationManager.AppSettings.Get("Name") & " - Detailed Sales Report"
@@ -186,8 +190,13 @@ Public Class Frm_Print_Sales_Details
             ' With no addresses, the body reads the empty placeholder, throws, and the Catch
             ' swallows it.
             Do
-                Fn_Send_Email(sub_str, "", path, DG_Temp.Item(0, i).Value.ToString)
-                ' The first failed send ends the loop silently, and later addresses are skipped.
+                Dim To_Address As String = DG_Temp.Item(0, i).Value.ToString
+                Try
+                    If To_Address.Trim <> "" Then Fn_Send_Email(sub_str, "", path, To_Address)
+                Catch ex As Exception
+                    LocalizedMsgBox(ex.ToString)
+                End Try
+                ' A failed send is reported and the loop goes on to the next address.
                 i += 1
             Loop Until i = DG_Temp.RowCount - 1
         Catch
