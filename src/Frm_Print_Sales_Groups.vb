@@ -125,6 +125,8 @@ Public Class Frm_Print_Sales_Groups
             objXrpFilter.Export()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            BeginInvoke(New MethodInvoker(AddressOf Close))
+            Exit Sub
         End Try
 
         Email_Title = ConfigurationManager.AppSettings.Get("Name") & " - Groups Sales Report"
@@ -143,16 +145,16 @@ Public Class Frm_Print_Sales_Groups
         con.Close()
         DG_Temp.DataSource = DT
         j = 0
-        Try
-            Do
-                ' Addresses come from the first column of the hidden grid. A failure on any
-                ' address stops the remaining sends, but the form still closes.
-                C_Send_Email.Fn_Send_Email(Email_Title, "", file_dir, DG_Temp(0, j).Value.ToString)
-                j = j + 1
-            Loop Until j = DG_Temp.RowCount - 1
-        Catch ex As Exception
-
-        End Try
+        Do While j < DG_Temp.RowCount - 1
+            ' Addresses come from the first column of the hidden grid. A failure on one
+            ' address is reported and the remaining sends go on, then the form closes.
+            Try
+                If DG_Temp(0, j).Value.ToString.Trim <> "" Then C_Send_Email.Fn_Send_Email(Email_Title, "", file_dir, DG_Temp(0, j).Value.ToString)
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+            End Try
+            j = j + 1
+        Loop
 
         ' Closed once Show returns: Mono's Show throws for a form that closes inside its own Load.
         BeginInvoke(New MethodInvoker(AddressOf Close))
