@@ -74,4 +74,10 @@ Public Class Frm_Print_Statement_Supplier
         Process.Start(ConfigurationManager.AppSettings.Get("Invoice_Directory"))
     End Sub
 
+    Private Sub Frm_Print_Statement_Supplier_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        objXrpFilter.Close()
+        objXrpFilter.Dispose()
+    End Sub
+
 End Class
