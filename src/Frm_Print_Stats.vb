@@ -67,8 +67,9 @@ Public Class Frm_Print_Stats
                 Me.objXrpFilter.Export()
 
             Catch exc As Exception
-                ' Export errors are only shown; the mailing below still runs with this path.
+                ' An export error is shown and nothing is mailed.
                 Cls_Other_Functions.LocalizedMsgBox(exc.ToString)
+                Exit Sub
             End Try
             'Send Email 
             Dim subject As String = ConfigurationManager.AppSettings.Get("Sender_ID") & " - Statistics Report"
@@ -85,15 +86,14 @@ Public Class Frm_Print_Stats
             con.Close()
             DG_TEMP.DataSource = dt_temp
             ' RowCount includes the grid's trailing new row, so stopping at RowCount - 1 leaves it
-            ' out. Any send error ends the loop silently.
-            Dim i = 0
-            Try
-                Do
-                    C_Send_Email.Fn_Send_Email(subject, "", file_name_dir, DG_TEMP.Item(0, i).Value.ToString)
-                    i += 1
-                Loop Until i = DG_TEMP.RowCount - 1
-            Catch
-            End Try
+            ' out. A send error for one address is shown and the remaining addresses are still sent.
+            For i As Integer = 0 To DG_TEMP.RowCount - 2
+                Try
+                    If DG_TEMP.Item(0, i).Value.ToString.Trim <> "" Then C_Send_Email.Fn_Send_Email(subject, "", file_name_dir, DG_TEMP.Item(0, i).Value.ToString)
+                Catch exc As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(exc.ToString)
+                End Try
+            Next
             Me.Close()
         End If
 
