@@ -24,7 +24,8 @@ Public Class Frm_Print_Test
         sda.SelectCommand = New SqlCommand
         sda.SelectCommand.Connection = con
 
-        sda.SelectCommand.CommandText = "select * from Client_Consultations cc,clients c,Display where c.id=cc.C_ID and cc.id=5"
+        sda.SelectCommand.CommandText = "select * from Client_Consultations cc,clients c,Display where c.id=cc.C_ID and cc.reference_Number=@Reference_Number"
+        sda.SelectCommand.Parameters.AddWithValue("@Reference_Number", If(Reference_Number, ""))
 
         Dim dsVideos As New DataSet1
         sda.Fill(dsVideos, "Client_Consultations")
@@ -32,20 +33,23 @@ Public Class Frm_Print_Test
         objXrpFilter.SetDataSource(objDataView)
 
         Dim CryRpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-        ' Frm_Main.Crystal_Report is used as a folder prefix, so it needs its trailing separator.
-        CryRpt.Load(Frm_Main.Crystal_Report & "CR_TEST.rpt")
+        Try
+            ' Frm_Main.Crystal_Report is used as a folder prefix, so it needs its trailing separator.
+            CryRpt.Load(Frm_Main.Crystal_Report & "CR_TEST.rpt")
 
-        CryRpt.SetDataSource(objDataView)
-        CryRpt.Refresh()
+            CryRpt.SetDataSource(objDataView)
+            CryRpt.Refresh()
 
-        Dim Printer2 As New System.Drawing.Printing.PrinterSettings
-        Dim Pset2 As New System.Drawing.Printing.PageSettings
-        Printer2.PrinterName = Frm_Main.Printer_Orders_2
+            Dim Printer2 As New System.Drawing.Printing.PrinterSettings
+            Dim Pset2 As New System.Drawing.Printing.PageSettings
+            Printer2.PrinterName = Frm_Main.Printer_Orders_2
 
-        ' False keeps the report's own page settings rather than taking them from Pset2.
-        CryRpt.PrintToPrinter(Printer2, Pset2, False)
-        CryRpt.Dispose()
-        CryRpt.Close()
+            ' False keeps the report's own page settings rather than taking them from Pset2.
+            CryRpt.PrintToPrinter(Printer2, Pset2, False)
+        Finally
+            CryRpt.Dispose()
+            CryRpt.Close()
+        End Try
         GC.Collect()
         Me.Close()
 
