@@ -33,9 +33,12 @@ Public Class Frm_Reports_Adjustments
         adp = New SqlDataAdapter(cmd)
         Dim table As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(table)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(table)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = table
     End Sub
 
@@ -76,7 +79,10 @@ Public Class Frm_Reports_Adjustments
                 i += 1
             Loop Until i = DG.Rows.Count - 1
 
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MessageBox.Show(ex.Message)
+            Return
         End Try
 
         Frm_Print_DS_Adjustment.Show()
