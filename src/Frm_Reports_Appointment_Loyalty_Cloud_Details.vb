@@ -34,9 +34,12 @@ Public Class Frm_Reports_Appointment_Loyalty_Cloud_Details
         adp = New SqlDataAdapter(cmd)
         Dim Dt As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = (Dt)
 
     End Sub
