@@ -27,9 +27,12 @@ Public Class Frm_Reports_Cancelled_Appointments
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         Me.DG.DataSource = dt
     End Sub
 
