@@ -135,10 +135,13 @@ Public Class Frm_Reports_Client_Details
         adp = New SqlDataAdapter(cmd)
 
         Dim D As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(D)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(D)
+        Finally
+            con.Close()
+        End Try
         ' Binding a new table rebuilds the columns, so hiding the columns has to happen after this
         ' line.
         DG.DataSource = D
@@ -177,7 +180,7 @@ Public Class Frm_Reports_Client_Details
         ' orders and 2 returns show 10.
         If T_Description.Text = "" Then
 
-            sql = "select  count(I_ID) from Order_Main where   O_Date between @From and @To  and C_ID = @C_ID "
+            sql = "select  count(I_ID) from Order_Main where   O_Date between @From and @To  and C_ID = @C_ID and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
             Add_Search_Parameters(cmd)
             adp = New SqlDataAdapter(cmd)
