@@ -85,15 +85,15 @@ Public Class Frm_Reports_Clients
                 sql = " select  id as [CLIENT ID],Name as [NAME],account_balance as [Balance],mobile,email,address,Active_Date,REMARKS,Sessions,Last_Transaction_Date from CLIENTS where (name like N'%' + @LookUp + N'%'  or id like  N'%' + @LookUp + N'%') and delete_flag='0' "
             End If
             If CB_Last_Transaction_Less.Checked = True Then
-                ' The picker's Short-format text goes into the SQL as a literal. SQL Server's
-                ' date-format setting decides how it is read.
-                sql += " and Last_Transaction_Date <= '" + DTP_Last_Transaction.Text + "' "
+                ' The picked date goes into the SQL as a yyyyMMdd literal, which SQL Server
+                ' reads the same under any date-format setting.
+                sql += " and Last_Transaction_Date <= '" + DTP_Last_Transaction.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) + "' "
             End If
             sql += "  order by Name asc  "
         Else
             sql = " select  id as [CLIENT ID],Name as [NAME],account_balance as [Balance],mobile,email,address,Active_Date,REMARKS,Sessions,Last_Transaction_Date from CLIENTS  where (name like N'%' + @LookUp + N'%'  or id like  N'%' + @LookUp + N'%') and account_balance >0  and delete_flag='0' "
             If CB_Last_Transaction_Less.Checked = True Then
-                sql += " and Last_Transaction_Date <= '" + DTP_Last_Transaction.Text + "' "
+                sql += " and Last_Transaction_Date <= '" + DTP_Last_Transaction.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) + "' "
             End If
             sql += " ORDER BY account_balance DESC "
         End If
@@ -172,17 +172,20 @@ Public Class Frm_Reports_Clients
                 cmd.Parameters.AddWithValue("@Address", DG.Item(5, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Active_Date", DG.Item(6, i).Value.ToString)
                 ' Every staged row carries the same grand total.
-                cmd.Parameters.AddWithValue("@Total", T_Total.Text)
+                cmd.Parameters.AddWithValue("@Total", CDbl(T_Total.Text))
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
 
                 i += 1
             Loop Until i = DG.Rows.Count - 1
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' Opens even if staging failed partway, showing whatever rows were inserted.
+        ' Opens only when every row was staged.
         Frm_Print_Clients_DS.Show()
 
     End Sub
@@ -243,7 +246,7 @@ Public Class Frm_Reports_Clients
 
         End If
 
-        Do
+        Do While Count < DG.RowCount - 1
             Mob = DG.Item(3, Count).Value.ToString.Trim
             ' Numbers with 8 characters get the 961 prefix. A leading "03" loses its 0 first, so
             ' "03123456" becomes "9613123456" and "71123456" becomes "96171123456". Other lengths
@@ -278,7 +281,7 @@ Public Class Frm_Reports_Clients
 
             Count += 1
 
-        Loop Until Count = DG.RowCount - 1
+        Loop
 
         LocalizedMsgBox("SMS Sending in Progress...Press Ok and Wait")
         Me.Close()
