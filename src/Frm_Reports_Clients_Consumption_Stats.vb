@@ -100,14 +100,17 @@ Public Class Frm_Reports_Clients_Consumption_Stats
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Group", CB_Group.Text)
-        cmd.Parameters.AddWithValue("@From", CStr(Last_Month))
-        cmd.Parameters.AddWithValue("@To", CStr(Now))
+        cmd.Parameters.AddWithValue("@From", Last_Month)
+        cmd.Parameters.AddWithValue("@To", Now)
         adp = New SqlDataAdapter(cmd)
         Dim dt2 = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt2)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt2)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt2
     End Sub
 
@@ -124,7 +127,7 @@ Public Class Frm_Reports_Clients_Consumption_Stats
 
             sql = " Update Clients set Reset_Date =@ResetDate where id= @ID"
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@ResetDate", CStr(Now))
+            cmd.Parameters.AddWithValue("@ResetDate", Now)
             ' Column 0 is the Reset button column added in the designer, so the bound ID lands at
             ' column 1.
             cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
