@@ -101,7 +101,7 @@ Public Class Frm_Reports_Email_Sales_Details
             ' the first query. It takes all orders of the chosen day, with no
             ' Operation_Day_Order_ID filter.
             sql = "select  o.I_ID as [Invoice#],O.O_Date as [Date],o.O_ID as [Order#],Description,Price, od.Qty, od.Total_Price, od.Item_Discount, od.Final_Price,o.Discount,round((od.final_price -(od.final_price *o.discount *0.01)),2) as [After Discount],round((((od.final_price)* 0.01 * o.discount )+ (od.total_price-od.final_price) ),2) as [DISCOUNTED AMOUNT],TYPE,Category,O.Modified_By as [Employee]    from Order_Main O, Order_Details OD where   OD.O_Date=o.O_Date  and od.delete_flag ='0' and o.Operation_Day =@Operation_Day   and o.delete_flag='0'  " &
-            " Union All  Select  sd.Return_Number, sd.Entry_Date,sd.Invoice_Number, Description,sd.Price *(-1), sd.Qty*(-1),sd.Total_Price*(-1), sd.Item_Discount, sd.Final_Price*(-1),sc.Discount,round((sd.final_price -(sd.final_price *sc.discount *0.01)),2) *(-1),round((((sd.final_price)* 0.01 * sc.discount )+ (sd.total_price-sd.final_price) ),2)*(-1),TYPE,Category,Sc.Employee from Order_return_details sd,Order_return SC where  sc.return_number=sd.return_number  and sc.Operation_Day =@Operation_Day  "
+            " Union All  Select  sd.Return_Number, sd.Entry_Date,sd.Invoice_Number, Description,sd.Price *(-1), sd.Qty*(-1),sd.Total_Price*(-1), sd.Item_Discount, sd.Final_Price*(-1),sc.Discount,round((sd.final_price -(sd.final_price *sc.discount *0.01)),2) *(-1),round((((sd.final_price)* 0.01 * sc.discount )+ (sd.total_price-sd.final_price) ),2)*(-1),TYPE,Category,Sc.Employee from Order_return_details sd,Order_return SC where  sc.return_number=sd.return_number  and sc.Operation_Day =@Operation_Day  and sd.delete_flag='0' "
 
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Operation_Day", Frm_End_Day_Management.DTP_Operation_Day.Text)
@@ -165,11 +165,12 @@ Public Class Frm_Reports_Email_Sales_Details
         Try
             Dim R As Int16
             R = 0
+            Dim Col_Shift As Integer = If(Receiver_Email = "EMAIL REPORT DETAILS Management", -1, 0)
             Do
                 ' Prefix changes only when the setting is "True". Otherwise it keeps its current
                 ' value. A price of zero or below, as on negated return rows, gives RET.
                 If ConfigurationManager.AppSettings.Get("Sales Report Print Prefix") = "True" Then
-                    If DG.Item(5, R).Value > 0 Then
+                    If DG.Item(5 + Col_Shift, R).Value > 0 Then
                         Prefix = "INV"
                     Else
                         Prefix = "RET"
@@ -180,20 +181,20 @@ Public Class Frm_Reports_Email_Sales_Details
                 sql = "insert into Z_Sales_Report_Details (Employee,Name,I_ID, Date, O_ID, Description, Price, Qty, Total_Price, Item_Discount, Final_Price, Discount, After_Discount, Discounted_Amount, Type) values (@Employee,@Name,@I_ID,@Date,@O_ID,@Description,@Price,@Qty,@Total_Price,@Item_Discount,@Final_Price,@Discount,@After_Discount,@Discounted_Amount,@Type)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Employee", DG.Item("Employee", R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Name", DG.Item(0, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@I_ID", Prefix & DG.Item(1, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Date", DG.Item(2, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@O_ID", DG.Item(3, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Description", DG.Item(4, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Price", DG.Item(5, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Qty", DG.Item(6, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Total_Price", DG.Item(7, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Item_Discount", DG.Item(8, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Final_Price", DG.Item(9, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Discount", DG.Item(10, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@After_Discount", DG.Item(11, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Discounted_Amount", DG.Item(12, R).Value.ToString)
-                cmd.Parameters.AddWithValue("@Type", DG.Item(13, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Name", If(Col_Shift = 0, DG.Item(0, R).Value.ToString, ""))
+                cmd.Parameters.AddWithValue("@I_ID", Prefix & DG.Item(1 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Date", DG.Item(2 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@O_ID", DG.Item(3 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Description", DG.Item(4 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Price", DG.Item(5 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Qty", DG.Item(6 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Total_Price", DG.Item(7 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Item_Discount", DG.Item(8 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Final_Price", DG.Item(9 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Discount", DG.Item(10 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@After_Discount", DG.Item(11 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Discounted_Amount", DG.Item(12 + Col_Shift, R).Value.ToString)
+                cmd.Parameters.AddWithValue("@Type", DG.Item(13 + Col_Shift, R).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
