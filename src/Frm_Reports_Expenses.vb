@@ -199,6 +199,7 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
                 i = i + 1
             Loop Until i = DG.Rows.Count - 1
         Catch
+            If con.State <> ConnectionState.Closed Then con.Close()
         End Try
 
         ' The flag "1" picks the dynamic layout form. Any other value uses the simple form.
