@@ -82,10 +82,10 @@ Public Class Frm_Reports_Expenses_Simple
 
         If ConfigurationManager.AppSettings.Get("Currency") = "LBP" Then
             If CB_Expense_Type.Text = "" Then
-                sql = " select E_ID as [EXPENSE#],Value_Date, Amount_LBP + Amount_USD/1500 as [Amount], " _
+                sql = " select E_ID as [EXPENSE#],Value_Date, Amount_LBP + Amount_USD*1500 as [Amount], " _
                     + "Expense_Type, E.Remarks from Expenses E where value_date between @Date_From and @Date_To and e.delete_flag ='0'"
             Else
-                sql = " select E_ID as [EXPENSE#],Value_Date, Amount_LBP+Amount_USD/1500 as [Amount], " _
+                sql = " select E_ID as [EXPENSE#],Value_Date, Amount_LBP+Amount_USD*1500 as [Amount], " _
                       + "Expense_Type, E.Remarks from Expenses E where   " _
                       + "value_date between @Date_From and @Date_To and expense_type=@Expense_Type and e.delete_flag ='0'"
             End If
@@ -108,9 +108,9 @@ Public Class Frm_Reports_Expenses_Simple
     Sub load_grid()
 
         cmd = New SqlCommand(sql, con)
-        ' The dates go to the query as the pickers' short-format text, not as DateTime values.
-        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text)
-        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text)
+        ' The dates go to the query as the pickers' date values, without the time part.
+        cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date)
         ' All five parameters are always added, and each query uses only the ones it names.
         cmd.Parameters.AddWithValue("@Expense_Type", CB_Expense_Type.Text)
         cmd.Parameters.AddWithValue("@Operation_Day", Frm_Main.T_Operation_Day.Text)
@@ -179,15 +179,20 @@ Public Class Frm_Reports_Expenses_Simple
                 cmd.Parameters.AddWithValue("@Amount", DG.Item(2, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Expense_Type", DG.Item(3, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Remarks", DG.Item(4, i).Value.ToString)
-                cmd.Parameters.AddWithValue("@Date_From", DTP_From.Text)
-                cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Text)
+                cmd.Parameters.AddWithValue("@Date_From", DTP_From.Value.Date)
+                cmd.Parameters.AddWithValue("@Date_To", DTP_TO.Value.Date)
                 cmd.Parameters.AddWithValue("@Total", T_Total.Text)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
                 i = i + 1
             Loop Until i = DG.Rows.Count - 1
+        Catch ex As SqlException
+            MsgBox(ex.Message)
+            Exit Sub
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
 
         If Receiver = "Export" Then
