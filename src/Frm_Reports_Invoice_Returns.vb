@@ -21,14 +21,17 @@ Public Class Frm_Reports_Invoice_Returns
         ' 200, discount 10 gives 180 and 70.
         sql = "select  sd.Return_Number,sd.Invoice_Number, sd.Entry_Date, Description,sd.Price, sd.Qty,sd.Total_Price, sd.Item_Discount, sd.Final_Price,sc.Discount,round((sd.final_price -(sd.final_price *sc.discount *0.01)),2) as [After Discount],round((((sd.final_price)* 0.01 * sc.discount )+ (sd.total_price-sd.final_price) ),2) as [DISCOUNTED AMOUNT]   from Order_return_details sd,Order_return SC where  sc.return_number=sd.return_number  and sd.entry_date between @From and @To"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim T1 As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(T1)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(T1)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = T1
         ' Columns are hidden by position (Item_Discount, Final_Price), so reordering the select
         ' list changes what gets hidden.
@@ -37,14 +40,17 @@ Public Class Frm_Reports_Invoice_Returns
         ' Uses the same expression as After Discount so the total matches that grid column.
         sql = "select sum(round((sd.final_price -(sd.final_price *sc.discount *0.01)),2))    from Order_return_details sd,Order_return SC where sc.return_number=sd.return_number  and sd.entry_date between @From and @To"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
         adp = New SqlDataAdapter(cmd)
         Dim Total_Returns As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Total_Returns)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Total_Returns)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = Total_Returns
         T_Total_Returns.Text = DG_Temp.Item(0, 0).Value.ToString
         ' SUM over no rows returns NULL, which shows as empty text.
