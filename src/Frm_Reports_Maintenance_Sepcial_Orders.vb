@@ -75,9 +75,12 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
         adp = New SqlDataAdapter(cmd)
         Dim tab1 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(tab1)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(tab1)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = tab1
         T_Total_USD.Text = "0"
         T_Total_Cost.Text = "0"
@@ -86,8 +89,10 @@ Public Class Frm_Reports_Maintenance_Sepcial_Orders
             Do
                 ' Column 0 is the Select button, so data columns sit one place right: 12 is
                 ' Total_Selling_Price and 11 is Total_Cost_Price.
-                T_Total_USD.Text = CDbl(T_Total_USD.Text) + CDbl(DG.Item(12, i).Value.ToString)
-                T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + CDbl(DG.Item(11, i).Value.ToString)
+                Dim sell As String = DG.Item(12, i).Value.ToString
+                Dim cost As String = DG.Item(11, i).Value.ToString
+                T_Total_USD.Text = CDbl(T_Total_USD.Text) + If(sell = "", 0.0, CDbl(sell))
+                T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + If(cost = "", 0.0, CDbl(cost))
                 i += 1
             Loop Until i = DG.Rows.Count - 1
         Catch ex As Exception
