@@ -21,11 +21,10 @@ Public Class Frm_Reports_Payables_Date_Range
             "Amount_LBP, Amount_USD, Currency_Rate,Payment_Type," &
             "Bank_Number, Bank,Cash_Date from Supplier_Payment_Details SD,Suppliers S where SD.S_ID= S.ID and value_date between  @From and @To  order by sd.ID asc"
         cmd = New SqlCommand(sql, con)
-        ' The picker's short date text gets a time suffix, so the range covers the whole From day
-        ' through the end of the To day. SQL Server converts this text using its own date
-        ' settings.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        ' The picker dates are passed as date values with a time of day, so the range covers the
+        ' whole From day through the end of the To day.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim t = New DataTable
         con.Open()
@@ -38,8 +37,8 @@ Public Class Frm_Reports_Payables_Date_Range
         DG_Details.Columns(4).DefaultCellStyle.Format = "N2"
         sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Supplier_Payment_Details where 1=1 and value_date between  @From and @To and Payment_Type='CASH'"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim td = New DataTable
         con.Open()
@@ -56,8 +55,8 @@ Public Class Frm_Reports_Payables_Date_Range
 
         sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Supplier_Payment_Details where value_date between  @From and @To and Payment_Type='CHEQUE'"
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim tt = New DataTable
         con.Open()
@@ -83,8 +82,7 @@ Public Class Frm_Reports_Payables_Date_Range
             I = 0
             ' Copies grid rows 0 to Rows.Count - 2. The last grid row is the empty new-row line
             ' that DataGridView shows when adding rows is allowed, which is the default. Any
-            ' exception ends the copy, and the report form still opens with whatever rows were
-            ' already inserted.
+            ' exception ends the copy, is shown to the user, and the report form is not opened.
             Do
                 sql = "insert into Z_Receivables (Client,Receipt_Number, Value_Date," &
                     "Amount_LBP, Amount_USD, Currency_Rate,Payment_Type, Bank_Number, Bank,Cash_Date,USD_CASH,LBP_CASH,USD_CHEQUE,LBP_CHEQUE) values (" &
@@ -114,7 +112,10 @@ Public Class Frm_Reports_Payables_Date_Range
                 I = I + 1
             Loop Until I = DG_Details.Rows.Count - 1
 
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
 
