@@ -37,9 +37,12 @@ Public Class Frm_Reports_Payments
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = DT
         ''''''''''''''''
         sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Supplier_Payment_Details where Operation_Day=@Day and operation_day_order_id=@Order and Shift_ID=@Shift and Payment_Type='CASH'"
@@ -92,7 +95,7 @@ Public Class Frm_Reports_Payments
 
             Dim i As Int16 = 0
             ' Do ... Loop Until runs the body before testing, so the first detail row is always
-            ' read.
+            ' read. The loop stops before the grid's last row, the empty new-row line.
             Do
                 sql = "insert into Z_Receivables (Client,Receipt_Number, Value_Date,Amount_LBP, Amount_USD, Currency_Rate,Payment_Type, " &
                "Bank_Number, Bank,Cash_Date,USD_CASH,LBP_CASH,USD_CHEQUE,LBP_CHEQUE,Operation_Day,Order_ID, Shift_ID, Operator)" &
@@ -117,8 +120,11 @@ Public Class Frm_Reports_Payments
                 con.Close()
 
                 i = i + 1
-            Loop Until i = DG_Details.Rows.Count
-        Catch
+            Loop Until i = DG_Details.Rows.Count - 1
+        Catch ex As Exception
+            con.Close()
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         Frm_Print_Payments.Show()
