@@ -74,10 +74,9 @@ Public Class Frm_Reports_Purchase_Orders
 
     Private Sub B_Load_Report_Click(sender As Object, e As EventArgs) Handles B_Load_Report.Click
         ' Under "Multiply" the equivalent is the cost divided by the rate, and otherwise
-        ' multiplied. An Exchange_Rate of 0 under "Multiply" makes SQL Server raise a
-        ' divide-by-zero error, and this query is outside the Try.
+        ' multiplied. An Exchange_Rate of 0 under "Multiply" gives a NULL equivalent.
         If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
-            sql = "Select PO_ID,Entry_Date,S.Name,Supplier_Invoice,Modified_By,Total_Cost_Price,Exchange_Rate, Total_Cost_Price / Exchange_Rate as [Equivalent Sec Currency] "
+            sql = "Select PO_ID,Entry_Date,S.Name,Supplier_Invoice,Modified_By,Total_Cost_Price,Exchange_Rate, Total_Cost_Price / NULLIF(Exchange_Rate, 0) as [Equivalent Sec Currency] "
         Else
             sql = "Select PO_ID,Entry_Date,S.Name,Supplier_Invoice,Modified_By,Total_Cost_Price,Exchange_Rate , Total_Cost_Price * Exchange_Rate as [Equivalent Sec Currency] "
         End If
@@ -113,7 +112,7 @@ Public Class Frm_Reports_Purchase_Orders
         Try
             If ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply" Then
 
-                sql = "Select Sum(Total_Cost_Price),Sum(Total_Cost_Price / Exchange_Rate) "
+                sql = "Select Sum(Total_Cost_Price),Sum(Total_Cost_Price / NULLIF(Exchange_Rate, 0)) "
             Else
 
                 sql = "Select Sum(Total_Cost_Price),Sum(Total_Cost_Price * Exchange_Rate) "
@@ -141,10 +140,9 @@ Public Class Frm_Reports_Purchase_Orders
             adp.SelectCommand.ExecuteNonQuery()
             adp.Fill(dt1)
             con.Close()
-            ' SUM over no rows returns NULL. Math.Round then throws, and the catch leaves the
-            ' previous totals on screen.
-            T_Total_Cost_Price.Text = Math.Round(dt1.Rows(0).ItemArray(0), 2)
-            T_Total_Cost_Price_Equivalent.Text = Math.Round(dt1.Rows(0).ItemArray(1), 2)
+            ' SUM over no rows returns NULL, which is shown as 0.
+            T_Total_Cost_Price.Text = Math.Round(If(IsDBNull(dt1.Rows(0).ItemArray(0)), 0, dt1.Rows(0).ItemArray(0)), 2)
+            T_Total_Cost_Price_Equivalent.Text = Math.Round(If(IsDBNull(dt1.Rows(0).ItemArray(1)), 0, dt1.Rows(0).ItemArray(1)), 2)
 
         Catch ex As Exception
 
@@ -252,6 +250,12 @@ Selling_Price_EUR  from Purchase_Order_Details  where PO_ID=@PO_ID and delete_fl
             Selling_Price_LBP = DG_Details.Item(15, i).Value.ToString.Trim
             Selling_Price_USD = DG_Details.Item(16, i).Value.ToString.Trim
             Selling_Price_EUR = DG_Details.Item(17, i).Value.ToString.Trim
+            If Selling_Price_LBP = "" Then
+                Selling_Price_LBP = "0"
+            End If
+            If Selling_Price_USD = "" Then
+                Selling_Price_USD = "0"
+            End If
 
             QTY = DG_Details.Item(3, i).Value.ToString.Trim
 
