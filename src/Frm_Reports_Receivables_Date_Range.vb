@@ -285,6 +285,21 @@ Public Class Frm_Reports_Receivables_Date_Range
         If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_Main_Cash.Text = CDbl(T_Total_Main_Cash.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
 
 
+        ' Customer cash refunds are taken off customer cash in the same way.
+        sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Client_PV_Details where Cancel_flag is null and operation_Day=@Operation_Day and  operation_Day_order_ID=@Operation_Day_Order_ID " _
+        & " and Payment_Type='CASH'"
+        cmd = New SqlCommand(sql, con)
+        Add_Operation_Day_Parameters()
+        adp = New SqlDataAdapter(cmd)
+        Dim DT_Clients_PV As New DataTable
+        con.Open()
+        adp.SelectCommand.ExecuteNonQuery()
+        adp.Fill(DT_Clients_PV)
+        con.Close()
+        DG_Temp.DataSource = DT_Clients_PV
+        If DG_Temp.Item(0, 0).Value.ToString <> "" Then T_Total_LBP_Cash.Text = CDbl(T_Total_LBP_Cash.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
+        If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_Main_Cash.Text = CDbl(T_Total_Main_Cash.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
+
         ' Formatting must wait until every addition and subtraction is done, because each CDbl
         ' step rewrites the box as a plain number.
         T_Total_Main_Cash.Text = Format(T_Total_Main_Cash.Text, "Standard")
@@ -303,6 +318,19 @@ Public Class Frm_Reports_Receivables_Date_Range
         adp.Fill(dt_temp_Cheque)
         con.Close()
         DG_Temp.DataSource = dt_temp_Cheque
+        If DG_Temp.Item(0, 0).Value.ToString <> "" Then T_Total_LBP_Cheques.Text = CDbl(T_Total_LBP_Cheques.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
+        If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_USD_Cheques.Text = CDbl(T_Total_USD_Cheques.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
+        sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Client_PV_Details where Cancel_flag is null and operation_Day=@Operation_Day and  operation_Day_order_ID=@Operation_Day_Order_ID " _
+                & " and Payment_Type='CHEQUE'"
+        cmd = New SqlCommand(sql, con)
+        Add_Operation_Day_Parameters()
+        adp = New SqlDataAdapter(cmd)
+        Dim DT_Clients_PV_Cheque As New DataTable
+        con.Open()
+        adp.SelectCommand.ExecuteNonQuery()
+        adp.Fill(DT_Clients_PV_Cheque)
+        con.Close()
+        DG_Temp.DataSource = DT_Clients_PV_Cheque
         If DG_Temp.Item(0, 0).Value.ToString <> "" Then T_Total_LBP_Cheques.Text = CDbl(T_Total_LBP_Cheques.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
         If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_USD_Cheques.Text = CDbl(T_Total_USD_Cheques.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
         T_Total_USD_Cheques.Text = Format(T_Total_USD_Cheques.Text, "Standard")
@@ -410,7 +438,7 @@ Public Class Frm_Reports_Receivables_Date_Range
         con.Close()
         DG_Details.DataSource = dt
         If Frm_Main.Secondary_Currency_Label = "-" Then
-            DG_Details.Columns(4).Visible = False
+            DG_Details.Columns(5).Visible = False
             DG_Details.Columns(6).Visible = False
             DG_Details.Columns(7).Visible = False
         End If
@@ -556,6 +584,8 @@ Public Class Frm_Reports_Receivables_Date_Range
             If DG_Temp.Item(0, 0).Value.ToString <> "" Then T_Total_LBP_Cash.Text = CDbl(T_Total_LBP_Cash.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
             If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_Main_Cash.Text = CDbl(T_Total_Main_Cash.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         T_Total_Main_Cash.Text = Format(T_Total_Main_Cash.Text, "Standard")
@@ -581,8 +611,8 @@ Public Class Frm_Reports_Receivables_Date_Range
         ' Get clients PV cheque 
 
         Try
-            ' If this query fails, the exception is swallowed and the cheque totals keep only the
-            ' supplier deduction.
+            ' If this query fails, the error is shown and the cheque totals keep only the supplier
+            ' deduction.
             sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Client_PV_Details where Cancel_flag is null and  value_date between  @From and @To" _
                 & " and Payment_Type='CHEQUE'"
 
@@ -600,7 +630,8 @@ Public Class Frm_Reports_Receivables_Date_Range
             If DG_Temp.Item(0, 0).Value.ToString <> "" Then T_Total_LBP_Cheques.Text = CDbl(T_Total_LBP_Cheques.Text) - CDbl(DG_Temp.Item(0, 0).Value.ToString)
             If DG_Temp.Item(1, 0).Value.ToString <> "" Then T_Total_USD_Cheques.Text = CDbl(T_Total_USD_Cheques.Text) - CDbl(DG_Temp.Item(1, 0).Value.ToString)
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
 
@@ -669,6 +700,10 @@ Public Class Frm_Reports_Receivables_Date_Range
         DG_Temp.DataSource = dt_temp
         T_Total_LBP_Cash.Text = DG_Temp.Item(0, 0).Value.ToString
         T_Total_Main_Cash.Text = DG_Temp.Item(1, 0).Value.ToString
+        If T_Total_LBP_Cash.Text = "" Then T_Total_LBP_Cash.Text = "0"
+        If T_Total_Main_Cash.Text = "" Then T_Total_Main_Cash.Text = "0"
+        T_Total_USD_Visa.Text = "0"
+        T_Total_LBP_Visa.Text = "0"
         T_Total_Main_Cash.Text = Format(T_Total_Main_Cash.Text, "Standard")
         T_Total_LBP_Cash.Text = Format(T_Total_LBP_Cash.Text, "Standard")
         sql = " Select sum(Amount_Lbp),Sum(Amount_USD) from Supplier_Payment_Details where Cancel_flag is null and  value_date between  @From and @To" _
@@ -877,8 +912,8 @@ Public Class Frm_Reports_Receivables_Date_Range
         '  ---------------Delete All Temp Cash Details------------
         Dim i As Int16
         ' Z_Receivables is emptied first so that it holds only this run's rows. Any failure in the
-        ' delete or in an insert is swallowed. Rows already inserted stay, and the print form
-        ' below still opens.
+        ' delete or in an insert is reported, and the print form below is not opened. Rows already
+        ' inserted stay.
         Try
             sql = " delete Z_Receivables"
             cmd = New SqlCommand(sql, con)
@@ -888,10 +923,9 @@ Public Class Frm_Reports_Receivables_Date_Range
             i = 0
             ' DG_Details keeps the designer default of allowing new rows, so its last row is the
             ' empty new-row placeholder. Stopping at Rows.Count - 1 inserts only data rows: with 5
-            ' data rows Rows.Count is 6 and i runs from 0 to 4. With no data rows, the first pass
-            ' reads the placeholder, its empty cells throw on ToString, and the Catch ends the
-            ' loop with nothing inserted.
-            Do
+            ' data rows Rows.Count is 6 and i runs from 0 to 4. With no data rows, the loop body
+            ' does not run and nothing is inserted.
+            Do While i < DG_Details.Rows.Count - 1
                 sql = "insert into Z_Receivables (Total_Money,Client,Receipt_Number, Value_Date," + vbNewLine _
               & "                Amount_USD, Amount_LBP, Currency_Rate,Payment_Type," + vbNewLine _
               & "                        USD_CASH,LBP_CASH,USD_VISA,LBP_VISA," + vbNewLine _
@@ -916,8 +950,10 @@ Public Class Frm_Reports_Receivables_Date_Range
                 cmd.Parameters.AddWithValue("@Value_Date", DG_Details.Item(3, i).Value.ToString)
                 ' In the layouts built by Load_All and Load_All_Export, columns 4 and 5 are the
                 ' main and second currency amounts. Column 7, the converted total, is not stored.
-                cmd.Parameters.AddWithValue("@Amount_USD", DG_Details.Item(4, i).Value.ToString)
-                cmd.Parameters.AddWithValue("@Amount_LBP", DG_Details.Item(5, i).Value.ToString)
+                ' Load_PV has them the other way round, as Amount_LBP then Amount_USD.
+                Dim Main_Col As Integer = If(DG_Details.Columns(4).Name = "Amount_LBP", 5, 4)
+                cmd.Parameters.AddWithValue("@Amount_USD", DG_Details.Item(Main_Col, i).Value.ToString)
+                cmd.Parameters.AddWithValue("@Amount_LBP", DG_Details.Item(9 - Main_Col, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Currency_Rate", DG_Details.Item(6, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Payment_Type", DG_Details.Item(8, i).Value.ToString)
                 ' Every inserted row carries the same six totals, taken as the formatted text of
@@ -932,8 +968,11 @@ Public Class Frm_Reports_Receivables_Date_Range
                 cmd.ExecuteNonQuery()
                 con.Close()
                 i = i + 1
-            Loop Until i = DG_Details.Rows.Count - 1
+            Loop
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' A Dynamic_Print_Layouts value of "1" picks the dynamic layout form. On export, frm,
         ' Operation_Day and receiver are set before Show and B_Email are called.
