@@ -41,9 +41,12 @@ Public Class Frm_Reports_Receivables_Shift
         adp = New SqlDataAdapter(cmd)
         Dim data As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(data)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(data)
+        Finally
+            con.Close()
+        End Try
         DG_Details.DataSource = data
         'Receivables
         ''CASH Total LBP
