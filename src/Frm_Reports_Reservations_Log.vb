@@ -21,22 +21,25 @@ Public Class Frm_Reports_Reservations_Log
     End Sub
 
     Private Sub B_Search_Click(sender As Object, e As EventArgs) Handles B_Search.Click
-        sql = "Select  Entry_Date, Category, Item, Old_Status, New_Status, Notes, ModifiedBy from Reservations_Log where entry_date between  @From and @To  order by ID asc"
+        sql = "Select  Entry_Date, Category, Item, Old_Status, New_Status, Notes, ModifiedBy from Reservations_Log where entry_date >= @From and entry_date < @To  order by ID asc"
 
         cmd = New SqlCommand(sql, con)
         ' Midnight of the FROM date.
         cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
-        ' Last second of the chosen day, e.g. 00:00 + 1 day - 1 s = 23:59:59, so the inclusive
-        ' BETWEEN covers the whole TO date.
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1).AddSeconds(-1))
+        ' Midnight after the chosen day, e.g. 00:00 + 1 day, so the exclusive
+        ' upper bound covers the whole TO date.
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.AddDays(1))
         adp = New SqlDataAdapter(cmd)
 
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         DG_Details.DataSource = dt
 
