@@ -122,7 +122,7 @@ Partial Public Class Frm_Reports_Sales
 
             End Try
         Catch ex As Exception
-
+            con.Close()
         End Try
 
         CB_Category.Items.Clear()
@@ -174,7 +174,7 @@ Partial Public Class Frm_Reports_Sales
 
 
         Try
-            For X As Int16 = 0 To DG_Drop.Rows.Count
+            For X As Int16 = 0 To DG_Drop.Rows.Count - 1
                 CB_Warehouse.Items.Add(DG_Drop.Item(0, X).Value.ToString)
             Next
 
@@ -265,7 +265,7 @@ Partial Public Class Frm_Reports_Sales
             " and od.O_ID=o.O_ID and od.delete_flag ='0' " & _
             " and o.delete_flag='0'  and o.Operation_Day = @Operation_Day and o.Operation_Day_Order_ID= @Operation_Day_Order_ID group by od.description, Type" & _
             " Union all Select Description,sum(sd.qty),sum(sd.Final_PRICE),round(SUM((sd.final_price -(sd.final_price *sc.discount *0.01))),2) *(-1),'RETURN' from Order_return_details sd,Order_return SC where " & _
-            " sc.return_number=sd.return_number   " & _
+            " sc.return_number=sd.return_number and sd.delete_flag='0'  " & _
             " and sc.Operation_Day = @Operation_Day and sc.Operation_Day_Order_ID= @Operation_Day_Order_ID " & _
             " group by sd.description"
 
@@ -317,7 +317,7 @@ Partial Public Class Frm_Reports_Sales
             " and o.delete_flag='0'  and o.Operation_Day = @Operation_Day " & _
             " group by od.description, Type" & _
             " Union all Select Description,sum(sd.qty),sum(sd.Final_PRICE),round(SUM((sd.final_price -(sd.final_price *sc.discount *0.01))),2) *(-1),'RETURN' from Order_return_details sd,Order_return SC where " & _
-            " sc.return_number=sd.return_number   " & _
+            " sc.return_number=sd.return_number and sd.delete_flag='0'  " & _
             " and sc.Operation_Day = @Operation_Day  " & _
             " group by sd.description"
             cmd = New SqlCommand(sql, con)
@@ -445,8 +445,7 @@ Partial Public Class Frm_Reports_Sales
             Receiver = "Sales Details"
 
             ' Sales and returns are filtered by the day chosen on Frm_End_Day_Management, across
-            ' all shifts. The voucher part still filters on Frm_Main's Operation_Day_Order_ID as
-            ' well.
+            ' all shifts. Vouchers are filtered by the same day.
             sql = "select   C.Name, o.I_ID as [Invoice#],O.O_Date as [Date],o.O_ID as [Order#],od.Description,Price, od.Qty, od.Total_Price, od.Item_Discount, od.Final_Price,o.Discount,round((od.final_price -(od.final_price *o.discount *0.01)),2) as [After Discount],round((((od.final_price)* 0.01 * o.discount )+ (od.total_price-od.final_price) ),2) as [DISCOUNTED AMOUNT],od.TYPE,S.Category,od.Cost_Price*od.Qty as [Cost Price],round((od.final_price -(od.final_price *o.discount *0.01)),2) - round(od.Cost_Price*od.Qty,2) as [Revenue],S.Barcode   " & _
     "  from Order_Main O, Order_Details OD, Stock S , Clients C where  " & _
     "C.ID = O.C_ID and " & _
@@ -478,14 +477,12 @@ Partial Public Class Frm_Reports_Sales
     " Select  C.Name,  V.ID, V.Entry_Date,'0', V.Reference,V.Amount, '1',v.Amount, '0', V.Amount,'0',V.Amount,'0','Voucher','','0', V.Amount,'' " & _
       " from  Vouchers V  , Clients C where " & _
           " C.ID = v.C_ID_From and   " & _
-    "  v.delete_flag='0' and v.Operation_Day = @Operation_Day and v.Operation_Day_Order_ID= @Operation_Day_Order_ID "
+    "  v.delete_flag='0' and v.Operation_Day = @Operation_Day "
 
 
             cmd = New SqlCommand(sql, con)
-            ' The day comes from the management form, while the order ID comes from Frm_Main's
-            ' current shift.
+            ' The day comes from the management form.
             cmd.Parameters.AddWithValue("@Operation_Day", Frm_End_Day_Management.DTP_Operation_Day.Text)
-            cmd.Parameters.AddWithValue("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
 
 
             adp = New SqlDataAdapter(cmd)
