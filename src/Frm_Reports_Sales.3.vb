@@ -320,9 +320,12 @@ Partial Public Class Frm_Reports_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' These hide Total_Price and Item_Discount by position. Reordering the SELECT columns
         ' shifts what gets hidden.
@@ -338,21 +341,21 @@ Partial Public Class Frm_Reports_Sales
             T_Total_Cost.Text = "0"
             T_Total_Revenue.Text = "0"
 
-            Dim X As Int16 = 0
+            Dim X As Integer = 0
             ' The test runs after the body, so row 0 is read before the count is checked, and the
-            ' row at Rows.Count - 1 is never read. Any failed conversion jumps to the Catch. For
-            ' example, a null cell gives "" and CDbl fails. The totals then keep what was added up
+            ' row at Rows.Count - 1 is never read. Any failed conversion jumps to the Catch. A
+            ' null cell counts as 0. The totals then keep what was added up
             ' to that row.
             Do
-                T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CDbl(DG.Item("Qty", X).Value.ToString)
-                T_CASH.Text = CDbl(T_CASH.Text) + CDbl(DG.Item("After Discount", X).Value.ToString)
-                T_Discounted_Amounts.Text = CDbl(T_Discounted_Amounts.Text) + CDbl(DG.Item("DISCOUNTED AMOUNT", X).Value.ToString)
-                T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + CDbl(DG.Item("Cost Price", X).Value.ToString)
-                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) + CDbl(DG.Item("Revenue", X).Value.ToString)
-                T_Total_TAX.Text = CDbl(T_Total_TAX.Text) + CDbl(DG.Item("VAT_Amount", X).Value.ToString)
+                T_Total_Qty.Text = CDbl(T_Total_Qty.Text) + CellNumber(DG.Item("Qty", X).Value)
+                T_CASH.Text = CDbl(T_CASH.Text) + CellNumber(DG.Item("After Discount", X).Value)
+                T_Discounted_Amounts.Text = CDbl(T_Discounted_Amounts.Text) + CellNumber(DG.Item("DISCOUNTED AMOUNT", X).Value)
+                T_Total_Cost.Text = CDbl(T_Total_Cost.Text) + CellNumber(DG.Item("Cost Price", X).Value)
+                T_Total_Revenue.Text = CDbl(T_Total_Revenue.Text) + CellNumber(DG.Item("Revenue", X).Value)
+                T_Total_TAX.Text = CDbl(T_Total_TAX.Text) + CellNumber(DG.Item("VAT_Amount", X).Value)
                 ' Column 9 is Final_Price, which is negated on return rows, so a negative value
                 ' marks a return. CInt rounds, so a return of -0.4 becomes 0 and stays uncoloured.
-                If CInt(DG.Item(9, X).Value.ToString) < 0 Then
+                If CInt(CellNumber(DG.Item(9, X).Value)) < 0 Then
                     DG.Rows(X).DefaultCellStyle.BackColor = Color.Yellow
                     DG.Rows(X).DefaultCellStyle.ForeColor = Color.Black
 
@@ -373,6 +376,10 @@ Partial Public Class Frm_Reports_Sales
         B_Print.Visible = True
 
     End Sub
+    Private Function CellNumber(v As Object) As Double
+        If IsDBNull(v) Then Return 0
+        Return CDbl(v.ToString)
+    End Function
     Private Sub B_CLOSE_Click(sender As Object, e As EventArgs) Handles B_CLOSE.Click
         Me.Close()
 
