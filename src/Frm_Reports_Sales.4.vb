@@ -44,10 +44,9 @@ Partial Public Class Frm_Reports_Sales
         con.Close()
 
         Try
-            ' An Int16 counter overflows past 32,767 rows. That error, a bad cell or running past
-            ' the last row all land in the Catch, which ends the loop silently; rows already
-            ' inserted stay.
-            Dim i As Int16 = 0
+            ' A failed insert is shown and nothing is printed. A bad cell or running past the last
+            ' row lands in the Catch, which ends the loop silently; rows already inserted stay.
+            Dim i As Integer = 0
             Do
                 If Receiver = "Sales Details" Then
                     ' Prefix is a field. When this setting is not "True" it keeps whatever it last
@@ -82,7 +81,13 @@ Partial Public Class Frm_Reports_Sales
                 cmd = New SqlCommand(sql, con)
                 Add_Parameters(cmd, Parameter_Values)
                 con.Open()
-                cmd.ExecuteNonQuery()
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                    con.Close()
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
                 con.Close()
                 i = i + 1
             Loop Until i = DG.Rows.Count - 1
@@ -345,7 +350,7 @@ from Order_return_details sd,Order_return SC, Order_Details OD ,Order_Main O ,  
             " union all select  Room,round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1) as [TOTAL AFTER DISCOUNT] " &
             " from  Order_return_details sd,Order_return SC, Setup_Rooms SR, Order_Main om , Order_Details od" &
             " where od.O_Date=om.O_Date  and om.O_ID=od.O_ID" &
-            " and sd.delete_flag='0' and om.I_ID=SC.Invoice_Number and  SR.id=Od.Room_Id and sc.return_number = sd.return_number and od.delete_Flag='0'" &
+            " and sd.delete_flag='0' and om.I_ID=SC.Invoice_Number and  SR.id=Od.Room_Id and sc.return_number = sd.return_number and od.delete_Flag='0' and od.ID=sd.OD_ID" &
             " and sd.Entry_Date between @DateFrom and @DateTo " &
             " group by sr.Room "
         cmd = New SqlCommand(sql, con)
@@ -384,10 +389,10 @@ from Order_return_details sd,Order_return SC, Order_Details OD ,Order_Main O ,  
         sql = " select  Therapist,SUM(od.Final_PRICE) as [Total Price],round(SUM((od.Final_PRICE - (od.Final_PRICE * 0.01* o.discount))),2) as [TOTAL AFTER DISCOUNT]
                     ,Count(O.ID) as [Total# Sessions]
             from Order_Main O, Order_Details OD, Setup_Therapists ST 
-                where ST.id=od.Therapist_Id  and  OD.O_Date=o.O_Date  and od.O_ID=o.O_ID  and od.delete_flag ='0'  and o.delete_flag='0' and Od.O_Date between @DateFrom and @DateTo  group by st.Therapist  union all select  Therapist,SUM(od.Final_PRICE) as [Total Price],round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1) as [TOTAL AFTER DISCOUNT] 
+                where ST.id=od.Therapist_Id  and  OD.O_Date=o.O_Date  and od.O_ID=o.O_ID  and od.delete_flag ='0'  and o.delete_flag='0' and Od.O_Date between @DateFrom and @DateTo  group by st.Therapist  union all select  Therapist,SUM(sd.Final_PRICE) *(-1) as [Total Price],round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1) as [TOTAL AFTER DISCOUNT] 
             ,Count(SC.ID)
             from  Order_return_details sd,Order_return SC, Setup_Therapists SR, Order_Main om , Order_Details od
-                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and  SR.id=Od.Therapist_Id and sd.delete_flag='0'  and od.O_ID=om.O_ID and sc.return_number = sd.return_number and od.delete_Flag='0' and sd.Entry_Date between @DateFrom and @DateTo  group by sr.Therapist "
+                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and  SR.id=Od.Therapist_Id and sd.delete_flag='0'  and od.O_ID=om.O_ID and od.ID=sd.OD_ID and sc.return_number = sd.return_number and od.delete_Flag='0' and sd.Entry_Date between @DateFrom and @DateTo  group by sr.Therapist "
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@DateFrom", DTP_From.Text & " 00:00:00 AM")
         cmd.Parameters.AddWithValue("@DateTo", DTP_TO.Text & " 11:59:59 PM")
@@ -426,8 +431,8 @@ from Order_return_details sd,Order_return SC, Order_Details OD ,Order_Main O ,  
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles B_Employee.Click
         ' Uses the "Sales Groups" print path, which reads this grid's columns 0 to 4 by position.
         Receiver = "Sales Groups"
-        sql = " select sum(od.qty) as [QTY],sum(Od.Final_PRICE) AS [TOTAL PRICE], 
-                round(SUM((od.Final_PRICE - (od.Final_PRICE * 0.01* o.discount))),2) as [TOTAL AFTER DISCOUNT],TYPE,OD.Employee 
+        sql = " select OD.Employee,sum(od.qty) as [QTY],sum(Od.Final_PRICE) AS [TOTAL PRICE], 
+                round(SUM((od.Final_PRICE - (od.Final_PRICE * 0.01* o.discount))),2) as [TOTAL AFTER DISCOUNT],TYPE 
                 from Order_Main O, Order_Details OD where   OD.O_Date=o.O_Date  and od.O_ID=o.O_ID and od.delete_flag ='0'  
             and o.delete_flag='0'  and Od.O_Date between @DateFrom and @DateTo 
             "
@@ -435,8 +440,8 @@ from Order_return_details sd,Order_return SC, Order_Details OD ,Order_Main O ,  
             sql = sql + " and od.description like '%' + @Description + '%' "
         End If
         sql = sql + "  group by  Type, od.Employee 
-             Union all Select sum(sd.qty),sum(sd.Final_PRICE),
-                     round(SUM((sd.final_price -(sd.final_price *sc.discount *0.01))),2) *(-1),'RETURN',sD.Employee 
+             Union all Select sD.Employee,sum(sd.qty),sum(sd.Final_PRICE),
+                     round(SUM((sd.final_price -(sd.final_price *sc.discount *0.01))),2) *(-1),'RETURN' 
                      from Order_return_details sd,Order_return SC where  sc.return_number=sd.return_number 
                      and sd.delete_flag='0'
                      and SC.Entry_Date between @DateFrom and @DateTo  "
@@ -460,8 +465,8 @@ from Order_return_details sd,Order_return SC, Order_Details OD ,Order_Main O ,  
             T_Discounted_Amounts.Text = "0"
             Dim i As Int16 = 0
             Do
-                ' Column 2 is the after-discount total, negative for returns.
-                T_CASH.Text = CDbl(T_CASH.Text) + CDbl(DG.Item(2, i).Value.ToString)
+                ' Column 3 is the after-discount total, negative for returns.
+                T_CASH.Text = CDbl(T_CASH.Text) + CDbl(DG.Item(3, i).Value.ToString)
 
                 i = i + 1
             Loop Until i = DG.Rows.Count
