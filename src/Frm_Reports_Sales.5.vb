@@ -51,9 +51,12 @@ Partial Public Class Frm_Reports_Sales
         Dim dt As New DataTable
 
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
         ' Running total adds column 3 (TOTAL AFTER DISCOUNT) of every row, with return rows
@@ -128,9 +131,9 @@ Partial Public Class Frm_Reports_Sales
         Dim Created_Time As String = Now
         Dim convertedTime As String
         convertedTime = Now
-        ' "hh" is the 12-hour clock, so 2:05:09 PM and 2:05:09 AM both give "020509" for the time
-        ' part.
-        convertedTime = CDate(convertedTime).ToString("ddMMyyyyhhmmss")
+        ' "HH" is the 24-hour clock, so 2:05:09 PM gives "140509" and 2:05:09 AM gives "020509"
+        ' for the time part.
+        convertedTime = CDate(convertedTime).ToString("ddMMyyyyHHmmss")
 
         ' The folder setting is joined by plain concatenation, so it must end with a path
         ' separator. Otherwise the file lands beside the folder with the folder name as a prefix.
@@ -143,31 +146,31 @@ Partial Public Class Frm_Reports_Sales
         Catch
         End Try
 
+        Dim fs As StreamWriter = Nothing
         Try
             Dim a As String = ""
-            Dim fs As StreamWriter
             ' AppendText creates the file when it is absent, so the Exists check below passes once
             ' this line succeeds.
             fs = File.AppendText(Export_File)
             If (File.Exists(Export_File)) Then
                 ' Header order must match the column order of the B_Load_Export_Click query.
-                ' Values are written as their raw text with no quoting.
+                ' Values are written as their raw text, in double quotes when they contain a comma.
                 fs.Write("Invoice#,Date,Client,Barcode,Description,Price,Subtotal,VAT_AMOUNT,Total Invoice,Payment Method")
                 fs.Write(Environment.NewLine)
 
                 Dim Last_Row As String = DG.RowCount - 1
                 Dim i As Integer = 0
                 Do
-                    fs.Write(DG.Item(0, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(1, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(2, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(3, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(4, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(5, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(6, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(7, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(8, i).Value.ToString() & ",")
-                    fs.Write(DG.Item(9, i).Value.ToString())
+                    fs.Write(CsvField(DG.Item(0, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(1, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(2, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(3, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(4, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(5, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(6, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(7, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(8, i).Value.ToString()) & ",")
+                    fs.Write(CsvField(DG.Item(9, i).Value.ToString()))
                     fs.Write(Environment.NewLine)
 
                     i += 1
@@ -175,10 +178,12 @@ Partial Public Class Frm_Reports_Sales
             End If
             fs.Close()
             Cls_Other_Functions.LocalizedMsgBox("Export Successfully Done.")
-            ' Opens the export folder through the shell. Any failure in this block is swallowed,
-            ' so then neither the message nor the folder appears.
+            ' Opens the export folder through the shell. Any failure in this block closes the file
+            ' and is shown in a message box.
             Process.Start(ConfigurationManager.AppSettings.Get("Export_CSV_Directory"))
-        Catch
+        Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -197,11 +202,11 @@ Partial Public Class Frm_Reports_Sales
 			and Od.O_Date between @From and @To  
     group by st.Category  
 
- union all select st.category as Category,sum(od.qty)*(-1) as [QTY],
+ union all select st.category as Category,sum(sd.qty)*(-1) as [QTY],
            round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1) as [TOTAL AFTER DISCOUNT] 
             ,Count(om.ID) as [Total# Sessions / Orders]
             from  Order_return_details sd,Order_return SC, Setup_Category SR, Order_Main om , Order_Details od , stock st
-                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and 
+                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and od.ID=sd.OD_ID and 
           SR.ID=st.CT_ID  and st.id=od.Item_ID and sd.delete_flag='0'  and od.O_ID=om.O_ID 
            and sc.return_number = sd.return_number and od.delete_Flag='0' 
 		   and sd.Entry_Date between @From and @To  group by st.Category "
@@ -249,11 +254,11 @@ Partial Public Class Frm_Reports_Sales
 				and Od.O_Date between @From and @To
 				group by Name 
 
-            union all select C.Name as Client,(sum(od.qty)*(-1)) as [QTY],round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1)
+            union all select C.Name as Client,(sum(sd.qty)*(-1)) as [QTY],round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1)
                 as [TOTAL AFTER DISCOUNT] 
             ,Count(SC.ID)
             from  Order_return_details sd,Order_return SC, Clients C, Order_Main om , Order_Details od
-                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and  Om.C_ID=C.ID
+                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and  Om.C_ID=C.ID and od.ID=sd.OD_ID
 				and sd.delete_flag='0'  and od.O_ID=om.O_ID and sc.return_number = sd.return_number and od.delete_Flag='0'and C.Delete_Flag='0'
 				and sd.Entry_Date between @From and @To  
 				  group by c.name"
@@ -296,17 +301,17 @@ Partial Public Class Frm_Reports_Sales
         sql = " select Name as Supplier ,sum(od.qty) as [QTY],round(SUM((od.Final_PRICE - (od.Final_PRICE * 0.01* o.discount))),2) as [TOTAL AFTER DISCOUNT],
                     Count(O.ID) as [Total# Sessions]
             from Order_Main O, Order_Details OD, Suppliers S, Stock st
-                where St.ID=od.Item_ID and  S.ID=St.S_ID  and  OD.O_Date=o.O_Date   and od.delete_flag ='0' and S.Delete_Flag='0' 
+                where St.ID=od.Item_ID and  S.ID=St.S_ID  and  OD.O_Date=o.O_Date and od.O_ID=o.O_ID   and od.delete_flag ='0' and S.Delete_Flag='0' 
 				and o.delete_flag='0' 
 				and Od.O_Date between @From and @To
 				group by Name
 				
 
-union all select Name as Supplier,sum(od.qty)*(-1) as [QTY],
+union all select Name as Supplier,sum(sd.qty)*(-1) as [QTY],
 round(SUM((sd.Final_PRICE - (sd.Final_PRICE * 0.01* sc.discount))),2) *(-1)as [TOTAL AFTER DISCOUNT], 
             Count(SC.ID)
             from  Order_return_details sd,Order_return SC, suppliers s, Order_Main om , Order_Details od, stock st
-                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and  St.ID=od.Item_ID and  S.ID=St.S_ID 
+                where od.O_Date=om.O_Date and od.O_ID=om.O_ID and od.ID=sd.OD_ID and om.I_ID=SC.Invoice_Number and  St.ID=od.Item_ID and  S.ID=St.S_ID 
 				and sd.delete_flag='0'  and sc.return_number = sd.return_number and od.delete_Flag='0' and S.Delete_Flag='0' 
 				and sd.Entry_Date between @From and @To  
 				  group by name
@@ -523,7 +528,7 @@ GROUP BY st.Category
             T_Discounted_Amounts.Text = "0"
             Dim c As Int16 = 0
             Do
-                T_CASH.Text = CDbl(T_CASH.Text) + CDbl(DG.Item(1, c).Value.ToString())
+                T_CASH.Text = CDbl(T_CASH.Text) + CDbl(DG.Item(6, c).Value.ToString())
                 c += 1
             Loop Until c = DG.Rows.Count
         Catch ex As Exception
@@ -586,5 +591,10 @@ GROUP BY st.Category
         End Try
 
     End Sub
+
+    Private Function CsvField(value As String) As String
+        If Not value.Contains(",") Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
 
 End Class
