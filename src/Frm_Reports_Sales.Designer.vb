@@ -415,7 +415,7 @@ Partial Class Frm_Reports_Sales
         'CB_General3
         Me.CB_General3.BackColor = System.Drawing.Color.White
         Me.CB_General3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General3.ForeColor = System.Drawing.Color.White
+        Me.CB_General3.ForeColor = System.Drawing.Color.Black
         Me.CB_General3.FormattingEnabled = True
         Me.CB_General3.Location = New System.Drawing.Point(305, 79)
         Me.CB_General3.Name = "CB_General3"
@@ -455,7 +455,7 @@ Partial Class Frm_Reports_Sales
         'CB_General4
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Location = New System.Drawing.Point(423, 79)
         Me.CB_General4.Name = "CB_General4"
