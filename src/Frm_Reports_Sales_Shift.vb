@@ -45,12 +45,14 @@ Public Class Frm_Reports_Sales_Shift
 
             Dim V1 As String = T_Operation_Day.Text
 
-            ' Throws when the operation day is shorter than 12 characters. The empty Catch then
-            ' skips load_Report and the grid stays empty.
+            ' Throws when the operation day is shorter than 12 characters. The Catch then
+            ' skips load_Report, shows the error and the grid stays empty.
             V1 = T_Operation_Day.Text.Substring(0, 12)
             load_Report()
             T_Operation_Day.Text = T_Operation_Day.Text.Substring(0, 12)
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
@@ -162,11 +164,11 @@ Public Class Frm_Reports_Sales_Shift
         DG_Temp.DataSource = tbl22
 
         Try
-            ' No matching client, for example C_ID 0, makes Item(0, 0) throw. T_Name then keeps
-            ' its previous text.
+            ' No matching client, for example C_ID 0, makes Item(0, 0) throw. T_Name is then
+            ' cleared.
             T_Name.Text = DG_Temp.Item(0, 0).Value.ToString
         Catch
-
+            T_Name.Text = ""
         End Try
         ' Items are matched on both the order number and the date of the selected row.
         sql = " Select description,Price,qty,Total_Price,Item_Discount,Final_Price,Category from Order_details where  O_ID=@O_ID  and O_Date =@O_Date"
@@ -247,7 +249,7 @@ Public Class Frm_Reports_Sales_Shift
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        ' A failing item row stops the remaining rows without notice, and the receipt is still
+        ' A failing item row stops the remaining rows with a message, and the receipt is not
         ' shown.
         Try
             Dim i1 As Int16
@@ -276,8 +278,10 @@ Public Class Frm_Reports_Sales_Shift
                 i1 += 1
             Loop
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Frm_Print_Invoice.Show()
     End Sub
