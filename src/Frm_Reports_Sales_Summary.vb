@@ -71,9 +71,12 @@ Group by CONVERT(varchar,sd.Entry_Date,101)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         Me.DG.DataSource = dt
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -92,7 +95,7 @@ Group by CONVERT(varchar,sd.Entry_Date,101)
 
     Private Sub B_Load_Details_Click(sender As Object, e As EventArgs) Handles B_Load_Details.Click
 
-        ' Each figure has its own Try, so one failure leaves that box unchanged and the rest still
+        ' Each figure has its own Try, so one failure touches only that box and the rest still
         ' load.
         Try
             sql = "select  Sum(round((od.final_price -(od.final_price *o.discount *0.01)),2)), Count(O.ID)
@@ -111,12 +114,19 @@ and o.delete_flag='0' "
             adp.Fill(dt)
             con.Close()
             ' Sum without grouping always returns one row, holding NULL when nothing matches.
-            ' Rounding it then throws, and the box keeps its earlier text.
+            ' That NULL is shown as 0.
             If dt.Rows.Count > 0 Then
 
-                T_Sales.Text = Math.Round(dt.Rows(0).ItemArray(0), 2)
+                If IsDBNull(dt.Rows(0).ItemArray(0)) Then
+                    T_Sales.Text = "0"
+                Else
+                    T_Sales.Text = Math.Round(dt.Rows(0).ItemArray(0), 2)
+                End If
             End If
         Catch
+            T_Sales.Text = ""
+        Finally
+            con.Close()
         End Try
 
         Try
@@ -139,6 +149,8 @@ and o.delete_flag='0' "
                 T_Invoices.Text = Math.Round(dt.Rows(0).ItemArray(0), 2)
             End If
         Catch
+        Finally
+            con.Close()
         End Try
 
         Try
@@ -159,9 +171,11 @@ And sd.entry_date between @Date_From and @Date_To
             adp.Fill(dt)
             con.Close()
             If dt.Rows.Count > 0 Then
-                T_Return_AMount.Text = dt.Rows(0).ItemArray(0)
+                T_Return_AMount.Text = If(IsDBNull(dt.Rows(0).ItemArray(0)), "0", dt.Rows(0).ItemArray(0))
             End If
         Catch
+        Finally
+            con.Close()
         End Try
         Try
 
@@ -184,6 +198,8 @@ and @Date_To
                 T_Returns.Text = dt.Rows(0).ItemArray(0)
             End If
         Catch
+        Finally
+            con.Close()
         End Try
     End Sub
 End Class
