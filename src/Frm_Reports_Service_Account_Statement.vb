@@ -22,9 +22,12 @@ Public Class Frm_Reports_Service_Account_Statement
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
     Private Sub Frm_Reports_Service_Account_Statement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
