@@ -228,7 +228,7 @@ Partial Class Frm_Reports_Stock
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Items.AddRange(New Object() {"Fall", "Winter", "Spring", "Summer", "All Seasons"})
         Me.CB_General4.Location = New System.Drawing.Point(773, 28)
@@ -330,7 +330,7 @@ Partial Class Frm_Reports_Stock
         '
         Me.CB_Brand.BackColor = System.Drawing.Color.White
         Me.CB_Brand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Brand.ForeColor = System.Drawing.Color.White
+        Me.CB_Brand.ForeColor = System.Drawing.Color.Black
         Me.CB_Brand.FormattingEnabled = True
         Me.CB_Brand.Location = New System.Drawing.Point(589, 86)
         Me.CB_Brand.Margin = New System.Windows.Forms.Padding(4)
