@@ -61,10 +61,13 @@ Public Class Frm_Reports_Stock_Expiry_Log
         End If
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
 
@@ -103,10 +106,13 @@ Public Class Frm_Reports_Stock_Expiry_Log
         End If
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
     End Sub
 
