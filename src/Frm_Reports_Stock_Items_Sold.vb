@@ -51,7 +51,7 @@ from Order_Main O, Order_Details OD, Stock S where  S.id=od.Item_id and  OD.O_Da
 and Od.O_Date between @FromDate and @ToDate and o.delete_flag='0'  "
         Dim dt As DataTable
         If T_Description.Text <> "" Then
-            sql = sql & " and description like '%' + @Description + '%' "
+            sql = sql & " and od.description like '%' + @Description + '%' "
         End If
         If CB_Category.Text <> "" Then
             sql = sql & " and s.category=@Category  "
@@ -67,7 +67,7 @@ and Od.O_Date between @FromDate and @ToDate and o.delete_flag='0'  "
             And sd.entry_date between @FromDate and @ToDate"
         ' Each half of the UNION needs its own filters; otherwise returns would ignore them.
         If T_Description.Text <> "" Then
-            sql = sql & " and description like '%' + @Description + '%' "
+            sql = sql & " and sd.description like '%' + @Description + '%' "
         End If
         If CB_Category.Text <> "" Then
             sql = sql & " and s.category=@Category  "
@@ -84,9 +84,12 @@ and Od.O_Date between @FromDate and @ToDate and o.delete_flag='0'  "
         adp = New SqlClient.SqlDataAdapter(cmd)
         dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
     End Sub
