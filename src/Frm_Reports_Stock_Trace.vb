@@ -157,9 +157,12 @@ P_ID,S.Brand,UOM,Warehouse  from Stock_Trace S where  1=1 "
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         If ConfigurationManager.AppSettings.Item("Stock Optional Items") <> "True" Then
             DG.Columns(8).Visible = False
