@@ -47,9 +47,12 @@ Public Class Frm_Reports_Suppliers
         adp = New SqlDataAdapter(cmd)
         Dim dt As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
@@ -57,15 +60,15 @@ Public Class Frm_Reports_Suppliers
         End With
         T_Total.Text = "0"
         Try
-            Dim i As Int16
+            Dim i As Integer
             i = 0
             Do
                 DG.Rows(i).DefaultCellStyle.BackColor = Color.White
                 DG.Rows(i).Height = 29
                 DG.Rows(i).DefaultCellStyle.ForeColor = Color.Black
-                ' A missing cell value throws here, and the empty Catch ends the loop quietly, so
-                ' rows after that point are neither styled nor added to the total.
-                T_Total.Text = CDbl(T_Total.Text) + CDbl(DG.Item(2, i).Value.ToString)
+                ' A blank balance is skipped. The grid's new-row line has no cell value, so it
+                ' throws here and the empty Catch ends the loop there.
+                If Not IsDBNull(DG.Item(2, i).Value) Then T_Total.Text = CDbl(T_Total.Text) + CDbl(DG.Item(2, i).Value.ToString)
                 i += 1
             Loop Until i = DG.Rows.Count
         Catch : End Try
@@ -107,6 +110,7 @@ Public Class Frm_Reports_Suppliers
                 x += 1
             Loop Until x = DG.Rows.Count
         Catch
+            If con.State = ConnectionState.Open Then con.Close()
         End Try
         Frm_Print_Suppliers.Show()
     End Sub
