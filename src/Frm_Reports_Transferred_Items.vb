@@ -29,15 +29,18 @@ Public Class Frm_Reports_Transferred_Items
          " order by o.ID asc"
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
         ' The end-of-day time keeps transfers from the whole To day inside the BETWEEN range.
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
 
         Try
