@@ -106,9 +106,9 @@ Public Class Frm_Service_Loader
         DG1.Columns(15).Visible = False
         DG1.Columns(16).Visible = False
         DG1.Columns(17).Visible = False
-        ' Clears the cell selected on binding so no service looks chosen. This needs at least one
-        ' row.
-        DG1.SelectedCells(0).Selected = False
+        ' Clears the cell selected on binding so no service looks chosen. Skipped when nothing
+        ' is selected.
+        If DG1.SelectedCells.Count > 0 Then DG1.SelectedCells(0).Selected = False
 
 
         Try
@@ -178,6 +178,7 @@ Public Class Frm_Service_Loader
 
     Private Sub DG1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG1.CellClick
         ' The 11th row (index 10) never adds a service.
+        If e.RowIndex < 0 Then Exit Sub
         If DG1.CurrentCell.RowIndex + 1 = 11 Then Exit Sub
 
         ' "New" sends the choice to m_managerDetails by SelectedValue. Any other Receiver matches
