@@ -555,7 +555,7 @@ Public Class Frm_Reports_Statistics_Full
             ' Cost of returned goods uses the original line's cost price times the returned
             ' quantity, selected by return date. When nothing was returned the sum is empty and
             ' CDbl fails, so the catch leaves the gross cost as it is.
-            sql = "select sum(round((od.Cost_Price * ord.qty),2)) from Order_Main O,Order_Return_Details ord, Order_Details OD,Clients C,Order_Return Orr, Stock S where  od.item_Id = s.Id  and  orr.return_number=ord.return_number  and ord.OD_ID=od.id and C.ID=O.C_ID and  OD.O_Date=O.O_Date and od.delete_flag='0' and Orr.Entry_Date between @From_Date and @To_Date "
+            sql = "select sum(round((od.Cost_Price * ord.qty),2)) from Order_Main O,Order_Return_Details ord, Order_Details OD,Clients C,Order_Return Orr, Stock S where  od.item_Id = s.Id  and  orr.return_number=ord.return_number  and ord.OD_ID=od.id and C.ID=O.C_ID and  OD.O_Date=O.O_Date and od.delete_flag='0' and ord.delete_flag='0' and Orr.Entry_Date between @From_Date and @To_Date "
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@From_Date", DTP_From.Text & " 00:00:00 AM")
             cmd.Parameters.AddWithValue("@To_Date", DTP_TO.Text & " 11:59:59 PM")
@@ -581,8 +581,13 @@ Public Class Frm_Reports_Statistics_Full
             T_Total_Cost.Text = Format(T_Total_Cost.Text, "Standard")
             T_Revenues.Text = Format(T_Revenues.Text, "Standard")
 
+            ' The percentage is revenue over sales after returns, and 0 when there are no sales.
             ' Example: revenue 25.40 and sales 100.60 give 25.40 / 100.60 * 100 = 25.25.
-            T_Revenue_Percentage.Text = CDbl(T_Revenues.Text) / CDbl(T_Sales_After_Returns.Text) * 100
+            If CDbl(T_Sales_After_Returns.Text) = 0 Then
+                T_Revenue_Percentage.Text = "0"
+            Else
+                T_Revenue_Percentage.Text = CDbl(T_Revenues.Text) / CDbl(T_Sales_After_Returns.Text) * 100
+            End If
             T_Revenue_Percentage.Text = Format(T_Revenue_Percentage.Text, "Standard")
 
         Catch ex As Exception
