@@ -183,7 +183,7 @@ Partial Public Class Frm_Dashboard
             sql = "select sum(round((od.Cost_Price * ord.qty),2)) from Order_Main O,Order_Return_Details ord,
             Order_Details OD,Clients C,Order_Return Orr, Stock S where  od.item_Id = s.Id  
                 and  orr.return_number=ord.return_number  and ord.OD_ID=od.id and C.ID=O.C_ID 
-                    and  OD.O_Date=O.O_Date and od.delete_flag='0' 
+                    and  OD.O_Date=O.O_Date and od.delete_flag='0' and ord.delete_flag='0' 
             and Orr.Entry_Date between @From and @To "
 
             If CB_Warehouse.Text <> "" Then
@@ -216,9 +216,12 @@ Partial Public Class Frm_Dashboard
             ' conversions of these boxes must parse that form.
             T_Total_Cost.Text = Format(T_Total_Cost.Text, "Standard")
             T_Revenues.Text = Format(T_Revenues.Text, "Standard")
-            ' With revenue 250 and sales 1000 this gives 25. The / operator divides as Double, so
-            ' a zero sales total yields Infinity or NaN rather than an exception.
-            T_Revenue_Percentage.Text = (CDbl(T_Revenues.Text) / (CDbl(T_Sales_After_Returns.Text))) * 100
+            ' With revenue 250 and sales 1000 this gives 25, and 0 when there are no sales.
+            If CDbl(T_Sales_After_Returns.Text) = 0 Then
+                T_Revenue_Percentage.Text = "0"
+            Else
+                T_Revenue_Percentage.Text = (CDbl(T_Revenues.Text) / (CDbl(T_Sales_After_Returns.Text))) * 100
+            End If
             T_Revenue_Percentage.Text = Format(T_Revenue_Percentage.Text, "Standard")
 
         Catch
