@@ -345,7 +345,7 @@ Partial Class Frm_Reports_Client_Details
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Location = New System.Drawing.Point(349, 37)
         Me.CB_General4.Margin = New System.Windows.Forms.Padding(4)
