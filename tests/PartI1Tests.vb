@@ -608,7 +608,11 @@ Public Class PartI1Tests
         Dim d As New DateTime(2032, 2, 16)
         Dim c = NewClient(Unique("FullC"))
         Dim a = NewItem(Unique("FullA"), 10, 100)
-        NewSale(c, d.AddHours(10), 0, New Object() {a, 100D, 10D, 3D, "FullA"})
+        Dim oid = NewSale(c, d.AddHours(10), 0, New Object() {a, 100D, 10D, 3D, "FullA"})
+        ' a return of one piece whose line was deleted again: it takes off neither sales nor cost
+        Dim rn = CInt(Db.Scalar("select isnull(max(return_number),0)+1 from Order_return"))
+        Exec("insert into Order_return (return_number,Invoice_Number,Entry_Date,C_ID,discount,Total,Warehouse) values (@p0,@p1,@p2,@p3,0,0,'Main')", rn, oid, d.AddHours(12), c)
+        Exec("insert into Order_return_details (return_number,Invoice_Number,Entry_Date,Qty,final_price,delete_flag,OD_ID,Item_ID) values (@p0,@p1,@p2,1,100,'1',@p3,@p4)", rn, oid, d.AddHours(12), Db.Scalar("select max(ID) from Order_Details where O_ID=@p0", oid), a)
         Exec("insert into Expenses (E_ID,Entry_Date,Value_Date,delete_flag,Amount_LBP,Amount_USd,Expense_Type,modified_by,Remarks,Total,Warehouse) values (81,@p0,@p0,'0',0,12,'Rent','ADMIN','',12,'Main')", d)
         ' a refund paid in LBP on a day without LBP cash receipts
         Exec("insert into Payment_Details (Warehouse,Receipt_Number,C_ID,O_Date,Type,Amount_USD,Amount_LBP,Total) values ('Main',8,@p0,@p1,'RETURN',0,45000,0)", c, d.AddHours(11))
