@@ -595,7 +595,7 @@ Partial Class Frm_Operations_New
         'CB_Customized_Description
         '
         Me.CB_Customized_Description.BackColor = System.Drawing.Color.White
-        Me.CB_Customized_Description.ForeColor = System.Drawing.Color.White
+        Me.CB_Customized_Description.ForeColor = System.Drawing.Color.Black
         Me.CB_Customized_Description.FormattingEnabled = True
         Me.CB_Customized_Description.Location = New System.Drawing.Point(13, 38)
         Me.CB_Customized_Description.Margin = New System.Windows.Forms.Padding(4)
