@@ -170,8 +170,8 @@ Public Class Frm_Operations_Quotation_New
             End If
         Catch
             ' An empty or non-numeric discount, such as after backspacing it clear, lands here and
-            ' shows the order total from T_Total.
-            T_New_Price.Text = T_Total.Text
+            ' shows the line's undiscounted total.
+            T_New_Price.Text = Total_Price
         End Try
     End Sub
 
