@@ -387,11 +387,11 @@ Partial Public Class Frm_Operations_Consignment_Order
             If Check_Stop_Discount = "0" Then
                 ' Recalculates the new price only while a discount edit is driving it. If the text
                 ' will not convert, for example when the box is empty, the price falls back to
-                ' T_Total.
+                ' the line's undiscounted total.
                 T_New_Price.Text = Total_Price - (Total_Price * 0.01 * T_Item_Discount.Text)
             End If
         Catch
-            T_New_Price.Text = T_Total.Text
+            T_New_Price.Text = Total_Price
         End Try
     End Sub
     Private Sub T_New_Price_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles T_New_Price.TextChanged
