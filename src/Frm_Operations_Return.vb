@@ -1737,11 +1737,11 @@ where  OD_ID =@OD_ID and Consumed_Flag='0' "
         Try
             If Check_Stop_Discount = "0" Then
                 ' A Total_Price of 25 at 20 percent gives 20. Empty text makes CDbl throw, and the
-                ' price falls back to T_Total, the whole-return total.
+                ' price falls back to the line's undiscounted total.
                 T_New_Price.Text = Total_Price - (Total_Price * 0.01 * CDbl(T_Item_Discount.Text))
             End If
         Catch
-            T_New_Price.Text = T_Total.Text
+            T_New_Price.Text = Total_Price
         End Try
 
     End Sub
