@@ -260,8 +260,8 @@ Public Class Frm_Operations_Quotation_New
         Try
             Dim i As Int16 = 0
             ' The loop stops at Rows.Count - 1 to leave out the trailing new row. The body always
-            ' runs at least once. Any failure, such as an image file that cannot be opened, ends
-            ' the loop through the Catch, and later rows get no image.
+            ' runs at least once. An image file that cannot be opened leaves only its own row
+            ' without a picture; any other failure ends the loop through the Catch.
             Do
 
                 If System.Configuration.ConfigurationManager.AppSettings.Get("Image") = "True" Then
@@ -270,7 +270,10 @@ Public Class Frm_Operations_Quotation_New
                     DG_Main.Columns(22).Visible = True
                     ' Image_File_Directory (column 22) is used as the full path of the image file. It is read
                     ' through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
-                    DG_Main.Rows(i).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, i).Value.ToString)))
+                    Try
+                        DG_Main.Rows(i).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, i).Value.ToString)))
+                    Catch
+                    End Try
                     DG_Main.Rows(i).Height = 90
                 Else
                     DG_Main.Columns(1).Visible = False
