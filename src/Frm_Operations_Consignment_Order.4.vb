@@ -469,7 +469,10 @@ Partial Public Class Frm_Operations_Consignment_Order
                     DG_Main.Columns(21).Visible = True
                     DG_Main.Columns(22).Visible = True
                     ' Read through a managed stream: under Mono, FromFile hands the "\" in the path to GDI+ unmapped.
-                    DG_Main.Rows(x).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, x).Value.ToString())))
+                    Try
+                        DG_Main.Rows(x).Cells(1).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG_Main.Item(22, x).Value.ToString())))
+                    Catch
+                    End Try
                     DG_Main.Rows(x).Height = 90
                 Else
                     DG_Main.Columns(1).Visible = False
