@@ -827,6 +827,7 @@ Public Class Frm_Operations_Quotation_New
         adp.Fill(dt)
         con.Close()
         DG_Temp.DataSource = dt
+        Service_ID = ""
         Try
             Service_ID = DG_Temp.Item(0, 0).Value.ToString.Trim
         Catch
@@ -857,12 +858,13 @@ Public Class Frm_Operations_Quotation_New
             Total_Price = DG_Temp.Item(1, 0).Value.ToString * T_Item_Qty.Text
 
             ' No reduction applies when the client has no discount or the item's Discount_Flag is
-            ' "0". In both cases the field itself is set to "0".
-            If Client_Discount = "" Or Discount_Flag = "0" Then
-                Client_Discount = "0"
+            ' "0". In both cases the line's copy is set to "0"; the client's discount is kept.
+            Dim Line_Discount As String = Client_Discount
+            If Line_Discount = "" Or Discount_Flag = "0" Then
+                Line_Discount = "0"
             End If
             ' Example: total 75 with client discount 10 gives 75 - 75*0.01*10 = 67.5.
-            Final_Price = (Total_Price) - ((Total_Price) * 0.01) * Client_Discount
+            Final_Price = (Total_Price) - ((Total_Price) * 0.01) * Line_Discount
             ' Without appointments, every line is saved with room and therapist 0.
             If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment") = "False" Then
                 Room_ID = 0
@@ -878,7 +880,7 @@ Public Class Frm_Operations_Quotation_New
             Add_Parameter("@Price", Price)
             Add_Parameter("@Qty", T_Item_Qty.Text)
             Add_Parameter("@Total_Price", Total_Price)
-            Add_Parameter("@Item_Discount", Client_Discount)
+            Add_Parameter("@Item_Discount", Line_Discount)
             Add_Parameter("@Final_Price", Final_Price)
             Add_Parameter("@Category", Category)
             Add_Parameter("@Therapist_Id", Therapist_Id)
