@@ -95,11 +95,11 @@ Public Class Frm_Setup_Services
         DG_FAST_HEADER.Columns(6).Width = 120
         DG_FAST_HEADER.Columns(7).Visible = False
 
-        ' An empty "Grid Cell Font" keeps the designer font. The bold branch converts the size
-        ' with CInt, so "10.5" becomes 10, while the regular branch keeps 10.5.
+        ' An empty "Grid Cell Font" keeps the designer font. Both branches convert the size
+        ' with CSng, so "10.5" is kept as 10.5.
         If Not (System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font") = "") Then
             If System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Bold") = "True" Then
-                DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CInt(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
+                DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CSng(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
             Else
                 DG_FAST_HEADER.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CSng(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")))
             End If
@@ -229,7 +229,7 @@ Public Class Frm_Setup_Services
 
         If Not (System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font") = "") Then
             If System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Bold") = "True" Then
-                DG_Menu.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CInt(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
+                DG_Menu.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CSng(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")), FontStyle.Bold)
             Else
                 DG_Menu.RowTemplate.DefaultCellStyle.Font = New Font("Microsoft Sans Serif", CSng(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Font")))
             End If
