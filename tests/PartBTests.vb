@@ -625,6 +625,50 @@ Public Class PartBTests
         Assert.Equal(17D, CDec(Db.Scalar("select final_price from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
     End Sub
 
+    ' Items of two suppliers; returns the bulk discount screen with all dates and quantities.
+    Private Shared Function BulkScreen(token As String) As POS.Frm_Operations_Sale_Discount_Bulk
+        EnsureMain()
+        For Each k In {"A", "B"}
+            Exec("insert into Suppliers (Name,delete_Flag,Type) values (@p0,'0','Stock')", token & k)
+            NewStock(token & k, token & " Serum " & k, 5, 20, 5)
+            Exec("update Stock set S_ID=(select max(ID) from Suppliers where Name=@p0) where Barcode=@p0", token & k)
+        Next
+        Ui.Click(Forms.Frm_Main.ApplySaleDiscountByBulkToolStripMenuItem)
+        Dim b = Forms.Frm_Operations_Sale_Discount_Bulk
+        Ui.Run(Sub()
+                   b.RB_Qty_All.Checked = True
+                   b.CB_ALL_DATES.Checked = True
+                   b.T_DISCOUNT.Text = "15"
+               End Sub)
+        Return b
+    End Function
+
+    <Fact>
+    Public Sub B11_BulkSaleDiscount_FiltersChangedAfterTheCount_AreCountedAgain()
+        Dim token = Unique("BulkF")
+        Dim b = BulkScreen(token)
+        Ui.Run(Sub() b.T_Description_S.Text = token & " Serum A")
+        Assert.Contains("Number of Imapacted stock Items is 1 Total Pieces: 5", Ui.Click(b.Button2))
+        ' The description is widened after the count was accepted.
+        Ui.Run(Sub() b.T_Description_S.Text = token)
+        Ui.Click(b.B_Apply)
+        Assert.Equal(0D, CDec(Db.Scalar("select Sale_Discount from Stock where Barcode=@p0", token & "B")))
+    End Sub
+
+    <Fact>
+    Public Sub B11_BulkSaleDiscount_SupplierClearedBeforeTheCount_AppliesToAllSuppliers()
+        Dim token = Unique("BulkS")
+        Dim b = BulkScreen(token)
+        Ui.Run(Sub()
+                   b.T_Description_S.Text = token
+                   b.CB_Supplier_S.Text = token & "A"
+                   b.CB_Supplier_S.Text = ""
+               End Sub)
+        Assert.Contains("Number of Imapacted stock Items is 2 Total Pieces: 10", Ui.Click(b.Button2))
+        Assert.Contains("Sale Discount Successfully Applied!", Ui.Click(b.B_Apply))
+        Assert.Equal(15D, CDec(Db.Scalar("select Sale_Discount from Stock where Barcode=@p0", token & "B")))
+    End Sub
+
     <Fact>
     Public Sub B10_ItemSearch_HereAndInOtherBranches()
         EnsureMain()
