@@ -682,6 +682,12 @@ Public Class PartCTests
         Assert.Equal(170D, CDec(line.Rows(0)(1)))
 
         ClickRow(q, q.DG_Details, "DG_Details_CellContentClick", 0)
+        ' A cleared discount gives back the line's own undiscounted total.
+        Ui.Run(Sub()
+                   q.Check_Stop_Discount = "0"
+                   q.T_Item_Discount.Text = ""
+               End Sub)
+        Assert.Equal(200D, CDec(q.T_New_Price.Text))
         Ui.Run(Sub()
                    q.Check_Stop_Discount = "1"
                    q.Check_Trigger = "1"
