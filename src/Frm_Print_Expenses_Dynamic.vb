@@ -72,6 +72,7 @@ Public Class Frm_Print_Expenses_Dynamic
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Dim subject As String = ConfigurationManager.AppSettings.Get("Name") + " - Expenses Report"
@@ -87,7 +88,12 @@ Public Class Frm_Print_Expenses_Dynamic
         Dim i As Integer = 0
         Try
             Do
-                C_Send_Email.Fn_Send_Email(subject, "", MyPath, DG_TEMP.Item(0, i).Value.ToString)
+                Dim To_Address As String = DG_TEMP.Item(0, i).Value.ToString
+                Try
+                    If To_Address.Trim <> "" Then C_Send_Email.Fn_Send_Email(subject, "", MyPath, To_Address)
+                Catch ex As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+                End Try
                 i = i + 1
                 If i = DG_TEMP.RowCount - 1 Then
                     Exit Do
