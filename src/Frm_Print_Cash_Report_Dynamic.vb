@@ -73,6 +73,7 @@ Public Class Frm_Print_Cash_Report_Dynamic
             objXrpFilter.Export()
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Dim Subject_Email As String = ConfigurationManager.AppSettings.Get("Name") + " - Cash Report"
@@ -88,7 +89,12 @@ Public Class Frm_Print_Cash_Report_Dynamic
         Dim Z As Integer = 0
         Try
             Do
-                C_Send_Email.Fn_Send_Email(Subject_Email, "", file_name_dir, DG_TEMP.Item(0, Z).Value.ToString)
+                Dim To_Address As String = DG_TEMP.Item(0, Z).Value.ToString
+                Try
+                    If To_Address.Trim <> "" Then C_Send_Email.Fn_Send_Email(Subject_Email, "", file_name_dir, To_Address)
+                Catch exc As Exception
+                    Cls_Other_Functions.LocalizedMsgBox(exc.ToString)
+                End Try
                 Z = Z + 1
             Loop Until Z = DG_TEMP.RowCount - 1
         Catch ex As Exception
