@@ -33,7 +33,7 @@ Public Class Frm_Print_Sales_Details_Dynamic
         Export_Report(path)
     End Sub
 
-    Private Sub Export_Report(path As String)
+    Private Function Export_Report(path As String) As Boolean
         Try
             Dim CrDiskFileDestinationOptions As New DiskFileDestinationOptions()
             Dim CrFormatTypeOptions As New PdfRtfWordFormatOptions()
@@ -46,10 +46,11 @@ Public Class Frm_Print_Sales_Details_Dynamic
                 .FormatOptions = CrFormatTypeOptions
             End With
             objXrpFilter.Export()
+            Return True
         Catch ex As Exception
             LocalizedMsgBox(ex.ToString)
         End Try
-    End Sub
+    End Function
 
     Private Sub Frm_Print_Sales_Details_Dynamic_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SwitchLanguage(Me, Frm_Main.Default_Language)
@@ -90,7 +91,7 @@ Public Class Frm_Print_Sales_Details_Dynamic
         End Try
         path = "C:\Backoffice\Sales_Report\Detailed_Sales_" & Date_str & ".pdf"
         file_name_dir = path
-        Export_Report(path)
+        If Not Export_Report(path) Then Exit Sub
 
         Dim sub_str As String = ConfigurationManager.AppSettings.Get("Name") & " - Detailed Sales Report"
         sql = "Select Email from email_library "
@@ -105,7 +106,12 @@ Public Class Frm_Print_Sales_Details_Dynamic
         Dim i As Integer = 0
         Try
             Do
-                C_Send_Email.Fn_Send_Email(sub_str, "", path, DG_TEMP.Item(0, i).Value.ToString)
+                Dim To_Address As String = DG_TEMP.Item(0, i).Value.ToString
+                Try
+                    If To_Address.Trim <> "" Then C_Send_Email.Fn_Send_Email(sub_str, "", path, To_Address)
+                Catch ex As Exception
+                    LocalizedMsgBox(ex.ToString)
+                End Try
                 i += 1
             Loop Until i = DG_TEMP.RowCount - 1
         Catch
