@@ -33,11 +33,11 @@ Public Class Frm_Print_Statement
     End Sub
 
     Private Sub B_Export_PDF_Click(sender As Object, e As EventArgs) Handles B_Export_PDF.Click
-        Export_To_PDF()
+        If Not Export_To_PDF() Then Exit Sub
         Process.Start(ConfigurationManager.AppSettings.Get("Invoice_Directory"))
     End Sub
 
-    Sub Export_To_PDF()
+    Function Export_To_PDF() As Boolean
         Dim crExportOptions As ExportOptions
         Dim path As String = ConfigurationManager.AppSettings.Get("Invoice_Directory")
         If Not (System.IO.Directory.Exists(path)) Then
@@ -57,10 +57,11 @@ Public Class Frm_Print_Statement
                 .FormatOptions = crFormatTypeOptions
             End With
             objXrpFilter.Export()
+            Return True
         Catch ex As Exception
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
         End Try
-    End Sub
+    End Function
 
     Private Sub B_Export_Word_Click(sender As Object, e As EventArgs) Handles B_Export_Word.Click
         Dim path As String = ConfigurationManager.AppSettings.Get("Invoice_Directory")
@@ -73,7 +74,7 @@ Public Class Frm_Print_Statement
     End Sub
 
     Private Sub B_Email_Click(sender As Object, e As EventArgs) Handles B_Email.Click
-        Export_To_PDF()
+        If Not Export_To_PDF() Then Exit Sub
         Dim subject As String = ConfigurationManager.AppSettings.Get("Name") + " - Statement of Account"
         Dim content As String = "Dear Client," + vbCrLf + vbCrLf + "Attached you may find your statement of account in PDF format." + vbCrLf + vbCrLf + "Best Regards," + vbCrLf + vbCrLf + ConfigurationManager.AppSettings.Get("Name")
         C_Send_Email.Fn_Send_Email(subject, content, file_name_dir, Email)
