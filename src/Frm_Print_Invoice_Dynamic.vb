@@ -63,14 +63,14 @@ Public Class Frm_Print_Invoice_Dynamic
     End Sub
 
     Private Sub B_Export_PDF_Click(sender As Object, e As EventArgs) Handles B_Export_PDF.Click
-        Export_To_PDF()
+        If Not Export_To_PDF() Then Exit Sub
         System.Diagnostics.Process.Start(configurationmanager.AppSettings.Get("Invoice_Directory"))
     End Sub
 
     ''' <summary>
-    ''' Errors are shown in a message box and swallowed, so callers carry on after a failed export.
+    ''' Errors are shown in a message box and give False, so callers stop after a failed export.
     ''' </summary>
-    Public Sub Export_To_PDF()
+    Public Function Export_To_PDF() As Boolean
         'Summary: Exports the contents of ReportDocument to disk in a PDF file format  
         Dim export_dir As String
         export_dir = configurationmanager.AppSettings.Get("Invoice_Directory")
@@ -95,14 +95,15 @@ Public Class Frm_Print_Invoice_Dynamic
                 .FormatOptions = details_wordFormatOptions
             End With
             objXrpFilter.Export()
+            Return True
         Catch err As Exception
             Call Cls_Other_Functions.LocalizedMsgBox(err.ToString)
         End Try
 
-    End Sub
+    End Function
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Email Invoice
-        Export_To_PDF()
+        If Not Export_To_PDF() Then Exit Sub
 
         Dim mailSubject As String = ConfigurationManager.AppSettings.Get("Name") & " - Invoice Details"
 
