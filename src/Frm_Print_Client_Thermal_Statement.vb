@@ -31,8 +31,8 @@ Public Class Frm_Print_Client_Thermal_Statement
 
         ' Any failure loading or printing the report file falls through to showing the statement
         ' in the viewer instead.
+        Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             report.Load(Frm_Main.Crystal_Report & "CR_Client_Statement_Thermal_DS.rpt")
             report.SetDataSource(objDataView)
             report.Refresh()
@@ -52,6 +52,7 @@ Public Class Frm_Print_Client_Thermal_Statement
             Me.Close()
 
         Catch ex As Exception
+            report.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
