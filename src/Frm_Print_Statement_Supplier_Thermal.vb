@@ -29,8 +29,8 @@ Public Class Frm_Print_Statement_Supplier_Thermal
         objDataView = New DataView(ds1.Tables("Statement_DT"))
         objXrpFilter.SetDataSource(objDataView)
 
+        Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
-            Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             report.Load(Frm_Main.Crystal_Report & "CR_Supplier_Statement_Thermal_DS.rpt")
             report.SetDataSource(objDataView)
             report.Refresh()
@@ -46,6 +46,7 @@ Public Class Frm_Print_Statement_Supplier_Thermal
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch ex As Exception
+            report.Dispose()
             CrystalReportViewer1.ReportSource = objXrpFilter
             CrystalReportViewer1.Refresh()
             CrystalReportViewer1.RefreshReport()
