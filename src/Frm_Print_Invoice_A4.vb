@@ -66,8 +66,8 @@ Public Class Frm_Print_Invoice_A4
         dad.SelectCommand.CommandText = "select * from Z_Receipt,Z_receipt_Details,Display "
         Dim rec As New DataSet1
         dad.Fill(rec, "Invoice_DT")
+        Dim role1 As ReportDocument = New ReportDocument
         Try
-            Dim role1 As ReportDocument = New ReportDocument
             ' Plain concatenation, so Crystal_Report must end with a path separator.
             role1.Load(Frm_Main.Crystal_Report & "CR_Invoice_DS.rpt")
             role1.SetDataSource(rec)
@@ -85,6 +85,7 @@ Public Class Frm_Print_Invoice_A4
             CrystalReportViewer1.Refresh()
             Me.Close()
         Catch
+            role1.Dispose()
             Dim obj As New CR_Invoice_DS
             Dim dvr As DataView
             dvr = New DataView(rec.Tables("Invoice_DT"))
