@@ -22,19 +22,22 @@ Public Class Frm_Print_P1_C2
         adp1.Fill(DS1, "Order_Buffer_P1_C2")
 
         Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-        ' The file name is appended directly to Frm_Main.Crystal_Report, so that setting must end
-        ' with a path separator.
-        Report.Load(Frm_Main.Crystal_Report & "CR_P1_C2.rpt")
+        Try
+            ' The file name is appended directly to Frm_Main.Crystal_Report, so that setting must end
+            ' with a path separator.
+            Report.Load(Frm_Main.Crystal_Report & "CR_P1_C2.rpt")
 
-        Report.SetDataSource(DS1)
-        Report.Refresh()
+            Report.SetDataSource(DS1)
+            Report.Refresh()
 
-        Dim printerSettings As New System.Drawing.Printing.PrinterSettings()
-        Dim pageSettings As New System.Drawing.Printing.PageSettings()
-        printerSettings.PrinterName = Frm_Main.Printer_Orders_1
-        Report.PrintToPrinter(printerSettings, pageSettings, False)
-        Report.Close()
-        Report.Dispose()
+            Dim printerSettings As New System.Drawing.Printing.PrinterSettings()
+            Dim pageSettings As New System.Drawing.Printing.PageSettings()
+            printerSettings.PrinterName = Frm_Main.Printer_Orders_1
+            Report.PrintToPrinter(printerSettings, pageSettings, False)
+        Finally
+            Report.Close()
+            Report.Dispose()
+        End Try
         ' Closing from Load raises FormClosing, which counts this job.
         Me.Close()
     End Sub
