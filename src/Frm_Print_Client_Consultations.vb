@@ -30,20 +30,23 @@ Public Class Frm_Print_Client_Consultations
 
         Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
 
-        ' The report file name is appended directly, so Frm_Main.Crystal_Report must end with a
-        ' path separator.
-        report.Load(Frm_Main.Crystal_Report & "CR_Client_Consultation.rpt")
-        ' The printed copy is a separate ReportDocument loaded from disk, bound to the same rows
-        ' as objXrpFilter.
-        report.SetDataSource(objDataView)
-        report.Refresh()
-        Dim printerSettings_1 As New System.Drawing.Printing.PrinterSettings
-        Dim printDoc_1 As New System.Drawing.Printing.PageSettings
+        Try
+            ' The report file name is appended directly, so Frm_Main.Crystal_Report must end with a
+            ' path separator.
+            report.Load(Frm_Main.Crystal_Report & "CR_Client_Consultation.rpt")
+            ' The printed copy is a separate ReportDocument loaded from disk, bound to the same rows
+            ' as objXrpFilter.
+            report.SetDataSource(objDataView)
+            report.Refresh()
+            Dim printerSettings_1 As New System.Drawing.Printing.PrinterSettings
+            Dim printDoc_1 As New System.Drawing.Printing.PageSettings
 
-        printerSettings_1.PrinterName = Frm_Main.Printer_Orders_2
-        report.PrintToPrinter(printerSettings_1, printDoc_1, False)
-        report.Dispose()
-        report.Close()
+            printerSettings_1.PrinterName = Frm_Main.Printer_Orders_2
+            report.PrintToPrinter(printerSettings_1, printDoc_1, False)
+        Finally
+            report.Dispose()
+            report.Close()
+        End Try
         GC.Collect()
 
         CrystalReportViewer1.ReportSource = Nothing
