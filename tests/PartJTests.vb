@@ -336,6 +336,8 @@ Public Class PartJTests
     Public Sub J5_EndOfDayManagementResendsTheSmsAndEmailReports()
         Dim m = "961" & Mobile("7")
         Dim mail = Unique("boss") & "@example.com"
+        ' A management number kept without an e-mail, ahead of the address, must not stop the mails to it.
+        Exec("insert into email_library (Email,Mobile) values ('',@p0)", "961" & Mobile("8"))
         Exec("insert into email_library (Email,Mobile) values (@p0,@p1)", mail, m)
         Dim home = Main()
         Ui.Click(home.ManagementReportingSMSEmailToolStripMenuItem)
@@ -353,7 +355,7 @@ Public Class PartJTests
         ' column refuses.
         f.DTP_Operation_Day.Value = Today.AddYears(-20)
         Dim box = "/tmp/pos/mail/new"
-        Dim mailed = Function(report As String) If(IO.Directory.Exists(box), IO.Directory.GetFiles(box).Count(Function(p) IO.File.ReadAllText(p).Contains(report)), 0)
+        Dim mailed = Function(report As String) If(IO.Directory.Exists(box), IO.Directory.GetFiles(box).Count(Function(p) IO.File.ReadAllText(p).Contains(report) AndAlso IO.File.ReadAllText(p).Contains(mail)), 0)
         Dim reports = {"Expenses Report", "Detailed Sales Report", "Groups Sales Report", "Cash Report"}
         Dim before = reports.Select(mailed).ToList()
         Dim msgs = Ui.Click(f.Button1)
