@@ -112,7 +112,7 @@ And sd.entry_date between @From and @To
         Dim Dim_today, Date_today As String
         Dim_today = Now
         Date_today = Now
-        Date_today = CDate(Date_today).ToString("ddMMyyyyhhmmss")
+        Date_today = CDate(Date_today).ToString("ddMMyyyyHHmmss")
         ' The directory setting is joined without a separator, so it needs a trailing backslash.
         Dim s_FilePath As String = strDirectory & Date_today & ".csv"
 
@@ -122,9 +122,10 @@ And sd.entry_date between @From and @To
         Catch ex As Exception
         End Try
 
+        Dim strWrite As IO.StreamWriter = Nothing
         Try
             Dim slin As String = ""
-            Dim strWrite As IO.StreamWriter = IO.File.AppendText(s_FilePath)
+            strWrite = IO.File.AppendText(s_FilePath)
             If IO.File.Exists(s_FilePath) Then
                 strWrite.Write("Invoice#,Date,Client,Barcode,Description,Price,Subtotal,VAT_AMOUNT,Total Invoice,Payment Method")
                 strWrite.Write(Environment.NewLine)
@@ -132,17 +133,17 @@ And sd.entry_date between @From and @To
                 Dim i As Integer = 0
                 Do
 
-                    strWrite.Write(DG.Item(1, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(2, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(3, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(4, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(5, i).Value.ToString & ",")
+                    strWrite.Write(CsvField(DG.Item(1, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(2, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(3, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(4, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(5, i).Value.ToString) & ",")
 
-                    strWrite.Write(DG.Item(6, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(7, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(8, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(9, i).Value.ToString & ",")
-                    strWrite.Write(DG.Item(10, i).Value.ToString)
+                    strWrite.Write(CsvField(DG.Item(6, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(7, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(8, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(9, i).Value.ToString) & ",")
+                    strWrite.Write(CsvField(DG.Item(10, i).Value.ToString))
                     strWrite.Write(Environment.NewLine)
                     i += 1
                 Loop Until i = DG.RowCount - 1
@@ -156,9 +157,15 @@ And sd.entry_date between @From and @To
             System.Diagnostics.Process.Start(ConfigurationManager.AppSettings.Get("Export_CSV_Directory"))
 
         Catch ex As Exception
-
+            If strWrite IsNot Nothing Then strWrite.Close()
+            MsgBox(ex.Message)
         End Try
 
 
     End Sub
+
+    Private Function CsvField(value As String) As String
+        If Not value.Contains(",") Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
 End Class
