@@ -340,6 +340,10 @@ Public Class PartI1Tests
         Assert.False(f.B_Print.Visible)
         Assert.Empty(Ui.Click(f.B_Employee))
         Assert.Equal({"ADMIN"}, GridColumn(f.DG, "Employee").Distinct().ToArray())
+        ' printed through the groups layout, the employee is the line's description
+        Ui.Click(f.B_Print)
+        Assert.Equal("ADMIN", Db.Scalar("select max(Description) from Z_Sales_Report_Details").ToString())
+        CloseAll(groupsForm)
 
         ' CSV export of the lines
         Assert.Empty(Ui.Click(f.B_Load_Export))
@@ -569,6 +573,16 @@ Public Class PartI1Tests
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Cash_Report_Dynamic, Form), Forms.Frm_Print_Receivables_Date_Range)
         Assert.True(printForm.Visible)
         Assert.Contains(ViewerRows(printForm), Function(r) r.Contains(cName))
+        ' supplier payments only: each amount is stored under its own currency, and a day
+        ' without cash payments totals 0
+        Ui.Run(Sub() f.RB_PV.Checked = True)
+        Assert.Empty(Ui.Click(f.B_Search))
+        Ui.Click(f.B_Print_Report)
+        Assert.Equal(120D, CDec(Db.Scalar("select Amount_USD from Z_Receivables")))
+        Ui.Run(Sub() f.DTP_TO.Value = d.AddDays(1))
+        Ui.Run(Sub() f.DTP_From.Value = d.AddDays(1))
+        Assert.Empty(Ui.Click(f.B_Search))
+        Assert.Equal(0D, CDec(f.T_TOTAL_MONEY.Text))
         CloseAll(printForm, f)
     End Sub
 
