@@ -45,7 +45,7 @@ Public Class Frm_Import_Contacts_csv
                 Skipped += 1
                 Continue For
             End If
-            cmd = New SqlCommand("select count(Mobile) from Other_Contacts where Mobile=@Mobile", con)
+            cmd = New SqlCommand("select count(Mobile) from Other_Contacts where Mobile=@Mobile and Delete_Flag='0'", con)
             cmd.Parameters.AddWithValue("@Mobile", Mobile)
             If CInt(cmd.ExecuteScalar()) <> 0 Then
                 Skipped += 1
