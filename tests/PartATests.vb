@@ -466,6 +466,7 @@ Public Class PartATests
         Assert.Contains("Incorrect Password!", Ui.Click(f.bt_ok))
         f.T_Old.Text = "old7" : f.T_New.Text = "new7" : f.T_Confirm.Text = "new8"
         Assert.Contains("New Password is different form the Confirmed one ", Ui.Click(f.bt_ok))
+        Assert.Equal("old7", f.T_Old.Text)
         Assert.Equal(POS.Security1.encryptString("old7"), Db.Scalar("select Password from users where User_Name=@p0", name).ToString())
 
         f.T_Old.Text = "old7" : f.T_New.Text = "new7" : f.T_Confirm.Text = "new7"
