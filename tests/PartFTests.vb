@@ -662,9 +662,12 @@ Public Class PartFTests
         Assert.Contains(n2, Column(f.DG, 2))
         Assert.Equal(CStr(f.DG.RowCount - 1), f.T_Total.Text)
         Shot("F10")
+        Assert.Empty(ClickRow(f, f.DG, "DG_CellContentClick", RowOf(f.DG, 2, n2), 2))
         Assert.Contains("Deleted Successfully", ClickRow(f, f.DG, "DG_CellContentClick", RowOf(f.DG, 2, n2)))
         Assert.Equal("1", Db.Scalar("select Delete_Flag from Other_Contacts where Mobile=@p0", n2).ToString.Trim)
         Assert.DoesNotContain(n2, Column(f.DG, 2))
+        f.T_Mobile_Number.Text = n2
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button4))
         CloseForm(f)
     End Sub
 
