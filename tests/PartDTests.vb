@@ -521,6 +521,9 @@ Public Class PartDTests
                    f.T_Details.Text = details
                End Sub)
         Assert.Equal(day.AddDays(14), f.DTP_Next_Date.Value.Date)
+        Ui.Run(Sub() f.CB_Recurrent_Type.SelectedItem = "Days")
+        Assert.Equal(day.AddDays(2), f.DTP_Next_Date.Value.Date)
+        Ui.Run(Sub() f.CB_Recurrent_Type.SelectedItem = "Weeks")
         Assert.Contains("Task Successfully Saved", Ui.Click(f.B_Save))
         Dim task = Db.Query("select ID,Next_Date,Recurrent_Period,Recurrent_Flag,Status from Scheduled_Tasks where Details=@p0", details).Rows(0)
         Assert.Equal(day.AddDays(14), CDate(task("Next_Date")).Date)
@@ -543,6 +546,7 @@ Public Class PartDTests
         Ui.Run(Sub() pick(r))
         Assert.True(m.Panel1.Visible)
         Assert.Contains("Schedule Completed Successfully", Ui.Click(m.B_Complete_Tasks))
+        Assert.False(m.Panel1.Visible)
         Dim all = Db.Query("select Next_Date,Status,Delete_Flag from Scheduled_Tasks where Details=@p0 order by ID", details)
         Assert.Equal(2, all.Rows.Count)
         Assert.Equal("Complete", all.Rows(0)("Status"))
