@@ -722,6 +722,7 @@ Public Class PartDTests
 
         ' The mistake: selling a free item without a client.
         Assert.Contains("Client is mandatory", Ui.Click(f.B_Sell))
+        Ui.Run(Sub() Raise(f, "T_Name_DoubleClick", f.T_Name, EventArgs.Empty))
 
         ' Reserved for the client picked in the lookup.
         Ui.Click(f.BP_Load_Client)
@@ -739,6 +740,9 @@ Public Class PartDTests
         Assert.Equal("Reserved", r("Status"))
         Assert.Equal(cid, CDec(r("C_ID")))
         Assert.Equal("Reserved", Db.Scalar("select top 1 New_Status from Reservations_Log where Item=@p0 order by ID desc", item))
+        Dim lg = Db.Query("select top 1 Old_Status,Notes from Reservations_Log where Item=@p0 order by ID desc", item).Rows(0)
+        Assert.Equal("Free", lg("Old_Status"))
+        Assert.Equal("Window side", lg("Notes"))
 
         ' Sold on account, then cashed.
         Ui.Run(load)
@@ -749,6 +753,7 @@ Public Class PartDTests
         Assert.Equal("1", r("Sales_Flag").ToString.Trim)
         Assert.Equal(25D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
         Assert.Equal(25D, CDec(Db.Scalar("select top 1 Total from Order_Main where C_ID=@p0 order by ID desc", cid)))
+        Assert.Equal("Reserved", Db.Scalar("select top 1 Old_Status from Reservations_Log where Item=@p0 order by ID desc", item))
         Ui.Run(load)
         Ui.Run(pick)
         Assert.True(f.B_Cash.Enabled)
