@@ -372,6 +372,9 @@ Public Class PartFTests
         Dim inv = CInt(Unique("").Substring(3))
         NewSale(id, inv, "Facial " & a, "SERVICE", 50D, 10D)
         NewSale(id, inv + 1, "Cream " & a, "STOCK", 20D, 0D)
+        ' A deleted order is no visit.
+        NewSale(id, inv + 2, "Gone " & a, "SERVICE", 30D, 0D)
+        Exec("update Order_Main set delete_flag='1' where C_ID=@p0 and I_ID=@p1", id, inv + 2)
         LookUp(m.ClientDetailsToolStripMenuItem, a)
         Dim f = Forms.Frm_Reports_Client_Details
         Assert.True(f.Visible)
@@ -526,6 +529,22 @@ Public Class PartFTests
         Assert.Equal("9613444555", rows(0)(0).ToString)
         Assert.Equal("96171444556", rows(1)(0).ToString)
         Assert.Equal("Dear " & a & "1, Offer " & a, rows(0)(1).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub F5_ListOfClients_TextsNobody_AfterASearchThatFindsNone()
+        Dim m = Main()
+        Dim sender = Unique("SNE")
+        Exec("insert into Setup_Sender_Id (Sender_Id) values (@p0)", sender)
+        Ui.Click(m.ListOfClientsToolStripMenuItem)
+        Dim f = Forms.Frm_Reports_Clients
+        f.T_LookUp.Text = Unique("Nobody")
+        Ui.Click(f.B_Search)
+        f.CB_SEND_SMS.Checked = False : f.CB_SEND_SMS.Checked = True
+        f.T_SMS_Body.Text = "Offer"
+        f.CB_Sender_ID.SelectedItem = sender
+        Assert.Contains("SMS Sending in Progress...Press Ok and Wait", Ui.Click(f.Button3))
+        Assert.Equal(0, Count("select count(*) from Bulk_SMS_Details where Sender_ID=@p0", sender))
     End Sub
 
 #End Region

@@ -177,6 +177,18 @@ Public Class PartI2Tests
         Range(f.DTP_From, f.DTP_TO, d.AddDays(1), d.AddDays(1))
         Ui.Click(f.B_Load_Report)
         Assert.Equal(0, DataRows(f.DG))
+        Assert.Equal(0D, CDec(f.T_Total_Cost_Price.Text))
+
+        ' Under "Multiply", an order whose rate is 0 is listed too.
+        Exec("insert into Purchase_Order (PO_ID,Entry_Date,PO_Type,Modified_By,delete_flag,S_ID,Supplier_Invoice,Total_Cost_Price,Warehouse,Exchange_Rate) values (@p0,@p1,'Stock','ADMIN','0',@p2,'INV-9',50,'Main',0)", po + 2, d.AddDays(2), sid)
+        Dim restore = ChangeSettings("Currency Control", "Multiply")
+        Try
+            Range(f.DTP_From, f.DTP_TO, d.AddDays(2), d.AddDays(2))
+            Ui.Click(f.B_Load_Report)
+            Assert.Equal(1, DataRows(f.DG))
+        Finally
+            restore()
+        End Try
         Ui.Click(f.Button1)
     End Sub
 
