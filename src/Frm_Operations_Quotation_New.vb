@@ -749,8 +749,8 @@ Public Class Frm_Operations_Quotation_New
         Header = DG_FAST_HEADER.CurrentCell.ColumnIndex + 1
         Header_Row = DG_FAST_HEADER.CurrentCell.RowIndex + 1
 
-        DG_FAST_HEADER.[Item](DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionBackColor = Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(144, Byte), Integer))
-        DG_FAST_HEADER.[Item](DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionForeColor = Color.White
+        DG_FAST_HEADER.[Item](DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionBackColor = Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(109, Byte), Integer), CType(CType(144, Byte), Integer))
+        DG_FAST_HEADER.[Item](DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionForeColor = Color.White
         Load_Grid_Main()
     End Sub
 
