@@ -159,9 +159,9 @@ Partial Public Class Frm_Operations_Quotation_Order
         ' Both values are 1-based. Clicking column 0, row 2 gives Header "1" and Header_Row "3".
         Header = DG_FAST_HEADER.CurrentCell.ColumnIndex + 1
         Header_Row = DG_FAST_HEADER.CurrentCell.RowIndex + 1
-        ' Only row 0 of the clicked column is highlighted, whichever row was clicked.
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionBackColor = Color.FromArgb(49, 109, 144)
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionForeColor = Color.White
+        ' Highlights the clicked cell.
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionBackColor = Color.FromArgb(49, 109, 144)
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionForeColor = Color.White
         Load_Grid_Main()
     End Sub
 
