@@ -374,9 +374,9 @@ Public Class Frm_Setup_Items_Mapping
         ' Both indexes are stored 1-based, which is the form the type and row formulas expect.
         T_Header.Text = CInt(DG_FAST_HEADER.CurrentCell.ColumnIndex) + 1
         T_Header_Row.Text = DG_FAST_HEADER.CurrentCell.RowIndex + 1
-        ' The highlight always goes on row 0 of the clicked column, whatever row was clicked.
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionBackColor = Color.Yellow
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionForeColor = Color.Black
+        ' Highlights the clicked cell.
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionBackColor = Color.Yellow
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionForeColor = Color.Black
         Load_Grid()
     End Sub
 
