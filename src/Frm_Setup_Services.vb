@@ -129,9 +129,9 @@ Public Class Frm_Setup_Services
         ' Converts to 1-based positions for the category formula.
         Header = DG_FAST_HEADER.CurrentCell.ColumnIndex + 1
         Header_Row = DG_FAST_HEADER.CurrentCell.RowIndex + 1
-        ' Always styles header row 0 of the clicked column, whichever header row was clicked.
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionBackColor = Color.Yellow
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionForeColor = Color.Black
+        ' Highlights the clicked cell.
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionBackColor = Color.Yellow
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionForeColor = Color.Black
         Load_Grid()
 
     End Sub
