@@ -579,6 +579,36 @@ Public Class PartCTests
         a.Close()
     End Sub
 
+    ' Selling all that is left, typed without the decimals the grid shows, marks the line Sold and closes the panel.
+    <Fact>
+    Public Sub C9_ConsignmentActions_SellingAllThatIsLeft_MarksTheLineSold()
+        Dim client = Unique("CW"), target = Unique("CV")
+        NewClient(client, "71444557", "")
+        NewClient(target, "71444558", "")
+        Dim b1 = Unique("CWA")
+        Dim s1 = NewStock(b1, "Brooch", 60D, 5D)
+        CloseConsignment(NewConsignment(client, Item(b1, "2")))
+        Forms.Frm_Print_Consignment_A4.Close()
+        Dim a = OpenActions(client)
+        DropSalesScreen()
+        Ui.Click(a.BP_Button5)
+        PickInLookUp(target)
+        ClickRow(a, a.DG, "DG_CellContentClick", 0)
+        Try
+            Ui.Run(Sub()
+                       a.T_Item_Qty.Text = "2"
+                       a.Button2.PerformClick()
+                   End Sub)
+            Dim d = Db.Query("select Status,Qty_R from Consignment_Order_Details where Item_ID=@p0", s1)
+            Assert.Equal("Sold", d.Rows(0)(0))
+            Assert.Equal(0D, CDec(d.Rows(0)(1)))
+            Assert.False(a.Panel1.Visible)
+        Finally
+            DropSalesScreen()
+        End Try
+        a.Close()
+    End Sub
+
 #End Region
 
 #Region "Rules and error paths"
