@@ -645,6 +645,19 @@ Public Class PartETests
         Ui.Run(Sub() f.CB_Warehouse_Target.Text = "")
         Assert.Contains("Warehouses are mandatory", Ui.Click(f.B_Submit))
         Assert.Equal(2D, StockQty(bc, "Main"))
+        ' The same warehouse on both sides, and a barcode typed over the looked-up one without Enter, move nothing.
+        Ui.Run(Sub()
+                   f.CB_Warehouse_Target.Text = "Main"
+                   f.T_Qty_Target.Text = "1"
+               End Sub)
+        Ui.Click(f.B_Submit)
+        Assert.Equal(2D, StockQty(bc, "Main"))
+        Ui.Run(Sub()
+                   f.CB_Warehouse_Target.Text = "Depot"
+                   f.T_Barcode.Text = bc & "X"
+               End Sub)
+        Assert.Contains("Barcode Doesn't Exist", Ui.Click(f.B_Submit))
+        Assert.Equal(2D, StockQty(bc, "Main"))
         Ui.Screenshot("/tmp/parte_warehouse_transfer.png")
         Ui.Click(f.B_CLose)
         Assert.False(f.Visible)
