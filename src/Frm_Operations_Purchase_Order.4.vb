@@ -484,8 +484,8 @@ Partial Public Class Frm_Operations_Purchase_Order
 
     Private Sub B_Upload_Image_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BP_Upload_Image.Click
 
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             ' Directory holds the full path and File_Name only the file name. If the file cannot
             ' be loaded, the Catch leaves the previous picture in place.
