@@ -513,7 +513,7 @@ Partial Public Class Frm_Operations_Stock_Update
 
     Private Sub BP_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
