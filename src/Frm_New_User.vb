@@ -164,12 +164,9 @@ Public Class Frm_New_User
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        ' If the dialog is cancelled, FileName is empty and Image.FromFile throws. The catch then
-        ' leaves the picture unchanged, but Directory and File_Name have already been set to the
-        ' empty values.
-        OpenFileDialog1.ShowDialog()
-
+        ' A cancelled dialog leaves the picture, Directory and File_Name as they were.
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Try
             Directory = OpenFileDialog1.FileName
