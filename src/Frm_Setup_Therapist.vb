@@ -261,8 +261,8 @@ Public Class Frm_Setup_Therapist
     End Sub
 
     Private Sub B_Upload_Image_Click(sender As Object, e As EventArgs) Handles BP_Upload_Image.Click
-        OpenFileDialog1.ShowDialog()
         OpenFileDialog1.Filter = "Image (*.*) |*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             Directory = OpenFileDialog1.FileName
             File_Name = OpenFileDialog1.SafeFileName
