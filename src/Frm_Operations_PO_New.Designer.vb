@@ -382,7 +382,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_General1.BackColor = System.Drawing.Color.White
         Me.CB_General1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General1.ForeColor = System.Drawing.Color.White
+        Me.CB_General1.ForeColor = System.Drawing.Color.Black
         Me.CB_General1.FormattingEnabled = True
         Me.CB_General1.Location = New System.Drawing.Point(8, 33)
         Me.CB_General1.Margin = New System.Windows.Forms.Padding(4)
@@ -394,7 +394,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_General2.BackColor = System.Drawing.Color.White
         Me.CB_General2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General2.ForeColor = System.Drawing.Color.White
+        Me.CB_General2.ForeColor = System.Drawing.Color.Black
         Me.CB_General2.FormattingEnabled = True
         Me.CB_General2.Location = New System.Drawing.Point(218, 33)
         Me.CB_General2.Margin = New System.Windows.Forms.Padding(4)
@@ -406,7 +406,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_Choice.BackColor = System.Drawing.Color.White
         Me.CB_Choice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Choice.ForeColor = System.Drawing.Color.White
+        Me.CB_Choice.ForeColor = System.Drawing.Color.Black
         Me.CB_Choice.FormattingEnabled = True
         Me.CB_Choice.Location = New System.Drawing.Point(826, 33)
         Me.CB_Choice.Margin = New System.Windows.Forms.Padding(4)
@@ -430,7 +430,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_General3.BackColor = System.Drawing.Color.White
         Me.CB_General3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General3.ForeColor = System.Drawing.Color.White
+        Me.CB_General3.ForeColor = System.Drawing.Color.Black
         Me.CB_General3.FormattingEnabled = True
         Me.CB_General3.Location = New System.Drawing.Point(428, 33)
         Me.CB_General3.Margin = New System.Windows.Forms.Padding(4)
@@ -454,7 +454,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Location = New System.Drawing.Point(638, 33)
         Me.CB_General4.Margin = New System.Windows.Forms.Padding(4)
@@ -538,7 +538,7 @@ Partial Class Frm_Operations_PO_New
         '
         Me.CB_Brand.BackColor = System.Drawing.Color.White
         Me.CB_Brand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Brand.ForeColor = System.Drawing.Color.White
+        Me.CB_Brand.ForeColor = System.Drawing.Color.Black
         Me.CB_Brand.FormattingEnabled = True
         Me.CB_Brand.Location = New System.Drawing.Point(13, 198)
         Me.CB_Brand.Margin = New System.Windows.Forms.Padding(4)
