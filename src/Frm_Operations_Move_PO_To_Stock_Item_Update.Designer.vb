@@ -411,7 +411,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Location = New System.Drawing.Point(900, 113)
         Me.CB_General4.Margin = New System.Windows.Forms.Padding(4)
@@ -435,7 +435,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_General3.BackColor = System.Drawing.Color.White
         Me.CB_General3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General3.ForeColor = System.Drawing.Color.White
+        Me.CB_General3.ForeColor = System.Drawing.Color.Black
         Me.CB_General3.FormattingEnabled = True
         Me.CB_General3.Location = New System.Drawing.Point(689, 113)
         Me.CB_General3.Margin = New System.Windows.Forms.Padding(4)
@@ -459,7 +459,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_Choice.BackColor = System.Drawing.Color.White
         Me.CB_Choice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Choice.ForeColor = System.Drawing.Color.White
+        Me.CB_Choice.ForeColor = System.Drawing.Color.Black
         Me.CB_Choice.FormattingEnabled = True
         Me.CB_Choice.Location = New System.Drawing.Point(17, 203)
         Me.CB_Choice.Margin = New System.Windows.Forms.Padding(4)
@@ -471,7 +471,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_General2.BackColor = System.Drawing.Color.White
         Me.CB_General2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General2.ForeColor = System.Drawing.Color.White
+        Me.CB_General2.ForeColor = System.Drawing.Color.Black
         Me.CB_General2.FormattingEnabled = True
         Me.CB_General2.Location = New System.Drawing.Point(475, 113)
         Me.CB_General2.Margin = New System.Windows.Forms.Padding(4)
@@ -495,7 +495,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_General1.BackColor = System.Drawing.Color.White
         Me.CB_General1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General1.ForeColor = System.Drawing.Color.White
+        Me.CB_General1.ForeColor = System.Drawing.Color.Black
         Me.CB_General1.FormattingEnabled = True
         Me.CB_General1.Location = New System.Drawing.Point(263, 113)
         Me.CB_General1.Margin = New System.Windows.Forms.Padding(4)
@@ -531,7 +531,7 @@ Partial Class Frm_Operations_Move_PO_To_Stock_Item_Update
         '
         Me.CB_Brand.BackColor = System.Drawing.Color.White
         Me.CB_Brand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Brand.ForeColor = System.Drawing.Color.White
+        Me.CB_Brand.ForeColor = System.Drawing.Color.Black
         Me.CB_Brand.FormattingEnabled = True
         Me.CB_Brand.Location = New System.Drawing.Point(19, 113)
         Me.CB_Brand.Margin = New System.Windows.Forms.Padding(4)
