@@ -467,7 +467,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_General1.BackColor = System.Drawing.Color.White
         Me.CB_General1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General1.ForeColor = System.Drawing.Color.White
+        Me.CB_General1.ForeColor = System.Drawing.Color.Black
         Me.CB_General1.FormattingEnabled = True
         Me.CB_General1.Location = New System.Drawing.Point(160, 27)
         Me.CB_General1.Margin = New System.Windows.Forms.Padding(4)
@@ -491,7 +491,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_General2.BackColor = System.Drawing.Color.White
         Me.CB_General2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General2.ForeColor = System.Drawing.Color.White
+        Me.CB_General2.ForeColor = System.Drawing.Color.Black
         Me.CB_General2.FormattingEnabled = True
         Me.CB_General2.Location = New System.Drawing.Point(320, 27)
         Me.CB_General2.Margin = New System.Windows.Forms.Padding(4)
@@ -503,7 +503,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_Choice.BackColor = System.Drawing.Color.White
         Me.CB_Choice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Choice.ForeColor = System.Drawing.Color.White
+        Me.CB_Choice.ForeColor = System.Drawing.Color.Black
         Me.CB_Choice.FormattingEnabled = True
         Me.CB_Choice.Location = New System.Drawing.Point(787, 27)
         Me.CB_Choice.Margin = New System.Windows.Forms.Padding(4)
@@ -527,7 +527,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_General3.BackColor = System.Drawing.Color.White
         Me.CB_General3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General3.ForeColor = System.Drawing.Color.White
+        Me.CB_General3.ForeColor = System.Drawing.Color.Black
         Me.CB_General3.FormattingEnabled = True
         Me.CB_General3.Items.AddRange(New Object() {"Female", "Male", "Unisex"})
         Me.CB_General3.Location = New System.Drawing.Point(463, 27)
@@ -552,7 +552,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_General4.BackColor = System.Drawing.Color.White
         Me.CB_General4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_General4.ForeColor = System.Drawing.Color.White
+        Me.CB_General4.ForeColor = System.Drawing.Color.Black
         Me.CB_General4.FormattingEnabled = True
         Me.CB_General4.Items.AddRange(New Object() {"Fall", "Winter", "Spring", "Summer", "All Seasons"})
         Me.CB_General4.Location = New System.Drawing.Point(619, 27)
@@ -984,7 +984,7 @@ Partial Class Frm_Operations_Stock_Update
         '
         Me.CB_Brand.BackColor = System.Drawing.Color.White
         Me.CB_Brand.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
-        Me.CB_Brand.ForeColor = System.Drawing.Color.White
+        Me.CB_Brand.ForeColor = System.Drawing.Color.Black
         Me.CB_Brand.FormattingEnabled = True
         Me.CB_Brand.Location = New System.Drawing.Point(20, 151)
         Me.CB_Brand.Margin = New System.Windows.Forms.Padding(4)
