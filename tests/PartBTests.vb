@@ -320,6 +320,28 @@ Public Class PartBTests
         Assert.Equal("New Service", p2.Rows(0)("Type").ToString)
     End Sub
 
+    <Fact>
+    Public Sub B1_Sale_ByTile_KeepsTheClientDiscount_AfterAServiceThatTakesNone()
+        Dim tiles = EnsureTiles()
+        Exec("update Setup_Description set discount_flag='0' where ID=@p0", tiles(2))
+        Dim client = Unique("TileClient")
+        NewClient(client, "10")
+        Dim therapist = Unique("Th"), room = Unique("Rm")
+        NewTherapist(therapist)
+        NewRoom(room)
+        Dim f = OpenSale(client)
+        Ui.Run(Sub() f.CB_Room.SelectedItem = room)
+        Ui.Run(Sub() f.CB_Therapist.SelectedItem = therapist)
+        ClickTile(f, 2)
+        ClickTile(f, 0)
+        Ui.Click(f.B_Submit_Order)
+        ' The 40 service takes no discount; the 20 one after it still takes the client's 10% and keeps 20 as its original unit price.
+        Dim lines = Db.Query("select final_price,Original_Unit_Price from Order_Details where O_ID=@p0 and O_Date=@p1 order by ID", f.O_ID, CDate(f.Entry_date))
+        Assert.Equal(40D, CDec(lines.Rows(0)("final_price")))
+        Assert.Equal(18D, CDec(lines.Rows(1)("final_price")))
+        Assert.Equal(20D, CDec(lines.Rows(1)("Original_Unit_Price")))
+    End Sub
+
     Private Shared Sub SelectRow(g As DataGridView, index As Integer)
         g.ClearSelection()
         g.Rows(index).Selected = True
