@@ -557,6 +557,12 @@ Public Class PartGTests
         PickInLookUp(supplier)
         Assert.Equal(supplier, f.T_Name.Text)
         Assert.Equal(sid, f.Ref_ID)
+        ' A lone dot, which the amount box lets through, is no amount either.
+        Ui.Run(Sub()
+                   f.T_Amount.Text = "."
+                   f.T_Reason.Text = "Damaged goods"
+               End Sub)
+        Assert.Contains("Amount is mandatory", Ui.Click(f.B_Save_Close))
         Ui.Run(Sub()
                    f.T_Amount.Text = "20.25"
                    f.T_Reason.Text = "Damaged goods"
