@@ -513,6 +513,12 @@ Public Class PartFTests
         Assert.True(Forms.Frm_Print_Clients_DS.Visible)
         Shot("F5_print")
         CloseForm(Forms.Frm_Print_Clients_DS)
+        ' A grand total of a thousand or more ("2,500.00" on screen) is staged as the number.
+        Exec("update Clients set Account_Balance=2500 where Name=@p0", a & "2")
+        Ui.Click(f.B_Search)
+        Assert.Empty(Ui.Click(f.B_Print_Report))
+        Assert.Equal(2500D, CDec(Db.Query("select max(total) from Z_Clients").Rows(0)(0)))
+        CloseForm(Forms.Frm_Print_Clients_DS)
 
         ' SMS to the list (its box is ticked again to show the SMS panel): body and sender are required;
         ' each client gets one message.
