@@ -18,9 +18,9 @@ Partial Public Class Frm_Operations_New
             End If
             e.Handled = False
 
-            ' A minus sign is accepted only while T_Customized_Price is empty.
+            ' A minus sign is accepted only while T_New_Price is empty.
             If Asc(e.KeyChar) = 45 Then
-                If T_Customized_Price.Text = "" Then
+                If T_New_Price.Text = "" Then
                     e.Handled = False
                 Else
                     e.Handled = True
@@ -49,8 +49,9 @@ Partial Public Class Frm_Operations_New
                 End If
             End If
         Catch
-            ' Empty or non-numeric discount text fails the implicit conversion and lands here.
-            T_New_Price.Text = T_Total.Text
+            ' Empty or non-numeric discount text fails the implicit conversion and lands here, and
+            ' gives back the undiscounted line price.
+            T_New_Price.Text = If(Configuration.ConfigurationManager.AppSettings.Get("Sales Discount Per Unit") = "True", Price, Total_Price)
         End Try
 
 
