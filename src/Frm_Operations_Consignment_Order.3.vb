@@ -317,9 +317,13 @@ Partial Public Class Frm_Operations_Consignment_Order
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql = "Select id from Consignment_Order_Details where O_Date=@O_Date order by id desc "
+            sql = "Select id from Consignment_Order_Details where O_Date=@O_Date and O_ID=@O_ID and Operation_Day=@Operation_Day and Operation_Day_Order_ID=@Operation_Day_Order_ID and Shift_ID=@Shift_ID order by id desc "
             cmd = New SqlCommand(sql, con)
             Add_Parameter("@O_Date", Entry_date)
+            Add_Parameter("@O_ID", O_ID)
+            Add_Parameter("@Operation_Day", Operation_Day)
+            Add_Parameter("@Operation_Day_Order_ID", Operation_Day_Order_ID)
+            Add_Parameter("@Shift_ID", Shift_ID)
             adp = New SqlDataAdapter(cmd)
             Dim t1 As New DataTable
             con.Open()
