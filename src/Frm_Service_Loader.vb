@@ -200,9 +200,9 @@ Public Class Frm_Service_Loader
 
         T_Header.Text = DG_FAST_HEADER.CurrentCell.ColumnIndex + 1
         T_Header_Row.Text = DG_FAST_HEADER.CurrentCell.RowIndex + 1
-        ' Highlights row 0 of the clicked column whichever header row was clicked.
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionBackColor = Color.Yellow
-        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, 0).Style.SelectionForeColor = Color.Black
+        ' Highlights the clicked cell.
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionBackColor = Color.Yellow
+        DG_FAST_HEADER.Item(DG_FAST_HEADER.CurrentCell.ColumnIndex, DG_FAST_HEADER.CurrentCell.RowIndex).Style.SelectionForeColor = Color.Black
 
         Load_Grid()
     End Sub
