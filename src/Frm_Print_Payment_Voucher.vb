@@ -56,12 +56,11 @@ Public Class Frm_Print_Payment_Voucher
         Catch
 
             ' Any failure in the Try, including a missing .rpt file, ends here.
+            Crp.Close()
+            Crp.Dispose()
             Me.CrystalReportViewer1.ReportSource = objXrpFilter
             Me.CrystalReportViewer1.Refresh()
             Me.CrystalReportViewer1.RefreshReport()
-        Finally
-            Crp.Close()
-            Crp.Dispose()
         End Try
 
 
