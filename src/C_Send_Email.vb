@@ -11,7 +11,7 @@ Public Module C_Send_Email
     ''' <summary>
     ''' Sends one message to toAddress, with the file at attachmentPath attached when a path is given.
     ''' Failures (bad address, missing attachment, server refused or unreachable) are thrown to the
-    ''' caller, whose send loop stops at the first one. Credentials are sent only when "SMTP User" is set.
+    ''' caller, whose send loop shows it and goes on. Credentials are sent only when "SMTP User" is set.
     ''' </summary>
     Public Sub Fn_Send_Email(ByVal subject As String, ByVal body As String, ByVal attachmentPath As String, ByVal toAddress As String)
         Using message As New MailMessage(ConfigurationManager.AppSettings.Get("Email From"), toAddress.Trim)

@@ -26,8 +26,8 @@ Public Class Frm_Operations_Stock_Transfer
     Dim W_Weight_In_Stock As String
     Dim Barcode_Source As String
     ''' <summary>
-    ''' Checks run in order and stop at the first failure. CInt throws on text that is not a whole
-    ''' number, so both quantity boxes must hold integers by the time the comparisons run.
+    ''' Checks run in order and stop at the first failure. A target quantity that is not a number is
+    ''' refused before CInt reads it.
     ''' </summary>
     Private Sub B_Submit_Click(sender As Object, e As EventArgs) Handles B_Submit.Click
 
