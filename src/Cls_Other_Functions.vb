@@ -295,4 +295,12 @@ Public Class Cls_Other_Functions
     Public Shared Function LocalizedMsgBox(prompt As String) As MsgBoxResult
         Return MsgBox(prompt, MsgBoxStyle.OkOnly, "Message")
     End Function
+
+    ''' <summary>
+    ''' One field of a CSV export: text holding a comma is quoted, with its quotes doubled.
+    ''' </summary>
+    Public Shared Function CsvField(value As String) As String
+        If Not value.Contains(",") Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
 End Class

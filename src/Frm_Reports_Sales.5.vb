@@ -592,9 +592,4 @@ GROUP BY st.Category
 
     End Sub
 
-    Private Function CsvField(value As String) As String
-        If Not value.Contains(",") Then Return value
-        Return """" & value.Replace("""", """""") & """"
-    End Function
-
 End Class

@@ -163,9 +163,4 @@ And sd.entry_date between @From and @To
 
 
     End Sub
-
-    Private Function CsvField(value As String) As String
-        If Not value.Contains(",") Then Return value
-        Return """" & value.Replace("""", """""") & """"
-    End Function
 End Class
