@@ -225,22 +225,6 @@ Public Class Frm_Operations_Money_Tranfer
             MT_ID = cmd.ExecuteScalar().ToString
             con.Close()
 
-            'update money transfer id
-            sql = "Select ID from Money_Transfers where Entry_Date =@Entry_Date and ID =@ID"
-            cmd = New SqlCommand(sql, con)
-            ' The new row's ID is returned by the insert and read back here together with the
-            ' Entry_Date text just inserted. Entry_Date must therefore not change between the insert
-            ' and this lookup.
-            Add_Parameter("@Entry_Date", Entry_Date)
-            Add_Parameter("@ID", MT_ID)
-            adp = New SqlDataAdapter(cmd)
-            Dim Transfer_reader As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(Transfer_reader)
-            con.Close()
-            MT_ID = Transfer_reader.Rows(0).Item(0).ToString
-
             'executing money flow on account or cash 
             If Payment_Type = "CASH" Then
                 ' get currency
