@@ -10,7 +10,6 @@ Public Class Frm_Print_Receipt_Dynamic
     Dim objDataView As DataView
     Dim objXrpFilter As New ReportDocument
     Dim con As SqlConnection
-    Private export_ok As Boolean
     Public receiver As String
     ''' <summary>
     ''' Email is set by the caller, file_name_dir by Export_To_PDF; both go to Fn_Send_Email.
@@ -55,12 +54,11 @@ Public Class Frm_Print_Receipt_Dynamic
     End Sub
 
     Private Sub B_Export_PDF_Click(sender As Object, e As EventArgs) Handles B_Export_PDF.Click
-        Export_To_PDF()
-        If Not export_ok Then Exit Sub
+        If Not Export_To_PDF() Then Exit Sub
         System.Diagnostics.Process.Start(ConfigurationManager.AppSettings.Get("Invoice_Directory"))
     End Sub
 
-    Public Sub Export_To_PDF()
+    Public Function Export_To_PDF() As Boolean
         ' Invoice_Directory is used as a prefix with nothing added, so it needs a trailing
         ' separator.
         Dim strExportFile As String = ConfigurationManager.AppSettings.Get("Invoice_Directory")
@@ -70,7 +68,6 @@ Public Class Frm_Print_Receipt_Dynamic
         ' The name is "RV" plus a 14-digit timestamp to the second, so two exports in one second
         ' get the same name.
         strExportFile &= "RV" & Now.ToString("yyyyMMddHHmmss") & ".pdf"
-        export_ok = False
         file_name_dir = strExportFile
 
         Try
@@ -91,13 +88,14 @@ Public Class Frm_Print_Receipt_Dynamic
                 .FormatOptions = objFormatOpts
             End With
             objXrpFilter.Export()
-            export_ok = True
+            Return True
 
         Catch ex As Exception
-            ' The error is shown and export_ok stays False, so the callers here stop.
+            ' The error is shown and False is returned, so the callers here stop.
             Cls_Other_Functions.LocalizedMsgBox(ex.ToString)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub B_Export_Word_Click(sender As Object, e As EventArgs) Handles B_Export_Word.Click
         Dim strExportFile As String = ConfigurationManager.AppSettings.Get("Invoice_Directory")
@@ -111,8 +109,7 @@ Public Class Frm_Print_Receipt_Dynamic
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-        Export_To_PDF()
-        If Not export_ok Then Exit Sub
+        If Not Export_To_PDF() Then Exit Sub
         Dim subject As String = ConfigurationManager.AppSettings.Get("Name") + " - Receipt Voucher"
         Dim content As String = "Dear Client," + vbCrLf + vbCrLf + "Attached you may find your purchase details in PDF format." + vbCrLf + vbCrLf + "Best Regards," + vbCrLf + vbCrLf + ConfigurationManager.AppSettings.Get("Name") + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf + "       Powered by Example Software www.software.example +15550100"
 
