@@ -291,7 +291,7 @@ Partial Public Class Frm_Operations_Consignment_Order
             ' New lines start Pending and undeleted, with qty_R equal to qty.
             sql = " Insert into Consignment_Order_Details (Status,Tenant,Employee,O_ID,Operation_day,Operation_Day_Order_id,Shift_ID,O_Date,Item_ID,description,Price,Cost_Price,qty,qty_R,Total_Price,Item_Discount,Final_Price,Category,Therapist_Id, Room_ID,delete_flag,Type,Predefined_Package,Number_Of_Sessions) " & _
             " values ('Pending',@Tenant,@Employee,@O_ID,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@O_Date,@Item_ID,@Description,@Price,@Cost_Price,@Qty,@Qty,@Total_Price,@Item_Discount,@Final_Price,@Category,@Therapist_Id,@Room_ID,'0',@Type,@Predefined_Package,@Number_Of_Sessions)"
-            cmd = New SqlCommand(sql, con)
+            cmd = New SqlCommand(sql & "; Select SCOPE_IDENTITY()", con)
             Add_Parameter("@Tenant", Frm_Main.Tenant)
             Add_Parameter("@Employee", Frm_Login.T_USER.Text.ToUpper)
             Add_Parameter("@O_ID", O_ID)
@@ -314,23 +314,8 @@ Partial Public Class Frm_Operations_Consignment_Order
             Add_Parameter("@Predefined_Package", Predefined_Package)
             Add_Parameter("@Number_Of_Sessions", Number_Of_Sessions)
             con.Open()
-            cmd.ExecuteNonQuery()
+            OD_ID = cmd.ExecuteScalar()
             con.Close()
-
-            sql = "Select id from Consignment_Order_Details where O_Date=@O_Date and O_ID=@O_ID and Operation_Day=@Operation_Day and Operation_Day_Order_ID=@Operation_Day_Order_ID and Shift_ID=@Shift_ID order by id desc "
-            cmd = New SqlCommand(sql, con)
-            Add_Parameter("@O_Date", Entry_date)
-            Add_Parameter("@O_ID", O_ID)
-            Add_Parameter("@Operation_Day", Operation_Day)
-            Add_Parameter("@Operation_Day_Order_ID", Operation_Day_Order_ID)
-            Add_Parameter("@Shift_ID", Shift_ID)
-            adp = New SqlDataAdapter(cmd)
-            Dim t1 As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(t1)
-            con.Close()
-            OD_ID = t1.Rows(0).ItemArray(0)
 
             ' Predefined packages are saved as details but never get a station ticket.
             If Predefined_Package.Trim = "1" Then 'Predefined Package True

@@ -143,7 +143,7 @@ Partial Public Class Frm_Operations_Quotation_Order
              @Original_Unit_Price,@VAT_Percentage,@VAT_Amount)"
 
 
-            cmd = New SqlClient.SqlCommand(sql, con)
+            cmd = New SqlClient.SqlCommand(sql & "; Select SCOPE_IDENTITY()", con)
             Add_Parameter("@UOM", UOM)
             Add_Parameter("@Warehouse", Warehouse)
             Add_Parameter("@Tenant", Frm_Main.Tenant)
@@ -181,28 +181,10 @@ Partial Public Class Frm_Operations_Quotation_Order
             Add_Parameter("@VAT_Amount", VAT_AMOUNT)
             con.Open()
             Try
-                cmd.ExecuteNonQuery()
+                OD_ID = cmd.ExecuteScalar()
             Finally
                 con.Close()
             End Try
-
-            ' The highest id with this O_Date in this order is taken as the row just inserted, and package
-            ' sessions are linked to it. This holds only while no other row of this order with
-            ' the same O_Date is written in between. An empty result throws at Rows(0).
-            sql = "Select id from Quotation_Details where O_Date=@O_Date and O_ID=@O_ID and Operation_Day=@Operation_Day and Operation_Day_Order_ID=@Operation_Day_Order_ID and Shift_ID=@Shift_ID order by id desc "
-            cmd = New SqlClient.SqlCommand(sql, con)
-            Add_Parameter("@O_Date", Entry_date)
-            Add_Parameter("@O_ID", O_ID)
-            Add_Parameter("@Operation_Day", Operation_Day)
-            Add_Parameter("@Operation_Day_Order_ID", Operation_Day_Order_ID)
-            Add_Parameter("@Shift_ID", Shift_ID)
-            adp = New SqlClient.SqlDataAdapter(cmd)
-            Dim dt As New DataTable
-            con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt)
-            con.Close()
-            OD_ID = dt.Rows(0).ItemArray(0)
 
             If Predefined_Package.Trim = "1" Then
 
