@@ -102,7 +102,6 @@ Partial Public Class Frm_Operations_New
             con.Close()
 
             i += 1
-            If i = DG_Temp.RowCount - 1 Then Exit Do
         Loop
 
         ' Reload and submit run once after all rows. Both handlers get Nothing for sender and
@@ -261,7 +260,6 @@ Partial Public Class Frm_Operations_New
                 con.Close()
                 ' Same exit rule as the quotation copy: rows 0 to RowCount - 2 are inserted.
                 i += 1
-                If i = DG_Temp.RowCount - 1 Then Exit Do
             Loop
             ' As in the quotation copy, the buffer is reloaded and submitted once after all rows,
             ' and then the form closes.
