@@ -123,10 +123,9 @@ Public Class Frm_Setup_Appointment_Headers
     ''' </summary>
     Sub load_grid()
         Try
-            ' Now() is put into the SQL as text in the local date format, so the server has to
-            ' read that format for the range test. The same applies to every Now() and Today
-            ' below.
-            sql = "Select COUNT(ID) from RT_APPOINTMENT_COLUMNS where '" & Now() & "' between start_date and end_date"
+            ' Now() is put into the SQL as ISO 8601 text, which the server reads the same under
+            ' any date format setting. Save puts its Today values in the same way.
+            sql = "Select COUNT(ID) from RT_APPOINTMENT_COLUMNS where '" & Now().ToString("s") & "' between start_date and end_date"
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable
@@ -142,7 +141,7 @@ Public Class Frm_Setup_Appointment_Headers
                 Map_Flag = 0
             Else
                 Map_Flag = 1
-                sql = "Select START_DATE,ID from RT_APPOINTMENT_COLUMNS where '" & Now() & "' between start_date and end_date"
+                sql = "Select START_DATE,ID from RT_APPOINTMENT_COLUMNS where '" & Now().ToString("s") & "' between start_date and end_date"
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim dta As New DataTable
@@ -155,32 +154,29 @@ Public Class Frm_Setup_Appointment_Headers
                 ' must convert back to today at midnight for an in-place update.
                 Start_Date = DG.Item(0, 0).Value.ToString
                 Row_ID = DG.Item(1, 0).Value.ToString
-                ' Each UNION ALL branch returns a row only when that column's ID matches a
-                ' therapist. A column holding "0" or an ID that matches no therapist returns
-                ' nothing, and every later row moves up one place. The positional reads below then
-                ' put names into the wrong columns. When fewer than twenty rows come back, the
-                ' first missing index throws and the Catch leaves the remaining columns as they
-                ' were.
-                sql = "Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col1  and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col2 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col3 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col4 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col5 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col6 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select  st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col7 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col8 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col9 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col10 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col11 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col12 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col13 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col14 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col15 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col16 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col17 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col18 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col19 and '" & Now() & "' between start_date and end_date " &
-                    "Union All Select st.Therapist,st.ID from Setup_therapists ST, RT_APPOINTMENT_COLUMNS rt where st.id=rt.col20 and '" & Now() & "' between start_date and end_date "
+                ' Each UNION ALL branch returns one row for its column. A column holding "0" or an
+                ' ID that matches no therapist gives an empty name and ID, which CHECK_ID stores
+                ' as "0", so the positional reads below keep every name in its own column.
+                sql = "Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col1 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col2 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col3 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col4 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col5 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col6 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select  st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col7 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col8 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col9 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col10 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col11 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col12 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col13 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col14 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col15 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col16 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col17 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col18 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col19 where '" & Now().ToString("s") & "' between start_date and end_date " &
+                    "Union All Select st.Therapist,st.ID from RT_APPOINTMENT_COLUMNS rt left join Setup_therapists ST on st.id=rt.col20 where '" & Now().ToString("s") & "' between start_date and end_date "
                 cmd = New SqlCommand(sql, con)
                 adp = New SqlDataAdapter(cmd)
                 Dim dts As New DataTable
@@ -237,6 +233,8 @@ Public Class Frm_Setup_Appointment_Headers
                 ID20 = DG_Temp.Item(1, 19).Value.ToString.Trim
             End If
         Catch
+            con.Close()
+            If Map_Flag = 0 Then Button6.Enabled = False
         End Try
     End Sub
 
@@ -495,6 +493,7 @@ Public Class Frm_Setup_Appointment_Headers
     ''' the message is not shown and the form stays open.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        con.Close()
         If Map_Flag = 0 Then
             CHECK_ID()
             ' The 1900 to 2900 range makes this first row cover every date, including days before
@@ -519,7 +518,7 @@ Public Class Frm_Setup_Appointment_Headers
                 ' This runs before the insert so the old and new rows never both cover today. If
                 ' the insert below fails, no row covers today, and the next load sees Map_Flag 0
                 ' and inserts a new 1900 to 2900 row.
-                sql = " update RT_Appointment_Columns set end_date ='" & Today.AddDays(-1) & "' where id ='" & Row_ID & "'"
+                sql = " update RT_Appointment_Columns set end_date ='" & Today.AddDays(-1).ToString("s") & "' where id ='" & Row_ID & "'"
                 cmd = New SqlCommand(sql, con)
                 con.Open()
                 cmd.ExecuteNonQuery()
@@ -528,7 +527,7 @@ Public Class Frm_Setup_Appointment_Headers
                 CHECK_ID()
                 ' The new row starts at Today, which is midnight, so it covers all of today.
                 sql = "insert into RT_Appointment_Columns (col1,Col2,Col3,Col4,Col5,Col6,Col7,Col8,Col9,Col10,col11,Col12,Col13,Col14,Col15,Col16,Col17,Col18,Col19,Col20,start_date,end_date) values " & _
-                " (N'" & ID1 & "',N'" & ID2 & "',N'" & ID3 & "',N'" & ID4 & "',N'" & ID5 & "',N'" & ID6 & "',N'" & ID7 & "',N'" & ID8 & "',N'" & ID9 & "',N'" & ID10 & "',N'" & ID11 & "',N'" & ID12 & "',N'" & ID13 & "',N'" & ID14 & "',N'" & ID15 & "',N'" & ID16 & "',N'" & ID17 & "',N'" & ID18 & "',N'" & ID19 & "',N'" & ID20 & "','" & Today & "','01-JAN-2900')"
+                " (N'" & ID1 & "',N'" & ID2 & "',N'" & ID3 & "',N'" & ID4 & "',N'" & ID5 & "',N'" & ID6 & "',N'" & ID7 & "',N'" & ID8 & "',N'" & ID9 & "',N'" & ID10 & "',N'" & ID11 & "',N'" & ID12 & "',N'" & ID13 & "',N'" & ID14 & "',N'" & ID15 & "',N'" & ID16 & "',N'" & ID17 & "',N'" & ID18 & "',N'" & ID19 & "',N'" & ID20 & "','" & Today.ToString("s") & "','01-JAN-2900')"
                 cmd = New SqlCommand(sql, con)
                 con.Open()
                 cmd.ExecuteNonQuery()

@@ -726,7 +726,7 @@ Public Class PartKTests
             Assert.Contains("Appointment Headers successfully Saved", Ui.Click(f.Button6))
             Dim row = Db.Query("select col1,col2,col3 from RT_Appointment_Columns where getdate() between start_date and end_date").Rows(0)
             Assert.Equal(id1, CDec(row(0))) : Assert.Equal(id2, CDec(row(1))) : Assert.Equal(0D, CDec(row(2)))
-            ' Reopened, the screen reads back today's mapping (its query compares CStr(Now) BETWEEN the dates).
+            ' Reopened, the screen reads back today's mapping (its query compares Now, as ISO text, BETWEEN the dates).
             f = Open(m.AppointmentColumnsToolStripMenuItem1, Function() Forms.Frm_Setup_Appointment_Headers)
             Assert.Equal(t1, f.T_Col1.Text)
             Shot("K19")
