@@ -40,7 +40,7 @@ Public Class Frm_Setup_Banks
                 Me.DG1.DataSource = dt
                 Dim x As String
                 x = (DG1(0, 0).Value.ToString)
-                If x = "1" Then
+                If x <> "0" Then
                     MsgBox("Bank Already Exists!")
                 Else
                     sql = "insert into Setup_Bank (Bank) values (@Bank)"
@@ -54,7 +54,10 @@ Public Class Frm_Setup_Banks
                     load_grid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -76,7 +79,9 @@ Public Class Frm_Setup_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs even after No or a failure, so the grid reloads, the text box clears and both
         ' buttons hide until a row is picked again.
@@ -99,7 +104,9 @@ Public Class Frm_Setup_Banks
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
