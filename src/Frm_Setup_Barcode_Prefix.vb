@@ -42,10 +42,16 @@ Public Class Frm_Setup_Barcode_Prefix
             sql = "Update Barcode_Prefix set Prefix=@Prefix"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Prefix", T_Prefix.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
-            MsgBox("Updated Sucessfully", MsgBoxStyle.Critical, "")
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "")
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
+            MsgBox("Updated Sucessfully", MsgBoxStyle.Information, "")
             Me.Close()
         End If
     End Sub
