@@ -30,14 +30,17 @@ Public Class Frm_Setup_Brands
         adp = New SqlDataAdapter(cmd)
         Dim Dt_Temp As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Dt_Temp)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Dt_Temp)
+        Finally
+            con.Close()
+        End Try
         DG1.DataSource = Dt_Temp
         ' The count query returns one row with one column. The hidden DG1 only holds it so the
-        ' cell can be read. Only a count of exactly "1" stops the insert.
+        ' cell can be read. Any count other than "0" stops the insert.
         Dim count As String = DG1.Item(0, 0).Value.ToString
-        If count = "1" Then
+        If count <> "0" Then
             Cls_Other_Functions.LocalizedMsgBox("Brand Already Exists!")
             Exit Sub
         End If
@@ -64,6 +67,8 @@ Public Class Frm_Setup_Brands
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs whether or not the change was confirmed or succeeded. It also clears the text
         ' box.
@@ -83,6 +88,8 @@ Public Class Frm_Setup_Brands
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
