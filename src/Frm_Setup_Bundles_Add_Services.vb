@@ -21,11 +21,14 @@ Public Class Frm_Setup_Bundles_Add_Services
         cmd = New SqlClient.SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@Description", T_Description_Filter.Text)
         adp = New SqlClient.SqlDataAdapter(cmd)
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
         Dim table10 As New DataTable
-        adp.Fill(table10)
-        con.Close()
+        con.Open()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(table10)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = table10
         ' Index 0 is the designer's SELECT button column and bound columns follow it, so 1 is ID
         ' and 2 is Description.
@@ -39,6 +42,7 @@ Public Class Frm_Setup_Bundles_Add_Services
 
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
+        If e.ColumnIndex <> 0 Then Return
         ' The last grid row is the blank new-row placeholder, so clicks there add nothing.
         If Not DG.SelectedRows(0).Index = DG.RowCount - 1 Then
             Frm_Setup_Bundle_Management.Service_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
