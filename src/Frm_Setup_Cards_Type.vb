@@ -73,7 +73,7 @@ Public Class Frm_Setup_Cards_Type
                 LocalizedMsgBox("Card Rate is Mandatory")
                 Exit Sub
             End If
-            If A_ID = "" Then
+            If A_ID = "" Or CB_Account.Text = "" Then
                 LocalizedMsgBox("Account is Mandatory")
                 Exit Sub
             End If
@@ -90,7 +90,7 @@ Public Class Frm_Setup_Cards_Type
             con.Close()
             DG1.DataSource = ds
             Dim Result As String = DG1.Item(0, 0).Value.ToString
-            If Result = "1" Then
+            If Result <> "0" Then
                 LocalizedMsgBox("Card Type Already Exists!")
                 Exit Sub
             End If
@@ -110,8 +110,9 @@ Public Class Frm_Setup_Cards_Type
             T_Card_Type.Focus()
             T_Rate.Clear()
             CB_Account.Text = ""
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
     End Sub
 
@@ -153,7 +154,9 @@ Public Class Frm_Setup_Cards_Type
                 B_Update.Visible = False
             End If
 
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
 
     End Sub
@@ -177,9 +180,12 @@ Public Class Frm_Setup_Cards_Type
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            LocalizedMsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' The grid reloads and the fields clear even when the answer is No or the delete failed.
+        ' The grid reloads and the fields clear even when the answer is No.
         load_grid()
         T_Card_Type.Clear()
         T_Rate.Clear()
