@@ -76,10 +76,10 @@ Public Class Frm_Setup_Category
                 con.Close()
                 DG1.DataSource = dt1
                 Dim loyal_1 As String
-                ' The hidden DG1 grid holds the single count cell. "1" means an active category
-                ' with this name already exists.
+                ' The hidden DG1 grid holds the single count cell. Any count other than "0" means an
+                ' active category with this name already exists.
                 loyal_1 = DG1(0, 0).Value.ToString()
-                If loyal_1 = "1" Then
+                If loyal_1 <> "0" Then
                     LocalizedMsgBox("Category Already Exists!")
 
                 Else
@@ -101,7 +101,9 @@ Public Class Frm_Setup_Category
 
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -132,7 +134,9 @@ where ID= @ID"
                 B_Delete.Visible = False
                 B_Update.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -156,7 +160,9 @@ where ID= @ID"
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
 
         ' This runs whether or not the delete was confirmed or succeeded. Hiding the buttons
