@@ -65,7 +65,7 @@ Public Class Frm_Setup_Choice
                 ' holds it as text.
                 Dim f = DG1.Item(0, 0).Value.ToString
 
-                If f = "1" Then
+                If f <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("CHOICE Already Exists!")
                 Else
                     sql = "insert into Setup_CHOICE (Choice) values (@Choice)"
@@ -83,7 +83,9 @@ Public Class Frm_Setup_Choice
 
 
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -98,18 +100,27 @@ Public Class Frm_Setup_Choice
             Dim response As Object = Cls_Other_Functions.LocalizedMsgBox(CStr(questionText), CType(CInt(options), MsgBoxStyle), CStr(titleText))
 
             If response = MsgBoxResult.Yes Then
-                sql = "Update Setup_CHOICE set Choice=@NewChoice where Choice= @OldChoice"
-                cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@NewChoice", T_Choice.Text.ToString().ToUpper())
-                ' Column 0 is the designer's button column, so the bound CHOICE column is at index
-                ' 1. Every row with the old name is renamed.
-                cmd.Parameters.AddWithValue("@OldChoice", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                If T_Choice.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("CHOICE can not be Empty")
+                Else
+                    sql = "Update Setup_CHOICE set Choice=@NewChoice where Choice= @OldChoice and not exists (select ID from Setup_CHOICE where Choice=@NewChoice and Choice<>@OldChoice)"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@NewChoice", T_Choice.Text.ToString().ToUpper())
+                    ' Column 0 is the designer's button column, so the bound CHOICE column is at index
+                    ' 1. Every row with the old name is renamed.
+                    cmd.Parameters.AddWithValue("@OldChoice", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    con.Open()
+                    Dim n As Integer = cmd.ExecuteNonQuery()
+                    con.Close()
+                    If n = 0 Then
+                        Cls_Other_Functions.LocalizedMsgBox("CHOICE Already Exists!")
+                    End If
+                End If
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         ' Runs outside the Try, so the list reloads, the text box clears and both buttons hide
@@ -135,7 +146,9 @@ Public Class Frm_Setup_Choice
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         Call load_grid()
