@@ -22,9 +22,12 @@ Public Class Frm_Setup_Configure_Printers
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim dt As Data.DataTable = New Data.DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_DROP.DataSource = dt
         Try
             ' Columns are read by position, so they must stay in the select's order: orders_1,
@@ -43,8 +46,11 @@ Public Class Frm_Setup_Configure_Printers
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
     Sub Load_Printers()
@@ -70,8 +76,11 @@ Public Class Frm_Setup_Configure_Printers
             cmd.Parameters.AddWithValue("@cashier", CB_Cashier.Text.ToString())
             cmd.Parameters.AddWithValue("@counter", Frm_Main.Counter & "")
             con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             ' The running printer set changes only after the database update returns without
             ' error.
             Frm_Main.Printer_Orders_1 = CB_Orders_1.Text
