@@ -42,15 +42,20 @@ Public Class Frm_Setup_Display
             ' the select must keep Line1 to Line6 in order.
             DG1.DataSource = dt
 
-            ' If Display has no rows this throws, and the empty Catch leaves the boxes as they
-            ' were. A NULL column gives an empty string.
+            ' If Display has no rows this throws; the Catch reports it, leaves the boxes as they
+            ' were and turns off Save. A NULL column gives an empty string.
             T_Line1.Text = DG1.Item(0, 0).Value.ToString
             T_Line2.Text = DG1.Item(1, 0).Value.ToString
             T_Line3.Text = DG1.Item(2, 0).Value.ToString
             T_Line4.Text = DG1.Item(3, 0).Value.ToString
             T_Line5.Text = DG1.Item(4, 0).Value.ToString
             T_Line6.Text = DG1.Item(5, 0).Value.ToString
-        Catch
+            B_Save.Enabled = True
+        Catch ex As Exception
+            B_Save.Enabled = False
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -121,9 +126,15 @@ Public Class Frm_Setup_Display
             cmd.Parameters.AddWithValue("@Line4", T_Line4.Text)
             cmd.Parameters.AddWithValue("@Line5", T_Line5.Text)
             cmd.Parameters.AddWithValue("@Line6", T_Line6.Text)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+                Exit Sub
+            Finally
+                con.Close()
+            End Try
             Cls_Other_Functions.LocalizedMsgBox("Updated Sucessfully")
             Me.Close()
         End If
