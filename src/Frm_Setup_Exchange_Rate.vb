@@ -52,24 +52,27 @@ Public Class Frm_Setup_Exchange_Rate
             DG1.DataSource = T_G
             ' Columns are read by position from the first row, so they must follow the SELECT
             ' order: 0 sell, 1 buy, 2 EUR sell, 3 EUR buy, 4 gold. If the table has no rows this
-            ' throws, the error is swallowed, and the boxes stay empty.
+            ' throws, the error is shown, and the boxes stay empty.
             T_LBP_Selling.Text = DG1.Item(0, 0).Value.ToString
             T_LBP_Buying.Text = DG1.Item(1, 0).Value.ToString
             T_EUR_Selling.Text = DG1.Item(2, 0).Value.ToString
             T_EUR_Buying.Text = DG1.Item(3, 0).Value.ToString
             T_Gold_Ounce.Text = DG1.Item(4, 0).Value.ToString
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            ' The EUR and gold boxes are checked even when hidden, so saving only passes if the
-            ' load filled them.
+            ' The EUR boxes are checked even when hidden, so saving only passes if the
+            ' load filled them. The gold box is checked only when it is shown.
             If T_EUR_Buying.Text = "" Or T_EUR_Selling.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Euro Rate is Mandatory")
             ElseIf T_LBP_Buying.Text = "" Or T_LBP_Selling.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("LBP Rate is Mandatory")
-            ElseIf T_Gold_Ounce.Text = "" Then
+            ElseIf T_Gold_Ounce.Visible And T_Gold_Ounce.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Gold Ounce is Mandatory")
             Else
                 Dim msg_USD = "Are you sure you want to Update the Exchange Rate ?"
@@ -93,7 +96,10 @@ Public Class Frm_Setup_Exchange_Rate
                     Me.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         ' This runs after the Try on every click, whether validation failed, the user chose No, or
         ' the update threw, and also after Me.Close.
