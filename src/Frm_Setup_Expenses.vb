@@ -54,10 +54,10 @@ Public Class Frm_Setup_Expenses
                 adp.Fill(dT1)
                 con.Close()
                 DG1.DataSource = dT1
-                ' The count is read back through the hidden grid DG1, cell (0,0); only a value of
-                ' exactly "1" blocks the insert.
+                ' The count is read back through the hidden grid DG1, cell (0,0); any value other
+                ' than "0" blocks the insert.
                 Dim count As String = DG1.Item(0, 0).Value.ToString
-                If count = "1" Then
+                If count <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!")
                 Else
                     sql = "insert into Setup_Expense (Expense,Category) values (@Expense,@Category)"
@@ -72,7 +72,9 @@ Public Class Frm_Setup_Expenses
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -83,8 +85,8 @@ Public Class Frm_Setup_Expenses
 
             If dgRes = MsgBoxResult.Yes Then
                 ' Rows are matched on the old name from the selected row, so every row with that
-                ' name is changed.
-                sql = "Update Setup_Expense set Expense=@Expense, Category=@Category where Expense= @OldExpense"
+                ' name is changed, unless another entry already has the new name.
+                sql = "Update Setup_Expense set Expense=@Expense, Category=@Category where Expense= @OldExpense and not exists (select 1 from Setup_Expense where Expense=@Expense and Expense<>@OldExpense)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Expense", T_Expense.Text)
                 cmd.Parameters.AddWithValue("@Category", T_Category.Text)
@@ -92,10 +94,15 @@ Public Class Frm_Setup_Expenses
                 ' Category at index 2.
                 cmd.Parameters.AddWithValue("@OldExpense", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
+                Dim updated As Integer = cmd.ExecuteNonQuery()
                 con.Close()
+                If updated = 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!")
+                End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs even after No or an error, so the grid reloads and the edit buttons hide in
         ' every case.
@@ -116,7 +123,9 @@ Public Class Frm_Setup_Expenses
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
