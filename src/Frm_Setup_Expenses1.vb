@@ -55,7 +55,7 @@ Public Class Frm_Setup_Expenses1
                 DG1.DataSource = dt
                 ' The count comes back through the hidden grid DG1, read from its first cell.
                 Dim t1 As String = DG1.Item(0, 0).Value.ToString
-                If t1 = "1" Then
+                If t1 <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!")
                 Else
                     sql = "insert into Setup_Expense (Expense) values (@Expense)"
@@ -69,8 +69,9 @@ Public Class Frm_Setup_Expenses1
                     Call load_grid()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub B_Update_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Update.Click
@@ -80,18 +81,33 @@ Public Class Frm_Setup_Expenses1
             Dim ll As Object = "Confirm Update !"
             Dim result As Object = (Cls_Other_Functions.LocalizedMsgBox(mm, kk, ll))
             If result = MsgBoxResult.Yes Then
-                sql = "Update Setup_Expense set Expense=@NewExpense where Expense= @OldExpense"
+                sql = " select count(ID)FROM Setup_Expense where Expense=@Expense and Expense<>@OldExpense "
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@NewExpense", T_Expense.Text.ToString.ToUpper)
-                ' Index 1 is the EXPENSE data column, because the button column Column1 from the
-                ' designer takes index 0. Rows are matched by name, not ID, so every row with that
-                ' name is renamed.
+                cmd.Parameters.AddWithValue("@Expense", T_Expense.Text.ToString)
                 cmd.Parameters.AddWithValue("@OldExpense", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
+                Dim n As Integer = CInt(cmd.ExecuteScalar())
                 con.Close()
+                If T_Expense.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Expense can not be Empty")
+                ElseIf n > 0 Then
+                    Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!")
+                Else
+                    sql = "Update Setup_Expense set Expense=@NewExpense where Expense= @OldExpense"
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@NewExpense", T_Expense.Text.ToString.ToUpper)
+                    ' Index 1 is the EXPENSE data column, because the button column Column1 from the
+                    ' designer takes index 0. Rows are matched by name, not ID, so every row with that
+                    ' name is renamed.
+                    cmd.Parameters.AddWithValue("@OldExpense", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs even when the user declines or the update fails, so the buttons stay hidden
         ' until a row is picked again.
@@ -114,7 +130,9 @@ Public Class Frm_Setup_Expenses1
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
         Call load_grid()
         B_Delete.Visible = False
