@@ -398,9 +398,12 @@ Public Class Frm_Setup_Funds
                 cmd.Parameters.AddWithValue("@Cashier_Cheques", T_Cashier_Cheque_Balance.Text)
                 cmd.Parameters.AddWithValue("@Last_modified", Transfer_Date)
                 cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 ' Each transfer writes two statement rows. Priority 1 credits the giving side and
                 ' priority 2 debits the receiving side, each with its own before and after
@@ -449,7 +452,7 @@ Public Class Frm_Setup_Funds
                     cmd.ExecuteNonQuery()
                     con.Close()
                 ElseIf RB_Cashier_Safe_Cheque.Checked Then
-                    sql = " Insert Into Fund_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values (@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Cashier','Transfer Cashier to Safe',N'CHEQUES',@Notes,'1')"
+                    sql = " Insert Into Fund_Statement ( Name,Entry_date,Debit,Credit,balance_before,balance_after,Source,Action,Account,Notes,Priority) values ('SYSTEM',@Entry_date,'0',@Amount,@Balance_Before,@Balance_After,'Cashier','Transfer Cashier to Safe',N'CHEQUES',@Notes,'1')"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Entry_date", Transfer_Date)
                     cmd.Parameters.AddWithValue("@Amount", T_Transfer_Amount.Text)
@@ -549,9 +552,12 @@ Public Class Frm_Setup_Funds
                 cmd.Parameters.AddWithValue("@Cashier_Cheques", T_Cashier_Cheque_Balance.Text)
                 cmd.Parameters.AddWithValue("@Last_modified", Transfer_Date)
                 cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 ' One statement row only, always Source 'Safe' with priority 1. DR puts the amount
                 ' in Debit and CR puts it in Credit.
@@ -637,9 +643,12 @@ Public Class Frm_Setup_Funds
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance", A_Balance)
                 cmd.Parameters.AddWithValue("@ID", A_ID)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 ' The same account id fills S_ID, R_ID and A_ID.
                 sql = " Insert Into Bank_History ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) values (@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Transfer Cheque',@ID,@ID,@ID,@Notes)"
                 cmd = New SqlCommand(sql, con)
@@ -704,9 +713,12 @@ Public Class Frm_Setup_Funds
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Balance", A_Balance)
                 cmd.Parameters.AddWithValue("@ID", A_ID)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 sql = " Insert Into Bank_History ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) values (@Entry_date,@Amount,'0',@Balance_Before,@Balance_After,'Transfer Cash',@ID,@ID,@ID,@Notes)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Entry_date", Transfer_Date)
