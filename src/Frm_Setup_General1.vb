@@ -75,15 +75,18 @@ Public Class Frm_Setup_General1
             DG1.DataSource = dt
             Dim idx As String
             idx = DG1.Item(0, 0).Value.ToString
-            If (idx = "1") Then
+            If (idx <> "0") Then
                 LocalizedMsgBox("Item already Exists!")
             Else
                 sql = "insert into Setup_General1 (General) values (@General)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@General", T_General.Text)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 LocalizedMsgBox("Entry succeffuly Saved")
                 load_grid()
             End If
@@ -109,9 +112,11 @@ Public Class Frm_Setup_General1
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
-        ' Errors are swallowed above; the grid reloads and the buttons hide either way.
+        ' Errors are reported above; the grid reloads and the buttons hide either way.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
@@ -130,7 +135,9 @@ Public Class Frm_Setup_General1
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
