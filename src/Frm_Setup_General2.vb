@@ -79,10 +79,10 @@ Public Class Frm_Setup_General2
             con.Close()
             DG1.DataSource = dt
             Dim z As String
-            ' The hidden grid DG1 only holds the one-cell count result; a count of "1" means the
-            ' text is already stored.
+            ' The hidden grid DG1 only holds the one-cell count result; a count other than "0"
+            ' means the text is already stored.
             z = DG1.Item(0, 0).Value.ToString
-            If z = "1" Then
+            If z <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Item already Exists!")
                 Exit Sub
             Else
@@ -97,8 +97,9 @@ Public Class Frm_Setup_General2
                 load_grid()
             End If
 
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -124,8 +125,9 @@ Public Class Frm_Setup_General2
                 con.Close()
 
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         ' The reload also runs after No or a failed update, clearing the text box and hiding the
@@ -150,8 +152,9 @@ Public Class Frm_Setup_General2
                 con.Close()
 
             End If
-        Catch
-
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
