@@ -78,7 +78,7 @@ Public Class Frm_Setup_General3
             ' The hidden DG1 grid holds the one-cell count result, which is read back as text.
             Dim DATA As String = DG1.Item(0, 0).Value.ToString
 
-            If DATA = "1" Then LocalizedMsgBox("Item already Exists!") : Exit Sub
+            If DATA <> "0" Then LocalizedMsgBox("Item already Exists!") : Exit Sub
 
             sql = "insert into Setup_General3 (General) values (@General)"
             cmd = New SqlCommand(sql, con)
@@ -89,7 +89,10 @@ Public Class Frm_Setup_General3
             LocalizedMsgBox("Entry succeffuly Saved")
             load_grid()
 
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -113,7 +116,10 @@ Public Class Frm_Setup_General3
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         ' This runs even after No or a failed query. It also clears the text box, and Update and
         ' Delete stay hidden until a row is picked again.
@@ -133,7 +139,10 @@ Public Class Frm_Setup_General3
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            LocalizedMsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
 
         load_grid()
