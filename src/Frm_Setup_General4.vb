@@ -79,10 +79,10 @@ Public Class Frm_Setup_General4
             con.Close()
             DG1.DataSource = dt
             Dim al As String
-            ' The count comes back through the hidden grid DG1, and a count of 1 means the value
-            ' is already stored.
+            ' The count comes back through the hidden grid DG1, and a count other than 0 means the
+            ' value is already stored.
             al = DG1.Item(0, 0).Value.ToString
-            If al = "1" Then
+            If al <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Item already Exists!")
                 Exit Sub
             End If
@@ -94,7 +94,10 @@ Public Class Frm_Setup_General4
             con.Close()
             Cls_Other_Functions.LocalizedMsgBox("Entry succeffuly Saved")
             load_grid()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -120,7 +123,10 @@ Public Class Frm_Setup_General4
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         ' The grid reloads and the buttons hide even after a No answer or a failure, so a row must
         ' be picked again.
@@ -146,7 +152,10 @@ Public Class Frm_Setup_General4
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
 
         load_grid()
