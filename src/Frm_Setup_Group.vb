@@ -63,8 +63,8 @@ Public Class Frm_Setup_Group
         con.Close()
         DG1.DataSource = dt2
         Dim ck1 As String = DG1.Item(0, 0).Value.ToString
-        ' The add is refused only when the count reads exactly "1".
-        If ck1 = "1" Then
+        ' The add is refused whenever the count is not "0".
+        If Not ck1 = "0" Then
             Cls_Other_Functions.LocalizedMsgBox("Group Already Exists!")
             Exit Sub
         End If
@@ -87,6 +87,8 @@ Public Class Frm_Setup_Group
                 Cls_Other_Functions.LocalizedMsgBox("Group can not be Empty")
             ElseIf T_Discount.Text = "" Then
                 Cls_Other_Functions.LocalizedMsgBox("Discount can not be Empty")
+            ElseIf Group_Taken() Then
+                Cls_Other_Functions.LocalizedMsgBox("Group Already Exists!")
             Else
 
                 sql = "Update Setup_Group set Groups=@Groups,Discount=@Discount where ID=@ID"
@@ -126,12 +128,23 @@ Public Class Frm_Setup_Group
 
         End If
 
-        ' This runs even when the answer is No or a field is empty, so the edit boxes are cleared
-        ' and the buttons hidden either way.
+        ' This runs even when the answer is No, a field is empty or the name is taken, so the edit
+        ' boxes are cleared and the buttons hidden either way.
         load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False
     End Sub
+
+    ' Another live group already has the name being saved over the selected one.
+    Function Group_Taken() As Boolean
+        cmd = New SqlCommand("select count(ID) FROM Setup_Group where Groups=@Groups and delete_flag='0' and ID<>@ID", con)
+        cmd.Parameters.AddWithValue("@Groups", T_Group.Text)
+        cmd.Parameters.AddWithValue("@ID", DG.Item(2, DG.SelectedRows(0).Index).Value.ToString)
+        con.Open()
+        Dim dup As Integer = CInt(cmd.ExecuteScalar())
+        con.Close()
+        Return dup > 0
+    End Function
 
     Private Sub B_Delete_Click(sender As Object, e As EventArgs) Handles B_Delete.Click
         Try
@@ -146,7 +159,10 @@ Public Class Frm_Setup_Group
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            Cls_Other_Functions.LocalizedMsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         load_grid()
         B_Delete.Visible = False
@@ -183,9 +199,9 @@ Public Class Frm_Setup_Group
 
             If Char.IsNumber(e.KeyChar) Then
 
-                ' The key is checked as if added at the end: "10" then "5" gives 105 and is
-                ' refused, while "10" then "0" gives 100 and is accepted.
-                If CDbl(T_Discount.Text & e.KeyChar.ToString) <= 100 Then
+                ' The key is checked at the caret, in place of any selection: "10" then "5" at
+                ' the end gives 105 and is refused, while "10" then "0" gives 100 and is accepted.
+                If CDbl(T_Discount.Text.Remove(T_Discount.SelectionStart, T_Discount.SelectionLength).Insert(T_Discount.SelectionStart, e.KeyChar.ToString)) <= 100 Then
                     e.Handled = False
                 Else
                     e.Handled = True
