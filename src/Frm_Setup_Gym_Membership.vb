@@ -111,7 +111,7 @@ Public Class Frm_Setup_Gym_Membership
             Dim thecount As String
             ' The count comes back through the hidden grid DG1 and is read from its first cell.
             thecount = DG1.Item(0, 0).Value.ToString
-            If thecount = "1" Then
+            If thecount <> "0" Then
                 Cls_Other_Functions.LocalizedMsgBox("Membership Already Exists!")
             Else
                 If CB_Type.Text = "One Time" Then
@@ -203,7 +203,7 @@ Public Class Frm_Setup_Gym_Membership
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Membership", T_Membership.Text)
                     cmd.Parameters.AddWithValue("@Type", CB_Type.Text)
-                    cmd.Parameters.AddWithValue("@Period", T_Period.Text)
+                    cmd.Parameters.AddWithValue("@Period", If(CB_Type.Text = "One Time", "1", If(CB_Type.Text = "Full Month", "7", T_Period.Text)))
                     cmd.Parameters.AddWithValue("@Price", T_Price.Text)
                     cmd.Parameters.AddWithValue("@Month", T_Month.Text)
                     ' M_ID is Nothing until a grid row has been picked, so an empty string is sent
@@ -214,7 +214,10 @@ Public Class Frm_Setup_Gym_Membership
                     con.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         ' The grid is reloaded and the buttons are hidden whether the user answered No, the update
         ' ran, or it failed.
@@ -241,7 +244,10 @@ Public Class Frm_Setup_Gym_Membership
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            con.Close()
         End Try
         Load_Grid()
         B_Delete.Visible = False
