@@ -40,7 +40,7 @@ Public Class Frm_Setup_Header
         ' The order of columns here sets the grid column index read below: col1 is index 0 and
         ' Col7 is index 6. The query must return at least two rows, or reading grid row 1 throws
         ' out of Load.
-        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER "
+        sql = "Select col1,col2,col3,col4,col5, Col6, Col7 from RT_HEADER order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable()
@@ -93,6 +93,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         ' This runs whether the user answered Yes or No, and also after a discarded error. Every
         ' text box is reloaded from the table, so unsaved edits in other boxes are lost.
@@ -115,6 +116,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -135,6 +137,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -155,6 +158,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -175,6 +179,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -269,6 +274,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -289,6 +295,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -309,6 +316,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -329,6 +337,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -349,6 +358,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -399,6 +409,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -419,6 +430,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -439,6 +451,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
@@ -459,6 +472,7 @@ Public Class Frm_Setup_Header
             Else
             End If
         Catch
+            con.Close()
         End Try
         load_grid()
     End Sub
