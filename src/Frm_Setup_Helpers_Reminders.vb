@@ -73,11 +73,11 @@ Public Class Frm_Setup_Helpers_Reminders
 
                 DG1.DataSource = dt
                 Dim count As String
-                ' The count arrives as text through the hidden grid DG1, and only a value of "1"
-                ' stops the insert.
+                ' The count arrives as text through the hidden grid DG1, and any value other than
+                ' "0" stops the insert.
                 count = DG1(0, 0).Value.ToString
 
-                If count = "1" Then
+                If count <> "0" Then
 
                     Cls_Other_Functions.LocalizedMsgBox("SMS Type Already Exists!")
                     Exit Sub
@@ -90,16 +90,19 @@ Public Class Frm_Setup_Helpers_Reminders
                 cmd.Parameters.Add("@SMS_Body", SqlDbType.NVarChar).Value = T_SMS_Body.Text
 
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 Cls_Other_Functions.LocalizedMsgBox("Entry succeffuly Saved")
 
                 load_grid()
 
             End If
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -122,8 +125,11 @@ Public Class Frm_Setup_Helpers_Reminders
                 ' throws, and the empty Catch skips the update.
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG(1, DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
             End If
         Catch
@@ -150,10 +156,14 @@ Public Class Frm_Setup_Helpers_Reminders
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG(1, DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         load_grid()
 
