@@ -47,7 +47,7 @@ Public Class Frm_Setup_Items_Mapping
     ''' </summary>
     Sub Load_Grid_H()
 
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
@@ -258,9 +258,8 @@ Public Class Frm_Setup_Items_Mapping
         End If
         ' This turns the grid-relative row into the stored row number: row + 10 * (header column -
         ' 1) + 70 * (header row - 1). For example, row 4 on header column 3, header row 2 gives 4
-        ' + 20 + 70 = 94. T_ROW is overwritten in place, so it must be re-set by a cell click
-        ' before the next action.
-        T_ROW.Text = CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1))
+        ' + 20 + 70 = 94. T_ROW itself keeps the grid-relative row.
+        Dim r As String = CStr(CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1)))
         Dim idValue As String = T_D_ID.Text
         Dim typeValue As String = CStr(CInt(T_Header.Text) + (7 * ((CInt(T_Header_Row.Text)) - 1)))
         ' Grid column n maps to table column Cn. Any value outside 1-6 leaves sql as the previous
@@ -286,7 +285,7 @@ Public Class Frm_Setup_Items_Mapping
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@id", idValue)
-        cmd.Parameters.AddWithValue("@row", T_ROW.Text)
+        cmd.Parameters.AddWithValue("@row", r)
         cmd.Parameters.AddWithValue("@type", typeValue)
         con.Open()
         cmd.ExecuteNonQuery()
@@ -297,7 +296,7 @@ Public Class Frm_Setup_Items_Mapping
 
     Private Sub B_Update_Click(sender As Object, e As EventArgs) Handles B_Update.Click
 
-        T_ROW.Text = CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1))
+        Dim r As String = CStr(CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1)))
         Dim u As String = CInt(T_Header.Text) + (7 * ((CInt(T_Header_Row.Text)) - 1))
         If T_Column.Text = "1" Then
             sql = "update da_fast_sales set C1 = @id where row = @row and type = @type"
@@ -315,7 +314,7 @@ Public Class Frm_Setup_Items_Mapping
         End If
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@id", T_D_ID.Text)
-        cmd.Parameters.AddWithValue("@row", T_ROW.Text)
+        cmd.Parameters.AddWithValue("@row", r)
         cmd.Parameters.AddWithValue("@type", u)
         con.Open()
         cmd.ExecuteNonQuery()
@@ -324,7 +323,7 @@ Public Class Frm_Setup_Items_Mapping
         T_Description.Clear()
     End Sub
     Private Sub B_Delete_Click(sender As Object, e As EventArgs) Handles B_Delete.Click
-        T_ROW.Text = CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1))
+        Dim r As String = CStr(CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1)))
         Dim u As String = CInt(T_Header.Text) + (7 * ((CInt(T_Header_Row.Text)) - 1))
         If T_Column.Text = "1" Then
             ' Clearing writes 0 and does not delete the row, so the row keeps its position on the
@@ -343,7 +342,7 @@ Public Class Frm_Setup_Items_Mapping
 
         End If
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@row", T_ROW.Text)
+        cmd.Parameters.AddWithValue("@row", r)
         cmd.Parameters.AddWithValue("@type", u)
         con.Open()
         cmd.ExecuteNonQuery()
@@ -411,7 +410,7 @@ Public Class Frm_Setup_Items_Mapping
                 If T_Column.Text = "6" Then sql = " select c6 from da_fast_sales where row = @row and type = @type"
 
                 cmd = New SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@row", T_ROW.Text)
+                cmd.Parameters.AddWithValue("@row", CStr(CInt(T_ROW.Text) + (10 * (CInt(T_Header.Text) - 1)) + (70 * (CInt(T_Header_Row.Text) - 1))))
                 cmd.Parameters.AddWithValue("@type", CStr(CInt(T_Header.Text) + (7 * ((CInt(T_Header_Row.Text)) - 1))))
                 adp = New SqlDataAdapter(cmd)
                 Dim dt As New DataTable
