@@ -60,10 +60,10 @@ Public Class Frm_Setup_Lockers
         con.Close()
         DG1.DataSource = dt
 
-        ' The count comes back through the hidden DG1 grid; only the exact text "1" counts as a
+        ' The count comes back through the hidden DG1 grid; any count other than "0" counts as a
         ' duplicate.
         Dim Locker As String = DG1.Item(0, 0).Value.ToString()
-        If Locker = "1" Then
+        If Locker <> "0" Then
             Cls_Other_Functions.LocalizedMsgBox("Locker Already Exists!")
             Exit Sub
         Else
@@ -118,7 +118,9 @@ Public Class Frm_Setup_Lockers
                     con.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         ' Runs after a No, a failure or a success alike, so the selection always resets.
@@ -146,7 +148,9 @@ Public Class Frm_Setup_Lockers
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         load_grid()
@@ -186,7 +190,9 @@ Public Class Frm_Setup_Lockers
                     con.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         load_grid()
