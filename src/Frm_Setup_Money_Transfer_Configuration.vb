@@ -151,9 +151,12 @@ Public Class Frm_Setup_Money_Transfer_Configuration
             cmd.Parameters.Add("@Delete_Flag", SqlDbType.NVarChar).Value = "0"
             ' The user name is read from the login form's text box and stored in upper case.
             cmd.Parameters.Add("@Modified_By", SqlDbType.NVarChar).Value = Frm_Login.T_USER.Text.ToUpper
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
             Load_Grid()
         End If
     End Sub
@@ -173,6 +176,7 @@ Public Class Frm_Setup_Money_Transfer_Configuration
             ' then rejects.
             T_ID = dt3.Rows(0).ItemArray(0).ToString
         Catch ex As Exception
+            con.Close()
             T_ID = ""
         End Try
 
@@ -181,7 +185,7 @@ Public Class Frm_Setup_Money_Transfer_Configuration
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         ' The last grid row is the empty new-row placeholder, so clicks on it never open the
         ' delete prompt.
-        If DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
+        If e.ColumnIndex = 0 AndAlso DG.SelectedRows(0).Index <> DG.RowCount - 1 Then
             Dim msgboxstr = "Are you sure you want To Delete  ?"
             Dim msgboxbuttons = 276
             Dim msgboxtitle = "Confirm Delete !"
@@ -224,6 +228,7 @@ Public Class Frm_Setup_Money_Transfer_Configuration
             ' resolve to an ID.
             A_ID = dt3.Rows(0).ItemArray(0).ToString
         Catch ex As Exception
+            con.Close()
             A_ID = ""
         End Try
     End Sub
