@@ -27,9 +27,12 @@ Public Class Frm_Setup_Money_Transfer_Type
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Column 0 is the designer's button column, so the bound ID lands at 1 and Type at 2; ID
         ' is hidden.
@@ -68,22 +71,28 @@ Public Class Frm_Setup_Money_Transfer_Type
             adp = New SqlDataAdapter(cmd)
             Dim dt1 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dt1)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt1)
+            Finally
+                con.Close()
+            End Try
             ' The count comes back through the hidden DG1 grid and is read from its first cell.
             DG1.DataSource = dt1
             Dim Count_ItemName As String
             Count_ItemName = DG1.Item(0, 0).Value.ToString
-            If Count_ItemName = "1" Then
+            If Count_ItemName <> "0" Then
                 LocalizedMsgBox("Item already Exists!")
             Else
                 sql = "insert into Setup_Money_Transfer_Type (Type) values (@Type)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Type", T_General.Text)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 LocalizedMsgBox("Entry succeffuly Saved")
                 load_grid()
             End If
@@ -96,12 +105,30 @@ Public Class Frm_Setup_Money_Transfer_Type
 
 
     Private Sub B_Update_Click_1(sender As Object, e As EventArgs) Handles B_Update.Click
+        If T_General.Text = "" Then
+            LocalizedMsgBox("Type is mandatory")
+            Exit Sub
+        End If
         Try
             Dim result As Object = LocalizedMsgBox("Are you sure you want to Update the entry ?",
                                                              MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, _
                                                              "Confirm Update !")
             If result = vbYes Then
 
+                sql = " select count(ID) FROM Setup_Money_Transfer_Type where Type=@Type and ID<>@ID "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Type", T_General.Text)
+                cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                Dim dup As Integer
+                con.Open()
+                Try
+                    dup = CInt(cmd.ExecuteScalar())
+                Finally
+                    con.Close()
+                End Try
+                If dup > 0 Then
+                    LocalizedMsgBox("Item already Exists!")
+                Else
                 sql = "Update Setup_Money_Transfer_Type set Type=@Type
         where ID= @ID
          "
@@ -110,10 +137,15 @@ Public Class Frm_Setup_Money_Transfer_Type
                 ' The ID comes from the selected row's hidden column 1.
                 cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
+                End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' This runs even when the user answers No or the command throws. It clears the box, and
         ' hiding the buttons forces a fresh grid selection.
@@ -134,10 +166,14 @@ Public Class Frm_Setup_Money_Transfer_Type
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' Same reset as Update: reload and hide both buttons whatever the outcome.
         load_grid()
