@@ -66,7 +66,7 @@ Public Class Frm_Setup_Products
             ' value the query returns.
             Bank_Count = DG1.Item(0, 0).Value.ToString
 
-            If Bank_Count = "1" Then
+            If Bank_Count <> "0" Then
 
                 Cls_Other_Functions.LocalizedMsgBox("Product Already Exists!")
                 Return
@@ -83,6 +83,8 @@ Public Class Frm_Setup_Products
             Me.load_grid()
 
         Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -103,7 +105,8 @@ Public Class Frm_Setup_Products
                 con.Close()
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
         ' Runs even after a "No" answer or an error, and load_grid also clears the text box.
         Me.load_grid()
@@ -125,7 +128,8 @@ Public Class Frm_Setup_Products
                 con.Close()
             End If
         Catch ex As Exception
-
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message)
         End Try
         Me.load_grid()
         B_Delete.Visible = False
