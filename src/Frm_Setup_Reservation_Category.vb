@@ -54,7 +54,7 @@ Public Class Frm_Setup_Reservation_Category
             ' The hidden DG1 grid holds the single count value at row 0, column 0.
             count = DG1.Item(0, 0).Value.ToString
 
-            If count = "1" Then
+            If count <> "0" Then
                 LocalizedMsgBox("Category Already Exists!")
                 Exit Sub
             End If
@@ -67,7 +67,9 @@ Public Class Frm_Setup_Reservation_Category
 
             load_grid()
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
 
 
@@ -85,6 +87,14 @@ Public Class Frm_Setup_Reservation_Category
             '****************CONFIRM UPDATE
             Select Case LocalizedMsgBox("Are you sure you want to Update the Category Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Update !")
                 Case MsgBoxResult.Yes
+                    sql = " select count(ID) FROM Setup_Reservation_Category where  Category=@Category and Category<>@OldCategory "
+                    cmd = New SqlCommand(sql, con) : cmd.Parameters.AddWithValue("@Category", T_Category.Text.ToString)
+                    cmd.Parameters.AddWithValue("@OldCategory", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    con.Open() : Dim existing As Integer = CInt(cmd.ExecuteScalar()) : con.Close()
+                    If existing > 0 Then
+                        LocalizedMsgBox("Category Already Exists!")
+                        Exit Sub
+                    End If
                     sql = "Update Setup_Reservation_Category set  Category=@NewCategory where  Category= @OldCategory"
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@NewCategory", T_Category.Text.ToString)
@@ -100,7 +110,9 @@ Public Class Frm_Setup_Reservation_Category
             B_Delete.Visible = False
             ' Hiding the buttons forces a fresh row click before the next update or delete.
             B_Update.Visible = False
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
 
     End Sub
@@ -116,7 +128,9 @@ Public Class Frm_Setup_Reservation_Category
                     cmd.Parameters.AddWithValue("@Category", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                     con.Open() : cmd.ExecuteNonQuery() : con.Close()
             End Select
-        Catch
+        Catch ex As Exception
+            con.Close()
+            LocalizedMsgBox(ex.Message)
         End Try
 
         ' This runs outside the Try, so the grid reloads and the buttons hide even when the delete
