@@ -95,9 +95,14 @@ Public Class Frm_Setup_Reservation_Item
             cmd.Parameters.AddWithValue("@Modified_by", Frm_Login.T_USER.Text.ToUpper)
             ' Stored as text in the current culture's date format.
             cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now()))
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                con.Close()
+            End Try
             Load_Details()
         End If
     End Sub
@@ -121,10 +126,11 @@ Public Class Frm_Setup_Reservation_Item
 
     ''' <summary>
     ''' This also runs when a grid click fills the box. If the lookup fails, the error is swallowed
-    ''' and CT_ID keeps its previous value.
+    ''' and CT_ID is left empty.
     ''' </summary>
     Private Sub CB_Category_TextChanged(sender As Object, e As EventArgs) Handles CB_Category.TextChanged
 
+        CT_ID = Nothing
         Try
             sql = "Select ID from Setup_Reservation_Category where category=@Category "
             cmd = New SqlCommand(sql, con)
@@ -165,9 +171,8 @@ Public Class Frm_Setup_Reservation_Item
                     cmd.Parameters.AddWithValue("@CT_ID", CT_ID)
                     cmd.Parameters.AddWithValue("@Item", T_Description.Text)
                     cmd.Parameters.AddWithValue("@Price", T_Price.Text)
-                    ' The key comes from the row selected now, not from the ID saved when the row
-                    ' was clicked.
-                    cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    ' The key is the ID saved when the row was clicked.
+                    cmd.Parameters.AddWithValue("@ID", ID)
                     con.Open()
                     cmd.ExecuteNonQuery()
                     con.Close()
@@ -181,7 +186,9 @@ Public Class Frm_Setup_Reservation_Item
                 B_Update.Visible = False
 
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -203,7 +210,9 @@ Public Class Frm_Setup_Reservation_Item
                 con.Close()
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs after the Try, so the grid reloads even when the delete fails.
         Load_Details()
