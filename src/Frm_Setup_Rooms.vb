@@ -35,7 +35,7 @@ Public Class Frm_Setup_Rooms
                 DG1.DataSource = dt
                 ' The count comes back as a single cell, read through the hidden DG1 grid.
                 Dim n As String = DG1.Item(0, 0).Value.ToString
-                If n = "1" Then
+                If n <> "0" Then
                     LocalizedMsgBox("Room Already Exists!")
                 Else
 
@@ -54,7 +54,9 @@ Public Class Frm_Setup_Rooms
 
 
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -80,7 +82,9 @@ Public Class Frm_Setup_Rooms
                     con.Close()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' Runs even when the update was declined or failed, so the grid always reloads and the
         ' edit buttons always hide.
@@ -107,7 +111,9 @@ Public Class Frm_Setup_Rooms
                 con.Close()
 
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' As with update, this runs whether or not the delete went through.
         load_grid()
