@@ -140,6 +140,13 @@ Public Class Frm_Setup_Services
     ''' display.
     ''' </summary>
     Public Sub Load_Grid()
+        For Each r As DataGridViewRow In DG_Menu.Rows
+            If Not r.IsNewRow Then
+                For Each c As DataGridViewCell In r.Cells
+                    If TypeOf c.Value Is Image Then CType(c.Value, Image).Dispose()
+                Next
+            End If
+        Next
         DG_Menu.Columns.Clear()
         Try
             If Col1 = "Image" Then DG_Menu.Columns.RemoveAt(0)
@@ -180,8 +187,8 @@ Public Class Frm_Setup_Services
         adp.Fill(dt1)
         con.Close()
         ' Only the first row of Setup_Services_Columns is read. With no row, every tile column
-        ' shows text. Comparisons are exact: the swap below runs only for "Image", while the loop
-        ' treats anything but "Text" as a picture.
+        ' shows text. Comparisons are exact: the swap below runs only for "Image", and the loop
+        ' likewise treats only "Image" as a picture.
         If dt1.Rows.Count > 0 Then
             Col1 = dt1.Rows(0).ItemArray(0).ToString
             Col2 = dt1.Rows(0).ItemArray(1).ToString
@@ -300,17 +307,17 @@ Public Class Frm_Setup_Services
         DG_Menu.Columns(28).Visible = False
         DG_Menu.Columns(29).Visible = False
 
-        ' Clears the default first-cell selection so no tile looks chosen after loading.
-        DG_Menu.SelectedCells(0).Selected = False
+        ' Clears the default first-cell selection so no tile looks chosen after loading. A page
+        ' with no tiles has no cell to clear.
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
 
         Dim I As Int16
-        ' This assumes the query returned at least ten rows. With fewer, Rows(I) throws and the
-        ' rest of Load_Grid is skipped.
-        For I = 0 To 9
+        ' Styles at most the first ten rows the query returned.
+        For I = 0 To CShort(Min(9, dt.Rows.Count - 1))
 
             DG_Menu.Rows(I).Height = CInt(System.Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Height"))
 
-            If Col1 = "Text" Then
+            If Col1 <> "Image" Then
                 DG_Menu.Item(0, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(6, I).Value.ToString)
                 DG_Menu.Item(0, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(7, I).Value.ToString)
             Else
@@ -320,7 +327,7 @@ Public Class Frm_Setup_Services
             End If
 
             '___________________________________________________________________________________________________________________________________
-            If Col2 = "Text" Then
+            If Col2 <> "Image" Then
                 DG_Menu.Item(1, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(8, I).Value.ToString)
                 DG_Menu.Item(1, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(9, I).Value.ToString)
             Else
@@ -331,7 +338,7 @@ Public Class Frm_Setup_Services
             End If
 
             '___________________________________________________________________________________________________________________________________
-            If Col3 = "Text" Then
+            If Col3 <> "Image" Then
                 DG_Menu.Item(2, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(10, I).Value.ToString)
                 DG_Menu.Item(2, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(11, I).Value.ToString)
             Else
@@ -340,7 +347,7 @@ Public Class Frm_Setup_Services
                 CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
             End If
             '___________________________________________________________________________________________________________________________________
-            If Col4 = "Text" Then
+            If Col4 <> "Image" Then
                 DG_Menu.Item(3, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(12, I).Value.ToString)
                 DG_Menu.Item(3, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(13, I).Value.ToString)
             Else
@@ -348,7 +355,7 @@ Public Class Frm_Setup_Services
                 CType(DG_Menu.Columns(3), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
             End If
             '___________________________________________________________________________________________________________________________________
-            If Col5 = "Text" Then
+            If Col5 <> "Image" Then
                 DG_Menu.Item(4, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(14, I).Value.ToString)
                 DG_Menu.Item(4, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(15, I).Value.ToString)
             Else
@@ -356,7 +363,7 @@ Public Class Frm_Setup_Services
                 CType(DG_Menu.Columns(4), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
             End If
             '___________________________________________________________________________________________________________________________________
-            If Col6 = "Text" Then
+            If Col6 <> "Image" Then
                 DG_Menu.Item(5, I).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(16, I).Value.ToString)
                 DG_Menu.Item(5, I).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(17, I).Value.ToString)
             Else
