@@ -47,9 +47,12 @@ Public Class Frm_Setup_Services_List_Of_Services
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         With DG
             .EditMode = DataGridViewEditMode.EditOnEnter
