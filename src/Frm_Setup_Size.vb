@@ -20,9 +20,12 @@ Public Class Frm_Setup_Size
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt
         ' Every reload empties the size box, so add, update and delete leave it blank.
         T_Size.Clear()
@@ -46,10 +49,10 @@ Public Class Frm_Setup_Size
                 con.Close()
                 DG1.DataSource = dt
                 Dim ll As String
-                ' The hidden DG1 grid receives the count, so cell (0, 0) holds it. Only a count of
-                ' exactly "1" is reported as existing.
+                ' The hidden DG1 grid receives the count, so cell (0, 0) holds it. Any count other
+                ' than "0" is reported as existing.
                 ll = DG1(0, 0).Value.ToString
-                If ll = "1" Then
+                If ll <> "0" Then
                     Cls_Other_Functions.LocalizedMsgBox("Size Already Exists!")
                 Else
                     sql = "insert into Setup_Size (Item_Size) values (@Item_Size)"
@@ -64,6 +67,8 @@ Public Class Frm_Setup_Size
                 End If
             End If
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -87,6 +92,8 @@ Public Class Frm_Setup_Size
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This sits outside the Try, so the grid reloads and the buttons hide even after No or an
         ' error.
@@ -112,6 +119,8 @@ Public Class Frm_Setup_Size
                 con.Close()
             End If
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
