@@ -92,9 +92,9 @@ Public Class Frm_Setup_Therapists_Services_Mapping
         adp.Fill(dt)
         con.Close()
         DG_Drop.DataSource = dt
-        ' With no matching active therapist, row 0 is the blank new row and reading its value
-        ' throws.
-        Therapist_Id = DG_Drop.Item(0, 0).Value.ToString
+        ' With no matching active therapist, row 0 is the blank new row, so the id is cleared
+        ' instead.
+        If dt.Rows.Count > 0 Then Therapist_Id = DG_Drop.Item(0, 0).Value.ToString Else Therapist_Id = ""
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
@@ -185,7 +185,7 @@ Public Class Frm_Setup_Therapists_Services_Mapping
                 ElseIf Therapist_Id = "" Then
                     Cls_Other_Functions.LocalizedMsgBox("Therapsit is mandatory")
                 Else
-                    sql = " select count(id) FROM Setup_Therapists_Services  where delete_flag ='0' and S_ID=@S_ID and TH_ID=@TH_ID and ID= @ID "
+                    sql = " select count(id) FROM Setup_Therapists_Services  where delete_flag ='0' and S_ID=@S_ID and TH_ID=@TH_ID and ID<> @ID "
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@S_ID", Service_ID)
                     cmd.Parameters.AddWithValue("@TH_ID", Therapist_Id)
@@ -197,7 +197,7 @@ Public Class Frm_Setup_Therapists_Services_Mapping
                     adp.Fill(dt)
                     con.Close()
                     DG_Drop.DataSource = dt
-                    If DG_Drop.Item(0, 0).Value > 1 Then
+                    If DG_Drop.Item(0, 0).Value > 0 Then
                         Cls_Other_Functions.LocalizedMsgBox("New Combination Already exist")
                     Else
                         sql = "Update Setup_Therapists_Services set S_ID=@S_ID,TH_ID=@TH_ID  where ID= @ID"
@@ -263,6 +263,6 @@ Public Class Frm_Setup_Therapists_Services_Mapping
         adp.Fill(dt)
         con.Close()
         DG_Drop.DataSource = dt
-        Service_ID = DG_Drop.Item(0, 0).Value.ToString
+        If dt.Rows.Count > 0 Then Service_ID = DG_Drop.Item(0, 0).Value.ToString Else Service_ID = ""
     End Sub
 End Class
