@@ -167,7 +167,7 @@ Public Class Frm_lookUp_Invoice
 
             ' Details join to orders on O_Date, and a row is returned for each matching detail
             ' line.
-            sql = " select I_ID as [INVOICE#],OD.O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Subtotal,Discount,Total,Email,o.O_ID,o.Operation_Day,o.Operation_Day_Order_Id,O.shift_Id" &
+            sql = " select I_ID as [INVOICE#],OD.O_Date as [DATE],c.Name as [CLIENT],C.id,C.Mobile,C.address,account_balance,Subtotal,Discount,Total,Email,o.O_ID,o.Operation_Day,o.Operation_Day_Order_Id,O.shift_Id,Prefix" &
                    " from Clients c, Order_Main O, Order_Details OD, Stock S" &
                    " where S.id=od.Item_id and s.Barcode =@Barcode and od.Type='STOCK' " &
                    " and C.ID = o.C_ID and od.O_Date=o.O_Date and (c.name like '%' + @Client + '%' or c.mobile like '%' + @Client + '%' )" &
@@ -195,9 +195,12 @@ Public Class Frm_lookUp_Invoice
         Dim Tbl As New DataTable
         ' Fill leaves an already-open connection open, so it is closed explicitly.
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(Tbl)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(Tbl)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = Tbl
 
