@@ -27,9 +27,12 @@ Public Class Setup_Add_White_List
         adp = New SqlDataAdapter(cmd)
         Dim dt0 As New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt0)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt0)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = dt0
         T_Client_Name.Clear()
         ' Clearing the selection after every reload means a client must be picked again before the
@@ -74,7 +77,7 @@ Public Class Setup_Add_White_List
 
     Private Sub DG_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellContentClick
         ' The last grid row is the blank new-row placeholder, so clicks on it are ignored.
-        If DG.SelectedRows(0).Index = DG.RowCount - 1 Then
+        If e.ColumnIndex <> 0 OrElse e.RowIndex < 0 OrElse e.RowIndex = DG.RowCount - 1 Then
             Exit Sub
         End If
 
@@ -86,7 +89,7 @@ Public Class Setup_Add_White_List
             cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now))
             ' Column 0 is the DELETE button column from the designer, so the bound ID column lands
             ' at index 1.
-            cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+            cmd.Parameters.AddWithValue("@ID", DG.Item(1, e.RowIndex).Value.ToString)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
