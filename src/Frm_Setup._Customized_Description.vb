@@ -87,7 +87,7 @@ Public Class Frm_Setup_Customized_Customized_Description
                 Dim exst As String = DG1.Item(0, 0).Value.ToString
 
 
-                If exst = "1" Then
+                If exst <> "0" Then
                     LocalizedMsgBox("Customized_Description Already Exists!")
 
                 Else
