@@ -129,7 +129,7 @@ Public Class Frm_Setup_Therapist
         ' The count comes back through the hidden DG1 grid, in its first cell.
         Dim Therapist_Count As String = DG1.Item(0, 0).Value.ToString
 
-        If Therapist_Count = "1" Then
+        If Therapist_Count <> "0" Then
             Call LocalizedMsgBox("Therapist Already Exists!")
             Exit Sub
         End If
