@@ -744,6 +744,38 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K19_AppointmentColumns_AnUnsetColumnKeepsTheNextTherapistInItsColumn()
+        Dim m = Main()
+        Dim before = CDec(If(Db.Scalar("select isnull(max(ID),0) from RT_Appointment_Columns"), 0))
+        Dim current = Db.Query("select ID,end_date from RT_Appointment_Columns where getdate() between start_date and end_date")
+        Dim t2 = Unique("Th2")
+        Exec("insert into Setup_Therapists (Therapist,delete_flag,Show_Flag,Order_Flag) values (@p0,'0','1',2)", t2)
+        Dim id2 = CDec(Db.Scalar("select max(ID) from Setup_Therapists where Therapist=@p0", t2))
+        Try
+            ' The mapping in force since 1900: column 1 unset ("0"), therapist 2 in column 2.
+            Exec("update RT_Appointment_Columns set end_date=@p0 where getdate() between start_date and end_date", Today.AddDays(-1))
+            Exec("insert into RT_Appointment_Columns (col1,Col2,start_date,end_date) values ('0',@p0,'1900-01-01','2900-01-01')", id2.ToString)
+            Dim old = CDec(Db.Scalar("select max(ID) from RT_Appointment_Columns"))
+            Dim f = Open(m.AppointmentColumnsToolStripMenuItem1, Function() Forms.Frm_Setup_Appointment_Headers)
+            Assert.Equal("", f.T_Col1.Text)
+            Assert.Equal(t2, f.T_Col2.Text)
+            ' Saved today, the old row ends yesterday and today's row keeps therapist 2 in column 2.
+            Assert.Contains("Appointment Headers successfully Saved", Ui.Click(f.Button6))
+            Assert.Equal(Today.AddDays(-1), CDate(Db.Scalar("select end_date from RT_Appointment_Columns where ID=@p0", old)))
+            Dim row = Db.Query("select col1,col2 from RT_Appointment_Columns where getdate() between start_date and end_date").Rows(0)
+            Assert.Equal(0D, CDec(row(0))) : Assert.Equal(id2, CDec(row(1)))
+        Finally
+            For Each openForm In Application.OpenForms.OfType(Of POS.Frm_Setup_Appointment_Headers).ToList()
+                CloseForm(openForm)
+            Next
+            Exec("delete from RT_Appointment_Columns where ID>@p0", before)
+            For Each r As DataRow In current.Rows
+                Exec("update RT_Appointment_Columns set end_date=@p0 where ID=@p1", r(1), r(0))
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub K20_ReservationCategoriesAndItems()
         Dim m = Main()
         Dim c = Open(m.CategoryToolStripMenuItem, Function() Forms.Frm_Setup_Reservation_Category)
