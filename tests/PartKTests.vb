@@ -188,6 +188,27 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K2_ExchangeRates_AreSaved_WhenTheHiddenGoldBoxIsEmpty()
+        Dim before = Db.Query("select LBP_RATE_SELL,Gold_Ounce from Exchange_Rate").Rows(0)
+        Dim restore = ChangeSettings("Gold Item", "False")
+        Dim f As POS.Frm_Setup_Exchange_Rate = Nothing
+        Try
+            Exec("update Exchange_Rate set Gold_Ounce=''")
+            Dim m = Main()
+            f = Open(m.MI_Setup_Exchange_Rate, Function() Forms.Frm_Setup_Exchange_Rate)
+            f.T_LBP_Selling.Text = "89600"
+            Assert.Contains("Updated Sucessfully", Ui.Click(f.Button1))
+            Assert.Equal(89600D, CDec(Db.Scalar("select LBP_RATE_SELL from Exchange_Rate")))
+            Assert.Equal(89600.0, m.LBP_RATE_SELL)
+        Finally
+            restore()
+            If f IsNot Nothing AndAlso f.Visible Then CloseForm(f)
+            Exec("update Exchange_Rate set LBP_RATE_SELL=@p0,Gold_Ounce=@p1", before(0), before(1))
+            Ui.CloseMain()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub K3_CardTypes_AreLinkedToTheirAccount_AndUpdatedAndDeleted()
         Dim m = Main()
         Dim acc = Unique("Acc")
@@ -322,6 +343,21 @@ Public Class PartKTests
         OneFieldList(br, br.T_Brands, br.Button1, br.B_Update, br.B_Delete, br.DG, "Setup_Brands", "Brand", "Brands can not be Empty", "Brand Already Exists!")
         Dim ch = Open(m.MI_Stock_Choice1, Function() Forms.Frm_Setup_Choice)
         OneFieldList(ch, ch.T_Choice, ch.Button1, ch.B_Update, ch.B_Delete, ch.DG, "Setup_CHOICE", "Choice", "CHOICE can not be Empty", "CHOICE Already Exists!")
+    End Sub
+
+    <Fact>
+    Public Sub K6_Choice_IsNotRenamedToAnotherExistingChoice()
+        Dim m = Main()
+        Dim f = Open(m.MI_Stock_Choice1, Function() Forms.Frm_Setup_Choice)
+        Dim a = Unique("A"), b = Unique("B")
+        f.T_Choice.Text = a : Ui.Click(f.Button1)
+        f.T_Choice.Text = b : Ui.Click(f.Button1)
+        Pick(f.DG, 1, a)
+        f.T_Choice.Text = b
+        Assert.Contains("CHOICE Already Exists!", Ui.Click(f.B_Update))
+        Assert.Equal(1, Count("select count(*) from Setup_CHOICE where Choice=@p0", a))
+        Assert.Equal(1, Count("select count(*) from Setup_CHOICE where Choice=@p0", b))
+        CloseForm(f)
     End Sub
 
     <Fact>
