@@ -361,6 +361,29 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K6_General1_ANameStoredTwiceIsNotAddedAgain_AndAFailedRenameLeavesTheListWorking()
+        Dim m = Main()
+        Dim f = Open(m.MI_Stock_General1, Function() Forms.Frm_Setup_General1)
+        Dim a = Unique("A"), b = Unique("B")
+        f.T_General.Text = a : Ui.Click(f.B_Add)
+        f.T_General.Text = b : Ui.Click(f.B_Add)
+        ' A rename is not checked for duplicates, so a is then stored twice.
+        Pick(f.DG, 1, b)
+        f.T_General.Text = a : Ui.Click(f.B_Update)
+        f.T_General.Text = a
+        Assert.Contains("Item already Exists!", Ui.Click(f.B_Add))
+        Assert.Equal(2, Count("select count(*) from Setup_General1 where General=@p0", a))
+        ' A name longer than the column (50) fails in the database; the list must go on working.
+        Pick(f.DG, 1, a)
+        f.T_General.Text = a & New String("X"c, 50)
+        Ui.Click(f.B_Update)
+        Assert.Equal(2, Count("select count(*) from Setup_General1 where General=@p0", a))
+        f.T_General.Text = b
+        Assert.Contains("Entry succeffuly Saved", Ui.Click(f.B_Add))
+        CloseForm(f)
+    End Sub
+
+    <Fact>
     Public Sub K7_BarcodePrefix_IsSaved_AndAnEmptyPrefixIsRefused()
         Dim m = Main()
         Dim f = Open(m.BarcodePrefixToolStripMenuItem, Function() Forms.Frm_Setup_Barcode_Prefix)
