@@ -437,7 +437,7 @@ Partial Public Class Frm_Operations_Quotation_Order
     ''' font and row styling.
     ''' </summary>
     Public Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim Ds As DataTable = New DataTable
