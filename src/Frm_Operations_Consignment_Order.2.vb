@@ -412,7 +412,7 @@ Partial Public Class Frm_Operations_Consignment_Order
     ''' </summary>
     Sub Load_Grid_H()
 
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
 
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
