@@ -115,7 +115,7 @@ Partial Public Class Frm_Operations_New
     ''' columns: columns 0-6 get a width of 120 and column 7 is hidden.
     ''' </summary>
     Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt As New DataTable
