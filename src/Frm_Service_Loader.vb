@@ -31,7 +31,7 @@ Public Class Frm_Service_Loader
     End Sub
 
     Public Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlClient.SqlCommand(sql, con)
         adp = New SqlClient.SqlDataAdapter(cmd)
         Dim rds As New DataTable
