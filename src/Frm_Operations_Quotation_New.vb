@@ -633,7 +633,7 @@ Public Class Frm_Operations_Quotation_New
     ''' column 7 is hidden. Styling covers three rows; fewer rows end it through the Catch.
     ''' </summary>
     Sub Load_Grid_H()
-        sql = " SELECT * FROM RT_HEADER RT "
+        sql = " SELECT * FROM RT_HEADER RT order by row "
         cmd = New SqlCommand(sql, con)
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
