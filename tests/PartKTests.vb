@@ -153,6 +153,23 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K1_Groups_ARenameToAnotherGroupsName_IsRefused()
+        Dim m = Main()
+        Dim f = Open(m.GroupsToolStripMenuItem, Function() Forms.Frm_Setup_Group)
+        Dim a = Unique("GA"), b = Unique("GB")
+        Exec("insert into Setup_Group (Groups,Discount,Delete_Flag) values (@p0,'10','0')", a)
+        Exec("insert into Setup_Group (Groups,Discount,Delete_Flag) values (@p0,'20','0')", b)
+        Exec("insert into Clients (Name,Groups,Fidelity_Discount,Delete_Flag) values (@p0,@p1,'20','0')", b & "client", b)
+        Ui.Run(Sub() f.load_grid())
+        Pick(f.DG, 1, a)
+        f.T_Group.Text = b
+        Assert.Contains("Group Already Exists!", Ui.Click(f.B_Update))
+        Assert.Equal(1, Count("select count(*) from Setup_Group where Groups=@p0 and Delete_Flag='0'", b))
+        Assert.Equal("20", Db.Scalar("select Fidelity_Discount from Clients where Name=@p0", b & "client").ToString.Trim)
+        CloseForm(f)
+    End Sub
+
+    <Fact>
     Public Sub K2_ExchangeRates_AreSavedAfterConfirmation_AndAnEmptyRateIsRefused()
         Dim before = Db.Query("select LBP_RATE_SELL,LBP_RATE_BUY,EUR_RATE_SELL,EUR_RATE_BUY,Gold_Ounce from Exchange_Rate").Rows(0)
         Try
