@@ -546,6 +546,24 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K11_ServiceHeaders_ShowEachRowInItsOwnBoxes_WhateverTheStoredOrder()
+        EnsureTiles()
+        Dim h = Unique("ROW").ToUpper
+        Exec("update RT_HEADER set COL1=@p0 where row=1", h)
+        ' Row 1 is stored again after row 2 (a copy as row 0, the old one deleted, the copy renumbered).
+        Dim moveToEnd = Sub(r As Integer) Exec("insert into RT_HEADER (COL1,COL2,COL3,COL4,COL5,COL6,COL7,row) select COL1,COL2,COL3,COL4,COL5,COL6,COL7,0 from RT_HEADER where row=@p0; delete from RT_HEADER where row=@p0; update RT_HEADER set row=@p0 where row=0", r)
+        moveToEnd(1)
+        Try
+            Dim f = Open(Main().HeaderOfServicesToolStripMenuItem, Function() Forms.Frm_Setup_Header)
+            Assert.Equal(h, f.T_Col1.Text)
+            Assert.NotEqual(h, f.T_Col6.Text)
+            CloseForm(f)
+        Finally
+            moveToEnd(2)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub K12_ServiceColumns_SwitchBetweenTextAndImage()
         EnsureTiles()
         Dim m = Main()
