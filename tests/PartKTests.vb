@@ -911,6 +911,38 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K20_ReservationUpdates_KeepNamesUniqueAndTheItemShown()
+        Dim m = Main()
+        Dim c = Open(m.CategoryToolStripMenuItem, Function() Forms.Frm_Setup_Reservation_Category)
+        Dim cat = Unique("TABLES"), other = Unique("CHAIRS")
+        c.T_Category.Text = cat : Ui.Click(c.Button1)
+        c.T_Category.Text = other : Ui.Click(c.Button1)
+        ' Renaming a category to one that exists is refused, as Add refuses it.
+        Pick(c.DG, 1, other)
+        c.T_Category.Text = cat
+        Assert.Contains("Category Already Exists!", Ui.Click(c.B_Update))
+        Assert.Equal(1, Count("select count(*) from Setup_Reservation_Category where Category=@p0", cat))
+        CloseForm(c)
+
+        Dim catId = CDec(Db.Scalar("select ID from Setup_Reservation_Category where Category=@p0", cat))
+        Exec("insert into Reservation_Items (CT_ID,Item,Price,Delete_Flag,Status) values (@p0,'T1',25,'0','Free')", catId)
+        Exec("insert into Reservation_Items (CT_ID,Item,Price,Delete_Flag,Status) values (@p0,'T2',30,'0','Free')", catId)
+        Dim t1 = CDec(Db.Scalar("select ID from Reservation_Items where CT_ID=@p0 and Item='T1'", catId))
+        Dim t2 = CDec(Db.Scalar("select ID from Reservation_Items where CT_ID=@p0 and Item='T2'", catId))
+        Dim f = Open(m.ItemsToolStripMenuItem, Function() Forms.Frm_Setup_Reservation_Item)
+        Pick(f.DG, 1, t1.ToString)
+        ' The arrow keys move the grid's selection to T2 while T1 stays in the edit fields.
+        Dim r = RowOf(f.DG, 1, t2.ToString)
+        f.DG.ClearSelection() : f.DG.CurrentCell = r.Cells(3) : r.Selected = True
+        f.T_Price.Text = "27"
+        Ui.Click(f.B_Update)
+        Assert.Equal(27D, CDec(Db.Scalar("select Price from Reservation_Items where ID=@p0", t1)))
+        Assert.Equal(30D, CDec(Db.Scalar("select Price from Reservation_Items where ID=@p0", t2)))
+        Assert.Equal("T2", Db.Scalar("select Item from Reservation_Items where ID=@p0", t2).ToString.Trim)
+        CloseForm(f)
+    End Sub
+
+    <Fact>
     Public Sub K21_RepairProductsAndServiceTypes()
         Dim m = Main()
         Dim p = Open(m.ProductsToolStripMenuItem, Function() Forms.Frm_Setup_Products)
