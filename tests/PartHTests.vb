@@ -127,6 +127,28 @@ Public Class PartHTests
         CloseForm(cfg)
     End Sub
 
+    <Fact>
+    Public Sub H4_Type_Update_Refuses_An_Existing_Type()
+        Dim main = Ui.OpenMain()
+        Dim t1 = Unique("WU"), t2 = Unique("MG")
+        AddType(main, t1) : AddType(main, t2)
+        Dim f = Forms.Frm_Setup_Money_Transfer_Type
+        Dim pick = Sub(t As String)
+                       Dim r = Enumerable.Range(0, f.DG.RowCount - 1).First(Function(i) f.DG(2, i).Value.ToString() = t)
+                       f.DG.ClearSelection() : f.DG.CurrentCell = f.DG(2, r) : f.DG.Rows(r).Selected = True
+                       Ui.Run(Sub() Ui.Raise(f, "DG_CellContentClick_1", f.DG, New DataGridViewCellEventArgs(0, r)))
+                   End Sub
+        pick(t2)
+        f.T_General.Text = t1
+        Assert.Contains("Item already Exists!", Ui.Click(f.B_Update))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Setup_Money_Transfer_Type where Type=@p0", t1)))
+        pick(t2)
+        f.T_General.Text = t2 & "R"
+        Ui.Click(f.B_Update)
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Setup_Money_Transfer_Type where Type=@p0", t2 & "R")))
+        CloseForm(f)
+    End Sub
+
 #End Region
 
 #Region "H1 full money transfer (Money Transfer Type = Complex) and H3 its report"
