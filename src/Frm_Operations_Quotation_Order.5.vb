@@ -178,7 +178,7 @@ Partial Public Class Frm_Operations_Quotation_Order
         Try
             For i As Int16 = 0 To 10 - 1
                 DG_Menu.Rows(i).Height = CInt(ConfigurationManager.AppSettings.Get("Grid Cell Height")) 'Cell Height
-                If Col1 = "Text" Then
+                If Col1 <> "Image" Then
                     DG_Menu.Item(0, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(6, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(0, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(7, i).Value.ToString) ' BACK COLOR
                 Else
@@ -186,14 +186,14 @@ Partial Public Class Frm_Operations_Quotation_Order
                     DG_Menu.Rows(i).Cells(0).Value = Load_Grid_Image(DG_Menu.Item(19, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(0), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
-                If Col2 = "Text" Then
+                If Col2 <> "Image" Then
                     DG_Menu.Item(1, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(8, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(1, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(9, i).Value.ToString) ' BACK COLOR
                 Else
                     DG_Menu.Rows(i).Cells(1).Value = Load_Grid_Image(DG_Menu.Item(21, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(1), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
-                If Col3 = "Text" Then
+                If Col3 <> "Image" Then
                     DG_Menu.Item(2, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(10, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(2, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(11, i).Value.ToString) ' BACK COLOR
                 Else
@@ -202,21 +202,21 @@ Partial Public Class Frm_Operations_Quotation_Order
                     DG_Menu.Rows(i).Cells(2).Value = Load_Grid_Image(DG_Menu.Item(23, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
-                If Col4 = "Text" Then
+                If Col4 <> "Image" Then
                     DG_Menu.Item(3, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(12, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(3, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(13, i).Value.ToString) ' BACK COLOR
                 Else
                     DG_Menu.Rows(i).Cells(3).Value = Load_Grid_Image(DG_Menu.Item(25, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(3), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
-                If Col5 = "Text" Then
+                If Col5 <> "Image" Then
                     DG_Menu.Item(4, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(14, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(4, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(15, i).Value.ToString) ' BACK COLOR
                 Else
                     DG_Menu.Rows(i).Cells(4).Value = Load_Grid_Image(DG_Menu.Item(27, i).Value.ToString.Trim)
                     CType(DG_Menu.Columns(4), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
-                If Col6 = "Text" Then
+                If Col6 <> "Image" Then
                     DG_Menu.Item(5, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(16, i).Value.ToString) ' FORE COLOR
                     DG_Menu.Item(5, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(17, i).Value.ToString) ' BACK COLOR
                 Else
