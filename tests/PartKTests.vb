@@ -654,6 +654,19 @@ Public Class PartKTests
     End Sub
 
     <Fact>
+    Public Sub K13_ServiceManagement_TheHeadersBlankRow_OpensAnEmptyPage()
+        EnsureTiles()
+        Dim m = Main()
+        Dim f = Open(m.NewServiceManagementToolStripMenuItem, Function() Forms.Frm_Setup_Services)
+        ' Below the two header rows is the grid's blank row; its first cell is category 15, which has no tiles.
+        ClickCell(f.DG_FAST_HEADER, 0, 2)
+        Assert.Equal(0, f.DG_Menu.RowCount)
+        ClickCell(f.DG_FAST_HEADER, 0, 0)
+        Assert.Equal(10, f.DG_Menu.RowCount)
+        CloseForm(f)
+    End Sub
+
+    <Fact>
     Public Sub K14_ListOfServices_FiltersTheLiveServices()
         EnsureTiles()
         Dim m = Main()
