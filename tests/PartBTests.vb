@@ -220,6 +220,32 @@ Public Class PartBTests
     End Sub
 
     <Fact>
+    Public Sub B2_CashClose_ThenB4_RePrintsTheInvoiceFoundByBarcode()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim oid = f.O_ID
+        Dim invoice = PayCash(f)
+        Dim barcode = Db.Scalar("select top 1 s.Barcode from Stock s, Order_Details od where s.id=od.Item_id and od.O_ID=@p0 and od.Price=40 order by od.ID desc", oid).ToString
+        Ui.Click(Forms.Frm_Main.RePrintInvoiceToolStripMenuItem)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Ui.Run(Sub()
+                   look.T_Barcode.Text = barcode
+                   look.T_Client_Filter.Text = client
+                   look.Button2.PerformClick()
+               End Sub)
+        Assert.Equal(invoice, look.DG.Item(1, 0).Value.ToString)
+        Ui.Run(Sub()
+                   look.DG.ClearSelection()
+                   look.DG.Rows(0).Selected = True
+                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim rep = Forms.Frm_Operation_Close_Order
+        Assert.Equal("RePrint Invoice", rep.B_Save_And_Close.Text)
+        Assert.Equal(invoice, rep.T_I_ID.Text)
+        CloseWindows()
+    End Sub
+
+    <Fact>
     Public Sub B2_CreditInvoice_GoesOnAccount_ThenB5_OrderPaymentPaysIt()
         Dim client As String = Nothing
         Dim f = TwoItemSale(client)
