@@ -445,9 +445,8 @@ Partial Public Class Frm_Operations_New
         DG_Menu.Columns(29).Visible = False
 
 
-        ' Clears the selection of the first cell. This is outside any Try, so SelectedCells(0)
-        ' throws when no cell is selected.
-        DG_Menu.SelectedCells(0).Selected = False
+        ' Clears the selection of the first cell, where a page has one.
+        If DG_Menu.SelectedCells.Count > 0 Then DG_Menu.SelectedCells(0).Selected = False
         ' At most ten rows are styled. A missing row, an unreadable colour or image file, or a
         ' failed image cast throws, and the empty Catch swallows it, leaving the remaining cells
         ' unstyled.
@@ -455,7 +454,7 @@ Partial Public Class Frm_Operations_New
             Dim i As Short
             For i = 0 To 9
                 DG_Menu.Rows(i).Height = CInt(Configuration.ConfigurationManager.AppSettings.Get("Grid Cell Height"))
-                If Col1 = "Text" Then
+                If Col1 <> "Image" Then
                     DG_Menu.Item(0, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(6, i).Value.ToString)
                     DG_Menu.Item(0, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(7, i).Value.ToString)
                 Else
@@ -465,7 +464,7 @@ Partial Public Class Frm_Operations_New
                     CType(DG_Menu.Columns(0), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
 
-                If Col2 = "Text" Then
+                If Col2 <> "Image" Then
                     DG_Menu.Item(1, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(8, i).Value.ToString)
                     DG_Menu.Item(1, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(9, i).Value.ToString)
                 Else
@@ -473,7 +472,7 @@ Partial Public Class Frm_Operations_New
                     CType(DG_Menu.Columns(1), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
 
-                If Col3 = "Text" Then
+                If Col3 <> "Image" Then
                     DG_Menu.Item(2, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(10, i).Value.ToString)
                     DG_Menu.Item(2, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(11, i).Value.ToString)
                 Else
@@ -481,7 +480,7 @@ Partial Public Class Frm_Operations_New
                     CType(DG_Menu.Columns(2), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
 
-                If Col4 = "Text" Then
+                If Col4 <> "Image" Then
                     DG_Menu.Item(3, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(12, i).Value.ToString)
                     DG_Menu.Item(3, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(13, i).Value.ToString)
                 Else
@@ -489,7 +488,7 @@ Partial Public Class Frm_Operations_New
                     CType(DG_Menu.Columns(3), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
 
-                If Col5 = "Text" Then
+                If Col5 <> "Image" Then
                     DG_Menu.Item(4, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(14, i).Value.ToString)
                     DG_Menu.Item(4, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(15, i).Value.ToString)
                 Else
@@ -497,7 +496,7 @@ Partial Public Class Frm_Operations_New
                     CType(DG_Menu.Columns(4), DataGridViewImageColumn).ImageLayout = DataGridViewImageCellLayout.Stretch
                 End If
 
-                If Col6 = "Text" Then
+                If Col6 <> "Image" Then
                     DG_Menu.Item(5, i).Style.ForeColor = fn_Get_Color.Get_Color(DG_Menu.Item(16, i).Value.ToString)
                     DG_Menu.Item(5, i).Style.BackColor = fn_Get_Color.Get_Color(DG_Menu.Item(17, i).Value.ToString)
                 Else
