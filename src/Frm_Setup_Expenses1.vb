@@ -80,7 +80,9 @@ Public Class Frm_Setup_Expenses1
             Dim kk As Object = 276
             Dim ll As Object = "Confirm Update !"
             Dim result As Object = (Cls_Other_Functions.LocalizedMsgBox(mm, kk, ll))
-            If result = MsgBoxResult.Yes Then
+            If result = MsgBoxResult.Yes And T_Expense.Text = "" Then
+                Cls_Other_Functions.LocalizedMsgBox("Expense can not be Empty")
+            ElseIf result = MsgBoxResult.Yes Then
                 sql = " select count(ID)FROM Setup_Expense where Expense=@Expense and Expense<>@OldExpense "
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@Expense", T_Expense.Text.ToString)
@@ -88,9 +90,7 @@ Public Class Frm_Setup_Expenses1
                 con.Open()
                 Dim n As Integer = CInt(cmd.ExecuteScalar())
                 con.Close()
-                If T_Expense.Text = "" Then
-                    Cls_Other_Functions.LocalizedMsgBox("Expense can not be Empty")
-                ElseIf n > 0 Then
+                If n > 0 Then
                     Cls_Other_Functions.LocalizedMsgBox("Expense Already Exists!")
                 Else
                     sql = "Update Setup_Expense set Expense=@NewExpense where Expense= @OldExpense"
