@@ -2637,7 +2637,7 @@ CREATE TABLE [dbo].[Z_Stock](
 )
 GO
 
--- Procedures and function created by hot fix 40 (Frm_LOGO.14.vb), in the form the hot fix leaves them:
+-- Procedures and function created by hot fix 40 (Frm_LOGO.Hot_Fix_40.vb), in the form the hot fix leaves them:
 -- GetAppByRoomID and DeleteAppointmentDetailByID as its later ALTER PROCEDURE gives them.
 
 CREATE FUNCTION [dbo].[SplitString]
