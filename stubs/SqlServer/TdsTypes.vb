@@ -452,7 +452,7 @@ Namespace SqlServerStandIn
         Public Shared Function ReadValue(r As TdsReader, t As ParamType) As Object
             Select Case t.Tds
                 Case &H1F : Return DBNull.Value
-                Case &H30 : Return CByte(r.U8())
+                Case &H30 : Return r.U8()
                 Case &H32 : Return r.U8() <> 0
                 Case &H34
                     Dim v = r.U16()
@@ -497,7 +497,7 @@ Namespace SqlServerStandIn
             Select Case t.Tds
                 Case &H26
                     Select Case len
-                        Case 1 : Return CByte(r.U8())
+                        Case 1 : Return r.U8()
                         Case 2
                             Dim v = r.U16()
                             Return CShort(If(v >= 32768, v - 65536, v))
