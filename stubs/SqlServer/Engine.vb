@@ -177,7 +177,7 @@ Namespace SqlServerStandIn
         ' ---------------- catalog ----------------
 
         Friend Sub RefreshCatalog()
-            Dim key = CStr(Convert.ToString(ScalarRaw("PRAGMA schema_version"))) & "/" & Convert.ToString(ScalarRaw("PRAGMA user_version"))
+            Dim key = Convert.ToString(ScalarRaw("PRAGMA schema_version")) & "/" & Convert.ToString(ScalarRaw("PRAGMA user_version"))
             If key = _catalogKey Then Return
             Catalog.Clear()
             Using c = Cmd("SELECT tbl, col, sqltype, length, prec, scale, isidentity, nonull, dflt, pk, kind FROM __columns ORDER BY tbl, ord")
@@ -365,8 +365,7 @@ Namespace SqlServerStandIn
                 For i = 2 To ps.Count - 1
                     rest.Add(ps(i))
                 Next
-                Dim o = ExecuteBatch(sqlText, rest)
-                Return o
+                Return ExecuteBatch(sqlText, rest)
             End If
             Dim outcome As New BatchOutcome
             Dim ctx As New ExecContext(Me, outcome)
@@ -377,8 +376,7 @@ Namespace SqlServerStandIn
                     Dim t = ParamType(p)
                     args.Add(New ProcArg With {.Name = p.Name, .Value = FromClientValue(p.Value, t), .Type = t, .IsOutput = p.IsOutput})
                 Next
-                Dim rv = Interpreter.RunProcedure(pn, args, ctx)
-                outcome.ReturnValue = rv
+                outcome.ReturnValue = Interpreter.RunProcedure(pn, args, ctx)
                 For Each a In args
                     If a.IsOutput Then
                         Dim sp = parameters.First(Function(x) x.Name = a.Name)
