@@ -264,8 +264,7 @@ Namespace SqlServerStandIn
             If TypeOf v Is DateTime Then Return DirectCast(v, DateTime)
             If TypeOf v Is TimeSpan Then Return BaseDate.Add(DirectCast(v, TimeSpan))
             If IsNumber(v) Then
-                Dim dd = Convert.ToDouble(v, Inv)
-                Return BaseDate.AddDays(dd)
+                Return BaseDate.AddDays(Convert.ToDouble(v, Inv))
             End If
             Dim s = Convert.ToString(v, Inv)
             Dim r As DateTime
@@ -386,8 +385,7 @@ Namespace SqlServerStandIn
                 Case "date"
                     Return ToDate(v).Value.ToString("yyyy-MM-dd", Inv)
                 Case "time"
-                    Dim d = ToDate(v).Value
-                    Return d.ToString("HH:mm:ss.fff", Inv)
+                    Return ToDate(v).Value.ToString("HH:mm:ss.fff", Inv)
                 Case "bin"
                     If TypeOf v Is Byte() Then Return v
                     If TypeOf v Is String Then Return System.Text.Encoding.Unicode.GetBytes(CStr(v))
