@@ -190,8 +190,7 @@ Namespace SqlServerStandIn
             conn.CreateFunction("tsql_charindex", Function(a As Object, b As Object, c As Object) charindex(a, b, c), True)
             conn.CreateFunction("tsql_patindex", Function(p As Object, v As Object) As Object
                                                      If IsNull(p) OrElse IsNull(v) Then Return DBNull.Value
-                                                     Dim pat = CStr(Str(p))
-                                                     Dim core = pat
+                                                     Dim core = Str(p)
                                                      If core.StartsWith("%") Then core = core.Substring(1)
                                                      If core.EndsWith("%") Then core = core.Substring(0, core.Length - 1)
                                                      Dim s = Str(v)
