@@ -480,14 +480,14 @@ Namespace SqlServerStandIn
                 Dim conv = String.Join(", ", Enumerable.Range(0, cols.Count).Select(Function(k) r.ConvSql("c" & k, cols(k).Type, srcCols(k).Type)))
                 sql = "WITH __src(" & names & ") AS (" & inner & ") INSERT INTO " & target & " SELECT " & conv & " FROM __src"
             ElseIf TypeOf spec.InsertSource Is ExecuteInsertSource Then
-                Dim sub1 As New BatchOutcome
-                Dim c2 As New ExecContext(s, sub1)
+                Dim execOutcome As New BatchOutcome
+                Dim execCtx As New ExecContext(s, execOutcome)
                 For Each kv In ctx.Vars
-                    c2.Vars(kv.Key) = kv.Value
+                    execCtx.Vars(kv.Key) = kv.Value
                 Next
-                ExecExecuteSpec(DirectCast(spec.InsertSource, ExecuteInsertSource).Execute, c2)
+                ExecExecuteSpec(DirectCast(spec.InsertSource, ExecuteInsertSource).Execute, execCtx)
                 Dim total = 0
-                For Each res In sub1.Results
+                For Each res In execOutcome.Results
                     If res.ResultSet Is Nothing Then Continue For
                     For Each row In res.ResultSet.Rows
                         Using c = s.Cmd("INSERT INTO " & target & " VALUES (" & String.Join(", ", Enumerable.Range(0, cols.Count).Select(Function(k) "@p" & k)) & ")")
