@@ -227,8 +227,8 @@ Namespace SqlServerStandIn
                             a2 = "tsql_conv(" & a2 & ", 'datetime', 0, 0, 0)"
                         End If
                     End If
-                    Dim nt = If(b.TernaryExpressionType = BooleanTernaryExpressionType.NotBetween, " NOT BETWEEN ", " BETWEEN ")
-                    Return a0 & nt & a1 & " AND " & a2
+                    Dim op = If(b.TernaryExpressionType = BooleanTernaryExpressionType.NotBetween, " NOT BETWEEN ", " BETWEEN ")
+                    Return a0 & op & a1 & " AND " & a2
                 Case TypeOf f Is InPredicate
                     Dim ip = DirectCast(f, InPredicate)
                     If ip.Subquery IsNot Nothing Then Return Generic(f)
