@@ -105,8 +105,7 @@ Namespace DevExpress.XtraScheduler
         Public Property SelectedResource As Resource
             Get
                 If m_selectedResource Is Nothing Then
-                    Dim cols = GetColumns()
-                    m_selectedResource = cols(0)
+                    m_selectedResource = GetColumns()(0)
                 End If
                 Return m_selectedResource
             End Get
@@ -639,8 +638,7 @@ Namespace DevExpress.XtraScheduler
             HideFlyout()
             m_busy += 1
             Try
-                Dim e As New AppointmentFormEventArgs(apt)
-                RaiseEvent EditAppointmentFormShowing(Me, e)
+                RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs(apt))
             Finally
                 m_busy -= 1
             End Try
