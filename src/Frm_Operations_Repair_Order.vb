@@ -29,9 +29,8 @@ Public Class Frm_Operations_Repair_Order
     ''' </summary>
     Sub Load_Grid()
         If con Is Nothing Then Exit Sub
-        Dim dt As DataTable = Read_Table("select ID as [Order#],Ref_Number,Entry_Date,product as [Product],Description,Qty,Estimated_Selling_Price,DownPayment,status,Delivery_Status from Product where Type='Repair' and delete_flag='0' and Client_ID=@Client_ID order by ID desc",
+        DG.DataSource = Read_Table("select ID as [Order#],Ref_Number,Entry_Date,product as [Product],Description,Qty,Estimated_Selling_Price,DownPayment,status,Delivery_Status from Product where Type='Repair' and delete_flag='0' and Client_ID=@Client_ID order by ID desc",
             "@Client_ID", If(Client_Id, "0"))
-        DG.DataSource = dt
     End Sub
 
     Private Sub T_Client_Name_TextChanged(sender As Object, e As EventArgs) Handles T_Client_Name.TextChanged
