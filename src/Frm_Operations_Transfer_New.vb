@@ -57,9 +57,8 @@ Public Class Frm_Operations_Transfer_New
     End Sub
 
     Sub Load_Grid()
-        Dim dt As DataTable = Read_Table("select ID,Barcode,Description,Qty,Price,cost_price,Warehouse from Transfer_Details where O_ID=@O_ID and O_Date=@O_Date and delete_flag='0' order by ID asc",
+        DG.DataSource = Read_Table("select ID,Barcode,Description,Qty,Price,cost_price,Warehouse from Transfer_Details where O_ID=@O_ID and O_Date=@O_Date and delete_flag='0' order by ID asc",
             "@O_ID", T_O_ID.Text, "@O_Date", T_Entry_Date.Text)
-        DG.DataSource = dt
     End Sub
 
     Private Sub B_Supplier_Click(sender As Object, e As EventArgs) Handles B_Supplier.Click
