@@ -25,8 +25,7 @@ Public Class Frm_Operations_Helper_Services
         Cls_Other_Functions.SwitchLanguage(Me, Frm_Main.Default_Language)
         ControlCustomizer.LayoutConfigFromMain(Me)
         Open_Connection()
-        Dim dt As DataTable = Read_Table("select ID,Name from Helpers where Delete_Flag='0' order by Name asc")
-        CB_Helper.DataSource = dt
+        CB_Helper.DataSource = Read_Table("select ID,Name from Helpers where Delete_Flag='0' order by Name asc")
         CB_Helper.DisplayMember = "Name"
         CB_Helper.ValueMember = "ID"
         CB_Helper.DropDownStyle = ComboBoxStyle.DropDownList
