@@ -1022,8 +1022,8 @@ Public Class CR_TEST
     End Property
 End Class
 
-' Reports of the print forms that were missing from src (Frm_Print_Sales_Summary, Frm_Print_Sales_Summary_View,
-' Frm_Print_Shift_Sales_Report, Frm_Print_Statement); named after those forms.
+' Reports of the print forms Frm_Print_Sales_Summary, Frm_Print_Sales_Summary_View, Frm_Print_Shift_Sales_Report
+' and Frm_Print_Statement, named after those forms.
 
 Public Class CR_Sales_Summary
     Inherits ReportClass
