@@ -73,7 +73,7 @@ Friend Module Ui
         Next
     End Sub
 
-    ''' <summary>Opens Frm_Main behind the licence gate as Frm_Login does after a login (startup.md), with the given role.</summary>
+    ''' <summary>Opens Frm_Main behind the licence gate as Frm_Login does after a login, with the given role.</summary>
     Public Function OpenMain(Optional accessRight As String = "2", Optional user As String = "ADMIN") As POS.Frm_Main
         CloseMain()
         Forms.Frm_Login.T_USER.Text = user
