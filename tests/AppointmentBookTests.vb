@@ -1,4 +1,4 @@
-' The appointment book (jobs D1, D2): Frm_Appointments_Manager opened from the home screen's APPOINTMENTS
+' The appointment book (D1, D2): Frm_Appointments_Manager opened from the home screen's APPOINTMENTS
 ' button shows the day by therapist; an appointment is created by double-clicking a free cell
 ' (Frm_Appointments_Manager_Details with Frm_LookUp_Appointment for the client and Frm_Service_Loader for
 ' the services), moved by dragging, edited, deleted, and the day's schedule is previewed for printing.
