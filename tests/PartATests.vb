@@ -18,7 +18,6 @@ Public Class PartATests
 
 #Region "Helpers"
 
-    ''' <summary>The picture a user without a photo points at (Frm_New_User), as the program's machine has it.</summary>
     ''' <summary>
     ''' The picture a user without a photo points at (Frm_New_User: C:\Backoffice\Gallery\Empty.jpg), as the
     ''' program's machine has it. Mono's Image.FromFile reads a Windows path as a file name in the
