@@ -271,13 +271,12 @@ Public Class PartATests
 
     <Fact>
     Public Sub HomeScreen_LoadsToItsEnd_AndRefreshRecountsBirthdaysMinimumQuantityAndTherapistSessions()
-        Dim shown As List(Of String) = Nothing
         CloseMain()
         Forms.Frm_Login.T_USER.Text = "ADMIN"
         Forms.Frm_Login.T_Access_Right.Text = "2"
         Forms.Frm_Main.Default_Language = "en"
         Forms.Frm_Main.Layout_Template_ID = "2"
-        shown = Ui.Run(Sub() Forms.Frm_Main.Show())
+        Dim shown = Ui.Run(Sub() Forms.Frm_Main.Show())
         Dim main = Forms.Frm_Main
         ' The settings of TJS_Config are the last reads of the load: it ran to its end.
         Assert.Equal(Db.Scalar("select Invoice_Print_Count from TJS_Config").ToString().Trim(), main.Invoice_Print_Count)
