@@ -109,9 +109,6 @@ Public Class PartBTests
                       End Sub)
     End Function
 
-    ' Changes app.config keys in the loaded configuration and returns what puts them back. Mono
-    ' rebuilds AppSettings from its loaded configuration on every read, so the loaded configuration's
-    ' appSettings section is changed in memory.
     ' Runs an action with app.config keys changed for its length, as a shop configured so would run.
     Private Shared Sub WithSettings(action As Action, ParamArray pairs() As String)
         Dim restore = ChangeSettings(pairs)
