@@ -32,7 +32,7 @@ Public Class PartCTests
     ''' <summary>The grid row whose column col shows text (the lookups list other tests' orders too).</summary>
     Private Shared Function RowOf(dg As DataGridView, col As Integer, text As String) As Integer
         For r = 0 To dg.RowCount - 2
-            If CStr(dg(col, r).Value.ToString) = text Then Return r
+            If dg(col, r).Value.ToString = text Then Return r
         Next
         Throw New Xunit.Sdk.XunitException("no row shows " & text)
     End Function
