@@ -81,12 +81,12 @@ Public Class PartCTests
         Assert.Equal(2, q.DG_Details.RowCount - 1)
         Assert.Equal("65", q.T_Total.Text)
 
-        Dim shown = Ui.Click(q.B_Close_Order)
+        Ui.Click(q.B_Close_Order)
         Dim close = Forms.Frm_Operation_Close_Quotation_Order
         Assert.True(close.Visible)
         Assert.Equal("65", close.T_S_Total.Text)
         Ui.Screenshot("/tmp/partc/c1_close.png")
-        shown = Ui.Click(close.B_Save_And_Close)
+        Ui.Click(close.B_Save_And_Close)
         Ui.Screenshot("/tmp/partc/c1_print.png")
 
         Dim main = Db.Query("select O_Status,I_ID,Total,C_ID,Subtotal from Quotation_Main where O_ID=@p0 and C_ID=@p1", CDec(oid), cid)
@@ -338,7 +338,7 @@ Public Class PartCTests
     <Fact>
     Public Sub C5_NewConsignmentOrder_TakesItemsOutOfStock()
         Dim client = Unique("CC")
-        Dim cid = NewClient(client, "71123456", "")
+        NewClient(client, "71123456", "")
         Dim b1 = Unique("CB1"), b2 = Unique("CB2"), b3 = Unique("CB3")
         Dim s1 = NewStock(b1, "Gold ring", 100D, 5D)
         Dim s2 = NewStock(b2, "Silver chain", 30D, 10D)
@@ -417,7 +417,7 @@ Public Class PartCTests
         Dim c = NewConsignment(client, Item(b1, "2"), Item(b2, "3"))
         Dim oid = CDec(c.O_ID), odate = CDate(c.Entry_date)
 
-        Dim close = CloseConsignment(c)
+        CloseConsignment(c)
         Ui.Screenshot("/tmp/partc/c6_print.png")
         Dim main = Db.Query("select O_Status,I_ID,Total,Total_After_Tax,Payment_Flag,Credit_Flag from Consignment_Order_Main where O_ID=@p0 and O_Date=@p1", oid, odate)
         Assert.Equal(1, main.Rows.Count)
@@ -445,7 +445,7 @@ Public Class PartCTests
     <Fact>
     Public Sub C7_OpenConsignmentOrder_IsReopenedFromManagementAndClosed()
         Dim client = Unique("CM")
-        Dim cid = NewClient(client, "71222333", "")
+        NewClient(client, "71222333", "")
         Dim b1 = Unique("CMA"), b2 = Unique("CMB")
         NewStock(b1, "Watch", 200D, 3D)
         NewStock(b2, "Strap", 20D, 5D)
