@@ -807,7 +807,7 @@ Public Class PartCTests
         a.Close()
     End Sub
 
-    ' Nothing in the program calls the close screens' Insert_Into_Excel (see the report); run on
+    ' Nothing in the program calls the close screens' Insert_Into_Excel; run on
     ' the open consignment closing screen, it writes the order's row to both Excel folders.
     <Fact>
     Public Sub ConsignmentClose_InsertIntoExcel_WritesTheOrderRowToBothFolders()
