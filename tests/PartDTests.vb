@@ -143,12 +143,11 @@ Public Class PartDTests
         Assert.Equal(168, loader.DG_APPT.RowCount)
         Assert.Equal(b.Therapist, loader.DG_APPT.Columns(1).HeaderText)
 
-        Dim appt As POS.Frm_Appointment_Set = Nothing
         Ui.Run(Sub()
                    loader.DG_APPT.CurrentCell = loader.DG_APPT(1, 24)
                    loader.Button1.PerformClick()
                End Sub)
-        appt = Forms.Frm_Appointment_Set
+        Dim appt = Forms.Frm_Appointment_Set
         Assert.True(appt.Visible)
         Assert.True(appt.B_Save.Visible)
         Dim aid = appt.A_ID
