@@ -112,7 +112,7 @@ Public Class PartDTests
                End Sub)
     End Sub
 
-    ' Books client at 10:00 (row 24: 08:00 plus 24 five-minute units) in therapist column col.
+    ' Books client at row (08:00 plus that many five-minute units: row 24 is 10:00) in therapist column col.
     Private Shared Function BookAt(b As Book, client As String, col As Integer, row As Integer, room As String, ParamArray services() As String) As String
         Dim appt = OpenSlot(col, row)
         PickClient(appt, client)
