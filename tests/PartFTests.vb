@@ -664,7 +664,7 @@ Public Class PartFTests
 
 #End Region
 
-#Region "F10-F12: other contacts, service accounts, bank accounts"
+#Region "F10-F14: other contacts, service accounts, bank accounts, warehouses, white list"
 
     <Fact>
     Public Sub F10_OtherContacts_AreAddedChecked_AndDeleted()
