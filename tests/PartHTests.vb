@@ -13,7 +13,7 @@ Public Class PartHTests
         Return CDec(v)
     End Function
 
-    ' Changes app.config keys in the loaded configuration (as tests/PartBTests.vb does) and returns what puts them back.
+    ' The value of a form's field (private or public) by name.
     Private Shared Function Field(form As Object, name As String) As Object
         Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
     End Function
