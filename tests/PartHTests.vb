@@ -18,9 +18,11 @@ Public Class PartHTests
         Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
     End Function
 
-    ''' <summary>The client the transfer screens book to by default ("Money Transfer Client ID" = 1) and the warehouse.</summary>
+    ''' <summary>
+    ''' The client the transfer screens book to by default ("Money Transfer Client ID" = 1) and the warehouse.
     ''' Returns what takes the client away again when this test made it: a fresh database has no client 1, and the
     ''' sales screens of other parts' tests take client 1 ("Default Client ID") when it exists.
+    ''' </summary>
     Private Shared Function EnsureMasterData() As Action
         Dim made = CInt(Db.Scalar("select count(*) from Clients where ID=1")) = 0
         If made Then
