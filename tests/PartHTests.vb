@@ -182,12 +182,12 @@ Public Class PartHTests
             Assert.Contains(type, f.CB_S_Type.Items.Cast(Of Object).Select(Function(x) x.ToString()))
 
             ' Send 100 USD in cash (flat fee 5, fees not included): transfer, receipt, service account +100.
-            Dim sendAmount = Ui.Run(Sub()
-                                        f.CB_S_Account.SelectedItem = acc
-                                        f.CB_S_Type.SelectedItem = type
-                                        f.T_S_USD.Text = "100"
-                                    End Sub)
-            Assert.Empty(sendAmount)
+            Dim msgs = Ui.Run(Sub()
+                                  f.CB_S_Account.SelectedItem = acc
+                                  f.CB_S_Type.SelectedItem = type
+                                  f.T_S_USD.Text = "100"
+                              End Sub)
+            Assert.Empty(msgs)
             Assert.Equal("5", f.T_S_Rate.Text)
             Assert.Equal("100", f.T_S_Total_Amount.Text)
             Assert.Equal("USD", f.T_S_Currency.Text)
