@@ -196,8 +196,7 @@ Public Class PartI1Tests
         Dim old = main.Sales_Archive_Query
         Try
             main.Sales_Archive_Query = ""
-            Dim mi = main.SalesArchiveToolStripMenuItem
-            Ui.Click(mi)
+            Ui.Click(main.SalesArchiveToolStripMenuItem)
             Dim f = Forms.Frm_Reports_Sales_Archive
             Dim msgs = Ui.Click(f.B_Load)
             Assert.Contains("Sales archive query is not set", msgs)
@@ -537,7 +536,6 @@ Public Class PartI1Tests
         Assert.Empty(Ui.Click(f.B_Load_Export))
         Assert.Equal({"ExpA-line", "ExpA-two"}, GridColumn(f.DG, "Description").OrderBy(Function(x) x).ToArray())
         Dim dir = Configuration.ConfigurationManager.AppSettings.Get("Export_CSV_Directory")
-        Dim before = If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.csv").Length, 0)
         Dim msgs = Ui.Click(f.B_Export)
         Assert.Contains("Export Successfully Done.", msgs)
         Dim newest = New IO.DirectoryInfo(dir).GetFiles("*.csv").OrderByDescending(Function(x) x.LastWriteTime).First()
