@@ -60,8 +60,6 @@ Public Class PartI2Tests
         Return dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
     End Function
 
-    ' Changes app.config keys in the loaded configuration (Mono rebuilds AppSettings from it on every read)
-    ' and returns what puts them back.
     Private Shared Sub Shot(name As String)
         Ui.Pump(300)
         Ui.Screenshot("/tmp/parti2_" & name & ".png")
