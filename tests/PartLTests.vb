@@ -61,9 +61,9 @@ Public Class PartLTests
                                         If Not f.Visible OrElse f.GetType().Name <> "DialogForm" Then Continue For
                                         Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                                         If Not TypeOf owner Is FileDialog Then Continue For
-                                        Dim fields = GetType(FileDialog)
-                                        CType(fields.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = path
-                                        CType(fields.GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), Button).PerformClick()
+                                        Dim dialogType = GetType(FileDialog)
+                                        CType(dialogType.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), ComboBox).Text = path
+                                        CType(dialogType.GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), Button).PerformClick()
                                     Next
                                 End Sub
         picker.Start()
