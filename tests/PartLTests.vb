@@ -78,8 +78,8 @@ Public Class PartLTests
     Private Shared Function NewJpeg(path As String, seed As Integer) As Long
         Using bmp As New Drawing.Bitmap(800, 600)
             Dim rnd As New Random(seed)
-            For x = 0 To 799 Step 4
-                For y = 0 To 599 Step 4
+            For x = 0 To bmp.Width - 1 Step 4
+                For y = 0 To bmp.Height - 1 Step 4
                     bmp.SetPixel(x, y, Drawing.Color.FromArgb(rnd.Next(256), rnd.Next(256), rnd.Next(256)))
                 Next
             Next
