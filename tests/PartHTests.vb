@@ -2,7 +2,6 @@
 ' transfer screen (send / receive, cash or on account) when "Money Transfer Type" is Complex, the simple
 ' IN/OUT screen for any other type, and the money transfer report.
 Imports System.Data.SqlClient
-Imports System.Reflection
 
 Public Class PartHTests
 
@@ -11,11 +10,6 @@ Public Class PartHTests
     Private Shared Function Num(v As Object) As Decimal
         If v Is Nothing OrElse IsDBNull(v) Then Return 0D
         Return CDec(v)
-    End Function
-
-    ' The value of a form's field (private or public) by name.
-    Private Shared Function Field(form As Object, name As String) As Object
-        Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
     End Function
 
     ''' <summary>
