@@ -49,10 +49,6 @@ Public Class PartBTests
         If Not Forms.Frm_Main.P1.Enabled Then Ui.Click(Forms.Frm_Main.MI_Start_Day)
     End Sub
 
-    Private Shared Sub Handler(form As Object, name As String, ParamArray args() As Object)
-        form.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(form, args)
-    End Sub
-
     ' The quick-sale tiles: six services on tile row 1 of the first header page (da_fast_sales row 1, type 1),
     ' as the service mapping screen leaves them. Service 1 prints on the P1 printer, service 2 on P2.
     Private Shared Tiles As Decimal()
@@ -204,7 +200,7 @@ Public Class PartBTests
         Ui.Run(Sub()
                    look.DG.ClearSelection()
                    look.DG.Rows(0).Selected = True
-                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Dim rep = Forms.Frm_Operation_Close_Order
         Assert.Equal("RePrint Invoice", rep.B_Save_And_Close.Text)
@@ -234,7 +230,7 @@ Public Class PartBTests
         Ui.Run(Sub()
                    look.DG.ClearSelection()
                    look.DG.Rows(0).Selected = True
-                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Dim rep = Forms.Frm_Operation_Close_Order
         Assert.Equal("RePrint Invoice", rep.B_Save_And_Close.Text)
@@ -274,7 +270,7 @@ Public Class PartBTests
         Ui.Run(Sub()
                    look.DG_Open_Orders.ClearSelection()
                    row.Selected = True
-                   Handler(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
+                   Ui.Raise(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
                End Sub)
         Dim pay = Forms.Frm_Operations_Order_Payment
         Assert.Equal("54", pay.T_Total.Text)
@@ -290,7 +286,7 @@ Public Class PartBTests
     Private Shared Function ClickTile(f As POS.Frm_Operations_New, col As Integer) As List(Of String)
         Return Ui.Run(Sub()
                           f.DG_Menu.CurrentCell = f.DG_Menu(col, 0)
-                          Handler(f, "DG_Menu_CellClick", f.DG_Menu, New DataGridViewCellEventArgs(col, 0))
+                          Ui.Raise(f, "DG_Menu_CellClick", f.DG_Menu, New DataGridViewCellEventArgs(col, 0))
                       End Sub)
     End Function
 
@@ -393,7 +389,7 @@ Public Class PartBTests
         Dim row = look.DG_Open_Orders.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(3).Value IsNot Nothing AndAlso r.Cells(3).Value.ToString = client)
         Ui.Run(Sub()
                    SelectRow(look.DG_Open_Orders, row.Index)
-                   Handler(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
+                   Ui.Raise(look, "DG_Open_Orders_CellContentClick", look.DG_Open_Orders, New DataGridViewCellEventArgs(0, row.Index))
                End Sub)
         Dim again = Forms.Frm_Operations_New
         Assert.True(again.Visible)
@@ -430,7 +426,7 @@ Public Class PartBTests
                End Sub)
         Ui.Run(Sub()
                    SelectRow(look.DG, 0)
-                   Handler(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Dim r = Forms.Frm_Operations_Return
         Assert.True(r.Visible)
@@ -442,7 +438,7 @@ Public Class PartBTests
         Dim msgs = Ui.Run(Sub()
                               r.T_Item_Qty.Text = "5"
                               SelectRow(r.DG_Buffer, maskRow.Index)
-                              Handler(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, maskRow.Index))
+                              Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, maskRow.Index))
                           End Sub)
         Assert.Contains(msgs, Function(m) m.StartsWith("Requested Qty can't be refunded"))
 
@@ -450,7 +446,7 @@ Public Class PartBTests
         Ui.Run(Sub()
                    r.T_Item_Qty.Text = "1"
                    SelectRow(r.DG_Buffer, creamRow.Index)
-                   Handler(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, creamRow.Index))
+                   Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, creamRow.Index))
                End Sub)
         Assert.Equal("40", r.T_Total.Text)
         Ui.Click(r.B_Save_Close)
@@ -475,7 +471,7 @@ Public Class PartBTests
                End Sub)
         Ui.Run(Sub()
                    SelectRow(rl.DG, 0)
-                   Handler(rl, "DG_CellContentClick", rl.DG, New DataGridViewCellEventArgs(0, 0))
+                   Ui.Raise(rl, "DG_CellContentClick", rl.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Dim rp = Forms.Frm_Operations_Return
         Assert.Equal("Print Invoice Return", rp.B_Save_Close.Text)
@@ -577,7 +573,7 @@ Public Class PartBTests
         Ui.Click(main.B_Check_Order_Status)
         Ui.Run(Sub()
                    main.T_O_Number.Text = "R" & id
-                   Handler(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
+                   Ui.Raise(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
                End Sub)
         Assert.Contains(client, main.L_O_Client.Text)
         Assert.True(main.P_O_Delivery.Visible)
@@ -599,7 +595,7 @@ Public Class PartBTests
         Dim main = Forms.Frm_Main
         Dim lookUp = Function(number As String) Ui.Run(Sub()
                                                             main.T_O_Number.Text = number
-                                                            Handler(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
+                                                            Ui.Raise(main, "T_O_Number_KeyPress", main.T_O_Number, New KeyPressEventArgs(ChrW(13)))
                                                         End Sub)
         Ui.Click(main.B_Check_Order_Status)
         ' A slip of the finger: the server can't read "12a" as an order number.
@@ -620,7 +616,7 @@ Public Class PartBTests
         Ui.Click(main.B_Check_Price)
         Dim check = Function(code As String) Ui.Run(Sub()
                                                          main.T_Barcode.Text = code
-                                                         Handler(main, "T_Barcode_KeyPress", main.T_Barcode, New KeyPressEventArgs(ChrW(13)))
+                                                         Ui.Raise(main, "T_Barcode_KeyPress", main.T_Barcode, New KeyPressEventArgs(ChrW(13)))
                                                      End Sub)
         check(bc)
         Assert.Equal("12.5", main.T_Price.Text)
@@ -776,7 +772,7 @@ Public Class PartBTests
         Dim lineId = cream.Cells(8).Value
         Ui.Run(Sub()
                    SelectRow(f.DG_Details, cream.Index)
-                   Handler(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
+                   Ui.Raise(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
                End Sub)
         Dim d = Forms.Frm_Operation_Discount
         Assert.True(d.Visible)
@@ -785,7 +781,7 @@ Public Class PartBTests
         Ui.Run(Sub() d.T_Item_Discount.Text = "")
         Assert.Contains("New Price and Item Discounts are Mandatory", Ui.Click(d.B_Set_Price))
         Ui.Run(Sub()
-                   Handler(d, "T_Item_Discount_KeyPress", d.T_Item_Discount, New KeyPressEventArgs("2"c))
+                   Ui.Raise(d, "T_Item_Discount_KeyPress", d.T_Item_Discount, New KeyPressEventArgs("2"c))
                    d.T_Item_Discount.Text = "25"
                End Sub)
         Ui.Click(d.B_Set_Price)
@@ -805,7 +801,7 @@ Public Class PartBTests
         Exec("update Order_Details set VAT_Percentage=10,VAT_Amount=2 where ID=@p0", lineId)
         Ui.Run(Sub()
                    SelectRow(f.DG_Details, mask.Index)
-                   Handler(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
+                   Ui.Raise(f, "DG_Details_DoubleClick", f.DG_Details, EventArgs.Empty)
                End Sub)
         Dim d = Forms.Frm_Operation_Discount
         Assert.True(d.Visible)
@@ -894,7 +890,7 @@ Public Class PartBTests
         Ui.Run(Sub()
                    f.T_Item_Qty.Text = "6"
                    SelectRow(f.DG_Main, boxRow.Index)
-                   Handler(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, boxRow.Index))
+                   Ui.Raise(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, boxRow.Index))
                End Sub)
         Dim pc = Forms.Frm_Operations_PC_BOX_Decision
         Assert.True(pc.Visible)
