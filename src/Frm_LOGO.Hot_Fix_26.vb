@@ -37,7 +37,7 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' sql_Statement holds the log insert when Create_DB_Version is called. DB_Version
             ' 5.3.1 and HF_ID 26 stay the same for every step in this method.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','1','Ok')"
             ' If Create_DB_Version throws here, the Catch below still runs. It then writes a
             ' FAILURE row for a column that was in fact added, after the Ok row.
             Create_DB_Version()
@@ -47,7 +47,7 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' The exception is discarded, and only the FAILURE status is kept. The cause must be
             ' found by running the same ALTER by hand.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','1','FAILURE')"
             ' An exception thrown inside this Catch is not handled. It leaves the method and skips
             ' every remaining step.
             Create_DB_Version()
@@ -60,11 +60,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -75,11 +75,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -90,11 +90,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -103,11 +103,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -118,11 +118,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','6','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -132,11 +132,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','7','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -147,11 +147,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','8','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -160,11 +160,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','9','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','9','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -173,11 +173,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','10','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','10','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -189,11 +189,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','11','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','11','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -204,11 +204,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','12','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','12','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -219,11 +219,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','13','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','13','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -232,11 +232,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','37','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','37','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','37','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','37','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -247,11 +247,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','14','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','14','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -260,11 +260,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','36','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','36','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','36','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','36','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -275,11 +275,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','15','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','15','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','15','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','15','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -288,11 +288,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','16','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','16','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','16','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','16','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -302,11 +302,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','17','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','17','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','17','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','17','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -317,11 +317,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','18','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','18','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','18','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','18','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -330,11 +330,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','19','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','19','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','19','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','19','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -343,11 +343,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','20','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','20','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','20','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','20','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -356,11 +356,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','21','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','21','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -369,11 +369,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','22','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','22','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','22','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','22','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -382,11 +382,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','23','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','23','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','23','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','23','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -395,11 +395,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','24','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','24','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','24','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','24','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -408,11 +408,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','25','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','25','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','25','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','25','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -427,11 +427,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','26','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','26','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','26','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','26','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -442,11 +442,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','27','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','27','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','27','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','27','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -455,11 +455,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','28','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','28','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','28','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','28','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -468,11 +468,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','29','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','29','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','29','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','29','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -481,11 +481,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','30','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','30','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','30','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','30','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -494,11 +494,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','31','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','31','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','31','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','31','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -507,11 +507,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','32','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','32','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','32','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','32','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -522,11 +522,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','33','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','33','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','33','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','33','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -535,11 +535,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','34','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','34','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','34','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','34','FAILURE')"
             Create_DB_Version()
         End Try
         ' This is the last step. Its connection is closed on both paths, so the method always
@@ -550,11 +550,11 @@ Partial Public Class Frm_LOGO
 ", con)
             Add_Column.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','35','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','35','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.1','26','35','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.1','26','35','FAILURE')"
             Create_DB_Version()
         End Try
 

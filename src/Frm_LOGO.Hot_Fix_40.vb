@@ -36,17 +36,16 @@ Partial Public Class Frm_LOGO
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            ' Entry_Date is sent as the text of Now in the machine's culture format, so SQL Server
-            ' must be able to read that format. In every branch, the log row is put in
-            ' sql_Statement just before Create_DB_Version runs; keep that pairing.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','1','Ok')"
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds. In every branch,
+            ' the log row is put in sql_Statement just before Create_DB_Version runs; keep that pairing.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','1','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             ' Close is called even when Open itself failed. SqlConnection.Close on a closed
             ' connection does nothing, so the next sub-step can open it again.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -61,12 +60,12 @@ ADD [StatusId] [int] NULL,
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','2','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -91,12 +90,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','3','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -131,12 +130,12 @@ END
                     ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','4','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -159,12 +158,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','5','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -209,12 +208,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','6','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -226,12 +225,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','7','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -243,12 +242,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','8','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -262,12 +261,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','9','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','9','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -286,12 +285,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','10','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','10','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -310,12 +309,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','11','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','11','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -329,12 +328,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','12','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','12','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -349,12 +348,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','13','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','13','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -412,12 +411,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','14','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','14','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -448,12 +447,12 @@ GO
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','15','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','15','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','15','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','15','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -475,12 +474,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','16','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','16','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','16','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','16','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -501,12 +500,12 @@ END
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','17','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','17','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','17','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','17','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -546,12 +545,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','18','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','18','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','18','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','18','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -562,12 +561,12 @@ Add Image_Location nvarchar(MAX)
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','19','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','19','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','19','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','19','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -578,12 +577,12 @@ Add Show_Flag int
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','20','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','20','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','20','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','20','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -596,12 +595,12 @@ Add Order_Flag numeric(18,2)
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','21','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','21','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -617,12 +616,12 @@ End
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','22','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','22','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','22','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','22','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -636,12 +635,12 @@ Update Setup_Therapists set Order_Flag='1',Show_Flag='1',Image_Location='C:\Back
             ", con)
             scmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','23','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','23','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.0.0','40','23','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.0.0','40','23','FAILURE')"
             Create_DB_Version()
         End Try
 

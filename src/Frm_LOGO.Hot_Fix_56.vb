@@ -21,7 +21,7 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','1','Ok')"
+                        "(@Entry_Date,'6.6.5','56','1','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             ' Closes the connection left open when ExecuteNonQuery fails, so the next step's Open
@@ -29,7 +29,7 @@ Partial Public Class Frm_LOGO
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','1','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','1','FAILURE')"
             Call Create_DB_Version()
         End Try
         Try
@@ -45,13 +45,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','2','Ok')"
+                        "(@Entry_Date,'6.6.5','56','2','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','2','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','2','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -65,13 +65,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','3','Ok')"
+                        "(@Entry_Date,'6.6.5','56','3','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','3','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','3','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -87,13 +87,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','4','Ok')"
+                        "(@Entry_Date,'6.6.5','56','4','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','4','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','4','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -106,13 +106,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','5','Ok')"
+                        "(@Entry_Date,'6.6.5','56','5','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','5','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','5','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -125,13 +125,13 @@ Partial Public Class Frm_LOGO
             c.ExecuteNonQuery()
             con.Close()
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-                        "('" & Now & "','6.6.5','56','6','Ok')"
+                        "(@Entry_Date,'6.6.5','56','6','Ok')"
             Call Create_DB_Version()
         Catch ex As Exception
             con.Close()
 
             sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values " &
-               "('" & Now & "','6.6.5','56','6','FAILURE')"
+               "(@Entry_Date,'6.6.5','56','6','FAILURE')"
             Call Create_DB_Version()
         End Try
     End Sub

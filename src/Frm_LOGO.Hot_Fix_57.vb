@@ -23,17 +23,16 @@ Partial Public Class Frm_LOGO
             ", con)
             Cmd2.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text with the machine's current culture, and SQL Server then
-            ' parses that text into Entry_Date. sql_Statement holds this log row at the moment
-            ' Create_DB_Version is called.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'1'" & ",'Ok')"
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds. sql_Statement
+            ' holds this log row at the moment Create_DB_Version is called.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'1'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Closing here matters because the exception can come after con.Open has succeeded.
             ' Calling Open on a SqlConnection that is already open throws, which would make every
             ' later sub-step land in its Catch as well.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'1'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'1'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -55,11 +54,11 @@ Partial Public Class Frm_LOGO
             Cmd2.CommandText = "Update Setup_Warehouses Set Account_USD=0 where account_USD is null"
             Cmd2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'2'" & ",'Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'2'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'2'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'2'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -92,11 +91,11 @@ Partial Public Class Frm_LOGO
             ", con)
             Cmd2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'3'" & ",'Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'3'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'3'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'3'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -112,11 +111,11 @@ Partial Public Class Frm_LOGO
             ", con)
             Cmd2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'4'" & ",'Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'4'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'4'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'4'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -135,11 +134,11 @@ Partial Public Class Frm_LOGO
             ", con)
             Cmd2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'5'" & ",'Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'5'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'5'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'5'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -211,11 +210,11 @@ Partial Public Class Frm_LOGO
             ", con)
             Cmd2.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'6'" & ",'Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'6'" & ",'Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'6'" & ",'FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'6'" & ",'FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -260,11 +259,11 @@ SET IDENTITY_INSERT [dbo].[Setup_Crystal_Reports] OFF
                 ' Sub-step 7 covers all seven rows as one entry. It is logged only when seeding
                 ' ran, so when the table already held rows no HF_LOG entry with sub-id 7 is
                 ' written at all.
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'7'" & ",'Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'7'" & ",'Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.6','57'," & "'7'" & ",'FAILURE')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.6','57'," & "'7'" & ",'FAILURE')"
                 Create_DB_Version()
             End Try
         End If

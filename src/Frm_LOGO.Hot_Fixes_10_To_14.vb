@@ -30,7 +30,7 @@ Partial Public Class Frm_LOGO
             ' SqlConnection does not throw. The exception itself is dropped, and only the FAILURE
             ' status records it.
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','1','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -46,11 +46,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','2','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','2','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -75,11 +75,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','3','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','3','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','3','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -129,11 +129,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','4','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','4','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -166,11 +166,11 @@ Partial Public Class Frm_LOGO
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','5','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','5','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -183,11 +183,11 @@ add Remarks nvarchar(250)", con)
             command3.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','6','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','6','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -197,11 +197,11 @@ add Remarks nvarchar(250)", con)
             command2.ExecuteNonQuery()
             con.Close()
 
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','7','Ok')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.2.0','10','7','FAILURE')"
+            sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.2.0','10','7','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -232,7 +232,7 @@ add Remarks nvarchar(250)", con)
         Finally
         con.Close()
         End Try
-        Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','3.3.0','11','1','Ok')"
+        Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.3.0','11','1','Ok')"
         Create_DB_Version()
 
     End Sub
@@ -246,12 +246,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand(" Alter Table Setup_Description add Double_Service char(10)  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','1','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','1','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','1','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -263,12 +263,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand(" Update Setup_Description set Double_Service ='0' ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','2','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','2','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','2','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -276,12 +276,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand("Alter Table Appointment add Therapist_Id2 numeric(18,0)  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','3','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','3','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','3','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -290,12 +290,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand("Update Appointment set  Therapist_Id2='0'  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','4','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','4','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','4','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -303,12 +303,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand(" Alter Table Appointment add Col_Id2 numeric(18,0)   ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','5','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','5','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','5','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -319,12 +319,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand("Update Appointment set  Col_Id2=Col_Id  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','6','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','6','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','6','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -332,12 +332,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand(" Alter Table Appointment add C_ID2 numeric(18,0)  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','7','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','7','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','7','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','7','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -347,12 +347,12 @@ add Remarks nvarchar(250)", con)
             Dim command As New SqlCommand(" Update Appointment set  C_ID2=C_ID   ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','8','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','8','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','8','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -367,12 +367,12 @@ add Remarks nvarchar(250)", con)
 ) ON [PRIMARY]  ", con)
             command.ExecuteNonQuery()
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','9','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','9','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.0.0','13','9','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.0.0','13','9','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -396,12 +396,12 @@ add Remarks nvarchar(250)", con)
             command.ExecuteNonQuery()
             con.Close()
 
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.1.0','14','1','Ok')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.1.0','14','1','Ok')"
             Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.1.0','14','1','FAILURE')"
+            Sql_statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.1.0','14','1','FAILURE')"
             Create_DB_Version()
         End Try
 

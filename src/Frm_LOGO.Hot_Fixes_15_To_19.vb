@@ -52,13 +52,13 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' Each HF_ID and HF_SUB_ID pair names one step. It must be unique and must match in
             ' the Ok and FAILURE branches, e.g. '15','1' in both.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','1','Ok')"
             Create_DB_Version()
         Catch
             ' This branch is also reached when Open itself failed, in which case nothing ran.
             ' SqlConnection.Close may be called on a closed connection without error.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','1','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -70,11 +70,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','2','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -100,11 +100,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.2.0','15','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.2.0','15','3','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -120,11 +120,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','1','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -143,11 +143,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','2','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -157,11 +157,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','3','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -174,11 +174,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.3.0','16','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.3.0','16','4','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -194,11 +194,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','1','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -210,11 +210,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','2','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -226,11 +226,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','3','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -240,11 +240,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','4','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -257,11 +257,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','5','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -271,11 +271,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','6','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','6','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -285,11 +285,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','7','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','7','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -299,11 +299,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','8','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','8','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -313,11 +313,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','9','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','9','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -327,11 +327,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','10','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','10','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -341,11 +341,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','11','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','11','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -355,11 +355,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','12','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','12','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -369,11 +369,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','13','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.4.0','17','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.4.0','17','13','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -389,11 +389,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','1','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -406,11 +406,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','2','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -432,11 +432,11 @@ Partial Public Class Frm_LOGO
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.5.0','18','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.5.0','18','3','FAILURE')"
             Create_DB_Version()
 
         End Try
@@ -456,11 +456,11 @@ alter column Account_balance numeric (18,2) ", con)
 
             cmd13.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.6.0','19','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.6.0','19','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','4.6.0','19','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.6.0','19','1','FAILURE')"
             Create_DB_Version()
 
         End Try

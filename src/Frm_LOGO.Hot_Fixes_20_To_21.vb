@@ -19,17 +19,16 @@ Add Last_Transaction_Date datetime ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            ' Date.Now is turned into text using the current culture, so the server must parse
-            ' that format as datetime or the log insert itself fails. HF_ID 20, DB_Version 4.9.0
-            ' and the per-step sub-ID identify this entry.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','4.9.0','20','1','Ok')"
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds. HF_ID 20,
+            ' DB_Version 4.9.0 and the per-step sub-ID identify this entry.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.9.0','20','1','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             ' SqlConnection.Close does not throw on a connection that is already closed, so this
             ' also covers the case where Open itself threw.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','4.9.0','20','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.9.0','20','1','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -43,12 +42,12 @@ Add Last_Transaction_Date datetime ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','4.9.0','20','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.9.0','20','2','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','4.9.0','20','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'4.9.0','20','2','FAILURE')"
             Call Create_DB_Version()
         End Try
     End Sub
@@ -69,12 +68,12 @@ Add Cost_Price numeric(18,0) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','1','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','1','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -85,12 +84,12 @@ Add Link_Account char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','2','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','2','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -103,12 +102,12 @@ Add A_ID numeric(18,0) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','3','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','3','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -119,12 +118,12 @@ Add Account_Action nvarchar(50) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','4','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','4','FAILURE')"
             Call Create_DB_Version()
         End Try
          
@@ -136,12 +135,12 @@ Add Link_Stock char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','5','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','5','FAILURE')"
             Call Create_DB_Version()
         End Try
          
@@ -154,12 +153,12 @@ Add Barcode nvarchar(50) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','6','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','6','FAILURE')"
             Call Create_DB_Version()
         End Try
          
@@ -174,12 +173,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','7','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','7','FAILURE')"
             Call Create_DB_Version()
         End Try
          
@@ -196,12 +195,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','8','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','8','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -221,12 +220,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','9','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','9','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -237,12 +236,12 @@ Add Link_Account char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','10','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','10','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -253,12 +252,12 @@ Add AC_ID numeric(18,0) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','11','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','11','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -269,12 +268,12 @@ Add Account_Action nvarchar(50) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','12','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','12','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -285,12 +284,12 @@ Add Link_Stock char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','13','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','13','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -301,12 +300,12 @@ Add Barcode nvarchar(50) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','14','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','14','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -317,12 +316,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','15','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','15','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','15','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','15','FAILURE')"
             Call Create_DB_Version()
         End Try
  
@@ -333,12 +332,12 @@ Add Link_Account char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','16','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','16','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','16','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','16','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -349,12 +348,12 @@ Add AC_ID numeric(18,0) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','17','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','17','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','17','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','17','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -365,12 +364,12 @@ Add Account_Action nvarchar(50) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','18','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','18','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','18','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','18','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -381,12 +380,12 @@ Add Link_Stock char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','19','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','19','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','19','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','19','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -399,12 +398,12 @@ Add Link_Stock char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','20','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','20','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','20','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','20','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -416,12 +415,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','21','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','21','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -432,12 +431,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','23','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','23','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','23','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','23','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -449,12 +448,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','24','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','24','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','24','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','24','FAILURE')"
             Call Create_DB_Version()
         End Try
 
@@ -469,12 +468,12 @@ Add Invoice_Display_Flag char(10) ", con)
             CMD.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','22','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','22','Ok')"
             Call Create_DB_Version()
 
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Date.Now & "','5.0.0','21','22','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','21','22','FAILURE')"
             Call Create_DB_Version()
         End Try
   

@@ -19,14 +19,14 @@ Add Action_Amount numeric(18,2) ", con)
             Command.ExecuteNonQuery()
             con.Close()
             ' sql_Statement is overwritten by every step, so it only ever holds the latest log
-            ' row. Now is concatenated as text into the Entry_Date value.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','1','Ok')"
+            ' row. Entry_Date is the @Entry_Date parameter that Create_DB_Version adds.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Closing here as well stops the next step's Open from failing when this step threw
             ' after opening.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -39,11 +39,11 @@ Add Action_Amount numeric(18,2) ", con)
             Command.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -53,11 +53,11 @@ Add Action_Amount numeric(18,2) ", con)
 Add H_ID numeric(18,0) ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -67,11 +67,11 @@ Add H_ID numeric(18,0) ", con)
             Command = New SqlClient.SqlCommand("update Expenses set H_ID ='0' ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -80,11 +80,11 @@ Add H_ID numeric(18,0) ", con)
             Command = New SqlClient.SqlCommand("Alter Table Order_Main add H_ID numeric(18,0) ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -95,11 +95,11 @@ Add H_ID numeric(18,0) ", con)
             Command = New SqlClient.SqlCommand("Update Order_Main set H_ID='0' ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -109,11 +109,11 @@ Add H_ID numeric(18,0) ", con)
             Command = New SqlClient.SqlCommand("Alter table Bulk_SMS_Failure Add Reminder_ID numeric(18,0) ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -129,11 +129,11 @@ Add H_ID numeric(18,0) ", con)
 ) ON [PRIMARY]", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -157,11 +157,11 @@ Add H_ID numeric(18,0) ", con)
 ) ON [PRIMARY]", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','9','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -184,11 +184,11 @@ Add H_ID numeric(18,0) ", con)
 ) ON [PRIMARY]", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','10','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -208,11 +208,11 @@ Add H_ID numeric(18,0) ", con)
 ) ON [PRIMARY]", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','11','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','11','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -260,11 +260,11 @@ Add H_ID numeric(18,0) ", con)
 ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','12','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','12','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -283,11 +283,11 @@ Add H_ID numeric(18,0) ", con)
 ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','13','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','13','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -313,11 +313,11 @@ Add H_ID numeric(18,0) ", con)
 ", con)
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','14','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.0.0','22','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.0.0','22','14','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -340,11 +340,11 @@ Add H_ID numeric(18,0) ", con)
 
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.1.0','23','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.1.0','23','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.1.0','23','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.1.0','23','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -359,11 +359,11 @@ Add H_ID numeric(18,0) ", con)
 
             Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.1.0','23','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.1.0','23','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.1.0','23','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.1.0','23','2','FAILURE')"
             Create_DB_Version()
         End Try
 

@@ -30,17 +30,16 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand("Alter table Setup_Accounts_Services add Money_Transfer char(10) ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text in the current culture's date format, and SQL Server parses
-            ' that text into Entry_Date, so the server's date settings must accept that format.
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds.
             ' The connection is closed before Create_DB_Version is called, in both the Ok and
             ' FAILURE paths.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Closing a SqlConnection that is already closed does nothing, so this works whether
             ' Open or ExecuteNonQuery threw.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -53,11 +52,11 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand("Update Setup_Accounts_Services set  Money_Transfer ='0' ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -70,11 +69,11 @@ Partial Public Class Frm_LOGO
 ) ON [PRIMARY] ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -97,11 +96,11 @@ Partial Public Class Frm_LOGO
  ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','4','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -131,11 +130,11 @@ Partial Public Class Frm_LOGO
  ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -161,11 +160,11 @@ Partial Public Class Frm_LOGO
  ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','6','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -177,11 +176,11 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand("  Alter table Product add Operation_Day datetime ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -189,11 +188,11 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand(" Alter table Product add Operation_Day_Order_ID numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -201,11 +200,11 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand(" Alter table Product add Shift_ID numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','9','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -217,11 +216,11 @@ Partial Public Class Frm_LOGO
             Dim cmd As New SqlCommand(" Update Product set Operation_Day='01-Jan-2018', Operation_Day_Order_ID=1, Shift_Id=1", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.2.0','24','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.2.0','24','10','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -236,11 +235,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -252,11 +251,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -271,11 +270,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','11','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','11','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -293,11 +292,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -312,11 +311,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -331,11 +330,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -351,11 +350,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -372,11 +371,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -393,11 +392,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','8','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -415,11 +414,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','9','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -443,11 +442,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','5.3.0','25','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.3.0','25','10','FAILURE')"
             Create_DB_Version()
         End Try
 

@@ -37,7 +37,7 @@ Partial Public Class Frm_LOGO
             ' The connection is closed before logging, so the next step's Open always starts from
             ' a closed connection.
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','1','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -62,11 +62,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','2','Ok')"
             Create_DB_Version()
         Catch ef As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','2','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -92,11 +92,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','3','Ok')"
             Create_DB_Version()
         Catch eg As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','3','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -116,11 +116,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','4','Ok')"
             Create_DB_Version()
         Catch eh As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','4','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -141,11 +141,11 @@ Partial Public Class Frm_LOGO
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','5','Ok')"
             Create_DB_Version()
         Catch ei As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','5','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -161,11 +161,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','6','Ok')"
             Create_DB_Version()
         Catch ej As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','6','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -179,11 +179,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','7','Ok')"
             Create_DB_Version()
         Catch ek As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','7','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -197,11 +197,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','8','Ok')"
             Create_DB_Version()
         Catch el As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','8','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -213,11 +213,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','9','Ok')"
             Create_DB_Version()
         Catch em As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','9','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -229,11 +229,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','10','Ok')"
             Create_DB_Version()
         Catch en As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','10','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -245,11 +245,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','11','Ok')"
             Create_DB_Version()
         Catch eo As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','11','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -261,11 +261,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','12','Ok')"
             Create_DB_Version()
         Catch ep As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','12','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -277,11 +277,11 @@ Partial Public Class Frm_LOGO
         ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','13','Ok')"
             Create_DB_Version()
         Catch eq As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.4.0','27','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.4.0','27','13','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -303,11 +303,11 @@ Add color nvarchar(50)
             cmd.ExecuteNonQuery()
             con.Close()
             ' Logged as HF_SUB_ID 1, whatever number the heading above shows.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.0','28','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.6.0','28','1','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.0','28','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.6.0','28','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -323,11 +323,11 @@ Add Size nvarchar(50)
             cmd.ExecuteNonQuery()
             con.Close()
             ' Logged as HF_SUB_ID 2.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.0','28','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.6.0','28','2','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.6.0','28','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.6.0','28','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -349,11 +349,11 @@ Alter  Column Mobile_Number nvarchar(150)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','1','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -363,11 +363,11 @@ Alter Column Mobile nvarchar(150)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','2','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -379,11 +379,11 @@ Add Reset_Date datetime
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','3','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -394,11 +394,11 @@ Add Reset_Date datetime
             Dim cmd As New SqlCommand(" Update Clients Set Reset_Date = Active_Date", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','4','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.1','29','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.1','29','4','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -418,11 +418,11 @@ Alter  Column Selling_Labor nvarchar(150)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.2','30','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.2','30','1','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.2','30','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.2','30','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -448,11 +448,11 @@ Add  C_ID Numeric(18,0)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.3','31','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.3','31','1','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.3','31','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.3','31','1','FAILURE')"
             Create_DB_Version()
         End Try
         '**************************************
@@ -467,11 +467,11 @@ Add  Payment_Flag char(10)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.3','31','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.3','31','2','Ok')"
             Create_DB_Version()
         Catch ee As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" + Now + "','5.7.3','31','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'5.7.3','31','2','FAILURE')"
             Create_DB_Version()
         End Try
 

@@ -26,7 +26,7 @@ Partial Public Class Frm_LOGO
             Create_DB_Version()
         Catch
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.0','3','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.0','3','1','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -39,11 +39,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.0','3','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.0','3','2','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.0','3','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.0','3','2','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -65,11 +65,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','1','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','1','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -82,11 +82,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','2','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','2','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -102,11 +102,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','3','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.16.2','4','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.16.2','4','3','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -136,11 +136,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','1','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','1','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -154,11 +154,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','2','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','2','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -172,11 +172,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','3','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','3','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -189,11 +189,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','4','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','4','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -206,11 +206,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','5','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','5','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -222,11 +222,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','6','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','6','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -238,11 +238,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','7','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','1.17.0','5','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.17.0','5','7','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -263,11 +263,11 @@ Partial Public Class Frm_LOGO
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.0.0','6','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.0.0','6','1','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.0.0','6','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.0.0','6','1','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -281,11 +281,11 @@ add Thumbimp varbinary(max) ", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.0.0','6','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.0.0','6','2','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.0.0','6','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.0.0','6','2','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -306,11 +306,11 @@ Add Discount_Amount numeric(18, 2)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','1','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','1','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -323,11 +323,11 @@ Add Predefined_Package char(10)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','2','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','2','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -340,11 +340,11 @@ Add Number_Of_Sessions numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','3','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','3','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -360,11 +360,11 @@ Add Number_Of_Sessions numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','4','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','4','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -378,11 +378,11 @@ Add Predefined_Package char(10)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','5','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','5','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -395,11 +395,11 @@ Add Number_Of_Sessions numeric(18, 0) ", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','6','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','6','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -413,11 +413,11 @@ Add Predefined_Package char(10)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','7','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','7','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -430,11 +430,11 @@ Add Number_Of_Sessions numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','8','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','8','FAILURE')"
 
             Create_DB_Version()
         End Try
@@ -470,11 +470,11 @@ Add Number_Of_Sessions numeric(18, 0)", con)
             cmd.ExecuteNonQuery()
 
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','9','Ok')"
 
             Create_DB_Version()
         Catch
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','2.1.0','7','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.1.0','7','9','FAILURE')"
 
             Create_DB_Version()
         End Try

@@ -35,17 +35,16 @@ Partial Public Class Frm_LOGO
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            ' Now is turned into text with the current culture's date format, so the Entry_Date
-            ' string depends on the machine's regional settings. Each step sets sql_Statement and
-            ' then calls Create_DB_Version; keep that order.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','1','Ok')"
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds. Each step sets
+            ' sql_Statement and then calls Create_DB_Version; keep that order.
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','1','Ok')"
             Create_DB_Version()
         Catch
             ' Closing is needed here as well, because the failure may come from ExecuteNonQuery
             ' after the Open succeeded. Closing a connection that is already closed does nothing.
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','1','FAILURE')"
             Create_DB_Version()
         End Try
         'End 1
@@ -66,12 +65,12 @@ Partial Public Class Frm_LOGO
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','2','FAILURE')"
             Create_DB_Version()
         End Try
         'End 2
@@ -90,12 +89,12 @@ Partial Public Class Frm_LOGO
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','3','FAILURE')"
             Create_DB_Version()
         End Try
         'End 3
@@ -114,12 +113,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','4','FAILURE')"
             Create_DB_Version()
         End Try
         'End 4
@@ -138,12 +137,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','50','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','50','5','FAILURE')"
             Create_DB_Version()
         End Try
         'End 5
@@ -198,12 +197,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','51','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','51','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','51','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','51','1','FAILURE')"
             Create_DB_Version()
         End Try
         'End 1
@@ -222,12 +221,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','51','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','51','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','51','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','51','2','FAILURE')"
             Create_DB_Version()
         End Try
         'End 2
@@ -249,12 +248,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','52','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','52','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','52','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','52','1','FAILURE')"
             Create_DB_Version()
         End Try
         'End 1
@@ -271,12 +270,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','52','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','52','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.5.0','52','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.5.0','52','2','FAILURE')"
             Create_DB_Version()
         End Try
         'End 2
@@ -298,12 +297,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','1','FAILURE')"
             Create_DB_Version()
         End Try
         'END 1
@@ -319,12 +318,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','2','FAILURE')"
             Create_DB_Version()
         End Try
         'END 2
@@ -340,12 +339,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','3','FAILURE')"
             Create_DB_Version()
         End Try
         'END 3
@@ -361,12 +360,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.4','53','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.4','53','4','FAILURE')"
             Create_DB_Version()
         End Try
         'END 4
@@ -389,12 +388,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','1','FAILURE')"
             Create_DB_Version()
         End Try
         'END 1
@@ -412,12 +411,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','2','FAILURE')"
             Create_DB_Version()
         End Try
         'END 2
@@ -433,12 +432,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','3','FAILURE')"
             Create_DB_Version()
         End Try
         'END 3
@@ -454,12 +453,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','4','FAILURE')"
             Create_DB_Version()
         End Try
         'END 4
@@ -475,12 +474,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','54','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','54','5','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -500,12 +499,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','1','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','1','FAILURE')"
             Create_DB_Version()
         End Try
         'END 1
@@ -521,12 +520,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','2','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','2','FAILURE')"
             Create_DB_Version()
         End Try
         'END 2
@@ -541,12 +540,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','3','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','3','FAILURE')"
             Create_DB_Version()
         End Try
         'ENd 3
@@ -561,12 +560,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','4','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','4','FAILURE')"
             Create_DB_Version()
         End Try
         'END 4
@@ -581,12 +580,12 @@ SET IDENTITY_INSERT [dbo].[TJS_CONFIG] OFF
             ", con)
             Sql_Command.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','5','Ok')"
             Create_DB_Version()
         Catch
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now & "','6.6.5','55','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'6.6.5','55','5','FAILURE')"
             Create_DB_Version()
         End Try
         'END 5

@@ -23,14 +23,14 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             ' Closing here frees the shared connection. Without it, the next step's con.Open would
             ' fail on a connection that is already open.
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -47,12 +47,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -67,12 +67,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','3','FAILURE')"
             Create_DB_Version()
         End Try
         '------------------------------------
@@ -91,12 +91,12 @@ Partial Class Frm_LOGO
                 cmd.ExecuteNonQuery()
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','4','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','4','Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','4','FAILURE')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','4','FAILURE')"
                 Create_DB_Version()
             End Try
         Else
@@ -113,12 +113,12 @@ Partial Class Frm_LOGO
                 cmd.ExecuteNonQuery()
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','5','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','5','Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
                 '----------------------------------------------------------------------------------
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','5','FAILURE')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','5','FAILURE')"
                 Create_DB_Version()
             End Try
         End If
@@ -136,12 +136,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','66','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','66','6','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -163,12 +163,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','1','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -182,12 +182,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','2','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -201,12 +201,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -220,12 +220,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.1','67','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.1','67','4','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -249,12 +249,12 @@ Partial Class Frm_LOGO
             cmd.ExecuteNonQuery()
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','68','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','68','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
             '----------------------------------------------------------------------------------
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','68','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','68','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -319,11 +319,11 @@ CREATE TABLE [dbo].[TJS_Layout_Config](
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','1','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -340,11 +340,11 @@ CREATE TABLE [dbo].[TJS_Layout_Config](
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','2','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','2','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -362,11 +362,11 @@ CREATE TABLE [dbo].[TJS_Layout_Config](
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','3','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','3','Failure')"
             Create_DB_Version()
         End Try
         '------------------------------------
@@ -408,11 +408,11 @@ SET IDENTITY_INSERT [dbo].[TJS_Layout_Config] OFF
                 cmd.ExecuteNonQuery()
                 con.Close()
 
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','4','Ok')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','4','Ok')"
                 Create_DB_Version()
             Catch ex As Exception
                 con.Close()
-                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.0.3','69','4','Failure')"
+                sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.0.3','69','4','Failure')"
                 Create_DB_Version()
             End Try
 
@@ -430,11 +430,11 @@ SET IDENTITY_INSERT [dbo].[TJS_Layout_Config] OFF
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.0','69','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','5','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.0','69','5','Failure')"
             Create_DB_Version()
         End Try
         Try
@@ -449,11 +449,11 @@ SET IDENTITY_INSERT [dbo].[TJS_Layout_Config] OFF
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.0','69','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.0','69','6','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.0','69','6','Failure')"
             Create_DB_Version()
         End Try
 
@@ -473,11 +473,11 @@ SET IDENTITY_INSERT [dbo].[TJS_Layout_Config] OFF
             cmd.ExecuteNonQuery()
             con.Close()
 
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.4','70','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.4','70','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','7.1.4','70','1','Failure')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'7.1.4','70','1','Failure')"
             Create_DB_Version()
         End Try
     End Sub

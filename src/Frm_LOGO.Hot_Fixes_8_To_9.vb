@@ -25,7 +25,7 @@ add mobile nvarchar(50)", con)
         Catch ex As Exception
             ' Reached when either Open or the command throws; only the status is logged, nothing
             ' from ex.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -35,10 +35,10 @@ add mobile nvarchar(50)", con)
 add Rate_Hour nvarchar(50)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -48,10 +48,10 @@ add Rate_Hour nvarchar(50)", con)
 add Annual_Leave nvarchar(50)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','3','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -60,10 +60,10 @@ add Annual_Leave nvarchar(50)", con)
 add Emergency_Contact nvarchar(500)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','4','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -72,10 +72,10 @@ add Emergency_Contact nvarchar(500)", con)
 add Remarks nvarchar(500)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','5','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -84,10 +84,10 @@ add Remarks nvarchar(500)", con)
 add Active_Date datetime ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','6','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -98,10 +98,10 @@ add Active_Date datetime ", con)
 add Delete_Flag char(10)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','7','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -110,10 +110,10 @@ add Delete_Flag char(10)", con)
 add Delete_User nvarchar(50)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','8','FAILURE')"
             Create_DB_Version()
         End Try
         Try
@@ -122,10 +122,10 @@ add Delete_User nvarchar(50)", con)
 add Delete_Date datetime", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','9','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -138,10 +138,10 @@ add Delete_Date datetime", con)
             Dim cmd As New SqlCommand("  Update users set delete_Flag='0', Active_Date='01-Jan-2017'", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','10','FAILURE')"
             Create_DB_Version()
         End Try
         ' Logs FAILURE if Attendance_Log already exists. ID counts up from 1, but no primary key
@@ -162,10 +162,10 @@ add Delete_Date datetime", con)
 ) ON [PRIMARY]", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','11','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','11','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -175,10 +175,10 @@ add Delete_Date datetime", con)
 add Secondary_Flag char(10)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','12','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','12','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -188,10 +188,10 @@ add Secondary_Flag char(10)", con)
 Add Image_File_Directory nvarchar(300)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','13','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','13','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -201,10 +201,10 @@ Add Image_File_Directory nvarchar(300)", con)
 Add Image_File_name nvarchar(300)", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','14','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','14','FAILURE')"
             Create_DB_Version()
         End Try
         ' Depends on subs 13 and 14 having added both image columns.
@@ -215,10 +215,10 @@ Add Image_File_name nvarchar(300)", con)
             Dim cmd As New SqlCommand("   Update Users Set Image_File_Name='Empty.jpg', Image_File_Directory='C:\Backoffice\Gallery\'", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','15','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','15','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','2.2.0','8','15','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'2.2.0','8','15','FAILURE')"
             Create_DB_Version()
         End Try
     End Sub
@@ -258,10 +258,10 @@ Add Image_File_name nvarchar(300)", con)
 ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -300,10 +300,10 @@ Add Image_File_name nvarchar(300)", con)
 ) ON [PRIMARY]", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -343,10 +343,10 @@ Add Image_File_name nvarchar(300)", con)
 ) ON [PRIMARY]", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','3','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -359,10 +359,10 @@ Add Image_File_name nvarchar(300)", con)
             Dim cmd As New SqlCommand("DROP TABLE [dbo].[Stock_Multiple_Qty] ", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','4','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -383,10 +383,10 @@ Add Image_File_name nvarchar(300)", con)
 ) ON [PRIMARY]", con)
             cmd.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','3.0.0','9','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'3.0.0','9','5','FAILURE')"
             Create_DB_Version()
         End Try
 

@@ -54,6 +54,8 @@ Partial Public Class Frm_LOGO
         If con.State = ConnectionState.Open Then con.Close()
         con.Open()
         Dim Create_DB_Version As New SqlCommand(sql_Statement, con)
+        ' The log inserts take their Entry_Date as this DateTime, whatever the machine's date format.
+        Create_DB_Version.Parameters.AddWithValue("@Entry_Date", Now)
         Create_DB_Version.ExecuteNonQuery()
         con.Close()
     End Sub
@@ -75,10 +77,10 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' Each step writes one HF_LOG row with Status 'Ok' or 'FAILURE'. The status row is
             ' written only after the schema command has finished.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','1','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -89,10 +91,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("Update Purchase_Order_Details set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','2','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','2','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','2','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','2','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -103,10 +105,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Alter table Stock Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','3','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','3','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','3','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','3','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -115,10 +117,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand(" Update Stock set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','4','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','4','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','4','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','4','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -130,10 +132,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand(" Alter table Stock_trace Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','5','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','5','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','5','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','5','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -143,10 +145,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand(" Update Stock_Trace set UOM='pc' ", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','6','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','6','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','6','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','6','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -159,10 +161,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Alter table Stock_Update_log Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','7','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','7','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','7','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','7','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -171,10 +173,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand(" Update Stock_Update_log set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','8','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','8','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','8','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','8','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -186,10 +188,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Alter table Order_buffer Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','9','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','9','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','9','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','9','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -198,10 +200,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Update Order_buffer set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','10','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','10','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','10','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','10','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -212,10 +214,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Alter table Order_Details Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','11','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','11','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','11','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','11','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -224,10 +226,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Update Order_Details set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','12','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','12','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','12','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','12','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -239,10 +241,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("     Alter table Order_return_Details Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','13','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','13','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','13','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','13','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -251,10 +253,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Update Order_return_Details set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','14','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','14','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','14','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','14','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -265,10 +267,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("    Alter table Quotation_Details Add UOM nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','15','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','15','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','15','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','15','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -278,10 +280,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand(" Update Quotation_Details set UOM='pc'", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','16','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','16','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','16','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','16','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -292,10 +294,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Alter table Purchase_Order_Details alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','17','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','17','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','17','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','17','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -305,10 +307,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Alter table Order_Details alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','18','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','18','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','18','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','18','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -317,10 +319,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("     Alter table Order_Return_Details alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','19','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','19','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','19','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','19','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -329,10 +331,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Alter table Stock_trace alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','20','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','20','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','20','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','20','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -342,10 +344,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Alter table Stock_Update_log alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','21','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','21','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','21','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','21','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -354,10 +356,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("  Alter table Stock alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','22','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','22','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','22','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','22','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -368,10 +370,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("   Alter table Z_Receipt_Details alter column QTY numeric(18, 2)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','23','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','23','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','23','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','23','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -382,10 +384,10 @@ Partial Public Class Frm_LOGO
             Dim HF As New SqlCommand("    Alter table Stock_Trace add choice2 nvarchar(50)", con)
             HF.ExecuteNonQuery()
             con.Close()
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','24','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','24','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.0','1','24','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.0','1','24','FAILURE')"
             Create_DB_Version()
         End Try
 
@@ -423,10 +425,10 @@ Partial Public Class Frm_LOGO
             con.Close()
             ' The status row is written only after CREATE TABLE has finished, so 'Ok' means
             ' Vouchers was created on this run.
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.1','2','1','Ok')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.1','2','1','Ok')"
             Create_DB_Version()
         Catch ex As Exception
-            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values ('" & Now() & "','1.15.1','2','1','FAILURE')"
+            sql_Statement = " Insert into HF_LOG (Entry_Date,DB_Version,HF_ID,HF_SUB_ID,Status) values (@Entry_Date,'1.15.1','2','1','FAILURE')"
             Create_DB_Version()
         End Try
 

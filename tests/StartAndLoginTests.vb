@@ -23,12 +23,20 @@ Public Class StartAndLoginTests
         Ui.Run(Sub() Forms.Frm_LOGO.Show())
         Forms.Frm_License_Renewal.Hide()
 
-        Forms.Frm_LOGO.Execute_HF_57()
+        ' On a machine whose dates read day first (en-GB), the step is still logged, dated today.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Forms.Frm_LOGO.Execute_HF_57()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         ' Closed, so the next start runs its checks again.
         Ui.Run(Sub() Forms.Frm_LOGO.Close())
 
         Assert.Equal(0D, CDec(Db.Scalar("select Account_USD from Setup_Warehouses where Warehouse=@p0", name)))
         Assert.Equal("Ok", Db.Scalar("select Status from HF_LOG where HF_ID=57 and HF_SUB_ID=2").ToString())
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from HF_LOG where HF_ID=57 and (Entry_Date<@p0 or Entry_Date>=@p1)", Today, Today.AddDays(1))))
     End Sub
 
     <Fact>
