@@ -160,11 +160,11 @@ Partial Public Class Frm_Operations_New
 
             'Section Update the QTY in the database Stock
             Dim Current_Qty As String
-            ' The new stock quantity comes from the grid value loaded earlier, minus the entered
-            ' quantity, and is written as an absolute value. For example, 5 in stock and 2 sold
-            ' writes 3. When zero-stock sales are allowed, the result can be negative.
-            Current_Qty = DG_Main.Item(13, SelectedRow_Number).Value.ToString - T_Item_Qty.Text
-            sql = " Update Stock set qty= @Qty where ID = @ID"
+            ' The entered quantity is taken off the stored quantity, so a sale made meanwhile at
+            ' another station is kept. For example, 5 in stock and 2 sold leaves 3. When zero-stock
+            ' sales are allowed, the result can be negative.
+            Current_Qty = T_Item_Qty.Text
+            sql = " Update Stock set qty= qty - @Qty where ID = @ID"
             cmd = New SqlClient.SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Qty", Current_Qty)
             cmd.Parameters.AddWithValue("@ID", D_ID)

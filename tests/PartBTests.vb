@@ -164,6 +164,20 @@ Public Class PartBTests
         Assert.Equal(3D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s2)))
         Assert.Equal(-2D, CDec(Db.Scalar("select QTY from Stock_Trace where Barcode=@p0", bc1)))
         Assert.Equal(2, f.DG_Details.Rows.Count)
+        ' Listed here, then 3 sold at another station, then 1 sold from the list: 8 - 3 - 1 left.
+        WithSettings(Sub() Ui.Run(Sub()
+                                      f.T_Item_Qty.Text = ""
+                                      f.T_Barcode.Text = ""
+                                      f.T_Description.Text = bc1
+                                      f.B_Search.PerformClick()
+                                  End Sub), "Automatic Stock Order", "False")
+        Exec("update Stock set QTY=QTY-3 where id=@p0", s1)
+        Ui.Run(Sub()
+                   f.T_Item_Qty.Text = "1"
+                   SelectRow(f.DG_Main, 0)
+                   Ui.Raise(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Assert.Equal(4D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s1)))
     End Sub
 
     <Fact>
