@@ -46,9 +46,17 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
                 Cls_Other_Functions.LocalizedMsgBox("Invoice#, Client, or Barcode are mandatory") : Exit Sub
             End If
 
-            sql = " select Tenant as [Branch],o.ID,o.Description as [ITEM],PRICE ,Qty,TOTAL_PRICE as [TOTAL PRICE],Item_Discount,Final_Price,o.Category,TYPE,Item_ID,s.color,s.size,s.Barcode,'0' as [Package],'0' as [Number Of Sessions] FROM Order_Details o  where  o.delete_flag='0' "
+            ' Each filled box narrows the search. The client is matched by name or mobile among
+            ' that branch's clients.
+            sql = " select o.Tenant as [Branch],o.ID,o.Description as [ITEM],PRICE ,o.Qty,TOTAL_PRICE as [TOTAL PRICE],Item_Discount,Final_Price,o.Category,TYPE,Item_ID,s.color,s.size,s.Barcode,'0' as [Package],'0' as [Number Of Sessions] FROM Order_Details o , Stock s where s.id=o.Item_ID and s.Tenant=o.Tenant and o.Type='STOCK' and o.delete_flag='0' "
+            If T_Barcode.Text <> "" Then sql &= " and s.Barcode=@Barcode "
+            If T_Invoice_Number.Text <> "" Then sql &= " and o.O_ID=@Invoice_Number "
+            If T_Client.Text <> "" Then sql &= " and o.C_ID in (select c.ID from Clients c where c.Tenant=o.Tenant and (c.Name like '%' + @Client + '%' or c.Mobile like '%' + @Client + '%')) "
 
             cmd = New SqlCommand(sql, Con2)
+            cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text)
+            cmd.Parameters.AddWithValue("@Invoice_Number", T_Invoice_Number.Text)
+            cmd.Parameters.AddWithValue("@Client", T_Client.Text)
             adp = New SqlDataAdapter(cmd)
             Dim dt As New DataTable()
             Con2.Open()
