@@ -570,14 +570,19 @@ Partial Public Class Frm_Operations_New
         End Using
     End Sub
     ''' <summary>
-    ''' Prints the P2 tickets from Order_Buffer_P2_C1 on Printer_Orders_2.
+    ''' Prints the P2 tickets on Printer_Orders_2 from the buffer Submit_Order wrote:
+    ''' Order_Buffer_P2_C1 with appointments on, Order_Buffer_P2_C2 without.
     ''' </summary>
     Sub Print_P2_C1()
         Dim adp As New SqlDataAdapter
 
         adp.SelectCommand = New SqlCommand
         adp.SelectCommand.Connection = con
-        adp.SelectCommand.CommandText = "select * from Order_Buffer_P2_C1 "
+        If ConfigurationManager.AppSettings.Get("Appointment") = "True" Then
+            adp.SelectCommand.CommandText = "select * from Order_Buffer_P2_C1 "
+        Else
+            adp.SelectCommand.CommandText = "select * from Order_Buffer_P2_C2 "
+        End If
         Dim ds As DataSet = New DataSet1
         adp.Fill(ds, "Order_Buffer_P2_C1")
         Using Report As New ReportDocument
