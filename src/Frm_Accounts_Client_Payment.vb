@@ -516,7 +516,9 @@ Public Class Frm_Accounts_Client_Payment
         Saving = T_Total.Text
 
 
-        Account_Balance = CDbl(T_Account.Text) - CDbl(T_Total.Text)
+        ' T_Account already holds the balance after the entries, since Add lowers it and a delete
+        ' raises it, so the total is not taken off again.
+        Account_Balance = CDbl(T_Account.Text)
         L_Balance.Text = "Balance: " + Account_Balance
 
 

@@ -259,6 +259,8 @@ Public Class PartGTests
         Dim receipt = v.T_Receipt_Number.Text
         AddPayment(v, "25")
         Assert.Equal(55D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        ' The label shows the balance after the entries, the entries counted once.
+        Assert.Equal("Balance: 55", v.L_Balance.Text)
         Ui.Run(Sub() v.B_CLOSE.PerformClick())
         Assert.Equal(80D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
