@@ -212,6 +212,28 @@ Public Class Frm_Accounts_Client_Payment
             If T_Total.Text = "" Then
                 T_Total.Text = "0"
             End If
+            ' Card entries raised their bank account when added, so each is taken back from it
+            ' with a history row, as deleting the entry does, before the entries go.
+            If ConfigurationManager.AppSettings.Get("Funds") = "True" Then
+                Dim r As Integer
+                For r = 0 To DG_PMT.Rows.Count - 2
+                    sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',p.Amount_After_Card_Rate,a.Balance,a.Balance - p.Amount_After_Card_Rate,'Delete RV',@S_ID,'0',a.ID,'0' from Payment_Details p, Setup_Accounts a where p.id = @ID and p.Type = 'CREDIT CARD' and a.ID = p.A_ID"
+                    cmd = New SqlCommand(sql, con)
+                    Add_Parameter("@Warehouse", CB_Warehouse.Text)
+                    Add_Parameter("@Entry_Date", T_Entry_Date.Text)
+                    Add_Parameter("@S_ID", T_C_ID.Text)
+                    Add_Parameter("@ID", DG_PMT.Item(1, r).Value.ToString())
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                    sql = "Update Setup_Accounts set balance = balance - (select Amount_After_Card_Rate from Payment_Details where id = @ID) where id = (select A_ID from Payment_Details where id = @ID and Type = 'CREDIT CARD')"
+                    cmd = New SqlCommand(sql, con)
+                    Add_Parameter("@ID", DG_PMT.Item(1, r).Value.ToString())
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                Next
+            End If
             sql = "Delete Payment_Details where Receipt_Number = @Receipt_Number and Counter =@Counter "
             cmd = New SqlCommand(sql, con)
             Add_Parameter("@Receipt_Number", T_Receipt_Number.Text)
@@ -596,6 +618,24 @@ Public Class Frm_Accounts_Client_Payment
                         x = DG_PMT.Item(6, DG_PMT.SelectedRows(0).Index).Value.ToString()
                         T_Account.Text = CDbl(T_Account.Text) + x
 
+
+                        ' A card entry raised its bank account when added, so the amount is taken
+                        ' back from it, with a history row.
+                        If ConfigurationManager.AppSettings.Get("Funds") = "True" Then
+                            sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',p.Amount_After_Card_Rate,a.Balance,a.Balance - p.Amount_After_Card_Rate,'Delete RV',@S_ID,'0',a.ID,'0' from Payment_Details p, Setup_Accounts a where p.id = @ID and p.Type = 'CREDIT CARD' and a.ID = p.A_ID"
+                            cmd = New SqlCommand(sql, con)
+                            Add_Parameter("@Warehouse", CB_Warehouse.Text)
+                            Add_Parameter("@Entry_Date", T_Entry_Date.Text)
+                            Add_Parameter("@S_ID", T_C_ID.Text)
+                            Add_Parameter("@ID", DG_PMT.Item(1, DG_PMT.SelectedRows(0).Index).Value.ToString())
+                            cmd.Transaction = transaction
+                            cmd.ExecuteNonQuery()
+                            sql = "Update Setup_Accounts set balance = balance - (select Amount_After_Card_Rate from Payment_Details where id = @ID) where id = (select A_ID from Payment_Details where id = @ID and Type = 'CREDIT CARD')"
+                            cmd = New SqlCommand(sql, con)
+                            Add_Parameter("@ID", DG_PMT.Item(1, DG_PMT.SelectedRows(0).Index).Value.ToString())
+                            cmd.Transaction = transaction
+                            cmd.ExecuteNonQuery()
+                        End If
 
                         sql = "Delete Payment_Details where id = @ID"
 

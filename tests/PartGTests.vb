@@ -231,6 +231,19 @@ Public Class PartGTests
         ' Net of the card rate (2.5%), into the card's bank account.
         Assert.Equal(97.5D, Num(Db.Scalar("select Amount_After_Card_Rate from Payment_Details where Receipt_Number=@p0 and Type='CREDIT CARD'", receipt)))
         Assert.Equal(1097.5D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        ' A second card entry, deleted again: its bank account and the balance label go back.
+        Ui.Run(Sub()
+                   v.T_MAIN_CURRENCY.Text = "40"
+                   v.B_Add.PerformClick()
+               End Sub)
+        Assert.Equal(1136.5D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Ui.Run(Sub()
+                   v.DG_PMT.CurrentCell = v.DG_PMT(2, 1)
+                   v.DG_PMT.Rows(1).Selected = True
+                   Raise(v, "DG_PMT_CellContentClick", v.DG_PMT, New DataGridViewCellEventArgs(0, 1))
+               End Sub)
+        Assert.Equal(1097.5D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal("Balance: 200", v.L_Balance.Text)
         Ui.Run(Sub()
                    v.RB_Cheque.Checked = True
                    v.T_ChequeNum.Text = "778899"
@@ -255,14 +268,29 @@ Public Class PartGTests
     Public Sub G2_ReceiptVoucher_ClosedUnsaved_GivesTheEntriesBack()
         Dim client = Unique("RVX")
         Dim cid = NewClient(client, 80D)
+        Dim bank = Unique("RVXB")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+        Dim card = Unique("VISX")
+        Exec("insert into Setup_Cards_Type (Card_Type,Rate,A_ID,Delete_Flag) values (@p0,2.5,@p1,'0')", card, bid)
         Dim v = OpenReceiptVoucher(client)
         Dim receipt = v.T_Receipt_Number.Text
         AddPayment(v, "25")
         Assert.Equal(55D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
         ' The label shows the balance after the entries, the entries counted once.
         Assert.Equal("Balance: 55", v.L_Balance.Text)
+        Ui.Run(Sub()
+                   v.RB_Credit_Card.Checked = True
+                   v.CB_Card_Type.SelectedItem = card
+                   v.T_MAIN_CURRENCY.Text = "40"
+                   v.B_Add.PerformClick()
+               End Sub)
+        Assert.Equal(1039D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
         Ui.Run(Sub() v.B_CLOSE.PerformClick())
         Assert.Equal(80D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        ' The card's bank account gets back what the unsaved card entry gave it.
+        Assert.Equal(1000D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(1000D, Num(Db.Scalar("select balance_after from Bank_History where A_ID=@p0 and Reference='Delete RV'", bid)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
     End Sub
 
