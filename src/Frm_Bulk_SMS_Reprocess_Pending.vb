@@ -169,18 +169,18 @@ Public Class Frm_Bulk_SMS_Reprocess_Pending
                     'Do not send SMS
                 Else
                     Result = Cls_Send_SMS_Broadnet.FnSendSMSType3(Bulk_ID, Mobile, message_Body, Sender_ID)
-                End If
 
-                ' This runs for every row, including status '0' rows that were never sent. Result
-                ' is not checked before marking '1'.
-                sql = " update Bulk_SMS_Failure set status ='1',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
-                cmd = New SqlClient.SqlCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
-                cmd.Parameters.AddWithValue("@Reprocess_Date", Entry_Date)
-                cmd.Parameters.AddWithValue("@Id", DG.Item(1, i).Value.ToString)
-                con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                    ' Only rows that were sent are marked '1'; status '0' rows keep their status. One
+                    ' the gateway refused is marked too, as FnSendSMSType3 queues it again as a new 'R0' row.
+                    sql = " update Bulk_SMS_Failure set status ='1',Reprocess_By=@Reprocess_By,Reprocess_Date=@Reprocess_Date where Id= @Id"
+                    cmd = New SqlClient.SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Reprocess_By", Frm_Login.T_USER.Text.ToUpper)
+                    cmd.Parameters.AddWithValue("@Reprocess_Date", Entry_Date)
+                    cmd.Parameters.AddWithValue("@Id", DG.Item(1, i).Value.ToString)
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                    con.Close()
+                End If
 
                 i += 1
             Loop

@@ -293,10 +293,12 @@ Public Class PartJTests
     ' J4: Operations > Re-Process Pending SMS sends the pending SMS again, or cancels them.
     <Fact>
     Public Sub J4_ReprocessPendingSmsSendsOrCancelsThem()
-        Dim m1 = "961" & Mobile("7"), m2 = "961" & Mobile("8")
+        Dim m1 = "961" & Mobile("7"), m2 = "961" & Mobile("8"), m0 = "961" & Mobile("7")
         For Each m In {m1, m2}
             Exec("insert into Bulk_SMS_Failure (Entry_Date,Bulk_ID,Mobile,Body,Sender_ID,Status) values (@p0,1,@p1,'pending text','POS','R0')", Now, m)
         Next
+        ' A status '0' row is listed but not sent, so sending leaves it as it is.
+        Exec("insert into Bulk_SMS_Failure (Entry_Date,Bulk_ID,Mobile,Body,Sender_ID,Status) values (@p0,1,@p1,'held text','POS','0')", Now, m0)
         Dim home = Main()
         Ui.Click(home.ReProcessPendingSMSToolStripMenuItem)
         Dim f = Forms.Frm_Bulk_SMS_Reprocess_Pending
@@ -319,6 +321,8 @@ Public Class PartJTests
         Assert.Equal("Sent", Sms(m2).Rows(0)("Status").ToString)
         Assert.Equal("1", Db.Scalar("select Status from Bulk_SMS_Failure where Mobile=@p0", m1).ToString.Trim)
         Assert.DoesNotContain(m1, Texts(f.DG, "Mobile"))
+        Assert.Equal(0, Sms(m0).Rows.Count)
+        Assert.Equal("0", Db.Scalar("select Status from Bulk_SMS_Failure where Mobile=@p0", m0).ToString.Trim)
 
         ' Cancel: a pending SMS cancelled from the grid is not sent.
         Dim m3 = "961" & Mobile("7")
