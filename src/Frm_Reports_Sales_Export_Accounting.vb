@@ -11,7 +11,7 @@ Public Class Frm_Reports_Sales_Export_Accounting
     Private Sub B_Load_Export_Click(sender As Object, e As EventArgs) Handles B_Load_Export.Click
         sql = "select  o.I_ID as [Invoice#],O.O_Date as [Date],C.Name,
 S.Barcode,od.Description, od.Final_Price,'0' as [Subtotal], '0' as [VAT%],
-o.Total,o.Payment_Method,od.Type  
+o.Total,o.Payment_Method,od.Type,od.ID  
 from Order_Main O, Order_Details OD left join Stock S on S.id = od.Item_id , Clients C 
 where  C.ID = O.C_ID and  S.id = od.Item_id and  OD.O_Date=o.O_Date 
 and od.delete_flag ='0' and Od.O_Date between @From and @To
@@ -27,7 +27,7 @@ and o.delete_flag='0' "
         ' Returns are appended with UNION ALL, so this select must keep the same column count and
         ' order as the sales select above. Prices are negated so returns offset sales.
         sql &= "Union All  Select   sd.Return_Number, sd.Entry_Date,C.Name,
-S.Barcode,sd.Description, sd.Final_Price*(-1),'0','0',sc.Total,'Return Item',od.Type 
+S.Barcode,sd.Description, sd.Final_Price*(-1),'0','0',sc.Total,'Return Item',od.Type,od.ID 
 from Order_return_details sd,Order_return SC, Order_Details OD left join Stock S on S.id = od.Item_id  , Clients C where  C.ID = sc.C_ID
  and S.id=od.Item_id And  OD.ID=sd.OD_ID 
 And sc.return_number=sd.return_number And sd.delete_flag='0'
@@ -60,6 +60,8 @@ And sd.entry_date between @From and @To
         con.Close()
 
         DG.DataSource = Data_table
+        ' The Order_Details ID is kept for the highlight update only.
+        DG.Columns("ID").Visible = False
         DG.Rows(0).Selected = False
     End Sub
 
@@ -84,12 +86,13 @@ And sd.entry_date between @From and @To
         Try
 
             If RB_Highlight_No.Checked Then
-                sql = "update Order_Details set Highlight='0'  " & CStr(CDbl(" where ID='") + CDbl("' and delete_Flag='0' "))
+                sql = "update Order_Details set Highlight='0'  " & " where ID=@ID and delete_Flag='0' "
             ElseIf RB_Highlight_Yes.Checked Then
-                sql = "update Order_Details set Highlight='1'  " & CStr(CDbl(" where ID='") + CDbl("' and delete_Flag='0' "))
+                sql = "update Order_Details set Highlight='1'  " & " where ID=@ID and delete_Flag='0' "
             End If
 
             cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@ID", DG.Item("ID", DG.SelectedRows(0).Index).Value.ToString)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()

@@ -524,7 +524,7 @@ Public Class PartI1Tests
         Dim d As New DateTime(2031, 11, 4)
         Dim c = NewClient(Unique("ExpC"))
         Dim a = NewItem(Unique("ExpA"), 3, 15)
-        NewSale(c, d.AddHours(10), 0, New Object() {a, 15D, 3D, 1D, "ExpA-line"}, New Object() {a, 30D, 3D, 2D, "ExpA-two"})
+        Dim oid = NewSale(c, d.AddHours(10), 0, New Object() {a, 15D, 3D, 1D, "ExpA-line"}, New Object() {a, 30D, 3D, 2D, "ExpA-two"})
         Dim main = Ui.OpenMain("2")
         Ui.Click(main.MI_Reports_Accounting_Sales_Report)
         Dim f = Forms.Frm_Reports_Sales_Export_Accounting
@@ -542,6 +542,18 @@ Public Class PartI1Tests
         Dim text = IO.File.ReadAllText(newest.FullName)
         Assert.Contains("ExpA-line", text)
         Assert.Contains("ExpA-two", text)
+        ' Highlight Yes on a picked line is saved on that line only.
+        Dim two = GridColumn(f.DG, "Description").IndexOf("ExpA-two")
+        Ui.Run(Sub()
+                   f.DG.ClearSelection()
+                   f.DG.Rows(two).Selected = True
+                   Raise(f, "DG_CellContentClick", f.DG, New DataGridViewCellEventArgs(0, two))
+                   f.RB_Highlight_Yes.Checked = True
+               End Sub)
+        Ui.Click(f.Button5)
+        Dim highlight = Function(line As String) Db.Scalar("select Highlight from Order_Details where O_ID=@p0 and Description=@p1", oid, line).ToString.Trim
+        Assert.Equal("1", highlight("ExpA-two"))
+        Assert.NotEqual("1", highlight("ExpA-line"))
         CloseAll(f)
     End Sub
 
