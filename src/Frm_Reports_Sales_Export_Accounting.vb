@@ -13,7 +13,7 @@ Public Class Frm_Reports_Sales_Export_Accounting
 S.Barcode,od.Description, od.Final_Price,'0' as [Subtotal], '0' as [VAT%],
 o.Total,o.Payment_Method,od.Type,od.ID  
 from Order_Main O, Order_Details OD left join Stock S on S.id = od.Item_id , Clients C 
-where  C.ID = O.C_ID and  S.id = od.Item_id and  OD.O_Date=o.O_Date 
+where  C.ID = O.C_ID and  OD.O_Date=o.O_Date 
 and od.delete_flag ='0' and Od.O_Date between @From and @To
 and o.delete_flag='0' "
 
@@ -29,7 +29,7 @@ and o.delete_flag='0' "
         sql &= "Union All  Select   sd.Return_Number, sd.Entry_Date,C.Name,
 S.Barcode,sd.Description, sd.Final_Price*(-1),'0','0',sc.Total,'Return Item',od.Type,od.ID 
 from Order_return_details sd,Order_return SC, Order_Details OD left join Stock S on S.id = od.Item_id  , Clients C where  C.ID = sc.C_ID
- and S.id=od.Item_id And  OD.ID=sd.OD_ID 
+ And  OD.ID=sd.OD_ID 
 And sc.return_number=sd.return_number And sd.delete_flag='0'
 And sd.entry_date between @From and @To 
   "

@@ -554,6 +554,12 @@ Public Class PartI1Tests
         Dim highlight = Function(line As String) Db.Scalar("select Highlight from Order_Details where O_ID=@p0 and Description=@p1", oid, line).ToString.Trim
         Assert.Equal("1", highlight("ExpA-two"))
         Assert.NotEqual("1", highlight("ExpA-line"))
+        ' A service line (its Item_id names a service, which no stock item shares) is listed too.
+        Dim service = CInt(Db.Scalar("select isnull(max(id),0)+1 from Stock"))
+        Exec("insert into Order_Details (Warehouse,Employee,O_ID,O_Date,Item_id,Description,Price,Cost_Price,Qty,Total_Price,Item_Discount,final_price,Category,delete_flag,Type,C_ID) values ('Main','ADMIN',@p0,@p1,@p2,'ExpA-massage',20,0,1,20,0,20,'General','0','SERVICE',@p3)", oid, d.AddHours(10), service, c)
+        Ui.Run(Sub() f.RB_All.Checked = True)
+        Assert.Empty(Ui.Click(f.B_Load_Export))
+        Assert.Contains("ExpA-massage", GridColumn(f.DG, "Description"))
         CloseAll(f)
     End Sub
 
