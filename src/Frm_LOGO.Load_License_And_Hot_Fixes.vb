@@ -426,280 +426,279 @@ Next_Step:
             ' its Execute_HF_ call returns; if that call raises an error, its row is not written
             ' and the next start resumes at the same step.
             Execute_HF_2()
-            ' Now is turned into text using the current culture's date format before it is placed
-            ' in the SQL.
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','1.15.1','2')"
+            ' Entry_Date is the @Entry_Date parameter that Create_DB_Version adds.
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'1.15.1','2')"
             Create_DB_Version()
 HF_3:
             Execute_HF_3()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','1.16.0','3')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'1.16.0','3')"
             Create_DB_Version()
 HF_4:
             Execute_HF_4()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','1.16.2','4')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'1.16.2','4')"
             Create_DB_Version()
 HF_5:
             Execute_HF_5()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','1.17.0','5')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'1.17.0','5')"
             Create_DB_Version()
 HF_6:
             Execute_HF_6()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','2.0.0','6')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'2.0.0','6')"
             Create_DB_Version()
 HF_7:
             Execute_HF_7()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','2.1.0','7')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'2.1.0','7')"
             Create_DB_Version()
 HF_8:
             Execute_HF_8()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','2.2.0','86')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'2.2.0','86')"
             Create_DB_Version()
 HF_9:
             Execute_HF_9()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','3.0.0','9')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'3.0.0','9')"
             Create_DB_Version()
 HF_10:
             Execute_HF_10()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','3.2.0','10')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'3.2.0','10')"
             Create_DB_Version()
 HF_11:
             Execute_HF_11()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','3.3.0','11')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'3.3.0','11')"
             Create_DB_Version()
 HF_12:
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','3.4.0','12')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'3.4.0','12')"
             Create_DB_Version()
 HF_13:
             Execute_HF_13()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.0.0','13')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.0.0','13')"
             Create_DB_Version()
 HF_14:
             Execute_HF_14()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.1.0','14')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.1.0','14')"
             Create_DB_Version()
 HF_15:
             Execute_HF_15()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.2.0','15')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.2.0','15')"
             Create_DB_Version()
 HF_16:
             Execute_HF_16()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.3.0','16')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.3.0','16')"
             Create_DB_Version()
 HF_17:
             Execute_HF_17()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.4.0','17')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.4.0','17')"
             Create_DB_Version()
 HF_18:
             Execute_HF_18()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.5.0','18')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.5.0','18')"
             Create_DB_Version()
 HF_19:
             Execute_HF_19()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.6.0','19')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.6.0','19')"
             Create_DB_Version()
 HF_20:
             Execute_HF_20()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','4.9.0','20')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'4.9.0','20')"
             Create_DB_Version()
 HF_21:
             Execute_HF_21()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.0.0','21')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.0.0','21')"
             Create_DB_Version()
 HF_22:
             Execute_HF_22()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.0.0','22')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.0.0','22')"
             Create_DB_Version()
 HF_23:
             Execute_HF_23()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.1.0','23')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.1.0','23')"
             Create_DB_Version()
 HF_24:
             Execute_HF_24()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.2.0','24')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.2.0','24')"
             Create_DB_Version()
 HF_25:
             Execute_HF_25()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.0','25')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.3.0','25')"
             Create_DB_Version()
 HF_26:
             Execute_HF_26()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.3.1','26')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.3.1','26')"
             Create_DB_Version()
 HF_27:
             Execute_HF_27()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.4.0','27')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.4.0','27')"
             Create_DB_Version()
 HF_28:
             Execute_HF_28()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.6.0','28')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.6.0','28')"
             Create_DB_Version()
 HF_29:
             Execute_HF_29()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.1','29')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.1','29')"
             Create_DB_Version()
 HF_30:
             Execute_HF_30()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.2','30')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.2','30')"
             Create_DB_Version()
 HF_31:
             Execute_HF_31()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.3','31')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.3','31')"
             Create_DB_Version()
 HF_32:
             Execute_HF_32()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.4','32')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.4','32')"
             Create_DB_Version()
 HF_33:
             Execute_HF_33()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.6','33')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.6','33')"
             Create_DB_Version()
 HF_34:
             Execute_HF_34()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.7.7','34')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.7.7','34')"
             Create_DB_Version()
 HF_35:
             Execute_HF_35()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.8.0','35')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.8.0','35')"
             Create_DB_Version()
 HF_36:
             Execute_HF_36()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.0','36')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.9.0','36')"
             Create_DB_Version()
 HF_37:
             Execute_HF_37()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.1','37')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.9.1','37')"
             Create_DB_Version()
 HF_38:
             Execute_HF_38()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.2','38')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.9.2','38')"
             Create_DB_Version()
 HF_39:
             Execute_HF_39()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','5.9.3','39')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'5.9.3','39')"
             Create_DB_Version()
 HF_40:
             Execute_HF_40()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.0','40')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.0.0','40')"
             Create_DB_Version()
 HF_41:
             Execute_HF_41()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.1','41')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.0.1','41')"
             Create_DB_Version()
 HF_42:
             Execute_HF_42()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.2','42')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.0.2','42')"
             Create_DB_Version()
 HF_43:
             Execute_HF_43()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.0.3','43')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.0.3','43')"
             Create_DB_Version()
 HF_44:
             Execute_HF_44()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.0','44')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.1.0','44')"
             Create_DB_Version()
 HF_45:
             Execute_HF_45()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.2','45')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.1.2','45')"
             Create_DB_Version()
 HF_46:
             Execute_HF_46()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.2.0','46')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.2.0','46')"
             Create_DB_Version()
 HF_47:
             Execute_HF_47()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.2.1','47')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.2.1','47')"
             Create_DB_Version()
 HF_48:
             Execute_HF_48()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.2.3','48')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.2.3','48')"
             Create_DB_Version()
 HF_49:
             Execute_HF_49()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.4.0','49')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.4.0','49')"
             Create_DB_Version()
 HF_50:
             Execute_HF_50()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.5.0','50')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.5.0','50')"
             Create_DB_Version()
 HF_51:
             Execute_HF_51()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.5.0','51')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.5.0','51')"
             Create_DB_Version()
 HF_52:
             Execute_HF_52()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.5.0','52')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.5.0','52')"
             Create_DB_Version()
 HF_53:
             Execute_HF_53()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.4','53')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.4','53')"
             Create_DB_Version()
 HF_54:
             Execute_HF_54()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.5','54')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.5','54')"
             Create_DB_Version()
 HF_55:
             Execute_HF_55()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.5','55')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.5','55')"
             Create_DB_Version()
 HF_56:
             Execute_HF_56()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.5','56')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.5','56')"
             Create_DB_Version()
 HF_57:
             Execute_HF_57()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.6','57')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.6','57')"
             Create_DB_Version()
 HF_58:
             Execute_HF_58()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.7','58')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.7','58')"
             Create_DB_Version()
 HF_59:
             Execute_HF_59()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.7','59')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.7','59')"
             Create_DB_Version()
 HF_60:
             Execute_HF_60()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.7','60')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.7','60')"
             Create_DB_Version()
 HF_61:
             Execute_HF_61()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.8','61')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.8','61')"
             Create_DB_Version()
 HF_62:
             Execute_HF_62()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.6.9','62')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.6.9','62')"
             Create_DB_Version()
 HF_63:
             Execute_HF_63()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.0.0','63')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.0.0','63')"
             Create_DB_Version()
 HF_64:
             Execute_HF_64()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.0.0','64')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.0.0','64')"
             Create_DB_Version()
 HF_65:
             Execute_HF_65()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.0.1','65')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.0.1','65')"
             Create_DB_Version()
 HF_66:
             Execute_HF_66()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1','66')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.1.1','66')"
             Create_DB_Version()
 HF_67:
             Execute_HF_67()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','6.1.1','67')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'6.1.1','67')"
             Create_DB_Version()
 HF_68:
             Execute_HF_68()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.0.3','68')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.0.3','68')"
             Create_DB_Version()
 HF_69:
             Execute_HF_69()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.1.0','69')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.1.0','69')"
             Create_DB_Version()
 HF_70:
             Execute_HF_70()
-            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values ('" & Now & "','7.1.4','70')"
+            sql_Statement = " Insert into DB_Version (Entry_Date,DB_Version,HF_ID) values (@Entry_Date,'7.1.4','70')"
             Create_DB_Version()
 HF_End:
         End If
