@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 Imports System.Configuration
 ''' <summary>
 ''' Loads the P1_C2 order buffer into CR_P1_C2.rpt and closes itself before the form is ever shown.
+''' If printing fails, it shows the report in the viewer instead and stays open.
 ''' </summary>
 Public Class Frm_Print_P1_C2
     Dim con As SqlConnection
@@ -34,12 +35,20 @@ Public Class Frm_Print_P1_C2
             Dim pageSettings As New System.Drawing.Printing.PageSettings()
             printerSettings.PrinterName = Frm_Main.Printer_Orders_1
             Report.PrintToPrinter(printerSettings, pageSettings, False)
-        Finally
             Report.Close()
             Report.Dispose()
+            ' Closing from Load raises FormClosing, which counts this job.
+            Me.Close()
+        Catch
+            Report.Close()
+            Report.Dispose()
+            ' On any print failure, the compiled report is shown on screen instead.
+            Dim cr As New CR_P1_C2
+            cr.SetDataSource(New DataView(DS1.Tables("Order_Buffer_P1_C2")))
+            CrystalReportViewer1.ReportSource = cr
+            CrystalReportViewer1.Refresh()
+            CrystalReportViewer1.RefreshReport()
         End Try
-        ' Closing from Load raises FormClosing, which counts this job.
-        Me.Close()
     End Sub
 
     Private Sub Frm_Print_P1_C2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
