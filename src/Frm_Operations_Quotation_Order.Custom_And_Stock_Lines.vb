@@ -233,6 +233,7 @@ Partial Public Class Frm_Operations_Quotation_Order
                         Catch
 
                         End Try
+                        con.ConnectionString = Configuration.ConfigurationManager.AppSettings.Get("Connectionstring")
                         Exit Sub
                     End Try
 
