@@ -39,6 +39,7 @@ Public Class Frm_Print_Quotation_Email
         objDataView = New DataView(objDataset1.Tables("Invoice_DT"))
         '---------------
         objXrpFilter1.SetDataSource(objDataView)
+        CrystalReportViewer1.ReportSource = objXrpFilter1
         ' Fixed folder; CreateDirectory also builds any missing parent folders.
         file_name_dir = "C:\Backoffice\Quotations\"
         If Not Directory.Exists(file_name_dir) Then
