@@ -130,9 +130,10 @@ Where  delete_Flag='0' and QTY >0 "
 
             T_Item_Qty.Focus()
             ' An automatic add happens only when exactly one row matched and the setting is
-            ' exactly "True". The single match goes to Quotation_Main_Grid without the user
-            ' picking it.
+            ' exactly "True". The single match is selected and goes to Quotation_Main_Grid without
+            ' the user picking it.
             If t.Rows.Count = 1 And System.Configuration.ConfigurationManager.AppSettings.Get("Automatic Stock Order") = "True" Then
+                DG_Main.Rows(0).Selected = True
                 Quotation_Main_Grid()
                 Exit Sub
             End If
