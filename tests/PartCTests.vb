@@ -139,6 +139,8 @@ Public Class PartCTests
         Assert.NotNull(mail)
         Assert.Contains("Quotation " & oid, mail)
         Assert.Contains(".pdf", mail)
+        ' The viewer shows the report that was filled and exported.
+        Assert.Contains(ViewerRows(Forms.Frm_Print_Quotation_Email.CrystalReportViewer1), Function(r) r.Contains("Mailed table"))
         Forms.Frm_Print_Quotation_Email.Close()
     End Sub
 
@@ -367,6 +369,29 @@ Public Class PartCTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Consignment_Order_Buffer where O_ID=@p0 and O_Date=@p1", CDec(c.O_ID), CDate(c.Entry_date))))
         CloseConsignment(c)
         Forms.Frm_Print_Consignment_A4.Close()
+    End Sub
+
+    ' Without appointments a P1 item goes to the C2 ticket and a P2 item to the P2 ticket; with no
+    ' printer each ticket stays on screen showing this order's line.
+    <Fact>
+    Public Sub C5_ConsignmentTickets_WithoutAppointments_ShowThisOrdersLines()
+        Dim restore = ChangeSettings("Appointment", "False")
+        Try
+            Dim client = Unique("CT")
+            NewClient(client, "71123458", "")
+            Dim b1 = Unique("CTA"), b2 = Unique("CTB")
+            NewStock(b1, "Clasp fitting", 5D, 50D, "P1")
+            NewStock(b2, "Chain repair", 8D, 50D, "P2")
+            NewConsignment(client, Item(b1, "1"))
+            Assert.True(Forms.Frm_Print_P1_C2.Visible)
+            Assert.Contains(ViewerRows(Forms.Frm_Print_P1_C2.CrystalReportViewer1), Function(r) r.Contains("Clasp fitting"))
+            Forms.Frm_Print_P1_C2.Close()
+            NewConsignment(client, Item(b2, "1"))
+            Assert.Contains(ViewerRows(Forms.Frm_Print_P2_C1.CrystalReportViewer1), Function(r) r.Contains("Chain repair"))
+            Forms.Frm_Print_P2_C1.Close()
+        Finally
+            restore()
+        End Try
     End Sub
 
     ' Add Gift Voucher on the consignment screen records a voucher from the consignee to a friend.
@@ -840,6 +865,43 @@ Public Class PartCTests
         Next
         Ui.Click(close.B_Save_Order)
         Forms.Frm_Print_Consignment_A4.Close()
+    End Sub
+
+    ' Nothing in the program opens Frm_Operations_Quotation_Order; shown, without appointments a
+    ' scanned P2 item is queued in the P2 ticket's table.
+    <Fact>
+    Public Sub QuotationOrder_P2Item_WithoutAppointments_IsQueuedForItsTicket()
+        Dim restore = ChangeSettings("Appointment", "False")
+        Try
+            EnsureMain()
+            Dim b1 = Unique("QPA")
+            NewStock(b1, "Engraving", 12D, 50D, "P2")
+            Ui.Run(Sub() Forms.Frm_Operations_Quotation_Order = Nothing)
+            Dim q = Forms.Frm_Operations_Quotation_Order
+            Ui.Run(Sub() q.Show())
+            Ui.Run(Sub()
+                       q.T_Barcode.Text = b1
+                       q.B_Search.PerformClick()
+                   End Sub)
+            Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Buffer_P2_C1 where description='Engraving'")))
+            ' A row from the secondary database whose client is not there leaves the primary database in use.
+            Dim restore2 = ChangeSettings("Connectionstring2", Forms.Frm_Main.Connection_String_Cloud, "Automatic Stock Order", "False")
+            Try
+                Ui.Run(Sub()
+                           q.T_Barcode.Text = b1
+                           q.B_Search.PerformClick()
+                           q.DG_Main(28, 0).Value = "Secondary DB"
+                           q.Mobile = "70999000"
+                       End Sub)
+                ClickRow(q, q.DG_Main, "DG_Main_CellContentClick", 0)
+                Assert.Equal(Configuration.ConfigurationManager.AppSettings.Get("Connectionstring"), q.con.ConnectionString)
+            Finally
+                restore2()
+            End Try
+            Ui.Run(Sub() q.Close())
+        Finally
+            restore()
+        End Try
     End Sub
 
 #End Region
