@@ -423,14 +423,19 @@ Partial Public Class Frm_Operations_Quotation_Order
 
     End Sub
     ''' <summary>
-    ''' Prints CR_P2_C1 from Order_Buffer_P2_C1 on Printer_Orders_2.
+    ''' Prints CR_P2_C1 on Printer_Orders_2 from the buffer Submit_Order wrote:
+    ''' Order_Buffer_P2_C1 with appointments on, Order_Buffer_P2_C2 without.
     ''' </summary>
     Sub Print_P2_C1()
         Dim da As New SqlClient.SqlDataAdapter
 
         da.SelectCommand = New SqlClient.SqlCommand
         da.SelectCommand.Connection = con
-        da.SelectCommand.CommandText = ("select * from Order_Buffer_P2_C1 ")
+        If System.Configuration.ConfigurationManager.AppSettings.Get("Appointment") = "True" Then
+            da.SelectCommand.CommandText = ("select * from Order_Buffer_P2_C1 ")
+        Else
+            da.SelectCommand.CommandText = ("select * from Order_Buffer_P2_C2 ")
+        End If
         Dim ds As New DataSet1
         da.Fill(ds, "Order_Buffer_P2_C1")
 

@@ -2,7 +2,8 @@ Imports CrystalDecisions.Shared
 Imports System.Data.SqlClient
 Imports System.Configuration
 ''' <summary>
-''' Prints the P2_C1 order buffer to the second order printer. If any step fails, it shows the
+''' Prints the P2 order buffer the submit wrote (Order_Buffer_P2_C1 with appointments on,
+''' Order_Buffer_P2_C2 without) to the second order printer. If any step fails, it shows the
 ''' report in the viewer instead and stays open.
 ''' </summary>
 Public Class Frm_Print_P2_C1
@@ -20,7 +21,11 @@ Public Class Frm_Print_P2_C1
         Dim adp2 As New SqlDataAdapter()
         adp1.SelectCommand = New SqlCommand()
         adp1.SelectCommand.Connection = con
-        adp1.SelectCommand.CommandText = "select * from Order_Buffer_P2_C1 "
+        If ConfigurationManager.AppSettings.Get("Appointment") = "True" Then
+            adp1.SelectCommand.CommandText = "select * from Order_Buffer_P2_C1 "
+        Else
+            adp1.SelectCommand.CommandText = "select * from Order_Buffer_P2_C2 "
+        End If
         Dim DS1 As New DataSet1
         adp1.Fill(DS1, "Order_Buffer_P2_C1")
         objDataView = New DataView(DS1.Tables("Order_Buffer_P2_C1"))

@@ -868,7 +868,7 @@ Public Class PartCTests
     End Sub
 
     ' Nothing in the program opens Frm_Operations_Quotation_Order; shown, without appointments a
-    ' scanned P2 item is queued in the P2 ticket's table.
+    ' scanned P2 item is queued in the P2_C2 buffer, which its ticket then reads.
     <Fact>
     Public Sub QuotationOrder_P2Item_WithoutAppointments_IsQueuedForItsTicket()
         Dim restore = ChangeSettings("Appointment", "False")
@@ -883,7 +883,7 @@ Public Class PartCTests
                        q.T_Barcode.Text = b1
                        q.B_Search.PerformClick()
                    End Sub)
-            Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Buffer_P2_C1 where description='Engraving'")))
+            Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Buffer_P2_C2 where description='Engraving'")))
             ' A row from the secondary database whose client is not there leaves the primary database in use.
             Dim restore2 = ChangeSettings("Connectionstring2", Forms.Frm_Main.Connection_String_Cloud, "Automatic Stock Order", "False")
             Try
