@@ -45,6 +45,17 @@ Public Class Frm_LookUp_Transfers
         Operation_Day_Order_ID = Frm_Main.T_Operation_Day_Order_ID.Text
         Shift_ID = Frm_Main.T_Shift_ID.Text
 
+        ' Closes this day, order and shift's zero-total transfers before the list is read, so
+        ' they do not appear in the grid.
+        sql = "update Transfer_Main set O_Status ='1', Modified_By ='ERROR' where  O_Status ='0' and total ='0' and Operation_Day =@Operation_Day and Operation_Day_Order_Id=@Operation_Day_Order_ID  and Shift_ID=@Shift_ID"
+        cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Operation_Day", If(Operation_Day, ""))
+        cmd.Parameters.AddWithValue("@Operation_Day_Order_ID", If(Operation_Day_Order_ID, ""))
+        cmd.Parameters.AddWithValue("@Shift_ID", If(Shift_ID, ""))
+        con.Open()
+        cmd.ExecuteNonQuery()
+        con.Close()
+
         sql = " Select O_ID as [Transfer#],OM.O_Date as [Date] from Transfer_Main om where  Operation_Day =@Operation_Day and Operation_Day_Order_Id=@Operation_Day_Order_ID  and Shift_ID=@Shift_ID and O_Status='0' "
         cmd = New SqlCommand(sql, con)
         ' A null textbox value becomes an empty string so every parameter has a value.
@@ -61,14 +72,6 @@ Public Class Frm_LookUp_Transfers
             con.Close()
         End Try
         DG_Open_Orders.DataSource = ds
-
-        ' This has no day, order or shift filter, and it runs after the fill, so zero-total rows
-        ' still appear in the grid this time.
-        sql = "update Transfer_Main set O_Status ='1', Modified_By ='ERROR' where  O_Status ='0' and total ='0'"
-        cmd = New SqlCommand(sql, con)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
     End Sub
 
     Private Sub DG_Open_Orders_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Open_Orders.CellContentClick

@@ -676,9 +676,20 @@ Public Class PartETests
         Dim bc2 = bc1 & "B"
         ReceiveStock(supplier, cat, bc1, "Pen " & bc1, "6", bc2, "Ink " & bc2, "4")
 
+        ' Two transfers left open with nothing in them: one of this shift, one of another shift.
+        Dim m = Forms.Frm_Main
+        Dim mine = CDec(Db.Scalar("select isnull(max(O_ID),0) from Transfer_Main")) + 1
+        Dim sql = "insert into Transfer_Main (O_ID,O_Date,O_Status,Operation_Day,Operation_Day_Order_Id,Shift_ID,total) values (@p0,@p1,'0',@p2,@p3,@p4,'0')"
+        Exec(sql, mine, Now, m.T_Operation_Day.Text, m.T_Operation_Day_Order_ID.Text, m.T_Shift_ID.Text)
+        Exec(sql, mine + 1, Now, m.T_Operation_Day.Text, m.T_Operation_Day_Order_ID.Text, CDec(Val(m.T_Shift_ID.Text)) + 1)
+
         Ui.Click(Forms.Frm_Main.StockTransferToolStripMenuItem1)
         Dim look = Forms.Frm_LookUp_Transfers
         Assert.True(look.Visible)
+        ' This shift's empty one is closed and not listed; the other shift's stays open.
+        Assert.Equal(-1, GridRowOf(look.DG_Open_Orders, 1, mine.ToString))
+        Assert.Equal("1", Db.Scalar("select O_Status from Transfer_Main where O_ID=@p0", mine).ToString.Trim)
+        Assert.Equal("0", Db.Scalar("select O_Status from Transfer_Main where O_ID=@p0", mine + 1).ToString.Trim)
         Ui.Click(look.B_Save)
         Dim f = Forms.Frm_Operations_Transfer_New
         Assert.True(f.Visible)
