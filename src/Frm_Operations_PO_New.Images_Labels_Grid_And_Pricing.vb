@@ -75,10 +75,10 @@ Partial Public Class Frm_Operations_PO_New
             Me.CB_General1.Text = Me.DG.Item(6, d).Value.ToString
             Me.CB_General2.Text = Me.DG.Item(7, d).Value.ToString
             Me.T_QTY.Text = Me.DG.Item(8, d).Value.ToString
-            Me.CB_General3.Text = Me.DG.Item(17, d).Value.ToString
-            Me.CB_General4.Text = Me.DG.Item(18, d).Value.ToString
-            Me.CB_Choice.Text = Me.DG.Item(19, d).Value.ToString
-            Me.T_Choice2.Text = Me.DG.Item(20, d).Value.ToString
+            Me.CB_General3.Text = Me.DG.Item(18, d).Value.ToString
+            Me.CB_General4.Text = Me.DG.Item(19, d).Value.ToString
+            Me.CB_Choice.Text = Me.DG.Item(20, d).Value.ToString
+            Me.T_Choice2.Text = Me.DG.Item(21, d).Value.ToString
             Dim UOM As String
             Dim Qty_Pack As String = Me.DG.Item(24, d).Value.ToString
             Dim Expiry_Flag As String = Me.DG.Item(25, d).Value.ToString

@@ -333,6 +333,12 @@ Public Class PartETests
         Dim bc1 = f.T_Barcode.Text
         Assert.StartsWith("200", bc1)
         Dim bc2 = Unique("B")
+        Ui.Run(Sub()
+                   f.CB_General3.Text = "Winter"
+                   f.CB_General4.Text = "2026"
+                   f.CB_Choice.Text = "Red"
+                   f.T_Choice2.Text = "XL"
+               End Sub)
         AddStockOrderItem(f, bc1, cat, "Ring " & bc1, "3", "10", "25")
         ' The second item has an expiry date: its units open an expiry batch.
         Ui.Run(Sub()
@@ -368,6 +374,9 @@ Public Class PartETests
         Assert.False(f.Visible)
         Assert.Equal(3, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc1)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc2)))
+        ' Each label carries its own line's optional fields.
+        Dim label = Db.Query("select General3,General4,Other1,Other2 from Z_Barcode where Barcode=@p0", bc1).Rows(0)
+        Assert.Equal({"Winter", "2026", "Red", "XL"}, label.ItemArray.Select(Function(v) v.ToString).ToArray())
         Dim monitor = Forms.PrintJobStatusMonitor
         Assert.True(monitor.Visible)
         Assert.Equal("Label layout: Tag1", monitor.L_Receiver.Text)
