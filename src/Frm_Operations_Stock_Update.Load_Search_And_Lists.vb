@@ -224,9 +224,12 @@ Partial Public Class Frm_Operations_Stock_Update
         adp = New SqlDataAdapter(cmd)
         Dim dt12fd As DataTable = New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt12fd)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt12fd)
+        Finally
+            con.Close()
+        End Try
 
         DG.DataSource = (dt12fd)
 

@@ -550,6 +550,16 @@ Public Class PartETests
                    f.CB_Category_S.Text = Unique("NOCAT")
                End Sub)
         Assert.Contains("Error in selected Category", Ui.Click(f.B_Search))
+        ' A quantity the server cannot read fails that search, and the next search still runs.
+        Ui.Run(Sub()
+                   f.CB_Category_S.Text = ""
+                   f.CB_ALL_DATES.Checked = True
+                   f.RB_QTY_Less_1.Checked = True
+                   f.T_NUM.Text = "5,5"
+               End Sub)
+        Assert.ThrowsAny(Of Exception)(Sub() Ui.Click(f.B_Search))
+        Ui.Run(Sub() f.T_NUM.Text = "5")
+        Ui.Click(f.B_Search)
         Assert.Contains("Item Selection is Mandatory", Ui.Click(f.Button1))
         Assert.Contains("Item Selection is Mandatory", Ui.Click(f.B_Print_Barcode))
 
