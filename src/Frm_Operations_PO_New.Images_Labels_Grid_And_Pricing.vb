@@ -162,7 +162,7 @@ Partial Public Class Frm_Operations_PO_New
                 cmd.ExecuteNonQuery()
                 con.Close()
                 c += 1
-            Loop Until c = Me.T_QTY.Text
+            Loop Until c >= Me.T_QTY.Text
             d += 1
         Loop Until d = Me.DG.RowCount - 1
 

@@ -392,6 +392,21 @@ Public Class PartETests
     End Sub
 
     <Fact>
+    Public Sub StockOrder_WeighedLinePrintsALabelPerStartedUnit()
+        EnsureMain()
+        Dim cat = NewCategoryName()
+        Dim bc = Unique("W")
+        Ui.Click(Forms.Frm_Main.NewPurchaseOrderToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_PO_New
+        f.S_ID = NewSupplier(Unique("SUP")).ToString
+        Ui.Run(Sub() f.CB_UOM.Text = "kg")
+        AddStockOrderItem(f, bc, cat, "Rice " & bc, "2.5", "10", "25")
+        Assert.Contains("Purchase Order successfully saved", Ui.Click(f.B_Save1))
+        Assert.Equal(3, CInt(Db.Scalar("select count(*) from Z_Barcode where Barcode=@p0", bc)))
+        Ui.Click(Forms.PrintJobStatusMonitor.B_Close)
+    End Sub
+
+    <Fact>
     Public Sub StockOrder_LineOfAKnownItemAddsToItsStock_AndDeletingLinesGivesStockBack()
         EnsureMain()
         Dim cat = NewCategoryName()
