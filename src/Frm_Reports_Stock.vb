@@ -374,9 +374,12 @@ Public Class Frm_Reports_Stock
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
         ' Indices follow the select list offset by the image column at 0.
         DG.Columns(12).Visible = False
@@ -594,9 +597,12 @@ Public Class Frm_Reports_Stock
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
     End Sub
 
@@ -667,9 +673,12 @@ Public Class Frm_Reports_Stock
         adp = New SqlDataAdapter(cmd)
         Dim DT As New DataTable()
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(DT)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(DT)
+        Finally
+            con.Close()
+        End Try
         DG.DataSource = DT
 
     End Sub

@@ -343,6 +343,11 @@ Public Class PartI2Tests
                    f.T_NUM.Text = ""
                End Sub)
         Assert.Contains("QTY is Mandatory", Ui.Click(f.B_Load))
+        ' A quantity that is not a number fails each load, and the loads after it still work.
+        Ui.Run(Sub() f.T_NUM.Text = "two")
+        For Each btn In {f.B_Load, f.B_Load_Per_Category, f.B_Load_Per_Brand}
+            Assert.ThrowsAny(Of Exception)(Sub() Ui.Click(btn))
+        Next
         Ui.Run(Sub() f.T_NUM.Text = "2")
         Ui.Click(f.B_Load)
         Assert.Equal({a, c}, Col(f.DG, "Barcode").ToArray())
