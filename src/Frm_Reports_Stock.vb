@@ -260,25 +260,25 @@ Public Class Frm_Reports_Stock
             ' the image column in both modes, so QTY is 11, TOTAL COST 18, TOTAL Selling 22,
             ' Image_File_Name 25 and Image_File_Directory 26. Adding or moving a field here shifts
             ' all of them.
-            sql += "  Entry_Date,Barcode,Description,Category ,General1 as  '" & Frm_Main.General1 & "',
-                        General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',
-                        Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "',QTY,QTY_Ordered,Delivery_Date,
-                        Cost_Price_USd as  'Cost_Price_" & Frm_Main.Main_Currency_Label & "', Cost_Price_LBP as  'Cost_Price_" & Frm_Main.Secondary_Currency_Label & "',
+            sql += "  Entry_Date,Barcode,Description,Category ,General1 as  '" & Replace(Frm_Main.General1, "'", "''") & "',
+                        General2 as  '" & Replace(Frm_Main.General2, "'", "''") & "',General3 as  '" & Replace(Frm_Main.General3, "'", "''") & "', General4 as  '" & Replace(Frm_Main.General4, "'", "''") & "',
+                        Choice as  '" & Replace(Frm_Main.Choice1, "'", "''") & "',Choice2 as  '" & Replace(Frm_Main.Choice2, "'", "''") & "',QTY,QTY_Ordered,Delivery_Date,
+                        Cost_Price_USd as  'Cost_Price_" & Replace(Frm_Main.Main_Currency_Label, "'", "''") & "', Cost_Price_LBP as  'Cost_Price_" & Replace(Frm_Main.Secondary_Currency_Label, "'", "''") & "',
                         Cost_Price_EUR,Cost_Price_Additional,
-                        Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL COST], 
-                       Selling_Price_USd as  'Selling_Price_" & Frm_Main.Main_Currency_Label & "', Selling_Price_LBP as  'Selling_Price_" & Frm_Main.Secondary_Currency_Label & "',
-                        Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling],
+                        Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2) as [TOTAL COST], 
+                       Selling_Price_USd as  'Selling_Price_" & Replace(Frm_Main.Main_Currency_Label, "'", "''") & "', Selling_Price_LBP as  'Selling_Price_" & Replace(Frm_Main.Secondary_Currency_Label, "'", "''") & "',
+                        Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP/" & Str(Frm_Main.LBP_RATE_Buy) & " + Selling_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2) as [TOTAL Selling],
                         P_ID,S.Brand,Image_File_Name,Image_File_Directory,UOM,s.Warehouse,DateDiff(day,Entry_Date,GETDATE()) AS DAYS  
                         from Stock S, Suppliers SS where SS.ID=S.S_ID    And s.delete_Flag ='0' "
         Else
-            sql += "  Entry_Date,Barcode,Description,Category ,General1 as  '" & Frm_Main.General1 & "',
-                        General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',
-                        Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "',QTY,QTY_Ordered,Delivery_Date,
-                      Cost_Price_USd as  'Cost_Price_" & Frm_Main.Main_Currency_Label & "', Cost_Price_LBP as  'Cost_Price_" & Frm_Main.Secondary_Currency_Label & "',
+            sql += "  Entry_Date,Barcode,Description,Category ,General1 as  '" & Replace(Frm_Main.General1, "'", "''") & "',
+                        General2 as  '" & Replace(Frm_Main.General2, "'", "''") & "',General3 as  '" & Replace(Frm_Main.General3, "'", "''") & "', General4 as  '" & Replace(Frm_Main.General4, "'", "''") & "',
+                        Choice as  '" & Replace(Frm_Main.Choice1, "'", "''") & "',Choice2 as  '" & Replace(Frm_Main.Choice2, "'", "''") & "',QTY,QTY_Ordered,Delivery_Date,
+                      Cost_Price_USd as  'Cost_Price_" & Replace(Frm_Main.Main_Currency_Label, "'", "''") & "', Cost_Price_LBP as  'Cost_Price_" & Replace(Frm_Main.Secondary_Currency_Label, "'", "''") & "',
                         Cost_Price_EUR,Cost_Price_Additional,
-                        Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL COST], 
-                       Selling_Price_USd as  'Selling_Price_" & Frm_Main.Main_Currency_Label & "', Selling_Price_LBP as  'Selling_Price_" & Frm_Main.Secondary_Currency_Label & "',
-                        Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP*" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling],
+                        Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2) as [TOTAL COST], 
+                       Selling_Price_USd as  'Selling_Price_" & Replace(Frm_Main.Main_Currency_Label, "'", "''") & "', Selling_Price_LBP as  'Selling_Price_" & Replace(Frm_Main.Secondary_Currency_Label, "'", "''") & "',
+                        Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP*" & Str(Frm_Main.LBP_RATE_Buy) & " + Selling_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2) as [TOTAL Selling],
                         P_ID,S.Brand,Image_File_Name,Image_File_Directory,UOM,s.Warehouse ,DateDiff(day,Entry_Date,GETDATE()) AS DAYS 
                         from Stock S, Suppliers SS where SS.ID=S.S_ID    And s.delete_Flag ='0' "
         End If
@@ -540,14 +540,14 @@ Public Class Frm_Reports_Stock
         ' selling total is computed and Suppliers is not joined.
         If ConfigurationManager.AppSettings.Get("Currency Control") = "Divide" Then
             sql = " select Category ,sum(S.qty) as [Total QTY],
-          sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2)) as [TOTAL COST] 
+          sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2)) as [TOTAL COST] 
                       
                        
                         from Stock S where s.delete_Flag ='0'
                           "
         Else
             sql = "  select Category ,sum(S.qty) as [Total QTY],
-                                            Sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2)) as [TOTAL COST]
+                                            Sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2)) as [TOTAL COST]
                       
                         
                         from Stock S where s.delete_Flag ='0'
@@ -618,14 +618,14 @@ Public Class Frm_Reports_Stock
 
         If ConfigurationManager.AppSettings.Get("Currency Control") = "Divide" Then
             sql = " select Brand ,sum(S.qty) as [Total QTY],
-          sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2)) as [TOTAL COST] 
+          sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP/" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2)) as [TOTAL COST] 
                       
                        
                         from Stock S where s.delete_Flag ='0'
                           "
         Else
             sql = "  select Brand ,sum(S.qty) as [Total QTY],
-                                            Sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Frm_Main.LBP_RATE_Buy & " + Cost_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2)) as [TOTAL COST]
+                                            Sum(Round(Qty *(Cost_Price_USD + Cost_Price_Additional + Cost_Price_LBP*" & Str(Frm_Main.LBP_RATE_Buy) & " + Cost_Price_EUR*" & Str(Frm_Main.EURO_RATE_BUY) & "),2)) as [TOTAL COST]
                       
                         
                         from Stock S where s.delete_Flag ='0'

@@ -56,6 +56,31 @@ Public Class PartI2Tests
         Return l
     End Function
 
+    ''' <summary>Runs an action while the main form's General1 caption (a column title) holds an apostrophe.</summary>
+    Private Shared Sub ApostropheCaption(action As Action)
+        Dim caption = Forms.Frm_Main.General1
+        Forms.Frm_Main.General1 = "MEN'S SIZE"
+        Try
+            action()
+        Finally
+            Forms.Frm_Main.General1 = caption
+        End Try
+    End Sub
+
+    ''' <summary>Runs an action with a euro rate of 1.5 on a machine whose decimal mark is a comma (fr-FR).</summary>
+    Private Shared Sub CommaDecimalRate(action As Action)
+        Dim rate = Forms.Frm_Main.EURO_RATE_BUY
+        Forms.Frm_Main.EURO_RATE_BUY = 1.5
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            Forms.Frm_Main.EURO_RATE_BUY = rate
+        End Try
+    End Sub
+
     Private Shared Function DataRows(dg As DataGridView) As Integer
         Return dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
     End Function
@@ -327,6 +352,10 @@ Public Class PartI2Tests
         Assert.Equal(53D, CDec(f.T_TOTAL_COST.Text))          ' 2*10 + 8*4 + 1*1
         Assert.Equal(110D, CDec(f.T_TOTAL_Selling.Text))      ' 2*30 + 8*6 + 1*2
         Assert.Equal(57D, CDec(f.T_Total_Revenue.Text))
+        ApostropheCaption(Sub() Assert.Empty(Ui.Click(f.B_Load)))
+        Assert.Equal({a, b, c}, Col(f.DG, "Barcode").ToArray())
+        CommaDecimalRate(Sub() Assert.Empty(Ui.Click(f.B_Load)))
+        Assert.Equal({a, b, c}, Col(f.DG, "Barcode").ToArray())
         ' Where "Images Location" is spelt "lOCAL", each line shows its item's stored picture.
         For Each bc In {a, b, c}
             NewPicture(CDec(Db.Scalar("select id from Stock where Barcode=@p0", bc)), 24, 16)
