@@ -863,7 +863,7 @@ Public Class PartBTests
     End Sub
 
     ' B7 opens from the invoice lookup's RETURN FROM BRANCH and reaches the branches' database through
-    ' the cloud connection the settings build; its search needs a filter.
+    ' the cloud connection the settings build; its search needs a filter, and each filled box narrows it.
     <Fact>
     Public Sub B7_ReturnFromBranch_OpensOnTheCloudDatabase_AndAsksForAFilter()
         EnsureMain()
@@ -876,6 +876,27 @@ Public Class PartBTests
         Dim con2 = CType(GetType(POS.Frm_Operations_Cloud_Return_From_Other_Branch).GetField("Con2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(b), SqlConnection)
         Assert.Equal(Forms.Frm_Main.Connection_String_Cloud, con2.ConnectionString)
         Assert.Contains("Invoice#, Client, or Barcode are mandatory", Ui.Click(b.B_Search))
+        Dim bc = Unique("CRB"), client = Unique("CRC")
+        CloudExec("insert into Clients (Name,Mobile,Tenant,Delete_Flag) values (@p0,'71000999','BR2','0')", client)
+        Dim cid = CDec(CloudQuery("select ID from Clients where Name=@p0", client).Rows(0)(0))
+        CloudExec("insert into Stock (Tenant,Barcode,Description,delete_Flag,color,size) values ('BR2',@p0,'Scarf','0','Red','M')", bc)
+        Dim sid = CDec(CloudQuery("select id from Stock where Barcode=@p0", bc).Rows(0)(0))
+        For Each oid In {1001, 1002}
+            CloudExec("insert into Order_Details (Tenant,O_ID,Item_ID,Description,Price,Qty,Total_Price,Item_Discount,Final_Price,Category,Type,delete_flag,C_ID) values ('BR2',@p0,@p1,'Scarf',20,1,20,0,20,'P1','STOCK','0',@p2)", oid, sid, If(oid = 1001, cid, 0D))
+        Next
+        Ui.Run(Sub() b.T_Barcode.Text = bc)
+        Assert.Empty(Ui.Click(b.B_Search))
+        Assert.Equal(2, b.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Ui.Run(Sub() b.T_Invoice_Number.Text = "1002")
+        Assert.Empty(Ui.Click(b.B_Search))
+        Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Ui.Run(Sub()
+                   b.T_Invoice_Number.Text = ""
+                   b.T_Client.Text = client
+               End Sub)
+        Assert.Empty(Ui.Click(b.B_Search))
+        Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Ui.Run(Sub() b.Close())
     End Sub
 
     ' A box of 12 sold by the piece: the pieces/boxes screen turns 6 pieces into half a box.

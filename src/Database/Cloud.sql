@@ -52,7 +52,9 @@ CREATE TABLE [dbo].[Stock](
     [Selling_Price_USd] [numeric](18, 2) NULL,
     [Selling_Price_LBP] [numeric](18, 2) NULL,
     [Selling_Price_EUR] [numeric](18, 2) NULL,
-    [delete_Flag] [nchar](10) NULL
+    [delete_Flag] [nchar](10) NULL,
+    [color] [nvarchar](50) NULL,
+    [size] [nvarchar](50) NULL
 )
 GO
 
@@ -86,7 +88,8 @@ CREATE TABLE [dbo].[Order_Details](
     [Final_Price] [numeric](18, 2) NULL,
     [Category] [nvarchar](50) NULL,
     [Type] [nvarchar](50) NULL,
-    [delete_flag] [nchar](10) NULL
+    [delete_flag] [nchar](10) NULL,
+    [C_ID] [numeric](18, 0) NULL
 )
 GO
 
