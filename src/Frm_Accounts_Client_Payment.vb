@@ -55,6 +55,25 @@ Public Class Frm_Accounts_Client_Payment
     ''' </summary>
     Dim Transaction_Failed As String = "0"
 
+    ''' <summary>
+    ''' Takes a card entry's amount back off the bank account it raised when it was added, with a
+    ''' 'Delete RV' history row. Nothing happens for an entry that is not a card. The caller opens
+    ''' the connection and passes its transaction, if any.
+    ''' </summary>
+    Private Sub Reverse_Card_Entry(ByVal ID As String, ByVal tx As SqlTransaction)
+        sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',p.Amount_After_Card_Rate,a.Balance,a.Balance - p.Amount_After_Card_Rate,'Delete RV',@S_ID,'0',a.ID,'0' from Payment_Details p, Setup_Accounts a where p.id = @ID and p.Type = 'CREDIT CARD' and a.ID = p.A_ID"
+        cmd = New SqlCommand(sql, con, tx)
+        Add_Parameter("@Warehouse", CB_Warehouse.Text)
+        Add_Parameter("@Entry_Date", T_Entry_Date.Text)
+        Add_Parameter("@S_ID", T_C_ID.Text)
+        Add_Parameter("@ID", ID)
+        cmd.ExecuteNonQuery()
+        sql = "Update Setup_Accounts set balance = balance - (select Amount_After_Card_Rate from Payment_Details where id = @ID) where id = (select A_ID from Payment_Details where id = @ID and Type = 'CREDIT CARD')"
+        cmd = New SqlCommand(sql, con, tx)
+        Add_Parameter("@ID", ID)
+        cmd.ExecuteNonQuery()
+    End Sub
+
     Private Sub Add_Parameter(ByVal name As String, ByVal value As Object)
         'Adds a value to the current command; a missing value is sent as an empty string
         If value Is Nothing Then
@@ -217,20 +236,8 @@ Public Class Frm_Accounts_Client_Payment
             If ConfigurationManager.AppSettings.Get("Funds") = "True" Then
                 Dim r As Integer
                 For r = 0 To DG_PMT.Rows.Count - 2
-                    sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',p.Amount_After_Card_Rate,a.Balance,a.Balance - p.Amount_After_Card_Rate,'Delete RV',@S_ID,'0',a.ID,'0' from Payment_Details p, Setup_Accounts a where p.id = @ID and p.Type = 'CREDIT CARD' and a.ID = p.A_ID"
-                    cmd = New SqlCommand(sql, con)
-                    Add_Parameter("@Warehouse", CB_Warehouse.Text)
-                    Add_Parameter("@Entry_Date", T_Entry_Date.Text)
-                    Add_Parameter("@S_ID", T_C_ID.Text)
-                    Add_Parameter("@ID", DG_PMT.Item(1, r).Value.ToString())
                     con.Open()
-                    cmd.ExecuteNonQuery()
-                    con.Close()
-                    sql = "Update Setup_Accounts set balance = balance - (select Amount_After_Card_Rate from Payment_Details where id = @ID) where id = (select A_ID from Payment_Details where id = @ID and Type = 'CREDIT CARD')"
-                    cmd = New SqlCommand(sql, con)
-                    Add_Parameter("@ID", DG_PMT.Item(1, r).Value.ToString())
-                    con.Open()
-                    cmd.ExecuteNonQuery()
+                    Reverse_Card_Entry(DG_PMT.Item(1, r).Value.ToString(), Nothing)
                     con.Close()
                 Next
             End If
@@ -622,19 +629,7 @@ Public Class Frm_Accounts_Client_Payment
                         ' A card entry raised its bank account when added, so the amount is taken
                         ' back from it, with a history row.
                         If ConfigurationManager.AppSettings.Get("Funds") = "True" Then
-                            sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',p.Amount_After_Card_Rate,a.Balance,a.Balance - p.Amount_After_Card_Rate,'Delete RV',@S_ID,'0',a.ID,'0' from Payment_Details p, Setup_Accounts a where p.id = @ID and p.Type = 'CREDIT CARD' and a.ID = p.A_ID"
-                            cmd = New SqlCommand(sql, con)
-                            Add_Parameter("@Warehouse", CB_Warehouse.Text)
-                            Add_Parameter("@Entry_Date", T_Entry_Date.Text)
-                            Add_Parameter("@S_ID", T_C_ID.Text)
-                            Add_Parameter("@ID", DG_PMT.Item(1, DG_PMT.SelectedRows(0).Index).Value.ToString())
-                            cmd.Transaction = transaction
-                            cmd.ExecuteNonQuery()
-                            sql = "Update Setup_Accounts set balance = balance - (select Amount_After_Card_Rate from Payment_Details where id = @ID) where id = (select A_ID from Payment_Details where id = @ID and Type = 'CREDIT CARD')"
-                            cmd = New SqlCommand(sql, con)
-                            Add_Parameter("@ID", DG_PMT.Item(1, DG_PMT.SelectedRows(0).Index).Value.ToString())
-                            cmd.Transaction = transaction
-                            cmd.ExecuteNonQuery()
+                            Reverse_Card_Entry(DG_PMT.Item(1, DG_PMT.SelectedRows(0).Index).Value.ToString(), transaction)
                         End If
 
                         sql = "Delete Payment_Details where id = @ID"
