@@ -298,10 +298,10 @@ Partial Public Class Frm_Main
                 (
                 select  Therapist,Count(O.ID) as [Total_Sessions]
             from Order_Main O, Order_Details OD, Setup_Therapists ST 
-                where ST.id=od.Therapist_Id  and  OD.O_Date=o.O_Date  and od.delete_flag ='0'  and o.delete_flag='0' and Od.O_Date between '" & Today & " 00:00:00 AM' and '" & Today & " 11:59:59 PM'  group by st.Therapist " & _
+                where ST.id=od.Therapist_Id  and  OD.O_Date=o.O_Date and OD.O_ID=o.O_ID  and od.delete_flag ='0'  and o.delete_flag='0' and Od.O_Date between '" & Today & " 00:00:00 AM' and '" & Today & " 11:59:59 PM'  group by st.Therapist " & _
                 " union all select  Therapist,Count(SC.ID)
             from  Order_return_details sd,Order_return SC, Setup_Therapists SR, Order_Main om , Order_Details od
-                where od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and
+                where od.ID=sd.OD_ID and od.O_Date=om.O_Date and om.I_ID=SC.Invoice_Number and
            SR.id=Od.Therapist_Id and sd.delete_flag='0' and sc.return_number = sd.return_number 
            and od.delete_Flag='0' 
            and sd.Entry_Date between '" & Today & " 00:00:00 AM' and '" & Today & " 11:59:59 PM'  

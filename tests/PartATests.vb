@@ -303,21 +303,27 @@ Public Class PartATests
         Exec("insert into Stock (Barcode,Description,QTY,Min_Qty,delete_Flag) values (@p0,'below minimum',1,5,'0')", Unique("B"))
         Exec("insert into Stock (Barcode,Description,QTY,Min_Qty,delete_Flag) values (@p0,'no minimum',-3,0,'0')", Unique("B"))
 
-        ' Two services a therapist gave today, on one order.
+        ' Two services a therapist gave today, on one order; a second order opened at the same moment
+        ' (another counter); one of the two services returned today.
         Dim therapist = Unique("THER")
         Exec("insert into Setup_Therapists (Therapist,delete_flag) values (@p0,'0')", therapist)
         Dim therapistId = Db.Scalar("select max(ID) from Setup_Therapists where Therapist=@p0", therapist)
         Dim orderTime = Now
-        Exec("insert into Order_Main (O_Date,delete_flag) values (@p0,'0')", orderTime)
-        Exec("insert into Order_Details (O_Date,Therapist_Id,delete_flag) values (@p0,@p1,'0')", orderTime, therapistId)
-        Exec("insert into Order_Details (O_Date,Therapist_Id,delete_flag) values (@p0,@p1,'0')", orderTime, therapistId)
+        Dim invoice = CInt(Db.Scalar("select isnull(max(I_ID),0)+1 from Order_Main"))
+        Exec("insert into Order_Main (O_ID,I_ID,O_Date,delete_flag) values (1,@p1,@p0,'0'),(2,@p2,@p0,'0')", orderTime, invoice, invoice + 1)
+        Exec("insert into Order_Details (O_ID,O_Date,Therapist_Id,delete_flag) values (1,@p0,@p1,'0')", orderTime, therapistId)
+        Exec("insert into Order_Details (O_ID,O_Date,Therapist_Id,delete_flag) values (1,@p0,@p1,'0')", orderTime, therapistId)
+        Dim rn = CInt(Db.Scalar("select isnull(max(return_number),0)+1 from Order_return"))
+        Exec("insert into Order_return (return_number,Invoice_Number,Entry_Date) values (@p0,@p1,@p2)", rn, invoice, Now)
+        Exec("insert into Order_return_details (return_number,Invoice_Number,Entry_Date,OD_ID,delete_flag) values (@p0,@p1,@p2,@p3,'0')", rn, invoice, Now, Db.Scalar("select max(ID) from Order_Details where Therapist_Id=@p0", therapistId))
 
         Ui.Click(main.BP_Refresh)
 
         Assert.Equal("Birthday: " & (birthdays + 1), main.L_General_1.Text)
         Assert.Equal("Minimum Qty: " & (belowMin + 1), main.L_General_2.Text)
         Dim sessions = CType(main.DG_Therapist_Summary.DataSource, DataTable).Select("Therapist='" & therapist & "'")
-        Assert.Equal(2, CInt(sessions(0)("Total Sessions")))
+        ' The two sessions once each, and the returned line once (returns are added to the count).
+        Assert.Equal(3, CInt(sessions(0)("Total Sessions")))
         Ui.Pump(300) : Ui.Screenshot("/tmp/parta_home.png")
         CloseMain()
     End Sub
