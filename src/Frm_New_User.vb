@@ -23,7 +23,7 @@ Public Class Frm_New_User
     Private OpenFileDialog1 As New OpenFileDialog
     ''' <summary>
     ''' This field hides System.IO.Directory inside the class, which is why Create_Image_User spells
-    ''' out System.IO.Directory in full. It holds the source path of a picked photo file.
+    ''' out System.IO.Directory in full. It holds the source path of the photo: a picked file, or the stored one.
     ''' </summary>
     Public Directory As String
     Public File_Name As String
@@ -214,6 +214,8 @@ Public Class Frm_New_User
             ' File_Name loaded here decides later in B_Update_Click whether a photo gets copied.
             File_Name = dt.Rows(0).ItemArray(10).ToString
             Image_Directory = dt.Rows(0).ItemArray(11).ToString
+            ' Until a new photo is picked, the stored one is Create_Image_User's source (already its target).
+            Directory = Image_Directory
             Try
                 PB_Gallery1.BackgroundImage = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Image_Directory)))
                 PB_Gallery1.BackgroundImageLayout = ImageLayout.Stretch

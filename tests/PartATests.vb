@@ -411,8 +411,11 @@ Public Class PartATests
             Dim list = Forms.Frm_User_Maintenance
             Ui.Run(Sub() ClickGridCell(list.DG, 0, list.DG.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = shown.Item1).Index))
             Assert.Equal(shown.Item2, Forms.Frm_New_User.PB_Gallery1.BackgroundImage.Size)
+            ' Saved again without picking a new photo, the user keeps the stored one.
+            If shown.Item1 = name Then Assert.Contains("Entry succeffuly Saved", Ui.Click(Forms.Frm_New_User.B_Update))
             Forms.Frm_New_User.Close()
         Next
+        Assert.Equal(stored, Db.Scalar("select Image_File_Directory from users where User_Name=@p0", name).ToString())
         CloseMain()
     End Sub
 
