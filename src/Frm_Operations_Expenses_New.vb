@@ -439,7 +439,8 @@ Public Class Frm_Operations_Expenses_New
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' These are the same checks as Button3. This path saves without opening the payment screen
-        ' and keeps the form open.
+        ' and keeps the form open for the next expense, which gets its own E_ID and starts from the
+        ' supplier balance this one left.
         If T_AMOUNT_LBP.Text = "" And T_AMOUNT_USD.Text = "" Then
             LocalizedMsgBox("Amount Is Mandatory")
             Exit Sub
@@ -455,6 +456,10 @@ Public Class Frm_Operations_Expenses_New
             Exit Sub
         End If
         SAVE_PMT()
+        If Transaction_Failed = "0" Then
+            T_Account.Text = T_Balance_After.Text
+            Frm_Expenses_Other_Entry_Load(Me, EventArgs.Empty)
+        End If
     End Sub
 
 

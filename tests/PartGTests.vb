@@ -683,6 +683,24 @@ Public Class PartGTests
         Assert.True(Forms.Frm_Print_Payment_Voucher_A4.Visible)
         Shot("g8_expense_voucher")
         Ui.Run(Sub() Forms.Frm_Print_Payment_Voucher_A4.Close())
+
+        ' SAVE & NEW keeps the form open: the next expense is a new one, from the balance the first left.
+        f = NewExpense(supplier)
+        Dim eid3 = f.T_E_ID.Text
+        For Each amount In {"10", "15"}
+            Ui.Run(Sub()
+                       f.CB_Expense_Type.Text = "Water"
+                       f.T_AMOUNT_USD.Text = amount
+                       Raise(f, "Button2_Click", f.Button2, EventArgs.Empty)
+                   End Sub)
+        Next
+        Dim eid4 = f.T_E_ID.Text
+        Ui.Run(Sub() f.Button4.PerformClick())
+        Assert.Equal(10D, Num(Db.Scalar("select Total from Expenses where E_ID=@p0", eid3)))
+        Assert.Equal(15D, Num(Db.Scalar("select Total from Expenses where E_ID=@p0", CInt(eid3) + 1)))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Expenses where E_ID=@p0", eid4)))
+        Assert.Equal(260D, Num(Db.Scalar("select account_balance from Suppliers where ID=@p0", sid)))
+        Assert.Equal(260D, Num(Db.Scalar("select balance_after from Supplier_Statement where S_ID=@p0 and Reference='EXPENSE' and R_ID=@p1", sid, CInt(eid3) + 1)))
     End Sub
 
     <Fact>
