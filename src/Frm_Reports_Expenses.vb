@@ -185,12 +185,12 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
                 sql = "insert into Z_Expenses (E_ID, Date,Amount,Expense_Type,Remarks,Date_From,Date_To,Total) values (@e_id,@date,@amount,@expense_type,@remarks ,@date_from,@date_to,@total)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@e_id", DG.Item(0, i).Value.ToString)
-                cmd.Parameters.AddWithValue("@date", DG.Item(1, i).Value.ToString)
+                cmd.Parameters.AddWithValue("@date", DG.Item(1, i).Value)
                 cmd.Parameters.AddWithValue("@amount", DG.Item(5, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@expense_type", DG.Item(6, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@remarks", DG.Item(7, i).Value.ToString)
-                cmd.Parameters.AddWithValue("@date_from", DTP_From.Text)
-                cmd.Parameters.AddWithValue("@date_to", DTP_TO.Text)
+                cmd.Parameters.AddWithValue("@date_from", DTP_From.Value.Date)
+                cmd.Parameters.AddWithValue("@date_to", DTP_TO.Value.Date)
                 ' Every row carries the same date range and the formatted grand total.
                 cmd.Parameters.AddWithValue("@total", T_Total_USD.Text)
                 con.Open()
@@ -238,8 +238,8 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
 Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
 where   e.S_ID=S.ID and value_date between @date_from and @date_to
 and e.delete_flag='0' "
-        sql_params.Add("@date_from", DTP_From.Text)
-        sql_params.Add("@date_to", DTP_TO.Text)
+        sql_params.Add("@date_from", DTP_From.Value.Date)
+        sql_params.Add("@date_to", DTP_TO.Value.Date)
 
         If CB_Expense_Type.Text <> "" Then
             sql = sql + " and expense_type=@expense_type "

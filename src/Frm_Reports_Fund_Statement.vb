@@ -54,10 +54,10 @@ and account = @Account "
             sql = sql & " order by id asc"
 
             cmd = New SqlCommand(sql, con)
-            ' Both dates go in as text with full-day times, so the inclusive between covers every
-            ' entry on the end date.
-            cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-            cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+            ' Both dates go in as DateTime values with full-day times, so the inclusive between
+            ' covers every entry on the end date.
+            cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+            cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
             cmd.Parameters.AddWithValue("@Account", CB_Account.Text)
             cmd.Parameters.AddWithValue("@Notes", T_Remarks.Text)
             adp = New SqlDataAdapter(cmd)

@@ -60,10 +60,10 @@ Public Class Frm_Statistics_Sales
     Sub Appts_Stats()
         sql = "select round(count(id),2) ,  DATENAME(month,Entry_Date) 'Month Name'  from Appointment  where Entry_Date between @From and @To and delete_Flag='0' group by DATENAME(month,Entry_Date) "
         cmd = New SqlCommand(sql, con)
-        ' The picker's short date text is joined with a time and parsed by SQL Server, so both
-        ' must agree on the date format. The end bound of 11:59:59 PM takes in the whole last day.
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        ' The dates go in as DateTime values. The end bound of 11:59:59 PM takes in the whole
+        ' last day.
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
 
 
         adp = New SqlDataAdapter(cmd)
@@ -134,8 +134,8 @@ Public Class Frm_Statistics_Sales
         sql = "select round(sum(total),2) ,  DATENAME(month,sc.O_Date) 'Month Name'  from Order_Main SC where  sc.O_Date between @From and @To group by DATENAME(month,sc.O_Date) Union All " & _
             " select round(sum(Total),2)*(-1),  DATENAME(month,Orr.Entry_Date)  from Order_Return orr where   orr.Entry_Date between @From and @To group by DATENAME(month,orr.Entry_Date)  "
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
 
 
         adp = New SqlDataAdapter(cmd)
@@ -195,8 +195,8 @@ Public Class Frm_Statistics_Sales
         sql = "Select sum(temp.total), temp.Name from (select top 10 round(sum(total),2) as [Total] ,  C.Name from Order_Main SC, Clients C where sc.C_ID=C.ID and  sc.O_Date between @From and @To group by C.Name Union All " & _
             " select round(sum(Total),2)*(-1),  C.Name from Order_Return orr , Clients C where  orr.C_ID=C.ID and  orr.Entry_Date between @From and @To group by C.Name ) as temp group by temp.Name order by 1 Desc  "
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
 
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
@@ -271,8 +271,8 @@ Public Class Frm_Statistics_Sales
         End If
 
         cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@From", DTP_From.Text & " 00:00:00 AM")
-        cmd.Parameters.AddWithValue("@To", DTP_TO.Text & " 11:59:59 PM")
+        cmd.Parameters.AddWithValue("@From", DTP_From.Value.Date)
+        cmd.Parameters.AddWithValue("@To", DTP_TO.Value.Date.Add(New TimeSpan(23, 59, 59)))
         ' This is added in both cases. The unfiltered query does not reference @Category, so it is
         ' ignored there.
         cmd.Parameters.AddWithValue("@Category", CB_Category.Text)

@@ -55,6 +55,17 @@ Public Class PartI1Tests
         Return l
     End Function
 
+    ''' <summary>Runs an action on a machine of the given culture (dates and numbers as it writes them).</summary>
+    Private Shared Function InCulture(Of T)(name As String, action As Func(Of T)) As T
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            Return action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Function
+
 #End Region
 
 #Region "I1 dashboard"
@@ -485,6 +496,9 @@ Public Class PartI1Tests
         Assert.Equal({"Fund 1", "Fund 2"}, GridColumn(f.DG, "Name"))
         ' the balance before the first line, not its credit
         Assert.Equal(1000D, CDec(f.T_Brought_Forward.Text))
+        ' The same search on a machine whose dates read day first (en-GB) lists the same lines.
+        Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.B_Load)))
+        Assert.Equal({"Fund 1", "Fund 2"}, GridColumn(f.DG, "Name"))
         CloseAll(f)
     End Sub
 
@@ -626,7 +640,15 @@ Public Class PartI1Tests
         Dim printForm As Form = If(main.Dynamic_Print_Layouts.Trim() = "1", CType(Forms.Frm_Print_Expenses_Dynamic, Form), Forms.Frm_Print_Expenses_Simple)
         Assert.True(printForm.Visible)
         Assert.Contains(ViewerRows(printForm), Function(r) r.Contains("power jan"))
-        CloseAll(printForm, f)
+        CloseAll(printForm)
+        Dim prints = Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso (TypeOf x Is POS.Frm_Print_Expenses_Simple OrElse TypeOf x Is POS.Frm_Print_Expenses_Dynamic)).ToArray()
+        ' Day first (en-GB): the same expenses are listed, and printed with their own dates.
+        Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.Button1)))
+        Assert.Equal(75D, CDec(f.T_Total_USD.Text))
+        Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.B_Print)))
+        Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Expenses where Date=@p0 and Date_From=@p0 and Date_To=@p0", d)))
+        CloseAll(prints())
+        CloseAll(f)
     End Sub
 
 #End Region
@@ -690,6 +712,9 @@ Public Class PartI1Tests
         Assert.Contains(big, top(0))
         Assert.Contains(small, top(1))
         Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_charts.png")
+        ' On a machine whose dates read day first (en-GB) the search finds the same sales.
+        Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.B_Search)))
+        Assert.Equal(770D, CDec(Db.Scalar("select sum(Total) from Z_stats_Sales")))
         CloseAll(f)
     End Sub
 
