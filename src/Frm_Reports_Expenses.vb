@@ -173,7 +173,7 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
         Dim i As Int16
         Try
             ' The table is emptied first so it holds only the rows now in the grid. Any failure
-            ' here or in the inserts is swallowed, and printing still goes ahead.
+            ' here or in the inserts is shown, and nothing is printed.
             sql = " delete Z_Expenses"
             cmd = New SqlCommand(sql, con)
             con.Open()
@@ -181,7 +181,7 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
             con.Close()
 
             i = 0
-            Do
+            Do While i < DG.Rows.Count - 1
                 sql = "insert into Z_Expenses (E_ID, Date,Amount,Expense_Type,Remarks,Date_From,Date_To,Total) values (@e_id,@date,@amount,@expense_type,@remarks ,@date_from,@date_to,@total)"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@e_id", DG.Item(0, i).Value.ToString)
@@ -197,9 +197,11 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
                 cmd.ExecuteNonQuery()
                 con.Close()
                 i = i + 1
-            Loop Until i = DG.Rows.Count - 1
-        Catch
+            Loop
+        Catch ex As Exception
             If con.State <> ConnectionState.Closed Then con.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' The flag "1" picks the dynamic layout form. Any other value uses the simple form.

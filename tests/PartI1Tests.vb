@@ -648,6 +648,13 @@ Public Class PartI1Tests
         Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.B_Print)))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Expenses where Date=@p0 and Date_From=@p0 and Date_To=@p0", d)))
         CloseAll(prints())
+        ' Rows that can't be stored (amounts written with a decimal comma, fr-FR) print no report of fewer rows.
+        InCulture("fr-FR", Function()
+                               Ui.Click(f.Button1)
+                               Return Ui.Click(f.B_Print)
+                           End Function)
+        Assert.True(prints().Length = 0 OrElse CInt(Db.Scalar("select count(*) from Z_Expenses")) = 2)
+        CloseAll(prints())
         CloseAll(f)
     End Sub
 
