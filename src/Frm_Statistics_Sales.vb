@@ -69,9 +69,12 @@ Public Class Frm_Statistics_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
 
         ' Emptying the staging table first leaves it holding only this search's rows.
@@ -141,9 +144,12 @@ Public Class Frm_Statistics_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
 
         sql = " delete Z_stats_Sales"
@@ -201,9 +207,12 @@ Public Class Frm_Statistics_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
 
         sql = " delete Z_Stats_Top_Clients"
@@ -213,7 +222,7 @@ Public Class Frm_Statistics_Sales
         con.Close()
         If Not DG_Temp.RowCount = 1 Then
             Dim i As Integer = 0
-            ' This loop has no Try, so a failed insert propagates out of the method.
+            ' A failed insert closes the connection and propagates out of the method.
             Do
 
                 sql = "insert into Z_Stats_Top_Clients ( Total,Client) values (@Total,@Client)"
@@ -221,8 +230,11 @@ Public Class Frm_Statistics_Sales
                 cmd.Parameters.AddWithValue("@Total", DG_Temp.Item(0, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Client", DG_Temp.Item(1, i).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 i = i + 1
 
@@ -280,9 +292,12 @@ Public Class Frm_Statistics_Sales
         adp = New SqlDataAdapter(cmd)
         Dim dt = New DataTable
         con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
+        Try
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         DG_Temp.DataSource = dt
 
         sql = " delete Z_Stats_Top_Clients"
@@ -299,8 +314,11 @@ Public Class Frm_Statistics_Sales
                 cmd.Parameters.AddWithValue("@Total", DG_Temp.Item(0, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@Client", DG_Temp.Item(1, i).Value.ToString)
                 con.Open()
-                cmd.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
 
                 i = i + 1
 

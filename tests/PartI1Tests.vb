@@ -719,7 +719,9 @@ Public Class PartI1Tests
         Assert.Contains(big, top(0))
         Assert.Contains(small, top(1))
         Ui.Pump(200) : Ui.Screenshot("/tmp/parti1_charts.png")
-        ' On a machine whose dates read day first (en-GB) the search finds the same sales.
+        ' A search that fails (totals written with a decimal comma, fr-FR) leaves the next one working,
+        ' and on a machine whose dates read day first (en-GB) that one finds the same sales.
+        Record.Exception(Sub() InCulture("fr-FR", Function() Ui.Click(f.B_Search)))
         Assert.Empty(InCulture("en-GB", Function() Ui.Click(f.B_Search)))
         Assert.Equal(770D, CDec(Db.Scalar("select sum(Total) from Z_stats_Sales")))
         CloseAll(f)
