@@ -191,8 +191,9 @@ Total, Expense_Type, E.Remarks ,S.Name from  Expenses E, Suppliers S
                 cmd.Parameters.AddWithValue("@remarks", DG.Item(7, i).Value.ToString)
                 cmd.Parameters.AddWithValue("@date_from", DTP_From.Value.Date)
                 cmd.Parameters.AddWithValue("@date_to", DTP_TO.Value.Date)
-                ' Every row carries the same date range and the formatted grand total.
-                cmd.Parameters.AddWithValue("@total", T_Total_USD.Text)
+                ' Every row carries the same date range and the grand total, read back from its
+                ' formatted text (such as "1,234.50") as a number.
+                cmd.Parameters.AddWithValue("@total", CDbl(T_Total_USD.Text))
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()

@@ -655,6 +655,14 @@ Public Class PartI1Tests
                            End Function)
         Assert.True(prints().Length = 0 OrElse CInt(Db.Scalar("select count(*) from Z_Expenses")) = 2)
         CloseAll(prints())
+        ' A grand total of a thousand or more ("1,174.00") is printed with every row.
+        Exec(ins, 74, d.AddDays(2), 1000, "Rent", "deposit", s)
+        Ui.Run(Sub() f.DTP_TO.Value = d.AddDays(2))
+        Ui.Click(f.Button1)
+        Assert.Empty(Ui.Click(f.B_Print))
+        Assert.Equal(4, CInt(Db.Scalar("select count(*) from Z_Expenses")))
+        Assert.NotEmpty(prints())
+        CloseAll(prints())
         CloseAll(f)
     End Sub
 
