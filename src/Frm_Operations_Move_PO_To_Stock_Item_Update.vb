@@ -182,7 +182,7 @@ Public Class Frm_Operations_Move_PO_To_Stock_Item_Update
             ' delete_flag '1'.
             sql = "Update Purchase_Order_Details set delete_flag='1', delete_date=@Delete_Date, last_modified_by =@Last_Modified_By where ID =@ID "
             cmd = New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@Delete_Date", Entry_Date & "")
+            cmd.Parameters.AddWithValue("@Delete_Date", Now)
             ' The user name is stored in upper case, so the same login always matches.
             cmd.Parameters.AddWithValue("@Last_Modified_By", Frm_Login.T_USER.Text.ToUpper)
             cmd.Parameters.AddWithValue("@ID", ID & "")

@@ -267,6 +267,7 @@ Public Class PartETests
         AddPurchaseOrderItem(f, bc1, cat, "Vase " & bc1, "5", "4", "12")
         ' The lamp is costed in LBP: 30 at the buy rate.
         AddPurchaseOrderItem(f, bc2, cat, "Lamp " & bc2, "2", "", "70", CStr(30 * Forms.Frm_Main.LBP_RATE_Buy))
+        AddPurchaseOrderItem(f, bc1 & "C", cat, "Cup " & bc1, "1", "1", "2")
         Ui.Click(f.B_Save1)
 
         ' Move PO to Stock lists the order; a click opens it for receiving.
@@ -276,15 +277,21 @@ Public Class PartETests
         ClickCell(look.DG, 1, GridRowOf(look.DG, 1, po))
         Dim move = Forms.Frm_Operations_Move_PO_To_Stock
         Assert.True(move.Visible)
+        Dim openLine = Function(barcode As String)
+                           Dim line = GridRowOf(move.DG, 1, barcode)
+                           Ui.Run(Sub()
+                                      Dim m = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                      m.Invoke(move.DG, New Object() {New DataGridViewCellEventArgs(1, line)})
+                                  End Sub)
+                           Return Application.OpenForms.OfType(Of POS.Frm_Operations_Move_PO_To_Stock_Item_Update)().Single()
+                       End Function
+        ' A line that did not arrive is deleted in its dialog, flagged with the time of the delete.
+        Ui.Click(openLine(bc1 & "C").Button3)
+        Assert.Equal(Today, CDate(Db.Scalar("select delete_date from Purchase_Order_Details where PO_ID=@p0 and Barcode=@p1 and delete_flag='1'", CDec(po), bc1 & "C")).Date)
         Assert.Equal(2, move.DG.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
 
         ' A line is corrected in its own dialog before receiving: 5 vases arrived as 6.
-        Dim line = GridRowOf(move.DG, 1, bc1)
-        Ui.Run(Sub()
-                   Dim m = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                   m.Invoke(move.DG, New Object() {New DataGridViewCellEventArgs(1, line)})
-               End Sub)
-        Dim dialog = Application.OpenForms.OfType(Of POS.Frm_Operations_Move_PO_To_Stock_Item_Update)().Single()
+        Dim dialog = openLine(bc1)
         Assert.Equal(bc1, dialog.T_Barcode.Text)
         Ui.Run(Sub() dialog.T_QTY.Text = "6")
         OrderPictureFolder(po)
