@@ -349,9 +349,9 @@ Public Class Frm_Reports_Stock
                 DG.Columns(26).Visible = False
                 DG.Columns(25).Visible = False
                 ' Sums QTY (11), TOTAL COST (18) and TOTAL Selling (22) row by row.
-                T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, i).Value.ToString)
-                T_TOTAL_COST.Text = CDbl(T_TOTAL_COST.Text) + CDbl(DG.Item(18, i).Value.ToString)
-                T_TOTAL_Selling.Text = CDbl(T_TOTAL_Selling.Text) + CDbl(DG.Item(22, i).Value.ToString)
+                If Not IsDBNull(DG.Item(11, i).Value) Then T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, i).Value.ToString)
+                If Not IsDBNull(DG.Item(18, i).Value) Then T_TOTAL_COST.Text = CDbl(T_TOTAL_COST.Text) + CDbl(DG.Item(18, i).Value.ToString)
+                If Not IsDBNull(DG.Item(22, i).Value) Then T_TOTAL_Selling.Text = CDbl(T_TOTAL_Selling.Text) + CDbl(DG.Item(22, i).Value.ToString)
             Next
         Catch ex As Exception
         End Try
@@ -501,19 +501,22 @@ Public Class Frm_Reports_Stock
                         Try
                             ' The image path comes from Image_File_Directory (column 26). If
                             ' loading fails, the fixed placeholder file is used; if that file is
-                            ' missing too, the outer Catch ends the loop.
+                            ' missing too, the line is left without a picture and still counted.
                             DG.Rows(i).Cells(0).Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG.Item(26, i).Value.ToString)))
                         Catch ex As Exception
-                            DG.Rows(i).Cells(0).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                            Try
+                                DG.Rows(i).Cells(0).Value = Image.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                            Catch
+                            End Try
                         End Try
 
                     End If
                 End If
 
                 'TOTAL QTY
-                T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, i).Value.ToString)
-                T_TOTAL_COST.Text = CDbl(T_TOTAL_COST.Text) + CDbl(DG.Item(18, i).Value.ToString)
-                T_TOTAL_Selling.Text = CDbl(T_TOTAL_Selling.Text) + CDbl(DG.Item(22, i).Value.ToString)
+                If Not IsDBNull(DG.Item(11, i).Value) Then T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, i).Value.ToString)
+                If Not IsDBNull(DG.Item(18, i).Value) Then T_TOTAL_COST.Text = CDbl(T_TOTAL_COST.Text) + CDbl(DG.Item(18, i).Value.ToString)
+                If Not IsDBNull(DG.Item(22, i).Value) Then T_TOTAL_Selling.Text = CDbl(T_TOTAL_Selling.Text) + CDbl(DG.Item(22, i).Value.ToString)
             Next
 
         Catch ex As Exception

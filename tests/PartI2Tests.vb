@@ -356,14 +356,21 @@ Public Class PartI2Tests
         Assert.Equal({a, b, c}, Col(f.DG, "Barcode").ToArray())
         CommaDecimalRate(Sub() Assert.Empty(Ui.Click(f.B_Load)))
         Assert.Equal({a, b, c}, Col(f.DG, "Barcode").ToArray())
-        ' Where "Images Location" is spelt "lOCAL", each line shows its item's stored picture.
-        For Each bc In {a, b, c}
+        ' Where "Images Location" is spelt "lOCAL", each line shows its item's stored picture. A line
+        ' without one (b), and an item as Move PO to Stock adds it (a: no Cost_Price_Additional, so no
+        ' TOTAL COST), still count in the totals.
+        For Each bc In {a, c}
             NewPicture(CDec(Db.Scalar("select id from Stock where Barcode=@p0", bc)), 24, 16)
         Next
+        Exec("update Stock set Cost_Price_Additional=NULL where Barcode=@p0", a)
         Dim restore = ChangeSettings("Images Location", "lOCAL")
         Ui.Click(f.B_Load)
         restore()
+        Exec("update Stock set Cost_Price_Additional=0 where Barcode=@p0", a)
         Assert.Equal(New Drawing.Size(24, 16), CType(f.DG(0, 0).Value, Drawing.Image).Size)
+        Assert.Equal(11D, CDec(f.T_Count.Text))
+        Assert.Equal(33D, CDec(f.T_TOTAL_COST.Text))          ' 8*4 + 1*1
+        Assert.Equal(110D, CDec(f.T_TOTAL_Selling.Text))
         Shot("stock_report")
 
         ' Qty <= needs a number.
