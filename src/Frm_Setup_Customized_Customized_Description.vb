@@ -114,7 +114,9 @@ Public Class Frm_Setup_Customized_Customized_Description
                 End If
 
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -137,13 +139,15 @@ Public Class Frm_Setup_Customized_Customized_Description
                 cmd.Parameters.AddWithValue("@Customized_Description", T_Customized_Description.Text.ToString.ToUpper)
                 cmd.Parameters.AddWithValue("@License", License)
                 ' The row to change is found by the description in column 1 of the selected row.
-                ' If no row is selected the error is swallowed and the grid still reloads.
+                ' If no row is selected the error is shown and the grid still reloads.
                 cmd.Parameters.AddWithValue("@Old_Description", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
                 con.Open()
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False

@@ -691,6 +691,9 @@ Public Class PartKTests
         Assert.Contains("Customized_Description can not be Empty", Ui.Click(f.Button1))
         f.T_Customized_Description.Text = a : f.CB_License.Checked = True
         Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button1))
+        ' A name too long for its column shows the error, and the form goes on working.
+        f.T_Customized_Description.Text = a & New String("X"c, 50)
+        Assert.Contains(Ui.Click(f.Button1), Function(t) t.Contains("truncated"))
         f.T_Customized_Description.Text = b : f.CB_License.Checked = False
         Assert.Contains("Entry succeffuly Saved", Ui.Click(f.Button1))
         f.T_Customized_Description.Text = a
@@ -699,6 +702,9 @@ Public Class PartKTests
         ' Picking the row shows its reminder flag, so an update without touching it keeps it.
         Pick(f.DG, 1, a)
         Assert.True(f.CB_License.Checked)
+        f.T_Customized_Description.Text = a & New String("X"c, 50)
+        Assert.Contains(Ui.Click(f.B_Update), Function(t) t.Contains("truncated"))
+        Pick(f.DG, 1, a)
         f.T_Customized_Description.Text = a & "X"
         Ui.Click(f.B_Update)
         Assert.Equal("1", Db.Scalar("select License from Setup_Customized_Description where Customized_Description=@p0", a & "X").ToString.Trim)
