@@ -151,9 +151,15 @@ Public Class Frm_Setup_Therapist
         cmd.Parameters.AddWithValue("@Image_Location", Therapist_Directory + File_Name)
         cmd.Parameters.AddWithValue("@Order_Flag", T_Order_Flag.Text)
         cmd.Parameters.AddWithValue("@Show_Flag", Show_Flag)
-        con.Open()
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            con.Open()
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            con.Close()
+        End Try
         Call LocalizedMsgBox("Entry succeffuly Saved")
         Call load_grid()
 
@@ -200,7 +206,9 @@ Public Class Frm_Setup_Therapist
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         ' The grid reloads and the edit buttons hide whether the user confirmed or not.

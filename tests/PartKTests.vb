@@ -768,6 +768,9 @@ Public Class PartKTests
         Assert.Contains("Entry succeffuly Saved", Ui.Click(f.B_Add))
         f.T_Therapist.Text = a : f.T_Order_Flag.Text = "3"
         Assert.Contains("Therapist Already Exists!", Ui.Click(f.B_Add))
+        ' A name too long for its column shows the error, on add and on update, and the form goes on working.
+        f.T_Therapist.Text = a & New String("X"c, 50)
+        Assert.Contains(Ui.Click(f.B_Add), Function(t) t.Contains("truncated"))
         Dim r = Db.Query("select Image_Location,Show_Flag,Order_Flag from Setup_Therapists where Therapist=@p0", a).Rows(0)
         Dim photo = r(0).ToString.Trim, folder = Configuration.ConfigurationManager.AppSettings.Get("Therapist Directory")
         Assert.StartsWith(folder, photo)
@@ -785,6 +788,9 @@ Public Class PartKTests
         Assert.Equal(photo, Db.Scalar("select Image_Location from Setup_Therapists where Therapist=@p0", a).ToString.Trim)
         Assert.Equal(blank, IO.File.ReadAllBytes(folder & "Empty.jpg"))
 
+        Pick(f.DG, 2, b)
+        f.T_Therapist.Text = b & New String("X"c, 50)
+        Assert.Contains(Ui.Click(f.B_Update), Function(t) t.Contains("truncated"))
         Pick(f.DG, 2, b)
         f.T_Order_Flag.Text = "5"
         Ui.Click(f.B_Update)
