@@ -47,7 +47,7 @@ Public Class Frm_Reports_Stock_Items_Sold
         sql = "select  o.I_ID as [Invoice#],S.Barcode,O.O_Date as [Date],o.O_ID as [Order#],od.Description, 
 od.Qty,S.Category,General1 as  '" & QuoteAlias(Frm_Main.General1) & "',General2 as  '" & QuoteAlias(Frm_Main.General2) & "',General3 as  '" & QuoteAlias(Frm_Main.General3) & "',
 General4 as  '" & QuoteAlias(Frm_Main.General4) & "',Choice as  '" & QuoteAlias(Frm_Main.Choice1) & "',Choice2 as  '" & QuoteAlias(Frm_Main.Choice2) & "'  
-from Order_Main O, Order_Details OD, Stock S where  S.id=od.Item_id and  OD.O_ID=o.O_ID  and od.delete_flag ='0'
+from Order_Main O, Order_Details OD, Stock S where  S.id=od.Item_id and  OD.O_Date=o.O_Date and OD.O_ID=o.O_ID  and od.delete_flag ='0'
 and Od.O_Date between @FromDate and @ToDate and o.delete_flag='0'  "
         Dim dt As DataTable
         If T_Description.Text <> "" Then

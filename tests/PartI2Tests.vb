@@ -549,6 +549,8 @@ Public Class PartI2Tests
         Next
         ' A second order at the same moment (another counter) must not repeat these lines.
         Exec("insert into Order_Main (C_ID,O_ID,I_ID,O_Date,O_Status,Subtotal,discount,Total,delete_flag,Warehouse) values (@p0,@p1,@p1,@p2,'Closed',0,0,0,'0','Main')", cid, oid + 1, at)
+        ' Order numbers start again each shift: the same O_ID on another day must not repeat them either.
+        Exec("insert into Order_Main (C_ID,O_ID,I_ID,O_Date,O_Status,Subtotal,discount,Total,delete_flag,Warehouse) values (@p0,@p1,@p1,@p2,'Closed',0,0,0,'0','Main')", cid, oid, at.AddDays(-3))
         Dim odA = Db.Scalar("select ID from Order_Details where O_ID=@p0 and Item_id=@p1", oid, ida)
         Dim rn = CInt(Db.Scalar("select isnull(max(return_number),0)+1 from Order_return"))
         Exec("insert into Order_return (return_number,Invoice_Number,Entry_Date,C_ID,discount,Total,Warehouse) values (@p0,@p1,@p2,@p3,0,5,'Main')", rn, oid, d.AddHours(15), cid)
