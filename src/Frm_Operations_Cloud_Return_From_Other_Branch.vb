@@ -48,7 +48,7 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
 
             ' Each filled box narrows the search. The client is matched by name or mobile among
             ' that branch's clients.
-            sql = " select o.Tenant as [Branch],o.ID,o.Description as [ITEM],PRICE ,o.Qty,TOTAL_PRICE as [TOTAL PRICE],Item_Discount,Final_Price,o.Category,TYPE,Item_ID,s.color,s.size,s.Barcode,'0' as [Package],'0' as [Number Of Sessions] FROM Order_Details o , Stock s where s.id=o.Item_ID and s.Tenant=o.Tenant and o.Type='STOCK' and o.delete_flag='0' "
+            sql = " select o.Tenant as [Branch],o.ID,o.Description as [ITEM],PRICE ,o.Qty,TOTAL_PRICE as [TOTAL PRICE],Item_Discount,Final_Price,o.Category,TYPE,Item_ID,s.color,s.size,s.Barcode,'0' as [Package],'0' as [Number Of Sessions],o.O_ID FROM Order_Details o , Stock s where s.id=o.Item_ID and s.Tenant=o.Tenant and o.Type='STOCK' and o.delete_flag='0' "
             If T_Barcode.Text <> "" Then sql &= " and s.Barcode=@Barcode "
             If T_Invoice_Number.Text <> "" Then sql &= " and o.O_ID=@Invoice_Number "
             If T_Client.Text <> "" Then sql &= " and o.C_ID in (select c.ID from Clients c where c.Tenant=o.Tenant and (c.Name like '%' + @Client + '%' or c.Mobile like '%' + @Client + '%')) "
@@ -83,7 +83,8 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
             Exit Sub
         End If
         T_Branch.Text = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
-        I_ID = DG.Item(4, DG.SelectedRows(0).Index).Value.ToString
+        ' The invoice the return is booked against is the sale's order number (O_ID, the last column).
+        I_ID = DG.Item(17, DG.SelectedRows(0).Index).Value.ToString
         T_Barcode_Sold.Text = DG.Item(14, DG.SelectedRows(0).Index).Value.ToString
         T_Sold_Price.Text = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
         Weight_Gold = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString

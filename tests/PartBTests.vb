@@ -896,6 +896,12 @@ Public Class PartBTests
                End Sub)
         Assert.Empty(Ui.Click(b.B_Search))
         Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' The picked line's return is booked against its invoice, 1001.
+        Ui.Run(Sub()
+                   SelectRow(b.DG, 0)
+                   Ui.Raise(b, "DG_CellContentClick", b.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Assert.Equal("1001", b.I_ID)
         Ui.Run(Sub() b.Close())
     End Sub
 
