@@ -9,9 +9,13 @@ Public Class Frm_Operations_PC_BOX_Decision
     End Sub
 
     Private Sub B_Select_Click(sender As Object, e As EventArgs) Handles B_Select.Click
+        ' An empty (or unreadable) quantity ordered is one, as the sale screen takes an empty one.
+        If Not IsNumeric(T_QTY_Ordered.Text) Then T_QTY_Ordered.Text = "1"
         If RB_PIECES.Checked = True Then
+            ' An item without a pack size cannot be sold by the piece.
+            If Val(T_QTY_PACK.Text) = 0 Then Cls_Other_Functions.LocalizedMsgBox("Qty in Pack is mandatory ") : Exit Sub
             ' Pieces become boxes, rounded to three decimals: 10 pieces at 12 per pack gives
-            ' 0.833. CDbl throws on empty or non-numeric text.
+            ' 0.833.
             Frm_Operations_New.T_Item_Qty.Text = Math.Round(CDbl(T_QTY_Ordered.Text) / CDbl(T_QTY_PACK.Text), 3)
         Else
             Frm_Operations_New.T_Item_Qty.Text = T_QTY_Ordered.Text

@@ -949,6 +949,34 @@ Public Class PartBTests
         Assert.Equal(12D, CDec(lines.Rows(0)("final_price")))
         Assert.Equal("box", lines.Rows(0)("UOM").ToString)
         Assert.Equal(9.5D, CDec(Db.Scalar("select QTY from Stock where id=@p0", box)))
+
+        ' With no quantity typed, Pieces sells one piece; a box without a pack size sells none by the piece.
+        Dim noPack = NewStock(token & "Z", token & " crate", 10, 24, 12, 0, "box", 0)
+        For Each item In {" box", " crate"}
+            Ui.Run(Sub()
+                       f.T_Item_Qty.Text = ""
+                       f.T_Description.Text = token
+                       f.B_Search.PerformClick()
+                   End Sub)
+            Dim row = f.DG_Main.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(6).Value.ToString.EndsWith(item))
+            Ui.Run(Sub()
+                       SelectRow(f.DG_Main, row.Index)
+                       Ui.Raise(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, row.Index))
+                   End Sub)
+            pc = Forms.Frm_Operations_PC_BOX_Decision
+            Assert.Equal("", pc.T_QTY_Ordered.Text)
+            Dim msgs = Ui.Run(Sub()
+                                  pc.RB_PIECES.Checked = True
+                                  pc.B_Select.PerformClick()
+                              End Sub)
+            If item = " crate" Then Assert.Contains(msgs, Function(m) m.StartsWith("Qty in Pack is mandatory"))
+            If item = " crate" Then Ui.Run(Sub() pc.Close())
+        Next
+        lines = Db.Query("select Qty,Item_ID from Order_Details where O_ID=@p0 and O_Date=@p1 order by ID", f.O_ID, CDate(f.Entry_date))
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(0.08D, Math.Round(CDec(lines.Rows(1)("Qty")), 2))
+        Assert.Equal(box, CDec(lines.Rows(1)("Item_ID")))
+        Assert.Equal(10D, CDec(Db.Scalar("select QTY from Stock where id=@p0", noPack)))
     End Sub
 
 End Class
