@@ -118,7 +118,7 @@ Public Class Frm_Operations_Return
                         ' The single stock quantity is read back through the hidden DG_Temp grid.
                         ' A missing Stock row throws here, and the catch rolls everything back.
                         Dim Stock_Qty = DG_Temp.Item(0, 0).Value.ToString
-                        Stock_Qty = CInt(Stock_Qty) - CInt(Qty)
+                        Stock_Qty = CDbl(Stock_Qty) - CDbl(Qty)
                         sql = " Update Stock set Qty = @Qty where ID = @ID"
 
                         cmd = New SqlCommand(sql, con)

@@ -88,9 +88,9 @@ Public Class Frm_Report_Items_Search
             ' leaves the total at 0.
             Do
                 ' Column 5 (QTY, after Tenant) is read by position, so adding or reordering columns
-                ' in the select list changes which value is totalled. A value CInt cannot convert
+                ' in the select list changes which value is totalled. A value CDbl cannot convert
                 ' throws, and the Catch leaves the partial sum on screen.
-                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(5, i).Value.ToString)
+                T_TOTAL_COUNT.Text = CDbl(T_TOTAL_COUNT.Text) + CDbl(DG_ALL.Item(5, i).Value.ToString)
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch
@@ -139,7 +139,7 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
             T_TOTAL_COUNT.Text = 0
             Do
                 ' Column 4 is QTY in this select list.
-                T_TOTAL_COUNT.Text = CInt(T_TOTAL_COUNT.Text) + CInt(DG_ALL.Item(4, i).Value.ToString)
+                T_TOTAL_COUNT.Text = CDbl(T_TOTAL_COUNT.Text) + CDbl(DG_ALL.Item(4, i).Value.ToString)
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch

@@ -728,7 +728,7 @@ Public Class PartBTests
     Public Sub B10_ItemSearch_HereAndInOtherBranches()
         EnsureMain()
         Dim token = Unique("Srch")
-        NewStock(token & "1", token & " Gel", 4, 9, 3)
+        NewStock(token & "1", token & " Gel", 4.25D, 9, 3)
         CloudExec("insert into Users (User_Name,Tenant,Shop_Name,ShopName) values ('B2','Branch2','POS','POS')")
         For Each q In {7, 2}
             CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',@p2,'','','','','','',9,0,0,'0')", token & "1", token & " Gel", q)
@@ -745,8 +745,8 @@ Public Class PartBTests
                    f.B_Search.PerformClick()
                End Sub)
         Assert.Equal(token & " Gel", f.DG.Rows(0).Cells("Description").Value.ToString)
-        Assert.Equal(4D, CDec(f.DG.Rows(0).Cells("QTY").Value))
-        Assert.Equal("4", f.T_TOTAL_COUNT.Text)
+        Assert.Equal(4.25D, CDec(f.DG.Rows(0).Cells("QTY").Value))
+        Assert.Equal("4.25", f.T_TOTAL_COUNT.Text)
 
         Ui.Run(Sub()
                    f.T_Barcode.Text = ""
