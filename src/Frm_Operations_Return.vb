@@ -95,9 +95,12 @@ Public Class Frm_Operations_Return
 
                     Transaction_Failed = "0"
 
-                    Qty = DG_Return_Details(3, DG_Return_Details.SelectedRows(0).Index).Value.ToString()
-                    Type = DG_Return_Details(11, DG_Return_Details.SelectedRows(0).Index).Value.ToString()
-                    Item_ID = DG_Return_Details(10, DG_Return_Details.SelectedRows(0).Index).Value.ToString()
+                    ' The panel belongs to the line last clicked (R_ID), so every value is read from
+                    ' that line, whichever row is selected now.
+                    Dim Clicked_Row = DG_Return_Details.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(7).Value & "" = R_ID).Index
+                    Qty = DG_Return_Details(3, Clicked_Row).Value.ToString()
+                    Type = DG_Return_Details(11, Clicked_Row).Value.ToString()
+                    Item_ID = DG_Return_Details(10, Clicked_Row).Value.ToString()
 
                     ' STOCK lines take the returned quantity back out of stock. Stock of 10 and a
                     ' cancelled return of 3 write 7 as an absolute value, and Stock_Trace gets -3.
@@ -130,8 +133,8 @@ Public Class Frm_Operations_Return
                         sql = "Insert into Stock_Trace (Barcode, Description, Qty, Entry_Date, Source,Last_Modified,Last_Modified_by,Client) values (  @Barcode,@Description,@Qty,@Entry_Date,'Cancel Return Order',@Last_Modified,@User ,@Client )"
 
                         cmd = New SqlCommand(sql, con)
-                        cmd.Parameters.AddWithValue("@Barcode", DG_Return_Details(8, DG_Return_Details.SelectedRows(0).Index).Value.ToString())
-                        cmd.Parameters.AddWithValue("@Description", DG_Return_Details(1, DG_Return_Details.SelectedRows(0).Index).Value.ToString())
+                        cmd.Parameters.AddWithValue("@Barcode", DG_Return_Details(8, Clicked_Row).Value.ToString())
+                        cmd.Parameters.AddWithValue("@Description", DG_Return_Details(1, Clicked_Row).Value.ToString())
                         cmd.Parameters.AddWithValue("@Qty", "-" & Qty)
                         cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now))
                         cmd.Parameters.AddWithValue("@Last_Modified", CStr(Now))

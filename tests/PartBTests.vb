@@ -456,12 +456,28 @@ Public Class PartBTests
                           End Sub)
         Assert.Contains(msgs, Function(m) m.StartsWith("Requested Qty can't be refunded"))
 
-        Dim creamRow = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
+        ' A Mask goes back too (its stock, weighed, stands at 8.25), and a Cream.
+        Dim mask = CDec(Db.Scalar("select top 1 Item_id from Order_Details where O_ID=@p0 and Price=10 order by ID desc", f.O_ID))
+        Exec("update Stock set QTY=8.25 where id=@p0", mask)
+        For Each item In {"Mask", "Cream"}
+            Dim row = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith(item))
+            Ui.Run(Sub()
+                       r.T_Item_Qty.Text = "1"
+                       SelectRow(r.DG_Buffer, row.Index)
+                       Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, row.Index))
+                   End Sub)
+        Next
+        Assert.Equal(9.25D, CDec(Db.Scalar("select QTY from Stock where id=@p0", mask)))
+        ' The Mask line is clicked, the Cream row then selected without a click, and the return
+        ' cancelled: the clicked Mask line is the one cancelled, to its stock of 8.25.
         Ui.Run(Sub()
-                   r.T_Item_Qty.Text = "1"
-                   SelectRow(r.DG_Buffer, creamRow.Index)
-                   Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, creamRow.Index))
+                   SelectRow(r.DG_Return_Details, 0)
+                   Ui.Raise(r, "DG_Return_Details_CellContentClick", r.DG_Return_Details, New DataGridViewCellEventArgs(0, 0))
+                   SelectRow(r.DG_Return_Details, 1)
                End Sub)
+        Assert.Contains("Return Cancellation successfully done.", Ui.Click(r.B_Cancel_Return))
+        Assert.Equal(8.25D, CDec(Db.Scalar("select QTY from Stock where id=@p0", mask)))
+        Assert.Equal(1, r.DG_Return_Details.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
         Assert.Equal("40", r.T_Total.Text)
         Ui.Click(r.B_Save_Close)
         Shot(Forms.Frm_Print_Return, "/tmp/partb_b6.png")
