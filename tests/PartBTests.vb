@@ -763,6 +763,26 @@ Public Class PartBTests
         Assert.Equal(token & " Gel", f.DG.Rows(0).Cells("Description").Value.ToString)
         Assert.Equal(4.25D, CDec(f.DG.Rows(0).Cells("QTY").Value))
         Assert.Equal("4.25", f.T_TOTAL_COUNT.Text)
+        ' Where "Currency Control" is not Divide the totals are in LBP: the USD price times the rate
+        ' (1500 here), found by barcode or by description, in the list and in its details alike.
+        Dim rateBefore = Db.Scalar("select LBP_RATE_BUY from Exchange_Rate")
+        Exec("update Exchange_Rate set LBP_RATE_BUY=1500")
+        Ui.Run(Sub() Forms.Frm_Main.Load_Currency_Changes())
+        Try
+            For Each typed In {token & "1", ""}
+                WithSettings(Sub() Ui.Run(Sub()
+                                              f.T_Barcode.Text = typed
+                                              f.T_Description.Text = token
+                                              f.B_Search.PerformClick()
+                                          End Sub), "Currency Control", "Multiply")
+                Assert.Equal(4.25D * 9 * 1500, CDec(f.DG_ALL.Rows(0).Cells("TOTAL Selling").Value))
+                Assert.Equal(4.25D * 9 * 1500, CDec(f.DG.Rows(0).Cells("TOTAL Selling").Value))
+                Assert.Equal(4.25D * 3 * 1500, CDec(f.DG.Rows(0).Cells("TOTAL Cost").Value))
+            Next
+        Finally
+            Exec("update Exchange_Rate set LBP_RATE_BUY=@p0", rateBefore)
+            Ui.Run(Sub() Forms.Frm_Main.Load_Currency_Changes())
+        End Try
 
         Ui.Run(Sub()
                    f.T_Barcode.Text = ""
