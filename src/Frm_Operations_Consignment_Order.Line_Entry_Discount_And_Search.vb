@@ -236,10 +236,10 @@ Partial Public Class Frm_Operations_Consignment_Order
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-            ' The new stock level is the quantity shown in the grid minus the quantity sold, e.g.
-            ' 10 in the grid and 3 sold writes 7. It is not re-read from the database first.
-            Dim Unit_Price As String = DG_Main.Item(12, DG_Main.SelectedRows(0).Index).Value.ToString - T_Item_Qty.Text
-            sql = " Update Stock set qty= @Qty where ID = @ID"
+            ' The quantity sold is taken off the stored stock level, so a sale made meanwhile at
+            ' another station is kept, e.g. 10 in stock and 3 sold leaves 7.
+            Dim Unit_Price As String = T_Item_Qty.Text
+            sql = " Update Stock set qty= qty - @Qty where ID = @ID"
             cmd = New SqlCommand(sql, con)
             Add_Sql_Parameter("@Qty", Unit_Price)
             Add_Sql_Parameter("@ID", D_ID)

@@ -367,6 +367,18 @@ Public Class PartCTests
         Assert.Equal(4D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s1)))
         Assert.Equal(7D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s2)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Consignment_Order_Buffer where O_ID=@p0 and O_Date=@p1", CDec(c.O_ID), CDate(c.Entry_date))))
+        ' Listed here, then 3 sold at another station, then 1 given out from the list: 8 - 3 - 1 left.
+        Dim b4 = Unique("CB4")
+        Dim s4 = NewStock(b4, b4 & " bead", 10D, 8D)
+        NewStock(b4 & "X", b4 & " bead box", 10D, 8D)
+        Ui.Run(Sub()
+                   c.T_Description.Text = b4
+                   c.B_Search.PerformClick()
+               End Sub)
+        Exec("update Stock set QTY=QTY-3 where id=@p0", s4)
+        Ui.Run(Sub() c.T_Item_Qty.Text = "1")
+        ClickRow(c, c.DG_Main, "DG_Main_CellContentClick", RowOf(c.DG_Main, 4, b4))
+        Assert.Equal(4D, CDec(Db.Scalar("select QTY from Stock where id=@p0", s4)))
         CloseConsignment(c)
         Forms.Frm_Print_Consignment_A4.Close()
     End Sub
