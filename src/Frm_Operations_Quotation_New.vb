@@ -711,6 +711,7 @@ Public Class Frm_Operations_Quotation_New
                     Service_ID = DG_Temp.Item(4, i).Value.ToString
                     Category = DG_Temp.Item(5, i).Value.ToString
                     Therapist_Id = DG_Temp.Item(6, i).Value.ToString
+                    Room_ID = DG_Temp.Item(7, i).Value.ToString
                     sql = " Insert into Order_Buffer (O_ID,O_Date,Item_ID,description,Cost_Price,Price,qty,Total_Price,Item_Discount,Final_Price,Category,Room_ID,Therapist_ID,Counter,TYPE) " & "values (@O_ID,@O_Date,@Item_ID,@Description,'" & "0" & "',@Price,@Qty,@Total_Price,'" & "0" & "',@Total_Price,@Category,@Room_ID,@Therapist_ID,@Counter,'" & "SERVICE" & "')"
                     cmd = New SqlCommand(sql, con)
                     Add_Parameter("@O_ID", O_ID)

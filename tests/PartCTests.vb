@@ -106,6 +106,27 @@ Public Class PartCTests
     End Sub
 
 
+    ' A quotation opened with an appointment takes each service with the room the appointment booked.
+    <Fact>
+    Public Sub C1_Quotation_FromAnAppointment_KeepsTheServicesRoom()
+        Dim client = Unique("QA")
+        Dim cid = NewClient(client, "71123459", "")
+        Dim room = Unique("QR"), service = Unique("QS")
+        Exec("insert into Setup_Rooms (Room,Reservations,delete_flag) values (@p0,1,'0')", room)
+        Dim rid = CDec(Db.Scalar("select max(ID) from Setup_Rooms where Room=@p0", room))
+        Exec("insert into Setup_Description (Description,Duration,Price,Category,delete_flag) values (@p0,'30',20,'GEN','0')", service)
+        Dim sid = CDec(Db.Scalar("select max(ID) from Setup_Description where Description=@p0", service))
+        Dim aid = CDec(Db.Scalar("select isnull(max(A_ID),0)+1 from Appointment_Details"))
+        Exec("insert into Appointment_Details (A_ID,App_Date,Service_Id,Room_ID,Therapist_ID,C_ID,delete_flag) values (@p0,GETDATE(),@p1,@p2,0,@p3,'0')", aid, sid, rid, cid)
+        Dim q = NewQuotation(client)
+        Ui.Run(Sub()
+                   q.A_ID = aid.ToString
+                   q.Receiver_Appt = "One"
+                   q.Check_Appointment_Details()
+               End Sub)
+        Assert.Equal(rid, CDec(Db.Scalar("select Room_ID from Quotation_Details where Description=@p0", service)))
+    End Sub
+
     ' Closes the quotation screen's order and saves it on the closing screen; returns the I_ID.
     Private Shared Function CloseAndSaveQuotation(q As POS.Frm_Operations_Quotation_New, Optional email As Boolean = False) As Decimal
         Dim oid = CDec(q.O_ID), odate = CDate(q.Entry_date)
