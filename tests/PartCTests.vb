@@ -118,13 +118,18 @@ Public Class PartCTests
         Dim sid = CDec(Db.Scalar("select max(ID) from Setup_Description where Description=@p0", service))
         Dim aid = CDec(Db.Scalar("select isnull(max(A_ID),0)+1 from Appointment_Details"))
         Exec("insert into Appointment_Details (A_ID,App_Date,Service_Id,Room_ID,Therapist_ID,C_ID,delete_flag) values (@p0,GETDATE(),@p1,@p2,0,@p3,'0')", aid, sid, rid, cid)
-        Dim q = NewQuotation(client)
-        Ui.Run(Sub()
-                   q.A_ID = aid.ToString
-                   q.Receiver_Appt = "One"
-                   q.Check_Appointment_Details()
-               End Sub)
-        Assert.Equal(rid, CDec(Db.Scalar("select Room_ID from Quotation_Details where Description=@p0", service)))
+        Try
+            Dim q = NewQuotation(client)
+            Ui.Run(Sub()
+                       q.A_ID = aid.ToString
+                       q.Receiver_Appt = "One"
+                       q.Check_Appointment_Details()
+                   End Sub)
+            Assert.Equal(rid, CDec(Db.Scalar("select Room_ID from Quotation_Details where Description=@p0", service)))
+        Finally
+            ' The line has no Appointment row: the next appointment booked takes this A_ID.
+            Exec("delete from Appointment_Details where A_ID=@p0", aid)
+        End Try
     End Sub
 
     ' Closes the quotation screen's order and saves it on the closing screen; returns the I_ID.
