@@ -55,17 +55,6 @@ Public Class PartI1Tests
         Return l
     End Function
 
-    ''' <summary>Runs an action on a machine of the given culture (dates and numbers as it writes them).</summary>
-    Private Shared Function InCulture(Of T)(name As String, action As Func(Of T)) As T
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
-        Try
-            Return action()
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
-    End Function
-
 #End Region
 
 #Region "I1 dashboard"

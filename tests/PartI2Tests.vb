@@ -71,12 +71,12 @@ Public Class PartI2Tests
     Private Shared Sub CommaDecimalRate(action As Action)
         Dim rate = Forms.Frm_Main.EURO_RATE_BUY
         Forms.Frm_Main.EURO_RATE_BUY = 1.5
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         Try
-            action()
+            InCulture("fr-FR", Function()
+                                   action()
+                                   Return 0
+                               End Function)
         Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
             Forms.Frm_Main.EURO_RATE_BUY = rate
         End Try
     End Sub

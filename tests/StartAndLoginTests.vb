@@ -24,13 +24,10 @@ Public Class StartAndLoginTests
         Forms.Frm_License_Renewal.Hide()
 
         ' On a machine whose dates read day first (en-GB), the step is still logged, dated today.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
-        Try
-            Forms.Frm_LOGO.Execute_HF_57()
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        InCulture("en-GB", Function()
+                               Forms.Frm_LOGO.Execute_HF_57()
+                               Return 0
+                           End Function)
         ' Closed, so the next start runs its checks again.
         Ui.Run(Sub() Forms.Frm_LOGO.Close())
 

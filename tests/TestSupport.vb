@@ -180,6 +180,17 @@ Friend Module Ui
             bmp.Save(path, Drawing.Imaging.ImageFormat.Png)
         End Using
     End Sub
+
+    ''' <summary>Runs an action on a machine of the given culture (dates and numbers as it writes them).</summary>
+    Public Function InCulture(Of T)(name As String, action As Func(Of T)) As T
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            Return action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Function
 End Module
 
 Public Module Db
