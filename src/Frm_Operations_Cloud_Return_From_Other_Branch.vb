@@ -87,8 +87,9 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
         I_ID = DG.Item(17, DG.SelectedRows(0).Index).Value.ToString
         T_Barcode_Sold.Text = DG.Item(14, DG.SelectedRows(0).Index).Value.ToString
         T_Sold_Price.Text = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
-        Weight_Gold = DG.Item(8, DG.SelectedRows(0).Index).Value.ToString
-        Cost_Price = DG.Item(9, DG.SelectedRows(0).Index).Value.ToString
+        ' The branch's sale line carries no gold weight or cost, so none is stored with the return.
+        Weight_Gold = "0"
+        Cost_Price = "0"
         Description = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
         ' Setting these two boxes fires their TextChanged handlers. The Check_Trigger and
         ' Check_Stop_Discount flags decide whether either box recomputes the other.

@@ -938,7 +938,11 @@ Public Class PartBTests
                    Ui.Raise(b, "DG_CellContentClick", b.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Assert.Equal("1001", b.I_ID)
-        Ui.Run(Sub() b.Close())
+        ' Submitted for a client here, the return stores no weight or cost the branch's line lacks.
+        b.Client_ID = CStr(NewClient(Unique("CRL")))
+        Assert.Contains("Return Successfully Completed", Ui.Click(b.Button2))
+        Dim line = Db.Query("select Weight_Gold,Total_Cost,Final_Price from Order_Return_Details where Return_number=@p0", b.Return_Number).Rows(0)
+        Assert.Equal({0D, 0D, 20D}, {CDec(line(0)), CDec(line(1)), CDec(line(2))})
     End Sub
 
     ' A box of 12 sold by the piece: the pieces/boxes screen turns 6 pieces into half a box.
