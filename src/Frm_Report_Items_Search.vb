@@ -201,12 +201,14 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
             Load_All_Details_Cloud()
         ElseIf T_Barcode.Text <> "" Then
             If System.Configuration.ConfigurationManager.AppSettings.Get("Currency Control") = "Divide" Then
-                sql = " select Entry_Date,Barcode,Description,Category ,QTY,General1 as  '" & Frm_Main.General1 & "',General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "', Selling_Price_USd, Selling_Price_LBP,Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling] from Stock S where Barcode = @Barcode and s.delete_Flag ='0'  order by id desc"
+                sql = " select Entry_Date,Barcode,Description,Category ,QTY,General1 as  '" & Frm_Main.General1 & "',General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "', Selling_Price_USd, Selling_Price_LBP,Selling_Price_EUR,Round(Qty *(Selling_Price_USD +  Selling_Price_LBP/" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling] from Stock S where Barcode = @Barcode and s.delete_Flag ='0' and tenant in (Select Tenant From Users where ShopName=@ShopName) and Tenant <>@Tenant  order by id desc"
             Else
-                sql = " select Entry_Date,Barcode,Description,Category ,QTY,General1 as  '" & Frm_Main.General1 & "',General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "', Selling_Price_USd, Selling_Price_LBP,Selling_Price_EUR,Round(Qty *(Selling_Price_LBP +  Selling_Price_USD*" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling] from Stock S where Barcode = @Barcode and s.delete_Flag ='0'  order by id desc"
+                sql = " select Entry_Date,Barcode,Description,Category ,QTY,General1 as  '" & Frm_Main.General1 & "',General2 as  '" & Frm_Main.General2 & "',General3 as  '" & Frm_Main.General3 & "', General4 as  '" & Frm_Main.General4 & "',Choice as  '" & Frm_Main.Choice1 & "',Choice2 as  '" & Frm_Main.Choice2 & "', Selling_Price_USd, Selling_Price_LBP,Selling_Price_EUR,Round(Qty *(Selling_Price_LBP +  Selling_Price_USD*" & Frm_Main.LBP_RATE_Buy & " + Selling_Price_EUR*" & Frm_Main.EURO_RATE_BUY & "),2) as [TOTAL Selling] from Stock S where Barcode = @Barcode and s.delete_Flag ='0' and tenant in (Select Tenant From Users where ShopName=@ShopName) and Tenant <>@Tenant  order by id desc"
             End If
             cmd = New SqlClient.SqlCommand(sql, con2)
             cmd.Parameters.AddWithValue("@Barcode", T_Barcode.Text.ToString)
+            cmd.Parameters.AddWithValue("@ShopName", If(Shop_Name, ""))
+            cmd.Parameters.AddWithValue("@Tenant", If(Tenant, ""))
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dtSet2 As New DataTable
             con2.Open()

@@ -749,6 +749,10 @@ Public Class PartBTests
         For Each q In {7, 2}
             CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',@p2,'','','','','','',9,0,0,'0')", token & "1", token & " Gel", q)
         Next
+        ' This shop's own row and an unrelated tenant's are no other branch's stock.
+        For Each t In {"Main", "Elsewhere"}
+            CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values (@p0,getdate(),@p1,@p2,'General',5,'','','','','','',9,0,0,'0')", t, token & "1", token & " Gel")
+        Next
         ' A shop without reservations or helpers shows ITEM SEARCH on that home button.
         WithSettings(Sub() Ui.Click(Forms.Frm_Main.B_Reservations), "Reservations", "False", "Helper Module", "False")
         Dim f = Forms.Frm_Report_Items_Search
@@ -792,6 +796,11 @@ Public Class PartBTests
         Assert.Equal(2, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.Equal("Branch2", f.DG_ALL.Rows(0).Cells("Tenant").Value.ToString)
         Assert.Equal("9", f.T_TOTAL_COUNT.Text)
+        Ui.Run(Sub()
+                   f.T_Barcode.Text = token & "1"
+                   f.B_Search_Other_Branches.PerformClick()
+               End Sub)
+        Assert.Equal(2, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Shot(f, "/tmp/partb_b10.png")
     End Sub
 
