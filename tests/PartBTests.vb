@@ -749,9 +749,9 @@ Public Class PartBTests
         For Each q In {7, 2}
             CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values ('Branch2',getdate(),@p0,@p1,'General',@p2,'','','','','','',9,0,0,'0')", token & "1", token & " Gel", q)
         Next
-        ' This shop's own row and an unrelated tenant's are no other branch's stock.
-        For Each t In {"Main", "Elsewhere"}
-            CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values (@p0,getdate(),@p1,@p2,'General',5,'','','','','','',9,0,0,'0')", t, token & "1", token & " Gel")
+        ' This shop's own row, an unrelated tenant's and a deleted one are no other branch's stock.
+        For Each t In {"Main", "Elsewhere", "Branch2"}
+            CloudExec("insert into Stock (Tenant,Entry_Date,Barcode,Description,Category,QTY,General1,General2,General3,General4,Choice,Choice2,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,delete_Flag) values (@p0,getdate(),@p1,@p2,'General',5,'','','','','','',9,0,0,@p3)", t, token & "1", token & " Gel", If(t = "Branch2", "1", "0"))
         Next
         ' A shop without reservations or helpers shows ITEM SEARCH on that home button.
         WithSettings(Sub() Ui.Click(Forms.Frm_Main.B_Reservations), "Reservations", "False", "Helper Module", "False")
