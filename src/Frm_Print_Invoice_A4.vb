@@ -56,8 +56,8 @@ Public Class Frm_Print_Invoice_A4
         End If
     End Sub
     ''' <summary>
-    ''' Data is re-read on click, and the file-based CR_Invoice_DS.rpt is printed whatever layout
-    ''' the Name setting picked.
+    ''' Data is re-read on click, and the file of the layout the viewer shows is printed; if that
+    ''' fails, the viewer shows that layout with the data re-read.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim dad As New SqlDataAdapter
@@ -69,7 +69,7 @@ Public Class Frm_Print_Invoice_A4
         Dim role1 As ReportDocument = New ReportDocument
         Try
             ' Plain concatenation, so Crystal_Report must end with a path separator.
-            role1.Load(Frm_Main.Crystal_Report & "CR_Invoice_DS.rpt")
+            role1.Load(Frm_Main.Crystal_Report & CType(CrystalReportViewer1.ReportSource, ReportClass).ResourceName)
             role1.SetDataSource(rec)
             role1.Refresh()
             Dim setting As System.Drawing.Printing.PrinterSettings = New System.Drawing.Printing.PrinterSettings()
@@ -86,7 +86,7 @@ Public Class Frm_Print_Invoice_A4
             Me.Close()
         Catch
             role1.Dispose()
-            Dim obj As New CR_Invoice_DS
+            Dim obj As ReportClass = CrystalReportViewer1.ReportSource
             Dim dvr As DataView
             dvr = New DataView(rec.Tables("Invoice_DT"))
             obj.SetDataSource(dvr)

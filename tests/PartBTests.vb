@@ -201,6 +201,9 @@ Public Class PartBTests
         Assert.Equal(fundsBefore + 60D, CDec(Db.Scalar("select top 1 Cashier_Cash from Funds order by ID desc")))
         Assert.Equal(2, CInt(Db.Scalar("select count(*) from Z_Receipt_Details")))
         Assert.True(Forms.Frm_Print_Invoice_A4.Visible, "A4 invoice not shown after close")
+        ' PRINT INVOICE prints the A4 layout shown; this machine has no printer, so it stays on screen.
+        Ui.Click(Forms.Frm_Print_Invoice_A4.Button2)
+        Assert.IsType(Of POS.CR_Invoice_A4_DS)(Forms.Frm_Print_Invoice_A4.CrystalReportViewer1.ReportSource)
         Forms.Frm_Print_Invoice_A4.Close()
 
         ' B4: re-print the invoice from Operations > Orders > Re-Print Order.
