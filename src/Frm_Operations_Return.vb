@@ -410,11 +410,11 @@ Public Class Frm_Operations_Return
                     'ByPass The form Closing MessageBox
                     Skip_Close_Confirmation = 1
 
-                    ' The voucher is filled from T_C_ID even when the return was booked to C_ID.
+                    ' The voucher is for the client the return was booked to: C_ID when set, else T_C_ID.
                     sql = " select id ,Name,Account_Balance, Mobile, MOF,Address, Fidelity_Discount from clients where ID=@ID"
 
                     cmd = New SqlCommand(sql, con)
-                    cmd.Parameters.AddWithValue("@ID", T_C_ID.Text)
+                    cmd.Parameters.AddWithValue("@ID", If(C_ID = "", T_C_ID.Text, C_ID))
                     adp = New SqlDataAdapter(cmd)
                     Dim Statement As New DataTable
 

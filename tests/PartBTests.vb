@@ -514,6 +514,41 @@ Public Class PartBTests
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Order_Return where Return_number=@p0", returnNumber)))
     End Sub
 
+    ' A return booked to another client and saved with a refund opens the payment voucher of that client.
+    <Fact>
+    Public Sub B6_Return_BookedToAnotherClient_RefundOpensThatClientsVoucher()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim invoice = PayCash(f)
+        Dim other = Unique("Other")
+        Dim otherId = NewClient(other)
+        Ui.Click(Forms.Frm_Main.B_Sales_Return)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Ui.Run(Sub()
+                   look.T_Invoice_Number.Text = invoice
+                   look.Button2.PerformClick()
+               End Sub)
+        Ui.Run(Sub()
+                   SelectRow(look.DG, 0)
+                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim r = Forms.Frm_Operations_Return
+        Ui.Click(r.BP_Load_Supplier)
+        Ui.PickInLookUp(other)
+        Dim row = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
+        Ui.Run(Sub()
+                   r.T_Item_Qty.Text = "1"
+                   SelectRow(r.DG_Buffer, row.Index)
+                   Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, row.Index))
+               End Sub)
+        Ui.Click(r.B_Save_Refund)
+        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Assert.Equal(CStr(otherId), v.T_S_ID.Text)
+        Assert.Equal(CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", otherId)), CDec(v.T_Account.Text))
+        Assert.True(CDec(v.T_Account.Text) < 0)
+        CloseWindows()
+    End Sub
+
     Private Shared Sub PickInLookup(text As String)
         Ui.Run(Sub()
                    Forms.Frm_LookUp.T_LookUp.Text = text
