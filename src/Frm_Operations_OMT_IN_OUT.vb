@@ -15,7 +15,8 @@ Public Class Frm_Operations_OMT_IN_OUT
     Dim Type As String
     Public RECEIVER, MOF As String
 
-    Dim Client_Name, Operation_Day, Operation_Day_Order_ID, Shift_ID, Paid_Amount, Receipt_Number, Entry_Date, C_ID As String
+    Dim Client_Name, Operation_Day, Operation_Day_Order_ID, Shift_ID, Paid_Amount, Receipt_Number, C_ID As String
+    Dim Entry_Date As Date
     Dim Safe_Cash_Before, Cashier_Cash_Before, Safe_Cheques_Before, Cashier_Cheques_Before As String
     Dim Safe_Cash_After, Cashier_Cash_After, Safe_Cheques_After, Cashier_Cheques_After As String
     Dim currencies As New List(Of CurrencyInfo)
@@ -39,7 +40,7 @@ Public Class Frm_Operations_OMT_IN_OUT
     Private Sub B_OK_Click(sender As Object, e As EventArgs) Handles B_OK.Click
 
         ' One timestamp is shared by every row of this transfer, so the rows can be matched by
-        ' date. It is held as text in the current culture's format.
+        ' date. It is sent as a DateTime value, not as text.
         Entry_Date = Now()
 
         ' Only both fields blank is rejected. A single blank field becomes "0" so CDbl can parse
@@ -96,7 +97,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Receipt_Number", Receipt_Number)
         Add_Parameter("@C_ID", C_ID)
-        Add_Parameter("@O_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@O_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -113,7 +114,7 @@ Public Class Frm_Operations_OMT_IN_OUT
               " values (@Warehouse,@Entry_Date,@Debit,'0','0','0','Money Transfer OUT',@C_ID,@R_ID,'3')"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        Add_Parameter("@Entry_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         Add_Parameter("@Debit", Paid_Amount)
         Add_Parameter("@C_ID", C_ID)
         ' R_ID ties the statement line to the receipt just inserted.
@@ -126,7 +127,7 @@ Public Class Frm_Operations_OMT_IN_OUT
             " values (@Warehouse,'Money Transfer OUT',@Entry_Date,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Amount_USD,@Amount_LBP,@Exchange_Rate,@Total_Amount,@Modified_By)"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        Add_Parameter("@Entry_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -271,7 +272,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Receipt_Number", Receipt_Number)
         Add_Parameter("@C_ID", C_ID)
-        Add_Parameter("@O_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@O_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -288,7 +289,7 @@ Public Class Frm_Operations_OMT_IN_OUT
               " values (@Warehouse,@Entry_Date,'0',@Credit,'0','0','Money Transfer IN',@C_ID,@R_ID,'3')"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        Add_Parameter("@Entry_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         Add_Parameter("@Credit", Paid_Amount)
         Add_Parameter("@C_ID", C_ID)
         Add_Parameter("@R_ID", Receipt_Number)
@@ -300,7 +301,7 @@ Public Class Frm_Operations_OMT_IN_OUT
             " values (@Warehouse,'Money Transfer IN',@Entry_Date,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Amount_USD,@Amount_LBP,@Exchange_Rate,@Total_Amount,@Modified_By)"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        Add_Parameter("@Entry_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -359,7 +360,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Cashier_Cash", Cashier_Cash_After)
         Add_Parameter("@Safe_Cheques", Safe_Cheques_After)
         Add_Parameter("@Cashier_Cheques", Cashier_Cheques_After)
-        Add_Parameter("@Last_Modified", Entry_Date)
+        cmd.Parameters.AddWithValue("@Last_Modified", Entry_Date)
         Add_Parameter("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         con.Open()
         cmd.ExecuteNonQuery()
@@ -372,7 +373,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Name", Client_Name)
-        Add_Parameter("@Entry_Date", Entry_Date)
+        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
         Add_Parameter("@Debit", Paid_Amount)
         Add_Parameter("@Balance_Before", Cashier_Cash_Before)
         Add_Parameter("@Balance_After", Cashier_Cash_After)

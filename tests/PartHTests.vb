@@ -364,6 +364,10 @@ Public Class PartHTests
             Assert.Equal(2, pd.Rows.Count)
             Assert.All(pd.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(CDate(main.T_Operation_Day.Text) & "|" & main.T_Shift_ID.Text, CDate(r(0)) & "|" & r(1).ToString()))
             Assert.Equal("", f.T_Amount_USD.Text)
+            ' On a day-first machine (en-GB) a transfer is stored with today's date too.
+            f.T_Amount_USD.Text = "5"
+            Assert.Contains("Money Successfully Sent!", InCulture("en-GB", Function() Ui.Click(f.Button1)))
+            Assert.Equal(Today, CDate(Db.Scalar("select top 1 Entry_Date from OMT_Details where Modified_By=@p0 order by ID desc", user.ToUpper())).Date)
             Shot("h2_omt_in_out")
 
             ' H3 from Reports: the simple search shows the rows of today and totals them.
