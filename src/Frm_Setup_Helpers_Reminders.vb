@@ -122,7 +122,7 @@ Public Class Frm_Setup_Helpers_Reminders
                 cmd.Parameters.Add("@SMS_Type", SqlDbType.NVarChar).Value = T_SMS_Type.Text
                 cmd.Parameters.Add("@SMS_Body", SqlDbType.NVarChar).Value = T_SMS_Body.Text
                 ' The ID comes from hidden column 1 of the selected row; with no row selected this
-                ' throws, and the empty Catch skips the update.
+                ' throws, and the Catch shows the error instead of updating.
                 cmd.Parameters.Add("@ID", SqlDbType.NVarChar).Value = DG(1, DG.SelectedRows(0).Index).Value.ToString
                 con.Open()
                 Try
@@ -132,7 +132,8 @@ Public Class Frm_Setup_Helpers_Reminders
                 End Try
 
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Runs whether the user confirmed, declined or the command failed, so the text boxes are
         ' always cleared and the buttons hidden again.

@@ -410,6 +410,13 @@ Public Class PartJTests
         Assert.Contains("SMS Type Already Exists!", Ui.Click(f.Button1))
         Assert.Equal("Your visa expires soon", Db.Scalar("select SMS_Body from Setup_Helpers_SMS_Type where SMS_Type=@p0", type).ToString)
         Assert.Contains(type, Texts(f.DG, "SMS_TYPE"))
+        ' A failed update (a type too long for its column) shows the error, and the entry keeps its type.
+        Dim row = Texts(f.DG, "SMS_TYPE").IndexOf(type)
+        f.DG.ClearSelection() : f.DG.CurrentCell = f.DG(2, row) : f.DG.Rows(row).Selected = True
+        Ui.Run(Sub() Raise(f.DG, "OnCellContentClick", New DataGridViewCellEventArgs(0, row)))
+        f.T_SMS_Type.Text = type & New String("X"c, 50)
+        Assert.Contains(Ui.Click(f.B_Update), Function(t) t.Contains("truncated"))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Setup_Helpers_SMS_Type where SMS_Type=@p0", type)))
         CloseForm(f)
     End Sub
 End Class
