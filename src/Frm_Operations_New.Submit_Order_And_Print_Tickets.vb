@@ -505,8 +505,8 @@ Partial Public Class Frm_Operations_New
                 O_ID = O_ID_1
                 Call Load_Order_Items()
                 Call Load_Order_Buffer()
-                ' Service_Print_Count sets how many copies of each ticket report print. Its text
-                ' must convert to an integer.
+                ' Service_Print_Count sets how many copies of each ticket report print, at least
+                ' one. Its text must convert to an integer.
                 If P1 > 0 Then
 
                     If ConfigurationManager.AppSettings.Get("Appointment") = "True" Then
@@ -514,13 +514,13 @@ Partial Public Class Frm_Operations_New
                         Do
                             Call Print_P1_C1()
                             i1 += 1
-                        Loop Until i1 = CInt(Frm_Main.Service_Print_Count.Trim())
+                        Loop Until i1 >= CInt(Frm_Main.Service_Print_Count.Trim())
                     Else
                         Dim i1 As Integer = 0
                         Do
                             Call Print_P1_C2()
                             i1 += 1
-                        Loop Until i1 = CInt(Frm_Main.Service_Print_Count.Trim())
+                        Loop Until i1 >= CInt(Frm_Main.Service_Print_Count.Trim())
 
                     End If
 
@@ -533,7 +533,7 @@ Partial Public Class Frm_Operations_New
                     Do
                         Call Print_P2_C1()
                         i1 += 1
-                    Loop Until i1 = CInt(Frm_Main.Service_Print_Count.Trim())
+                    Loop Until i1 >= CInt(Frm_Main.Service_Print_Count.Trim())
                 End If
                 Order_Buffer_Flag = 1
             Catch
