@@ -553,13 +553,13 @@ Partial Public Class Frm_Main
         Try
             ' Each value is trimmed late-bound, so a NULL column throws here and the Catch skips
             ' every assignment after it. A NULL early in the list leaves the later settings at
-            ' their previous values. The query has no WHERE, so only the first row of TJS_Config
-            ' counts.
+            ' their previous values; a NULL update location reads as "" (not configured). The
+            ' query has no WHERE, so only the first row of TJS_Config counts.
             Allow_Discount_Per_Item = dt_TJS_Config.Rows(0)("Allow_Discount_Per_Item").trim
             Return_Order_Access = dt_TJS_Config.Rows(0)("Return_Order_Access").trim
             Prices_TTC_Flag = dt_TJS_Config.Rows(0)("Prices_TTC_Flag").trim
             Move_CheckIN_Appt = dt_TJS_Config.Rows(0)("Move_CheckIN_Appt").trim
-            Application_Update_Location = dt_TJS_Config.Rows(0)("Application_Update_Location").trim
+            Application_Update_Location = dt_TJS_Config.Rows(0)("Application_Update_Location").ToString.Trim
             Dynamic_Print_Layouts = dt_TJS_Config.Rows(0)("Dynamic_Print_Layouts").trim
             Default_Sales_Source = dt_TJS_Config.Rows(0)("Default_Sales_Source").trim
             Extra_Therapist = dt_TJS_Config.Rows(0)("Extra_Therapist").trim

@@ -610,6 +610,13 @@ Public Class PartATests
         main = FreshMain("2")
         Assert.Equal("3", main.Invoice_Print_Count)
         Assert.Equal("1", main.Dynamic_Print_Layouts)
+        ' With no update location (NULL) the settings read after it still load.
+        Dim location = Db.Scalar("select Application_Update_Location from TJS_Config")
+        Exec("update TJS_Config set Application_Update_Location=NULL, Invoice_Print_Count='4'")
+        main = FreshMain("2")
+        Assert.Equal("", main.Application_Update_Location)
+        Assert.Equal("4", main.Invoice_Print_Count)
+        Exec("update TJS_Config set Application_Update_Location=@p0", location)
         Exec("update TJS_Config set Invoice_Print_Count=@p0, Dynamic_Print_Layouts='0'", oldCount)
         Forms.Frm_Admin_Portal.Close()
         CloseMain()
