@@ -66,6 +66,7 @@ Partial Public Class Frm_Operations_New
         ' connection.
         Try
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             ' Every command run on this connection until the commit must have its Transaction
             ' property set to this transaction, because SqlClient rejects a command on a

@@ -36,6 +36,7 @@ Partial Public Class Frm_Operations_New
             ' Open throws on a connection that is already open, so the connection is closed first
             ' before the transaction starts.
             If con.State = ConnectionState.Open Then con.Close()
+            transaction = Nothing
             con.Open()
             ' While this transaction is pending, every command on con must have Transaction set to
             ' it, or SqlClient throws.

@@ -712,4 +712,41 @@ Public Class PartATests
 
 #End Region
 
+#Region "Sale screen"
+
+    <Fact>
+    Public Sub Sale_ABoxChosenOnThePiecesOrBoxesScreen_WhenTheServerIsOutOfReach_SaysTheOperationFailed()
+        Dim client = Unique("A71C"), token = Unique("A71T")
+        Exec("insert into Clients (Name,Mobile,Email,address,Code,Remarks,Fidelity_Discount,Account_Balance,Sessions,Delete_Flag,Room,MOF) values (@p0,'70123456','','','','',0,0,0,'0','','')", client)
+        For Each item In {Tuple.Create(" bag", "pc", 1), Tuple.Create(" box", "box", 12)}
+            Exec("insert into Stock (Barcode,Description,Category,QTY,delete_Flag,Entry_Date,Cost_Price_USD,Cost_Price_LBP,Cost_Price_EUR,Cost_Price_Additional,Selling_Price_USd,Selling_Price_LBP,Selling_Price_EUR,Warehouse,CT_ID,UOM,QTY_PACK,Expiry_Flag,Sale_Discount,General1,General2,General3,General4,Choice,Choice2,Brand) " &
+                 "values (@p0,@p0,'General',10,'0',getdate(),1,0,0,0,2,0,0,'Main',0,@p1,@p2,'0',0,'','','','','','','')", token & item.Item1, item.Item2, item.Item3)
+        Next
+        Dim main = FreshMain("2")
+        If Not main.P1.Enabled Then Ui.Click(main.MI_Start_Day)
+        Ui.Click(main.B_Sales_New)
+        Dim f = Forms.Frm_Operations_New
+        Ui.Click(f.BP_Load_Supplier)
+        Ui.PickInLookUp(client)
+        Ui.Run(Sub()
+                   f.T_Description.Text = token
+                   f.B_Search.PerformClick()
+               End Sub)
+        Dim box = f.DG_Main.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(6).Value.ToString.EndsWith("box")).Index
+        Ui.Run(Sub()
+                   f.DG_Main.ClearSelection()
+                   f.DG_Main.Rows(box).Selected = True
+                   Ui.Raise(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, box))
+               End Sub)
+
+        ' The server goes out of reach before the choice is made.
+        f.con.ConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False;Connect Timeout=3"
+        Assert.Contains("Operation Failed.", Ui.Click(Forms.Frm_Operations_PC_BOX_Decision.B_Select))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+        Ui.Run(Sub() f.Dispose())
+        CloseMain()
+    End Sub
+
+#End Region
+
 End Class
