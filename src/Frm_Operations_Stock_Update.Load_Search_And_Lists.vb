@@ -270,9 +270,7 @@ Partial Public Class Frm_Operations_Stock_Update
             DG.Columns(24).Visible = False
         End If
         Try
-            ' Int16 counter: past 32767 rows the increment overflows, and the empty Catch silently
-            ' stops processing.
-            Dim I As Int16
+            Dim I As Integer
             T_Count.Text = "0"
             I = 0
             Do
@@ -282,18 +280,19 @@ Partial Public Class Frm_Operations_Stock_Update
                             Try
                                 DG.Rows(I).Cells(1).Value = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DG.Item(24, I).Value.ToString)))
                             Catch
-                                ' If this fallback file is also missing, the exception reaches the
-                                ' outer Catch, which ends both image loading and the quantity
-                                ' total for the remaining rows.
-                                DG.Rows(I).Cells(1).Value = System.Drawing.Bitmap.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                ' If this fallback file is also missing, the line is left without a
+                                ' picture and still counted.
+                                Try
+                                    DG.Rows(I).Cells(1).Value = System.Drawing.Bitmap.FromFile("C:\Backoffice\Gallery\Empty.jpg")
+                                Catch
+                                End Try
                             End Try
                         End If
                     End If
                 End If
 
-                ' Quantities are added as Double, e.g. 3 and 2.5 give "5.5". A non-numeric or null
-                ' QTY throws, which stops the loop and leaves a partial total.
-                T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, I).Value.ToString)
+                ' Quantities are added as Double, e.g. 3 and 2.5 give "5.5". A null QTY is passed over.
+                If Not IsDBNull(DG.Item(11, I).Value) Then T_Count.Text = CDbl(T_Count.Text) + CDbl(DG.Item(11, I).Value.ToString)
                 I = I + 1
             Loop Until I = DG.Rows.Count - 1
         Catch

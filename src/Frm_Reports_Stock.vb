@@ -344,7 +344,7 @@ Public Class Frm_Reports_Stock
         Try
             ' This path loads without images, so the image column and the image file columns (25,
             ' 26) are hidden.
-            For i As Int16 = 0 To DG.Rows.Count Step 1
+            For i As Integer = 0 To DG.Rows.Count Step 1
                 DG.Columns(0).Visible = False
                 DG.Columns(26).Visible = False
                 DG.Columns(25).Visible = False
@@ -417,7 +417,7 @@ Public Class Frm_Reports_Stock
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
-        Dim i As Int16
+        Dim i As Integer
         ' Each row is inserted with its own open and close of the shared connection.
         For i = 0 To DG.Rows.Count - 2 Step +1
             sql = "insert into Z_Stock (Barcode, Description, Category, Color, Size,  Choice,Qty) values (@Barcode,@Description,@Category,@Color,@Size,@Choice,@Qty)"
@@ -488,7 +488,7 @@ Public Class Frm_Reports_Stock
         Try
 
 
-            For i As Int16 = 0 To DG.Rows.Count - 1 Step 1
+            For i As Integer = 0 To DG.Rows.Count - 1 Step 1
 
 
                 ' The comparison with "lOCAL" is case-sensitive under the default Option Compare

@@ -599,6 +599,31 @@ Public Class PartETests
     End Sub
 
     <Fact>
+    Public Sub StockUpdate_SearchCountsEveryLine_WhenPicturesAndThePlaceholderAreMissing()
+        EnsureMain()
+        Dim bc = Unique("P")
+        ReceiveStock(NewSupplier(Unique("SUP")), NewCategoryName(), bc, "Pot " & bc, "4", bc & "X", "Pot " & bc & "X", "3")
+        ' Items kept without a picture, on a machine without the gallery's placeholder.
+        Exec("update Stock set Image_File_Directory='' where Barcode in (@p0,@p1)", bc, bc & "X")
+        Ui.Click(Forms.Frm_Main.StockUpdateToolStripMenuItem)
+        Dim f = Forms.Frm_Operations_Stock_Update
+        Ui.Run(Sub()
+                   f.CB_ALL_DATES.Checked = True
+                   f.CB_Show_Image.Checked = True
+                   f.T_Description_S.Text = "Pot " & bc
+               End Sub)
+        IO.File.Move("C:/Backoffice/Gallery/Empty.jpg", "C:/Backoffice/Gallery/Empty.off")
+        Try
+            Ui.Click(f.B_Search)
+        Finally
+            IO.File.Move("C:/Backoffice/Gallery/Empty.off", "C:/Backoffice/Gallery/Empty.jpg")
+        End Try
+        Assert.Equal(3, f.DG.RowCount)
+        Assert.Equal(7D, CDec(f.T_Count.Text))
+        Ui.Click(f.B_CLOSE)
+    End Sub
+
+    <Fact>
     Public Sub PrintMonitor_PrintsEachNewJobOnItsLayout()
         EnsureMain()
         Dim cat = NewCategoryName()
