@@ -519,11 +519,11 @@ Partial Public Class Frm_Operations_Stock_Update
     End Sub
 
     ''' <summary>
-    ''' Resolves the chosen supplier name to the ID that the search filters on through T_S_ID_S. If
-    ''' no active supplier matches, reading row 0 throws and T_S_ID_S keeps its previous value. If
-    ''' names are duplicated, the first row wins.
+    ''' Resolves the chosen or typed supplier name to the ID that the search filters on through
+    ''' T_S_ID_S. If no active supplier matches (e.g. the name was erased), T_S_ID_S is cleared and no
+    ''' supplier filters. If names are duplicated, the first row wins.
     ''' </summary>
-    Private Sub CB_Supplier_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Supplier_S.SelectedIndexChanged
+    Private Sub CB_Supplier_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_Supplier_S.SelectedIndexChanged, CB_Supplier_S.TextChanged
         Try
             sql = " select ID FROM Suppliers where Name =@Name and delete_Flag='0'"
             cmd = New SqlCommand(sql, con)
@@ -539,6 +539,7 @@ Partial Public Class Frm_Operations_Stock_Update
             Try
                 T_S_ID_S.Text = DG_Temp.Item(0, 0).Value.ToString
             Catch
+                T_S_ID_S.Text = ""
             End Try
         Catch
         End Try

@@ -199,10 +199,10 @@ Public Class Frm_Reports_Stock
         Me.Close()
     End Sub
 
-    Private Sub CB_Supplier_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CB_Supplier.SelectedIndexChanged
+    Private Sub CB_Supplier_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles CB_Supplier.SelectedIndexChanged, CB_Supplier.TextChanged
         Try
             ' The name is looked up among non-deleted suppliers and the first match's ID is used.
-            ' If nothing matches, reading row 0 throws and T_S_ID keeps its previous id.
+            ' If nothing matches (e.g. the name was erased), T_S_ID is cleared and no supplier filters.
             sql = " select ID FROM Suppliers where Name =@Name and delete_Flag='0'"
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Name", CB_Supplier.Text)
@@ -216,6 +216,7 @@ Public Class Frm_Reports_Stock
             Try
                 T_S_ID.Text = DG_Drop.Item(0, 0).Value.ToString
             Catch ex As Exception
+                T_S_ID.Text = ""
             End Try
         Catch ex As Exception
         End Try

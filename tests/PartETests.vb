@@ -601,8 +601,8 @@ Public Class PartETests
     <Fact>
     Public Sub StockUpdate_SearchCountsEveryLine_WhenPicturesAndThePlaceholderAreMissing()
         EnsureMain()
-        Dim bc = Unique("P")
-        ReceiveStock(NewSupplier(Unique("SUP")), NewCategoryName(), bc, "Pot " & bc, "4", bc & "X", "Pot " & bc & "X", "3")
+        Dim bc = Unique("P"), sup = Unique("SUP")
+        ReceiveStock(NewSupplier(sup), NewCategoryName(), bc, "Pot " & bc, "4", bc & "X", "Pot " & bc & "X", "3")
         ' Items kept without a picture, on a machine without the gallery's placeholder.
         Exec("update Stock set Image_File_Directory='' where Barcode in (@p0,@p1)", bc, bc & "X")
         Ui.Click(Forms.Frm_Main.StockUpdateToolStripMenuItem)
@@ -620,6 +620,14 @@ Public Class PartETests
         End Try
         Assert.Equal(3, f.DG.RowCount)
         Assert.Equal(7D, CDec(f.T_Count.Text))
+        ' A supplier picked and then erased filters no supplier.
+        Exec("update Stock set S_ID=@p0 where Barcode=@p1", NewSupplier(Unique("SUP")), bc & "X")
+        Ui.Run(Sub() f.CB_Supplier_S.Text = sup)
+        Ui.Click(f.B_Search)
+        Assert.Equal(2, f.DG.RowCount)
+        Ui.Run(Sub() f.CB_Supplier_S.Text = "")
+        Ui.Click(f.B_Search)
+        Assert.Equal(3, f.DG.RowCount)
         Ui.Click(f.B_CLOSE)
     End Sub
 

@@ -421,11 +421,16 @@ Public Class PartI2Tests
         Assert.Equal(11D, CDec(Col(f.DG, "Total QTY")(0)))
 
         ' By supplier: picking a supplier keeps only its items.
-        Dim other = NewStock(Unique("SD"), cat, NewSupplier(Unique("SOther")), 3, 0, 1, 1, d.AddHours(11))
+        Dim sd = Unique("SD")
+        Dim other = NewStock(sd, cat, NewSupplier(Unique("SOther")), 3, 0, 1, 1, d.AddHours(11))
         Ui.Run(Sub() f.CB_Supplier.Text = supplier)
         Ui.Click(f.B_Load)
         Assert.Equal({a, b, c}, Col(f.DG, "Barcode").ToArray())
         Assert.Equal(1, CInt(Db.Scalar("select count(*) from Stock where id=@p0 and Category=@p1", other, cat)))
+        ' Erasing the supplier lists every supplier's items again.
+        Ui.Run(Sub() f.CB_Supplier.Text = "")
+        Ui.Click(f.B_Load)
+        Assert.Equal({a, b, c, sd}, Col(f.DG, "Barcode").ToArray())
 
         ' A day with none.
         Range(f.DTP_From, f.DTP_TO, d.AddDays(1), d.AddDays(1))
