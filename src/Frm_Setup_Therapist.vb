@@ -255,7 +255,9 @@ Public Class Frm_Setup_Therapist
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
 
         Call load_grid()

@@ -795,6 +795,9 @@ Public Class PartKTests
         f.T_Order_Flag.Text = "5"
         Ui.Click(f.B_Update)
         Assert.Equal(5D, CDec(Db.Scalar("select Order_Flag from Setup_Therapists where Therapist=@p0", b)))
+        ' A delete the database refuses (the date text of an ar-LB machine) leaves the form working.
+        Pick(f.DG, 2, c)
+        InCulture("ar-LB", Function() Ui.Click(f.B_Delete))
         Pick(f.DG, 2, b)
         Ui.Click(f.B_Delete)
         Assert.Equal("1", Db.Scalar("select delete_flag from Setup_Therapists where Therapist=@p0", b).ToString.Trim)
