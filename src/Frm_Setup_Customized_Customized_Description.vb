@@ -170,7 +170,9 @@ Public Class Frm_Setup_Customized_Customized_Description
                 cmd.ExecuteNonQuery()
                 con.Close()
             End If
-        Catch
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         load_grid()
         B_Delete.Visible = False
