@@ -93,6 +93,26 @@ Public Class Frm_Setup_Products
 
             Dim x = Cls_Other_Functions.LocalizedMsgBox("Are you sure you want to Update the Type Entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If x = vbYes Then
+                If T_Products.Text = "" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Product name is mandatory")
+                    Return
+                End If
+                ' Only another stored name counts, so an update that keeps the old name is not refused.
+                sql = " select count(ID)FROM Setup_Products where Product=@Product and Product<>@OldProduct "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Product", T_Products.Text)
+                cmd.Parameters.AddWithValue("@OldProduct", DG.Item(1, DG.SelectedRows.Item(0).Index).Value.ToString)
+                adp = New SqlDataAdapter(cmd)
+                Dim Subs_Table As New DataTable()
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(Subs_Table)
+                con.Close()
+                DG1.DataSource = Subs_Table
+                If DG1.Item(0, 0).Value.ToString <> "0" Then
+                    Cls_Other_Functions.LocalizedMsgBox("Product Already Exists!")
+                    Return
+                End If
                 ' Rows are matched by name, so every row with the old name is renamed.
                 sql = "Update Setup_Products set Product=@NewProduct where Product=@OldProduct"
                 cmd = New SqlCommand(sql, con)

@@ -326,6 +326,23 @@ Public Class PartKTests
         CloseForm(f)
     End Sub
 
+    ''' <summary>An update to an empty name or to another stored name is refused; one that keeps its own name goes through.</summary>
+    Private Shared Sub UpdateChecksTheName(f As Form, box As TextBox, add As Button, update As Button, dg As DataGridView,
+                                           table As String, field As String, emptyMsg As String, existsMsg As String)
+        Dim a = Unique("A"), b = Unique("B")
+        box.Text = a : Ui.Click(add)
+        box.Text = b : Ui.Click(add)
+        Pick(dg, 1, a) : box.Text = ""
+        Assert.Contains(emptyMsg, Ui.Click(update))
+        Pick(dg, 1, a) : box.Text = b
+        Assert.Contains(existsMsg, Ui.Click(update))
+        Pick(dg, 1, a)
+        Assert.DoesNotContain(existsMsg, Ui.Click(update))
+        Assert.Equal(1, Count("select count(*) from " & table & " where " & field & "=@p0", a))
+        Assert.Equal(1, Count("select count(*) from " & table & " where " & field & "=@p0", b))
+        CloseForm(f)
+    End Sub
+
     <Fact>
     Public Sub K6_StockLists_Category_General1To4_Brands_Choice()
         Dim m = Main()
@@ -975,6 +992,8 @@ Public Class PartKTests
         Dim m = Main()
         Dim p = Open(m.ProductsToolStripMenuItem, Function() Forms.Frm_Setup_Products)
         OneFieldList(p, p.T_Products, p.Button1, p.B_Update, p.B_Delete, p.DG, "Setup_Products", "Product", "Product name is mandatory", "Product Already Exists!")
+        p = Open(m.ProductsToolStripMenuItem, Function() Forms.Frm_Setup_Products)
+        UpdateChecksTheName(p, p.T_Products, p.Button1, p.B_Update, p.DG, "Setup_Products", "Product", "Product name is mandatory", "Product Already Exists!")
 
         Dim f = Open(m.ServicesToolStripMenuItem, Function() Forms.Frm_Setup_Type_Service)
         Dim a = Unique("SCREEN"), b = Unique("BATTERY")
