@@ -105,6 +105,20 @@ Public Class Frm_Setup_General3
         Try
             Dim ID As Object = LocalizedMsgBox("Are you sure you want to Update the entry ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirm Update !")
             If ID = MsgBoxResult.Yes Then
+                If T_General.Text = "" Then LocalizedMsgBox(General & "is mandatory") : Exit Sub
+                ' Only another stored text counts, so an update that keeps the old text is not refused.
+                sql = " select count(ID)FROM Setup_General3 where General=@General and General<>@OldGeneral "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@General", T_General.Text.ToString)
+                cmd.Parameters.AddWithValue("@OldGeneral", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                adp = New SqlDataAdapter(cmd)
+                Dim dt1 As New DataTable
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt1)
+                con.Close()
+                DG1.DataSource = dt1
+                If DG1.Item(0, 0).Value.ToString <> "0" Then LocalizedMsgBox("Item already Exists!") : Exit Sub
 
                 ' Rows are matched by their old text rather than by ID, so every row with that
                 ' value is renamed.

@@ -371,6 +371,8 @@ Public Class PartKTests
         OneFieldList(g2, g2.T_General, g2.B_Add, g2.B_Update, g2.B_Delete, g2.DG, "Setup_General2", "General", m.General2 & "is mandatory", "Item already Exists!")
         Dim g3 = Open(m.MI_Stock_General3, Function() Forms.Frm_Setup_General3)
         OneFieldList(g3, g3.T_General, g3.B_Add, g3.B_Update, g3.B_Delete, g3.DG, "Setup_General3", "General", m.General3 & "is mandatory", "Item already Exists!")
+        g3 = Open(m.MI_Stock_General3, Function() Forms.Frm_Setup_General3)
+        UpdateChecksTheName(g3, g3.T_General, g3.B_Add, g3.B_Update, g3.DG, "Setup_General3", "General", m.General3 & "is mandatory", "Item already Exists!")
         Dim g4 = Open(m.MI_Stock_General4, Function() Forms.Frm_Setup_General4)
         OneFieldList(g4, g4.T_General, g4.B_Add, g4.B_Update, g4.B_Delete, g4.DG, "Setup_General4", "General", m.General4 & "is mandatory", "Item already Exists!")
         Dim br = Open(m.BrandToolStripMenuItem, Function() Forms.Frm_Setup_Brands)
