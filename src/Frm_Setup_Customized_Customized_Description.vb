@@ -126,6 +126,26 @@ Public Class Frm_Setup_Customized_Customized_Description
         Try
             Dim ans = LocalizedMsgBox("Are you sure you want to Update the Customized_Description Entry ?", vbYesNo + vbCritical + vbDefaultButton2, "Confirm Update !")
             If ans = vbYes Then
+                If T_Customized_Description.Text = "" Then
+                    LocalizedMsgBox("Customized_Description can not be Empty")
+                    Exit Sub
+                End If
+                ' Only another stored description counts, so an update that keeps the old one is not refused.
+                sql = " select count(ID)FROM Setup_Customized_Description where Customized_Description=@Customized_Description and Customized_Description<>@Old_Description "
+                cmd = New SqlCommand(sql, con)
+                cmd.Parameters.AddWithValue("@Customized_Description", T_Customized_Description.Text.ToString)
+                cmd.Parameters.AddWithValue("@Old_Description", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                adp = New SqlDataAdapter(cmd)
+                Dim dt1 As New DataTable
+                con.Open()
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dt1)
+                con.Close()
+                DG1.DataSource = dt1
+                If DG1.Item(0, 0).Value.ToString <> "0" Then
+                    LocalizedMsgBox("Customized_Description Already Exists!")
+                    Exit Sub
+                End If
                 Dim License As String
                 If CB_License.Checked Then
                     License = "1"

@@ -177,6 +177,22 @@ Public Class Frm_Setup_Therapist
                 If T_Therapist.Text = "" Then
                     MsgBox("Therapist Name is mandatory")
                 Else
+                    ' Only another live therapist counts, so an update that keeps the name is not refused.
+                    sql = " select count(ID)FROM Setup_Therapists where Therapist=@Therapist and delete_flag='0' and ID<>@ID "
+                    cmd = New SqlCommand(sql, con)
+                    cmd.Parameters.AddWithValue("@Therapist", T_Therapist.Text.ToString)
+                    cmd.Parameters.AddWithValue("@ID", DG.Item(1, DG.SelectedRows(0).Index).Value.ToString)
+                    adp = New SqlDataAdapter(cmd)
+                    Dim dt As New DataTable
+                    con.Open()
+                    adp.SelectCommand.ExecuteNonQuery()
+                    adp.Fill(dt)
+                    con.Close()
+                    DG1.DataSource = dt
+                    If DG1.Item(0, 0).Value.ToString <> "0" Then
+                        Call LocalizedMsgBox("Therapist Already Exists!")
+                        Exit Sub
+                    End If
                     If CB_Show.Checked Then
                         Show_Flag = "1"
                     Else
@@ -211,7 +227,7 @@ Public Class Frm_Setup_Therapist
             MsgBox(ex.Message)
         End Try
 
-        ' The grid reloads and the edit buttons hide whether the user confirmed or not.
+        ' The grid reloads and the edit buttons hide whether the user confirmed or not, unless the name was refused.
         Call load_grid()
         B_Delete.Visible = False
         B_Update.Visible = False

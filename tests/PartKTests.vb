@@ -723,6 +723,10 @@ Public Class PartKTests
         Assert.True(f.CB_License.Checked)
         f.T_Customized_Description.Text = a & New String("X"c, 50)
         Assert.Contains(Ui.Click(f.B_Update), Function(t) t.Contains("truncated"))
+        Pick(f.DG, 1, a) : f.T_Customized_Description.Text = ""
+        Assert.Contains("Customized_Description can not be Empty", Ui.Click(f.B_Update))
+        Pick(f.DG, 1, a) : f.T_Customized_Description.Text = b
+        Assert.Contains("Customized_Description Already Exists!", Ui.Click(f.B_Update))
         Pick(f.DG, 1, a)
         f.T_Customized_Description.Text = a & "X"
         Ui.Click(f.B_Update)
@@ -814,6 +818,8 @@ Public Class PartKTests
         f.T_Order_Flag.Text = "5"
         Ui.Click(f.B_Update)
         Assert.Equal(5D, CDec(Db.Scalar("select Order_Flag from Setup_Therapists where Therapist=@p0", b)))
+        Pick(f.DG, 2, b) : f.T_Therapist.Text = c
+        Assert.Contains("Therapist Already Exists!", Ui.Click(f.B_Update))
         ' A delete the database refuses (the date text of an ar-LB machine) leaves the form working.
         Pick(f.DG, 2, c)
         InCulture("ar-LB", Function() Ui.Click(f.B_Delete))
