@@ -148,6 +148,10 @@ Public Class Frm_LookUp
                         Frm_Operations_Return.T_Client_Name.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString & " - Balance:" & DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
                         Frm_Operations_Return.T_Client.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString
                         Me.Close()
+                    ElseIf T_Receiver.Text = "Order Return Other Branch" Then
+                        Frm_Operations_Cloud_Return_From_Other_Branch.Client_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
+                        Frm_Operations_Cloud_Return_From_Other_Branch.T_Client_Name.Text = DG.Item(2, DG.SelectedRows(0).Index).Value.ToString & " - Balance:" & DG.Item(3, DG.SelectedRows(0).Index).Value.ToString
+                        Me.Close()
                     ElseIf T_Receiver.Text = "Helpers Service Client Search" Then
                         Frm_Operations_Helper_Services.First_C_ID = DG.Item(1, DG.SelectedRows(0).Index).Value.ToString
                         Frm_Operations_Helper_Services.T_Client_Balance.Text = DG.Item(3, DG.SelectedRows(0).Index).Value.ToString

@@ -305,6 +305,7 @@ Public Class Frm_Operations_Cloud_Return_From_Other_Branch
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BP_Button1.Click
+        Frm_LookUp.T_Receiver.Text = "Order Return Other Branch"
         Frm_LookUp.Show()
     End Sub
 

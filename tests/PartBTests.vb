@@ -985,8 +985,12 @@ Public Class PartBTests
                    Ui.Raise(b, "DG_CellContentClick", b.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
         Assert.Equal("1001", b.I_ID)
-        ' Submitted for a client here, the return stores no weight or cost the branch's line lacks.
-        b.Client_ID = CStr(NewClient(Unique("CRL")))
+        ' Submitted for a client here, picked in the lookup, the return stores no weight or cost the
+        ' branch's line lacks.
+        Dim here = Unique("CRL"), hereId = NewClient(here)
+        Ui.Click(b.BP_Button1)
+        Ui.PickInLookUp(here)
+        Assert.Equal(CStr(hereId), b.Client_ID)
         Assert.Contains("Return Successfully Completed", Ui.Click(b.Button2))
         Dim line = Db.Query("select Weight_Gold,Total_Cost,Final_Price from Order_Return_Details where Return_number=@p0", b.Return_Number).Rows(0)
         Assert.Equal({0D, 0D, 20D}, {CDec(line(0)), CDec(line(1)), CDec(line(2))})
