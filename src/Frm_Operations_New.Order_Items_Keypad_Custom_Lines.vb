@@ -325,6 +325,7 @@ Partial Public Class Frm_Operations_New
                 If con.State = ConnectionState.Open Then
                     con.Close()
                 End If
+                transaction = Nothing
                 con.Open()
                 transaction = con.BeginTransaction()
                 Transaction_Failed = "0"
@@ -487,6 +488,7 @@ Partial Public Class Frm_Operations_New
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
+            transaction = Nothing
             con.Open()
             transaction = con.BeginTransaction()
             Transaction_Failed = "0"

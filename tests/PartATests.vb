@@ -740,9 +740,23 @@ Public Class PartATests
                End Sub)
 
         ' The server goes out of reach before the choice is made.
-        f.con.ConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False;Connect Timeout=3"
+        Dim reachable = f.con.ConnectionString, outOfReach = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=pos;Encrypt=False;Connect Timeout=3"
+        f.con.ConnectionString = outOfReach
         Assert.Contains("Operation Failed.", Ui.Click(Forms.Frm_Operations_PC_BOX_Decision.B_Select))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Order_Details where O_ID=@p0 and O_Date=@p1", f.O_ID, CDate(f.Entry_date))))
+        ' A bag sold while the server answers, then picked again once it is out of reach.
+        Dim pickBag = Function(connection As String) Ui.Run(Sub()
+                                                                 f.con.ConnectionString = reachable
+                                                                 f.T_Description.Text = token
+                                                                 f.B_Search.PerformClick()
+                                                                 Dim bag = f.DG_Main.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(6).Value.ToString.EndsWith("bag")).Index
+                                                                 f.DG_Main.ClearSelection()
+                                                                 f.DG_Main.Rows(bag).Selected = True
+                                                                 f.con.ConnectionString = connection
+                                                                 Ui.Raise(f, "DG_Main_CellContentClick", f.DG_Main, New DataGridViewCellEventArgs(0, bag))
+                                                             End Sub)
+        pickBag(reachable)
+        Assert.Contains("Operation Failed.", pickBag(outOfReach))
         Ui.Run(Sub() f.Dispose())
         CloseMain()
     End Sub
