@@ -1110,6 +1110,39 @@ Public Class Frm_Account_Client_Payment_Voucher
     End Sub
 
     ''' <summary>
+    ''' Gives a cheque row's amount back to the bank account that its 'Client PV' history row took it
+    ''' from, with a 'Delete Client PV' history row naming that row in Notes, so each is given back
+    ''' once. Nothing happens for a cheque not paid from a bank account. The caller opens the
+    ''' connection and passes its transaction, if any.
+    ''' </summary>
+    Private Sub Give_Back_Bank_Cheque(ByVal Amount As Double, ByVal tx As SqlTransaction)
+        sql = " Select top 1 ID,A_ID,Debit from Bank_History where Reference='Client PV' and R_ID=@R_ID and S_ID=@S_ID and Debit=@Amount and ID not in (select Notes from Bank_History where Reference='Delete Client PV' and R_ID=@R_ID) order by ID"
+        cmd = New SqlCommand(sql, con, tx)
+        cmd.Parameters.AddWithValue("@R_ID", T_Receipt_Number.Text)
+        cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
+        cmd.Parameters.AddWithValue("@Amount", Amount)
+        adp = New SqlDataAdapter(cmd)
+        Dim dt As DataTable = New DataTable()
+        adp.Fill(dt)
+        If dt.Rows.Count = 0 Then Exit Sub
+        sql = " Insert Into Bank_History ( Warehouse,Entry_date,Debit,Credit,balance_before,balance_after,Reference,S_ID,R_ID,A_ID,Notes) select @Warehouse,@Entry_Date,'0',@Credit,Balance,Balance + @Credit,'Delete Client PV',@S_ID,@R_ID,ID,@Notes from Setup_accounts where ID=@A_ID"
+        cmd = New SqlCommand(sql, con, tx)
+        cmd.Parameters.AddWithValue("@Warehouse", CB_Warehouse.Text)
+        cmd.Parameters.AddWithValue("@Entry_Date", CStr(Now()))
+        cmd.Parameters.AddWithValue("@Credit", dt.Rows(0)("Debit"))
+        cmd.Parameters.AddWithValue("@S_ID", T_S_ID.Text)
+        cmd.Parameters.AddWithValue("@R_ID", T_Receipt_Number.Text)
+        cmd.Parameters.AddWithValue("@Notes", dt.Rows(0)("ID").ToString)
+        cmd.Parameters.AddWithValue("@A_ID", dt.Rows(0)("A_ID"))
+        cmd.ExecuteNonQuery()
+        sql = " Update Setup_accounts set Balance = Balance + @Credit where ID =@ID"
+        cmd = New SqlCommand(sql, con, tx)
+        cmd.Parameters.AddWithValue("@Credit", dt.Rows(0)("Debit"))
+        cmd.Parameters.AddWithValue("@ID", dt.Rows(0)("A_ID"))
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
     ''' Any content click on a data row offers to delete that payment. The new-row line is ignored.
     ''' </summary>
     Private Sub DG_PMT_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_PMT.CellContentClick
@@ -1154,6 +1187,7 @@ Public Class Frm_Account_Client_Payment_Voucher
                             cmd.Parameters.AddWithValue("@ID", T_S_ID.Text.ToString())
                             cmd.Transaction = transaction
                             cmd.ExecuteNonQuery()
+                            Give_Back_Bank_Cheque(Amount_To_Remove, transaction)
                         End If
 
                     Catch

@@ -446,6 +446,42 @@ Public Class PartGTests
         Assert.Equal(90D, Num(st.Rows(0)(2)))
     End Sub
 
+    <Fact>
+    Public Sub G4_ClientPaymentVoucher_BankCheque_DeletedGivesTheBankAccountBack()
+        Dim client = Unique("PVB")
+        Dim cid = NewClient(client, -60D)
+        Dim bank = Unique("PVBA")
+        Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
+        Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
+        PickInLookUp(client)
+        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Ui.Run(Sub()
+                   v.RB_Cashier.Checked = True
+                   v.RB_Bank_Account.Checked = True
+                   v.CB_Account.SelectedItem = bank
+               End Sub)
+        For Each amount In {"100", "40"}
+            Ui.Run(Sub()
+                       v.RB_Cheque.Checked = True
+                       v.T_AMOUNT_Main.Text = amount
+                       v.T_ChequeNum.Text = "CQ-" & amount
+                       v.CB_Bank.Text = "BLOM"
+                       v.B_Add.PerformClick()
+                   End Sub)
+        Next
+        Assert.Equal(860D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(-200D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+
+        ' The cheque of 100 deleted: the client and the bank account get it back, with a history row.
+        ClickRow(v, v.DG_PMT, "DG_PMT_CellContentClick", 0)
+        Assert.Equal(960D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(960D, Num(Db.Scalar("select balance_after from Bank_History where A_ID=@p0 and Reference='Delete Client PV'", bid)))
+        Assert.Equal(-100D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+        CloseForm(v)
+    End Sub
+
 #End Region
 
 #Region "G5 account payment voucher and its print, G6 its re-print"
