@@ -1365,8 +1365,8 @@ Public Class Frm_Account_Client_Payment_Voucher
     ''' <summary>
     ''' Closing without Skip_Close_Confirmation asks first. If save is not 1, every
     ''' Client_PV_Details row under this receipt number is deleted and T_Total_Cheques is added back to the
-    ''' client's balance. For example, a cheque total of 50 raises the balance by 50. Answering No cancels
-    ''' the close.
+    ''' client's balance. For example, a cheque total of 50 raises the balance by 50. Each cheque paid
+    ''' from a bank account is given back to it. Answering No cancels the close.
     ''' </summary>
     Private Sub Frm_Account_Client_Payment_Voucher_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Skip_Close_Confirmation <> 1 Then
@@ -1379,6 +1379,11 @@ Public Class Frm_Account_Client_Payment_Voucher
                     If T_Total_Cheques.Text = "" Then
                         T_Total_Cheques.Text = "0"
                     End If
+                    con.Open()
+                    For r As Integer = 0 To DG_PMT.Rows.Count - 2
+                        If DG_PMT.Item(5, r).Value.ToString = "CHEQUE" Then Give_Back_Bank_Cheque(DG_PMT.Item(4, r).Value, Nothing)
+                    Next
+                    con.Close()
                     sql = "Delete Client_PV_Details where Receipt_Number = @Receipt_Number "
                     cmd = New SqlCommand(sql, con)
                     cmd.Parameters.AddWithValue("@Receipt_Number", T_Receipt_Number.Text)

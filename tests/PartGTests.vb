@@ -447,7 +447,7 @@ Public Class PartGTests
     End Sub
 
     <Fact>
-    Public Sub G4_ClientPaymentVoucher_BankCheque_DeletedGivesTheBankAccountBack()
+    Public Sub G4_ClientPaymentVoucher_BankCheque_DeletedOrClosedUnsaved_GivesTheBankAccountBack()
         Dim client = Unique("PVB")
         Dim cid = NewClient(client, -60D)
         Dim bank = Unique("PVBA")
@@ -479,7 +479,11 @@ Public Class PartGTests
         Assert.Equal(960D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
         Assert.Equal(960D, Num(Db.Scalar("select balance_after from Bank_History where A_ID=@p0 and Reference='Delete Client PV'", bid)))
         Assert.Equal(-100D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+
+        ' Closed unsaved: the cheque of 40 goes back too.
         CloseForm(v)
+        Assert.Equal(1000D, Num(Db.Scalar("select Balance from Setup_Accounts where ID=@p0", bid)))
+        Assert.Equal(-60D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
     End Sub
 
 #End Region
