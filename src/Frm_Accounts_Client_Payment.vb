@@ -1051,8 +1051,8 @@ Public Class Frm_Accounts_Client_Payment
 
     ''' <summary>
     ''' Save_Payment, Save_Funds and Save_Warehouse_Funds each commit separately and reset
-    ''' Transaction_Failed at their start. The print and close calls run after all three regardless
-    ''' of their outcome.
+    ''' Transaction_Failed at their start. A failed Save_Payment stops the save there; otherwise the
+    ''' print and close calls run after all three regardless of their outcome.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Save_Close.Click
         'To save the payment or to print receipt
@@ -1063,6 +1063,7 @@ Public Class Frm_Accounts_Client_Payment
             If RECEIVER = "NEW" Then
                 If Transaction_Failed = "0" Then
                     Save_Payment()
+                    If Transaction_Failed <> "0" Then Exit Sub
                     ' Save_Funds must run before Save_Warehouse_Funds, because it sets Entry_Date,
                     ' which the warehouse statement rows reuse.
                     If ConfigurationManager.AppSettings.Get("Funds") = "True" Then

@@ -294,6 +294,24 @@ Public Class PartGTests
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Payment_Details where Receipt_Number=@p0", receipt)))
     End Sub
 
+    <Fact>
+    Public Sub G2_ReceiptVoucher_RefusedStatement_BooksNoFunds()
+        Dim client = Unique("RVF")
+        Dim cid = NewClient(client, 80D)
+        Dim v = OpenReceiptVoucher(client)
+        Dim receipt = v.T_Receipt_Number.Text
+        Dim cashBefore = Num(Db.Scalar("select top 1 Cashier_Cash from funds order by ID desc"))
+        AddPayment(v, "30")
+        ' A balance the server cannot take makes the statement insert fail.
+        v.T_Account_Before.Text = "n/a"
+        Dim shown = Ui.Click(v.B_Save_Close)
+        Assert.Contains("Operation Failed.", shown)
+        Assert.Equal(cashBefore, Num(Db.Scalar("select top 1 Cashier_Cash from funds order by ID desc")))
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from Warehouse_Fund_Statement where Notes=@p0 and Action='Client RV'", receipt)))
+        CloseForm(v)
+        Assert.Equal(80D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
+    End Sub
+
     ' Needs the SMTP server that scripts/stand-ins.sh starts (App.config "SMTP Port", Maildir /tmp/pos/mail) and the
     ' blank layout files it puts where the counter's Setup_Crystal_Reports row names them.
     <Fact>
