@@ -176,8 +176,9 @@ Public Class Frm_Operations_Expenses_New
         End If
 
         ' When the highest id is not 1, its row is checked. An empty Total there is taken as an
-        ' unsaved placeholder, which is deleted so its id is reused. Otherwise the next id is max
-        ' + 1. When the highest id is 1, the id simply moves to 2.
+        ' unsaved placeholder. One this user left is deleted so its id is reused; another user's
+        ' may still be open on another counter, so the id moves past it. Otherwise the next id is
+        ' max + 1. When the highest id is 1, the id simply moves to 2.
         If T_E_ID.Text <> "1" Then
             sql = " select Total FROM Expenses  where E_ID=@E_ID "
             cmd = New SqlCommand(sql, con)
@@ -192,11 +193,12 @@ Public Class Frm_Operations_Expenses_New
             DG_DROP.DataSource = dt2
 
             If DG_DROP.Item(0, 0).Value.ToString = "" Then
-                sql = " delete Expenses where E_id=@E_ID"
+                sql = " delete Expenses where E_id=@E_ID and modified_by=@Modified_By"
                 cmd = New SqlCommand(sql, con)
                 cmd.Parameters.AddWithValue("@E_ID", T_E_ID.Text)
+                cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
                 con.Open()
-                cmd.ExecuteNonQuery()
+                If cmd.ExecuteNonQuery() = 0 Then T_E_ID.Text = CInt(T_E_ID.Text) + 1
                 con.Close()
             Else
                 T_E_ID.Text = CInt(T_E_ID.Text) + 1
@@ -207,10 +209,11 @@ Public Class Frm_Operations_Expenses_New
             End If
         End If
 
-        ' This reserves the new id with a near-empty row at once. SAVE_PMT later only updates it
-        ' by E_ID.
-        sql = " Insert into Expenses (H_ID,Tenant,operation_day,operation_day_order_id,Shift_Id,E_ID,Entry_Date, Value_Date,Delete_Flag) values ('0',@Tenant,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@E_ID,@Entry_Date,@Value_Date,'0')"
+        ' This reserves the new id with a near-empty row, marked with the user, at once. SAVE_PMT
+        ' later only updates it by E_ID.
+        sql = " Insert into Expenses (H_ID,Tenant,operation_day,operation_day_order_id,Shift_Id,E_ID,Entry_Date, Value_Date,Delete_Flag,modified_by) values ('0',@Tenant,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@E_ID,@Entry_Date,@Value_Date,'0',@Modified_By)"
         cmd = New SqlCommand(sql, con)
+        cmd.Parameters.AddWithValue("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         cmd.Parameters.AddWithValue("@Tenant", Frm_Main.Tenant & "")
         cmd.Parameters.AddWithValue("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         cmd.Parameters.AddWithValue("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)

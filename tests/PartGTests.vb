@@ -762,6 +762,27 @@ Public Class PartGTests
     End Sub
 
     <Fact>
+    Public Sub G8_Expense_OpenOnTwoCounters_EachKeepsItsOwnNumber()
+        Dim supplier = Unique("EXT")
+        NewSupplier(supplier, 0D)
+        Dim f = NewExpense(supplier)
+        Dim eid = f.T_E_ID.Text
+        ' Another user opens a new expense on another counter while this one is open.
+        Dim user = Forms.Frm_Login.T_USER.Text
+        Dim other As New POS.Frm_Operations_Expenses_New With {.Receiver = "NEW"}
+        Forms.Frm_Login.T_USER.Text = "OTHER"
+        Try
+            Ui.Run(Sub() other.Show())
+        Finally
+            Forms.Frm_Login.T_USER.Text = user
+        End Try
+        Assert.Equal(CInt(eid) + 1, CInt(other.T_E_ID.Text))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from Expenses where E_ID=@p0", eid)))
+        CloseForm(other)
+        CloseForm(f)
+    End Sub
+
+    <Fact>
     Public Sub G9_DeleteExpense_AsksFirst_ThenFlagsItAndGivesTheSupplierBalanceBack()
         Dim supplier = Unique("DXS")
         Dim sid = NewSupplier(supplier, 100D)
