@@ -59,22 +59,6 @@ Public Class PartATests
         m.Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
-    ''' <summary>Runs an action that opens a file dialog, and cancels the dialog as the user does.</summary>
-    Private Shared Sub CancelFileDialog(action As Action)
-        Dim canceller As New Timer With {.Interval = 200}
-        AddHandler canceller.Tick, Sub()
-                                       For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Assembly Is GetType(Form).Assembly AndAlso x.GetType().Name <> "MessageBoxForm").ToList()
-                                           d.DialogResult = DialogResult.Cancel
-                                       Next
-                                   End Sub
-        canceller.Start()
-        Try
-            Ui.Run(action)
-        Finally
-            canceller.Dispose()
-        End Try
-    End Sub
-
     Private Shared Function UserId(name As String) As String
         Return Db.Scalar("select ID from users where User_Name=@p0 and Delete_Flag='0'", name).ToString()
     End Function
@@ -429,7 +413,7 @@ Public Class PartATests
             Assert.Equal(shown.Item2, Forms.Frm_New_User.PB_Gallery1.BackgroundImage.Size)
             ' Saved again without picking a new photo (the upload dialog cancelled), the user keeps the stored one.
             If shown.Item1 = name Then
-                CancelFileDialog(Sub() Forms.Frm_New_User.BP_Upload_Image.PerformClick())
+                RunClosingDialogs(Sub() Forms.Frm_New_User.BP_Upload_Image.PerformClick())
                 Assert.Contains("Entry succeffuly Saved", Ui.Click(Forms.Frm_New_User.B_Update))
             End If
             Forms.Frm_New_User.Close()

@@ -34,25 +34,6 @@ Public Class PartLTests
         Return "/tmp/pos/db/"
     End Function
 
-    ''' <summary>Runs an action while closing any folder dialog it opens (Cancel keeps the SelectedPath set beforehand).</summary>
-    Private Shared Function RunClosingDialogs(action As Action) As List(Of String)
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If f.Modal AndAlso f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
-                                            f.DialogResult = DialogResult.Cancel
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            Return Ui.Run(action)
-        Finally
-            closer.Stop()
-            closer.Dispose()
-        End Try
-    End Function
-
     ''' <summary>Runs an action while a file dialog it opens is answered with the given file (Open).</summary>
     Private Shared Function RunPickingFile(path As String, action As Action) As List(Of String)
         Dim picker As New Timer With {.Interval = 200}

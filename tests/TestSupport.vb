@@ -191,6 +191,25 @@ Friend Module Ui
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
     End Function
+
+    ''' <summary>Runs an action while closing any dialog it opens, as the user's Cancel does (a folder dialog keeps the SelectedPath set beforehand).</summary>
+    Public Function RunClosingDialogs(action As Action) As List(Of String)
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If f.Modal AndAlso f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+                                            f.DialogResult = DialogResult.Cancel
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Return Run(action)
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+    End Function
 End Module
 
 Public Module Db
