@@ -337,14 +337,20 @@ Partial Public Class Frm_Operations_PO_New
 
         ' Dividing by (1 - 0.01 * Discounted_Percentage) recovers the price before discount: 90
         ' after a 10% discount gives 90 / 0.9 = 100, and a discounted amount of 10. A line with a
-        ' 100% discount makes the divisor zero, and SQL Server rejects that with an error.
+        ' 100% discount keeps a price of 0 and a divisor of 0, so its price before discount is its
+        ' quantity times its unit cost, made as Add_Stock_Item makes it from the cost prices and
+        ' the buying rate.
+        Dim Before_Discount As String = "case when Discounted_Percentage<>100 then Price_After_Discount / (1-0.01*Discounted_Percentage) " &
+            "when Cost_Price_LBP=0 then QTY*Cost_Price_Usd else QTY*(Cost_Price_Usd+Cost_Price_LBP" &
+            If(ConfigurationManager.AppSettings.Get("Currency Control") = "Multiply", "*", "/") & "@Rate) end"
         sql = "Select Sum(Price_After_Discount) ,Sum(VAT_Amount), 
-                Sum(Price_After_Discount / (1-0.01*Discounted_Percentage)),
-                Sum(Price_After_Discount / (1-0.01*Discounted_Percentage))-Sum(Price_After_Discount)
+                Sum(" & Before_Discount & "),
+                Sum(" & Before_Discount & ")-Sum(Price_After_Discount)
                from purchase_Order_Details where PO_ID=@PO_ID and delete_flag='0' "
 
         cmd = New SqlCommand(sql, con)
         cmd.Parameters.AddWithValue("@PO_ID", Me.T_PO_ID.Text)
+        cmd.Parameters.AddWithValue("@Rate", CDec(Val(Me.T_Buying_Exchange_Rate.Text)))
         adp = New SqlDataAdapter(cmd)
         dsTotal = New DataTable
         con.Open()
