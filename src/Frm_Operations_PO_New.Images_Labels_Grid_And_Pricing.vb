@@ -377,9 +377,14 @@ Partial Public Class Frm_Operations_PO_New
             Me.T_Total_Discounted_Amount.Text = Me.DG_Temp.Item(3, 0).Value.ToString
 
         Catch
-            ' An order with no lines returns NULL sums, which makes CDbl throw. Only the cost
-            ' total is reset to "0"; the other total boxes keep their earlier values.
+            ' An order with no lines returns NULL sums, which makes CDbl throw. Every total box
+            ' then shows "0", not the totals of lines deleted since.
             Me.T_Total_Cost_Price.Text = "0"
+            Me.T_Total_Cost_Price_Equivalent.Text = "0"
+            Me.T_VAT_Price_Override.Text = "0"
+            Me.T_Total_VAT_Amount.Text = "0"
+            Me.T_Total_Before_Discount.Text = "0"
+            Me.T_Total_Discounted_Amount.Text = "0"
         End Try
 
         ' The override starts at the computed total each time the grid reloads.
@@ -399,11 +404,11 @@ Partial Public Class Frm_Operations_PO_New
             adp.Fill(ds1)
             con.Close()
 
-            ' A NULL sum cannot be converted to text. The Catch then leaves the previous total
-            ' quantity showing.
+            ' A NULL sum, of an order with no lines, cannot be converted to text. The Catch then
+            ' shows a total quantity of 0.
             Me.T_Total_Qty.Text = ds1.Rows(0).ItemArray(0)
         Catch
-
+            Me.T_Total_Qty.Text = "0"
         End Try
         Me.dsMultiple_Barcodes.Clear()
         Me.DG_Multiple_Barcodes.DataSource = Me.dsMultiple_Barcodes

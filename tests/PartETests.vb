@@ -459,6 +459,9 @@ Public Class PartETests
         Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, GridRowOf(f.DG, 4, fresh)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Stock where Barcode=@p0 and delete_Flag='0'", fresh)))
         Assert.Equal(0, CInt(Db.Scalar("select count(*) from Purchase_Order_Details where PO_ID=@p0 and delete_flag='0'", CDec(po))))
+        ' The emptied order's totals are 0, not those of the deleted lines.
+        Assert.Equal("0", f.T_VAT_Price_Override.Text)
+        Assert.Equal("0", f.T_Total_Qty.Text)
         ' A line the supplier gives free (100% discount) costs nothing: its whole price is discount.
         Ui.Run(Sub() f.T_Supplier_Invoice_Discount.Text = "100")
         AddStockOrderItem(f, fresh & "F", cat, "Gift " & fresh, "2", "10", "25")
@@ -466,6 +469,7 @@ Public Class PartETests
         Assert.Equal(20D, CDec(f.T_Total_Before_Discount.Text))
         Assert.Equal(20D, CDec(f.T_Total_Discounted_Amount.Text))
         Assert.Contains("Deleted Successfully", ClickCell(f.DG, 0, 0))
+        Assert.Equal("0", f.T_Total_Before_Discount.Text)
         ' With no lines left it closes.
         Ui.Run(Sub() f.Close())
         Assert.False(f.Visible)
