@@ -116,7 +116,8 @@ Public Class Frm_Account_Client_Payment_Voucher
         ' "DELETE" reloads one for update. Any other value loads no receipt.
         If RECEIVER = "NEW" Then
             ' The next receipt number is the current maximum plus one; for example, 41 gives 42.
-            ' An empty table returns a null, which shows as "" and becomes "1".
+            ' An empty table returns a null, which shows as "" and becomes "1". B_Add_Click takes
+            ' the number again with the first row, as another counter may have stored it since.
             sql = " select max(receipt_number) FROM Client_PV_Details  "
             cmd = New SqlCommand(sql, con)
             adp = New SqlDataAdapter(cmd)
@@ -804,6 +805,13 @@ Public Class Frm_Account_Client_Payment_Voucher
 
             End If
             Transaction_Failed = "0"
+            ' A new voucher with no rows yet takes the next free number, in this transaction.
+            If RECEIVER = "NEW" And DG_PMT.Rows.Count = 1 Then
+                sql = " select isnull(max(receipt_number),0) + 1 FROM Client_PV_Details  "
+                cmd = New SqlCommand(sql, con)
+                cmd.Transaction = transaction
+                T_Receipt_Number.Text = CInt(cmd.ExecuteScalar())
+            End If
 
             If T_AMOUNT_Main.Text = "" Then
                 T_AMOUNT_Main.Text = "0"

@@ -504,6 +504,38 @@ Public Class PartGTests
         Assert.Equal(-60D, Num(Db.Scalar("select Account_Balance from Clients where ID=@p0", cid)))
     End Sub
 
+    <Fact>
+    Public Sub G4_ClientPaymentVoucher_OpenOnTwoCounters_EachKeepsItsOwnNumberAndRows()
+        Dim client = Unique("PVT")
+        Dim cid = NewClient(client, -60D)
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
+        PickInLookUp(client)
+        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        ' Another counter opens a new voucher before this one stores a row; then each adds 10 cash.
+        Dim other As New POS.Frm_Account_Client_Payment_Voucher With {.RECEIVER = "NEW"}
+        Ui.Run(Sub()
+                   other.T_S_ID.Text = cid
+                   other.T_Account.Text = "-60"
+                   other.Show()
+               End Sub)
+        For Each f In {v, other}
+            Ui.Run(Sub()
+                       f.RB_Cashier.Checked = True
+                       f.RB_Cash.Checked = True
+                       f.T_AMOUNT_Main.Text = "10"
+                       f.B_Add.PerformClick()
+                   End Sub)
+        Next
+        Dim pv = v.T_Receipt_Number.Text, pv2 = other.T_Receipt_Number.Text
+        ' The other voucher closed unsaved takes only its own row.
+        CloseForm(other)
+        Dim kept = CInt(Db.Scalar("select count(*) from Client_PV_Details where Receipt_Number=@p0", pv))
+        CloseForm(v)
+        Assert.NotEqual(pv, pv2)
+        Assert.Equal(1, kept)
+    End Sub
+
 #End Region
 
 #Region "G5 account payment voucher and its print, G6 its re-print"
