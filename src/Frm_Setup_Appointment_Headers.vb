@@ -183,14 +183,13 @@ Public Class Frm_Setup_Appointment_Headers
                 con.Open()
                 adp.SelectCommand.ExecuteNonQuery()
                 adp.Fill(dts)
-                ' The connection must be closed before the Text assignments. A
-                ' SelectedIndexChanged handler raised by them opens con again and would fail on an
-                ' open connection.
+                ' The connection must be closed before the Text assignments. The column handler
+                ' raised by them opens con again and would fail on an open connection.
                 con.Close()
                 DG_Temp.DataSource = dts
-                ' Setting Text to a name that is in the list can raise SelectedIndexChanged. That
-                ' handler rebinds DG and replaces the ID with a lookup by name, so these reads
-                ' must come from DG_Temp, which the handlers do not touch.
+                ' Setting Text raises the column's handler, which rebinds DG and replaces the ID
+                ' with a lookup by name, so these reads must come from DG_Temp, which the handlers
+                ' do not touch.
                 T_Col1.Text = DG_Temp.Item(0, 0).Value.ToString.Trim
                 ID1 = DG_Temp.Item(1, 0).Value.ToString.Trim
                 T_Col2.Text = DG_Temp.Item(0, 1).Value.ToString.Trim
@@ -240,29 +239,32 @@ Public Class Frm_Setup_Appointment_Headers
 
 
     ''' <summary>
-    ''' Looks up the ID for the chosen name, and the first matching row wins if names repeat. Unlike
-    ''' the other columns, a failure here is not caught and reaches the caller. Typing a name
-    ''' without picking it from the list may not raise this event, so ID1 keeps its old value.
+    ''' Looks up the ID for the chosen or typed name, and the first matching row wins if names
+    ''' repeat. If no active therapist matches (e.g. the name was erased), ID1 is cleared, so Save
+    ''' stores the column as unset.
     ''' </summary>
-    Private Sub T_Col1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col1.SelectedIndexChanged
-        sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
-        cmd = New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@Therapist", T_Col1.Text)
-        adp = New SqlDataAdapter(cmd)
-        Dim dt As New DataTable
-        con.Open()
-        adp.SelectCommand.ExecuteNonQuery()
-        adp.Fill(dt)
-        con.Close()
-        DG.DataSource = dt
-        ID1 = DG.Item(0, 0).Value.ToString.Trim
+    Private Sub T_Col1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col1.SelectedIndexChanged, T_Col1.TextChanged
+        Try
+            sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
+            cmd = New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@Therapist", T_Col1.Text)
+            adp = New SqlDataAdapter(cmd)
+            Dim dt As New DataTable
+            con.Open()
+            adp.SelectCommand.ExecuteNonQuery()
+            adp.Fill(dt)
+            con.Close()
+            DG.DataSource = dt
+            ID1 = DG.Item(0, 0).Value.ToString.Trim
+        Catch
+            ID1 = ""
+        End Try
     End Sub
 
     ''' <summary>
-    ''' Same lookup as column 1, but a failure is swallowed and ID2 keeps its previous value.
-    ''' Columns 3 to 20 follow this pattern.
+    ''' Same lookup as column 1. Columns 3 to 20 follow this pattern.
     ''' </summary>
-    Private Sub T_Col2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col2.SelectedIndexChanged
+    Private Sub T_Col2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col2.SelectedIndexChanged, T_Col2.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -276,10 +278,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID2 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID2 = ""
         End Try
     End Sub
 
-    Private Sub T_Col3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col3.SelectedIndexChanged
+    Private Sub T_Col3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col3.SelectedIndexChanged, T_Col3.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -293,10 +296,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID3 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID3 = ""
         End Try
     End Sub
 
-    Private Sub T_Col4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col4.SelectedIndexChanged
+    Private Sub T_Col4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col4.SelectedIndexChanged, T_Col4.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -310,10 +314,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID4 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID4 = ""
         End Try
     End Sub
 
-    Private Sub T_Col5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col5.SelectedIndexChanged
+    Private Sub T_Col5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col5.SelectedIndexChanged, T_Col5.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -327,6 +332,7 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID5 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID5 = ""
         End Try
     End Sub
 
@@ -334,7 +340,7 @@ Public Class Frm_Setup_Appointment_Headers
 
     End Sub
 
-    Private Sub T_Col6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col6.SelectedIndexChanged
+    Private Sub T_Col6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col6.SelectedIndexChanged, T_Col6.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -348,10 +354,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID6 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID6 = ""
         End Try
     End Sub
 
-    Private Sub T_Col7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col7.SelectedIndexChanged
+    Private Sub T_Col7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col7.SelectedIndexChanged, T_Col7.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -365,10 +372,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID7 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID7 = ""
         End Try
     End Sub
 
-    Private Sub T_Col8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col8.SelectedIndexChanged
+    Private Sub T_Col8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col8.SelectedIndexChanged, T_Col8.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -382,10 +390,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID8 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID8 = ""
         End Try
     End Sub
 
-    Private Sub T_Col9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col9.SelectedIndexChanged
+    Private Sub T_Col9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col9.SelectedIndexChanged, T_Col9.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -399,10 +408,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID9 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID9 = ""
         End Try
     End Sub
 
-    Private Sub T_Col10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col10.SelectedIndexChanged
+    Private Sub T_Col10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col10.SelectedIndexChanged, T_Col10.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -416,6 +426,7 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID10 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID10 = ""
         End Try
     End Sub
     ''' <summary>
@@ -544,7 +555,7 @@ Public Class Frm_Setup_Appointment_Headers
 
     End Sub
 
-    Private Sub T_Col11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col11.SelectedIndexChanged
+    Private Sub T_Col11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col11.SelectedIndexChanged, T_Col11.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -558,10 +569,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID11 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID11 = ""
         End Try
     End Sub
 
-    Private Sub T_Col12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col12.SelectedIndexChanged
+    Private Sub T_Col12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col12.SelectedIndexChanged, T_Col12.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -575,10 +587,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID12 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID12 = ""
         End Try
     End Sub
 
-    Private Sub T_Col13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col13.SelectedIndexChanged
+    Private Sub T_Col13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col13.SelectedIndexChanged, T_Col13.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -592,10 +605,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID13 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID13 = ""
         End Try
     End Sub
 
-    Private Sub T_Col14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col14.SelectedIndexChanged
+    Private Sub T_Col14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col14.SelectedIndexChanged, T_Col14.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -609,10 +623,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID14 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID14 = ""
         End Try
     End Sub
 
-    Private Sub T_Col15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col15.SelectedIndexChanged
+    Private Sub T_Col15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col15.SelectedIndexChanged, T_Col15.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -626,10 +641,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID15 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID15 = ""
         End Try
     End Sub
 
-    Private Sub T_Col16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col16.SelectedIndexChanged
+    Private Sub T_Col16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col16.SelectedIndexChanged, T_Col16.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -643,10 +659,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID16 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID16 = ""
         End Try
     End Sub
 
-    Private Sub T_Col17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col17.SelectedIndexChanged
+    Private Sub T_Col17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col17.SelectedIndexChanged, T_Col17.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -660,10 +677,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID17 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID17 = ""
         End Try
     End Sub
 
-    Private Sub T_Col18_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col18.SelectedIndexChanged
+    Private Sub T_Col18_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col18.SelectedIndexChanged, T_Col18.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -677,10 +695,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID18 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID18 = ""
         End Try
     End Sub
 
-    Private Sub T_Col19_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col19.SelectedIndexChanged
+    Private Sub T_Col19_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col19.SelectedIndexChanged, T_Col19.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -694,10 +713,11 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID19 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID19 = ""
         End Try
     End Sub
 
-    Private Sub T_Col20_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col20.SelectedIndexChanged
+    Private Sub T_Col20_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_Col20.SelectedIndexChanged, T_Col20.TextChanged
         Try
             sql = "Select ID from Setup_therapists where Therapist =@Therapist and delete_flag='0' "
             cmd = New SqlCommand(sql, con)
@@ -711,6 +731,7 @@ Public Class Frm_Setup_Appointment_Headers
             DG.DataSource = dt
             ID20 = DG.Item(0, 0).Value.ToString.Trim
         Catch
+            ID20 = ""
         End Try
     End Sub
 End Class

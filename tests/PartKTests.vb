@@ -877,6 +877,14 @@ Public Class PartKTests
             f = Open(m.AppointmentColumnsToolStripMenuItem1, Function() Forms.Frm_Setup_Appointment_Headers)
             Assert.Equal(t1, f.T_Col1.Text)
             Shot("K19")
+            ' Columns whose names are erased are saved unset, not with the therapists they had.
+            Ui.Run(Sub()
+                       f.T_Col1.Text = ""
+                       f.T_Col2.Text = ""
+                   End Sub)
+            Assert.Contains("Appointment Headers successfully Saved", Ui.Click(f.Button6))
+            row = Db.Query("select col1,col2 from RT_Appointment_Columns where getdate() between start_date and end_date").Rows(0)
+            Assert.Equal(0D, CDec(row(0))) : Assert.Equal(0D, CDec(row(1)))
             CloseForm(f)
         Finally
             For Each openForm In Application.OpenForms.OfType(Of POS.Frm_Setup_Appointment_Headers).ToList()
