@@ -65,7 +65,7 @@ Public Class Frm_Report_Items_Search
             End If
             cmd = New SqlClient.SqlCommand(sql, con2)
             ' Takes the Description in column 2 of DG's first row, so DG must be bound before this
-            ' runs. If DG has no rows this throws, and the empty Catch leaves DG_ALL and the total
+            ' runs. If DG has no rows this throws, and the Catch leaves DG_ALL and the total
             ' unchanged.
             cmd.Parameters.AddWithValue("@Description", DG.Item(2, 0).Value.ToString)
             ' AppSettings returns Nothing for a missing key, so an empty string is sent instead
@@ -94,6 +94,7 @@ Public Class Frm_Report_Items_Search
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch
+            con2.Close()
         End Try
     End Sub
     ''' <summary>
@@ -143,6 +144,7 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
                 i = i + 1
             Loop While Not i = DG_ALL.RowCount - 1
         Catch
+            con.Close()
         End Try
     End Sub
     Private Sub T_Barcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles T_Barcode.KeyPress
@@ -193,9 +195,12 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dtSet2 As New DataTable
             con2.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtSet2)
-            con2.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dtSet2)
+            Finally
+                con2.Close()
+            End Try
             DG.DataSource = dtSet2
             ' Load_All_Details_Cloud reads DG row 0, so DG has to be rebound before this call.
             Load_All_Details_Cloud()
@@ -212,9 +217,12 @@ from Stock S where Description = @Description and s.delete_Flag ='0'  order by i
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dtSet2 As New DataTable
             con2.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtSet2)
-            con2.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dtSet2)
+            Finally
+                con2.Close()
+            End Try
             DG.DataSource = dtSet2
             Load_All_Details_Cloud()
         Else
@@ -262,9 +270,12 @@ Selling_Price_USd as  'Selling_Price_" & Frm_Main.Main_Currency_Label & "', Sell
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dtSet2 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtSet2)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dtSet2)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dtSet2
             If System.Configuration.ConfigurationManager.AppSettings.Get("Stock Optional Items") = "False" Then
                 DG.Columns(6).Visible = False
@@ -301,9 +312,12 @@ Selling_Price_USd, Selling_Price_LBP,Round(Qty *(Selling_Price_USD +  Selling_Pr
             adp = New SqlClient.SqlDataAdapter(cmd)
             Dim dtSet2 As New DataTable
             con.Open()
-            adp.SelectCommand.ExecuteNonQuery()
-            adp.Fill(dtSet2)
-            con.Close()
+            Try
+                adp.SelectCommand.ExecuteNonQuery()
+                adp.Fill(dtSet2)
+            Finally
+                con.Close()
+            End Try
             DG.DataSource = dtSet2
             If System.Configuration.ConfigurationManager.AppSettings.Get("Stock Optional Items") = "False" Then
                 DG.Columns(6).Visible = False

@@ -839,6 +839,25 @@ Public Class PartBTests
                    f.B_Search_Other_Branches.PerformClick()
                End Sub)
         Assert.Equal(2, f.DG.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' A search the server refuses (a zero LBP buying rate: Divide mode divides by it) fails, in
+        ' other branches and here; the searches after it still run.
+        Exec("update Exchange_Rate set LBP_RATE_BUY=0")
+        Ui.Run(Sub() Forms.Frm_Main.Load_Currency_Changes())
+        Try
+            For Each b In {f.B_Search_Other_Branches, f.B_Search}
+                Ui.Run(Sub() f.T_Barcode.Text = token & "1")
+                Assert.ThrowsAny(Of Exception)(Sub() Ui.Click(b))
+            Next
+        Finally
+            Exec("update Exchange_Rate set LBP_RATE_BUY=@p0", rateBefore)
+            Ui.Run(Sub() Forms.Frm_Main.Load_Currency_Changes())
+        End Try
+        Ui.Run(Sub() f.T_Barcode.Text = token & "1")
+        Ui.Click(f.B_Search)
+        Assert.Equal("4.25", f.T_TOTAL_COUNT.Text)
+        Ui.Run(Sub() f.T_Barcode.Text = token & "1")
+        Ui.Click(f.B_Search_Other_Branches)
+        Assert.Equal("9", f.T_TOTAL_COUNT.Text)
         Shot(f, "/tmp/partb_b10.png")
     End Sub
 
