@@ -831,7 +831,7 @@ Public Class Frm_Operations_Return
 
     End Sub
 
-    'Allow Inserting only to the BUFFER with positve integer Values (No negatives). If Qty is 0 (null) then it is auto set to "1".
+    'Allow Inserting only to the BUFFER with positve integer Values (No negatives). If Qty is empty then it is auto set to "1", and a Qty of 0 is refused.
 
     Private Sub DG_Buffer_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG_Buffer.CellContentClick
 
@@ -839,12 +839,12 @@ Public Class Frm_Operations_Return
 
         Else
 
-            ' A blank quantity becomes 1 here, so the check below never fires.
+            ' A blank quantity becomes 1 here, so the check below refuses only a quantity of zero.
             If T_Item_Qty.Text = "" Then
                 T_Item_Qty.Text = "1"
             End If
 
-            If T_Item_Qty.Text = "" Then
+            If Val(T_Item_Qty.Text) = 0 Then
                 LocalizedMsgBox("Return Qty is Mandatory")
             Else
 

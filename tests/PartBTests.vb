@@ -450,13 +450,20 @@ Public Class PartBTests
         Assert.Equal(2, r.DG_Buffer.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
         Dim returnNumber = r.T_Return_Number.Text
 
-        ' The mistake: more Masks back than were sold.
+        ' The mistakes: no Masks back, then more Masks back than were sold.
         Dim maskRow = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Mask"))
         Dim msgs = Ui.Run(Sub()
-                              r.T_Item_Qty.Text = "5"
+                              r.T_Item_Qty.Text = "0"
                               SelectRow(r.DG_Buffer, maskRow.Index)
                               Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, maskRow.Index))
                           End Sub)
+        Assert.Contains("Return Qty is Mandatory", msgs)
+        Assert.Equal(1, r.DG_Return_Details.Rows.Count)
+        msgs = Ui.Run(Sub()
+                          r.T_Item_Qty.Text = "5"
+                          SelectRow(r.DG_Buffer, maskRow.Index)
+                          Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, maskRow.Index))
+                      End Sub)
         Assert.Contains(msgs, Function(m) m.StartsWith("Requested Qty can't be refunded"))
 
         ' A Mask goes back too (its stock, weighed, stands at 8.25), and a Cream.
