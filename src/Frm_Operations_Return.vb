@@ -45,8 +45,9 @@ Public Class Frm_Operations_Return
     Dim Transaction_Failed As String = "0"
 
     ''' <summary>
-    ''' Writes the panel's discount and new price to return line R_ID exactly as typed, then reloads
-    ''' the grid and totals. The panel is hidden whether or not the update is confirmed.
+    ''' Writes the panel's discount and new price to return line R_ID exactly as typed, with the VAT
+    ''' of the new price, then reloads the grid and totals. The panel is hidden whether or not the
+    ''' update is confirmed.
     ''' </summary>
     Private Sub B_Setdiscount_Click(sender As Object, e As EventArgs) Handles B_Setdiscount.Click
 
@@ -54,11 +55,22 @@ Public Class Frm_Operations_Return
         If LocalizedMsgBox("Are you sure you want to Update the Selected Entry ?",
                            MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "Confirm Update !") = vbYes Then
 
-            sql = " Update Order_return_Details set item_discount =@Item_Discount, final_price=@Final_Price where ID= @ID"
+            ' The line's VAT follows the new price as when the line was added: VAT 10 on a new
+            ' price of 20 gives 2, or 20 - 20 / 1.1 with VAT-inclusive prices.
+            Dim VAT_Percentage As String = DG_Return_Details.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(7).Value & "" = R_ID).Cells(12).Value.ToString().Trim
+            Dim VAT_Amount As Double
+            If Not Frm_Main.Prices_TTC_Flag.Trim = "1" Then
+                VAT_Amount = VAT_Percentage * 0.01 * T_New_Price.Text
+            Else
+                VAT_Amount = T_New_Price.Text - (T_New_Price.Text / (1 + (VAT_Percentage * 0.01)))
+            End If
+
+            sql = " Update Order_return_Details set item_discount =@Item_Discount, final_price=@Final_Price, VAT_Amount=@VAT_Amount where ID= @ID"
 
             cmd = New SqlCommand(sql, con)
             cmd.Parameters.AddWithValue("@Item_Discount", T_Item_Discount.Text)
             cmd.Parameters.AddWithValue("@Final_Price", T_New_Price.Text)
+            cmd.Parameters.AddWithValue("@VAT_Amount", VAT_Amount)
             cmd.Parameters.AddWithValue("@ID", R_ID & "")
             con.Open()
             cmd.ExecuteNonQuery()

@@ -556,6 +556,45 @@ Public Class PartBTests
         CloseWindows()
     End Sub
 
+    ' A returned line with VAT, given half off in the return screen, carries the VAT of its new price.
+    <Fact>
+    Public Sub B6_Return_OfALineWithVat_DiscountedThere_TakesTheVatOfTheNewPrice()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim invoice = PayCash(f)
+        ' The Cream line at 40 carries a VAT of 10 percent, included in the price.
+        Exec("update Order_Details set VAT_Percentage=10 where ID=(select max(ID) from Order_Details where O_ID=@p0 and Price=40)", f.O_ID)
+        Ui.Click(Forms.Frm_Main.B_Sales_Return)
+        Dim look = Forms.Frm_lookUp_Invoice
+        Ui.Run(Sub()
+                   look.T_Invoice_Number.Text = invoice
+                   look.Button2.PerformClick()
+               End Sub)
+        Ui.Run(Sub()
+                   SelectRow(look.DG, 0)
+                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
+               End Sub)
+        Dim r = Forms.Frm_Operations_Return
+        Dim row = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
+        Ui.Run(Sub()
+                   r.T_Item_Qty.Text = "1"
+                   SelectRow(r.DG_Buffer, row.Index)
+                   Ui.Raise(r, "DG_Buffer_CellContentClick", r.DG_Buffer, New DataGridViewCellEventArgs(0, row.Index))
+               End Sub)
+        Assert.Equal("3.64", r.T_Total_VAT.Text)
+        ' 40 becomes 20, whose VAT is 20 - 20 / 1.1 = 1.82.
+        Ui.Run(Sub()
+                   SelectRow(r.DG_Return_Details, 0)
+                   Ui.Raise(r, "DG_Return_Details_CellContentClick", r.DG_Return_Details, New DataGridViewCellEventArgs(0, 0))
+                   r.T_Item_Discount.Text = "50"
+                   r.T_New_Price.Text = "20"
+               End Sub)
+        Ui.Click(r.B_Setdiscount)
+        Assert.Equal("20", r.T_Total.Text)
+        Assert.Equal("1.82", r.T_Total_VAT.Text)
+        CloseWindows()
+    End Sub
+
     Private Shared Sub PickInLookup(text As String)
         Ui.Run(Sub()
                    Forms.Frm_LookUp.T_LookUp.Text = text
