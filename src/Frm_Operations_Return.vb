@@ -1351,12 +1351,9 @@ where  OD_ID =@OD_ID and Consumed_Flag='0' "
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
 
-            ' From here Total_After_Tax holds the pre-tax T_Total. The client statement and
-            ' Account_Balance are therefore credited without VAT or additional tax, while
-            ' Order_Return keeps the after-tax figure written above. Print_Return, called after
-            ' this sub, also reads this reassigned value.
-            Total_After_Tax = T_Total.Text
-            ' A balance of 500 before and a credit of 180 leave 320 after.
+            ' The client is credited the after-tax figure written above, as in
+            ' Save_Return_Other_Client, and Print_Return, called after this sub, prints it. A
+            ' balance of 500 before and a credit of 180 leave 320 after.
             T_Balance_After.Text = T_Balance_Before.Text - Total_After_Tax
 
             ' CInt rounds the text before comparing, so a balance of 0.4 counts as not above zero
@@ -1442,9 +1439,9 @@ where  OD_ID =@OD_ID and Consumed_Flag='0' "
             cmd.Transaction = transaction
             cmd.ExecuteNonQuery()
 
-            ' Unlike Save_Return, Total_After_Tax is not reset to T_Total here. The other client
-            ' is credited the after-tax amount and the receipt prints it. Example: total 180, VAT
-            ' 18 and an additional tax of 2 percent credit 180 + 18 + 3.6 = 201.6.
+            ' As in Save_Return, the other client is credited the after-tax amount and the
+            ' receipt prints it. Example: total 180, VAT 18 and an additional tax of 2 percent
+            ' credit 180 + 18 + 3.6 = 201.6.
             T_Balance_After.Text = T_Balance_Before.Text - Total_After_Tax
 
             sql = " Insert Into Client_Statement ( Entry_date,Debit,Credit,balance_before,balance_after,Reference,C_ID,R_ID,Priority) values (@Entry_Date,'0',@Credit,@Balance_Before,@Balance_After,'INV RETURN',@C_ID,@R_ID,'5')"

@@ -558,7 +558,7 @@ Public Class PartBTests
 
     ' A returned line with VAT, given half off in the return screen, carries the VAT of its new price.
     <Fact>
-    Public Sub B6_Return_OfALineWithVat_DiscountedThere_TakesTheVatOfTheNewPrice()
+    Public Sub B6_Return_OfALineWithVat_DiscountedThere_CreditsTheNewPriceWithItsVat()
         Dim client As String = Nothing
         Dim f = TwoItemSale(client)
         Dim invoice = PayCash(f)
@@ -592,6 +592,13 @@ Public Class PartBTests
         Ui.Click(r.B_Setdiscount)
         Assert.Equal("20", r.T_Total.Text)
         Assert.Equal("1.82", r.T_Total_VAT.Text)
+        ' Saved, the client is credited 21.82, the return's after-tax total that its slip prints.
+        Dim returnNumber = r.T_Return_Number.Text
+        Ui.Click(r.B_Save_Close)
+        Assert.Equal(21.82D, CDec(Db.Scalar("select Total_After_Tax from Order_Return where Return_number=@p0", returnNumber)))
+        Assert.Equal(21.82D, CDec(Db.Scalar("select Credit from Client_Statement where Reference='INV RETURN' and R_ID=@p0", returnNumber)))
+        Assert.Equal(-21.82D, CDec(Db.Scalar("select Account_Balance from Clients where ID=@p0", f.C_ID)))
+        Assert.Equal(21.82D, CDec(Db.Scalar("select Total_After_Tax from Z_Receipt")))
         CloseWindows()
     End Sub
 
