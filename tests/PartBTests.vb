@@ -426,15 +426,8 @@ Public Class PartBTests
         Assert.Equal("1", om("Payment_Flag").ToString.Trim)
     End Sub
 
-    <Fact>
-    Public Sub B6_Return_OfOneItem_CreditsClientAndStock_B8_RePrintsIt()
-        Dim client As String = Nothing
-        Dim f = TwoItemSale(client)
-        Dim cid = f.C_ID
-        Dim invoice = PayCash(f)
-        Dim cream = CDec(Db.Scalar("select top 1 Item_id from Order_Details where O_ID=@p0 and Price=40 order by ID desc", f.O_ID))
-        Dim stockBefore = CDec(Db.Scalar("select QTY from Stock where id=@p0", cream))
-
+    ' Opens the return screen on a paid invoice, as the main screen's return button and the invoice lookup do.
+    Private Shared Function OpenReturn(invoice As String) As POS.Frm_Operations_Return
         Ui.Click(Forms.Frm_Main.B_Sales_Return)
         Dim look = Forms.Frm_lookUp_Invoice
         Ui.Run(Sub()
@@ -445,7 +438,19 @@ Public Class PartBTests
                    SelectRow(look.DG, 0)
                    Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
                End Sub)
-        Dim r = Forms.Frm_Operations_Return
+        Return Forms.Frm_Operations_Return
+    End Function
+
+    <Fact>
+    Public Sub B6_Return_OfOneItem_CreditsClientAndStock_B8_RePrintsIt()
+        Dim client As String = Nothing
+        Dim f = TwoItemSale(client)
+        Dim cid = f.C_ID
+        Dim invoice = PayCash(f)
+        Dim cream = CDec(Db.Scalar("select top 1 Item_id from Order_Details where O_ID=@p0 and Price=40 order by ID desc", f.O_ID))
+        Dim stockBefore = CDec(Db.Scalar("select QTY from Stock where id=@p0", cream))
+
+        Dim r = OpenReturn(invoice)
         Assert.True(r.Visible)
         Assert.Equal(2, r.DG_Buffer.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
         Dim returnNumber = r.T_Return_Number.Text
@@ -529,17 +534,7 @@ Public Class PartBTests
         Dim invoice = PayCash(f)
         Dim other = Unique("Other")
         Dim otherId = NewClient(other)
-        Ui.Click(Forms.Frm_Main.B_Sales_Return)
-        Dim look = Forms.Frm_lookUp_Invoice
-        Ui.Run(Sub()
-                   look.T_Invoice_Number.Text = invoice
-                   look.Button2.PerformClick()
-               End Sub)
-        Ui.Run(Sub()
-                   SelectRow(look.DG, 0)
-                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
-               End Sub)
-        Dim r = Forms.Frm_Operations_Return
+        Dim r = OpenReturn(invoice)
         Ui.Click(r.BP_Load_Supplier)
         Ui.PickInLookUp(other)
         Dim row = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
@@ -564,17 +559,7 @@ Public Class PartBTests
         Dim invoice = PayCash(f)
         ' The Cream line at 40 carries a VAT of 10 percent, included in the price.
         Exec("update Order_Details set VAT_Percentage=10 where ID=(select max(ID) from Order_Details where O_ID=@p0 and Price=40)", f.O_ID)
-        Ui.Click(Forms.Frm_Main.B_Sales_Return)
-        Dim look = Forms.Frm_lookUp_Invoice
-        Ui.Run(Sub()
-                   look.T_Invoice_Number.Text = invoice
-                   look.Button2.PerformClick()
-               End Sub)
-        Ui.Run(Sub()
-                   SelectRow(look.DG, 0)
-                   Ui.Raise(look, "DG_CellContentClick", look.DG, New DataGridViewCellEventArgs(0, 0))
-               End Sub)
-        Dim r = Forms.Frm_Operations_Return
+        Dim r = OpenReturn(invoice)
         Dim row = r.DG_Buffer.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso x.Cells(2).Value.ToString.StartsWith("Cream"))
         Ui.Run(Sub()
                    r.T_Item_Qty.Text = "1"
