@@ -22,10 +22,10 @@ Public Class Frm_Operations_OMT_IN_OUT
     Dim currencies As New List(Of CurrencyInfo)
 
     ''' <summary>
-    ''' Nothing becomes "". Every value is sent as a string parameter, so SQL Server converts it to
-    ''' the column type.
+    ''' Nothing becomes "". Text is sent as a string parameter, so SQL Server converts it to the
+    ''' column type; the transfer's Date goes as a DateTime.
     ''' </summary>
-    Private Sub Add_Parameter(name As String, value As String)
+    Private Sub Add_Parameter(name As String, value As Object)
         cmd.Parameters.AddWithValue(name, If(value, ""))
     End Sub
 
@@ -97,7 +97,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Receipt_Number", Receipt_Number)
         Add_Parameter("@C_ID", C_ID)
-        cmd.Parameters.AddWithValue("@O_Date", Entry_Date)
+        Add_Parameter("@O_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -114,7 +114,7 @@ Public Class Frm_Operations_OMT_IN_OUT
               " values (@Warehouse,@Entry_Date,@Debit,'0','0','0','Money Transfer OUT',@C_ID,@R_ID,'3')"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+        Add_Parameter("@Entry_Date", Entry_Date)
         Add_Parameter("@Debit", Paid_Amount)
         Add_Parameter("@C_ID", C_ID)
         ' R_ID ties the statement line to the receipt just inserted.
@@ -127,7 +127,7 @@ Public Class Frm_Operations_OMT_IN_OUT
             " values (@Warehouse,'Money Transfer OUT',@Entry_Date,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Amount_USD,@Amount_LBP,@Exchange_Rate,@Total_Amount,@Modified_By)"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+        Add_Parameter("@Entry_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -272,7 +272,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Receipt_Number", Receipt_Number)
         Add_Parameter("@C_ID", C_ID)
-        cmd.Parameters.AddWithValue("@O_Date", Entry_Date)
+        Add_Parameter("@O_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -289,7 +289,7 @@ Public Class Frm_Operations_OMT_IN_OUT
               " values (@Warehouse,@Entry_Date,'0',@Credit,'0','0','Money Transfer IN',@C_ID,@R_ID,'3')"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+        Add_Parameter("@Entry_Date", Entry_Date)
         Add_Parameter("@Credit", Paid_Amount)
         Add_Parameter("@C_ID", C_ID)
         Add_Parameter("@R_ID", Receipt_Number)
@@ -301,7 +301,7 @@ Public Class Frm_Operations_OMT_IN_OUT
             " values (@Warehouse,'Money Transfer IN',@Entry_Date,@Operation_Day,@Operation_Day_Order_ID,@Shift_ID,@Amount_USD,@Amount_LBP,@Exchange_Rate,@Total_Amount,@Modified_By)"
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
-        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+        Add_Parameter("@Entry_Date", Entry_Date)
         Add_Parameter("@Operation_Day", Frm_Main.T_Operation_Day.Text)
         Add_Parameter("@Operation_Day_Order_ID", Frm_Main.T_Operation_Day_Order_ID.Text)
         Add_Parameter("@Shift_ID", Frm_Main.T_Shift_ID.Text)
@@ -360,7 +360,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         Add_Parameter("@Cashier_Cash", Cashier_Cash_After)
         Add_Parameter("@Safe_Cheques", Safe_Cheques_After)
         Add_Parameter("@Cashier_Cheques", Cashier_Cheques_After)
-        cmd.Parameters.AddWithValue("@Last_Modified", Entry_Date)
+        Add_Parameter("@Last_Modified", Entry_Date)
         Add_Parameter("@Modified_By", Frm_Login.T_USER.Text.ToUpper)
         con.Open()
         cmd.ExecuteNonQuery()
@@ -373,7 +373,7 @@ Public Class Frm_Operations_OMT_IN_OUT
         cmd = New SqlCommand(sql, con)
         Add_Parameter("@Warehouse", CB_Warehouse.Text)
         Add_Parameter("@Name", Client_Name)
-        cmd.Parameters.AddWithValue("@Entry_Date", Entry_Date)
+        Add_Parameter("@Entry_Date", Entry_Date)
         Add_Parameter("@Debit", Paid_Amount)
         Add_Parameter("@Balance_Before", Cashier_Cash_Before)
         Add_Parameter("@Balance_After", Cashier_Cash_After)
