@@ -130,6 +130,13 @@ Public Class PartGTests
         Return Forms.Frm_Accounts_Client_Payment
     End Function
 
+    Private Shared Function OpenClientPaymentVoucher(client As String) As POS.Frm_Account_Client_Payment_Voucher
+        EnsureMainWithDay()
+        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
+        PickInLookUp(client)
+        Return Forms.Frm_Account_Client_Payment_Voucher
+    End Function
+
     Private Shared Function AddPayment(v As POS.Frm_Accounts_Client_Payment, main As String, Optional secondary As String = "") As List(Of String)
         Return Ui.Run(Sub()
                           v.RB_Cash.Checked = True
@@ -364,10 +371,7 @@ Public Class PartGTests
     Public Sub G4_ClientPaymentVoucher_PaysTheClient_FromTheCashier()
         Dim client = Unique("PVC")
         Dim cid = NewClient(client, -60D)
-        EnsureMainWithDay()
-        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
-        PickInLookUp(client)
-        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Dim v = OpenClientPaymentVoucher(client)
         Assert.True(v.Visible)
         Assert.Equal(cid, v.T_S_ID.Text)
         Dim pv = v.T_Receipt_Number.Text
@@ -406,10 +410,7 @@ Public Class PartGTests
     Public Sub G4_ClientPaymentVoucher_WithACheque_IsBookedOnce_AndClosedUnsavedGivesOnlyTheChequeBack()
         Dim client = Unique("PVQ")
         Dim cid = NewClient(client, -60D)
-        EnsureMainWithDay()
-        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
-        PickInLookUp(client)
-        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Dim v = OpenClientPaymentVoucher(client)
         Dim pv = v.T_Receipt_Number.Text
         Dim addCheque = Sub(amount As String)
                             Ui.Run(Sub()
@@ -448,9 +449,7 @@ Public Class PartGTests
 
         ' A new voucher with a cheque of 50, saved after another counter booked 100 to the client:
         ' both stay, and the statement starts from the balance before this voucher.
-        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
-        PickInLookUp(client)
-        v = Forms.Frm_Account_Client_Payment_Voucher
+        v = OpenClientPaymentVoucher(client)
         pv = v.T_Receipt_Number.Text
         addCheque("50")
         Exec("update Clients set Account_Balance=Account_Balance+100 where ID=@p0", cid)
@@ -471,10 +470,7 @@ Public Class PartGTests
         Dim bank = Unique("PVBA")
         Exec("insert into Setup_Accounts (Account,Balance,Delete_Flag) values (@p0,1000,'0')", bank)
         Dim bid = Db.Scalar("select max(ID) from Setup_Accounts where Account=@p0", bank).ToString()
-        EnsureMainWithDay()
-        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
-        PickInLookUp(client)
-        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Dim v = OpenClientPaymentVoucher(client)
         Ui.Run(Sub()
                    v.RB_Cashier.Checked = True
                    v.RB_Bank_Account.Checked = True
@@ -508,10 +504,7 @@ Public Class PartGTests
     Public Sub G4_ClientPaymentVoucher_OpenOnTwoCounters_EachKeepsItsOwnNumberAndRows()
         Dim client = Unique("PVT")
         Dim cid = NewClient(client, -60D)
-        EnsureMainWithDay()
-        Ui.Click(Forms.Frm_Main.ClientPVToolStripMenuItem)
-        PickInLookUp(client)
-        Dim v = Forms.Frm_Account_Client_Payment_Voucher
+        Dim v = OpenClientPaymentVoucher(client)
         ' Another counter opens a new voucher before this one stores a row; then each adds 10 cash.
         Dim other As New POS.Frm_Account_Client_Payment_Voucher With {.RECEIVER = "NEW"}
         Ui.Run(Sub()
